@@ -1,0 +1,4 @@
+Partial Class frmConfigAttend
+    Inherits RenriLia.frm00ShowDialog
+
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmConfigBasic
+    Inherits RenriLia.frm00ShowDialog
+
+    Friend WithEvents lvConfig As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents pnlAccountDivList As RiverControl.RiverPanel
+    Friend WithEvents btnAccountOrderDown As RiverControl.RiverButton
+    Friend WithEvents btnAccountOrderUp As RiverControl.RiverButton
+    Friend WithEvents btnAccountRemove As RiverControl.RiverButton
+    Friend WithEvents btnAccountModify As RiverControl.RiverButton
+    Friend WithEvents lvAccountDiv As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader32 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader39 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnAccountAdd As RiverControl.RiverButton
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents pnlGroupList As RiverControl.RiverPanel
+    Friend WithEvents btnLevelRemove As RiverControl.RiverButton
+    Friend WithEvents btnGroupModify As RiverControl.RiverButton
+    Friend WithEvents lvGroup As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader25 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnGroupAdd As RiverControl.RiverButton
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents pnlBankList As RiverControl.RiverPanel
+    Friend WithEvents btnBankOrderDown As RiverControl.RiverButton
+    Friend WithEvents btnBankOrderUp As RiverControl.RiverButton
+    Friend WithEvents btnBankRemove As RiverControl.RiverButton
+    Friend WithEvents btnBankModify As RiverControl.RiverButton
+    Friend WithEvents lvBank As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader16 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader17 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader18 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnBankAdd As RiverControl.RiverButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents pnlAdverChannelList As RiverControl.RiverPanel
+    Friend WithEvents btnAdverChannelDown As RiverControl.RiverButton
+    Friend WithEvents btnAdverChannelUp As RiverControl.RiverButton
+    Friend WithEvents btnAdverChannelRemove As RiverControl.RiverButton
+    Friend WithEvents btnAdverChannelModify As RiverControl.RiverButton
+    Friend WithEvents lvAdverChannel As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader27 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnAdverChannelAdd As RiverControl.RiverButton
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents pnlRegReasonList As RiverControl.RiverPanel
+    Friend WithEvents btnRegReasonDown As RiverControl.RiverButton
+    Friend WithEvents btnRegReasonUp As RiverControl.RiverButton
+    Friend WithEvents btnRegReasonRemove As RiverControl.RiverButton
+    Friend WithEvents btnRegReasonModify As RiverControl.RiverButton
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmConfigBasic
+    Inherits RenriLia.frm00ShowDialog
+
+    Friend WithEvents lvRegReason As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader26 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnRegReasonAdd As RiverControl.RiverButton
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents btnGroupDown As RiverControl.RiverButton
+    Friend WithEvents btnGroupUp As RiverControl.RiverButton
+    Friend WithEvents imgConfigType As System.Windows.Forms.ImageList
+    Friend WithEvents pnlTagList As RiverControl.RiverPanel
+    Friend WithEvents btnTagDown As RiverControl.RiverButton
+    Friend WithEvents btnTagUp As RiverControl.RiverButton
+    Friend WithEvents btnTagRemove As RiverControl.RiverButton
+    Friend WithEvents btnTagModify As RiverControl.RiverButton
+    Friend WithEvents lvTag As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnTagAdd As RiverControl.RiverButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents pnlAutoCoupon As RiverControl.RiverPanel
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents btnAutoCouponDown As RiverControl.RiverButton
+    Friend WithEvents btnAutoCouponUp As RiverControl.RiverButton
+    Friend WithEvents btnAutoCouponRemove As RiverControl.RiverButton
+    Friend WithEvents btnAutoCouponModify As RiverControl.RiverButton
+    Friend WithEvents lvAutoCoupon As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnAutoCouponAdd As RiverControl.RiverButton
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents pnlAgeRange As RiverControl.RiverPanel
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents btnAgeRangeDown As RiverControl.RiverButton
+    Friend WithEvents btnAgeRangeUp As RiverControl.RiverButton
+    Friend WithEvents btnAgeRangeRemove As RiverControl.RiverButton
+    Friend WithEvents btnAgeRangeModify As RiverControl.RiverButton
+    Friend WithEvents lvAgeRange As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnAgeRangeAdd As RiverControl.RiverButton
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents btnTagInsert As RiverControl.RiverButton
+    Friend WithEvents btnAgeRangeInsert As RiverControl.RiverButton
+End Class

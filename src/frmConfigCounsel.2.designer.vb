@@ -1,0 +1,55 @@
+Partial Class frmConfigCounsel
+    Inherits frm00ShowDialog
+
+    Friend WithEvents imgConfigType As System.Windows.Forms.ImageList
+    Friend WithEvents lvConfig As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents pnlCounselQues As RiverControl.RiverPanel
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents btnAnswerDown As RiverControl.RiverButton
+    Friend WithEvents btnAnswerUp As RiverControl.RiverButton
+    Friend WithEvents btnAnswerModify As RiverControl.RiverButton
+    Friend WithEvents lvQuesAnswer As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnAnswerAdd As RiverControl.RiverButton
+    Friend WithEvents btnQuesDown As RiverControl.RiverButton
+    Friend WithEvents btnQuesUp As RiverControl.RiverButton
+    Friend WithEvents btnQuesModify As RiverControl.RiverButton
+    Friend WithEvents lvQues As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnQuesAdd As RiverControl.RiverButton
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents pnlCounselDivList As RiverControl.RiverPanel
+    Friend WithEvents btnCounselDivRemove As RiverControl.RiverButton
+    Friend WithEvents btnCounselDivModify As RiverControl.RiverButton
+    Friend WithEvents lvCounselDiv As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnCounselDivAdd As RiverControl.RiverButton
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents chkOutCounselTF As RiverControl.rcCheckBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents pnlOutCounsel As System.Windows.Forms.Panel
+    Friend WithEvents txtOutCounselUrl As RiverControl.RiverTextBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents txtNoticeMent As RiverControl.RiverTextBox
+    Friend WithEvents btnThemeColor5 As RiverControl.RiverButton
+    Friend WithEvents btnThemeColor6 As RiverControl.RiverButton
+    Friend WithEvents btnThemeColor4 As RiverControl.RiverButton
+    Friend WithEvents btnThemeColor3 As RiverControl.RiverButton
+    Friend WithEvents btnThemeColor2 As RiverControl.RiverButton
+    Friend WithEvents btnThemeColor1 As RiverControl.RiverButton
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents RcCommentLabel5 As RiverControl.rcCommentLabel
+    Friend WithEvents RcCommentLabel4 As RiverControl.rcCommentLabel
+    Friend WithEvents cboSmsCounselAdd As RiverControl.RiverCombo
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents btnOutCounselUrlCopy As RiverControl.RiverButton
+    Friend WithEvents btnOutCounselUrlShow As RiverControl.RiverButton
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmConfigReserve
+	Inherits frm00ShowDialog
+
+End Class

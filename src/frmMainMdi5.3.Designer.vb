@@ -1,0 +1,49 @@
+Partial Class frmMainMdi5
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents mnuNonMemberLine As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuNonSmsSend As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuHolidayList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuAutoProductReturn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAppPointSend As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmsStatus As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuStatusMember As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatusPayment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatusReserve As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuStatusCounsel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents sslCidConfig As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents mnuBlackList As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuNonAttendAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuPaymentExcelAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnStaff As RenriLia.ucMenuItem
+    Friend WithEvents btnUsePlan As RenriLia.ucMenuItem
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuSmsSendExcel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuAgentExcelAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuBaroErpTranCheck As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuNonMemberPayment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnOnlineMember As RenriLia.ucMenuItem
+    Friend WithEvents mnuBaroErpTransfer As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuInstallSalePay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents pnlAdmin As System.Windows.Forms.Panel
+    Friend WithEvents btnAdminCallCid As RiverControl.RiverButton
+    Friend WithEvents btnAdminClose As RiverControl.RiverButton
+    Friend WithEvents RcDottedLine1 As RiverControl.rcDottedLine
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btnAdminCallCidLG As RiverControl.RiverButton
+    Friend WithEvents btnAdminCallFormAd As RiverControl.RiverButton
+    Friend WithEvents btnAdminCallCidAd As RiverControl.RiverButton
+    Friend WithEvents btnAdminCallSpam As RiverControl.RiverButton
+    Friend WithEvents mnuNoMemberModify As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnAdminCallSend As RiverControl.RiverButton
+    Friend WithEvents btnInnoPaySms As RiverControl.RiverButton
+    Friend WithEvents cmsUsePlan As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuUsePlanPay As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMoneyRecharge As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuUsePlanUpgrade As System.Windows.Forms.ToolStripMenuItem
+End Class

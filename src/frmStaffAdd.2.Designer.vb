@@ -1,0 +1,74 @@
+Imports RiverControl
+
+Partial Class frmStaffAdd
+    Inherits frm00ShowDialog
+
+    Friend WithEvents txtMessage As Label
+    Friend WithEvents Label14 As Label
+    Friend WithEvents txtLoginName As RiverTextBox
+    Friend WithEvents txtStaffCode As RiverTextBox
+    Friend WithEvents lblMemberName As Label
+    Friend WithEvents lblMemberNo As Label
+    Friend WithEvents cboLoginPositionKey As RiverCombo
+    Friend WithEvents Label1 As Label
+    Friend WithEvents cboLoginGroupKey As RiverCombo
+    Friend WithEvents lblMemberGroup As Label
+    Friend WithEvents Label23 As Label
+    Friend WithEvents Label10 As Label
+    Friend WithEvents txtLoginMobile As RiverTextBox
+    Friend WithEvents txtLoginEtcMemo As RiverTextBox
+    Friend WithEvents Label12 As Label
+    Friend WithEvents RcDottedLine2 As rcDottedLine
+    Friend WithEvents Label6 As Label
+    Friend WithEvents btnDupliCheck As RiverButton
+    Friend WithEvents chkMobileTF As rcCheckBox
+    Friend WithEvents chkUseTF As rcCheckBox
+    Friend WithEvents txtLoginId As RiverTextBox
+    Friend WithEvents RcPwdSafeGrade1 As rcPwdSafeGrade
+    Friend WithEvents txtLoginPwd As RiverTextBox
+    Friend WithEvents txtLoginPwd2 As RiverTextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label5 As Label
+    Friend WithEvents chkPrintFormTF As rcCheckBox
+    Friend WithEvents chkMenuProductTF As rcCheckBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents chkMenuLogisTF As rcCheckBox
+    Friend WithEvents chkMenuFileTF As rcCheckBox
+    Friend WithEvents chkMenuPointTF As rcCheckBox
+    Friend WithEvents chkMenuAccountTF As rcCheckBox
+    Friend WithEvents chkMenuAgentTF As rcCheckBox
+    Friend WithEvents chkMenuStockTF As rcCheckBox
+    Friend WithEvents chkOutReserveTF As rcCheckBox
+    Friend WithEvents chkAllMemberShowTF As rcCheckBox
+    Friend WithEvents chkPrintTF As rcCheckBox
+    Friend WithEvents chkAdminPermitTF As rcCheckBox
+    Friend WithEvents chkMenuMemberPaymentTF As rcCheckBox
+    Friend WithEvents chkExcelTF As rcCheckBox
+    Friend WithEvents chkSmsTF As rcCheckBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents chkPermitInfoRemoveTF As rcCheckBox
+    Friend WithEvents chkPermitInfoAddTF As rcCheckBox
+    Friend WithEvents chkPermitMemberRemoveTF As rcCheckBox
+    Friend WithEvents chkPermitMemberAddTF As rcCheckBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents chkMenuStatusTF As rcCheckBox
+    Friend WithEvents chkMenuPaymentTF As rcCheckBox
+    Friend WithEvents chkMenuAttendTF As rcCheckBox
+    Friend WithEvents chkMenuCounselTF As rcCheckBox
+    Friend WithEvents chkMenuReserveTF As rcCheckBox
+    Friend WithEvents Label13 As Label
+    Friend WithEvents Label15 As Label
+    Friend WithEvents rcNameModifyTF As rcCheckBox
+    Friend WithEvents txtStaffAddr As RiverTextBox
+    Friend WithEvents btnZipSearch As RiverButton
+    Friend WithEvents txtStaffZip As RiverTextBox
+    Friend WithEvents chkLunarTF As rcCheckBox
+    Friend WithEvents cboBirthDay As RiverCombo
+    Friend WithEvents cboBirthMonth As RiverCombo
+    Friend WithEvents cboBirthYear As RiverCombo
+    Friend WithEvents lblBirth As Label
+    Friend WithEvents txtAccountNumber As RiverTextBox
+    Friend WithEvents Label32 As Label
+    Friend WithEvents cboBankName As RiverCombo
+    Friend WithEvents cboWorkTypeKey As RiverCombo
+End Class

@@ -1,0 +1,52 @@
+Partial Class ucCommunityList
+    Inherits RenriLia.uc00UserControl
+
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents tabBizPlan As TabPage
+    Friend WithEvents RiverPanel2 As RiverControl.RiverPanel
+    Friend WithEvents lvPlan As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader18 As ColumnHeader
+    Friend WithEvents ColumnHeader19 As ColumnHeader
+    Public WithEvents Panel2 As Panel
+    Friend WithEvents chkShareTF As RiverControl.rcCheckBox
+    Friend WithEvents btnPlanSearch As RiverControl.RiverButton
+    Friend WithEvents txtPlanKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel3 As Panel
+    Public WithEvents btnPlanRefresh As RiverControl.RiverButtonTop
+    Public WithEvents btnPlanRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnPlanModify As RiverControl.RiverButtonTop
+    Public WithEvents btnPlanAdd As RiverControl.RiverButtonTop
+    Friend WithEvents tabBizLog As TabPage
+    Friend WithEvents RiverPanel1 As RiverControl.RiverPanel
+    Friend WithEvents lvBizLog As RiverControl.RiverLsitView
+    Public WithEvents Panel1 As Panel
+    Public WithEvents btnBizLogRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label13 As Label
+    Public WithEvents btnBizLogRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnBizLogModify As RiverControl.RiverButtonTop
+    Public WithEvents btnBizLogAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnBizLogExcel As RiverControl.RiverButtonTop
+    Friend WithEvents tabMemo As TabPage
+    Friend WithEvents RiverPanel3 As RiverControl.RiverPanel
+    Friend WithEvents txtMemoContents As TextBox
+    Friend WithEvents lvMemo As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader20 As ColumnHeader
+    Friend WithEvents ColumnHeader21 As ColumnHeader
+    Friend WithEvents ColumnHeader22 As ColumnHeader
+    Friend WithEvents ColumnHeader23 As ColumnHeader
+    Friend WithEvents ColumnHeader24 As ColumnHeader
+    Public WithEvents Panel4 As Panel
+    Friend WithEvents btnMemoSearch As RiverControl.RiverButton
+    Friend WithEvents txtMemoKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel5 As Panel
+    Public WithEvents btnMemoRefresh As RiverControl.RiverButtonTop
+    Public WithEvents btnMemoRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnMemoModify As RiverControl.RiverButtonTop
+    Public WithEvents btnMemoAdd As RiverControl.RiverButtonTop
+    Public WithEvents Label1 As Label
+    Public WithEvents btnMemoExcel As RiverControl.RiverButtonTop
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Public WithEvents pnlSearchOption As Panel
+    Friend WithEvents btnBizLogSearch As RiverControl.RiverButton
+    Friend WithEvents txtBizLogKeyword As RiverControl.RiverTextBox
+End Class

@@ -1,0 +1,141 @@
+Partial Public Class ucCommunityList
+    Inherits uc00UserControl
+
+    Private Sub btnMemoRemove_Click(sender As Object, e As EventArgs) Handles btnMemoRemove.Click
+        ' Needs both a nonzero cached key and a live selection. Or does not short-circuit, so both
+        ' sides are always evaluated.
+        If intMemoKey = 0 Or (lvMemo.SelectedItems.Count = 0) Then
+            ShowMsg("삭제할 메모를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        ' The owner check comes before the confirmation prompt, so someone who does not own the
+        ' memo is never asked to confirm.
+        If VARS_LOGIN_LOGINUSER_KEY <> lvMemo.fnSelectKey("LoginKey") Then
+            ShowMsg("본인이 작성한 메모만 수정할 수 있습니다.", MsgBoxStyle.Exclamation)
+            Exit Sub
+        End If
+        ' Only an explicit No cancels. Any other dialog result goes on to the delete.
+        If ShowMsg("선택한 메모를 삭제하시겠습니까?" & vbCrLf & "(마지막 확인 질문입니다.)", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = DialogResult.No Then
+            Exit Sub
+        End If
+        Try
+            ' The stored procedure's scalar result is discarded. Success is taken to mean no
+            ' exception was thrown.
+            fnGetExecProcScalar(0, "CS_USER_MEMO_DELETE", _
+                                New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
+                                New SqlClient.SqlParameter("@MemoKey", intMemoKey) _
+                                )
+            ' The work log entry is written only after the delete call returns.
+            fnAddWorking(WORK_DELETE, "메모 삭제", 0, 0, 0, 0, False)
+            ' Reloads the lists so the deleted memo disappears. intMemoKey itself is not reset
+            ' here.
+            update_list()
+        Catch ex As Exception
+            fnErrorReport(Me.Text, ex)
+        End Try
+    End Sub
+
+    Private Sub btnMemoGroup_Click(sender As Object, e As EventArgs) Handles btnMemoGroup.Click
+        Try
+            Dim frm As New frmPrivateMemoGroupList
+            frm.ShowDialog()
+            ' The group combo is rebuilt after the dialog closes so group changes made there show
+            ' up.
+            cboMemoGroup.Items.Clear()
+            fnSetAutoComboMemoGroup(cboMemoGroup, "메모 분류")
+        Catch ex As Exception
+            fnErrorReport(Me.Text, ex)
+        End Try
+    End Sub
+
+    Private Sub btnMemoExcel_Click(sender As Object, e As EventArgs) Handles btnMemoExcel.Click
+        ' Exports the memo list as shown, encoded with the configured code page.
+        RiverControl.RcExcel.fnExcelOutput(lvMemo, "메모", My.Settings.CONFIG_EXCEL_CODEPAGE)
+        fnAddWorking(WORK_RUN, "메모 엑셀 변환", 0, 0, 0, 0, False)
+    End Sub
+
+    Private Sub lvPlan_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvPlan.SelectedIndexChanged
+        intPlanKey = lvPlan.fnSelectKey("PlanKey")
+        intPlanGroupKey = lvPlan.fnSelectKey("PlanGroupKey")
+    End Sub
+
+    Private Sub lvBizLog_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvBizLog.SelectedIndexChanged
+        intBizLogKey = lvBizLog.fnSelectKey("BizLogKey")
+    End Sub
+
+    Private Sub lvStaffHoliday_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvStaffHoliday.SelectedIndexChanged
+        intHolidayKey = lvStaffHoliday.fnSelectKey("HolidayKey")
+    End Sub
+
+    Private Sub lvBoardDiv_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvBoardDiv.SelectedIndexChanged
+        ' Clearing the selection resets the category to 0 without reloading the list.
+        If lvBoardDiv.SelectedItems.Count = 0 Then
+            intCategoryKey = 0
+            Exit Sub
+        End If
+        Try
+            With RiverControl.RcCode.fnCtype(lvBoardDiv.SelectedItems(0).Tag)
+                ' A tag without CategoryKey falls back to 0, the same value used when nothing is
+                ' selected.
+                If (.fnCodeExists("CategoryKey") = True) Then
+                    intCategoryKey = .fnCodeRow("CategoryKey")
+                Else
+                    intCategoryKey = 0
+                End If
+            End With
+            ' Every category change reloads the list.
+            update_list()
+        Catch ex As Exception
+            fnErrorReport(Me.Text, ex)
+        End Try
+    End Sub
+
+    Private Sub lvBoard_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvBoard.SelectedIndexChanged
+        intBoardArticleKey = lvBoard.fnSelectKey("ArticleKey")
+    End Sub
+
+    ''' <summary>
+    ''' One handler serves all seven day lists. The sender identifies which one, so the last day
+    ''' clicked sets the key.
+    ''' </summary>
+    Private Sub lvSun_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMon.SelectedIndexChanged, lvTue.SelectedIndexChanged, lvWed.SelectedIndexChanged, lvThu.SelectedIndexChanged, lvFri.SelectedIndexChanged, lvSat.SelectedIndexChanged, lvSun.SelectedIndexChanged
+        intTimeTableKey = DirectCast(sender, RiverControl.RiverLsitView).fnSelectKey("TimeTableKey")
+    End Sub
+
+    Private Sub lvMemo_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemo.SelectedIndexChanged
+        intMemoKey = lvMemo.fnSelectKey("MemoKey")
+        ' Stored line breaks are bare LF. The WinForms TextBox only breaks on CRLF, so they are
+        ' converted.
+        If intMemoKey > 0 Then
+            txtMemoContents.Text = lvMemo.fnSelectKey("MemoContents").ToString.Replace(vbLf, vbCrLf)
+        Else
+            txtMemoContents.Text = ""
+        End If
+    End Sub
+
+    Private Sub ucCommunityList_SizeChanged(sender As Object, e As EventArgs)
+        sbInitColumnSize()
+    End Sub
+
+    ''' <summary>
+    ''' Each day list has one column, sized to the list's full width.
+    ''' </summary>
+    Private Sub sbInitColumnSize()
+        chSun.Width = lvSun.Width
+        chMon.Width = lvMon.Width
+        chTue.Width = lvTue.Width
+        chWed.Width = lvWed.Width
+        chThu.Width = lvThu.Width
+        chFri.Width = lvFri.Width
+        chSat.Width = lvSat.Width
+    End Sub
+
+
+    Private Sub rsPlanViewDiv_CheckedChanged() Handles rsPlanViewDiv.CheckedChanged
+        ' Checked shows the calendar and unchecked shows the plan list, so exactly one of them is
+        ' visible.
+        UcCalendar1.Visible = rsPlanViewDiv.Checked
+        lvPlan.Visible = Not rsPlanViewDiv.Checked
+    End Sub
+
+End Class

@@ -1,0 +1,53 @@
+Partial Class ucCounselList
+    Inherits RenriLia.uc00UserControl
+
+    Public WithEvents btnMemberPopupGallery As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselModifyGallery As RiverControl.RiverButtonTop
+    Friend WithEvents dtpCounselDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpMonthlyDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpQuesDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpCounselDateGallery As RiverControl.rcDateTermSearch
+    Public WithEvents btnCounselReply As RiverControl.RiverButtonTop
+    Friend WithEvents tabCounselReserve As Windows.Forms.TabPage
+    Friend WithEvents RiverPanel7 As RiverControl.RiverPanel
+    Public WithEvents Panel13 As Windows.Forms.Panel
+    Friend WithEvents btnReserveSearchKeyword As RiverControl.RiverButton
+    Friend WithEvents txtReserveSearchKeyword As RiverControl.RiverTextBox
+    Friend WithEvents cboReserveMemberGroup As RiverControl.RiverCombo
+    Public WithEvents Panel14 As Windows.Forms.Panel
+    Public WithEvents Label15 As Windows.Forms.Label
+    Public WithEvents btnReserveCounselDateModify As RiverControl.RiverButtonTop
+    Public WithEvents Label13 As Windows.Forms.Label
+    Public WithEvents btnReserveMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents Label14 As Windows.Forms.Label
+    Public WithEvents btnReserveSms As RiverControl.RiverButtonTop
+    Public WithEvents btnReserveExcel As RiverControl.RiverButtonTop
+    Public WithEvents btnReserveCounselAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnReserveRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents stReserveCounsel As RiverControl.rcStatusLabel
+    Friend WithEvents dtpReserveCounselDate As RiverControl.rcDateTermSearch
+    Friend WithEvents lvReserveCounsel As RiverControl.RiverLsitView
+    Friend WithEvents chMemberNoReserve As Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberNameReserve As Windows.Forms.ColumnHeader
+    Friend WithEvents chCallNameReserve As Windows.Forms.ColumnHeader
+    Friend WithEvents chNickNameReserve As Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberGroupReserve As Windows.Forms.ColumnHeader
+    Friend WithEvents chGenderReserve As Windows.Forms.ColumnHeader
+    Friend WithEvents chAgeRangeReserve As Windows.Forms.ColumnHeader
+    Friend WithEvents chUserNameReserve As Windows.Forms.ColumnHeader
+    Friend WithEvents chMobile1Reserve As Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader76 As Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader40 As Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader63 As Windows.Forms.ColumnHeader
+    Public WithEvents imgNew As Windows.Forms.ImageList
+    Friend WithEvents cboMonthlyMemberStatus As RiverControl.RiverCombo
+    Friend WithEvents cboMonthlyMemberTag As RiverControl.RiverCombo
+    Public WithEvents btnCounselingCall As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselCall As RiverControl.RiverButtonTop
+    Public WithEvents btnReserveCall As RiverControl.RiverButtonTop
+    Public WithEvents btnMonthlyCall As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselingFormPrint As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselFormPrint As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselTextCounselling As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselText As RiverControl.RiverButtonTop
+End Class

@@ -1,0 +1,50 @@
+Partial Class ucCounselList
+    Inherits RenriLia.uc00UserControl
+
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents btnCounselingDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnReserveCounselDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnMonthlyDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnGalleryDetail As RiverControl.RiverButtonTop
+    Friend WithEvents dtpCounselDate2 As RiverControl.rcDateTermSearch
+    Friend WithEvents btnCounselSearchMember As RiverControl.RiverButton
+    Friend WithEvents btnKeywordSearchMember2 As RiverControl.RiverButton
+    Public WithEvents btnCounsellingCounselAddNew As RiverControl.RiverButtonTop
+    Public WithEvents btnCounsellingCounselAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnGallerySms As RiverControl.RiverButtonTop
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents tabCounselQues As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel3 As RiverControl.RiverPanel
+    Public WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents btnQuesListMemberSearch As RiverControl.RiverButton
+    Friend WithEvents txtQuesListMemberSearch As RiverControl.RiverTextBox
+    Friend WithEvents stCounselQuesList As RiverControl.rcStatusLabel
+    Public WithEvents Panel6 As System.Windows.Forms.Panel
+    Public WithEvents btnQuesListDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesListCall As RiverControl.RiverButtonTop
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents btnQuesListMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesListAttachFile As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesListCancel As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesListSms As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesListProcess As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesListReceipt As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesListComplete As RiverControl.RiverButtonTop
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents btnQuesListExcel As RiverControl.RiverButtonTop
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents btnQuesListRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesListModify As RiverControl.RiverButtonTop
+    Public WithEvents btnQuesListRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents btnCounselSearchMemberQues As RiverControl.RiverButton
+    Friend WithEvents chkImportantTFQues As RiverControl.rcCheckBox
+    Friend WithEvents cboCounselUserNameQues As RiverControl.RiverCombo
+    Friend WithEvents cboMemberGroupQues As RiverControl.RiverCombo
+    Friend WithEvents cboCounselMethodQues As RiverControl.RiverCombo
+    Friend WithEvents cboCounselDivQues As RiverControl.RiverCombo
+    Friend WithEvents cboCounselStatusQues As RiverControl.RiverCombo
+    Friend WithEvents dtpCounselDateQues As RiverControl.rcDateTermSearch
+    Public WithEvents btnMonthlyAdd As RiverControl.RiverButtonTop
+End Class

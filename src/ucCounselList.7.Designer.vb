@@ -1,0 +1,56 @@
+Partial Class ucCounselList
+    Inherits RenriLia.uc00UserControl
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabTable As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel1 As RiverControl.RiverPanel
+    Friend WithEvents lvCounselMember As RiverControl.RiverLsitView
+    Public WithEvents Panel2 As System.Windows.Forms.Panel
+    Public WithEvents Panel4 As System.Windows.Forms.Panel
+    Public WithEvents btnCounselRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselModify As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents chMemberName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chNickName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMobile1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader5 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Public WithEvents btnCounselExcel As RiverControl.RiverButtonTop
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Public WithEvents btnCounselModifyComplete As RiverControl.RiverButtonTop
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents btnCounselModifyProcess As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselModifyReceipt As RiverControl.RiverButtonTop
+    Friend WithEvents btnKeywordSearch As RiverControl.RiverButton
+    Friend WithEvents txtSearchKeyword As RiverControl.RiverTextBox
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chUserName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabCounseling As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel2 As RiverControl.RiverPanel
+    Friend WithEvents lvCounselCounseling As RiverControl.RiverLsitView
+    Friend WithEvents chMemberNameCounseling As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chNickNameCounseling As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMobile1Counseling As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader16 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader17 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chUserNameCounseling As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
+    Public WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btnKeywordSearch2 As RiverControl.RiverButton
+    Friend WithEvents txtSearchKeyword2 As RiverControl.RiverTextBox
+    Public WithEvents Panel3 As System.Windows.Forms.Panel
+    Public WithEvents btnCounselingExcel As RiverControl.RiverButtonTop
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents btnCounselingRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselingModify As RiverControl.RiverButtonTop
+    Public WithEvents btnCounselingRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents stMember As RiverControl.rcStatusLabel
+    Public WithEvents btnCounselSms As RiverControl.RiverButtonTop
+End Class

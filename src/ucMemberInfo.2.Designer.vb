@@ -1,0 +1,57 @@
+Partial Class ucMemberInfo
+    Inherits System.Windows.Forms.UserControl
+
+    Public WithEvents pnlSearchOption As System.Windows.Forms.Panel
+    Friend WithEvents btnKeywordSearch As RiverControl.RiverButton
+    Friend WithEvents txtSearchKeywordAll As RiverControl.RiverTextBox
+    Public WithEvents Panel1 As System.Windows.Forms.Panel
+    Public WithEvents lblLine3 As System.Windows.Forms.Label
+    Public WithEvents btnCounselAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnReserveAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnPaymentAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnMemberRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnMemberModify As RiverControl.RiverButtonTop
+    Public WithEvents btnMemberAdd As RiverControl.RiverButtonTop
+    Public WithEvents lblLine2 As System.Windows.Forms.Label
+    Friend WithEvents pnlListSize As System.Windows.Forms.Panel
+    Friend WithEvents lvMember As RiverControl.RiverLsitView
+    Friend WithEvents chMemberName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chNickName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberGroup As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chGender As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chAgeRange As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents BackgroundWorkerList As System.ComponentModel.BackgroundWorker
+    Public WithEvents btnSmsSend As RiverControl.RiverButtonTop
+    Public WithEvents btnMemberAttend As RiverControl.RiverButtonTop
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents txtMemberCount As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents chMobile As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnListColumnModify As System.Windows.Forms.Label
+    Friend WithEvents chTelNum As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chTelMemo As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chEtcInfo1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chEtcInfo2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chCompanyTitle As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chJobPart As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chJobPosition As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chProductName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chPayDate As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chAttend As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chPoint As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chCarNumber As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chRegDate As System.Windows.Forms.ColumnHeader
+    Public WithEvents btnRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents chMemberNo As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cboMemberGroup As RiverControl.RiverCombo
+    Friend WithEvents cboUserName As RiverControl.RiverCombo
+    Friend WithEvents cboProduct As RiverControl.RiverCombo
+    Friend WithEvents cboMemberArea As RiverControl.RiverCombo
+    Public WithEvents btnMemberInfoPopup As RiverControl.RiverButtonTop
+    Friend WithEvents UcMemberInfoDetail1 As ucMemberInfoDetail
+    Public WithEvents lblLine1 As System.Windows.Forms.Label
+    Public WithEvents btnEmailSend As RiverControl.RiverButtonTop
+    Friend WithEvents cboMemberTag As RiverControl.RiverCombo
+    Friend WithEvents cboMemberStatus As RiverControl.RiverCombo
+End Class

@@ -1,0 +1,69 @@
+Partial Class ucMemberInfoDetail
+    Inherits System.Windows.Forms.UserControl
+
+#Region "Windows Form Designer generated code "
+    Friend WithEvents btnMemberPhotoRemove As System.Windows.Forms.Label
+    Friend WithEvents btnMemberPhotoModify As System.Windows.Forms.Label
+    Friend WithEvents txtUserName As RiverControl.RiverTextBox
+    Friend WithEvents lblMemberGroup As System.Windows.Forms.Label
+    Friend WithEvents lblUserName As System.Windows.Forms.Label
+    Friend WithEvents txtNickName As RiverControl.RiverTextBox
+    Friend WithEvents lblNickName As System.Windows.Forms.Label
+    Friend WithEvents txtMemberGroup As RiverControl.RiverTextBox
+    Friend WithEvents lblAdverChannel As System.Windows.Forms.Label
+    Friend WithEvents txtAdverChannel As RiverControl.RiverTextBox
+    Friend WithEvents lblRegReason As System.Windows.Forms.Label
+    Friend WithEvents txtRegReason As RiverControl.RiverTextBox
+    Friend WithEvents btnFaxSend As RiverControl.RiverButton
+    Friend WithEvents btnLockerModify As RiverControl.RiverButton
+    Friend WithEvents lblMemberNo As System.Windows.Forms.Label
+    Friend WithEvents txtMemberNo As RiverControl.RiverTextBox
+    Friend WithEvents btnMemberPointAdd As RiverControl.RiverButton
+    Friend WithEvents btnCardModify As RiverControl.RiverButton
+    Friend WithEvents lblLockerInfo As System.Windows.Forms.Label
+    Friend WithEvents txtLockerInfo As RiverControl.RiverTextBox
+    Friend WithEvents lblCardNumber As System.Windows.Forms.Label
+    Friend WithEvents txtCardNumber As RiverControl.RiverTextBox
+    Friend WithEvents lblMemberPoint As System.Windows.Forms.Label
+    Friend WithEvents txtMemberPoint As RiverControl.RiverTextBox
+    Friend WithEvents lblFax As System.Windows.Forms.Label
+    Friend WithEvents txtFaxNum As RiverControl.RiverTextBox
+    Friend WithEvents lblMobile2 As System.Windows.Forms.Label
+    Friend WithEvents txtMobile2 As RiverControl.RiverTextBox
+    Friend WithEvents lblTel As System.Windows.Forms.Label
+    Friend WithEvents txtTelNum As RiverControl.RiverTextBox
+    Friend WithEvents lblMobile1 As System.Windows.Forms.Label
+    Friend WithEvents txtMobile1 As RiverControl.RiverTextBox
+    Friend WithEvents txtMemberMemo As RiverControl.RiverTextBox
+    Friend WithEvents pnlBase As System.Windows.Forms.Panel
+    Friend WithEvents txtTelMemo As RiverControl.RiverTextBox
+    Friend WithEvents lblTelMemo As System.Windows.Forms.Label
+    Friend WithEvents btnMemberGroupModify As RiverControl.RiverButton
+    Friend WithEvents txtEtcInfo1 As RiverControl.RiverTextBox
+    Friend WithEvents lblEtc1 As System.Windows.Forms.Label
+    Friend WithEvents txtEtcInfo2 As RiverControl.RiverTextBox
+    Friend WithEvents lblEtc2 As System.Windows.Forms.Label
+    Friend WithEvents txtEmail As RiverControl.RiverTextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents txtHomepage As RiverControl.RiverTextBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents btnHomepageView As RiverControl.RiverButton
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents txtCounselReserve As RiverControl.RiverTextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents txtEndDate As RiverControl.RiverTextBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents txtMemberPaySum As RiverControl.RiverTextBox
+    Friend WithEvents btnMapView As RiverControl.RiverButton
+    Friend WithEvents lblCarName As System.Windows.Forms.Label
+    Friend WithEvents txtCarInfo As RiverControl.RiverTextBox
+    Friend WithEvents lblWedding As System.Windows.Forms.Label
+    Friend WithEvents txtWeddingDay As RiverControl.RiverTextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents txtRegDate As RiverControl.RiverTextBox
+    Friend WithEvents lblBirth As System.Windows.Forms.Label
+    Friend WithEvents txtBirthday As RiverControl.RiverTextBox
+    Friend WithEvents txtMemberAddr As RiverControl.RiverTextBox
+#End Region
+End Class

@@ -1,0 +1,52 @@
+Partial Class ucMemberInfoDetail
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents btnMemberTalkDetail As RiverControl.RiverButton
+    Friend WithEvents RiverPanel7 As RiverControl.RiverPanel
+    Public WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Public WithEvents imgAttend As System.Windows.Forms.ImageList
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents pnlDetail As System.Windows.Forms.Panel
+    Friend WithEvents stMemberInfoPayment As RiverControl.rcStatusLabel
+    Friend WithEvents stMemberInfoReserve As RiverControl.rcStatusLabel
+    Friend WithEvents stMemberInfoCounsel As RiverControl.rcStatusLabel
+    Friend WithEvents stMemberInfoAttend As RiverControl.rcStatusLabel
+    Friend WithEvents stMemberInfoPoint As RiverControl.rcStatusLabel
+    Friend WithEvents stMemberInfoLogis As RiverControl.rcStatusLabel
+    Friend WithEvents stMemberInfoTalk As RiverControl.rcStatusLabel
+    Friend WithEvents stMemberInfoCall As RiverControl.rcStatusLabel
+    Friend WithEvents btnCallTel As RiverControl.RiverButton
+    Friend WithEvents btnCallMobile2 As RiverControl.RiverButton
+    Friend WithEvents btnMemberReserveExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberCounselExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberPointInit As RiverControl.RiverButton
+    Friend WithEvents btnMemberPointExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberLogisExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberTalkExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberCallPrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberCallExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberPaymentAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberPaymentPrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberReservePrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberCounselPrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberAttendExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberAttendPrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberPointPrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberLogisPrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberTalkPrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberReserveAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberAttendAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberPointAdd2 As RiverControl.RiverButton
+    Friend WithEvents ColumnHeader63 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents txtAgeRangeName As RiverControl.RiverTextBox
+    Friend WithEvents lblAgeRange As System.Windows.Forms.Label
+    Friend WithEvents pnlMemberName As RiverControl.RiverPanel
+    Friend WithEvents txtMemberName As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtMemberKey As System.Windows.Forms.Label
+    Friend WithEvents ColumnHeader62 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader64 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberMemo As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel11 As RiverControl.RiverPanel
+End Class

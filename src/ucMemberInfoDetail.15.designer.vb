@@ -1,0 +1,56 @@
+Partial Class ucMemberInfoDetail
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents txtBankName As RiverControl.RiverTextBox
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents txtAccountNumber As RiverControl.RiverTextBox
+    Friend WithEvents txtBankOwner As RiverControl.RiverTextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents txtBankNickname As RiverControl.RiverTextBox
+    Friend WithEvents txtMajorTask As RiverControl.RiverTextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents dtpMemberCallDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpAttendDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpMemberInfoTalk As RiverControl.rcDateTermSearch
+    Friend WithEvents btnCouponUseList As RiverControl.RiverButton
+    Friend WithEvents ColumnHeader77 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chkMemberInfoPayment As RiverControl.rcCheckBox
+    Friend WithEvents dtpMemberInfoPayment As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpMemberInfoReserve As RiverControl.rcDateTermSearch
+    Friend WithEvents chkMemberInfoReserve As RiverControl.rcCheckBox
+    Friend WithEvents dtpMemberInfoCounsel As RiverControl.rcDateTermSearch
+    Friend WithEvents chkMemberInfoCounsel As RiverControl.rcCheckBox
+    Friend WithEvents dtpMemberInfoPoint As RiverControl.rcDateTermSearch
+    Friend WithEvents chkMemberInfoPoint As RiverControl.rcCheckBox
+    Friend WithEvents chkMemberInfoLogis As RiverControl.rcCheckBox
+    Friend WithEvents dtpMemberInfoLogis As RiverControl.rcDateTermSearch
+    Friend WithEvents btnMemberFileKeyword As RiverControl.RiverButton
+    Friend WithEvents txtMemberFileKeyword As RiverControl.RiverTextBox
+    Friend WithEvents pnlMemberTagMain As System.Windows.Forms.Panel
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents pnlMemberTags As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents pnlMemberInfo As System.Windows.Forms.Panel
+    Friend WithEvents LineSplitter As System.Windows.Forms.Label
+    Friend WithEvents ColumnHeader78 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cboProductType As RiverControl.RiverCombo
+    Friend WithEvents pnlMemberFriendMain As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents UcFriendsList1 As RenriLia.ucFriendsList
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents ColumnHeader79 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnLogisSearch As RiverControl.RiverButton
+    Friend WithEvents ColumnHeader80 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader81 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader82 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader83 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader84 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberPayNewService As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel13 As RiverControl.RiverPanel
+    Friend WithEvents lvPayNewService As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader85 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader86 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader87 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader88 As System.Windows.Forms.ColumnHeader
+End Class

@@ -1,0 +1,54 @@
+Partial Class ucMemberInfoDetail
+    Inherits System.Windows.Forms.UserControl
+
+    Friend WithEvents btnPayNewProductMore As RiverControl.RiverButton
+    Friend WithEvents btnPayNewRentMore As RiverControl.RiverButton
+    Friend WithEvents ColumnHeader93 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader132 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader133 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader114 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader115 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnPayNewMore As RiverControl.RiverButton
+    Friend WithEvents btnPayNewServiceAdd As RiverControl.RiverButton
+    Friend WithEvents btnPayNewRentAdd As RiverControl.RiverButton
+    Friend WithEvents btnPayNewProductAdd As RiverControl.RiverButton
+    Friend WithEvents btnExpand As System.Windows.Forms.Label
+    Public WithEvents imgArrow As System.Windows.Forms.ImageList
+    Friend WithEvents ColumnHeader134 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader135 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader136 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader137 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader138 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader139 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader140 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader141 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader142 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents pnlMemberPlan As System.Windows.Forms.Panel
+    Friend WithEvents btnMemberPlanDetail As RiverControl.RiverButton
+    Friend WithEvents txtMemberPlan As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents lblMemberPlanLine As System.Windows.Forms.Label
+    Friend WithEvents btnCounselMore As RiverControl.RiverButton
+    Friend WithEvents btnMemberCounselDetail As RiverControl.RiverButton
+    Friend WithEvents cmsCounsel As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents mnuMemberCounselAdd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMemberCounselReply As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMemberCounselAttachFile As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents mnuMemberCounselModify As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuMemberCounselRemove As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuKsCatCancel As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents btnMemberReserveStatus As RiverControl.RiverButton
+    Friend WithEvents btnCounselReserveModify As RiverControl.RiverButton
+    Friend WithEvents calMemberAttend As ucCalendar
+    Friend WithEvents chkMemoOnlyTF As RiverControl.rcCheckBox
+    Friend WithEvents chkAttendTF As RiverControl.rcCheckBox
+    Friend WithEvents txtMemberStatus As System.Windows.Forms.Label
+    Friend WithEvents btnCopyAccount As RiverControl.RiverButton
+    Friend WithEvents BackgroundWorker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents BackgroundWorker3 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents txtAge As RiverControl.RiverTextBox
+    Friend WithEvents btnGiftSend As RiverControl.RiverButton
+    Friend WithEvents ColumnHeader143 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabMemberPlan As System.Windows.Forms.TabPage
+End Class

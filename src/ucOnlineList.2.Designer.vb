@@ -1,0 +1,54 @@
+Partial Class ucOnlineList
+    Inherits RenriLia.uc00UserControl
+
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents tabNotice As TabPage
+    Friend WithEvents RiverPanel2 As RiverControl.RiverPanel
+    Friend WithEvents lvNotice As RiverControl.RiverLsitView
+    Friend WithEvents stAttendDay As RiverControl.rcStatusLabel
+    Public WithEvents Panel3 As Panel
+    Friend WithEvents dtpNoticeDate As RiverControl.rcDateTermSearch
+    Public WithEvents Panel4 As Panel
+    Public WithEvents Label4 As Label
+    Public WithEvents btnOnlineShopInfo As RiverControl.RiverButtonTop
+    Public WithEvents btnOnlineMemberAppConfig As RiverControl.RiverButtonTop
+    Public WithEvents btnNoticeAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnNoticeRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label2 As Label
+    Friend WithEvents tabCustomerList As TabPage
+    Friend WithEvents RiverPanel1 As RiverControl.RiverPanel
+    Friend WithEvents lvCustomer As RiverControl.RiverLsitView
+    Friend WithEvents stAttendList As RiverControl.rcStatusLabel
+    Public WithEvents Panel1 As Panel
+    Friend WithEvents dtpCustomerDate As RiverControl.rcDateTermSearch
+    Friend WithEvents btnCustomerSearch As RiverControl.RiverButton
+    Friend WithEvents txtCustomerKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel2 As Panel
+    Public WithEvents Label5 As Label
+    Public WithEvents btnCustomerDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnCustomerRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnCustomerRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents tabMemberReq As TabPage
+    Friend WithEvents RiverPanel5 As RiverControl.RiverPanel
+    Friend WithEvents lvMemberReq As RiverControl.RiverLsitView
+    Friend WithEvents stCoupon As RiverControl.rcStatusLabel
+    Public WithEvents Panel9 As Panel
+    Friend WithEvents btnMemberReqSearch As RiverControl.RiverButton
+    Friend WithEvents txtMemberReqKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel10 As Panel
+    Public WithEvents btnMemberReqMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents btnMemberReqRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label6 As Label
+    Friend WithEvents BackgroundWorker1 As ComponentModel.BackgroundWorker
+    Public WithEvents btnNoticeRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnNoticeModify As RiverControl.RiverButtonTop
+    Friend WithEvents pnlNoticeParent As RiverControl.RiverPanel
+    Friend WithEvents pnlNotice As Panel
+    Friend WithEvents txtNoticeTitle As Label
+    Friend WithEvents txtNoticeText As Label
+    Friend WithEvents ColumnHeader2 As ColumnHeader
+    Friend WithEvents ColumnHeader3 As ColumnHeader
+    Friend WithEvents ColumnHeader8 As ColumnHeader
+    Friend WithEvents ColumnHeader9 As ColumnHeader
+    Friend WithEvents lblNoticeLine As Label
+End Class

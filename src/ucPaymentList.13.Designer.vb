@@ -1,0 +1,53 @@
+Partial Class ucPaymentList
+    Inherits uc00UserControl
+
+    Friend WithEvents chMemberNoUnPay As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberNoCashCredit As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader130 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberNoPoint As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMobile1Point As System.Windows.Forms.ColumnHeader
+    Friend WithEvents txtPaySearch As RiverControl.RiverButton
+    Friend WithEvents txtPayKeyword As RiverControl.RiverTextBox
+    Public WithEvents btnUnPayPrint As RiverControl.RiverButtonTop
+    Public WithEvents btnCashCreditPrint As RiverControl.RiverButtonTop
+    Friend WithEvents stLogis As RiverControl.rcStatusLabel
+    Friend WithEvents LineSplitter As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents Label17 As System.Windows.Forms.Label
+    Public WithEvents btnMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents btnTotalMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents Label18 As System.Windows.Forms.Label
+    Public WithEvents btnUnPayMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents Label19 As System.Windows.Forms.Label
+    Public WithEvents btnCashCreditMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents btnLogisMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents btnPointMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents btnPrintAccount As RiverControl.RiverButtonTop
+    Public WithEvents btnPrintPayment As RiverControl.RiverButtonTop
+    Public WithEvents btnPrintTotal As RiverControl.RiverButtonTop
+    Public WithEvents btnPrintLogis As RiverControl.RiverButtonTop
+    Public WithEvents btnPrintPoint As RiverControl.RiverButtonTop
+    Friend WithEvents cboAccountDiv As RiverControl.RiverCombo
+    Friend WithEvents ColumnHeader173 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents dtpAccountDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpPaymentDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpTotalDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpLogisDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpPointDate As RiverControl.rcDateTermSearch
+    Public WithEvents btnPrintAccountRight As RiverControl.RiverButtonTop
+    Public WithEvents btnPrintPaymentRight As RiverControl.RiverButtonTop
+    Public WithEvents btnUnPayPrintRight As RiverControl.RiverButtonTop
+    Public WithEvents btnCashCreditPrintRight As RiverControl.RiverButtonTop
+    Public WithEvents btnPrintPointRight As RiverControl.RiverButtonTop
+    Friend WithEvents chkViewStockTF As RiverControl.rcCheckBox
+    Friend WithEvents lvTax As System.Windows.Forms.ListView
+    Friend WithEvents ColumnHeader174 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader175 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader176 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader177 As System.Windows.Forms.ColumnHeader
+End Class

@@ -1,0 +1,56 @@
+Partial Class ucPaymentList
+    Inherits RenriLia.uc00UserControl
+
+    Friend WithEvents cboBankingAccountDiv As RiverControl.RiverCombo
+    Friend WithEvents cboBankingAccountDivName As RiverControl.RiverCombo
+    Friend WithEvents dtpBankingDate As RiverControl.rcDateTermSearch
+    Public WithEvents Panel20 As Panel
+    Public WithEvents btnBankingAccountDivModify As RiverControl.RiverButtonTop
+    Public WithEvents btnBankingPrintRight As RiverControl.RiverButtonTop
+    Public WithEvents btnBankingPrint As RiverControl.RiverButtonTop
+    Public WithEvents Label26 As Label
+    Public WithEvents Label27 As Label
+    Public WithEvents btnBankingRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnBankingModify As RiverControl.RiverButtonTop
+    Public WithEvents Label28 As Label
+    Public WithEvents btnBankingExcel As RiverControl.RiverButtonTop
+    Public WithEvents btnBankingAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnBankingRefresh As RiverControl.RiverButtonTop
+    Public WithEvents btnBankingExcelAdd As RiverControl.RiverButtonTop
+    Public WithEvents RiverButtonTop5 As RiverControl.RiverButtonTop
+    Friend WithEvents ColumnHeader133 As ColumnHeader
+    Friend WithEvents ColumnHeader134 As ColumnHeader
+    Friend WithEvents ColumnHeader135 As ColumnHeader
+    Friend WithEvents ColumnHeader137 As ColumnHeader
+    Friend WithEvents ColumnHeader139 As ColumnHeader
+    Friend WithEvents ColumnHeader141 As ColumnHeader
+    Friend WithEvents chkDuplicateExceptTF As RiverControl.rcCheckBox
+    Public WithEvents Label29 As Label
+    Public WithEvents Label30 As Label
+    Public WithEvents btnMemberPointRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnMemberPointModify As RiverControl.RiverButtonTop
+    Public WithEvents btnBankingBaroErpAdd As RiverControl.RiverButtonTop
+    Friend WithEvents tabInstallSale As TabPage
+    Friend WithEvents RiverPanel11 As RiverControl.RiverPanel
+    Friend WithEvents lvPaymentInstallSale As RiverControl.RiverLsitView
+    Public WithEvents Panel21 As Panel
+    Friend WithEvents dtpInstallDate As RiverControl.rcDateTermSearch
+    Friend WithEvents btnInstallKeyword As RiverControl.RiverButton
+    Friend WithEvents txtInstallKeyword As RiverControl.RiverTextBox
+    Friend WithEvents cboInstallRoomKey As RiverControl.RiverCombo
+    Public WithEvents Panel22 As Panel
+    Public WithEvents btnInstallCall As RiverControl.RiverButtonTop
+    Public WithEvents btnInstallPrint As RiverControl.RiverButtonTop
+    Public WithEvents Label33 As Label
+    Public WithEvents btnInstallMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents btnInstallSms As RiverControl.RiverButtonTop
+    Public WithEvents btnInstallExcel As RiverControl.RiverButtonTop
+    Public WithEvents btnInstallRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents ColumnHeader142 As ColumnHeader
+    Friend WithEvents ColumnHeader143 As ColumnHeader
+    Friend WithEvents ColumnHeader144 As ColumnHeader
+    Friend WithEvents ColumnHeader149 As ColumnHeader
+    Friend WithEvents ColumnHeader150 As ColumnHeader
+    Friend WithEvents ColumnHeader151 As ColumnHeader
+    Friend WithEvents ColumnHeader152 As ColumnHeader
+End Class

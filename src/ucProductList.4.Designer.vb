@@ -1,0 +1,52 @@
+Partial Class ucProductList
+    Inherits RenriLia.uc00UserControl
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents tabProduct As System.Windows.Forms.TabPage
+    Friend WithEvents tabAgent As System.Windows.Forms.TabPage
+    Friend WithEvents tabStock As System.Windows.Forms.TabPage
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents RiverPanel3 As RiverControl.RiverPanel
+    Public WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents cboProductType As RiverControl.RiverCombo
+    Friend WithEvents btnKeywordSearch As RiverControl.RiverButton
+    Friend WithEvents txtSearchKeyword As RiverControl.RiverTextBox
+    Friend WithEvents tabProductStock As System.Windows.Forms.TabPage
+    Friend WithEvents pnlProduct As System.Windows.Forms.Panel
+    Friend WithEvents Splitter2 As System.Windows.Forms.Splitter
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents pnlProductOption As System.Windows.Forms.Panel
+    Friend WithEvents pnlProductGroup As System.Windows.Forms.Panel
+    Public WithEvents Panel4 As System.Windows.Forms.Panel
+    Public WithEvents pnlOption As System.Windows.Forms.Panel
+    Public WithEvents Panel18 As System.Windows.Forms.Panel
+    Friend WithEvents lvProductGroup As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader24 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lvProduct As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader7 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader3 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader8 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader4 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lvOption As RiverControl.RiverLsitView
+    Friend WithEvents chOptionName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chProductPrice As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chUseTF As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnProductGroupOrderDown As RiverControl.RiverButton
+    Friend WithEvents btnProductGroupOrderUp As RiverControl.RiverButton
+    Friend WithEvents btnProductGroupRemove As RiverControl.RiverButton
+    Friend WithEvents btnProductGroupModify As RiverControl.RiverButton
+    Friend WithEvents btnProductGroupAdd As RiverControl.RiverButton
+    Friend WithEvents btnProductOrderBottom As RiverControl.RiverButton
+    Friend WithEvents btnProductOrderTop As RiverControl.RiverButton
+    Friend WithEvents btnExcel As RiverControl.RiverButton
+    Friend WithEvents btnProductOrderDown As RiverControl.RiverButton
+    Friend WithEvents btnProductOrderUp As RiverControl.RiverButton
+    Friend WithEvents btnProductRemove As RiverControl.RiverButton
+    Friend WithEvents btnProductModify As RiverControl.RiverButton
+    Friend WithEvents btnProductAdd As RiverControl.RiverButton
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnOptionOrderDown As RiverControl.RiverButton
+    Friend WithEvents btnOptionOrderUp As RiverControl.RiverButton
+    Friend WithEvents btnOptionRemove As RiverControl.RiverButton
+End Class

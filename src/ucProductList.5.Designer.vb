@@ -1,0 +1,56 @@
+Partial Class ucProductList
+    Inherits RenriLia.uc00UserControl
+
+    Friend WithEvents btnOptionModify As RiverControl.RiverButton
+    Friend WithEvents btnOptionAdd As RiverControl.RiverButton
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader11 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents RiverPanel2 As RiverControl.RiverPanel
+    Friend WithEvents stProductStock As RiverControl.rcStatusLabel
+    Public WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents cboProductStockBrand As RiverControl.RiverCombo
+    Friend WithEvents cboProductStockProductGroup As RiverControl.RiverCombo
+    Friend WithEvents btnProductStockKeyword As RiverControl.RiverButton
+    Friend WithEvents txtProductStockKeyword As RiverControl.RiverTextBox
+    Friend WithEvents cboProductStockAgent As RiverControl.RiverCombo
+    Public WithEvents Panel3 As System.Windows.Forms.Panel
+    Public WithEvents Label13 As System.Windows.Forms.Label
+    Public WithEvents btnProductStockPrint As RiverControl.RiverButtonTop
+    Public WithEvents btnProductStockStockOut As RiverControl.RiverButtonTop
+    Public WithEvents btnProductStockStockIn As RiverControl.RiverButtonTop
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Public WithEvents btnProductStockExcel As RiverControl.RiverButtonTop
+    Public WithEvents Label1 As System.Windows.Forms.Label
+    Public WithEvents btnProductStockProductDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnProductStockRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents lvProductStock As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader16 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader23 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader17 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader18 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
+    Public WithEvents btnProductStockProductModify As RiverControl.RiverButtonTop
+    Public WithEvents btnProductStockBrandList As RiverControl.RiverButtonTop
+    Public WithEvents btnProductStockUnitList As RiverControl.RiverButtonTop
+    Public WithEvents btnProductStockStdList As RiverControl.RiverButtonTop
+    Public WithEvents btnProductStockStockCheck As RiverControl.RiverButtonTop
+    Friend WithEvents RiverPanel1 As RiverControl.RiverPanel
+    Friend WithEvents lvAgent As RiverControl.RiverLsitView
+    Friend WithEvents stAgent As RiverControl.rcStatusLabel
+    Public WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents cboAgentType As RiverControl.RiverCombo
+    Friend WithEvents btnAgentKeyword As RiverControl.RiverButton
+    Friend WithEvents txtAgentKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel6 As System.Windows.Forms.Panel
+    Public WithEvents btnAgentAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnAgentStockAdd As RiverControl.RiverButtonTop
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents btnAgentPrint As RiverControl.RiverButtonTop
+    Public WithEvents btnAgentRemove As RiverControl.RiverButtonTop
+End Class

@@ -1,0 +1,66 @@
+Partial Class ucProductList
+    Inherits uc00UserControl
+
+    Public WithEvents btnAgentModify As RiverControl.RiverButtonTop
+    Public WithEvents Label3 As Label
+    Public WithEvents btnAgentExcel As RiverControl.RiverButtonTop
+    Public WithEvents Label4 As Label
+    Public WithEvents btnAgentRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents ColumnHeader12 As ColumnHeader
+    Friend WithEvents ColumnHeader25 As ColumnHeader
+    Friend WithEvents ColumnHeader26 As ColumnHeader
+    Friend WithEvents ColumnHeader27 As ColumnHeader
+    Friend WithEvents ColumnHeader28 As ColumnHeader
+    Friend WithEvents ColumnHeader29 As ColumnHeader
+    Friend WithEvents ColumnHeader30 As ColumnHeader
+    Friend WithEvents ColumnHeader31 As ColumnHeader
+    Friend WithEvents cboProductStockStd As RiverControl.RiverCombo
+    Friend WithEvents RiverPanel4 As RiverControl.RiverPanel
+    Friend WithEvents lvStock As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader32 As ColumnHeader
+    Friend WithEvents ColumnHeader33 As ColumnHeader
+    Friend WithEvents ColumnHeader34 As ColumnHeader
+    Friend WithEvents ColumnHeader35 As ColumnHeader
+    Friend WithEvents ColumnHeader36 As ColumnHeader
+    Friend WithEvents ColumnHeader37 As ColumnHeader
+    Friend WithEvents ColumnHeader38 As ColumnHeader
+    Friend WithEvents ColumnHeader39 As ColumnHeader
+    Friend WithEvents ColumnHeader40 As ColumnHeader
+    Friend WithEvents ColumnHeader41 As ColumnHeader
+    Friend WithEvents ColumnHeader42 As ColumnHeader
+    Friend WithEvents ColumnHeader43 As ColumnHeader
+    Friend WithEvents ColumnHeader44 As ColumnHeader
+    Friend WithEvents ColumnHeader45 As ColumnHeader
+    Friend WithEvents stStock As RiverControl.rcStatusLabel
+    Public WithEvents Panel8 As Panel
+    Friend WithEvents cboStockDiv As RiverControl.RiverCombo
+    Friend WithEvents btnStockKeyword As RiverControl.RiverButton
+    Friend WithEvents txtStockKeyword As RiverControl.RiverTextBox
+    Friend WithEvents dtpStockDate As RiverControl.rcDateTermSearch
+    Public WithEvents Panel9 As Panel
+    Public WithEvents btnStockTaxExcel As RiverControl.RiverButtonTop
+    Public WithEvents Label6 As Label
+    Public WithEvents btnStockPrint As RiverControl.RiverButtonTop
+    Public WithEvents btnStockRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnStockModify As RiverControl.RiverButtonTop
+    Public WithEvents Label7 As Label
+    Public WithEvents btnStockExcel As RiverControl.RiverButtonTop
+    Public WithEvents Label8 As Label
+    Public WithEvents btnStockRefresh As RiverControl.RiverButtonTop
+
+    Friend WithEvents ColumnHeader46 As ColumnHeader
+    Friend WithEvents ColumnHeader47 As ColumnHeader
+    Friend WithEvents ColumnHeader48 As ColumnHeader
+    Friend WithEvents ColumnHeader49 As ColumnHeader
+    Friend WithEvents ColumnHeader50 As ColumnHeader
+    Friend WithEvents lvTax As ListView
+    Friend WithEvents ColumnHeader70 As ColumnHeader
+    Friend WithEvents ColumnHeader71 As ColumnHeader
+    Friend WithEvents ColumnHeader72 As ColumnHeader
+    Friend WithEvents ColumnHeader73 As ColumnHeader
+    Friend WithEvents ColumnHeader74 As ColumnHeader
+    Friend WithEvents ColumnHeader75 As ColumnHeader
+    Friend WithEvents ColumnHeader76 As ColumnHeader
+    Friend WithEvents ColumnHeader77 As ColumnHeader
+    Friend WithEvents ColumnHeader78 As ColumnHeader
+End Class

@@ -1,0 +1,53 @@
+Partial Class ucReserveList
+    Inherits RenriLia.uc00UserControl
+
+    Public WithEvents btnRoomReserveModify As RiverControl.RiverButtonTop
+    Public WithEvents btnRefreshRoom As RiverControl.RiverButtonTop
+    Friend WithEvents cboReserveRoomNameToday As RiverControl.RiverCombo
+    Friend WithEvents cboReserveRoomNameList As RiverControl.RiverCombo
+    Friend WithEvents dtpReserveDateToday As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpWeekDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpReserveDateUser As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpReserveDateRoom As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpReserveDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpReserveDate2 As RiverControl.rcDateTermSearch
+    Friend WithEvents ColumnHeader35 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader36 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader37 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabOutReserve As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel7 As RiverControl.RiverPanel
+    Friend WithEvents lvOutReserveList As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader38 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader39 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader40 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader41 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberNameOut As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMobile1Out As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader45 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader46 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader47 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader49 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chUserNameOut As System.Windows.Forms.ColumnHeader
+    Friend WithEvents stOutReserveList As RiverControl.rcStatusLabel
+    Public WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents btnOutSearchKeyword As RiverControl.RiverButton
+    Friend WithEvents txtOutSearchKeyword As RiverControl.RiverTextBox
+    Friend WithEvents cboOutReserveUserName As RiverControl.RiverCombo
+    Public WithEvents Panel14 As System.Windows.Forms.Panel
+    Public WithEvents btnOutReserveStatus As RiverControl.RiverButtonTop
+    Public WithEvents Label20 As System.Windows.Forms.Label
+    Public WithEvents btnOutMemberInfo As RiverControl.RiverButtonTop
+    Public WithEvents btnOutReservePrint As RiverControl.RiverButtonTop
+    Public WithEvents btnOutReserveSms As RiverControl.RiverButtonTop
+    Public WithEvents Label21 As System.Windows.Forms.Label
+    Public WithEvents btnOutReserveExcel As RiverControl.RiverButtonTop
+    Public WithEvents btnOutReserveRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnOutReserveModify As RiverControl.RiverButtonTop
+    Public WithEvents btnOutRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents ColumnHeader43 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents btnSearchKeywordToday As RiverControl.RiverButton
+    Friend WithEvents btnSearchKeywordWeek As RiverControl.RiverButton
+    Friend WithEvents btnSearchKeywordUser As RiverControl.RiverButton
+    Friend WithEvents btnSearchKeywordRoom As RiverControl.RiverButton
+    Friend WithEvents btnSearchKeywordCalendar As RiverControl.RiverButton
+End Class

@@ -1,0 +1,49 @@
+Partial Class ucReserveList
+    Inherits RenriLia.uc00UserControl
+
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents btnTodayReserveRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnTodayReserveModify As RiverControl.RiverButtonTop
+    Public WithEvents btnReserveRefreshToday As RiverControl.RiverButtonTop
+    Public WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents btnTodayReserveAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnTodayPaymentAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnCalendarPaymentAdd As RiverControl.RiverButtonTop
+    Public WithEvents Label4 As System.Windows.Forms.Label
+    Public WithEvents btnListPaymentAdd As RiverControl.RiverButtonTop
+    Public WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents chkViewReserveCountTF As RiverControl.rcCheckBox
+    Public WithEvents btnTodayCounselAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnCalendarCounselAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnListCounselAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnCalendarReserveAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnTodaySms As RiverControl.RiverButtonTop
+    Public WithEvents Label6 As System.Windows.Forms.Label
+    Public WithEvents btnCalendarSms As RiverControl.RiverButtonTop
+    Public WithEvents btnListSms As RiverControl.RiverButtonTop
+    Friend WithEvents btnReserveSearch As RiverControl.RiverButton
+    Friend WithEvents txtReserveKeyword As RiverControl.RiverTextBox
+    Public WithEvents btnTodayReserveAddNew As RiverControl.RiverButtonTop
+    Public WithEvents btnCalendarReserveAddNew As RiverControl.RiverButtonTop
+    Friend WithEvents tabWeek As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel4 As RiverControl.RiverPanel
+    Public WithEvents Panel7 As System.Windows.Forms.Panel
+    Public WithEvents Panel8 As System.Windows.Forms.Panel
+    Public WithEvents btnWeekReserveAddNew As RiverControl.RiverButtonTop
+    Public WithEvents btnWeekSms As RiverControl.RiverButtonTop
+    Public WithEvents btnWeekCounselAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnWeekPaymentAdd As RiverControl.RiverButtonTop
+    Public WithEvents Label7 As System.Windows.Forms.Label
+    Public WithEvents btnWeekReserveAdd As RiverControl.RiverButtonTop
+    Public WithEvents Label8 As System.Windows.Forms.Label
+    Public WithEvents btnWeekReserveRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnWeekReserveModify As RiverControl.RiverButtonTop
+    Public WithEvents btnWeekRefresh As RiverControl.RiverButtonTop
+    Friend WithEvents cboReserveRoomNameCalendar As RiverControl.RiverCombo
+    Friend WithEvents cboReserveStatusList As RiverControl.RiverCombo
+    Friend WithEvents cboReserveUserNameList As RiverControl.RiverCombo
+    Public WithEvents btnTodayPrint As RiverControl.RiverButtonTop
+    Public WithEvents btnCalendarPrint As RiverControl.RiverButtonTop
+    Public WithEvents btnListPrint As RiverControl.RiverButtonTop
+    Friend WithEvents LineSplitter As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class ucSms
+    Inherits RenriLia.uc00UserControl
+
+    Public WithEvents btnEmailCall As RiverControl.RiverButtonTop
+    Public WithEvents btnEmailSms As RiverControl.RiverButtonTop
+    Public WithEvents Label31 As System.Windows.Forms.Label
+    Public WithEvents btnEmailMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents btnEmailDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnEmailRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label33 As System.Windows.Forms.Label
+    Public WithEvents btnEmailExcel As RiverControl.RiverButtonTop
+    Friend WithEvents ColumnHeader48 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabRecordList As TabPage
+    Friend WithEvents RiverPanel13 As RiverControl.RiverPanel
+    Friend WithEvents lvRecordOn As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader68 As ColumnHeader
+    Friend WithEvents ColumnHeader69 As ColumnHeader
+    Friend WithEvents ColumnHeader70 As ColumnHeader
+    Friend WithEvents ColumnHeader71 As ColumnHeader
+    Friend WithEvents ColumnHeader72 As ColumnHeader
+    Friend WithEvents ColumnHeader73 As ColumnHeader
+    Friend WithEvents ColumnHeader74 As ColumnHeader
+    Friend WithEvents ColumnHeader75 As ColumnHeader
+    Friend WithEvents ColumnHeader79 As ColumnHeader
+    Friend WithEvents statusRecord As RiverControl.rcStatusLabel
+    Public WithEvents Panel22 As Panel
+    Friend WithEvents cboRecordRcvDiv As RiverControl.RiverCombo
+    Friend WithEvents RiverButton1 As RiverControl.RiverButton
+    Friend WithEvents txtRecordSearchKeyword As RiverControl.RiverTextBox
+    Friend WithEvents dtpRecordDate As RiverControl.rcDateTermSearch
+    Public WithEvents Panel23 As Panel
+    Public WithEvents btnRecordDownload As RiverControl.RiverButtonTop
+    Public WithEvents btnRecordCall As RiverControl.RiverButtonTop
+    Public WithEvents btnRecordSms As RiverControl.RiverButtonTop
+    Public WithEvents Label32 As Label
+    Public WithEvents RiverButtonTop4 As RiverControl.RiverButtonTop
+    Public WithEvents btnRecordPlay As RiverControl.RiverButtonTop
+    Public WithEvents btnRecordRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label35 As Label
+    Public WithEvents btnRecordExcel As RiverControl.RiverButtonTop
+    Public WithEvents btnRecordStop As RiverControl.RiverButtonTop
+    Public WithEvents Label34 As Label
+    Friend WithEvents chkMemberMatchTF As RiverControl.rcCheckBox
+    Public WithEvents btnReserveAdd As RiverControl.RiverButtonTop
+    Friend WithEvents UcMsgBox1 As ucMsgBox
+    Friend WithEvents pbUpload As ProgressBar
+    Friend WithEvents cboMarketingTF As RiverControl.RiverCombo
+    Friend WithEvents btnTalkSearchMember As RiverControl.RiverButton
+    Friend WithEvents rsShowDivTF As RiverControl.rcSwitch
+    Friend WithEvents rsTalkShowDivTF As RiverControl.rcSwitch
+    Public WithEvents btnCallKeyIn As RiverControl.RiverButtonTop
+    Friend WithEvents btnSmsSearchMember As RiverControl.RiverButton
+End Class

@@ -1,0 +1,57 @@
+Partial Class ucSms
+    Inherits RenriLia.uc00UserControl
+
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents tabSmsList As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel2 As RiverControl.RiverPanel
+    Friend WithEvents lvSmsSmsList As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberNameSms As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMobile1Sms As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader6 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader13 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader14 As System.Windows.Forms.ColumnHeader
+    Public WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents btnSmsSearch As RiverControl.RiverButton
+    Friend WithEvents txtSmsKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel3 As System.Windows.Forms.Panel
+    Public WithEvents btnSmsDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnSmsRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Public WithEvents btnSmsExcel As RiverControl.RiverButtonTop
+    Friend WithEvents tabSmsSend As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel1 As RiverControl.RiverPanel
+    Friend WithEvents lvSmsMember As RiverControl.RiverLsitView
+    Friend WithEvents chMemberName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chNickName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMobile1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMobile2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader29 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberGroup As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberPoint As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chEtcInfo1 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chEtcInfo2 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader28 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chkDelayTF As RiverControl.rcCheckBox
+    Friend WithEvents chkAdverTF As RiverControl.rcCheckBox
+    Friend WithEvents txtMemberCount As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents btnSmsSend As RiverControl.RiverButton
+    Friend WithEvents dtpReserveDate As System.Windows.Forms.DateTimePicker
+    Friend WithEvents chkReserveTF As RiverControl.rcCheckBox
+    Friend WithEvents dtpReserveTime As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Public WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnKeywordSearch As RiverControl.RiverButton
+    Friend WithEvents txtSearchKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel4 As System.Windows.Forms.Panel
+    Public WithEvents btnSelectReverse As RiverControl.RiverButtonTop
+    Public WithEvents btnDeSelectAll As RiverControl.RiverButtonTop
+    Public WithEvents btnSelectAll As RiverControl.RiverButtonTop
+    Public WithEvents btnSavedMessage As RiverControl.RiverButtonTop
+    Public WithEvents Label9 As System.Windows.Forms.Label
+    Public WithEvents btnAutoCheckParent As RiverControl.RiverButtonTop
+End Class

@@ -1,0 +1,63 @@
+Partial Class ucSms
+    Inherits RenriLia.uc00UserControl
+
+    Friend WithEvents statusSms As RiverControl.rcStatusLabel
+    Friend WithEvents statusCall As RiverControl.rcStatusLabel
+    Friend WithEvents tabFaxList As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel9 As RiverControl.RiverPanel
+    Friend WithEvents statusFax As RiverControl.rcStatusLabel
+    Friend WithEvents lvSmsFaxList As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader43 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader44 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chFaxFax As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader46 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader47 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader49 As System.Windows.Forms.ColumnHeader
+    Public WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents btnFaxSearch As RiverControl.RiverButton
+    Friend WithEvents txtFaxKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel12 As System.Windows.Forms.Panel
+    Public WithEvents btnFaxDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnFaxCancel As RiverControl.RiverButtonTop
+    Public WithEvents btnFaxRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label14 As System.Windows.Forms.Label
+    Public WithEvents btnFaxExcel As RiverControl.RiverButtonTop
+    Friend WithEvents chMemberNameFax As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader50 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tabTalk As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel10 As RiverControl.RiverPanel
+    Friend WithEvents statusTalk As RiverControl.rcStatusLabel
+    Friend WithEvents lvSmsTalkList As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader51 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberNameTalk As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMobile1Talk As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader55 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader56 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader57 As System.Windows.Forms.ColumnHeader
+    Public WithEvents Panel13 As System.Windows.Forms.Panel
+    Friend WithEvents btnTalkSearch As RiverControl.RiverButton
+    Friend WithEvents txtTalkKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel14 As System.Windows.Forms.Panel
+    Public WithEvents btnTalkRefresh As RiverControl.RiverButtonTop
+    Public WithEvents Label16 As System.Windows.Forms.Label
+    Public WithEvents btnTalkExcel As RiverControl.RiverButtonTop
+    Public WithEvents btnTalkSendSms As RiverControl.RiverButtonTop
+    Public WithEvents btnTalkDetail As RiverControl.RiverButtonTop
+    Public WithEvents btnMemberModifyTalk As RiverControl.RiverButtonTop
+    Public WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents ColumnHeader54 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents cboSender As RiverControl.RiverCombo
+    Friend WithEvents cboReceiver As RiverControl.RiverCombo
+    Friend WithEvents cboUserName As RiverControl.RiverCombo
+    Friend WithEvents cboMemberGroup As RiverControl.RiverCombo
+    Public WithEvents btnTalkCancel As RiverControl.RiverButtonTop
+    Public WithEvents btnSenderList As RiverControl.RiverButtonTop
+    Friend WithEvents chMemberNo As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chMemberNoCoupon As System.Windows.Forms.ColumnHeader
+    Friend WithEvents RcDottedLine2 As RiverControl.rcDottedLine
+    Friend WithEvents ColumnHeader60 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents Panel15 As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class ucSms
+    Inherits uc00UserControl
+
+    Friend WithEvents Label17 As Label
+    Public WithEvents Label19 As Label
+    Public WithEvents Label20 As Label
+    Public WithEvents btnMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents Label18 As Label
+    Public WithEvents btnCouponMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents Label21 As Label
+    Public WithEvents btnTalkMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents Label22 As Label
+    Public WithEvents btnCallMemberPopup As RiverControl.RiverButtonTop
+    Public WithEvents Label24 As Label
+    Public WithEvents Label23 As Label
+    Public WithEvents btnFaxMemberPopup As RiverControl.RiverButtonTop
+    Friend WithEvents Label25 As Label
+    Friend WithEvents Label26 As Label
+    Friend WithEvents dtpSendDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpTalkDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpCallDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpCallStatusDate As RiverControl.rcDateTermSearch
+    Friend WithEvents dtpFaxFade As RiverControl.rcDateTermSearch
+    Friend WithEvents lvSmsCallList As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader20 As ColumnHeader
+    Friend WithEvents ColumnHeader21 As ColumnHeader
+    Friend WithEvents ColumnHeader25 As ColumnHeader
+    Friend WithEvents ColumnHeader32 As ColumnHeader
+    Friend WithEvents chMemberNameCall As ColumnHeader
+    Friend WithEvents chMemberGroupCall As ColumnHeader
+    Friend WithEvents chNickNameCall As ColumnHeader
+    Friend WithEvents ColumnHeader61 As ColumnHeader
+    Friend WithEvents ColumnHeader62 As ColumnHeader
+    Friend WithEvents ColumnHeader63 As ColumnHeader
+    Friend WithEvents ColumnHeader64 As ColumnHeader
+    Friend WithEvents ColumnHeader65 As ColumnHeader
+    Friend WithEvents cboMemberTag As RiverControl.RiverCombo
+    Friend WithEvents cboMemberStatus As RiverControl.RiverCombo
+    Friend WithEvents dtpCouponDate As RiverControl.rcDateTermSearch
+    Friend WithEvents slSmsMember As RiverControl.rcStatusLabel
+    Public WithEvents btnAutoReleaseDeny As RiverControl.RiverButtonTop
+    Friend WithEvents clNoMoney As RiverControl.rcCommentLabel
+    Friend WithEvents RcCheckBox1 As RiverControl.rcCheckBox
+    Friend WithEvents chkTalkSendingViewTF As RiverControl.rcCheckBox
+    Public WithEvents btnCallCall As RiverControl.RiverButtonTop
+    Public WithEvents btnCallSms As RiverControl.RiverButtonTop
+    Public WithEvents btnUsMemberCallList As RiverControl.RiverButtonTop
+    Friend WithEvents tab080Deny As TabPage
+    Friend WithEvents RiverPanel3 As RiverControl.RiverPanel
+    Friend WithEvents slDeny As RiverControl.rcStatusLabel
+    Public WithEvents Panel16 As Panel
+    Friend WithEvents btnDenyKeyword As RiverControl.RiverButton
+    Friend WithEvents txtDenyKeyword As RiverControl.RiverTextBox
+    Public WithEvents Panel17 As Panel
+    Public WithEvents btnDenyCall As RiverControl.RiverButtonTop
+    Public WithEvents btnDenySms As RiverControl.RiverButtonTop
+End Class

@@ -1,0 +1,64 @@
+Partial Class ucStaffList
+    Inherits RenriLia.uc00UserControl
+
+    Public WithEvents Panel1 As System.Windows.Forms.Panel
+    Public WithEvents lblLine3 As System.Windows.Forms.Label
+    Public WithEvents btnStaffAttend As RiverControl.RiverButtonTop
+    Public WithEvents lblLine2 As System.Windows.Forms.Label
+    Public WithEvents btnStaffRemove As RiverControl.RiverButtonTop
+    Public WithEvents btnStaffModify As RiverControl.RiverButtonTop
+    Public WithEvents btnStaffAdd As RiverControl.RiverButtonTop
+    Public WithEvents lblLine1 As System.Windows.Forms.Label
+    Public WithEvents btnRefresh As RiverControl.RiverButtonTop
+    Public WithEvents pnlSearchOption As System.Windows.Forms.Panel
+    Friend WithEvents txtSearchKeywordName As RiverControl.RiverTextBox
+    Friend WithEvents cboStaffStatus As RiverControl.RiverCombo
+    Friend WithEvents cboLoginGroupKey As RiverControl.RiverCombo
+    Friend WithEvents btnKeywordSearch As RiverControl.RiverButton
+    Friend WithEvents cboWorkTypeKey As RiverControl.RiverCombo
+    Friend WithEvents txtSearchKeywordAll As RiverControl.RiverTextBox
+    Friend WithEvents pnlListSize As System.Windows.Forms.Panel
+    Friend WithEvents lvStaff As RiverControl.RiverLsitView
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents txtMemberCount As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Public WithEvents btnStaffAttendRule As RiverControl.RiverButtonTop
+    Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+    Friend WithEvents pnlBase As System.Windows.Forms.Panel
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents lblTel As System.Windows.Forms.Label
+    Friend WithEvents lblMobile1 As System.Windows.Forms.Label
+    Friend WithEvents lblMemberNo As System.Windows.Forms.Label
+    Friend WithEvents txtBankName As RiverControl.RiverTextBox
+    Friend WithEvents lblNickName As System.Windows.Forms.Label
+    Friend WithEvents btnMapView As RiverControl.RiverButton
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents txtStaffAddr As RiverControl.RiverTextBox
+    Friend WithEvents txtAccountNumber As RiverControl.RiverTextBox
+    Friend WithEvents txtStaffCode As RiverControl.RiverTextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents lblRegReason As System.Windows.Forms.Label
+    Friend WithEvents txtLoginName As RiverControl.RiverTextBox
+    Friend WithEvents txtLoginGroup As RiverControl.RiverTextBox
+    Friend WithEvents lblAdverChannel As System.Windows.Forms.Label
+    Friend WithEvents txtStaffTel As RiverControl.RiverTextBox
+    Friend WithEvents txtGenderAge As RiverControl.RiverTextBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents btnCallTel As RiverControl.RiverButton
+    Friend WithEvents txtLoginMobile As RiverControl.RiverTextBox
+    Friend WithEvents txtLoginPosition As RiverControl.RiverTextBox
+    Friend WithEvents txtWorkType As RiverControl.RiverTextBox
+    Friend WithEvents txtBirthday As RiverControl.RiverTextBox
+    Friend WithEvents txtEndDate As RiverControl.RiverTextBox
+    Friend WithEvents txtStartDate As RiverControl.RiverTextBox
+    Friend WithEvents lblEtc1 As System.Windows.Forms.Label
+    Friend WithEvents btnCallMobile As RiverControl.RiverButton
+    Friend WithEvents lblEtc2 As System.Windows.Forms.Label
+    Friend WithEvents txtEtcInfo1 As RiverControl.RiverTextBox
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents lblBirth As System.Windows.Forms.Label
+    Friend WithEvents txtEtcInfo2 As RiverControl.RiverTextBox
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class ucStaffList
+    Inherits uc00UserControl
+
+    Public WithEvents btnStaffSalary As RiverControl.RiverButtonTop
+    Public WithEvents btnStaffPayAdd As RiverControl.RiverButtonTop
+    Public WithEvents btnStaffHoliday As RiverControl.RiverButtonTop
+    Friend WithEvents RiverPanel4 As RiverControl.RiverPanel
+    Friend WithEvents lvStaffSalary As RiverControl.RiverLsitView
+    Public WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnStaffSalaryPrint As RiverControl.RiverButton
+    Friend WithEvents btnStaffSalaryExcel As RiverControl.RiverButton
+    Friend WithEvents btnStaffSalaryModify As RiverControl.RiverButton
+    Friend WithEvents btnStaffSalaryRemove As RiverControl.RiverButton
+    Public WithEvents btnStaffPrint As RiverControl.RiverButtonTop
+    Public WithEvents btnStaffExcel As RiverControl.RiverButtonTop
+    Public WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents tabStaffFile As System.Windows.Forms.TabPage
+    Friend WithEvents RiverPanel12 As RiverControl.RiverPanel
+    Friend WithEvents lvMemberInfoFile As RiverControl.RiverLsitView
+    Friend WithEvents ColumnHeader69 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader70 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader71 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader72 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader73 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents stMemberInfoFile As RiverControl.rcStatusLabel
+    Public WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents btnMemberFileKeyword As RiverControl.RiverButton
+    Friend WithEvents txtMemberFileKeyword As RiverControl.RiverTextBox
+    Friend WithEvents btnMemberFileAdd As RiverControl.RiverButton
+    Friend WithEvents btnMemberFilePrint As RiverControl.RiverButton
+    Friend WithEvents btnMemberFileExcel As RiverControl.RiverButton
+    Friend WithEvents btnMemberFileDownload As RiverControl.RiverButton
+    Friend WithEvents btnMemberFileModify As RiverControl.RiverButton
+    Friend WithEvents btnMemberFileRemove As RiverControl.RiverButton
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents txtLoginGrade As RiverControl.RiverTextBox
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents txtMajorTask As RiverControl.RiverTextBox
+    Friend WithEvents BackgroundWorkerList As System.ComponentModel.BackgroundWorker
+    Friend WithEvents chWorkTypeName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chLoginGradeName As System.Windows.Forms.ColumnHeader
+    Friend WithEvents chLoginEmail As System.Windows.Forms.ColumnHeader
+    Public WithEvents imgArrow As System.Windows.Forms.ImageList
+    Friend WithEvents btnExpand As System.Windows.Forms.Label
+    Friend WithEvents btnExpandV As System.Windows.Forms.Label
+    Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
+    Public WithEvents imgAttend As System.Windows.Forms.ImageList
+    Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader11 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader12 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader15 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader19 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader20 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader21 As System.Windows.Forms.ColumnHeader
+    Friend WithEvents ColumnHeader22 As System.Windows.Forms.ColumnHeader
+End Class
