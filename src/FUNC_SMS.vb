@@ -10,7 +10,7 @@ Module FUNC_SMS
     Public Sub fnUpdateAdverMsg()
         Try
             'CS_USER_UPDATE_ADVERMSG : 광고메시지 업데이트
-            DBCONN.fnGetExecProcScalar(DBCONN.CnMainType.PJ_RenriLia, "CS_USER_UPDATE_ADVERMSG",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_UPDATE_ADVERMSG",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
         Catch ex As Exception
             fnErrorReport("FUNC_SMS_NEW:fnUpdateAdverMsg", ex)
@@ -21,7 +21,7 @@ Module FUNC_SMS
     Public Function fnGetAdverMsgDate() As Boolean
         Dim blnCheckRes As Boolean = False
         Try
-            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.CnMainType.PJ_RenriLia, "CS_USER_MANAGE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MANAGE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
             If dtbSource.Rows.Count > 0 Then
                 For Each dtrSource As DataRow In dtbSource.Rows
                     ' All three conditions are evaluated, with no short-circuit. A DBNull in any
@@ -43,7 +43,7 @@ Module FUNC_SMS
     Public Sub fnUpdateFishingMsg(ByVal strMessage As String)
         Try
             'CS_USER_UPDATE_FISHINGMSG : 보이스피싱 의심 메시지 저장
-            DBCONN.fnGetExecProcScalar(DBCONN.CnMainType.PJ_RenriLia, "CS_USER_UPDATE_FISHINGMSG",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_UPDATE_FISHINGMSG",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@FishingMsgText", strMessage))
 
@@ -207,7 +207,7 @@ Module FUNC_SMS
         Dim strRes As String = ""
 
         Try
-            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.CnMainType.CO_CALROFEN, "CO_CALROFEN..CS_SPAM_KEYWORD_CHECK",
+            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_CSID, "CO_CALROFEN..CS_SPAM_KEYWORD_CHECK",
                                                                     New SqlClient.SqlParameter("@Message", strMessage))
             If dtbSource.Rows.Count > 0 Then
                 For Each dtrSource As DataRow In dtbSource.Rows
@@ -230,7 +230,7 @@ Module FUNC_SMS
     Public Sub fnSpamSupposedMsgAdd(ByVal strMsgDiv As String, ByVal strMessage As String, ByVal strSender As String, ByVal intRcvCount As Integer)
         Try
             'CS_SPAM_MESSAGE_INSERT : 스팸 베이스에 등록
-            DBCONN.fnGetExecProcScalar(DBCONN.CnMainType.CO_CALROFEN, "CO_CALROFEN..CS_SPAM_MESSAGE_INSERT",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_CSID, "CO_CALROFEN..CS_SPAM_MESSAGE_INSERT",
                 New SqlClient.SqlParameter("@ProjectKey", 15),
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@MsgDiv", strMsgDiv),
@@ -246,7 +246,7 @@ Module FUNC_SMS
     Public Sub fnSenderFakePreventUpdate(ByVal strSenderNum As String, Optional ByVal blnFakePreventTF As Boolean = False)
         Try
             'CS_USER_SENDERNUM_UPDATE_FAKE : 이용자 발송번호 Fake신청
-            DBCONN.fnGetExecProcScalar(DBCONN.CnMainType.PJ_RenriLia, "CS_USER_SENDERNUM_UPDATE_FAKE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_SENDERNUM_UPDATE_FAKE",
                 New SqlClient.SqlParameter("@SenderNumber", strSenderNum),
                 New SqlClient.SqlParameter("@FakePreventTF", blnFakePreventTF))
         Catch ex As Exception
@@ -289,7 +289,7 @@ Module FUNC_SMS
         Try
             ' Plan values are read for the head account, while fnGetSmsMoney queries the same
             ' procedure with the logged-in user key.
-            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.CnMainType.PJ_RenriLia, "CS_USER_USEINFO_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_HEADUSER_KEY))
+            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_USEINFO_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_HEADUSER_KEY))
             ' With no rows, the previous plan values are kept.
             If dtbSource.Rows.Count > 0 Then
                 For Each dtrSource As DataRow In dtbSource.Rows
@@ -309,7 +309,7 @@ Module FUNC_SMS
     Public Function fnGetSmsMoney(ByVal strMoneyType As String) As Integer
         Dim intMoney As Integer = 0
         Try
-            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.CnMainType.PJ_RenriLia, "CS_USER_USEINFO_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_USEINFO_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
             If dtbSource.Rows.Count > 0 Then
                 For Each dtrSource As DataRow In dtbSource.Rows
                     ' strMoneyType must be a column name of CS_USER_USEINFO_SELECT. An unknown
@@ -335,7 +335,7 @@ Module FUNC_SMS
         End If
 
         Try
-            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.CnMainType.PJ_RenriLia, "CS_USER_SELECT_BLOCK",
+            Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SELECT_BLOCK",
                                                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                     New SqlClient.SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY))
             If dtbSource.Rows.Count > 0 Then
@@ -395,7 +395,7 @@ Module FUNC_SMS
 
             'PJ_RenriLia CS_USER_NAMEAUTH_SELECT
             Try
-                Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.CnMainType.PJ_RenriLia, "CS_USER_NAMEAUTH_SELECT", New SqlClient.SqlParameter("@UserKey", intUserKey))
+                Dim dtbSource As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_NAMEAUTH_SELECT", New SqlClient.SqlParameter("@UserKey", intUserKey))
                 If dtbSource.Rows.Count > 0 Then
                     For Each dtrSource As DataRow In dtbSource.Rows
                         ' The global flag is only ever set to True here, never cleared.
@@ -426,7 +426,7 @@ Module FUNC_SMS
         End If
 
         Try
-            Dim intExecScalar As Integer = DBCONN.fnGetExecProcScalar(DBCONN.CnMainType.PJ_RenriLia, "CS_USER_NAMEAUTH_DELETE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_HEADUSER_KEY))
+            Dim intExecScalar As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_NAMEAUTH_DELETE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_HEADUSER_KEY))
             ' Success only when the procedure returns exactly 1.
             If intExecScalar = 1 Then
                 blnRes = True

@@ -7,7 +7,7 @@ Public Class frmConfigBizTemplate
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(DBCONN.gDBConnLocal, "CS_CFG_TEMPLATE_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_TEMPLATE_SELECT", {
             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)
             })
 
@@ -56,7 +56,7 @@ Public Class frmConfigBizTemplate
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim nRes As Integer = DBCONN.fnGetExecProcScalar(DBCONN.gDBConnLocal, "CS_CFG_TEMPLATE_INSERT", {
+            Dim nRes As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_TEMPLATE_INSERT", {
             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
             New SqlClient.SqlParameter("@PlanTemplate", Me.txtPlanTemplate.Text),
             New SqlClient.SqlParameter("@BizLogTemplate", Me.txtBizLogTemplate.Text),

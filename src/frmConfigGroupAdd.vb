@@ -34,7 +34,7 @@ Public Class frmConfigGroupAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(RTN_TYPE.DATATABLE, "CS_USER_GROUP_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_GROUP_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@GroupKey", intGroupKey))
 
@@ -64,7 +64,7 @@ Public Class frmConfigGroupAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(RTN_TYPE.DATATABLE, "CS_USER_GROUP_MARKETING_SMS_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_GROUP_MARKETING_SMS_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@GroupKey", intGroupKey))
 
@@ -196,7 +196,7 @@ Public Class frmConfigGroupAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            intTransactionCheck = CInt(DBCONN.fnGetExecProcScalar(RTN_TYPE.INT, "CS_USER_GROUP_INSERT",
+            intTransactionCheck = CInt(DBCONN.fnGetExecProcScalar(SV_MAIN, "CS_USER_GROUP_INSERT",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@GroupKey", intGroupKey),
                                                 New SqlParameter("@GroupName", txtGroupName.Text),
@@ -334,7 +334,7 @@ Public Class frmConfigGroupAdd
         End If
 
         Try
-            Dim intReturn As Integer = CInt(DBCONN.fnGetExecProcScalar(RTN_TYPE.INT, "CS_USER_GROUP_MARKETING_SMS_DELETE",
+            Dim intReturn As Integer = CInt(DBCONN.fnGetExecProcScalar(SV_MAIN, "CS_USER_GROUP_MARKETING_SMS_DELETE",
                                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                         New SqlParameter("@GroupKey", intGroupKey),
                                                         New SqlParameter("@MarketingKey", intMarketingSmsKey)

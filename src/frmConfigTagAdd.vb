@@ -30,7 +30,7 @@ Public Class frmConfigTagAdd : Inherits frm00ShowDialog
         Try
 
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(DBCONN.dbCon, "CS_USER_TAG_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_TAG_SELECT", _
                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                             New SqlClient.SqlParameter("@TagKey", intTagKey))
 
@@ -98,7 +98,7 @@ Public Class frmConfigTagAdd : Inherits frm00ShowDialog
         Try
 
             Me.Cursor = Cursors.WaitCursor
-            Dim intAffect As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.dbCon, "CS_USER_TAG_INSERT", _
+            Dim intAffect As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_TAG_INSERT", _
                              New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                              New SqlClient.SqlParameter("@TagKey", intTagKey), _
                              New SqlClient.SqlParameter("@TagName", txtTagName.Text), _

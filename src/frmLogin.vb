@@ -366,7 +366,7 @@ Public Class frmLogin
                 Else
                     '로그인유저 정보 저장
                     If VARS.VARS_LOGIN_LOGINUSER_KEY > 0 Then
-                        dt = DBCONN.fnGetExecProcSelect(LIST_SQLCMD_KIND.READ, "CS_USER_LOGINUSER_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY))
+                        dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_LOGINUSER_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY))
                         If dt.Rows.Count > 0 Then
                             For Each row As DataRow In dt.Rows
                                 VARS_MENUUSE.VARS_ADMIN_PERMIT_TF = row("AdminPermitTF")
@@ -408,7 +408,7 @@ Public Class frmLogin
                             Next
                         End If
 
-                        dt = DBCONN.fnGetExecProcSelect(LIST_SQLCMD_KIND.READ, "CS_LOGINUSER_ATTENDRULE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY))
+                        dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_LOGINUSER_ATTENDRULE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY))
                         If dt.Rows.Count > 0 Then
                             For Each row As DataRow In dt.Rows
                                 If row("PcLoginTF") Then
@@ -510,7 +510,7 @@ Public Class frmLogin
                     Dim bLoginPermit As Boolean = True
 
                     If VARS.VARS_ADMIN_TF = False Then
-                        dt = DBCONN.fnGetExecProcSelect(LIST_SQLCMD_KIND.READ, "CS_USER_SELECT_LIMITDATE", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_HEADUSER_KEY))
+                        dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_SELECT_LIMITDATE", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_HEADUSER_KEY))
 
                         Dim dtLimit As DateTime = Now
                         Dim dtNow As DateTime = Now

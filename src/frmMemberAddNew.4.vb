@@ -39,7 +39,7 @@ Partial Public Class frmMemberAddNew
                 strMobile1 = txtMobile1.Text.Replace("-", "")
                 strMobile2 = txtMobile2.Text.Replace("-", "")
             End If
-            Dim intResult As Integer = fnGetExecProcScalar(DB_INFO.MEMBER,
+            Dim intResult As Integer = fnGetExecProcScalar(SV_MAIN,
                                    "CS_MEMBER_INSERT",
                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                            New SqlClient.SqlParameter("@MemberKey", intMemberKey),
@@ -96,7 +96,7 @@ Partial Public Class frmMemberAddNew
                            )
             If intResult > 0 Then
                 '회사 및 회계정보 저장
-                fnGetExecProcScalar(DB_INFO.MEMBER,
+                fnGetExecProcScalar(SV_MAIN,
                                 "CS_MEMBER_COMPANY_INSERT",
                         New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@MemberKey", intResult),
@@ -111,7 +111,7 @@ Partial Public Class frmMemberAddNew
                         New SqlClient.SqlParameter("@FaxNum", txtCompanyFax.Text.Replace("-", "")),
                         New SqlClient.SqlParameter("@CompanyAddr", txtCompanyAddr.Text)
                         )
-                fnGetExecProcScalar(DB_INFO.MEMBER,
+                fnGetExecProcScalar(SV_MAIN,
                                 "CS_MEMBER_BANKINFO_INSERT",
                         New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@MemberKey", intResult),
@@ -241,7 +241,7 @@ Partial Public Class frmMemberAddNew
             Exit Sub
         End If
         Try
-            Dim intResult As Integer = fnGetExecProcScalar(DB_INFO.MEMBER,
+            Dim intResult As Integer = fnGetExecProcScalar(SV_MAIN,
                                     "CS_MEMBER_SELECT_COUNT",
                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                            New SqlClient.SqlParameter("@MemberName", txtMemberName.Text))
@@ -273,7 +273,7 @@ Partial Public Class frmMemberAddNew
             Exit Sub
         End If
         Try
-            Dim intResult As Integer = fnGetExecProcScalar(DB_INFO.MEMBER,
+            Dim intResult As Integer = fnGetExecProcScalar(SV_MAIN,
                                     "CS_MEMBER_SELECT_COUNT",
                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                            New SqlClient.SqlParameter("@MemberMobile", txtMobile1.Text.Replace("-", "")))

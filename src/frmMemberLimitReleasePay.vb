@@ -49,7 +49,7 @@ Public Class frmMemberLimitReleasePay
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(SERVER_DB.URBAN, "CS_USER_USEINFO_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_USEINFO_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             If dt.Rows.Count > 0 Then
                 For Each rowM As DataRow In dt.Rows
                     txtMemberCount.Text = rowM("MemberCount").ToString & "명"
@@ -65,7 +65,7 @@ Public Class frmMemberLimitReleasePay
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(SERVER_DB.URBAN, "CS_USER_VITAMIN_MEMBERLIMIT_SELECT", {New SqlClient.SqlParameter("@CurrentLimit", intCurrentLimit)})
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_VITAMIN_MEMBERLIMIT_SELECT", {New SqlClient.SqlParameter("@CurrentLimit", intCurrentLimit)})
             With lvMemberLimit
                 Dim intPrice As Integer = 0
                 Call .BeginUpdate()

@@ -17,7 +17,7 @@ Public Class frmPaySmsTransReq
             Me.Cursor = Cursors.WaitCursor
 
             'MONEY
-            dt = DBCONN.fnGetExecProcSelect(DBConnKey.DB_CENTER, "CS_USER_USEINFO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_USEINFO_SELECT",
                                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
             ' With no row the balance stays 0, and update_status then disables the transfer.
             If dt.Rows.Count > 0 Then
@@ -93,7 +93,7 @@ Public Class frmPaySmsTransReq
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBConnKey.DB_CENTER, "CS_USER_USEINFO_SMSTRANS_INSERT",
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(SV_MAIN, "CS_USER_USEINFO_SMSTRANS_INSERT",
                                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                         New SqlParameter("@RcvUserKey", intRcvUserKey),
                                                         New SqlParameter("@RcvSmsMoney", txtRcvMoney.GetMoneyValueInt))
@@ -129,7 +129,7 @@ Public Class frmPaySmsTransReq
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(DBConnKey.DB_CENTER, "CS_USER_SELECT_BY_ID",
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_SELECT_BY_ID",
                                                    New SqlParameter("@UserId", txtRcvUserId.Text))
 
             If dt.Rows.Count > 0 Then
@@ -195,7 +195,7 @@ Public Class frmPaySmsTransReq
 
             ' With no confirmed recipient the preview is left blank.
             If intRcvUserKey > 0 Then
-                dt = DBCONN.fnGetExecProcSelect(DBConnKey.DB_CENTER, "CS_USER_USEINFO_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_USEINFO_SELECT",
                                                         New SqlParameter("@UserKey", intRcvUserKey))
                 If dt.Rows.Count > 0 Then
                     For Each r As DataRow In dt.Rows

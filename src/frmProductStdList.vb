@@ -23,7 +23,7 @@ Public Class frmProductStdList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(EnumDB.SqlRenriLia, "CS_USER_STD_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_STD_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
             lvProductStd.BeginUpdate()
             lvProductStd.Items.Clear()
@@ -100,7 +100,7 @@ Public Class frmProductStdList
         Try
             ' The delete also passes the user's key, so it only applies to this user's
             ' specifications.
-            DBCONN.fnGetExecProcScalar(EnumDB.SqlRenriLia, "CS_USER_STD_DELETE",
+            DBCONN.fnGetExecProcScalar(SV_MAIN, "CS_USER_STD_DELETE",
                                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlParameter("@StdKey", intStdKey))
 
@@ -127,7 +127,7 @@ Public Class frmProductStdList
 
                 ' The swap uses the keys of the two adjacent rows as listed, so the on-screen
                 ' order must match the order returned by CS_USER_STD_SELECT.
-                DBCONN.fnGetExecProcScalar(EnumDB.SqlRenriLia, "CS_USER_STD_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(SV_MAIN, "CS_USER_STD_UPDATE_SWAP",
                                            New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlParameter("@Key1", nStdKey),
                                            New SqlParameter("@Key2", nStdKey2))
@@ -156,7 +156,7 @@ Public Class frmProductStdList
             If lvProductStd.SelectedItems(0).Index < lvProductStd.Items.Count - 1 Then
                 nStdKey2 = RcCode.fnCtype(lvProductStd.Items(lvProductStd.SelectedItems(0).Index + 1).Tag).fnCodeRow("StdKey")
 
-                DBCONN.fnGetExecProcScalar(EnumDB.SqlRenriLia, "CS_USER_STD_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(SV_MAIN, "CS_USER_STD_UPDATE_SWAP",
                                            New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlParameter("@Key1", nStdKey),
                                            New SqlParameter("@Key2", nStdKey2))

@@ -37,7 +37,7 @@ Public Class frmStaffHolidayRequest : Inherits frm00ShowDialog
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(DB_CRM, "CS_LOGINUSER_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_LOGINUSER_SELECT_DETAIL",
                                             {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@LoginKey", intLoginKey)})
             If dt.Rows.Count > 0 Then
@@ -76,7 +76,7 @@ Public Class frmStaffHolidayRequest : Inherits frm00ShowDialog
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(DB_CRM, "CS_LOGINUSER_HOLIDAY_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_LOGINUSER_HOLIDAY_SELECT",
                                             {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@LoginKey", intLoginKey),
                                             New SqlParameter("@HolidayKey", intHolidayKey)})
@@ -152,7 +152,7 @@ Public Class frmStaffHolidayRequest : Inherits frm00ShowDialog
 
             ' HolidayKey 0 creates a new request and any other value edits that request. Status is
             ' sent as 신청 on every save, including edits. A result of 0 or less counts as failure.
-            Dim ReturnValue As Integer = DBCONN.fnGetExecProcScalar(DB_CRM, "CS_LOGINUSER_HOLIDAY_INSERT",
+            Dim ReturnValue As Integer = DBCONN.fnGetExecProcScalar(SV_MAIN, "CS_LOGINUSER_HOLIDAY_INSERT",
                                            {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                              New SqlParameter("@HolidayKey", intHolidayKey),
                                              New SqlParameter("@LoginKey", intLoginKey),

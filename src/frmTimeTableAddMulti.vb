@@ -205,7 +205,7 @@ Public Class frmTimeTableAddMulti
 
             '---------------------------------------------------------------------------------
             '키 값 리턴받아서 저장
-            Dim intResultKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.DB, "CS_TIME_TIMETABLE_INSERT", arrParam)
+            Dim intResultKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TIME_TIMETABLE_INSERT", arrParam)
 
         Catch ex As Exception
 

@@ -47,10 +47,6 @@ Partial Public Class ucMemberInfo
     ''' </summary>
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
 
-    Private strSortText As String
-    Private strSort As String
-    Private strAscDsc As String
-
     Private blnKeyPressTF As Boolean
     Private intSelectedTime As Integer
     Private intDelay As Integer

@@ -16,7 +16,7 @@ Partial Public Class ucMemberList
 
             ' Only % is removed from the keyword. Every other character, including _ and [, is
             ' passed unchanged.
-            dt = DBCONN.fnGetExecProcSelect(tDBNO.tTCP, "CS_MEMBER_SELECT_LIST_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_LIST_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                        New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                                                        New SqlClient.SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
                                                                                        New SqlClient.SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY),
@@ -148,7 +148,7 @@ Partial Public Class ucMemberList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(tDBNO.tTCP, "CS_MEMBER_SELECT_LIST_TAG", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_LIST_TAG", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                      New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                                                      New SqlClient.SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
                                                                                      New SqlClient.SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY),
