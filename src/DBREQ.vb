@@ -6,8 +6,8 @@ Imports System.Text
 Module DBREQ
 
     Private PROJECT_NAME As String = "Vitamin"
-    Private BASE_URL As String = "http://crm-service.example/Service/App/V3_SelectData.aspx"
-    Private SUB_URL As String = "http://backup-service.example/Service/App/V3_SelectData.aspx"
+    Private BASE_URL As String = If(Environment.GetEnvironmentVariable("RENRILIA_SERVER_URL"), "http://crm-service.example/Service/App/V3_SelectData.aspx")
+    Private SUB_URL As String = If(Environment.GetEnvironmentVariable("RENRILIA_SERVER_URL"), "http://backup-service.example/Service/App/V3_SelectData.aspx")
     Private URL_TYPE As Integer = 0
     Private AES_KEY As String = "AES_KEY_PLACEHOLDER"
     Private SHOW_MSG As Boolean = False

@@ -1,0 +1,231 @@
+' Stand-in for the maker's data service: what each verb of schema.txt does with the stored tables,
+' and the XML DataSet that DBREQ reads back (rows in table item, result_code in table result).
+Imports System.Globalization
+Imports System.IO
+
+Public Module Verbs
+
+    Public Function Run(strProc As String, params As Dictionary(Of String, String)) As DataTable
+        Dim spec As ProcSpec = Nothing
+        If Not Schema.Procs.TryGetValue(strProc, spec) Then
+            Console.WriteLine("MISSING {0}: {1}", strProc, String.Join(", ", params.Select(Function(kv) kv.Key & "=" & kv.Value)))
+            Return New DataTable("item")
+        End If
+
+        Select Case spec.Verb
+            Case "empty"
+                Return Answer(spec.Columns, New List(Of DataRow), Nothing)
+            Case "config"
+                Dim dtConfig As New DataTable("config")
+                Dim row As DataRow = dtConfig.NewRow()
+                For Each col As ColumnSpec In spec.Columns
+                    Store.Put(row, col.Name, If(Config.ContainsKey(col.Source), Config(col.Source), ""))
+                Next
+                Return Answer(spec.Columns, New List(Of DataRow) From {row}, Nothing)
+        End Select
+
+        Dim dt As DataTable = Store.GetTable(spec.Table)
+        Dim rows As List(Of DataRow)
+        Select Case spec.Verb
+            Case "select"
+                Return Answer(spec.Columns, Matching(dt, spec.Filters, params, False), dt)
+            Case "count"
+                Return Total(spec, Matching(dt, spec.Filters, params, False), True)
+            Case "sum"
+                Return Total(spec, Matching(dt, spec.Filters, params, False), False)
+            Case "insert"
+                Dim row As DataRow = Insert(dt, spec, params)
+                Store.Save(dt)
+                Return Answer(KeyColumns(spec), New List(Of DataRow) From {row}, Nothing)
+            Case "update", "save"
+                rows = Matching(dt, spec.Filters, params, True)
+                For Each row As DataRow In rows
+                    For Each kv In params
+                        If Not spec.Filters.Contains(kv.Key, StringComparer.OrdinalIgnoreCase) Then Store.Put(row, kv.Key, kv.Value)
+                    Next
+                Next
+                If rows.Count = 0 AndAlso spec.Verb = "save" Then
+                    rows.Add(Insert(dt, spec, params))
+                End If
+                Store.Save(dt)
+            Case "delete"
+                rows = Matching(dt, spec.Filters, params, True)
+                For Each row As DataRow In rows
+                    dt.Rows.Remove(row)
+                Next
+                Store.Save(dt)
+            Case "swap"
+                ' Key1 and Key2 name two rows (by the key column in filters); they exchange places.
+                Dim strKey As String = spec.Filters(0)
+                Dim p1 As New Dictionary(Of String, String)(params, StringComparer.OrdinalIgnoreCase)
+                Dim p2 As New Dictionary(Of String, String)(params, StringComparer.OrdinalIgnoreCase)
+                p1(strKey) = If(params.ContainsKey("Key1"), params("Key1"), "")
+                p2(strKey) = If(params.ContainsKey("Key2"), params("Key2"), "")
+                Dim filters As New List(Of String) From {strKey, "UserKey"}
+                Dim r1 As List(Of DataRow) = Matching(dt, filters, p1, True)
+                Dim r2 As List(Of DataRow) = Matching(dt, filters, p2, True)
+                rows = New List(Of DataRow)
+                If r1.Count = 1 AndAlso r2.Count = 1 Then
+                    Dim items As Object() = r1(0).ItemArray
+                    r1(0).ItemArray = r2(0).ItemArray
+                    r2(0).ItemArray = items
+                    rows.AddRange({r1(0), r2(0)})
+                    Store.Save(dt)
+                End If
+            Case Else
+                Console.WriteLine("UNKNOWN VERB {0} of {1}", spec.Verb, strProc)
+                Return New DataTable("item")
+        End Select
+        Return Total(spec, rows, True)
+    End Function
+
+    Private Function Insert(dt As DataTable, spec As ProcSpec, params As Dictionary(Of String, String)) As DataRow
+        Dim row As DataRow = dt.NewRow()
+        For Each kv In params
+            Store.Put(row, kv.Key, kv.Value)
+        Next
+        Store.Put(row, "_Time", Now.ToString("s", CultureInfo.InvariantCulture))
+        If spec.Verb = "insert" AndAlso spec.Filters.Count > 0 Then
+            ' The new key: one more than the greatest in the table.
+            Dim strKey As String = spec.Filters(0)
+            Dim decMax As Decimal = 0
+            For Each r As DataRow In dt.Rows
+                Dim decKey As Decimal
+                If Decimal.TryParse(Store.Stored(r, strKey), NumberStyles.Any, CultureInfo.InvariantCulture, decKey) Then decMax = Math.Max(decMax, decKey)
+            Next
+            Store.Put(row, strKey, (decMax + 1).ToString(CultureInfo.InvariantCulture))
+        End If
+        dt.Rows.Add(row)
+        Return row
+    End Function
+
+    ' An insert answers the columns the schema names, else its key column.
+    Private Function KeyColumns(spec As ProcSpec) As List(Of ColumnSpec)
+        If spec.Columns.Count > 0 OrElse spec.Filters.Count = 0 Then Return spec.Columns
+        Return New List(Of ColumnSpec) From {New ColumnSpec(spec.Filters(0))}
+    End Function
+
+    ' Rows whose filter columns equal the parameters given. With blnNeedOne, a call that gives none
+    ' of the filters names no row.
+    Private Function Matching(dt As DataTable, filters As List(Of String), params As Dictionary(Of String, String), blnNeedOne As Boolean) As List(Of DataRow)
+        Dim given As List(Of String) = filters.Where(Function(f) params.ContainsKey(f)).ToList()
+        Dim rows As New List(Of DataRow)
+        If blnNeedOne AndAlso given.Count = 0 Then Return rows
+        For Each row As DataRow In dt.Rows
+            If given.All(Function(f) Canon(Value(row, f)) = Canon(params(f))) Then rows.Add(row)
+        Next
+        Return rows
+    End Function
+
+    ' Count (or, for sum, the total of the column's source) of the rows, as one row.
+    Private Function Total(spec As ProcSpec, rows As List(Of DataRow), blnCount As Boolean) As DataTable
+        Dim col As ColumnSpec = If(spec.Columns.Count > 0, spec.Columns(0), New ColumnSpec("Cnt"))
+        Dim decTotal As Decimal = 0
+        For Each row As DataRow In rows
+            decTotal += If(blnCount, 1D, ToNumber(Value(row, col.Source)))
+        Next
+        Dim dt As New DataTable("item")
+        dt.Columns.Add(col.Name, GetType(Decimal))
+        dt.Rows.Add(decTotal)
+        Return dt
+    End Function
+
+    ' The stored text of a column, or the plain value of its kind where it was never written.
+    Private Function Value(row As DataRow, strCol As String) As String
+        If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
+        Dim strValue As String = Store.Stored(row, strCol)
+        If strValue IsNot Nothing Then Return strValue
+        Select Case ColumnSpec.KindOf(strCol)
+            Case "b" : Return "False"
+            Case "n" : Return "0"
+            Case "d" : Return If(Store.Stored(row, "_Time"), "")
+        End Select
+        Return ""
+    End Function
+
+    Private Function Canon(strValue As String) As String
+        Dim blnValue As Boolean
+        Dim decValue As Decimal
+        If Boolean.TryParse(strValue, blnValue) Then Return If(blnValue, "1", "0")
+        If Decimal.TryParse(strValue, NumberStyles.Any, CultureInfo.InvariantCulture, decValue) Then Return decValue.ToString("0.############", CultureInfo.InvariantCulture)
+        Return strValue.Trim().ToLowerInvariant()
+    End Function
+
+    Private Function ToNumber(strValue As String) As Decimal
+        Dim decValue As Decimal
+        Dim blnValue As Boolean
+        If Decimal.TryParse(strValue, NumberStyles.Any, CultureInfo.InvariantCulture, decValue) Then Return decValue
+        If Decimal.TryParse(strValue, NumberStyles.Any, CultureInfo.CurrentCulture, decValue) Then Return decValue
+        If Boolean.TryParse(strValue, blnValue) Then Return If(blnValue, 1D, 0D)
+        Return 0D
+    End Function
+
+    Private Function ToDate(strValue As String, row As DataRow) As DateTime
+        Dim dtmValue As DateTime
+        If DateTime.TryParse(strValue, CultureInfo.CurrentCulture, DateTimeStyles.None, dtmValue) Then Return dtmValue
+        If DateTime.TryParse(strValue, CultureInfo.InvariantCulture, DateTimeStyles.None, dtmValue) Then Return dtmValue
+        If row IsNot Nothing AndAlso DateTime.TryParse(Store.Stored(row, "_Time"), CultureInfo.InvariantCulture, DateTimeStyles.None, dtmValue) Then Return dtmValue
+        Return Now
+    End Function
+
+    ' The answer: each schema column (then, for a select, the table's other stored columns) typed by
+    ' its kind, so that CBool, CInt and CDate read it and an empty answer still has its columns.
+    Private Function Answer(cols As List(Of ColumnSpec), rows As List(Of DataRow), dtFrom As DataTable) As DataTable
+        Dim allCols As New List(Of ColumnSpec)(cols)
+        If dtFrom IsNot Nothing Then
+            For Each dc As DataColumn In dtFrom.Columns
+                If Not dc.ColumnName.StartsWith("_") AndAlso Not allCols.Any(Function(c) c.Name.Equals(dc.ColumnName, StringComparison.OrdinalIgnoreCase)) Then
+                    allCols.Add(New ColumnSpec(dc.ColumnName))
+                End If
+            Next
+        End If
+
+        Dim dt As New DataTable("item")
+        For Each col As ColumnSpec In allCols
+            If dt.Columns.Contains(col.Name) Then Continue For
+            Dim t As Type = GetType(String)
+            Select Case col.Kind
+                Case "b"
+                    ' A TF column that holds numbers (a mode 0, 1, 2...) answers numbers.
+                    Dim blnDummy As Boolean
+                    t = If(rows.All(Function(r) Boolean.TryParse(Value(r, col.Source), blnDummy)), GetType(Boolean), GetType(Integer))
+                Case "n" : t = GetType(Decimal)
+                Case "d" : t = GetType(DateTime)
+            End Select
+            Dim dc As DataColumn = dt.Columns.Add(col.Name, t)
+            If t Is GetType(DateTime) Then dc.DateTimeMode = DataSetDateTime.Unspecified
+        Next
+        For Each row As DataRow In rows
+            Dim drNew As DataRow = dt.NewRow()
+            For Each col As ColumnSpec In allCols
+                Dim strValue As String = Value(row, col.Source)
+                Dim dc As DataColumn = dt.Columns(col.Name)
+                If dc.DataType Is GetType(Boolean) Then
+                    drNew(dc) = Boolean.Parse(strValue)
+                ElseIf dc.DataType Is GetType(Integer) Then
+                    drNew(dc) = CInt(ToNumber(strValue))
+                ElseIf dc.DataType Is GetType(Decimal) Then
+                    drNew(dc) = ToNumber(strValue)
+                ElseIf dc.DataType Is GetType(DateTime) Then
+                    drNew(dc) = ToDate(strValue, row)
+                Else
+                    drNew(dc) = strValue
+                End If
+            Next
+            dt.Rows.Add(drNew)
+        Next
+        Return dt
+    End Function
+
+    Public Function ToXml(dtItem As DataTable) As String
+        Dim ds As New DataSet("NewDataSet")
+        ds.Tables.Add(dtItem)
+        Dim dtResult As DataTable = ds.Tables.Add("result")
+        dtResult.Columns.Add("result_code")
+        dtResult.Rows.Add("0")
+        Using sw As New StringWriter()
+            ds.WriteXml(sw, XmlWriteMode.WriteSchema)
+            Return sw.ToString()
+        End Using
+    End Function
+End Module
