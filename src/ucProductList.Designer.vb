@@ -4,6 +4,430 @@ Partial Class ucProductList
     'Windows Form 디자이너를 사용하여 수정할 수 있습니다.  
     '코드 편집기를 사용하여 수정하지 마십시오.
     <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.Panel10 = New Panel()
+        Me.Panel11 = New Panel()
+        Me.btnModifyAllProductModify = New RiverControl.RiverButtonTop()
+        Me.btnModifyAllRemove = New RiverControl.RiverButtonTop()
+        Me.btnModifyAllModify = New RiverControl.RiverButtonTop()
+        Me.Label9 = New Label()
+        Me.Label10 = New Label()
+        Me.btnModifyAllProductDetail = New RiverControl.RiverButtonTop()
+        Me.btnModifyAllRefresh = New RiverControl.RiverButtonTop()
+        Me.btnAgentDetail = New RiverControl.RiverButtonTop()
+        Me.btnTranPrint = New RiverControl.RiverButtonTop()
+        Me.btnStockAgentDetail = New RiverControl.RiverButtonTop()
+        Me.btnStockProductDetail = New RiverControl.RiverButtonTop()
+        Me.btnStockRemoveAll = New RiverControl.RiverButtonTop()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.tabProduct = New System.Windows.Forms.TabPage()
+        Me.tabAgent = New System.Windows.Forms.TabPage()
+        Me.tabStock = New System.Windows.Forms.TabPage()
+        Me.BackgroundWorker1 = New System.ComponentModel.BackgroundWorker()
+        Me.RiverPanel3 = New RiverControl.RiverPanel()
+        Me.Panel5 = New System.Windows.Forms.Panel()
+        Me.cboProductType = New RiverControl.RiverCombo()
+        Me.btnKeywordSearch = New RiverControl.RiverButton()
+        Me.txtSearchKeyword = New RiverControl.RiverTextBox()
+        Me.tabProductStock = New System.Windows.Forms.TabPage()
+        Me.pnlProduct = New System.Windows.Forms.Panel()
+        Me.Splitter2 = New System.Windows.Forms.Splitter()
+        Me.Splitter1 = New System.Windows.Forms.Splitter()
+        Me.pnlProductOption = New System.Windows.Forms.Panel()
+        Me.pnlProductGroup = New System.Windows.Forms.Panel()
+        Me.Panel4 = New System.Windows.Forms.Panel()
+        Me.pnlOption = New System.Windows.Forms.Panel()
+        Me.Panel18 = New System.Windows.Forms.Panel()
+        Me.lvProductGroup = New RiverControl.RiverLsitView()
+        Me.ColumnHeader24 = New System.Windows.Forms.ColumnHeader()
+        Me.lvProduct = New RiverControl.RiverLsitView()
+        Me.ColumnHeader7 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader2 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader3 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader8 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader4 = New System.Windows.Forms.ColumnHeader()
+        Me.lvOption = New RiverControl.RiverLsitView()
+        Me.chOptionName = New System.Windows.Forms.ColumnHeader()
+        Me.chProductPrice = New System.Windows.Forms.ColumnHeader()
+        Me.chUseTF = New System.Windows.Forms.ColumnHeader()
+        Me.btnProductGroupOrderDown = New RiverControl.RiverButton()
+        Me.btnProductGroupOrderUp = New RiverControl.RiverButton()
+        Me.btnProductGroupRemove = New RiverControl.RiverButton()
+        Me.btnProductGroupModify = New RiverControl.RiverButton()
+        Me.btnProductGroupAdd = New RiverControl.RiverButton()
+        Me.btnProductOrderBottom = New RiverControl.RiverButton()
+        Me.btnProductOrderTop = New RiverControl.RiverButton()
+        Me.btnExcel = New RiverControl.RiverButton()
+        Me.btnProductOrderDown = New RiverControl.RiverButton()
+        Me.btnProductOrderUp = New RiverControl.RiverButton()
+        Me.btnProductRemove = New RiverControl.RiverButton()
+        Me.btnProductModify = New RiverControl.RiverButton()
+        Me.btnProductAdd = New RiverControl.RiverButton()
+        Me.ColumnHeader9 = New System.Windows.Forms.ColumnHeader()
+        Me.btnOptionOrderDown = New RiverControl.RiverButton()
+        Me.btnOptionOrderUp = New RiverControl.RiverButton()
+        Me.btnOptionRemove = New RiverControl.RiverButton()
+        Me.btnOptionModify = New RiverControl.RiverButton()
+        Me.btnOptionAdd = New RiverControl.RiverButton()
+        Me.ColumnHeader10 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader11 = New System.Windows.Forms.ColumnHeader()
+        Me.RiverPanel2 = New RiverControl.RiverPanel()
+        Me.stProductStock = New RiverControl.rcStatusLabel()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.cboProductStockBrand = New RiverControl.RiverCombo()
+        Me.cboProductStockProductGroup = New RiverControl.RiverCombo()
+        Me.btnProductStockKeyword = New RiverControl.RiverButton()
+        Me.txtProductStockKeyword = New RiverControl.RiverTextBox()
+        Me.cboProductStockAgent = New RiverControl.RiverCombo()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.btnProductStockPrint = New RiverControl.RiverButtonTop()
+        Me.btnProductStockStockOut = New RiverControl.RiverButtonTop()
+        Me.btnProductStockStockIn = New RiverControl.RiverButtonTop()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.btnProductStockExcel = New RiverControl.RiverButtonTop()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.btnProductStockProductDetail = New RiverControl.RiverButtonTop()
+        Me.btnProductStockRefresh = New RiverControl.RiverButtonTop()
+        Me.lvProductStock = New RiverControl.RiverLsitView()
+        Me.ColumnHeader16 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader13 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader14 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader15 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader23 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader17 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader18 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader19 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader20 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader21 = New System.Windows.Forms.ColumnHeader()
+        Me.ColumnHeader22 = New System.Windows.Forms.ColumnHeader()
+        Me.btnProductStockProductModify = New RiverControl.RiverButtonTop()
+        Me.btnProductStockBrandList = New RiverControl.RiverButtonTop()
+        Me.btnProductStockUnitList = New RiverControl.RiverButtonTop()
+        Me.btnProductStockStdList = New RiverControl.RiverButtonTop()
+        Me.btnProductStockStockCheck = New RiverControl.RiverButtonTop()
+        Me.RiverPanel1 = New RiverControl.RiverPanel()
+        Me.lvAgent = New RiverControl.RiverLsitView()
+        Me.stAgent = New RiverControl.rcStatusLabel()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.cboAgentType = New RiverControl.RiverCombo()
+        Me.btnAgentKeyword = New RiverControl.RiverButton()
+        Me.txtAgentKeyword = New RiverControl.RiverTextBox()
+        Me.Panel6 = New System.Windows.Forms.Panel()
+        Me.btnAgentAdd = New RiverControl.RiverButtonTop()
+        Me.btnAgentStockAdd = New RiverControl.RiverButtonTop()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.btnAgentPrint = New RiverControl.RiverButtonTop()
+        Me.btnAgentRemove = New RiverControl.RiverButtonTop()
+        Me.btnAgentModify = New RiverControl.RiverButtonTop()
+        Me.Label3 = New Label()
+        Me.btnAgentExcel = New RiverControl.RiverButtonTop()
+        Me.Label4 = New Label()
+        Me.btnAgentRefresh = New RiverControl.RiverButtonTop()
+        Me.ColumnHeader12 = New ColumnHeader()
+        Me.ColumnHeader25 = New ColumnHeader()
+        Me.ColumnHeader26 = New ColumnHeader()
+        Me.ColumnHeader27 = New ColumnHeader()
+        Me.ColumnHeader28 = New ColumnHeader()
+        Me.ColumnHeader29 = New ColumnHeader()
+        Me.ColumnHeader30 = New ColumnHeader()
+        Me.ColumnHeader31 = New ColumnHeader()
+        Me.cboProductStockStd = New RiverControl.RiverCombo()
+        Me.RiverPanel4 = New RiverControl.RiverPanel()
+        Me.lvStock = New RiverControl.RiverLsitView()
+        Me.ColumnHeader32 = New ColumnHeader()
+        Me.ColumnHeader33 = New ColumnHeader()
+        Me.ColumnHeader34 = New ColumnHeader()
+        Me.ColumnHeader35 = New ColumnHeader()
+        Me.ColumnHeader36 = New ColumnHeader()
+        Me.ColumnHeader37 = New ColumnHeader()
+        Me.ColumnHeader38 = New ColumnHeader()
+        Me.ColumnHeader39 = New ColumnHeader()
+        Me.ColumnHeader40 = New ColumnHeader()
+        Me.ColumnHeader41 = New ColumnHeader()
+        Me.ColumnHeader42 = New ColumnHeader()
+        Me.ColumnHeader43 = New ColumnHeader()
+        Me.ColumnHeader44 = New ColumnHeader()
+        Me.ColumnHeader45 = New ColumnHeader()
+        Me.stStock = New RiverControl.rcStatusLabel()
+        Me.Panel8 = New Panel()
+        Me.cboStockDiv = New RiverControl.RiverCombo()
+        Me.btnStockKeyword = New RiverControl.RiverButton()
+        Me.txtStockKeyword = New RiverControl.RiverTextBox()
+        Me.dtpStockDate = New RiverControl.rcDateTermSearch()
+        Me.Panel9 = New Panel()
+        Me.btnStockTaxExcel = New RiverControl.RiverButtonTop()
+        Me.Label6 = New Label()
+        Me.btnStockPrint = New RiverControl.RiverButtonTop()
+        Me.btnStockRemove = New RiverControl.RiverButtonTop()
+        Me.btnStockModify = New RiverControl.RiverButtonTop()
+        Me.Label7 = New Label()
+        Me.btnStockExcel = New RiverControl.RiverButtonTop()
+        Me.Label8 = New Label()
+        Me.btnStockRefresh = New RiverControl.RiverButtonTop()
+        Me.ColumnHeader46 = New ColumnHeader()
+        Me.ColumnHeader47 = New ColumnHeader()
+        Me.ColumnHeader48 = New ColumnHeader()
+        Me.ColumnHeader49 = New ColumnHeader()
+        Me.ColumnHeader50 = New ColumnHeader()
+        Me.lvTax = New ListView()
+        Me.ColumnHeader70 = New ColumnHeader()
+        Me.ColumnHeader71 = New ColumnHeader()
+        Me.ColumnHeader72 = New ColumnHeader()
+        Me.ColumnHeader73 = New ColumnHeader()
+        Me.ColumnHeader74 = New ColumnHeader()
+        Me.ColumnHeader75 = New ColumnHeader()
+        Me.ColumnHeader76 = New ColumnHeader()
+        Me.ColumnHeader77 = New ColumnHeader()
+        Me.ColumnHeader78 = New ColumnHeader()
+        Me.ColumnHeader79 = New ColumnHeader()
+        Me.ColumnHeader80 = New ColumnHeader()
+        Me.ColumnHeader81 = New ColumnHeader()
+        Me.ColumnHeader82 = New ColumnHeader()
+        Me.ColumnHeader83 = New ColumnHeader()
+        Me.ColumnHeader84 = New ColumnHeader()
+        Me.ColumnHeader85 = New ColumnHeader()
+        Me.ColumnHeader86 = New ColumnHeader()
+        Me.ColumnHeader87 = New ColumnHeader()
+        Me.ColumnHeader88 = New ColumnHeader()
+        Me.ColumnHeader89 = New ColumnHeader()
+        Me.ColumnHeader90 = New ColumnHeader()
+        Me.ColumnHeader91 = New ColumnHeader()
+        Me.ColumnHeader92 = New ColumnHeader()
+        Me.ColumnHeader93 = New ColumnHeader()
+        Me.ColumnHeader94 = New ColumnHeader()
+        Me.ColumnHeader95 = New ColumnHeader()
+        Me.ColumnHeader96 = New ColumnHeader()
+        Me.ColumnHeader97 = New ColumnHeader()
+        Me.ColumnHeader98 = New ColumnHeader()
+        Me.ColumnHeader99 = New ColumnHeader()
+        Me.ColumnHeader100 = New ColumnHeader()
+        Me.ColumnHeader101 = New ColumnHeader()
+        Me.ColumnHeader102 = New ColumnHeader()
+        Me.ColumnHeader103 = New ColumnHeader()
+        Me.ColumnHeader104 = New ColumnHeader()
+        Me.ColumnHeader105 = New ColumnHeader()
+        Me.ColumnHeader106 = New ColumnHeader()
+        Me.ColumnHeader107 = New ColumnHeader()
+        Me.ColumnHeader108 = New ColumnHeader()
+        Me.ColumnHeader109 = New ColumnHeader()
+        Me.ColumnHeader110 = New ColumnHeader()
+        Me.ColumnHeader111 = New ColumnHeader()
+        Me.ColumnHeader112 = New ColumnHeader()
+        Me.ColumnHeader113 = New ColumnHeader()
+        Me.ColumnHeader114 = New ColumnHeader()
+        Me.ColumnHeader115 = New ColumnHeader()
+        Me.ColumnHeader116 = New ColumnHeader()
+        Me.ColumnHeader117 = New ColumnHeader()
+        Me.ColumnHeader118 = New ColumnHeader()
+        Me.ColumnHeader119 = New ColumnHeader()
+        Me.ColumnHeader120 = New ColumnHeader()
+        Me.ColumnHeader121 = New ColumnHeader()
+        Me.ColumnHeader122 = New ColumnHeader()
+        Me.ColumnHeader123 = New ColumnHeader()
+        Me.ColumnHeader124 = New ColumnHeader()
+        Me.ColumnHeader125 = New ColumnHeader()
+        Me.ColumnHeader126 = New ColumnHeader()
+        Me.ColumnHeader127 = New ColumnHeader()
+        Me.ColumnHeader128 = New ColumnHeader()
+        Me.btnStockTaxPub = New RiverControl.RiverButtonTop()
+        Me.btnOptionOrderBottom = New RiverControl.RiverButton()
+        Me.btnOptionOrderTop = New RiverControl.RiverButton()
+        Me.ColumnHeader51 = New ColumnHeader()
+        Me.tabProductModifyAll = New TabPage()
+        Me.RiverPanel5 = New RiverControl.RiverPanel()
+        Me.lvModifyAll = New RiverControl.RiverLsitView()
+        Me.ColumnHeader52 = New ColumnHeader()
+        Me.ColumnHeader53 = New ColumnHeader()
+        Me.ColumnHeader54 = New ColumnHeader()
+        Me.ColumnHeader55 = New ColumnHeader()
+        Me.ColumnHeader56 = New ColumnHeader()
+        Me.ColumnHeader57 = New ColumnHeader()
+        Me.ColumnHeader58 = New ColumnHeader()
+        Me.ColumnHeader59 = New ColumnHeader()
+        Me.ColumnHeader60 = New ColumnHeader()
+        Me.ColumnHeader61 = New ColumnHeader()
+        Me.ColumnHeader62 = New ColumnHeader()
+        Me.stModifyAll = New RiverControl.rcStatusLabel()
+        Me.cboModifyAllStd = New RiverControl.RiverCombo()
+        Me.cboModifyAllBrand = New RiverControl.RiverCombo()
+        Me.cboModifyAllProductGroup = New RiverControl.RiverCombo()
+        Me.btnModifyAllKeyword = New RiverControl.RiverButton()
+        Me.txtModifyAllKeyword = New RiverControl.RiverTextBox()
+        Me.cboModifyAllAgent = New RiverControl.RiverCombo()
+        Me.ColumnHeader63 = New ColumnHeader()
+        Me.ColumnHeader64 = New ColumnHeader()
+        Me.ColumnHeader65 = New ColumnHeader()
+        Me.ColumnHeader66 = New ColumnHeader()
+        Me.ColumnHeader67 = New ColumnHeader()
+        Me.ColumnHeader68 = New ColumnHeader()
+        Me.btnProductModifyReserve = New RiverControl.RiverButton()
+        Me.ColumnHeader69 = New ColumnHeader()
+        Me.btnAgentSearch = New RiverControl.RiverButton()
+        Me.stProduct = New RiverControl.rcStatusLabel()
+        Me.ColumnHeader129 = New ColumnHeader()
+        Me.cboTaxFreeTF = New RiverControl.RiverCombo()
+        Me.cboUseTF = New RiverControl.RiverCombo()
+        Me.ColumnHeader130 = New ColumnHeader()
+        Me.btnProductDetail = New RiverControl.RiverButton()
+        Me.btnProductAddSet = New RiverControl.RiverButton()
+        Me.ColumnHeader131 = New ColumnHeader()
+        Me.chCount = New ColumnHeader()
+        Me.chSale = New ColumnHeader()
+        Me.ColumnHeader1 = New ColumnHeader()
+        Me.btnPrintLabel = New RiverControl.RiverButton()
+        Me.TabControl1.SuspendLayout()
+        Me.tabProduct.SuspendLayout()
+        Me.RiverPanel3.SuspendLayout()
+        Me.pnlProduct.SuspendLayout()
+        Me.Panel4.SuspendLayout()
+        Me.pnlProductOption.SuspendLayout()
+        Me.pnlOption.SuspendLayout()
+        Me.pnlProductGroup.SuspendLayout()
+        Me.Panel18.SuspendLayout()
+        Me.Panel5.SuspendLayout()
+        Me.tabProductStock.SuspendLayout()
+        Me.RiverPanel2.SuspendLayout()
+        Me.Panel1.SuspendLayout()
+        Me.Panel3.SuspendLayout()
+        Me.tabAgent.SuspendLayout()
+        Me.RiverPanel1.SuspendLayout()
+        Me.Panel2.SuspendLayout()
+        Me.Panel6.SuspendLayout()
+        Me.tabStock.SuspendLayout()
+        Me.RiverPanel4.SuspendLayout()
+        Me.Panel8.SuspendLayout()
+        Me.Panel9.SuspendLayout()
+        Me.tabProductModifyAll.SuspendLayout()
+        Me.RiverPanel5.SuspendLayout()
+        Me.Panel10.SuspendLayout()
+        Me.Panel11.SuspendLayout()
+        CType(Me.dt, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        Me.TabControl1.Controls.AddRange(New System.Windows.Forms.Control() {Me.tabProduct, Me.tabProductStock, Me.tabAgent, Me.tabStock, Me.tabProductModifyAll})
+        Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TabControl1.Name = "TabControl1"
+        Me.tabProduct.Controls.Add(Me.RiverPanel3)
+        Me.tabProduct.Name = "tabProduct"
+        Me.tabProduct.Padding = New System.Windows.Forms.Padding(5, 7, 7, 6)
+        Me.tabProduct.Text = "상품 관리"
+        Me.RiverPanel3.Controls.AddRange(New System.Windows.Forms.Control() {Me.pnlProduct, Me.Splitter2, Me.pnlProductOption, Me.Splitter1, Me.pnlProductGroup, Me.Panel5, Me.stProduct})
+        Me.RiverPanel3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.RiverPanel3.Name = "RiverPanel3"
+        Me.RiverPanel3.Padding = New System.Windows.Forms.Padding(1)
+        Me.Splitter1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.Splitter1.Name = "Splitter1"
+        Me.Splitter2.Dock = System.Windows.Forms.DockStyle.Right
+        Me.Splitter2.Name = "Splitter2"
+        Me.pnlProduct.Controls.AddRange(New System.Windows.Forms.Control() {Me.lvProduct, Me.Panel4})
+        Me.pnlProduct.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.pnlProduct.Name = "pnlProduct"
+        Me.lvProduct.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvProduct.FullRowSelect = True
+        Me.lvProduct.GridLines = True
+        Me.lvProduct.HideSelection = False
+        Me.lvProduct.MultiSelect = False
+        Me.lvProduct.Name = "lvProduct"
+        Me.lvProduct.View = System.Windows.Forms.View.Details
+        Me.lvProduct.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.ColumnHeader7, Me.ColumnHeader2, Me.ColumnHeader3, Me.ColumnHeader8, Me.ColumnHeader4, Me.ColumnHeader9, Me.ColumnHeader10, Me.ColumnHeader11, Me.ColumnHeader50, Me.ColumnHeader51, Me.ColumnHeader64, Me.ColumnHeader65, Me.ColumnHeader68, Me.ColumnHeader69, Me.ColumnHeader129, Me.ColumnHeader1})
+        Me.ColumnHeader7.Text = "구분"
+        Me.ColumnHeader2.Text = "상품명"
+        Me.ColumnHeader3.Text = "옵션"
+        Me.ColumnHeader8.Text = "입고가"
+        Me.ColumnHeader4.Text = "판매가"
+        Me.ColumnHeader9.Text = "포인트"
+        Me.ColumnHeader10.Text = "기간"
+        Me.ColumnHeader11.Text = "횟수"
+        Me.ColumnHeader50.Text = "주간 이용"
+        Me.ColumnHeader51.Text = "과세"
+        Me.ColumnHeader64.Text = "판매"
+        Me.ColumnHeader65.Text = "관리"
+        Me.ColumnHeader68.Text = "재고"
+        Me.ColumnHeader69.Text = "재고수량"
+        Me.ColumnHeader129.Text = "외부 예약"
+        Me.ColumnHeader1.Text = "이미지"
+        Me.Panel4.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnProductAdd, Me.btnProductModify, Me.btnProductRemove, Me.btnProductDetail, Me.btnProductAddSet, Me.btnProductModifyReserve, Me.btnProductOrderTop, Me.btnProductOrderUp, Me.btnProductOrderDown, Me.btnProductOrderBottom, Me.btnExcel, Me.btnPrintLabel})
+        Me.Panel4.Dock = System.Windows.Forms.DockStyle.Top
+        Me.Panel4.Name = "Panel4"
+        Me.Panel4.Height = 40
+        Me.btnProductAdd.Location = New System.Drawing.Point(8, 8)
+        Me.btnProductAdd.Name = "btnProductAdd"
+        Me.btnProductAdd.Size = New System.Drawing.Size(40, 24)
+        Me.btnProductAdd.Text = "등록"
+        Me.btnProductModify.Location = New System.Drawing.Point(56, 8)
+        Me.btnProductModify.Name = "btnProductModify"
+        Me.btnProductModify.Size = New System.Drawing.Size(40, 24)
+        Me.btnProductModify.Text = "수정"
+        Me.btnProductRemove.Location = New System.Drawing.Point(104, 8)
+        Me.btnProductRemove.Name = "btnProductRemove"
+        Me.btnProductRemove.Size = New System.Drawing.Size(40, 24)
+        Me.btnProductRemove.Text = "삭제"
+        Me.btnProductDetail.Location = New System.Drawing.Point(152, 8)
+        Me.btnProductDetail.Name = "btnProductDetail"
+        Me.btnProductDetail.Size = New System.Drawing.Size(40, 24)
+        Me.btnProductDetail.Text = "상세"
+        Me.btnProductAddSet.Location = New System.Drawing.Point(200, 8)
+        Me.btnProductAddSet.Name = "btnProductAddSet"
+        Me.btnProductAddSet.Size = New System.Drawing.Size(72, 24)
+        Me.btnProductAddSet.Text = "세트 등록"
+        Me.btnProductModifyReserve.Location = New System.Drawing.Point(280, 8)
+        Me.btnProductModifyReserve.Name = "btnProductModifyReserve"
+        Me.btnProductModifyReserve.Size = New System.Drawing.Size(72, 24)
+        Me.btnProductModifyReserve.Text = "예약 설정"
+        Me.btnProductOrderTop.Location = New System.Drawing.Point(360, 8)
+        Me.btnProductOrderTop.Name = "btnProductOrderTop"
+        Me.btnProductOrderTop.Size = New System.Drawing.Size(40, 24)
+        Me.btnProductOrderTop.Text = "맨위"
+        Me.btnProductOrderUp.Location = New System.Drawing.Point(408, 8)
+        Me.btnProductOrderUp.Name = "btnProductOrderUp"
+        Me.btnProductOrderUp.Size = New System.Drawing.Size(32, 24)
+        Me.btnProductOrderUp.Text = "위"
+        Me.btnProductOrderDown.Location = New System.Drawing.Point(448, 8)
+        Me.btnProductOrderDown.Name = "btnProductOrderDown"
+        Me.btnProductOrderDown.Size = New System.Drawing.Size(40, 24)
+        Me.btnProductOrderDown.Text = "아래"
+        Me.btnProductOrderBottom.Location = New System.Drawing.Point(496, 8)
+        Me.btnProductOrderBottom.Name = "btnProductOrderBottom"
+        Me.btnProductOrderBottom.Size = New System.Drawing.Size(56, 24)
+        Me.btnProductOrderBottom.Text = "맨아래"
+        Me.btnExcel.Location = New System.Drawing.Point(560, 8)
+        Me.btnExcel.Name = "btnExcel"
+        Me.btnExcel.Size = New System.Drawing.Size(40, 24)
+        Me.btnExcel.Text = "엑셀"
+        Me.btnPrintLabel.Location = New System.Drawing.Point(608, 8)
+        Me.btnPrintLabel.Name = "btnPrintLabel"
+        Me.btnPrintLabel.Size = New System.Drawing.Size(40, 24)
+        Me.btnPrintLabel.Text = "라벨"
+        Me.pnlProductOption.Controls.AddRange(New System.Windows.Forms.Control() {Me.lvOption, Me.pnlOption})
+        Me.pnlProductOption.Dock = System.Windows.Forms.DockStyle.Right
+        Me.pnlProductOption.Name = "pnlProductOption"
+        Me.pnlProductOption.Width = 320
+        Me.lvOption.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.lvOption.FullRowSelect = True
+        Me.lvOption.GridLines = True
+        Me.lvOption.HideSelection = False
+        Me.lvOption.MultiSelect = False
+        Me.lvOption.Name = "lvOption"
+        Me.lvOption.View = System.Windows.Forms.View.Details
+        Me.lvOption.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.chOptionName, Me.chCount, Me.chProductPrice, Me.chUseTF, Me.chSale})
+        Me.chOptionName.Text = "옵션명"
+        Me.chCount.Text = "수량"
+        Me.chProductPrice.Text = "금액"
+        Me.chUseTF.Text = "사용"
+        Me.chSale.Text = "할인"
+        Me.pnlOption.Controls.AddRange(New System.Windows.Forms.Control() {Me.btnOptionAdd, Me.btnOptionModify, Me.btnOptionRemove, Me.btnOptionOrderUp, Me.btnOptionOrderDown})
+        Me.pnlOption.Dock = System.Windows.Forms.DockStyle.Top
+        Me.pnlOption.Name = "pnlOption"
+        Me.pnlOption.Height = 40
+        Me.btnOptionOrderUp.Location = New System.Drawing.Point(152, 8)
+        Me.btnOptionOrderDown.Location = New System.Drawing.Point(192, 8)
+        Me.btnOptionOrderDown.Size = New System.Drawing.Size(32, 24)
+        InitializeComponentPart2()
+        InitializeComponentPart3()
+        InitializeComponentPart4()
+    End Sub
+
+    <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart2()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ucProductList))
         Me.btnOptionOrderUp.SetFlatColorOver = System.Drawing.Color.FromArgb(CType(CType(70, Byte), Integer), CType(CType(146, Byte), Integer), CType(CType(216, Byte), Integer))
