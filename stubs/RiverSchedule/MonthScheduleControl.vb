@@ -89,11 +89,13 @@ Namespace Global.RiverSchedule
                     Dim number As String = day.Day.ToString()
                     g.DrawString(number, Font, numberBrush, cell.X + 2, cell.Y + 2)
                     Dim x As Single = cell.X + 6 + g.MeasureString(number, Font).Width
-                    For Each h As Holiday In dayHolidays
-                        Dim text As String = If(h.Subject, "")
-                        g.DrawString(text, Font, If(h.ForeColorBrush, Brushes.OrangeRed), New RectangleF(x, cell.Y + 2, Math.Max(0, cell.Right - x), lineHeight))
-                        x += g.MeasureString(text, Font).Width + 4
-                    Next
+                    Using oneLine As New StringFormat(StringFormatFlags.NoWrap)
+                        For Each h As Holiday In dayHolidays
+                            Dim text As String = If(h.Subject, "")
+                            g.DrawString(text, Font, If(h.ForeColorBrush, Brushes.OrangeRed), New RectangleF(x, cell.Y + 2, Math.Max(0, cell.Right - x), lineHeight), oneLine)
+                            x += g.MeasureString(text, Font).Width + 4
+                        Next
+                    End Using
 
                     Dim y As Integer = cell.Y + lineHeight + 4
                     For Each appt As Appointment In Appointments.Where(Function(a) a.DateStart.Date = day)

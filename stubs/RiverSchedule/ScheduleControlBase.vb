@@ -22,7 +22,7 @@ Namespace Global.RiverSchedule
         Public Event AppointmentMove(sender As Object, e As AppointmentMoveEventArgs)
         Public Event SlotSelected(sender As Object, e As SlotEventArgs)
 
-        ''' <summary>Where each entry was last painted on screen, in content coordinates, topmost last.</summary>
+        ''' <summary>Where each entry was last painted on screen, in content coordinates, topmost last. Entries that are not Focusable take no clicks: the place under them does.</summary>
         Protected Class HitArea
             Public Bounds As Rectangle
             Public Appointment As Appointment
@@ -108,7 +108,7 @@ Namespace Global.RiverSchedule
         Private Function AppointmentAt(p As Point) As Appointment
             Dim c As Point = ToContent(p)
             For i As Integer = hitAreas.Count - 1 To 0 Step -1
-                If hitAreas(i).Bounds.Contains(c) Then Return hitAreas(i).Appointment
+                If hitAreas(i).Appointment.Focusable AndAlso hitAreas(i).Bounds.Contains(c) Then Return hitAreas(i).Appointment
             Next
             Return Nothing
         End Function
@@ -118,7 +118,6 @@ Namespace Global.RiverSchedule
             Focus()
             Dim appt As Appointment = AppointmentAt(e.Location)
             If appt IsNot Nothing Then
-                If Not appt.Focusable Then Return
                 If e.Button = MouseButtons.Left Then
                     dragAppointment = appt
                     dragStart = e.Location
@@ -176,7 +175,7 @@ Namespace Global.RiverSchedule
             If e.Button <> MouseButtons.Left Then Return
             Dim appt As Appointment = AppointmentAt(e.Location)
             If appt IsNot Nothing Then
-                If appt.Focusable Then RaiseEvent AppointmentEdit(Me, New AppointmentEditEventArgs(appt))
+                RaiseEvent AppointmentEdit(Me, New AppointmentEditEventArgs(appt))
             Else
                 Dim header As String = ""
                 Dim slot As Date? = SlotAt(ToContent(e.Location), header)
@@ -229,8 +228,8 @@ Namespace Global.RiverSchedule
                 If side > 0 Then g.DrawImage(appt.IconImage, New Rectangle(x, r.Y + 1, side, side))
                 x += side + 2
             End If
-            Dim textArea As New RectangleF(x, r.Y + 1, Math.Max(0, r.Right - x - 1), r.Height - 2)
-            Using sf As New StringFormat(StringFormatFlags.LineLimit)
+            Dim textArea As New RectangleF(x, r.Y + 1, Math.Max(0, r.Right - x - 1), r.Height - 1)
+            Using sf As New StringFormat(If(r.Height < 2 * Font.Height, StringFormatFlags.NoWrap, CType(0, StringFormatFlags)))
                 sf.Trimming = StringTrimming.EllipsisCharacter
                 g.DrawString(If(appt.Subject, ""), Font, If(appt.ColorTextBrush, Brushes.Black), textArea, sf)
             End Using
