@@ -1,0 +1,157 @@
+' Stand-in for RcCode of the maker's RiverControl library (not served anywhere), written from its
+' callers in src/: the item the program puts in combo boxes, list boxes and ListView tags. It
+' carries a display text and a value: one value, an array of values or a data row whose fields
+' are read by index or by column name. Its shared helpers fill and read combo boxes.
+
+Namespace RiverControl
+    Public Class RcCode
+
+        Private _strText As String
+        ' One of: a DataRow, an Object() of values, or a single value.
+        Private _objValue As Object
+
+        Public Property fnForeColor As Color = Color.Empty
+        Public Property fnBackColor As Color = Color.Empty
+
+        Public Sub New(Optional strText As String = "", Optional objValue As Object = Nothing)
+            _strText = If(strText, "")
+            If TypeOf objValue Is DataRowView Then objValue = DirectCast(objValue, DataRowView).Row
+            _objValue = objValue
+        End Sub
+
+        Public Sub New(strText As String, objValue As Object, clrFore As Color)
+            Me.New(strText, objValue)
+            fnForeColor = clrFore
+        End Sub
+
+        ''' <summary>The text shown for the item.</summary>
+        Public Property fnText As String
+            Get
+                Return _strText
+            End Get
+            Set(value As String)
+                _strText = If(value, "")
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' A value of the item: by position (0 = the first or only value) or, for a data row, by
+        ''' column name.
+        ''' </summary>
+        Public Property fnCode(Optional objIndex As Object = 0) As Object
+            Get
+                If TypeOf _objValue Is DataRow Then
+                    Dim row As DataRow = DirectCast(_objValue, DataRow)
+                    If TypeOf objIndex Is String Then Return row(CStr(objIndex))
+                    Return row(CInt(objIndex))
+                ElseIf TypeOf _objValue Is Object() Then
+                    Return DirectCast(_objValue, Object())(CInt(objIndex))
+                ElseIf CInt(objIndex) = 0 Then
+                    Return _objValue
+                End If
+                Throw New IndexOutOfRangeException("RcCode holds one value; index " & objIndex.ToString & " asked.")
+            End Get
+            Set(value As Object)
+                If TypeOf _objValue Is DataRow Then
+                    Dim row As DataRow = DirectCast(_objValue, DataRow)
+                    If TypeOf objIndex Is String Then row(CStr(objIndex)) = value Else row(CInt(objIndex)) = value
+                ElseIf TypeOf _objValue Is Object() Then
+                    DirectCast(_objValue, Object())(CInt(objIndex)) = value
+                ElseIf CInt(objIndex) = 0 Then
+                    _objValue = value
+                Else
+                    Throw New IndexOutOfRangeException("RcCode holds one value; index " & objIndex.ToString & " set.")
+                End If
+            End Set
+        End Property
+
+        ''' <summary>The data row the item was made from (or the row it holds first), else Nothing.</summary>
+        Public ReadOnly Property fnCodeRow As DataRow
+            Get
+                If TypeOf _objValue Is DataRow Then Return DirectCast(_objValue, DataRow)
+                If TypeOf _objValue Is Object() Then
+                    Dim arr As Object() = DirectCast(_objValue, Object())
+                    If arr.Length > 0 AndAlso TypeOf arr(0) Is DataRow Then Return DirectCast(arr(0), DataRow)
+                End If
+                Return Nothing
+            End Get
+        End Property
+
+        ''' <summary>True when the item's data row has a column of that name.</summary>
+        Public Function fnCodeExists(strColumnName As String) As Boolean
+            Dim row As DataRow = fnCodeRow
+            Return row IsNot Nothing AndAlso row.Table IsNot Nothing AndAlso row.Table.Columns.Contains(strColumnName)
+        End Function
+
+        Public Overrides Function ToString() As String
+            Return _strText
+        End Function
+
+        ' ---- shared helpers ----
+
+        Public Shared Function fnCtype(objItem As Object) As RcCode
+            Return DirectCast(objItem, RcCode)
+        End Function
+
+        ''' <summary>The first value of the selected item as text, or strDefault when none is selected.</summary>
+        Public Shared Function fnGetComboValue(cbo As ComboBox, Optional strDefault As String = "") As String
+            If cbo Is Nothing OrElse cbo.SelectedItem Is Nothing Then Return strDefault
+            If TypeOf cbo.SelectedItem Is RcCode Then
+                Dim objValue As Object = DirectCast(cbo.SelectedItem, RcCode).fnCode(0)
+                If objValue Is Nothing OrElse IsDBNull(objValue) Then Return strDefault
+                Return objValue.ToString
+            End If
+            Return cbo.SelectedItem.ToString
+        End Function
+
+        ''' <summary>The text of the selected item, or "" when none is selected.</summary>
+        Public Shared Function fnGetComboTextValue(cbo As ComboBox) As String
+            If cbo Is Nothing OrElse cbo.SelectedItem Is Nothing Then Return ""
+            Return cbo.SelectedItem.ToString
+        End Function
+
+        ''' <summary>
+        ''' Selects the first item whose value (the first one, or the named column of its row)
+        ''' equals objValue; the selection stays as it was when no item matches.
+        ''' </summary>
+        Public Shared Function fnSetComboValue(cbo As ComboBox, objValue As Object, Optional strColumnName As String = "") As Boolean
+            Dim strValue As String = If(objValue Is Nothing OrElse IsDBNull(objValue), "", objValue.ToString)
+            For i As Integer = 0 To cbo.Items.Count - 1
+                Dim item As RcCode = TryCast(cbo.Items(i), RcCode)
+                If item Is Nothing Then Continue For
+                Dim objCode As Object
+                If strColumnName Is Nothing OrElse strColumnName.Length = 0 Then
+                    objCode = item.fnCode(0)
+                ElseIf item.fnCodeExists(strColumnName) Then
+                    objCode = item.fnCode(strColumnName)
+                Else
+                    Continue For
+                End If
+                If objCode IsNot Nothing AndAlso objCode.ToString = strValue Then
+                    cbo.SelectedIndex = i
+                    Return True
+                End If
+            Next
+            Return False
+        End Function
+
+        ''' <summary>Fills cboTarget with the items of cboSource and selects the same position.</summary>
+        Public Shared Sub fnSetComboCopy(cboSource As ComboBox, cboTarget As ComboBox)
+            cboTarget.BeginUpdate()
+            Try
+                cboTarget.Items.Clear()
+                For Each item As Object In cboSource.Items
+                    cboTarget.Items.Add(item)
+                Next
+                If cboSource.SelectedIndex >= 0 AndAlso cboSource.SelectedIndex < cboTarget.Items.Count Then
+                    cboTarget.SelectedIndex = cboSource.SelectedIndex
+                ElseIf cboTarget.Items.Count > 0 Then
+                    cboTarget.SelectedIndex = 0
+                End If
+            Finally
+                cboTarget.EndUpdate()
+            End Try
+        End Sub
+
+    End Class
+End Namespace
