@@ -54,7 +54,7 @@ Partial Public Class frmAgentInfo
     ''' Fills the product group, size, brand and trade-type filter lists, and sets the stock date
     ''' range. initWindowForm runs before any list is filled.
     ''' </summary>
-    Private Sub frmAgentInfo_Load(sender As Object, e As EventArgs)
+    Private Sub frmAgentInfo_Load(sender As Object, e As EventArgs) Handles Me.Load
         initWindowForm()
 
         '거이치 상품 콤보 박스 자동완성 후 빈칸 추가
@@ -67,7 +67,7 @@ Partial Public Class frmAgentInfo
         dtpStockDate.fnSetDateThisMonth()
     End Sub
 
-    Private Sub frmAgentInfo_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub frmAgentInfo_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         ' KeyData includes the modifier keys, so only a bare Escape closes the dialog;
         ' Shift+Escape or Ctrl+Escape do not match. The form receives keys pressed in its child
         ' controls only when KeyPreview is on.

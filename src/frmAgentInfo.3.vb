@@ -66,7 +66,7 @@ Partial Public Class frmAgentInfo
     ''' Writes the current position, size and maximized flag back to the same file that
     ''' initWindowForm reads.
     ''' </summary>
-    Private Sub frmProductInfo_Closing(ByVal sender As Object, ByVal e As CancelEventArgs)
+    Private Sub frmProductInfo_Closing(ByVal sender As Object, ByVal e As CancelEventArgs) Handles Me.Closing
         Try
             ' When the file is missing, only the blank file is created, so this close saves
             ' nothing and the next close does.

@@ -23,7 +23,7 @@ Partial Public Class frmProductInfo
     '=====================================================================================================
     'Form Handles
     '=====================================================================================================
-    Private Sub frmProductInfo_Load(sender As Object, e As EventArgs)
+    Private Sub frmProductInfo_Load(sender As Object, e As EventArgs) Handles Me.Load
         '-----------------------------------------------------------------------------------------------------
         chUserName.Text = VARS_CUSTOMNAME.CUSTOM_NAME_USERNAME
         '-----------------------------------------------------------------------------------------------------
@@ -48,7 +48,7 @@ Partial Public Class frmProductInfo
 
     End Sub
 
-    Private Sub frmMemberInfo_KeyUp(sender As Object, e As KeyEventArgs)
+    Private Sub frmMemberInfo_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
         If e.KeyData = Keys.Escape Then Me.Close()
     End Sub
     Private Sub initWindowForm()
@@ -92,7 +92,7 @@ Partial Public Class frmProductInfo
         End If
     End Sub
 
-    Private Sub frmProductInfo_Closing(sender As Object, e As CancelEventArgs)
+    Private Sub frmProductInfo_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
         Try
             ' The file is read again before saving so that entries written by other forms are
             ' kept. Only this form's row and the blank placeholder are replaced.

@@ -102,7 +102,7 @@ Partial Public Class ucProductList
     Private Sub btnAgentKeyword_Click(sender As Object, e As EventArgs) Handles btnAgentKeyword.Click
         Call Me.update_list()
     End Sub
-    Private Sub btnAgentRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnAgentRefresh_Click(sender As Object, e As EventArgs) Handles btnAgentRefresh.Click
         Call Me.update_list()
     End Sub
     Private Sub btnAgentDetail_Click(sender As Object, e As EventArgs) Handles btnAgentDetail.Click
@@ -138,7 +138,7 @@ Partial Public Class ucProductList
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
     End Sub
-    Private Sub btnAgentModify_Click(sender As Object, e As EventArgs)
+    Private Sub btnAgentModify_Click(sender As Object, e As EventArgs) Handles btnAgentModify.Click
         Call sbAgentModify()
     End Sub
     Private Sub sbAgentModify()
@@ -196,7 +196,7 @@ Partial Public Class ucProductList
     Private Sub btnAgentMessage_Click(sender As Object, e As EventArgs)
         Call FUNC_MEMBER.fnMemberSmsSend(Me.ParentForm, 0, Me.lvAgent, False)
     End Sub
-    Private Sub btnAgentExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnAgentExcel_Click(sender As Object, e As EventArgs) Handles btnAgentExcel.Click
         Call RiverControl.RcExcel.fnExcelOutput(Me.lvAgent, "거래처", My.Settings.CONFIG_EXCEL_CODEPAGE)
         Call FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "거래처")
     End Sub
@@ -216,17 +216,17 @@ Partial Public Class ucProductList
 
 #Region "입출고내역"
 
-    Private Sub dtpStockDate_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpStockDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpStockDate.DateValueChanged
         Call Me.update_list()
     End Sub
 
-    Private Sub txtStockKeyword_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtStockKeyword_KeyEnter(sender As Object, e As EventArgs) Handles txtStockKeyword.KeyEnter
         Call Me.update_list()
     End Sub
-    Private Sub btnStockKeyword_Click(sender As Object, e As EventArgs)
+    Private Sub btnStockKeyword_Click(sender As Object, e As EventArgs) Handles btnStockKeyword.Click
         Call Me.update_list()
     End Sub
-    Private Sub btnStockRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnStockRefresh_Click(sender As Object, e As EventArgs) Handles btnStockRefresh.Click
         Call Me.update_list()
     End Sub
 
@@ -238,10 +238,10 @@ Partial Public Class ucProductList
         Call sbProductStockProductDetail()
     End Sub
 
-    Private Sub btnStockModify_Click(sender As Object, e As EventArgs)
+    Private Sub btnStockModify_Click(sender As Object, e As EventArgs) Handles btnStockModify.Click
         Call sbStockModify()
     End Sub
-    Private Sub lvStock_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvStock_DoubleClick(sender As Object, e As EventArgs) Handles lvStock.DoubleClick
         Call sbStockModify()
     End Sub
 
@@ -251,7 +251,7 @@ Partial Public Class ucProductList
         End If
     End Sub
 
-    Private Sub btnStockRemove_Click(sender As Object, e As EventArgs)
+    Private Sub btnStockRemove_Click(sender As Object, e As EventArgs) Handles btnStockRemove.Click
         ' Without checkboxes only the single selected movement is removed; checkbox mode is
         ' switched on by the bulk-delete button.
         If Me.lvStock.CheckBoxes = False Then
@@ -300,7 +300,7 @@ Partial Public Class ucProductList
         Call FUNC_MSGBOX.ShowMsg("삭제할 내역을 체크하고, [삭제] 버튼을 클릭하세요.", MsgBoxStyle.Information)
     End Sub
 
-    Private Sub btnStockTaxExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnStockTaxExcel_Click(sender As Object, e As EventArgs) Handles btnStockTaxExcel.Click
         ' This prompt is the only check before the work starts; No exits before anything is
         ' queried.
         If FUNC_MSGBOX.ShowMsg("홈택스의 세금계산서 일괄 전송용(100건 미만) 엑셀 파일을 생성합니다. 계속하시겠습니까?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
@@ -489,7 +489,7 @@ Partial Public Class ucProductList
         End Try
     End Sub
 
-    Private Sub btnStockExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnStockExcel_Click(sender As Object, e As EventArgs) Handles btnStockExcel.Click
         Call RiverControl.RcExcel.fnExcelOutput(Me.lvStock, "입출고현황", My.Settings.CONFIG_EXCEL_CODEPAGE)
     End Sub
 

@@ -143,7 +143,7 @@ Partial Public Class ucProductList
 #End Region
 
 #Region "Event - 입출고 현황 출력(Vista Print Ver)"
-    Private Sub btnStockPrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnStockPrint_Click(sender As Object, e As EventArgs) Handles btnStockPrint.Click
         Dim strFooter As String = ""
         If cboStockDiv.fnGetSelectedText.Length > 0 Then strFooter &= cboStockDiv.fnGetSelectedText & " / "
         ' The division text is followed by " / ". For example "입고 / " becomes "입고 " after Trim and
@@ -319,7 +319,7 @@ Partial Public Class ucProductList
     ''' Only the first selected row sets the keys. When several stock rows are selected, every item
     ''' on the statement gets that first row's agent as buyer.
     ''' </summary>
-    Private Sub lvStock_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvStock_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvStock.SelectedIndexChanged
         ' Clearing the stock selection resets all three keys, which also clears an agent picked in
         ' lvAgent.
         If lvStock.SelectedItems.Count = 0 Then
