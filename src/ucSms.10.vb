@@ -514,7 +514,7 @@ sbFinal:
     ''' There is no Handles clause, and sender is used late-bound. The button's Tag holds the
     ''' selected member key, and 0 means no member filter.
     ''' </summary>
-    Private Sub btnSmsSearchMember_Click(sender As Object, e As EventArgs)
+    Private Sub btnSmsSearchMember_Click(sender As Object, e As EventArgs) Handles btnSmsSearchMember.Click, btnTalkSearchMember.Click
 
         Try
             ' Each click toggles: with no member, it opens the search and stores the chosen key;

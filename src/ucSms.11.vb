@@ -236,7 +236,7 @@ Partial Public Class ucSms
 
     End Sub
 
-    Private Sub btnReserveAdd_Click(sender As Object, e As EventArgs)
+    Private Sub btnReserveAdd_Click(sender As Object, e As EventArgs) Handles btnReserveAdd.Click
 
         If lvSmsCallList.SelectedItems.Count = 0 Then
             ShowMsg("예약 등록할 통화 내역을 먼저 선택하여주세요.", MsgBoxStyle.Exclamation)
@@ -258,7 +258,7 @@ Partial Public Class ucSms
 
     End Sub
 
-    Private Sub btnCallKeyIn_Click(sender As Object, e As EventArgs)
+    Private Sub btnCallKeyIn_Click(sender As Object, e As EventArgs) Handles btnCallKeyIn.Click
         Try
             Dim myDialog As New frmCallKeyIn
             If myDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -333,26 +333,26 @@ Partial Public Class ucSms
 
 #Region " Record Control "
 
-    Private Sub btnRecordRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnRecordRefresh_Click(sender As Object, e As EventArgs) Handles btnRecordRefresh.Click
         update_list()
     End Sub
 
-    Private Sub dtpRecordDate_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpRecordDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpRecordDate.DateValueChanged
         update_list()
     End Sub
 
-    Private Sub txtRecordSearchKeyword_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtRecordSearchKeyword_KeyEnter(sender As Object, e As EventArgs) Handles txtRecordSearchKeyword.KeyEnter
         update_list()
     End Sub
-    Private Sub RiverButton1_Click(sender As Object, e As EventArgs)
+    Private Sub RiverButton1_Click(sender As Object, e As EventArgs) Handles RiverButton1.Click
         update_list()
     End Sub
 
-    Private Sub lvRecordOn_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvRecordOn_DoubleClick(sender As Object, e As EventArgs) Handles lvRecordOn.DoubleClick
         fnMemberPopup(Me.ParentForm, intMemberKey)
     End Sub
 
-    Private Sub btnRecordPlay_Click(sender As Object, e As EventArgs)
+    Private Sub btnRecordPlay_Click(sender As Object, e As EventArgs) Handles btnRecordPlay.Click
         If lvRecordOn.SelectedItems.Count = 0 Then
             ShowMsg("녹취 내역을 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Return
@@ -373,7 +373,7 @@ Partial Public Class ucSms
 
     End Sub
 
-    Private Sub btnRecordStop_Click(sender As Object, e As EventArgs)
+    Private Sub btnRecordStop_Click(sender As Object, e As EventArgs) Handles btnRecordStop.Click
         Try
             If player IsNot Nothing Then
                 player.controls.stop()
@@ -384,7 +384,7 @@ Partial Public Class ucSms
 
     End Sub
 
-    Private Sub btnRecordDownload_Click(sender As Object, e As EventArgs)
+    Private Sub btnRecordDownload_Click(sender As Object, e As EventArgs) Handles btnRecordDownload.Click
         If lvRecordOn.SelectedItems.Count = 0 Then
             ShowMsg("녹취 내역을 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Return
@@ -401,7 +401,7 @@ Partial Public Class ucSms
         End If
     End Sub
 
-    Private Sub btnRecordCall_Click(sender As Object, e As EventArgs)
+    Private Sub btnRecordCall_Click(sender As Object, e As EventArgs) Handles btnRecordCall.Click
         If lvRecordOn.SelectedItems.Count = 0 Then
             ShowMsg("녹취 내역을 먼저 선택하여주세요.", MsgBoxStyle.Exclamation)
             Return
@@ -409,7 +409,7 @@ Partial Public Class ucSms
         sbKtCall(lvRecordOn.fnSelectKey("PhoneNumber"))
     End Sub
 
-    Private Sub btnRecordSms_Click(sender As Object, e As EventArgs)
+    Private Sub btnRecordSms_Click(sender As Object, e As EventArgs) Handles btnRecordSms.Click
         If lvRecordOn.SelectedItems.Count = 0 Then
             ShowMsg("녹취 내역을 먼저 선택하여주세요.", MsgBoxStyle.Exclamation)
             Return
@@ -419,7 +419,7 @@ Partial Public Class ucSms
 
     End Sub
 
-    Private Sub btnRecordExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnRecordExcel_Click(sender As Object, e As EventArgs) Handles btnRecordExcel.Click
         RcExcel.fnExcelOutput(lvRecordOn, "녹취목록", My.Settings.CONFIG_EXCEL_CODEPAGE)
         fnAddWorking(WORK_RUN, "녹취 목록 엑셀 변환", 0, 0, 0, 0, False)
     End Sub

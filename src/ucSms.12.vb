@@ -73,7 +73,7 @@ Partial Public Class ucSms
     End Sub
 #End Region
 #Region "이메일 전송 이벤트"
-    Private Sub btnEmailRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnEmailRefresh_Click(sender As Object, e As EventArgs) Handles btnEmailRefresh.Click
         update_list()
     End Sub
     Private Sub dtpEmailDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpEmailDate.DateValueChanged
@@ -85,11 +85,11 @@ Partial Public Class ucSms
     Private Sub btnEmailKeyword_Click(sender As Object, e As EventArgs) Handles btnEmailKeyword.Click
         update_list()
     End Sub
-    Private Sub btnEmailMemberPopup_Click(sender As Object, e As EventArgs)
+    Private Sub btnEmailMemberPopup_Click(sender As Object, e As EventArgs) Handles btnEmailMemberPopup.Click
         ' Uses the shared member key, which may have been set from a different list.
         fnMemberPopup(Me.ParentForm, intMemberKey)
     End Sub
-    Private Sub btnEmailDetail_Click(sender As Object, e As EventArgs)
+    Private Sub btnEmailDetail_Click(sender As Object, e As EventArgs) Handles btnEmailDetail.Click
         Call sbEmailDetail()
     End Sub
     Private Sub lvSmsEmailList_DoubleClick(sender As Object, e As EventArgs) Handles lvSmsEmailList.DoubleClick
@@ -112,7 +112,7 @@ Partial Public Class ucSms
         End Try
     End Sub
 
-    Private Sub btnEmailCall_Click(sender As Object, e As EventArgs)
+    Private Sub btnEmailCall_Click(sender As Object, e As EventArgs) Handles btnEmailCall.Click
         If lvSmsEmailList.SelectedItems.Count = 0 Then
             ShowMsg("이메일 내역을 먼저 선택하여주세요.", MsgBoxStyle.Exclamation)
             Return
@@ -127,7 +127,7 @@ Partial Public Class ucSms
 
     End Sub
 
-    Private Sub btnEmailSms_Click(sender As Object, e As EventArgs)
+    Private Sub btnEmailSms_Click(sender As Object, e As EventArgs) Handles btnEmailSms.Click
         If lvSmsEmailList.SelectedItems.Count = 0 Then
             ShowMsg("이메일 내역을 먼저 선택하여주세요.", MsgBoxStyle.Exclamation)
             Return
@@ -135,7 +135,7 @@ Partial Public Class ucSms
         fnMemberSmsSend(Me.ParentForm, intMemberKey, lvSmsEmailList, True)
     End Sub
 
-    Private Sub btnEmailExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnEmailExcel_Click(sender As Object, e As EventArgs) Handles btnEmailExcel.Click
         RcExcel.fnExcelOutput(lvSmsEmailList, "이메일전송현황", My.Settings.CONFIG_EXCEL_CODEPAGE)
         fnAddWorking(WORK_RUN, "이메일 현황 엑셀 변환", 0, 0, 0, 0, False)
     End Sub
@@ -230,7 +230,7 @@ Partial Public Class ucSms
     ''' <summary>
     ''' On selects a month-based date range and off selects a day-based one.
     ''' </summary>
-    Private Sub rsShowDivTF_CheckedChanged()
+    Private Sub rsShowDivTF_CheckedChanged() Handles rsShowDivTF.CheckedChanged
         If rsShowDivTF.Checked Then
             dtpSendDate.fnSetViewMode = rcDateTermSearch.ViewMode.Month
         Else
@@ -250,7 +250,7 @@ Partial Public Class ucSms
         UcMsgBox1.fnSetAdverTF = chkAdverTF.Checked
     End Sub
 
-    Private Sub UcMsgBox1_AdverEnabledChange(AdverEnableTF As Boolean)
+    Private Sub UcMsgBox1_AdverEnabledChange(AdverEnableTF As Boolean) Handles UcMsgBox1.AdverEnabledChange
         If AdverEnableTF = True Then
             chkAdverTF.Enabled = True
         Else
@@ -262,7 +262,7 @@ Partial Public Class ucSms
         End If
     End Sub
 
-    Private Sub UcMsgBox1_MsgTypeChange(MsgType As String)
+    Private Sub UcMsgBox1_MsgTypeChange(MsgType As String) Handles UcMsgBox1.MsgTypeChange
         ' The type must be stored before recalculating, because sbContentsPriceCal reads
         ' strMsgType.
         strMsgType = MsgType
@@ -355,7 +355,7 @@ Partial Public Class ucSms
         End If
     End Sub
 
-    Private Sub chkMemberMatchTF_CheckedChanged()
+    Private Sub chkMemberMatchTF_CheckedChanged() Handles chkMemberMatchTF.CheckedChanged
         If chkMemberMatchTF.Checked Then
             If ShowMsg("전화번호를 기반으로 회원정보를 찾아서 보여줍니다." & ControlChars.CrLf &
                        "녹취 내역 및 회원이 많을 경우 속도가 느려질 수 있습니다.", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = DialogResult.Yes Then
@@ -418,7 +418,7 @@ Partial Public Class ucSms
         intMemberKey = lvSmsCallList.fnSelectKey("MemberKey")
     End Sub
 
-    Private Sub lvRecordOn_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvRecordOn_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvRecordOn.SelectedIndexChanged
         intMemberKey = lvRecordOn.fnSelectKey("MemberKey")
     End Sub
 
@@ -437,7 +437,7 @@ Partial Public Class ucSms
     ''' <summary>
     ''' On selects a month-based date range and off selects a day-based one.
     ''' </summary>
-    Private Sub rsTalkShowDivTF_CheckedChanged()
+    Private Sub rsTalkShowDivTF_CheckedChanged() Handles rsTalkShowDivTF.CheckedChanged
         If rsTalkShowDivTF.Checked Then
             dtpTalkDate.fnSetViewMode = rcDateTermSearch.ViewMode.Month
         Else

@@ -254,10 +254,10 @@ Partial Public Class ucStaffList
         End If
     End Sub
 
-    Private Sub cboStatusDiv_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cboStatusDiv_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cboStatusDiv.SelectedIndexChanged
         update_info_detail()
     End Sub
-    Private Sub dtpMemberDate_DateValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub dtpMemberDate_DateValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dtpMemberDate.DateValueChanged
         update_info_detail()
     End Sub
 
@@ -345,7 +345,7 @@ Partial Public Class ucStaffList
             End Try
         End If
     End Sub
-    Private Sub btnStaffMemberGroupPermit_Click(sender As Object, e As EventArgs)
+    Private Sub btnStaffMemberGroupPermit_Click(sender As Object, e As EventArgs) Handles btnStaffMemberGroupPermit.Click
         If intLoginKey = 0 Then
             FUNC_MSGBOX.ShowMsg("직원을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
         Else
@@ -397,7 +397,7 @@ Partial Public Class ucStaffList
 
 #End Region
 
-    Private Sub btnGiftSend_Click(sender As Object, e As EventArgs)
+    Private Sub btnGiftSend_Click(sender As Object, e As EventArgs) Handles btnGiftSend.Click
 
         If intLoginKey = 0 Then
             FUNC_MSGBOX.ShowMsg("직원을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
@@ -603,7 +603,7 @@ Partial Public Class ucStaffList
         intMemberDataKey = lvStaffHoliday.fnSelectKey("HolidayKey")
     End Sub
 
-    Private Sub dtpStaffHoliday_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpStaffHoliday_DateValueChanged(sender As Object, e As EventArgs) Handles dtpStaffHoliday.DateValueChanged
         update_info_detail()
     End Sub
 #End Region

@@ -13,7 +13,7 @@ Partial Public Class ucStaffList
     '----------------------------------------------------------------------------------------------------
     '-- 직원 휴가 정보 관리
     '----------------------------------------------------------------------------------------------------
-    Private Sub btnStaffHolidayAccept_Click(sender As Object, e As EventArgs)
+    Private Sub btnStaffHolidayAccept_Click(sender As Object, e As EventArgs) Handles btnStaffHolidayAccept.Click
         '-- 검사
         If intLoginKey = 0 Then
             ShowMsg("직원을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
@@ -53,7 +53,7 @@ Partial Public Class ucStaffList
         End Try
     End Sub
 
-    Private Sub btnStaffHolidayDeny_Click(sender As Object, e As EventArgs)
+    Private Sub btnStaffHolidayDeny_Click(sender As Object, e As EventArgs) Handles btnStaffHolidayDeny.Click
         '-- 검사
         If intLoginKey = 0 Then
             ShowMsg("직원을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
@@ -91,7 +91,7 @@ Partial Public Class ucStaffList
         End Try
     End Sub
 
-    Private Sub btnStaffHolidayModify_Click(sender As Object, e As EventArgs)
+    Private Sub btnStaffHolidayModify_Click(sender As Object, e As EventArgs) Handles btnStaffHolidayModify.Click
         sbStaffHolidayModify()
     End Sub
 
@@ -128,7 +128,7 @@ Partial Public Class ucStaffList
         End Try
     End Sub
 
-    Private Sub btnStaffHolidayRemove_Click(sender As Object, e As EventArgs)
+    Private Sub btnStaffHolidayRemove_Click(sender As Object, e As EventArgs) Handles btnStaffHolidayRemove.Click
         '-- 검사
         If intLoginKey = 0 Then
             ShowMsg("직원을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
@@ -497,23 +497,23 @@ Partial Public Class ucStaffList
     '----------------------------------------------------------------------------------------------------
     '-- 작업 현환
     '----------------------------------------------------------------------------------------------------
-    Private Sub dtpWorkDate_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpWorkDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpWorkDate.DateValueChanged
         update_info_detail()
     End Sub
 
-    Private Sub txtWorkLogKeyword_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtWorkLogKeyword_KeyEnter(sender As Object, e As EventArgs) Handles txtWorkLogKeyword.KeyEnter
         update_info_detail()
     End Sub
 
-    Private Sub btnWorkLogKeyword_Click(sender As Object, e As EventArgs)
+    Private Sub btnWorkLogKeyword_Click(sender As Object, e As EventArgs) Handles btnWorkLogKeyword.Click
         update_info_detail()
     End Sub
 
-    Private Sub btnWorkLogExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnWorkLogExcel_Click(sender As Object, e As EventArgs) Handles btnWorkLogExcel.Click
         RcExcel.fnExcelOutput(lvWorkLog, txtLoginName.Text & "_" & "작업현황", My.Settings.CONFIG_EXCEL_CODEPAGE)
     End Sub
 
-    Private Sub btnWorkLogPrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnWorkLogPrint_Click(sender As Object, e As EventArgs) Handles btnWorkLogPrint.Click
         Dim strPrintAdd As String = ""
 
         ' Parts are joined with " / " and the trailing separator removed. With one part "A / ",
