@@ -149,15 +149,15 @@ Partial Public Class ucMemberList
         End Try
     End Sub
 
-    Private Sub btnRefresh0_Click(sender As Object, e As EventArgs)
+    Private Sub btnRefresh0_Click(sender As Object, e As EventArgs) Handles btnAllRefresh.Click
         update_list()
     End Sub
 
-    Private Sub txtMemberSearch0_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtMemberSearch0_KeyEnter(sender As Object, e As EventArgs) Handles txtMemberSearchAll.KeyEnter
         update_list()
     End Sub
 
-    Private Sub btnMemberSearch0_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberSearch0_Click(sender As Object, e As EventArgs) Handles btnMemberSearchAll.Click
         update_list()
     End Sub
 
@@ -170,14 +170,14 @@ Partial Public Class ucMemberList
         End If
     End Sub
 
-    Private Sub btnMemberAdd0_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberAdd0_Click(sender As Object, e As EventArgs) Handles btnMemberAddAll.Click
         ' The list is refreshed only when the add call returns a positive value.
         If fnMemberAdd(Me.ParentForm, My.Settings.CONFIG_MEMBER_ADD_MODE, 0, "") > 0 Then
             update_list()
         End If
     End Sub
 
-    Private Sub btnMemberModify0_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberModify0_Click(sender As Object, e As EventArgs) Handles btnMemberModifyAll.Click
         fnMemberModify(Me.ParentForm, intMemberKey)
     End Sub
 
@@ -185,7 +185,7 @@ Partial Public Class ucMemberList
         fnMemberPopup(Me.ParentForm, intMemberKey)
     End Sub
 
-    Private Sub lvMember0_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvMember0_DoubleClick(sender As Object, e As EventArgs) Handles lvMemberListAll.DoubleClick
         If VARS_DOUBLE_POPUP = 1 Then
             fnMemberModify(Me.ParentForm, intMemberKey)
         ElseIf VARS_DOUBLE_POPUP = 2 Then
@@ -193,7 +193,7 @@ Partial Public Class ucMemberList
         End If
     End Sub
 
-    Private Sub btnMemberRemove0_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberRemove0_Click(sender As Object, e As EventArgs) Handles btnMemberRemoveAll.Click
         sbMemberRemove()
     End Sub
 
@@ -227,7 +227,7 @@ Partial Public Class ucMemberList
         End If
     End Sub
 
-    Private Sub btnPaymentAdd_Click(sender As Object, e As EventArgs)
+    Private Sub btnPaymentAdd_Click(sender As Object, e As EventArgs) Handles btnPaymentAdd.Click
         If fnMemberPaymentAdd(Me.ParentForm, intMemberKey, 0, 0, -1) Then
             update_list()
         End If
@@ -246,13 +246,13 @@ Partial Public Class ucMemberList
         End If
     End Sub
 
-    Private Sub btnMemberAttend_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberAttend_Click(sender As Object, e As EventArgs) Handles btnMemberAttend.Click
         If fnMemberAttendAdd(Me.ParentForm, intMemberKey, 0) Then
             update_list()
         End If
     End Sub
 
-    Private Sub btnMemberPoint_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberPoint_Click(sender As Object, e As EventArgs) Handles btnMemberPoint.Click
         If fnMemberPointAdd(Me.ParentForm, intMemberKey, 0) Then
             update_list()
         End If
@@ -325,7 +325,7 @@ Partial Public Class ucMemberList
         End If
     End Sub
 
-    Private Sub btnMemberExcel0_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberExcel0_Click(sender As Object, e As EventArgs) Handles btnAllExcel.Click
         RcExcel.fnExcelOutput(lvMemberListAll, "회원현황", My.Settings.CONFIG_EXCEL_CODEPAGE)
         fnAddWorking(WORK_RUN, "회원 현황 엑셀 변환", 0, 0, 0, 0, False)
     End Sub

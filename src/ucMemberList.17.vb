@@ -287,14 +287,14 @@ Partial Public Class ucMemberList
     ''' <summary>
     ''' 검색어 입력시 엔터입력시 리스트 업데이트
     ''' </summary>
-    Private Sub txtMemberSearch_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtMemberSearch_KeyEnter(sender As Object, e As EventArgs) Handles txtMemberSearchModify.KeyEnter
         update_list()
     End Sub
 
     ''' <summary>
     ''' 검색 버튼 클릭시
     ''' </summary>
-    Private Sub btnMemberSearch_Click(sender As Object, e As EventArgs)
+    Private Sub btnMemberSearch_Click(sender As Object, e As EventArgs) Handles btnMemberSearchModify.Click
         update_list()
     End Sub
 

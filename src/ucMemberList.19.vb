@@ -175,13 +175,13 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub txtSearchKeyword_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtSearchKeyword_KeyEnter(sender As Object, e As EventArgs) Handles txtSearchKeywordCompany.KeyEnter
 
         update_list()
 
     End Sub
 
-    Private Sub btnKeywordSearch_Click(sender As Object, e As EventArgs)
+    Private Sub btnKeywordSearch_Click(sender As Object, e As EventArgs) Handles btnSearchKeywordCompany.Click
 
         update_list()
 

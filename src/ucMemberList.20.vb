@@ -91,7 +91,7 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub lvLocker_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvLocker_DoubleClick(sender As Object, e As EventArgs) Handles lvMemberListLocker.DoubleClick
 
         sbModifyLocker()
 
@@ -211,7 +211,7 @@ Partial Public Class ucMemberList
 
 #Region "List"
 
-    Private Sub lvMemberListAll_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvMemberListAll_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemberListAll.SelectedIndexChanged
 
         ' Both keys come from the same row, so the member key and payment key always refer to one
         ' record.
@@ -409,7 +409,7 @@ Partial Public Class ucMemberList
 
 #Region "사물함"
 
-    Private Sub lvLocker_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvLocker_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemberListLocker.SelectedIndexChanged
 
         intMemberKey = lvMemberListLocker.fnSelectKey("MemberKey")
 
