@@ -138,4 +138,42 @@ Partial Public Class ucCommunityList
         lvPlan.Visible = Not rsPlanViewDiv.Checked
     End Sub
 
+    Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Try
+            ' Only the tab selected when the run starts is loaded.
+            Select Case TabControl1.SelectedTab.Name
+                Case tabBizLog.Name
+                    UpdateList_BizLog()
+                Case tabStaffAttend.Name
+                    UpdateList_StaffAttend()
+                Case tabStaffHoliday.Name
+                    UpdateList_StaffHoliday()
+                Case tabStaffPay.Name
+                    UpdateList_StaffPay()
+                Case tabBoard.Name
+                    UpdateList_BoardCategory()
+                    UpdateList_BoardArticle()
+                Case tabBell.Name
+                    UpdateList_Time()
+                Case tabMemo.Name
+                    UpdateList_Memo()
+            End Select
+        Catch ex As Exception
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
+        End Try
+    End Sub
+
+    Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
+        ProgressBar1.Value = e.ProgressPercentage
+        txtRate.Text = ProgressBar1.Value.ToString
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        pnlProgress.Visible = False
+    End Sub
+
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+        update_list()
+    End Sub
+
 End Class
