@@ -410,6 +410,36 @@ Partial Public Class ucMemberInfo
         intSelectedTime = CInt(Now.ToString("HHmmssfff"))
     End Sub
 
+    Private Sub lvMember_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles lvMember.KeyDown
+        blnKeyPressTF = True
+    End Sub
+
+    Private Sub lvMember_KeyUp(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles lvMember.KeyUp
+        blnKeyPressTF = False
+        ' Keys.Next is the Page Down key.
+        If e.KeyCode = Keys.Next Or e.KeyCode = Keys.Down Then
+            sbLoadMoreList()
+        End If
+    End Sub
+
+    Private Sub lvMember_MouseWheel(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles lvMember.MouseWheel
+        sbLoadMoreList()
+    End Sub
+
+    Private Sub lvMember_ItemMouseHover(sender As Object, e As System.Windows.Forms.ListViewItemMouseHoverEventArgs) Handles lvMember.ItemMouseHover
+        sbLoadMoreList()
+    End Sub
+
+    Private Sub sbLoadMoreList()
+        ' dt holds every matching member; the next page loads once the top visible row nears the
+        ' end of the rows loaded so far.
+        If Me.lvMember.Items.Count < dt.Rows.Count Then
+            If Me.lvMember.TopItem.Index > Me.lvMember.Items.Count - CInt(Me.lvMember.Size.Height / 12) Then
+                update_listview(False)
+            End If
+        End If
+    End Sub
+
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
 
         ' While blnKeyPressTF is True, no pending selection is loaded. intSelectedTime is kept so
