@@ -239,4 +239,50 @@ Partial Public Class frmKiosk
     End Sub
 
 #End Region
+
+    Private Sub frmKiosk_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Me.pnlKiosk.Dock = DockStyle.Fill
+        Me.TopMost = My.Settings.CONFIG_KIOSK_TOPMOST
+        Me.ShowInTaskbar = My.Settings.CONFIG_KIOSK_TASKBAR_VIEW
+
+        update_config()
+        initMemberInput()
+        Timer1.Start()
+    End Sub
+
+    Private Sub frmKiosk_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        ' The timer is stopped so ticks do not touch controls while the form closes.
+        Timer1.Stop()
+    End Sub
+
+    Private Sub frmKiosk_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        ' KeyPreview is on and the keypad buttons hand focus back to the form, so a keyboard
+        ' works the keypad: digits, Back or Delete, and Enter.
+        Select Case e.KeyCode
+            Case Keys.D0 To Keys.D9
+                sbNumInput(CStr(e.KeyCode - Keys.D0))
+            Case Keys.NumPad0 To Keys.NumPad9
+                sbNumInput(CStr(e.KeyCode - Keys.NumPad0))
+            Case Keys.Back, Keys.Delete
+                btnDel_Click(btnDel, EventArgs.Empty)
+            Case Keys.Enter
+                If Not e.Alt Then btnConfirm_Click(btnConfirm, EventArgs.Empty)
+        End Select
+    End Sub
+
+    Private Sub frmKiosk_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+        If e.Alt = True AndAlso e.KeyCode = Keys.Enter AndAlso Me.WindowState = FormWindowState.Normal Then
+            Me.WindowState = FormWindowState.Maximized
+        End If
+        If e.KeyCode = Keys.Escape AndAlso Me.WindowState = FormWindowState.Maximized Then
+            Me.WindowState = FormWindowState.Normal
+        End If
+    End Sub
+
+    Private Sub pnlHeadMove_MouseDown(sender As Object, e As MouseEventArgs) Handles pnlHeadMove.MouseDown
+        If e.Button = Windows.Forms.MouseButtons.Left Then
+            Call ReleaseCapture()
+            Call SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
+        End If
+    End Sub
 End Class
