@@ -356,4 +356,32 @@ Partial Public Class frmConfigService
         End If
     End Sub
 
+    Private Sub lvConfig_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvConfig.SelectedIndexChanged
+        If lvConfig.SelectedItems.Count Then
+            Try
+                strCurrentMenuIndex = lvConfig.SelectedItems(0).Tag.ToString
+                intKey = 0
+                ' All panels are hidden first so that only the chosen one ends up visible. The
+                ' callers open page "S" for the online payment service and "G" for caller ID.
+                pnlInnoPay.Visible = False
+                pnlKsCat.Visible = False
+                pnlCid.Visible = False
+                pnlETax.Visible = False
+                pnlEmail.Visible = False
+                pnlRecordOn.Visible = False
+                pnlBaroErp.Visible = False
+                pnlIcReader.Visible = False
+
+                Select Case strCurrentMenuIndex
+                    Case "S"
+                        pnlInnoPay.Visible = True
+                    Case "G"
+                        pnlCid.Visible = True
+                End Select
+            Catch ex As Exception
+                fnErrorReport(Me.Text, ex)
+            End Try
+        End If
+    End Sub
+
 End Class
