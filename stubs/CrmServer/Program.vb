@@ -44,8 +44,10 @@ Module Program
                 strXml = Verbs.ToXml(New DataTable("item"))
             End Try
             Dim bytes As Byte() = Encoding.UTF8.GetBytes(strXml)
+            ' DBREQ never closes its responses: a closed connection frees the client's connection slot.
+            ctx.Response.KeepAlive = False
             ctx.Response.ContentType = "text/xml; charset=utf-8"
-            ctx.Response.ContentLength64 = bytes.Length
+            ctx.Response.SendChunked = True
             ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
             ctx.Response.Close()
         Loop

@@ -34,14 +34,28 @@ Public Module Verbs
             Case "sum"
                 Return Total(spec, Matching(dt, spec.Filters, params, False), False)
             Case "insert"
-                Dim row As DataRow = Insert(dt, spec, params)
+                ' An insert that names an existing row by its key (an edit through the add
+                ' screen) writes that row.
+                rows = New List(Of DataRow)
+                If spec.Filters.Count > 0 AndAlso params.ContainsKey(spec.Filters(0)) AndAlso Not {"0", "-1", ""}.Contains(Canon(params(spec.Filters(0)))) Then
+                    rows = Matching(dt, {spec.Filters(0), "UserKey"}.ToList(), params, True)
+                End If
+                Dim row As DataRow
+                If rows.Count > 0 Then
+                    row = rows(0)
+                    For Each kv In params
+                        Store.Put(row, kv.Key, kv.Value)
+                    Next
+                Else
+                    row = Insert(dt, spec, params)
+                End If
                 Store.Save(dt)
                 Return Answer(KeyColumns(spec), New List(Of DataRow) From {row}, Nothing)
             Case "update", "save"
                 rows = Matching(dt, spec.Filters, params, True)
                 For Each row As DataRow In rows
                     For Each kv In params
-                        If Not spec.Filters.Contains(kv.Key, StringComparer.OrdinalIgnoreCase) Then Store.Put(row, kv.Key, kv.Value)
+                        If Not spec.Filters.Any(Function(f) f.Split("="c).Last().Trim().Equals(kv.Key, StringComparison.OrdinalIgnoreCase)) Then Store.Put(row, kv.Key, kv.Value)
                     Next
                 Next
                 If rows.Count = 0 AndAlso spec.Verb = "save" Then
@@ -105,14 +119,27 @@ Public Module Verbs
         Return New List(Of ColumnSpec) From {New ColumnSpec(spec.Filters(0))}
     End Function
 
-    ' Rows whose filter columns equal the parameters given. With blnNeedOne, a call that gives none
-    ' of the filters names no row.
+    ' Rows whose filter columns equal the parameters given (a filter Col=Param compares column Col
+    ' with parameter Param, Col=#value with that value). With blnNeedOne (update, delete), a call
+    ' that gives none of the filters names no row.
     Private Function Matching(dt As DataTable, filters As List(Of String), params As Dictionary(Of String, String), blnNeedOne As Boolean) As List(Of DataRow)
-        Dim given As List(Of String) = filters.Where(Function(f) params.ContainsKey(f)).ToList()
+        Dim given As New List(Of String())
+        For Each f As String In filters
+            Dim parts As String() = f.Split("="c)
+            Dim strParam As String = parts(parts.Length - 1).Trim()
+            If strParam.StartsWith("#") Then
+                given.Add({parts(0).Trim(), strParam.Substring(1)})
+                Continue For
+            End If
+            If Not params.ContainsKey(strParam) Then Continue For
+            ' A key filter given as 0, -1 or "" (the program's "all") doesn't narrow a select.
+            If Not blnNeedOne AndAlso parts(0).Trim().EndsWith("Key") AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) Then Continue For
+            given.Add({parts(0).Trim(), params(strParam)})
+        Next
         Dim rows As New List(Of DataRow)
         If blnNeedOne AndAlso given.Count = 0 Then Return rows
         For Each row As DataRow In dt.Rows
-            If given.All(Function(f) Canon(Value(row, f)) = Canon(params(f))) Then rows.Add(row)
+            If given.All(Function(f) Canon(Value(row, f(0))) = Canon(f(1))) Then rows.Add(row)
         Next
         Return rows
     End Function
@@ -151,6 +178,11 @@ Public Module Verbs
         Return strValue.Trim().ToLowerInvariant()
     End Function
 
+    Private Function IsBoolean(strValue As String) As Boolean
+        Dim blnValue As Boolean
+        Return strValue.Length = 0 OrElse Boolean.TryParse(strValue, blnValue)
+    End Function
+
     Private Function ToNumber(strValue As String) As Decimal
         Dim decValue As Decimal
         Dim blnValue As Boolean
@@ -187,8 +219,7 @@ Public Module Verbs
             Select Case col.Kind
                 Case "b"
                     ' A TF column that holds numbers (a mode 0, 1, 2...) answers numbers.
-                    Dim blnDummy As Boolean
-                    t = If(rows.All(Function(r) Boolean.TryParse(Value(r, col.Source), blnDummy)), GetType(Boolean), GetType(Integer))
+                    t = If(rows.All(Function(r) IsBoolean(Value(r, col.Source))), GetType(Boolean), GetType(Integer))
                 Case "n" : t = GetType(Decimal)
                 Case "d" : t = GetType(DateTime)
             End Select
@@ -201,7 +232,7 @@ Public Module Verbs
                 Dim strValue As String = Value(row, col.Source)
                 Dim dc As DataColumn = dt.Columns(col.Name)
                 If dc.DataType Is GetType(Boolean) Then
-                    drNew(dc) = Boolean.Parse(strValue)
+                    drNew(dc) = strValue.Length > 0 AndAlso Boolean.Parse(strValue)
                 ElseIf dc.DataType Is GetType(Integer) Then
                     drNew(dc) = CInt(ToNumber(strValue))
                 ElseIf dc.DataType Is GetType(Decimal) Then
