@@ -44,7 +44,9 @@ Module Program
                 strXml = Verbs.ToXml(New DataTable("item"))
             End Try
             Dim bytes As Byte() = Encoding.UTF8.GetBytes(strXml)
-            ' DBREQ never closes its responses: a closed connection frees the client's connection slot.
+            ' DBREQ never closes its responses. Under Mono the client frees its connection (two per
+            ' host) only once it has read the answer's end, which a chunked answer on a closed
+            ' connection gives it.
             ctx.Response.KeepAlive = False
             ctx.Response.ContentType = "text/xml; charset=utf-8"
             ctx.Response.SendChunked = True

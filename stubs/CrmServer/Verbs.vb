@@ -100,14 +100,16 @@ Public Module Verbs
         Next
         Store.Put(row, "_Time", Now.ToString("s", CultureInfo.InvariantCulture))
         If spec.Verb = "insert" AndAlso spec.Filters.Count > 0 Then
-            ' The new key: one more than the greatest in the table.
+            ' The new key: one more than the greatest the table ever issued, so a removed row's key
+            ' never comes back.
             Dim strKey As String = spec.Filters(0)
             Dim decMax As Decimal = 0
+            If dt.ExtendedProperties.ContainsKey("LastKey") Then decMax = ToNumber(dt.ExtendedProperties("LastKey").ToString())
             For Each r As DataRow In dt.Rows
-                Dim decKey As Decimal
-                If Decimal.TryParse(Store.Stored(r, strKey), NumberStyles.Any, CultureInfo.InvariantCulture, decKey) Then decMax = Math.Max(decMax, decKey)
+                decMax = Math.Max(decMax, ToNumber(If(Store.Stored(r, strKey), "0")))
             Next
             Store.Put(row, strKey, (decMax + 1).ToString(CultureInfo.InvariantCulture))
+            dt.ExtendedProperties("LastKey") = (decMax + 1).ToString(CultureInfo.InvariantCulture)
         End If
         dt.Rows.Add(row)
         Return row
