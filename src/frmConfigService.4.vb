@@ -362,7 +362,8 @@ Partial Public Class frmConfigService
                 strCurrentMenuIndex = lvConfig.SelectedItems(0).Tag.ToString
                 intKey = 0
                 ' All panels are hidden first so that only the chosen one ends up visible. The
-                ' callers open page "S" for the online payment service and "G" for caller ID.
+                ' callers open page "S" for the online payment service and "G" for caller ID;
+                ' btnOk_Click returns to "G" and "P".
                 pnlInnoPay.Visible = False
                 pnlKsCat.Visible = False
                 pnlCid.Visible = False
@@ -377,6 +378,18 @@ Partial Public Class frmConfigService
                         pnlInnoPay.Visible = True
                     Case "G"
                         pnlCid.Visible = True
+                    Case "P"
+                        pnlKsCat.Visible = True
+                    Case "I"
+                        pnlIcReader.Visible = True
+                    Case "T"
+                        pnlETax.Visible = True
+                    Case "E"
+                        pnlEmail.Visible = True
+                    Case "R"
+                        pnlRecordOn.Visible = True
+                    Case "B"
+                        pnlBaroErp.Visible = True
                 End Select
             Catch ex As Exception
                 fnErrorReport(Me.Text, ex)
