@@ -138,6 +138,26 @@ Partial Public Class ucCommunityList
         lvPlan.Visible = Not rsPlanViewDiv.Checked
     End Sub
 
+    ''' <summary>
+    ''' Loads the selected tab through BackgroundWorker1, as the other list controls do. Calls made
+    ''' before Load has finished are ignored; one made while a load runs only asks it to stop.
+    ''' </summary>
+    Private Sub update_list()
+        If FORM_LOAD_COMPLETE_TF Then
+            If BackgroundWorker1.IsBusy Then
+                BackgroundWorker1.CancelAsync()
+            Else
+                ' The UpdateList methods count intWork up without resetting it.
+                intWork = 0
+                intWorkRate = 0
+                txtRate.Text = "0"
+                pnlProgress.Visible = True
+                pnlProgress.BringToFront()
+                BackgroundWorker1.RunWorkerAsync()
+            End If
+        End If
+    End Sub
+
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
             ' Only the tab selected when the run starts is loaded.
