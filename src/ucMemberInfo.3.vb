@@ -187,4 +187,98 @@ Partial Public Class ucMemberInfo
         update_listview(False)
     End Sub
 
+    ''' <summary>
+    ''' Adds the rows of dt after the ones already listed, in the current sort: 200 at a time, or all
+    ''' that remain when blnLoadAllTF is True. Whoever changes dt or the sort clears the list and sets
+    ''' intCurIndex to 0 first.
+    ''' </summary>
+    Private Sub update_listview(ByVal blnLoadAllTF As Boolean)
+        Try
+            Me.Cursor = Cursors.WaitCursor
+            lvMember.BeginUpdate()
+
+            Dim intCur As Integer = 0
+
+            dv = New DataView(dt)
+            dv.Sort = strSortText
+
+            For intIndex As Integer = intCurIndex To dv.Count - 1
+                Dim dr As DataRowView = dv.Item(intIndex)
+
+                ' The SIMPLE procedures leave out the reserve and attend columns, so a column the
+                ' answer lacks shows empty.
+                Dim fnCol As Func(Of String, Object) = Function(strName As String) If(dv.Table.Columns.Contains(strName), dr(strName), "")
+
+                With lvMember.Items.Add("", 0)
+                    ' Must be False for the colours set on single columns below.
+                    .UseItemStyleForSubItems = False
+                    .Tag = New RcCode("", dr.Row)
+
+                    ' Sub-items follow the designer's column order, chMemberNo to chEndDate.
+                    .Text = fnCol("MemberNo").ToString
+                    If fnCol("MemberName").ToString.Length > 0 Then
+                        .SubItems.Add(FUNC_MEMBER.fnGetName(CInt(dr("MemberKey")), dr("MemberName").ToString))
+                    Else
+                        .SubItems.Add("(모름)").ForeColor = Color.LightGray
+                    End If
+                    .SubItems.Add(fnCol("CallName").ToString)
+                    .SubItems.Add(fnCol("NickName").ToString)
+                    .SubItems.Add(fnCol("GroupName").ToString).BackColor = Color.FromArgb(CInt(Val(fnCol("GroupBackColor").ToString)))
+                    Select Case CInt(Val(fnCol("Gender").ToString))
+                        Case 0 : .SubItems.Add("여").ForeColor = Color.OrangeRed
+                        Case 1 : .SubItems.Add("남").ForeColor = Color.DodgerBlue
+                        Case Else : .SubItems.Add("모름").ForeColor = Color.Silver
+                    End Select
+                    .SubItems.Add(fnCol("AgeRangeName").ToString).ForeColor = Color.FromArgb(CInt(Val(fnCol("AgeRangeTextColor").ToString)))
+                    .SubItems.Add(RcUserLib.fnFormatPhoneNumber(fnCol("Mobile1").ToString, VARS_MOBILE_MASK_LIST_TF))
+                    .SubItems.Add(RcUserLib.fnFormatPhoneNumber(fnCol("TelNum").ToString))
+                    .SubItems.Add(fnCol("Email").ToString)
+                    .SubItems.Add(fnCol("TelMemo").ToString)
+                    .SubItems.Add(fnCol("MemberAddr").ToString)
+                    .SubItems.Add(fnCol("EtcInfo1").ToString)
+                    .SubItems.Add(fnCol("EtcInfo2").ToString)
+                    .SubItems.Add(fnCol("UserName").ToString)
+                    .SubItems.Add(fnCol("CompanyTitle").ToString)
+                    .SubItems.Add(fnCol("JobPart").ToString)
+                    .SubItems.Add(fnCol("JobPosition").ToString)
+                    .SubItems.Add(fnCol("ReserveInfo").ToString)
+                    .SubItems.Add(fnCol("ProductName").ToString)
+                    .SubItems.Add(RcUserLib.fnFormatDate(fnCol("PayDate")))
+                    .SubItems.Add(RcUserLib.fnFormatDate(fnCol("AttendDate")))
+                    .SubItems.Add(RcUserLib.fnFormatComma(fnCol("MemberPoint")))
+                    .SubItems.Add(fnCol("CarNumber").ToString)
+                    .SubItems.Add(fnCol("RegReason").ToString).ForeColor = Color.FromArgb(CInt(Val(fnCol("RegReasonTextColor").ToString)))
+                    .SubItems.Add(fnCol("AdverChannel").ToString).ForeColor = Color.FromArgb(CInt(Val(fnCol("AdverChannelTextColor").ToString)))
+                    .SubItems.Add(RcUserLib.fnFormatDate(fnCol("RegDate")))
+                    If fnCol("EndTF").ToString = "True" Then
+                        .SubItems.Add(RcUserLib.fnFormatDate(fnCol("EndDate")))
+                    Else
+                        .SubItems.Add("")
+                    End If
+
+                    ' The member shown in the detail panel stays selected across pages and sorts.
+                    If intMemberKey = CInt(dr("MemberKey")) Then
+                        .Selected = True
+                        .EnsureVisible()
+                    End If
+                End With
+
+                intCurIndex += 1
+
+                If blnLoadAllTF = False Then
+                    intCur += 1
+                    If intCur = 200 Then Exit For
+                End If
+            Next
+
+            ' The count of every member found, not of the rows listed so far.
+            txtMemberCount.Text = RcUserLib.fnFormatComma(dt.Rows.Count) & "명"
+        Catch ex As Exception
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
+        Finally
+            lvMember.EndUpdate()
+            Me.Cursor = Cursors.Default
+        End Try
+    End Sub
+
 End Class
