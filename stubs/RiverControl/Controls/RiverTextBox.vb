@@ -203,6 +203,8 @@ Namespace RiverControl
         End Sub
 
         Private Sub UpdateHint()
+            ' TextBox's constructor calls the overrides before this class's fields are set.
+            If mHint Is Nothing Then Return
             mHint.Bounds = New Rectangle(1, 0, Math.Max(0, ClientSize.Width - 2), ClientSize.Height)
             mHint.Font = Font
             mHint.BackColor = BackColor
@@ -274,7 +276,7 @@ Namespace RiverControl
 
         Protected Overrides Sub OnBackColorChanged(e As EventArgs)
             MyBase.OnBackColorChanged(e)
-            mHint.BackColor = BackColor
+            If mHint IsNot Nothing Then mHint.BackColor = BackColor
         End Sub
     End Class
 End Namespace
