@@ -64,10 +64,12 @@ Public Module Verbs
                 Store.Save(dt)
             Case "delete"
                 rows = Matching(dt, spec.Filters, params, True)
+                Dim dtAnswer As DataTable = Total(spec, rows, True)
                 For Each row As DataRow In rows
                     dt.Rows.Remove(row)
                 Next
                 Store.Save(dt)
+                Return dtAnswer
             Case "swap"
                 ' Key1 and Key2 name two rows (by the key column in filters); they exchange places.
                 Dim strKey As String = spec.Filters(0)
@@ -147,16 +149,18 @@ Public Module Verbs
         Return rows
     End Function
 
-    ' Count (or, for sum, the total of the column's source) of the rows, as one row.
+    ' One row: the count of the rows (or, for sum, the total of the first column's source) in the
+    ' first column; the other columns from the first of the rows, or their plain values.
     Private Function Total(spec As ProcSpec, rows As List(Of DataRow), blnCount As Boolean) As DataTable
-        Dim col As ColumnSpec = If(spec.Columns.Count > 0, spec.Columns(0), New ColumnSpec("Cnt"))
+        Dim cols As List(Of ColumnSpec) = If(spec.Columns.Count > 0, spec.Columns, New List(Of ColumnSpec) From {New ColumnSpec("Cnt")})
         Dim decTotal As Decimal = 0
         For Each row As DataRow In rows
-            decTotal += If(blnCount, 1D, ToNumber(Value(row, col.Source)))
+            decTotal += If(blnCount, 1D, ToNumber(Value(row, cols(0).Source)))
         Next
-        Dim dt As New DataTable("item")
-        dt.Columns.Add(col.Name, GetType(Decimal))
-        dt.Rows.Add(decTotal)
+        Dim rowFrom As DataRow = If(rows.Count > 0, rows(0), New DataTable().NewRow())
+        Dim dt As DataTable = Answer(cols.Skip(1).ToList(), New List(Of DataRow) From {rowFrom}, Nothing)
+        dt.Columns.Add(cols(0).Name, GetType(Decimal)).SetOrdinal(0)
+        dt.Rows(0)(0) = decTotal
         Return dt
     End Function
 
