@@ -4,10 +4,6 @@
 Imports System.IO
 Imports System.Net
 Imports System.Text
-' RcUserLib stands in namespace RiverControl; while the stubs' RootNamespace defaults to the project's
-' name it stands in RiverControl.RiverControl, so both are imported.
-Imports RiverControl
-Imports RiverControl.RiverControl
 
 Module Program
 
@@ -65,7 +61,7 @@ Module Program
         For Each strField As String In strBody.Split("&"c)
             If strField.StartsWith("p=") Then strCipher = Uri.UnescapeDataString(strField.Substring(2))
         Next
-        Dim strQuery As String = RcUserLib.fnGetDecryptAES(strCipher, Config("AesKey"))
+        Dim strQuery As String = RiverControl.RcUserLib.fnGetDecryptAES(strCipher, Config("AesKey"))
 
         Dim strProc As String = ""
         Dim params As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
