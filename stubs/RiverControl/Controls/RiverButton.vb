@@ -247,6 +247,7 @@ Namespace RiverControl
         Private mSubTextMode As Boolean
         Private mXGap, mYGap, mImageXGap, mImageYGap As Integer
         Private mMouseOver, mMouseDown As Boolean
+        Private mFlatFace As Boolean
 
         Public Sub New()
             SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or
@@ -264,12 +265,18 @@ Namespace RiverControl
             End Set
         End Property
 
-        ''' <summary>Face colour when the button takes its visual-style face (UseVisualStyleBackColor).</summary>
+        ''' <summary>
+        ''' Face colour of a flat button. The face takes the flat colours (normal, over, click) once
+        ''' the program chooses one: a colour other than the one held, or any colour set while the
+        ''' button's form is up. Until then the face is BackColor.
+        ''' </summary>
         Public Property SetFlatColorNormal As Color
             Get
                 Return mFlatColorNormal
             End Get
             Set(value As Color)
+                Dim frm As Form = FindForm()
+                If value <> mFlatColorNormal OrElse (frm IsNot Nothing AndAlso frm.IsHandleCreated) Then mFlatFace = True
                 mFlatColorNormal = value
                 Invalidate()
             End Set
@@ -435,9 +442,9 @@ Namespace RiverControl
             MyBase.OnLostFocus(e)
         End Sub
 
-        ''' <summary>The face: the flat colours when the button takes the visual-style face, else BackColor.</summary>
+        ''' <summary>The face: the flat colours once the program has chosen one, else BackColor.</summary>
         Protected Overridable Function GetFaceColor() As Color
-            If UseVisualStyleBackColor Then
+            If mFlatFace Then
                 If mMouseDown Then Return mFlatColorClick
                 If mMouseOver Then Return mFlatColorOver
                 Return mFlatColorNormal
@@ -470,9 +477,7 @@ Namespace RiverControl
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             Dim g As Graphics = e.Graphics
-            If BackColor.A < 255 OrElse GetFaceColor().A < 255 Then
-                MyBase.OnPaintBackground(e)
-            End If
+            MyBase.OnPaintBackground(e)
             g.SmoothingMode = SmoothingMode.AntiAlias
             Dim rc As New Rectangle(0, 0, Width - 1, Height - 1)
             Dim face As Color = GetFaceColor()
@@ -483,7 +488,7 @@ Namespace RiverControl
                         g.FillPath(br, path)
                     End Using
                 End If
-                Dim outline As Color = If(Not UseVisualStyleBackColor AndAlso mMouseOver, mFlatColorOver, mFlatColorOutline)
+                Dim outline As Color = If(Not mFlatFace AndAlso mMouseOver, mFlatColorOver, mFlatColorOutline)
                 If face.A > 0 OrElse mMouseOver Then
                     Using pen As New Pen(outline)
                         g.DrawPath(pen, path)
