@@ -58,6 +58,14 @@ Namespace RiverControl
             fnFill(cbo, strHeaderText, "0", items)
         End Sub
 
+        ''' <summary>The bank's name for its code, "" when the code is unknown.</summary>
+        Friend Function fnGetBankNameByCode(strCode As String) As String
+            For i As Integer = 0 To arrBanks.GetLength(0) - 1
+                If arrBanks(i, 1) = strCode Then Return arrBanks(i, 0)
+            Next
+            Return ""
+        End Function
+
         Private ReadOnly arrAreas As String() = {"서울", "부산", "대구", "인천", "광주", "대전", "울산", "세종",
             "경기", "강원", "충북", "충남", "전북", "전남", "경북", "경남", "제주"}
 
