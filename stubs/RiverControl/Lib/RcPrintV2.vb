@@ -1,0 +1,135 @@
+' Stand-in for RcPrintV2 of the maker's RiverControl library (not served anywhere), written from its
+' callers in src/: prints a list view as a report (title, date, filters, count, company, then the
+' shown columns as a table over as many pages as it needs) through System.Drawing.Printing. The
+' pages are shown in a print preview, from which the user prints.
+Imports System.Drawing.Printing
+
+Namespace RiverControl
+    Public Class RcPrintV2
+
+        Private ReadOnly _lv As ListView
+        Private ReadOnly _strTitle As String
+        Private ReadOnly _strDate As String
+        Private ReadOnly _strOption1 As String
+        Private ReadOnly _strOption2 As String
+        Private ReadOnly _strCount As String
+        Private ReadOnly _strCompany As String
+        Private ReadOnly _blnLandscapeTF As Boolean
+
+        Private _intNextRow As Integer
+        Private _intPage As Integer
+
+        ''' <param name="blnLandscapeTF">Print across the page (landscape) rather than down it.</param>
+        Public Sub New(lv As ListView, strTitle As String, strDate As String, strOption1 As String, strOption2 As String,
+                       strCount As String, strCompany As String, Optional blnLandscapeTF As Boolean = True)
+            _lv = lv
+            _strTitle = If(strTitle, "")
+            _strDate = If(strDate, "")
+            _strOption1 = If(strOption1, "")
+            _strOption2 = If(strOption2, "")
+            _strCount = If(strCount, "")
+            _strCompany = If(strCompany, "")
+            _blnLandscapeTF = blnLandscapeTF
+        End Sub
+
+        ''' <summary>The document that prints the report.</summary>
+        Public Function fnGetPrintDocument() As PrintDocument
+            Dim doc As New PrintDocument
+            doc.DocumentName = _strTitle
+            doc.DefaultPageSettings.Landscape = _blnLandscapeTF
+            AddHandler doc.BeginPrint, Sub(s, e)
+                                           _intNextRow = 0
+                                           _intPage = 0
+                                       End Sub
+            AddHandler doc.PrintPage, AddressOf sbPrintPage
+            Return doc
+        End Function
+
+        ''' <summary>Shows the report in a print preview, from which it is printed.</summary>
+        Public Sub sbPrintDocument()
+            RcPrintPreview.sbShow(fnGetPrintDocument(), _strTitle)
+        End Sub
+
+        Private Sub sbPrintPage(sender As Object, e As PrintPageEventArgs)
+            Dim g As Graphics = e.Graphics
+            Dim rc As Rectangle = e.MarginBounds
+            _intPage += 1
+
+            Dim arrColumns As ColumnHeader() = _lv.Columns.Cast(Of ColumnHeader).Where(Function(c) c.Width > 0).OrderBy(Function(c) c.DisplayIndex).ToArray
+            Dim intTotalWidth As Integer = Math.Max(1, arrColumns.Sum(Function(c) c.Width))
+            Dim sngRate As Single = CSng(rc.Width / intTotalWidth)
+
+            Using fntTitle As New Font(_lv.Font.FontFamily, 16, FontStyle.Bold),
+                  fntText As New Font(_lv.Font.FontFamily, 8.5F),
+                  fntBold As New Font(_lv.Font.FontFamily, 8.5F, FontStyle.Bold),
+                  sfLeft As New StringFormat With {.LineAlignment = StringAlignment.Center, .Trimming = StringTrimming.EllipsisCharacter, .FormatFlags = StringFormatFlags.NoWrap},
+                  pen As New Pen(Color.Gray, 0.5F)
+
+                Dim y As Single = rc.Top
+                ' Heading: the title, then date and filters on the left and the count on the right.
+                Dim szTitle As SizeF = g.MeasureString(_strTitle, fntTitle)
+                g.DrawString(_strTitle, fntTitle, Brushes.Black, rc.Left + (rc.Width - szTitle.Width) / 2, y)
+                y += szTitle.Height + 6
+                Dim strInfo As String = String.Join("  ", {_strDate, _strOption1, _strOption2}.Where(Function(s) s.Length > 0))
+                g.DrawString(strInfo, fntText, Brushes.Black, rc.Left, y)
+                Dim szCount As SizeF = g.MeasureString(_strCount, fntText)
+                g.DrawString(_strCount, fntText, Brushes.Black, rc.Right - szCount.Width, y)
+                y += fntText.GetHeight(g) + 6
+
+                Dim sngRow As Single = fntText.GetHeight(g) + 6
+                ' Column headers.
+                Dim x As Single = rc.Left
+                g.FillRectangle(Brushes.Gainsboro, rc.Left, y, rc.Width, sngRow)
+                For Each col As ColumnHeader In arrColumns
+                    Dim w As Single = col.Width * sngRate
+                    sfLeft.Alignment = StringAlignment.Center
+                    g.DrawString(col.Text, fntBold, Brushes.Black, New RectangleF(x + 2, y, w - 4, sngRow), sfLeft)
+                    x += w
+                Next
+                g.DrawLine(pen, rc.Left, y, rc.Right, y)
+                y += sngRow
+                g.DrawLine(pen, rc.Left, y, rc.Right, y)
+
+                ' Rows, as many as fit above the footer.
+                Dim sngBottom As Single = rc.Bottom - fntText.GetHeight(g) - 4
+                While _intNextRow < _lv.Items.Count AndAlso y + sngRow <= sngBottom
+                    Dim item As ListViewItem = _lv.Items(_intNextRow)
+                    x = rc.Left
+                    For Each col As ColumnHeader In arrColumns
+                        Dim w As Single = col.Width * sngRate
+                        Dim strText As String = If(col.Index < item.SubItems.Count, item.SubItems(col.Index).Text, "")
+                        sfLeft.Alignment = If(col.TextAlign = HorizontalAlignment.Right, StringAlignment.Far, If(col.TextAlign = HorizontalAlignment.Center, StringAlignment.Center, StringAlignment.Near))
+                        g.DrawString(strText, fntText, Brushes.Black, New RectangleF(x + 2, y, w - 4, sngRow), sfLeft)
+                        x += w
+                    Next
+                    y += sngRow
+                    g.DrawLine(pen, rc.Left, y, rc.Right, y)
+                    _intNextRow += 1
+                End While
+
+                ' Footer: company and print time on the left, page number on the right.
+                Dim strFooter As String = String.Join("  ", {_strCompany, Now.ToString("yyyy-MM-dd HH:mm")}.Where(Function(s) s.Length > 0))
+                g.DrawString(strFooter, fntText, Brushes.DimGray, rc.Left, rc.Bottom - fntText.GetHeight(g))
+                Dim strPage As String = _intPage.ToString
+                g.DrawString(strPage, fntText, Brushes.DimGray, rc.Right - g.MeasureString(strPage, fntText).Width, rc.Bottom - fntText.GetHeight(g))
+            End Using
+
+            e.HasMorePages = _intNextRow < _lv.Items.Count
+        End Sub
+
+    End Class
+
+    ''' <summary>Shows a document in a print preview window (with its print button).</summary>
+    Friend Module RcPrintPreview
+        Public Sub sbShow(doc As PrintDocument, strTitle As String)
+            Using dlg As New PrintPreviewDialog
+                dlg.Document = doc
+                dlg.Text = strTitle
+                dlg.Width = 900
+                dlg.Height = 700
+                dlg.StartPosition = FormStartPosition.CenterScreen
+                dlg.ShowDialog()
+            End Using
+        End Sub
+    End Module
+End Namespace
