@@ -33,6 +33,16 @@ Public Module Verbs
                 Return Total(spec, Matching(dt, spec.Filters, params, False), True)
             Case "sum"
                 Return Total(spec, Matching(dt, spec.Filters, params, False), False)
+            Case "nextkey"
+                ' One more than the greatest value of the first column's source in the table.
+                Dim decMax As Decimal = 0
+                For Each row As DataRow In dt.Rows
+                    decMax = Math.Max(decMax, ToNumber(Value(row, spec.Columns(0).Source)))
+                Next
+                Dim dtNext As New DataTable("item")
+                dtNext.Columns.Add(spec.Columns(0).Name, GetType(Decimal))
+                dtNext.Rows.Add(decMax + 1)
+                Return dtNext
             Case "insert"
                 ' An insert that names an existing row by its key (an edit through the add
                 ' screen) writes that row.
