@@ -12,11 +12,12 @@ RUN="$ROOT/.run"
 APP="$ROOT/src/bin/Release/net48/RenriLia.exe"
 SERVER="$ROOT/stubs/CrmServer/bin/Release/net48/CrmServer.exe"
 SERVER_PORT=${RENRILIA_SERVER_PORT:-18080}
-FTP_PORT=$(sed -n 's/^FtpPort=//p' "$ROOT/stubs/CrmServer/CrmServer.conf")
 
 for f in "$APP" "$SERVER"; do
     [ -f "$f" ] || { echo "start.sh: $f is missing; build with: dotnet build RenriLia.sln -c Release" >&2; exit 1; }
 done
+# The port the stand-in hands to the program (its CrmServer.conf, copied beside it by the build).
+FTP_PORT=$(sed -n 's/^FtpPort=//p' "$(dirname "$SERVER")/CrmServer.conf")
 
 mkdir -p "$RUN/data" "$RUN/ftp" "$RUN/ftp-empty"
 cat > "$RUN/vsftpd.conf" <<EOF
