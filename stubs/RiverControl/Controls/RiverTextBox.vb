@@ -219,10 +219,14 @@ Namespace RiverControl
             mHint.Visible = mHint.Text.Length > 0 AndAlso TextLength = 0 AndAlso Not Focused
         End Sub
 
-        Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
-            ' Enter reaches KeyDown (and so KeyEnter) even on a form with an AcceptButton.
-            If (keyData And Keys.KeyCode) = Keys.Enter AndAlso (keyData And Keys.Modifiers) = Keys.None Then Return True
-            Return MyBase.IsInputKey(keyData)
+        ' Enter goes to the form's AcceptButton when it has one; otherwise on to KeyDown (and so
+        ' to KeyEnter).
+        Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
+            If keyData = Keys.Enter Then
+                Dim frm As Form = FindForm()
+                If frm Is Nothing OrElse frm.AcceptButton Is Nothing Then Return False
+            End If
+            Return MyBase.ProcessDialogKey(keyData)
         End Function
 
         Protected Overrides Sub OnKeyDown(e As KeyEventArgs)
