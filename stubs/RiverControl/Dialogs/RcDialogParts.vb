@@ -58,5 +58,25 @@ Namespace RiverControl
             Return txt
         End Function
 
+        ''' <summary>
+        ''' Makes frm a picker: clicking an entry types it into the text box at the top, which is
+        ''' returned; OK and Cancel close it.
+        ''' </summary>
+        Public Function fnBuildPicker(frm As Form, strTitle As String, icon As Icon, arrEntries As String(), intButtonWidth As Integer) As TextBox
+            sbInitDialog(frm, strTitle, icon, 420, 300)
+            Dim txtChars As New TextBox With {.Dock = DockStyle.Top}
+            Dim pnl As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .Padding = New Padding(6)}
+            For Each strEntry As String In arrEntries
+                Dim btn As New Button With {.Text = strEntry, .Width = intButtonWidth, .Height = 28, .Margin = New Padding(2)}
+                AddHandler btn.Click, Sub(s, e) txtChars.SelectedText = DirectCast(s, Button).Text
+                pnl.Controls.Add(btn)
+            Next
+            frm.Controls.Add(pnl)
+            frm.Controls.Add(txtChars)
+            fnAddButtons(frm, "확인", DialogResult.OK, "취소", DialogResult.Cancel)
+            pnl.BringToFront()
+            Return txtChars
+        End Function
+
     End Module
 End Namespace
