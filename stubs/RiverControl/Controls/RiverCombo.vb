@@ -42,9 +42,9 @@ Namespace RiverControl
             Return objCode.ToString
         End Function
 
-        ''' <summary>The selected item's text; "" when nothing is selected.</summary>
+        ''' <summary>The selected item's text; without a selection, the text typed in the box.</summary>
         Public Function fnGetSelectedText() As String
-            If SelectedItem Is Nothing Then Return ""
+            If SelectedItem Is Nothing Then Return Text
             Return GetItemText(SelectedItem)
         End Function
 

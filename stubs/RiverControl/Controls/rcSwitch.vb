@@ -55,8 +55,8 @@ Namespace RiverControl
 
         Private mSelected As OnOff = OnOff.On
         Private m3rdStatus As Boolean
-        Private mOnText As String = "On"
-        Private mOffText As String = "Off"
+        Private mOnText As String = ""
+        Private mOffText As String = ""
         Private m3rdText As String = ""
         Private mOnValue As String = "0"
         Private m3rdValue As String = "1"
