@@ -7,6 +7,7 @@ Namespace RiverControl
 
         Public Sub New()
             SetStyle(ControlStyles.Selectable, False)
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
             TabStop = False
             BackgroundImageLayout = ImageLayout.Tile
         End Sub
