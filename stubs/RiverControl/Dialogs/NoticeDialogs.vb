@@ -176,6 +176,9 @@ Namespace RiverControl
         Public Sub New(intProjectKey As Integer, strProgramName As String, icon As Icon)
             Me.New(strProgramName, "", icon)
         End Sub
+        Public Sub New(strProgramName As String, icon As Icon)
+            Me.New(strProgramName, "", icon)
+        End Sub
         ''' <summary>The number that passed authentication: none.</summary>
         Public Function fnGetNumber() As String
             Return ""

@@ -13,10 +13,29 @@ Namespace RiverControl
         Public Property fnForeColor As Color = Color.Empty
         Public Property fnBackColor As Color = Color.Empty
 
+        ''' <summary>
+        ''' An item with its text and its value: one value (a data row counts as one, read by
+        ''' column) or an array of values.
+        ''' </summary>
         Public Sub New(Optional strText As String = "", Optional objValue As Object = Nothing)
             _strText = If(strText, "")
             If TypeOf objValue Is DataRowView Then objValue = DirectCast(objValue, DataRowView).Row
+            ' An array literal such as {1} or {"-1"} holds the values one by one.
+            If TypeOf objValue Is Array AndAlso Not TypeOf objValue Is Object() AndAlso Not TypeOf objValue Is Byte() Then
+                Dim arr As Array = DirectCast(objValue, Array)
+                Dim arrCopy(arr.Length - 1) As Object
+                arr.CopyTo(arrCopy, 0)
+                objValue = arrCopy
+            End If
             _objValue = objValue
+        End Sub
+
+        ''' <summary>An item with several values given one by one.</summary>
+        Public Sub New(strText As String, objValue1 As Object, objValue2 As Object, ParamArray arrMore As Object())
+            _strText = If(strText, "")
+            Dim lst As New List(Of Object) From {objValue1, objValue2}
+            If arrMore IsNot Nothing Then lst.AddRange(arrMore)
+            _objValue = lst.ToArray
         End Sub
 
         Public Sub New(strText As String, objValue As Object, clrFore As Color)
@@ -45,6 +64,8 @@ Namespace RiverControl
                     If TypeOf objIndex Is String Then Return row(CStr(objIndex))
                     Return row(CInt(objIndex))
                 ElseIf TypeOf _objValue Is Object() Then
+                    ' By name: the column of the first data row among the values.
+                    If TypeOf objIndex Is String Then Return fnCodeRow(CStr(objIndex))
                     Return DirectCast(_objValue, Object())(CInt(objIndex))
                 ElseIf CInt(objIndex) = 0 Then
                     Return _objValue
@@ -56,7 +77,7 @@ Namespace RiverControl
                     Dim row As DataRow = DirectCast(_objValue, DataRow)
                     If TypeOf objIndex Is String Then row(CStr(objIndex)) = value Else row(CInt(objIndex)) = value
                 ElseIf TypeOf _objValue Is Object() Then
-                    DirectCast(_objValue, Object())(CInt(objIndex)) = value
+                    If TypeOf objIndex Is String Then fnCodeRow(CStr(objIndex)) = value Else DirectCast(_objValue, Object())(CInt(objIndex)) = value
                 ElseIf CInt(objIndex) = 0 Then
                     _objValue = value
                 Else
@@ -65,14 +86,11 @@ Namespace RiverControl
             End Set
         End Property
 
-        ''' <summary>The data row the item was made from (or the row it holds first), else Nothing.</summary>
+        ''' <summary>The data row the item was made from (or the first row among its values), else Nothing.</summary>
         Public ReadOnly Property fnCodeRow As DataRow
             Get
                 If TypeOf _objValue Is DataRow Then Return DirectCast(_objValue, DataRow)
-                If TypeOf _objValue Is Object() Then
-                    Dim arr As Object() = DirectCast(_objValue, Object())
-                    If arr.Length > 0 AndAlso TypeOf arr(0) Is DataRow Then Return DirectCast(arr(0), DataRow)
-                End If
+                If TypeOf _objValue Is Object() Then Return DirectCast(_objValue, Object()).OfType(Of DataRow)().FirstOrDefault
                 Return Nothing
             End Get
         End Property

@@ -61,6 +61,11 @@ Namespace RiverControl
             Return ""
         End Function
 
+        Public Function fnKakaoTemplateAdd(strSenderKey As String, strTemplateCode As String, strTemplateName As String,
+                                           strMessage As String, strButtonName As String, strButtonLink As String) As Boolean
+            Return False
+        End Function
+
         Public Function fnKakaoTemplateUpdate(strSenderKey As String, strTemplateCode As String, strTemplateName As String,
                                               strMessage As String, strButtonName As String, strButtonLink As String) As Boolean
             Return False
