@@ -20,8 +20,9 @@ Namespace RiverControl
         Private _intPage As Integer
 
         ''' <param name="blnLandscapeTF">Print across the page (landscape) rather than down it.</param>
-        Public Sub New(lv As ListView, strTitle As String, strDate As String, strOption1 As String, strOption2 As String,
-                       strCount As String, strCompany As String, Optional blnLandscapeTF As Boolean = True)
+        Public Sub New(lv As ListView, strTitle As String, Optional strDate As String = "", Optional strOption1 As String = "",
+                       Optional strOption2 As String = "", Optional strCount As String = "", Optional strCompany As String = "",
+                       Optional blnLandscapeTF As Boolean = True)
             _lv = lv
             _strTitle = If(strTitle, "")
             _strDate = If(strDate, "")
