@@ -21,7 +21,7 @@ Namespace RiverControl
 
         ''' <summary>Prints a one-page document drawn by draw, through the print preview.</summary>
         Public Sub sbPrint(strTitle As String, draw As Action(Of Graphics, Rectangle))
-            Dim doc As New PrintDocument With {.DocumentName = strTitle}
+            Dim doc As New RcPrintDocument With {.DocumentName = strTitle}
             AddHandler doc.PrintPage, Sub(s, e)
                                           draw(e.Graphics, e.MarginBounds)
                                           e.HasMorePages = False

@@ -1,7 +1,8 @@
 ' Stand-in for RcPrintV2 of the maker's RiverControl library (not served anywhere), written from its
 ' callers in src/: prints a list view as a report (title, date, filters, count, company, then the
 ' shown columns as a table over as many pages as it needs) through System.Drawing.Printing. The
-' pages are shown in a print preview, from which the user prints.
+' pages are shown in a print preview, from which the user prints; where no printer is installed
+' the preview draws the pages itself.
 Imports System.Drawing.Printing
 
 Namespace RiverControl
@@ -34,10 +35,8 @@ Namespace RiverControl
         End Sub
 
         ''' <summary>The document that prints the report.</summary>
-        Public Function fnGetPrintDocument() As PrintDocument
-            Dim doc As New PrintDocument
-            doc.DocumentName = _strTitle
-            doc.DefaultPageSettings.Landscape = _blnLandscapeTF
+        Friend Function fnGetPrintDocument() As RcPrintDocument
+            Dim doc As New RcPrintDocument With {.DocumentName = _strTitle, .Landscape = _blnLandscapeTF}
             AddHandler doc.BeginPrint, Sub(s, e)
                                            _intNextRow = 0
                                            _intPage = 0
@@ -120,17 +119,94 @@ Namespace RiverControl
 
     End Class
 
-    ''' <summary>Shows a document in a print preview window (with its print button).</summary>
+    ''' <summary>
+    ''' A document that can also draw its pages into images, for the preview where no printer is
+    ''' installed (the system preview needs one).
+    ''' </summary>
+    Friend Class RcPrintDocument
+        Inherits PrintDocument
+
+        Public Landscape As Boolean
+
+        ''' <summary>Every page as an A4 image at 100 dots per inch (one dot = one print unit), with one-inch margins.</summary>
+        Public Function fnRenderPages() As List(Of Bitmap)
+            Dim w As Integer = 827, h As Integer = 1169
+            If Landscape Then
+                Dim t As Integer = w : w = h : h = t
+            End If
+            Dim pages As New List(Of Bitmap)
+            OnBeginPrint(New PrintEventArgs())
+            Do
+                Dim bmp As New Bitmap(w, h)
+                bmp.SetResolution(100, 100)
+                Dim e As PrintPageEventArgs
+                Using g As Graphics = Graphics.FromImage(bmp)
+                    g.Clear(Color.White)
+                    g.TextRenderingHint = Drawing.Text.TextRenderingHint.AntiAlias
+                    e = New PrintPageEventArgs(g, New Rectangle(100, 100, w - 200, h - 200), New Rectangle(0, 0, w, h), Nothing)
+                    OnPrintPage(e)
+                End Using
+                pages.Add(bmp)
+                If Not e.HasMorePages OrElse e.Cancel OrElse pages.Count >= 1000 Then Exit Do
+            Loop
+            OnEndPrint(New PrintEventArgs())
+            Return pages
+        End Function
+    End Class
+
+    ''' <summary>Shows a document in a print preview with a print button: the system's where a printer is installed, else its pages as images.</summary>
     Friend Module RcPrintPreview
-        Public Sub sbShow(doc As PrintDocument, strTitle As String)
-            Using dlg As New PrintPreviewDialog
-                dlg.Document = doc
-                dlg.Text = strTitle
-                dlg.Width = 900
-                dlg.Height = 700
-                dlg.StartPosition = FormStartPosition.CenterScreen
-                dlg.ShowDialog()
+        Public Sub sbShow(doc As RcPrintDocument, strTitle As String)
+            If PrinterSettings.InstalledPrinters.Count > 0 Then
+                Try
+                    doc.DefaultPageSettings.Landscape = doc.Landscape
+                    Using dlg As New PrintPreviewDialog
+                        dlg.Document = doc
+                        dlg.Text = strTitle
+                        dlg.Width = 900
+                        dlg.Height = 700
+                        dlg.StartPosition = FormStartPosition.CenterScreen
+                        dlg.ShowDialog()
+                    End Using
+                    Exit Sub
+                Catch ex As InvalidPrinterException
+                End Try
+            End If
+            Using frm As New frmPagePreview(doc, strTitle)
+                frm.ShowDialog()
             End Using
         End Sub
     End Module
+
+    ''' <summary>The pages of a document as images, one under another, with a print button.</summary>
+    Friend Class frmPagePreview
+        Inherits Form
+
+        Private ReadOnly _doc As RcPrintDocument
+
+        Public Sub New(doc As RcPrintDocument, strTitle As String)
+            _doc = doc
+            Text = strTitle
+            StartPosition = FormStartPosition.CenterScreen
+            ClientSize = New Size(720, 760)
+            Dim pnl As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown, .WrapContents = False, .BackColor = Color.DimGray}
+            For Each bmp As Bitmap In doc.fnRenderPages()
+                pnl.Controls.Add(New PictureBox With {.Image = bmp, .SizeMode = PictureBoxSizeMode.Zoom, .Size = New Size(680, CInt(680 * bmp.Height / bmp.Width)), .Margin = New Padding(10)})
+            Next
+            Dim pnlButtons As FlowLayoutPanel = fnAddButtons(Me, "인쇄", DialogResult.None, "닫기", DialogResult.Cancel)
+            AddHandler pnlButtons.Controls.OfType(Of Button)().First(Function(b) b.Text = "인쇄").Click, AddressOf sbPrint
+            Controls.Add(pnl)
+            pnl.BringToFront()
+        End Sub
+
+        Private Sub sbPrint(sender As Object, e As EventArgs)
+            If PrinterSettings.InstalledPrinters.Count = 0 Then
+                MessageBox.Show(Me, "설치된 프린터가 없습니다.", Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
+            Using dlg As New PrintDialog With {.Document = _doc, .UseEXDialog = True}
+                If dlg.ShowDialog(Me) = DialogResult.OK Then _doc.Print()
+            End Using
+        End Sub
+    End Class
 End Namespace

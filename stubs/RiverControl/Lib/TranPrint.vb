@@ -163,8 +163,8 @@ Namespace RiverControl
         End Sub
 
         ''' <summary>The statement on one page.</summary>
-        Public Function fnGetPrintDocument() As PrintDocument
-            Dim doc As New PrintDocument With {.DocumentName = Title}
+        Public Function fnGetPrintDocument() As RcPrintDocument
+            Dim doc As New RcPrintDocument With {.DocumentName = Title}
             AddHandler doc.PrintPage, Sub(s, e)
                                           Draw(e.Graphics, e.MarginBounds)
                                           e.HasMorePages = False
