@@ -268,7 +268,7 @@ Namespace RiverControl
         ''' <summary>
         ''' Face colour of a flat button. The face takes the flat colours (normal, over, click) once
         ''' the program chooses one: a colour other than the one held, or any colour set while the
-        ''' button's form is up. Until then the face is BackColor.
+        ''' button's form is up (see GetFaceColor for the face before that).
         ''' </summary>
         Public Property SetFlatColorNormal As Color
             Get
@@ -442,14 +442,19 @@ Namespace RiverControl
             MyBase.OnLostFocus(e)
         End Sub
 
-        ''' <summary>The face: the flat colours once the program has chosen one, else BackColor.</summary>
+        ''' <summary>
+        ''' The face: the flat colours once the program has chosen one; else BackColor (the system face
+        ''' while UseVisualStyleBackColor is True). As the style names are not read, a light text on a
+        ''' light or clear face takes the flat colours too, so that the text stays readable.
+        ''' </summary>
         Protected Overridable Function GetFaceColor() As Color
-            If mFlatFace Then
+            Dim face As Color = If(UseVisualStyleBackColor, SystemColors.Control, BackColor)
+            If mFlatFace OrElse (ForeColor.GetBrightness() > 0.6F AndAlso (face.A < 128 OrElse face.GetBrightness() > 0.6F)) Then
                 If mMouseDown Then Return mFlatColorClick
                 If mMouseOver Then Return mFlatColorOver
                 Return mFlatColorNormal
             End If
-            Return BackColor
+            Return face
         End Function
 
         Private Function GetFacePath(rc As Rectangle) As GraphicsPath
@@ -488,7 +493,7 @@ Namespace RiverControl
                         g.FillPath(br, path)
                     End Using
                 End If
-                Dim outline As Color = If(Not mFlatFace AndAlso mMouseOver, mFlatColorOver, mFlatColorOutline)
+                Dim outline As Color = If(mMouseOver, mFlatColorOver, mFlatColorOutline)
                 If face.A > 0 OrElse mMouseOver Then
                     Using pen As New Pen(outline)
                         g.DrawPath(pen, path)
