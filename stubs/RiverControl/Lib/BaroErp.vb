@@ -6,7 +6,7 @@
 Namespace RiverControl
     Public Class BaroErp
 
-        Public Const NotAvailable As String = "금융 서비스에 연결할 수 없습니다."
+        Private Const NotAvailable As String = "금융 서비스에 연결할 수 없습니다."
 
         Public Event evTranCompleted(strTranCd As String, strResult As String)
         Public Event evTranError(strCode As String, strErrMsg As String)

@@ -19,10 +19,10 @@ Namespace RiverControl
     End Class
 
     Public Class InnoPay
-        Public Const NotAvailable As String = "결제 서비스에 연결할 수 없습니다."
+        Private Const NotAvailable As String = "결제 서비스에 연결할 수 없습니다."
 
-        Public ReadOnly intProjectKey As Integer
-        Public ReadOnly intUserKey As Integer
+        Private ReadOnly intProjectKey As Integer
+        Private ReadOnly intUserKey As Integer
 
         Public svcCd As String = ""
         Public moid As String = ""

@@ -9,7 +9,7 @@ Imports Newtonsoft.Json.Linq
 Namespace RiverControl
     Public Module RcSms
 
-        Public Const NotAvailable As String = "메시지 서비스에 연결할 수 없습니다."
+        Private Const NotAvailable As String = "메시지 서비스에 연결할 수 없습니다."
 
         ''' <summary>A push to the maker's admin app: not sent; answers the reason.</summary>
         Public Function fnPushSendAdmin(strAdminMobile As String, strTitle As String, strMessage As String, dicData As Object) As String

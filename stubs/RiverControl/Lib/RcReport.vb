@@ -8,7 +8,7 @@ Imports System.Text
 Namespace RiverControl
     Public Module RcReport
 
-        Public ReadOnly Property LogPath As String
+        Private ReadOnly Property LogPath As String
             Get
                 Return Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
             End Get

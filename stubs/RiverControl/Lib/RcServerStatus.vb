@@ -11,8 +11,6 @@ Namespace RiverControl
             Public Property Result As String = "ON"
             Public Property Title As String = ""
             Public Property Message As String = ""
-            Public Property StartDate As Date = Date.MinValue
-            Public Property EndDate As Date = Date.MinValue
         End Class
 
         ''' <summary>
