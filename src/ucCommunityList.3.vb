@@ -243,7 +243,159 @@ Partial Public Class ucCommunityList
 
 #End Region
 #Region "일정"
-    Private Sub UcCalendar1_PlanSelected(ByVal sender As Object, ByVal e As RiverSchedule.Events.AppointmentEditEventArgs)
+    ''' <summary>
+    ''' Fills the plan calendar and the plan list with the plans in the range of dtpPlanDate, as
+    ''' the home calendar and the day detail do. With "내 일정만 표시" checked only the login
+    ''' user's own plans are kept. The calendar shows at most CONFIG_CALENDAR_ITEM_COUNT plans a day
+    ''' and then one "더보기" entry, whose Tag is "MORE".
+    ''' </summary>
+    Private Sub UpdateList_Plan()
+        Dim sc As RiverSchedule.Data.AppointmentList
+        Try
+            Me.Cursor = Cursors.WaitCursor
+            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT",
+                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                                            New SqlClient.SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY),
+                                            New SqlClient.SqlParameter("@StartDate", dtpPlanDate.fnGetStartDate()),
+                                            New SqlClient.SqlParameter("@EndDate", dtpPlanDate.fnGetEndDate()),
+                                            New SqlClient.SqlParameter("@MemberTF", chkMemberTF.Checked),
+                                            New SqlClient.SqlParameter("@CompleteTF", chkCompleteTF.Checked),
+                                            New SqlClient.SqlParameter("@Keyword", txtPlanKeyword.Text))
+            lvPlan.BeginUpdate()
+            lvPlan.Items.Clear()
+            UcCalendar1.setDate = CDate(dtpPlanDate.fnGetStartDate())
+            sc = New RiverSchedule.Data.AppointmentList
+
+            Dim intLastDay As Integer = 0
+            Dim intPlanDayCount As Integer = 0
+            Dim strSubject As String
+            Dim colText As Color
+            Dim colBack As Color = Color.White
+            Dim colBackLight As Color = Color.White
+            If dt.Rows.Count > 0 Then
+                For Each dr As DataRow In dt.Rows
+                    intWork += 1 : intWorkRate = intWork / dt.Rows.Count * 100
+                    If intWork = dt.Rows.Count Or Math.Floor(intWorkRate) <> Me.ProgressBar1.Value Then BackgroundWorker1.ReportProgress(intWorkRate)
+                    If chkShareTF.Checked And VARS_LOGIN_LOGINUSER_KEY <> CInt(dr("LoginKey")) Then Continue For
+
+                    ' A completed plan is greyed out even when it is marked important.
+                    If dr("CompleteTF") Then
+                        colText = Color.Gainsboro
+                    ElseIf dr("ImportantTF") Then
+                        colText = Color.OrangeRed
+                    Else
+                        colText = Color.Black
+                    End If
+                    Select Case CInt(dr("PlanBackColor"))
+                        Case 0
+                            colBack = Color.Gainsboro : colBackLight = Color.White
+                        Case 1
+                            colBack = Color.FromArgb(194, 188, 119) : colBackLight = Color.FromArgb(254, 250, 203)
+                        Case 2
+                            colBack = Color.FromArgb(156, 210, 156) : colBackLight = Color.FromArgb(230, 255, 230)
+                        Case 3
+                            colBack = Color.FromArgb(210, 156, 188) : colBackLight = Color.FromArgb(255, 230, 245)
+                        Case 4
+                            colBack = Color.FromArgb(156, 210, 210) : colBackLight = Color.FromArgb(230, 255, 255)
+                    End Select
+
+                    With lvPlan.Items.Add("", 0)
+                        .UseItemStyleForSubItems = False
+                        .Tag = New RiverControl.RcCode("", dr)
+                        .Text = fnFormatDate(dr("PlanDate"))
+                        .SubItems.Add(CDate(dr("PlanDate")).ToString("ddd"))
+                        If dr("DayAllTF") Then
+                            .SubItems.Add("종일")
+                        Else
+                            .SubItems.Add(fnFormatDateTime(dr("PlanDate"), "HH:mm"))
+                        End If
+                        .SubItems.Add(dr("PlanTitle").ToString).BackColor = colBackLight
+                        .SubItems.Add(dr("PlanPlace").ToString)
+                        .SubItems.Add(dr("PlanMember").ToString)
+                        .SubItems.Add(dr("PlanMemo").ToString)
+                        If dr("ImportantTF") Then
+                            .SubItems.Add("○").ForeColor = Color.MediumSeaGreen
+                        Else
+                            .SubItems.Add("")
+                        End If
+                        If dr("CompleteTF") Then
+                            .SubItems.Add("○").ForeColor = Color.MediumSeaGreen
+                        Else
+                            .SubItems.Add("×").ForeColor = Color.OrangeRed
+                        End If
+                        .SubItems.Add(dr("LoginName").ToString)
+                    End With
+
+                    Dim a As New RiverSchedule.Data.Appointment()
+                    a.Tag = dr
+                    a.DateStart = dr("PlanDate")
+                    a.DateEnd = CDate(dr("PlanDate")).AddHours(1)
+                    strSubject = ""
+                    If dr("PlanMember").ToString.Length > 0 Then strSubject = String.Format("[{0}] ", dr("PlanMember"))
+                    If dr("DayAllTF") Then
+                        strSubject &= dr("PlanTitle").ToString
+                    Else
+                        strSubject &= CDate(dr("PlanDate")).ToString("HH:mm") & " " & dr("PlanTitle").ToString
+                    End If
+                    a.Subject = strSubject
+                    a.Contents = dr("PlanMemo").ToString
+                    a.ColorTextBrush = New SolidBrush(colText)
+                    a.ColorBlockBrush = New SolidBrush(colBack)
+                    a.ColorBlockBrushLight = New SolidBrush(colBackLight)
+
+                    ' Rows of one day arrive together, so only the previous row's day is compared.
+                    If intLastDay = CDate(dr("PlanDate")).Day Then
+                        intPlanDayCount += 1
+                    Else
+                        intLastDay = CDate(dr("PlanDate")).Day
+                        intPlanDayCount = 0
+                    End If
+                    If intPlanDayCount < My.Settings.CONFIG_CALENDAR_ITEM_COUNT Then
+                        sc.Add(a)
+                    ElseIf intPlanDayCount = My.Settings.CONFIG_CALENDAR_ITEM_COUNT Then
+                        a.IconImage = My.Resources.arrow_plus
+                        a.Subject = "더보기"
+                        a.Tag = "MORE"
+                        a.Contents = ""
+                        a.ColorTextBrush = New SolidBrush(Color.Black)
+                        a.ColorBlockBrush = New SolidBrush(Color.WhiteSmoke)
+                        a.ColorBlockBrushLight = New SolidBrush(Color.WhiteSmoke)
+                        sc.Add(a)
+                    End If
+                Next
+            End If
+            sc.SortAppointments()
+            UcCalendar1.getCalendar.Appointments = sc
+        Catch ex As Exception
+            fnErrorReport(Me.Text, ex)
+        Finally
+            lvPlan.EndUpdate()
+            UcCalendar1.getCalendar.Invalidate()
+            Me.Cursor = Cursors.Default
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Shows the notice written in frmNoticeModify in the plan tab's notice panel, in its saved
+    ''' font size, until the end of its LimitDate. Without a current notice the panel is blank.
+    ''' </summary>
+    Private Sub update_notice()
+        Try
+            Dim dtNotice As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_NOTICE_SELECT",
+                                                                   New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            txtNoticeText.Text = ""
+            For Each dr As DataRow In dtNotice.Rows
+                If CDate(dr("LimitDate")).Date >= Now.Date Then
+                    txtNoticeText.Text = dr("NoticeText").ToString.Replace(vbCr, "").Replace(vbLf, vbCrLf)
+                    If CSng(dr("FontSize")) > 0 Then txtNoticeText.Font = New Font(txtNoticeText.Font.FontFamily, CSng(dr("FontSize")), txtNoticeText.Font.Style)
+                End If
+            Next
+        Catch ex As Exception
+            fnErrorReport(Me.Text, ex)
+        End Try
+    End Sub
+
+    Private Sub UcCalendar1_PlanSelected(ByVal sender As Object, ByVal e As RiverSchedule.Events.AppointmentEditEventArgs) Handles UcCalendar1.PlanSelected
         ' Tag is either a String marker, such as "MORE" for an overflow cell, or the plan's
         ' DataRow. The type name decides which one it is.
         If e.Appointment.Tag.GetType.ToString.Equals("System.String") Then
@@ -270,11 +422,11 @@ Partial Public Class ucCommunityList
         End If
     End Sub
 
-    Private Sub UcCalendar1_PlanAdd(ByVal sender As Object, ByVal e As RiverSchedule.Events.AppointmentCreateEventArgs)
+    Private Sub UcCalendar1_PlanAdd(ByVal sender As Object, ByVal e As RiverSchedule.Events.AppointmentCreateEventArgs) Handles UcCalendar1.PlanAdd
         ' A create event without a date is ignored.
         If e.Date.HasValue Then sbPlanAdd(e.Date.Value.ToString("yyyy-MM-dd HH:mm:ss"))
     End Sub
-    Private Sub UcCalendar1_PlanEdit(ByVal sender As Object, ByVal e As RiverSchedule.Events.AppointmentEditEventArgs)
+    Private Sub UcCalendar1_PlanEdit(ByVal sender As Object, ByVal e As RiverSchedule.Events.AppointmentEditEventArgs) Handles UcCalendar1.PlanEdit
         If Not e.Appointment.Tag.GetType.ToString.Equals("System.String") Then
             intPlanKey = CType(e.Appointment.Tag, DataRow)("PlanKey")
             intPlanGroupKey = CType(e.Appointment.Tag, DataRow)("PlanGroupKey")
@@ -282,7 +434,7 @@ Partial Public Class ucCommunityList
         End If
     End Sub
 
-    Private Sub UcCalendar1_PlanMove(ByVal sender As Object, ByVal e As RiverSchedule.Events.AppointmentMoveEventArgs)
+    Private Sub UcCalendar1_PlanMove(ByVal sender As Object, ByVal e As RiverSchedule.Events.AppointmentMoveEventArgs) Handles UcCalendar1.PlanMove
         If Not e.Appointment.Tag.GetType.ToString.Equals("System.String") Then
             intPlanKey = CType(e.Appointment.Tag, DataRow)("PlanKey")
             intPlanGroupKey = CType(e.Appointment.Tag, DataRow)("PlanGroupKey")
@@ -313,7 +465,7 @@ Partial Public Class ucCommunityList
         Me.update_list()
     End Sub
 
-    Private Sub chkMemberTF_CheckedChanged()
+    Private Sub chkMemberTF_CheckedChanged() Handles chkMemberTF.CheckedChanged
         Me.update_list()
     End Sub
     Private Sub chkCompleteTF_CheckedChanged() Handles chkCompleteTF.CheckedChanged
@@ -447,7 +599,7 @@ Partial Public Class ucCommunityList
         End Try
     End Sub
 
-    Private Sub btnBizTemplate_Click(sender As Object, e As EventArgs)
+    Private Sub btnBizTemplate_Click(sender As Object, e As EventArgs) Handles btnBizTemplate.Click
         Try
             Dim frm As New frmConfigBizTemplate
             frm.ShowDialog()

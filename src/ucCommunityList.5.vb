@@ -113,7 +113,7 @@ Partial Public Class ucCommunityList
         End If
     End Sub
 
-    Private Sub ucCommunityList_SizeChanged(sender As Object, e As EventArgs)
+    Private Sub ucCommunityList_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         sbInitColumnSize()
     End Sub
 
@@ -162,6 +162,8 @@ Partial Public Class ucCommunityList
         Try
             ' Only the tab selected when the run starts is loaded.
             Select Case TabControl1.SelectedTab.Name
+                Case tabBizPlan.Name
+                    UpdateList_Plan()
                 Case tabBizLog.Name
                     UpdateList_BizLog()
                 Case tabStaffAttend.Name

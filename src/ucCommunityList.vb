@@ -54,4 +54,60 @@ Partial Public Class ucCommunityList
     ''' it back to Date.MinValue.
     ''' </summary>
     Private dtpLastCheckNewData As Date
+
+    ''' <summary>
+    ''' The message shown when a procedure answers -1, the same text the other screens show.
+    ''' </summary>
+    Private Const MSG_ProcessError As String = "프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다."
+
+    ''' <summary>
+    ''' StartTab picks the tab shown first: "BELL" (the word the main window uses) or a tab's name.
+    ''' An empty string keeps the designer's first tab.
+    ''' </summary>
+    Public Sub New(ByVal StartTab As String)
+        InitializeComponent()
+        strStartTab = StartTab
+    End Sub
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    ''' <summary>
+    ''' The flag is set only after the starting tab and the combos are in place, so the tab change
+    ''' made here loads nothing and the selected tab loads once, below.
+    ''' </summary>
+    Private Sub ucCommunityList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Try
+            If strStartTab = "BELL" Then
+                TabControl1.SelectedTab = tabBell
+            ElseIf Not String.IsNullOrEmpty(strStartTab) AndAlso TabControl1.TabPages.ContainsKey(strStartTab) Then
+                TabControl1.SelectTab(strStartTab)
+            End If
+
+            fnSetAutoComboLoginUserName(cboUserName, VARS_CUSTOMNAME.CUSTOM_NAME_USERNAME & " 선택", True)
+            fnSetAutoComboMemoGroup(cboMemoGroup, "메모 분류")
+
+            rsPlanViewDiv_CheckedChanged()
+            sbTimeTableStartStop()
+            update_notice()
+
+            FORM_LOAD_COMPLETE_TF = True
+            update_list()
+        Catch ex As Exception
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The main window calls this when the screen is shown again; it reloads the selected tab.
+    ''' </summary>
+    Public Sub fnCallRefresh()
+        update_list()
+    End Sub
 End Class
