@@ -98,6 +98,10 @@ Partial Public Class ucCommunityList
         Call update_list()
     End Sub
 
+    Private Sub dtpHolidayDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpHolidayDate.DateValueChanged
+        Call update_list()
+    End Sub
+
     Private Sub btnHolidayReq_Click(sender As Object, e As EventArgs) Handles btnHolidayReq.Click
         Try
             ' A holiday key of 0 opens the request form for a new leave request for the current
