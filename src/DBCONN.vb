@@ -44,6 +44,10 @@ Module DBCONN
 
     End Sub
 
+    Public Function fnSetParam(strName As String, objValue As Object) As SqlParameter
+        Return New SqlParameter(strName, objValue)
+    End Function
+
     Public Function fnGetExecProcSelect(intServer As Integer, strProc As String, ParamArray pa() As SqlParameter) As DataTable
         If (ConnectionStringMain.Length = 0 Or
             ConnectionStringCsid.Length = 0 Or

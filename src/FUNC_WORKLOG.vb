@@ -5,7 +5,7 @@ Module FUNC_WORKLOG
 	Public WORK_DELETE As Integer = 3
 	Public WORK_WINDOW As Integer = 4
 
-	Public Function fnAddWorking(WorkDiv As Integer, WorkLog As String, MemberKey As Integer,
+	Public Function fnAddWorking(WorkDiv As Integer, WorkLog As String, Optional MemberKey As Integer = 0,
 								 Optional PaymentKey As Integer = 0,
 								 Optional ReserveKey As Integer = 0,
 								 Optional CounselKey As Integer = 0,

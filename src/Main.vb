@@ -43,7 +43,7 @@ Module Main
 
 				Dim diLocal As DirectoryInfo = New DirectoryInfo(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData) & "\Zalsanix")
 				If diLocal.Exists Then
-					For Each dir In diLocal.GetDirectories
+					For Each dir As DirectoryInfo In diLocal.GetDirectories
 						If InStr(dir.FullName, My.Application.Info.AssemblyName) > 0 Then
 							dir.Delete(True)
 						End If

@@ -130,7 +130,7 @@ Partial Public Class frmConfigCounsel
                     chkOutUseUserTF.Checked = dr("OutUseUserTF")
                     txtOutUseDivName.Text = dr("OutUseDivName").ToString
                     txtOutUseUserName.Text = dr("OutUseUserName").ToString
-                    cboSmsCounselAdd.fnSetKey("", dr("SmsCounselAdd"))
+                    cboSmsCounselAdd.fnSetKey("") = dr("SmsCounselAdd")
                 Next
             End If
         Catch ex As Exception

@@ -242,12 +242,16 @@ Partial Public Class frmKiosk
 
     Private Sub frmKiosk_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.pnlKiosk.Dock = DockStyle.Fill
-        Me.TopMost = My.Settings.CONFIG_KIOSK_TOPMOST
-        Me.ShowInTaskbar = My.Settings.CONFIG_KIOSK_TASKBAR_VIEW
+        update_init()
 
         update_config()
         initMemberInput()
         Timer1.Start()
+    End Sub
+
+    Private Sub update_init()
+        Me.TopMost = My.Settings.CONFIG_KIOSK_TOPMOST
+        Me.ShowInTaskbar = My.Settings.CONFIG_KIOSK_TASKBAR_VIEW
     End Sub
 
     Private Sub frmKiosk_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing

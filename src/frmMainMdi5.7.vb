@@ -82,7 +82,7 @@ Partial Public Class frmMainMdi5
     Private Function CanRequestNotifications() As Boolean
         ' In order to succeed, the connection must have the 
         ' SqlClientPermission or higher. 
-        Dim permission As New SqlClient.SqlClientPermission(Security.Permissions.PermissionState.Unrestricted)
+        Dim permission As New SqlClient.SqlClientPermission(System.Security.Permissions.PermissionState.Unrestricted)
         Try
             ' Demand throws when the permission is missing, and any exception results in False.
             permission.Demand()

@@ -320,7 +320,7 @@ Partial Public Class frmMemberPaymentAddNew
                 ' example, 250 rows build 100 tiles and leave intCnt at 100.
                 For intCnt = 0 To Math.Min(dtProduct.Rows.Count, intMaxCnt) - 1
                     Dim row As DataRow = dtProduct.Rows(intCnt)
-                    Dim ucProduct = New ucProductItem(row("ProductKey"), row("ProductName"), row("ProductDesc"), row("ProductDescUrl"), row("ProductPrice"), row("MemberPoint"), row("StockTF"), row("StockCount"), row("OptionCount"))
+                    Dim ucProduct = New ucProductItem(CInt(row("ProductKey")), CStr(row("ProductName")), CStr(row("ProductDesc")), CStr(row("ProductDescUrl")), CInt(row("ProductPrice")), CInt(row("MemberPoint")), CBool(row("StockTF")), CInt(row("StockCount")), CInt(row("OptionCount")))
                     With ucProduct
                         .Size = New Size(VARS_PAY_ITEM_SIZE, 72)
                         .Margin = New Padding(0, 0, 8, 8)

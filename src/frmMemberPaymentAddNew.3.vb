@@ -50,7 +50,7 @@ Partial Public Class frmMemberPaymentAddNew
                 intCountSum += 1
 
                 Dim subItem As New ucProductItem(intProductKey, dt.fnCode(1).ToString, dt.fnCode(2).ToString,
-                                                     dt.fnCode(3), dt.fnCode(4), dt.fnCode(5), dt.fnCode(6), dt.fnCode(7), dt.fnCode(8))
+                                                     CInt(dt.fnCode(3)), CInt(dt.fnCode(4)), CInt(dt.fnCode(5)), CInt(dt.fnCode(6)), CInt(dt.fnCode(7)), CInt(dt.fnCode(8)))
                 With subItem
                     .Size = New Size(VARS_PAY_ITEM_SIZE, 72)
                     .Margin = New Padding(0, 0, 8, 0)

@@ -327,7 +327,7 @@ Public Class frmMemberPaymentAddServiceNew
 
                     End Select
 
-                    btnProduct = New ucProductItem(dr.Item("ProductKey"), dr.Item("ProductName"), strProductInfo, dr.Item("ProductDescUrl"), dr.Item("ProductPrice"), dr.Item("MemberPoint"), dr.Item("StockTF"), dr.Item("StockCount"), dr.Item("OptionCount"))
+                    btnProduct = New ucProductItem(CInt(dr.Item("ProductKey")), CStr(dr.Item("ProductName")), strProductInfo, CStr(dr.Item("ProductDescUrl")), CInt(dr.Item("ProductPrice")), CInt(dr.Item("MemberPoint")), CBool(dr.Item("StockTF")), CInt(dr.Item("StockCount")), CInt(dr.Item("OptionCount")))
 
                     With btnProduct
                         .Size = New Size(VARS_PAY_ITEM_SIZE, 72)

@@ -64,10 +64,10 @@ Partial Public Class frmMemberReserveAdd
                     End Select
 
                     '매장
-                    cboShopKey.fnSetKey("", intModifyShopKey)
+                    cboShopKey.fnSetKey("") = intModifyShopKey
 
                     '예약 타입
-                    cboReserveType.fnSetKey("", ROW("ReserveTypeKey"))
+                    cboReserveType.fnSetKey("") = ROW("ReserveTypeKey")
 
                     '예약 시작 시간
                     dtpReserveDate.Value = ROW("ReserveDate")
@@ -102,7 +102,7 @@ Partial Public Class frmMemberReserveAdd
                     Next
 
                     '예약 룸
-                    cboReserveRoom.fnSetKey("", ROW("ReserveRoomKey"))
+                    cboReserveRoom.fnSetKey("") = ROW("ReserveRoomKey")
 
                     '인원수
                     txtGuestCount.SetMoneyValue = ROW("GuestCount")

@@ -538,7 +538,7 @@ Public Class frmMemberReserveProductSelect
                                                                         .fnCode(RC_ProductOption), _
                                                                         .fnCode(2), _
                                                                         .fnCode(3), _
-                                                                        .fnCode(4))
+                                                                        .fnCode(4), -1)
                     If frmNew.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Dim strOption As String = frmNew.fnGetProductOption
                         Dim lngCount As Long = frmNew.fnGetProductCount

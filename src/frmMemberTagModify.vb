@@ -98,7 +98,7 @@ Public Class frmMemberTagModify
                         ' A member tag missing from the listed tags is not shown, and saving will
                         ' not keep it.
                         If lvTag.Items.ContainsKey(drM("TagKey").ToString) Then
-                            lvTag.Items.Find(drM("TagKey").ToString, False).Item(0).Checked = True
+                            lvTag.Items.Find(drM("TagKey").ToString, False)(0).Checked = True
 
                         End If
                     Next

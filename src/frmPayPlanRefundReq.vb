@@ -198,7 +198,7 @@ Public Class frmPayPlanRefundReq
                 dtpNewLimitDate = Now
             Else
                 ' 1주일 이상. 사용 개월 수만큼 이용료 차감
-                Dim intUsedMonth As Integer = DateDiff(DateInterval.Month, dtpPayDate, Now.ToString("yyyy-MM-dd")) + 1
+                Dim intUsedMonth As Integer = DateDiff(DateInterval.Month, dtpPayDate, CDate(Now.ToString("yyyy-MM-dd"))) + 1
                 If intServicePrice > 0 Then
                     strUsedTerm = intUsedMonth & "개월"
                     intDeductPrice = (intBasePrice * intUsedMonth) + intServicePrice

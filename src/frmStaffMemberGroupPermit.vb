@@ -83,7 +83,7 @@ Public Class frmStaffMemberGroupPermit
             If dt.Rows.Count > 0 Then
                 For Each Row As DataRow In dt.Rows()
                     If lvGroup.Items.ContainsKey(Row("GroupKey").ToString) Then
-                        lvGroup.Items.Find(CStr(Row("GroupKey")), False).Item(0).Checked = True
+                        lvGroup.Items.Find(CStr(Row("GroupKey")), False)(0).Checked = True
                     End If
                 Next
             End If

@@ -65,7 +65,7 @@ Public Class frnAccountBalanceModify
                 ' try.
                 Me.DialogResult = DialogResult.OK
             Else
-                Call ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.")
+                Call ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
             End If
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)

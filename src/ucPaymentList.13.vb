@@ -261,7 +261,7 @@ Partial Public Class ucPaymentList
             Exit Sub
         End If
 
-        If FUNC_LOGIS.fnMemberLogisAdd(intMemberKey, intLogisKey) Then
+        If FUNC_LOGIS.fnMemberLogisAdd(intMemberKey, intLogisKey, intPaymentKey) Then
             Call update_list()
         End If
     End Sub

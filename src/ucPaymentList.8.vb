@@ -1,6 +1,8 @@
 Partial Public Class ucPaymentList
     Inherits RenriLia.uc00UserControl
 
+    Private Const intZERO As Integer = 0
+
     ''' <summary>
     ''' Rebuilds the transaction list and the per-type summary list from one query. The summary is
     ''' rebuilt even when no rows come back, so it then shows zero counts and amounts.

@@ -11,6 +11,6 @@ Partial Public Class ucPaymentList
     '' personal global
 
     '' personal Event
-    Private Event MemberPhoneCall As MemberPhoneCallEventHandler
+    Public Event MemberPhoneCall As MemberPhoneCallEventHandler
 
 End Class

@@ -56,7 +56,7 @@ Partial Public Class ucReserveList
                             ' Without this, the per-subitem colours set below would be ignored.
                             .UseItemStyleForSubItems = False
                             .Tag = New RcCode("", dr)
-                            .Text = Day(dr.Item("ReserveDate")) & "일"
+                            .Text = DateAndTime.Day(dr.Item("ReserveDate")) & "일"
                             .SubItems.Add(fnFormatWeekday(dr.Item("ReserveDate"))).ForeColor = fnFormatWeekdayColor(dr.Item("ReserveDate"), False)
 
                             ' A start~end range is shown only when the end-time option is on and

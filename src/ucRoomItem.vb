@@ -406,7 +406,7 @@ Public Class ucRoomItem
                 ' isStop is tested before isEnd. sbEnd clears isStop, so an ended room reaches the
                 ' 종료 branch.
                 If isStop Then
-                    txtRoomName.Text = strRoomName & " (정지 " & DateDiff(DateInterval.Minute, dtpStopDate, Format(Now, "yyyy-MM-dd HH:mm:00")) & "분)"
+                    txtRoomName.Text = strRoomName & " (정지 " & DateDiff(DateInterval.Minute, dtpStopDate, CDate(Format(Now, "yyyy-MM-dd HH:mm:00"))) & "분)"
                     pnlBackground.fnSetGradientColor = Color.DarkSeaGreen
                 ElseIf isEnd Then
                     txtRoomName.Text = strRoomName & " (종료)"

@@ -222,7 +222,7 @@ Partial Public Class ucSms
             cboMarketingTF.fnSetKey("") = 1
 
             cboSender.Items.Clear()
-            fnSetAutoComboSmsSender(cboSender)
+            fnSetAutoComboSmsSender(cboSender, "")
             fnSetAutoComboSmsSender(cboSendSender, "발신번호")
             fnSetAutoComboSmsSender(cboMsgStatusSender, "발신번호")
 
