@@ -1,0 +1,51 @@
+' The program's start: login window, sign-in against the server stand-in, main window.
+<Collection("Program")>
+Public Class StartTests
+    Private ReadOnly fixture As ServerFixture
+
+    Public Sub New(fixture As ServerFixture)
+        Me.fixture = fixture
+    End Sub
+
+    Private Function fnLogin(strId As String, strPwd As String, dialogs As Dialogs) As frmLogin
+        Dim login As New frmLogin()
+        login.Show()
+        Dialogs.Pump(200)
+        login.txtUserId.Text = strId
+        login.txtUserPwd.Text = strPwd
+        Dialogs.Click(login.btnLogin)
+        Dialogs.Pump(200)
+        Return login
+    End Function
+
+    <Fact>
+    Public Sub LoginOpensMainWindowWithHome()
+        Using dialogs As New Dialogs()
+            Dim login As frmLogin = fnLogin(ServerFixture.UserId, ServerFixture.UserPwd, dialogs)
+            Assert.Equal(DialogResult.OK, login.DialogResult)
+            Assert.Equal(ServerFixture.UserKey, VARS.VARS_LOGIN_USER_KEY)
+            login.Dispose()
+
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(2000)
+            Assert.Contains(main.pnlMainContainer.Controls.Cast(Of Control)(), Function(c) TypeOf c Is ucHome)
+            main.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordOrEmptyIdIsRefused()
+        Using dialogs As New Dialogs()
+            Dim login As frmLogin = fnLogin(ServerFixture.UserId, "wrong", dialogs)
+            Assert.NotEqual(DialogResult.OK, login.DialogResult)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("일치하는 정보가 없습니다"))
+            login.Dispose()
+
+            login = fnLogin("", ServerFixture.UserPwd, dialogs)
+            Assert.NotEqual(DialogResult.OK, login.DialogResult)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("아이디를 입력하여 주세요"))
+            login.Dispose()
+        End Using
+    End Sub
+End Class
