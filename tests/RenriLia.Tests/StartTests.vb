@@ -7,21 +7,10 @@ Public Class StartTests
         Me.fixture = fixture
     End Sub
 
-    Private Function fnLogin(strId As String, strPwd As String, dialogs As Dialogs) As frmLogin
-        Dim login As New frmLogin()
-        login.Show()
-        Dialogs.Pump(200)
-        login.txtUserId.Text = strId
-        login.txtUserPwd.Text = strPwd
-        Dialogs.Click(login.btnLogin)
-        Dialogs.Pump(200)
-        Return login
-    End Function
-
     <Fact>
     Public Sub LoginOpensMainWindowWithHome()
         Using dialogs As New Dialogs()
-            Dim login As frmLogin = fnLogin(ServerFixture.UserId, ServerFixture.UserPwd, dialogs)
+            Dim login As frmLogin = fnLogin(ServerFixture.UserId, ServerFixture.UserPwd)
             Assert.Equal(DialogResult.OK, login.DialogResult)
             Assert.Equal(ServerFixture.UserKey, VARS.VARS_LOGIN_USER_KEY)
             login.Dispose()
@@ -37,12 +26,12 @@ Public Class StartTests
     <Fact>
     Public Sub WrongPasswordOrEmptyIdIsRefused()
         Using dialogs As New Dialogs()
-            Dim login As frmLogin = fnLogin(ServerFixture.UserId, "wrong", dialogs)
+            Dim login As frmLogin = fnLogin(ServerFixture.UserId, "wrong")
             Assert.NotEqual(DialogResult.OK, login.DialogResult)
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("일치하는 정보가 없습니다"))
             login.Dispose()
 
-            login = fnLogin("", ServerFixture.UserPwd, dialogs)
+            login = fnLogin("", ServerFixture.UserPwd)
             Assert.NotEqual(DialogResult.OK, login.DialogResult)
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("아이디를 입력하여 주세요"))
             login.Dispose()
