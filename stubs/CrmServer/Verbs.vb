@@ -138,7 +138,15 @@ Public Module Verbs
     ' that gives none of the filters names no row.
     Private Function Matching(dt As DataTable, filters As List(Of String), params As Dictionary(Of String, String), blnNeedOne As Boolean) As List(Of DataRow)
         Dim given As New List(Of String())
+        Dim searches As New List(Of String())
         For Each f As String In filters
+            ' Col1+Col2~Param: a keyword search; the row has the parameter's text in one of the
+            ' columns (an empty keyword doesn't narrow).
+            If f.Contains("~") Then
+                Dim strWord As String = Nothing
+                If params.TryGetValue(f.Split("~"c)(1).Trim(), strWord) AndAlso strWord.Trim().Length > 0 Then searches.Add({f.Split("~"c)(0), strWord.Trim().ToLowerInvariant()})
+                Continue For
+            End If
             Dim parts As String() = f.Split("="c)
             Dim strParam As String = parts(parts.Length - 1).Trim()
             If strParam.StartsWith("#") Then
@@ -154,7 +162,8 @@ Public Module Verbs
         Dim rows As New List(Of DataRow)
         If blnNeedOne AndAlso given.Count = 0 Then Return rows
         For Each row As DataRow In dt.Rows
-            If given.All(Function(f) Canon(Value(row, f(0))) = Canon(f(1))) Then rows.Add(row)
+            If given.All(Function(f) Canon(Value(row, f(0))) = Canon(f(1))) AndAlso
+               searches.All(Function(f) f(0).Split("+"c).Any(Function(c) Value(row, c.Trim()).ToLowerInvariant().Contains(f(1)))) Then rows.Add(row)
         Next
         Return rows
     End Function
