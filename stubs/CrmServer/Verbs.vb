@@ -2,6 +2,7 @@
 ' and the XML DataSet that DBREQ reads back (rows in table item, result_code in table result).
 Imports System.Globalization
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 Public Module Verbs
 
@@ -179,13 +180,25 @@ Public Module Verbs
         Dim rowFrom As DataRow = If(rows.Count > 0, rows(0), New DataTable().NewRow())
         Dim dt As DataTable = Answer(cols.Skip(1).ToList(), New List(Of DataRow) From {rowFrom}, Nothing)
         dt.Columns.Add(cols(0).Name, GetType(Decimal)).SetOrdinal(0)
-        dt.Rows(0)(0) = decTotal
+        ' A first column Name=#value answers that value (a procedure that answers success).
+        dt.Rows(0)(0) = If(cols(0).Source.StartsWith("#"), ToNumber(cols(0).Source.Substring(1)), decTotal)
         Return dt
     End Function
 
     ' The stored text of a column, or the plain value of its kind where it was never written.
     Private Function Value(row As DataRow, strCol As String) As String
         If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
+        ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
+        ' this row's (the stored procedures' join); "" where there is none.
+        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(\w+)(?:=(\w+))?\]$")
+        If join.Success Then
+            Dim strHere As String = Canon(Value(row, If(join.Groups(4).Success, join.Groups(4).Value, join.Groups(3).Value)))
+            If {"0", "-1", ""}.Contains(strHere) Then Return ""
+            For Each r As DataRow In Store.GetTable(join.Groups(1).Value).Rows
+                If Canon(Value(r, join.Groups(3).Value)) = strHere Then Return Value(r, join.Groups(2).Value)
+            Next
+            Return ""
+        End If
         Dim strValue As String = Store.Stored(row, strCol)
         If strValue IsNot Nothing Then Return strValue
         Select Case ColumnSpec.KindOf(strCol)
