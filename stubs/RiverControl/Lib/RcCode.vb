@@ -64,8 +64,9 @@ Namespace RiverControl
                     If TypeOf objIndex Is String Then Return row(CStr(objIndex))
                     Return row(CInt(objIndex))
                 ElseIf TypeOf _objValue Is Object() Then
-                    ' By name: the column of the first data row among the values.
-                    If TypeOf objIndex Is String Then Return fnCodeRow(CStr(objIndex))
+                    ' By name: the column of the first data row among the values; no value where
+                    ' there is none (a combo's header item, made of a plain value).
+                    If TypeOf objIndex Is String Then Return If(fnCodeExists(CStr(objIndex)), fnCodeRow(CStr(objIndex)), Nothing)
                     Return DirectCast(_objValue, Object())(CInt(objIndex))
                 ElseIf CInt(objIndex) = 0 Then
                     Return _objValue
