@@ -67,7 +67,11 @@ Namespace RiverControl
                     ' By name: the column of the first data row among the values; no value where
                     ' there is none (a combo's header item, made of a plain value).
                     If TypeOf objIndex Is String Then Return If(fnCodeExists(CStr(objIndex)), fnCodeRow(CStr(objIndex)), Nothing)
-                    Return DirectCast(_objValue, Object())(CInt(objIndex))
+                    ' A position past the values given reads as no value (the sale cart reads an
+                    ' option count its items never carry).
+                    Dim arr As Object() = DirectCast(_objValue, Object())
+                    If CInt(objIndex) >= arr.Length Then Return Nothing
+                    Return arr(CInt(objIndex))
                 ElseIf CInt(objIndex) = 0 Then
                     Return _objValue
                 End If
