@@ -189,15 +189,17 @@ Public Module Verbs
     Private Function Value(row As DataRow, strCol As String) As String
         If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
-        ' this row's (the stored procedures' join); "" where there is none.
+        ' this row's (the stored procedures' join); "" where there is none. A number column adds up
+        ' over all the rows that match (a total, such as a member's points). A+B adds two sources.
+        If strCol.Contains("+") Then Return strCol.Split("+"c).Sum(Function(s) ToNumber(Value(row, s.Trim()))).ToString(CultureInfo.InvariantCulture)
         Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(\w+)(?:=(\w+))?\]$")
         If join.Success Then
             Dim strHere As String = Canon(Value(row, If(join.Groups(4).Success, join.Groups(4).Value, join.Groups(3).Value)))
             If {"0", "-1", ""}.Contains(strHere) Then Return ""
-            For Each r As DataRow In Store.GetTable(join.Groups(1).Value).Rows
-                If Canon(Value(r, join.Groups(3).Value)) = strHere Then Return Value(r, join.Groups(2).Value)
-            Next
-            Return ""
+            Dim matches As List(Of DataRow) = Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Where(Function(r) Canon(Value(r, join.Groups(3).Value)) = strHere).ToList()
+            If matches.Count = 0 Then Return ""
+            If ColumnSpec.KindOf(join.Groups(2).Value) <> "n" Then Return Value(matches(0), join.Groups(2).Value)
+            Return matches.Sum(Function(r) ToNumber(Value(r, join.Groups(2).Value))).ToString(CultureInfo.InvariantCulture)
         End If
         Dim strValue As String = Store.Stored(row, strCol)
         If strValue IsNot Nothing Then Return strValue
