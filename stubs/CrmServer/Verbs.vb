@@ -59,6 +59,16 @@ Public Module Verbs
                     Next
                 Else
                     row = Insert(dt, spec, params)
+                    ' An insert whose answer reads joins is an INSERT ... SELECT: the joined values
+                    ' are stored in the new row, and where the first join finds no row nothing is.
+                    Dim joins As List(Of ColumnSpec) = spec.Columns.Where(Function(c) c.Source.Contains("[")).ToList()
+                    If joins.Count > 0 AndAlso Value(row, joins(0).Source) = "" Then
+                        dt.Rows.Remove(row)
+                        Return Answer(spec.Columns, New List(Of DataRow) From {dt.NewRow()}, Nothing)
+                    End If
+                    For Each col As ColumnSpec In joins
+                        Store.Put(row, col.Name, Value(row, col.Source))
+                    Next
                 End If
                 Store.Save(dt)
                 Return Answer(KeyColumns(spec), New List(Of DataRow) From {row}, Nothing)
