@@ -179,6 +179,9 @@ Partial Public Class ucReserveList
 
 
     Private Sub chkReserveCancelSpecific_CheckedChanged() Handles chkReserveCancelSpecific.CheckedChanged
+        ' The designer's Checked raises this before the room combo is filled; Load builds the
+        ' columns then, as update_list waits for the same flag.
+        If Not FORM_LOAD_COMPLETE_TF Then Return
         ' Columns are rebuilt before the reload, so reservations are laid into the new column
         ' layout.
         Call sbInitComboRoom()
