@@ -340,7 +340,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
                 Dim withPoint = list.Where(Function(s) index < s.Points.Count).Select(Function(s) s.Points(index)).ToList()
                 Dim named = withPoint.FirstOrDefault(Function(p) p.AxisLabel <> "")
                 labels(i) = If(named IsNot Nothing, named.AxisLabel,
-                               If(withPoint.Count > 0, PointText(withPoint.First(), i), (i + 1).ToString()))
+                               If(withPoint.Count > 0, PointText(withPoint.First(), i), ""))
             Next
 
             Dim primary = list.Where(Function(s) s.YAxisType = AxisType.Primary).ToList()

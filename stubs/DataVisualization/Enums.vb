@@ -24,9 +24,7 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
     End Enum
 
     Public Enum ChartColorPalette
-        ''' <summary>The stand-in's own colours (used where no custom colours are given).</summary>
-        BrightPastel
-        ''' <summary>Only the chart's PaletteCustomColors.</summary>
+        ''' <summary>The chart's PaletteCustomColors, or the stand-in's own colours where it has none.</summary>
         None
     End Enum
 
