@@ -81,6 +81,22 @@ Public Class ReserveTests
         Process.Start("import", "-window root " & IO.Path.Combine(strDir, strName & ".png")).WaitForExit()
     End Sub
 
+    ' Where the schedule drew the entry whose subject is given (as a user sees it on screen).
+    Friend Shared Function fnBounds(ctl As RiverSchedule.ScheduleControlBase, strSubject As String) As Drawing.Rectangle
+        ctl.Refresh()
+        Dim hits As IEnumerable = GetType(RiverSchedule.ScheduleControlBase).GetField("hitAreas", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(ctl)
+        For Each hit As Object In hits
+            If CType(hit.Appointment, RiverSchedule.Data.Appointment).Subject = strSubject Then Return CType(hit.Bounds, Drawing.Rectangle)
+        Next
+        Throw New Xunit.Sdk.XunitException("not drawn: " & strSubject)
+    End Function
+
+    ' A left-button mouse event on the control, as the user's hand gives it.
+    Friend Shared Sub Mouse(ctl As Control, strEvent As String, x As Integer, y As Integer)
+        GetType(Control).GetMethod(strEvent, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
+        Dialogs.Pump(200)
+    End Sub
+
     <Fact>
     Public Sub SetUpBookMoveCancelAndPlan()
         Session.SignIn()
@@ -106,6 +122,13 @@ Public Class ReserveTests
                 Dialogs.Pump(500)
                 Dialogs.Click(cfg.btnReserveRoomAdd)
                 Dialogs.Pump(500)
+                ans.Fill(GetType(frmConfigReserveCancelReasonAdd)) = Sub(f)
+                                                                         CType(f, frmConfigReserveCancelReasonAdd).txtCancelReasonName.Text = strTag & " 고객 사정"
+                                                                         Dialogs.Click(CType(f, frmConfigReserveCancelReasonAdd).btnOk)
+                                                                     End Sub
+                Dialogs.Click(cfg.btnCancelReasonAdd)
+                Dialogs.Pump(500)
+                Assert.Contains(cfg.lvCancelReason.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 고객 사정")
                 Assert.Contains(cfg.lvReserveType.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 커트")
                 Assert.Contains(cfg.lvReserveRoom.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 1호실")
                 cfg.Dispose()
@@ -147,6 +170,39 @@ Public Class ReserveTests
                 Dim month As List(Of String) = fnSubjects(list.UcCalendar1.getCalendar.Appointments)
                 Assert.Contains(month, Function(s) s.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 10:00"))
                 Assert.Contains(month, Function(s) s.Contains(strTag & " 나@" & dtpDay.ToString("yyyy-MM-dd") & " 14:00"))
+
+                ' Move: 가 dragged from 10:00 to 16:00 in its room; the booking window opens with the
+                ' new time and saves it.
+                list.TabControl1.SelectedTab = list.tabRoom
+                WaitList(list)
+                Dim rA As Drawing.Rectangle = fnBounds(list.dayRoom, strTag & " 가")
+                Dim rB As Drawing.Rectangle = fnBounds(list.dayRoom, strTag & " 나")
+                Dim intY16 As Integer = rB.Top + (rB.Top - rA.Top) \ 2 + 2
+                ans.Fill(GetType(frmMemberReserveAdd)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveAdd).btnOk)
+                Mouse(list.dayRoom, "OnMouseDown", rA.Left + 20, rA.Top + 3)
+                Mouse(list.dayRoom, "OnMouseMove", rA.Left + 20, intY16)
+                Mouse(list.dayRoom, "OnMouseUp", rA.Left + 20, intY16)
+                WaitList(list)
+                ans.Fill.Remove(GetType(frmMemberReserveAdd))
+                Assert.Contains(ans.Seen, Function(s) s.Contains("예약 수정이 완료되었습니다"))
+                room = fnSubjects(list.dayRoom.Appointments)
+                Assert.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 16:00", room)
+                Assert.DoesNotContain(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 10:00", room)
+
+                ' Cancel: 나 selected, its status changed to cancelled with the reason set up above.
+                rB = fnBounds(list.dayRoom, strTag & " 나")
+                Mouse(list.dayRoom, "OnMouseDown", rB.Left + 20, rB.Top + 3)
+                Mouse(list.dayRoom, "OnMouseUp", rB.Left + 20, rB.Top + 3)
+                ans.Fill(GetType(frmMemberReserveStatusModify)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveStatusModify).btnStatusCencel)
+                ans.Fill(GetType(frmMemberReserveCancelReason)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveCancelReason).FlowLayoutPanel1.Controls.Cast(Of Control)().First(Function(b) b.Text = strTag & " 고객 사정"))
+                Dialogs.Click(list.btnRoomReserveStatus)
+                WaitList(list)
+                TryShot("cancel")
+                Dim rowB As DataRow = list.dayRoom.Appointments.Cast(Of RiverSchedule.Data.Appointment)().Select(Function(a) CType(a.Tag, DataRow)).First(Function(r) r("MemberKey") = intKeyB)
+                Assert.Equal("취소", rowB("ReserveStatus"))
+                Assert.Equal(strTag & " 고객 사정", rowB("CancelReasonText"))
+                Assert.Contains("취소 " & strTag & " 나@" & dtpDay.ToString("yyyy-MM-dd") & " 14:00", fnSubjects(list.dayRoom.Appointments))
+                host.Dispose()
             End Using
         Finally
             Trace.Listeners.Remove(listener)
