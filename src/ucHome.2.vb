@@ -244,6 +244,7 @@ Partial Public Class ucHome
     End Sub
 
     Private Sub update_calendar_payment(ByVal appts As AppointmentList)
+        Dim dt As DataTable ' the worker's own: the lists read the control's dt on the screen's thread meanwhile
         Dim appt As Appointment
 
         Try

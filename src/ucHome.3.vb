@@ -18,6 +18,7 @@ Partial Public Class ucHome
     ''' birthdays.
     ''' </summary>
     Private Sub update_calendar_member(appts As AppointmentList)
+        Dim dt As DataTable ' the worker's own: the lists read the control's dt on the screen's thread meanwhile
         Try
 
             lblCalendar.Text = String.Format(" {0} 회원 현황", dtpCalendar.ToString("yyyy년 MM월"))
@@ -216,6 +217,7 @@ Partial Public Class ucHome
     ''' txtCalendarStatus.
     ''' </summary>
     Private Sub update_calendar_reserve(appts As AppointmentList)
+        Dim dt As DataTable ' the worker's own: the lists read the control's dt on the screen's thread meanwhile
         Try
 
             lblCalendar.Text = String.Format(" {0} 예약 현황", dtpCalendar.ToString("yyyy년 MM월"))

@@ -11,6 +11,7 @@ Partial Public Class ucHome
     ''' Fills appts with the counselling records for the month in dtpCalendar, coloured by status.
     ''' </summary>
     Private Sub update_calendar_counsel(appts As RiverSchedule.Data.AppointmentList)
+        Dim dt As DataTable ' the worker's own: the lists read the control's dt on the screen's thread meanwhile
         Try
 
             lblCalendar.Text = String.Format(" {0} 상담 현황", dtpCalendar.ToString("yyyy년 MM월"))
@@ -101,6 +102,7 @@ Partial Public Class ucHome
     ''' Fills appts with daily entry and exit counts for the month in dtpCalendar.
     ''' </summary>
     Private Sub update_calendar_attend(appts As RiverSchedule.Data.AppointmentList)
+        Dim dt As DataTable ' the worker's own: the lists read the control's dt on the screen's thread meanwhile
         Try
             lblCalendar.Text = String.Format(" {0} 출입 현황", dtpCalendar.ToString("yyyy년 MM월"))
             dt = fnGetExecProcSelect(0,
@@ -155,6 +157,7 @@ Partial Public Class ucHome
     ''' day.
     ''' </summary>
     Private Sub update_calendar_plan(appts As RiverSchedule.Data.AppointmentList)
+        Dim dt As DataTable ' the worker's own: the lists read the control's dt on the screen's thread meanwhile
         Try
             lblCalendar.Text = String.Format(" {0} 회사 일정", dtpCalendar.ToString("yyyy년 MM월"))
             dt = fnGetExecProcSelect(0,

@@ -21,7 +21,7 @@ Partial Public Class ucStatusMember
     Public WithEvents btnPaymentRefresh As RiverControl.RiverButtonTop
 
 
-    Private Sub ucStatus_Load(sender As Object, e As EventArgs)
+    Private Sub ucStatus_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         sbInitCustomName()
         ' Each SMS button needs both flags to be True, so turning off either one disables
         ' messaging on all four lists. VB's And does not short-circuit, but with two Booleans the

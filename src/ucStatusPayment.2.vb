@@ -49,7 +49,7 @@ Partial Public Class ucStatusPayment
     ''' from running early.
     ''' </summary>
     Private FORM_LOAD_COMPLETE_TF As Boolean
-    Private Sub ucPaymentList_Load(sender As Object, e As System.EventArgs)
+    Private Sub ucPaymentList_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         '결제정보들을 표기하는 리스트 화면
         Call sbInitCustomName()
 

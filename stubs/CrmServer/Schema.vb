@@ -46,6 +46,8 @@ Public Class ProcSpec
     Public Table As String
     Public Filters As New List(Of String)
     Public Columns As New List(Of ColumnSpec)
+    ' Further lines of the same group procedure: their rows follow this line's (a UNION).
+    Public Also As New List(Of ProcSpec)
 End Class
 
 Public Module Schema
@@ -66,7 +68,11 @@ Public Module Schema
                     If s.Trim().Length > 0 Then spec.Columns.Add(New ColumnSpec(s))
                 Next
             End If
-            Procs(spec.Name) = spec
+            If spec.Verb = "group" AndAlso Procs.ContainsKey(spec.Name) AndAlso Procs(spec.Name).Verb = "group" Then
+                Procs(spec.Name).Also.Add(spec)
+            Else
+                Procs(spec.Name) = spec
+            End If
         Next
     End Sub
 End Module

@@ -34,6 +34,8 @@ Public Module Verbs
                 Return Total(spec, Matching(dt, spec.Filters, params, False), True)
             Case "sum"
                 Return Total(spec, Matching(dt, spec.Filters, params, False), False)
+            Case "group"
+                Return Groups.Run(spec, params)
             Case "nextkey"
                 ' One more than the greatest value of the first column's source in the table.
                 Dim decMax As Decimal = 0
@@ -151,12 +153,24 @@ Public Module Verbs
     ' Rows whose filter columns equal the parameters given (a filter Col=Param compares column Col
     ' with parameter Param, Col=#value with that value). With blnNeedOne (update, delete), a call
     ' that gives none of the filters names no row.
-    Private Function Matching(dt As DataTable, filters As List(Of String), params As Dictionary(Of String, String), blnNeedOne As Boolean) As List(Of DataRow)
+    Friend Function Matching(dt As DataTable, filters As List(Of String), params As Dictionary(Of String, String), blnNeedOne As Boolean) As List(Of DataRow)
         Dim given As New List(Of String())
         Dim searches As New List(Of String())
+        Dim ranges As New List(Of String())
         For Each f As String In filters
             ' Col1+Col2~Param: a keyword search; the row has the parameter's text in one of the
             ' columns (an empty keyword doesn't narrow).
+            ' Col>=Param, Col<=Param: a range (dates or numbers); a date bound with no time of day
+            ' takes in that whole day. Col>=now-Param: within the last Param days.
+            If f.Contains(">=") OrElse f.Contains("<=") Then
+                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>])=\s*(now-)?(\w+)$")
+                Dim strBound As String = Nothing
+                If range.Success AndAlso params.TryGetValue(range.Groups(4).Value, strBound) AndAlso strBound.Trim().Length > 0 Then
+                    If range.Groups(3).Success Then strBound = Today.AddDays(-ToNumber(strBound)).ToString("s", CultureInfo.InvariantCulture)
+                    ranges.Add({range.Groups(1).Value, range.Groups(2).Value, strBound})
+                End If
+                Continue For
+            End If
             If f.Contains("~") Then
                 Dim strWord As String = Nothing
                 If params.TryGetValue(f.Split("~"c)(1).Trim(), strWord) AndAlso strWord.Trim().Length > 0 Then searches.Add({f.Split("~"c)(0), strWord.Trim().ToLowerInvariant()})
@@ -178,7 +192,8 @@ Public Module Verbs
         If blnNeedOne AndAlso given.Count = 0 Then Return rows
         For Each row As DataRow In dt.Rows
             If given.All(Function(f) Canon(Value(row, f(0))) = Canon(f(1))) AndAlso
-               searches.All(Function(f) f(0).Split("+"c).Any(Function(c) Value(row, c.Trim()).ToLowerInvariant().Contains(f(1)))) Then rows.Add(row)
+               searches.All(Function(f) f(0).Split("+"c).Any(Function(c) Value(row, c.Trim()).ToLowerInvariant().Contains(f(1)))) AndAlso
+               ranges.All(Function(f) InRange(Value(row, f(0)), f(1), f(2), row)) Then rows.Add(row)
         Next
         Return rows
     End Function
@@ -200,7 +215,7 @@ Public Module Verbs
     End Function
 
     ' The stored text of a column, or the plain value of its kind where it was never written.
-    Private Function Value(row As DataRow, strCol As String) As String
+    Friend Function Value(row As DataRow, strCol As String) As String
         If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
         ' this row's (the stored procedures' join); "" where there is none. A number column adds up
@@ -225,6 +240,20 @@ Public Module Verbs
         Return ""
     End Function
 
+    ' A value against a range's bound: numbers as numbers, else dates, where a bound at midnight
+    ' is an upper bound over its whole day.
+    Private Function InRange(strValue As String, strOp As String, strBound As String, row As DataRow) As Boolean
+        Dim decValue, decBound As Decimal
+        If Decimal.TryParse(strValue, NumberStyles.Number, CultureInfo.InvariantCulture, decValue) AndAlso Decimal.TryParse(strBound, NumberStyles.Number, CultureInfo.InvariantCulture, decBound) Then
+            Return If(strOp = ">", decValue >= decBound, decValue <= decBound)
+        End If
+        Dim dtmValue As DateTime = ToDate(strValue, row)
+        Dim dtmBound As DateTime = ToDate(strBound, Nothing)
+        If strOp = ">" Then Return dtmValue >= dtmBound
+        If dtmBound = dtmBound.Date Then Return dtmValue < dtmBound.AddDays(1)
+        Return dtmValue <= dtmBound
+    End Function
+
     Private Function Canon(strValue As String) As String
         Dim blnValue As Boolean
         Dim decValue As Decimal
@@ -238,7 +267,7 @@ Public Module Verbs
         Return strValue.Length = 0 OrElse Boolean.TryParse(strValue, blnValue)
     End Function
 
-    Private Function ToNumber(strValue As String) As Decimal
+    Friend Function ToNumber(strValue As String) As Decimal
         Dim decValue As Decimal
         Dim blnValue As Boolean
         If Decimal.TryParse(strValue, NumberStyles.Any, CultureInfo.InvariantCulture, decValue) Then Return decValue
@@ -247,7 +276,7 @@ Public Module Verbs
         Return 0D
     End Function
 
-    Private Function ToDate(strValue As String, row As DataRow) As DateTime
+    Friend Function ToDate(strValue As String, row As DataRow) As DateTime
         Dim dtmValue As DateTime
         If DateTime.TryParse(strValue, CultureInfo.CurrentCulture, DateTimeStyles.None, dtmValue) Then Return dtmValue
         If DateTime.TryParse(strValue, CultureInfo.InvariantCulture, DateTimeStyles.None, dtmValue) Then Return dtmValue
@@ -257,7 +286,7 @@ Public Module Verbs
 
     ' The answer: each schema column (then, for a select, the table's other stored columns) typed by
     ' its kind, so that CBool, CInt and CDate read it and an empty answer still has its columns.
-    Private Function Answer(cols As List(Of ColumnSpec), rows As List(Of DataRow), dtFrom As DataTable) As DataTable
+    Friend Function Answer(cols As List(Of ColumnSpec), rows As List(Of DataRow), dtFrom As DataTable) As DataTable
         Dim allCols As New List(Of ColumnSpec)(cols)
         If dtFrom IsNot Nothing Then
             For Each dc As DataColumn In dtFrom.Columns

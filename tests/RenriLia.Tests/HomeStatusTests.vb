@@ -1,0 +1,131 @@
+' Home screen and statistics (issue 19): the home screen lists the members registered today; the
+' sales statistics count and sum a product's sales over the period chosen, and chart them.
+Imports System.Windows.Forms.DataVisualization.Charting
+
+<Collection("Program")>
+Public Class HomeStatusTests
+    Private ReadOnly strTag As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+
+    Public Sub New(fixture As ServerFixture)
+    End Sub
+
+    Private Shared Function AddMember(strName As String) As Integer
+        Dim frm As New frmMemberAddSimple(0)
+        frm.Show()
+        Dialogs.Pump(200)
+        frm.txtMemberName.Text = strName
+        Dialogs.Click(frm.btnOk)
+        Dialogs.Pump(200)
+        Dim intKey As Integer = CInt(frm.fnGetMemberKey())
+        frm.Dispose()
+        Assert.True(intKey > 0, "member not added")
+        Return intKey
+    End Function
+
+    ' A product of this test's own, and sales of it, as the product and sale windows make them.
+    Private Shared Sub AddProduct(strName As String, intPrice As Integer)
+        Dim frm As New frmProductAdd(0)
+        frm.Show()
+        Dialogs.Pump(200)
+        frm.txtProductName.Text = strName
+        frm.txtProductPrice.SetMoneyValue = intPrice
+        Dialogs.Click(frm.btnOk)
+        Dialogs.Pump(200)
+        Assert.Equal(DialogResult.OK, frm.DialogResult)
+        frm.Dispose()
+    End Sub
+
+    Private Shared Sub Sell(intMemberKey As Integer, strProduct As String)
+        Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
+        Using dialogs As New Dialogs()
+            sale.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strProduct).txtProductTitle)
+            Dialogs.Pump(200)
+            Dialogs.Click(sale.btnOk)
+            Dialogs.Pump(500)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+        End Using
+        sale.Dispose()
+    End Sub
+
+    ' A screen as the main window shows it: docked in its container.
+    Private Shared Function Host(Of T As Control)(uc As T) As Form
+        Dim frm As New Form With {.Size = New Drawing.Size(1400, 850)}
+        uc.Dock = DockStyle.Fill
+        frm.Controls.Add(uc)
+        frm.Show()
+        Dialogs.Pump(800)
+        Return frm
+    End Function
+
+    Private Shared Sub WaitFor(worker As ComponentModel.BackgroundWorker)
+        Dialogs.Pump(300)
+        While worker.IsBusy
+            Dialogs.Pump(100)
+        End While
+        Dialogs.Pump(200)
+    End Sub
+
+    ' The sales statistics, on the daily tab, for the product strProduct and period choice intDiv.
+    Private Shared Function Points(status As ucStatusPayment, strProduct As String, intDiv As Integer) As Dictionary(Of String, String)
+        status.cboStatusDiv.SelectedIndex = intDiv
+        WaitFor(status.BackgroundWorker1)
+        status.chkStatusB.Checked = True
+        status.chkStatusC.Checked = True
+        status.cboProductDaily.SelectedIndex = status.cboProductDaily.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = strProduct)
+        Dialogs.Click(status.btnSearchDaily)
+        WaitFor(status.BackgroundWorker1)
+        Dim result As New Dictionary(Of String, String)
+        For Each strSeries As String In {"Series3", "Series4"}
+            result(strSeries) = String.Join(" ", status.chartPaymentDaily.Series(strSeries).Points.Select(Function(p As DataPoint) p.AxisLabel & "=" & p.YValues(0)))
+        Next
+        Return result
+    End Function
+
+    <Fact>
+    Public Sub HomeListsTodaysNewMembers()
+        Session.SignIn()
+        Dim strName As String = "홈회원-" & strTag
+        Using New Dialogs()
+            AddMember(strName)
+        End Using
+        Dim home As New ucHome()
+        Using dialogs As New Dialogs()
+            Dim frm As Form = Host(home)
+            WaitFor(home.BackgroundWorker1)
+            Dim names As List(Of String) = home.lvMemberNew.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
+            Assert.Contains(strName, names)
+            Assert.Equal("인원 " & names.Count & "명", home.txtMemberNewCount.Text)
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            frm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalesStatisticsCountAndSumAProductsSalesOfTheMonth()
+        Session.SignIn()
+        Dim strProduct As String = "통계상품-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strProduct, 12000)
+            intMemberKey = AddMember("통계회원-" & strTag)
+        End Using
+        Sell(intMemberKey, strProduct)
+        Sell(intMemberKey, strProduct)
+
+        Dim status As New ucStatusPayment()
+        Using dialogs As New Dialogs()
+            Dim frm As Form = Host(status)
+            status.TabControl1.SelectedTab = status.tabPayDaily
+            WaitFor(status.BackgroundWorker1)
+            ' Daily, this month: today's point holds the two sales and their 24 thousand won.
+            Dim daily As Dictionary(Of String, String) = Points(status, strProduct, 0)
+            Assert.Equal(Today.Day & "일=2", daily("Series3"))
+            Assert.Equal(Today.Day & "일=24", daily("Series4"))
+            Assert.NotEqual("0건", status.txtStatusDailyA.Text)
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            frm.Dispose()
+        End Using
+    End Sub
+End Class
