@@ -209,4 +209,56 @@ Public Class ReserveTests
             IO.File.WriteAllText("/tmp/reserve/reports.txt", reports.ToString())
         End Try
     End Sub
+
+    ' A booking with no start time chosen is refused with the window's own message, and nothing
+    ' is saved.
+    <Fact>
+    Public Sub BookingWithNoTimeIsRefused()
+        Session.SignIn()
+        Dim strTag As String = "RN" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember(strTag & " 다", "01066603003")
+            Dim frm As New frmMemberReserveAdd(intKey, 0, "", "", "", "")
+            frm.Show()
+            Dialogs.Pump(500)
+            ' The start minute unselected (Ctrl+click on the chosen item).
+            frm.lbReserveTimeMinute.SelectedIndex = -1
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            Assert.Contains(ans.Seen, Function(s) s.Contains("예약 시간을 선택하여 주세요."))
+            Assert.DoesNotContain(ans.Seen, Function(s) s.Contains("예약 접수가 완료되었습니다"))
+            frm.Dispose()
+            Dim dtSaved As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey))
+            Assert.Equal(0, dtSaved.Rows.Count)
+        End Using
+    End Sub
+
+    ' A plan added from the schedule's calendar (its add button, on the selected day) shows on that
+    ' calendar.
+    <Fact>
+    Public Sub PlanAddedShowsOnCalendar()
+        Session.SignIn()
+        Dim strTag As String = "RP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New Answers()
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim community As New ucCommunityList("tabBizPlan") With {.Dock = DockStyle.Fill}
+            host.Controls.Add(community)
+            host.Show()
+            Dialogs.Pump(1000)
+            ans.Fill(GetType(frmPlanAdd)) = Sub(f)
+                                                CType(f, frmPlanAdd).txtPlanTitle.Text = strTag & " 재료 입고"
+                                                Dialogs.Click(CType(f, frmPlanAdd).btnOk)
+                                            End Sub
+            Dialogs.Click(community.btnPlanAdd)
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While community.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+            Dialogs.Pump(300)
+            TryShot("plan")
+            Assert.Contains(ans.Seen, Function(s) s.Contains("일정 등록이 완료되었습니다"))
+            Assert.Contains(community.UcCalendar1.getCalendar.Appointments.Cast(Of RiverSchedule.Data.Appointment)(), Function(a) a.Subject.Contains(strTag & " 재료 입고"))
+            host.Dispose()
+        End Using
+    End Sub
 End Class
