@@ -12,8 +12,13 @@ Public Module Store
         If Tables.TryGetValue(strName, dt) Then Return dt
         dt = New DataTable(strName)
         Dim strFile As String = Path.Combine(Folder, strName & ".xml")
+        ' A table the data folder doesn't hold yet starts from the service's own list of that name
+        ' in data/ beside the exe, where there is one (e.g. the business types).
+        Dim strSeed As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", strName & ".xml")
         If File.Exists(strFile) Then
             dt.ReadXml(strFile)
+        ElseIf File.Exists(strSeed) Then
+            dt.ReadXml(strSeed)
         Else
             dt.Columns.Add("_Time")
         End If

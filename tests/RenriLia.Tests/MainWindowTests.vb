@@ -1,0 +1,167 @@
+' The program's start as a new user meets it: sign-up from the login window, the identity check
+' that a new account has yet to pass, and the main window's side menu and logout.
+Imports System.IO
+
+<Collection("Program")>
+Public Class MainWindowTests
+    Private ReadOnly fixture As ServerFixture
+
+    Public Sub New(fixture As ServerFixture)
+        Me.fixture = fixture
+    End Sub
+
+    ' The error reports (FUNC_COMMON.fnErrorReport) that the RiverControl stand-in logged since lngFrom.
+    Private Shared ReadOnly strReportLog As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
+    Private Shared Function fnReportsSince(lngFrom As Long) As String
+        If Not File.Exists(strReportLog) Then Return ""
+        Using fs As New FileStream(strReportLog, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            fs.Seek(lngFrom, SeekOrigin.Begin)
+            Return New StreamReader(fs).ReadToEnd()
+        End Using
+    End Function
+    Private Shared Function fnReportLength() As Long
+        Return If(File.Exists(strReportLog), New FileInfo(strReportLog).Length, 0)
+    End Function
+
+    <Fact>
+    Public Sub SideMenuOpensEachScreenAndLogoutReturnsToLogin()
+        Dim lngReports As Long = fnReportLength()
+        Session.SignIn()
+        Dim main As New frmMainMdi5()
+        Using dialogs As New Dialogs()
+            main.Show()
+            Dialogs.Pump(1500)
+            ' The current screen: the frontmost one shown (a new screen comes to the front; one
+            ' shown again hides the others).
+            Dim fnCurrent = Function() main.pnlMainContainer.Controls.Cast(Of Control)().First(Function(c) c.Visible)
+
+            ' The buttons that open a screen of their own, and the screen each makes current.
+            For Each pair In {(main.btnHome, GetType(ucHome)), (main.btnCommunity, GetType(ucCommunityList)),
+                              (main.btnOnlineMember, GetType(ucOnlineList)), (main.btnMemberInfo, GetType(ucMemberInfo)),
+                              (main.btnMemberList, GetType(ucMemberList)), (main.btnMessage, GetType(ucSms)),
+                              (main.btnReserve, GetType(ucReserveList)), (main.btnCounsel, GetType(ucCounselList)),
+                              (main.btnAttend, GetType(ucAttendList)), (main.btnPayment, GetType(ucPaymentList)),
+                              (main.btnProduct, GetType(ucProductList)), (main.btnStaff, GetType(ucStaffList))}
+                Dialogs.Click(pair.Item1.lblMenuItem)
+                Dialogs.Pump(300)
+                Assert.IsType(pair.Item2, fnCurrent())
+            Next
+
+            ' The buttons that open a menu of their screens and windows beside them.
+            For Each pair In {(main.btnNonMember, main.cmsNonMember), (main.btnStatus, main.cmsStatus),
+                              (main.btnTool, main.cmsTool), (main.btnUsePlan, main.cmsUsePlan)}
+                Dialogs.Click(pair.Item1.lblMenuItem)
+                Dialogs.Pump(200)
+                Assert.True(pair.Item2.Visible, pair.Item1.Name)
+                pair.Item2.Close()
+            Next
+            main.mnuStatusMember.PerformClick()
+            Dialogs.Pump(300)
+            Assert.IsType(Of ucStatusMember)(fnCurrent())
+
+            ' Online members, for an account that hasn't set up the member app, ask for its settings.
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            Assert.Equal("", fnReportsSince(lngReports))
+        End Using
+
+        ' Logout: the login window comes back in the main window's place; a cancelled login
+        ' leaves the main window hidden.
+        Using dialogs As New Dialogs(DialogResult.Cancel)
+            Dialogs.Click(main.UcMainTopNew1.lblLogout)
+            Assert.Contains(dialogs.Seen, Function(s) s.StartsWith("frmLogin"))
+        End Using
+        Assert.False(main.Visible)
+        Assert.Equal(0, VARS.VARS_LOGIN_USER_KEY)
+        main.Dispose()
+    End Sub
+
+    ' Answers the sign-up windows as a new user fills them: agreement, the three steps (the id
+    ' checked for duplicates first), the menu choice and the finish window; others are noted and
+    ' closed with OK.
+    Private Shared Sub sbSignUp(login As frmLogin, strId As String, strPwd As String, seen As List(Of String))
+        Dim handled As New HashSet(Of Form)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick,
+                Sub()
+                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                        ' A window still open after a while is one that refused its input: give up.
+                        If f.Modal AndAlso f.Visible AndAlso sw.ElapsedMilliseconds > 20000 Then f.DialogResult = DialogResult.Cancel
+                        If Not f.Modal OrElse Not f.Visible OrElse Not handled.Add(f) Then Continue For
+                        seen.Add(f.GetType().Name & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                        ' Posted, so that a window that a click opens gets answered too.
+                        f.BeginInvoke(Sub() sbAnswer(f, strId, strPwd, seen))
+                    Next
+                End Sub
+            timer.Start()
+            Dialogs.Click(login.btnUserRegister)
+        End Using
+    End Sub
+
+    Private Shared Sub sbAnswer(f As Form, strId As String, strPwd As String, seen As List(Of String))
+        Select Case True
+            Case TypeOf f Is RiverControl.frmAgreementV2
+                For Each chk As CheckBox In f.Controls.OfType(Of CheckBox)()
+                    chk.Checked = True
+                Next
+                f.AcceptButton.PerformClick()
+            Case TypeOf f Is frmUserRegisterStep1
+                Dim step1 As frmUserRegisterStep1 = f
+                step1.txtUserName.Text = "박신규"
+                step1.txtUserMobile.Text = "010-2345-6789"
+                Dialogs.Click(step1.btnOk)
+            Case TypeOf f Is frmUserRegisterStep2
+                Dim step2 As frmUserRegisterStep2 = f
+                step2.txtCompanyTitle.Text = "신규 공방"
+                step2.cboUserDiv.SelectedIndex = 1
+                step2.cboUserArea.SelectedIndex = 1
+                Dialogs.Click(step2.btnOk)
+            Case TypeOf f Is frmUserRegisterStep3
+                Dim step3 As frmUserRegisterStep3 = f
+                step3.txtUserId.Text = strId
+                Dialogs.Click(step3.btnDupliCheck)
+                step3.txtUserPwd.Text = strPwd
+                step3.txtUserPwd2.Text = strPwd
+                Dialogs.Click(step3.btnOk)
+            Case TypeOf f Is frmConfigMenuUse
+                Dialogs.Click(CType(f, frmConfigMenuUse).btnOk)
+            Case TypeOf f Is frmUserRegisterFinish
+                Dim finish As frmUserRegisterFinish = f
+                seen.Add("finish: " & finish.txtUserName.Text & " " & finish.txtCompanyTitle.Text & " " & finish.txtUserId.Text)
+                f.DialogResult = DialogResult.OK
+            Case Else
+                f.DialogResult = DialogResult.OK
+        End Select
+    End Sub
+
+    <Fact>
+    Public Sub SignUpStoresTheAccountWhichWaitsForItsIdentityCheck()
+        Dim strId As String = "new" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Dim seen As New List(Of String)
+        Dim login As New frmLogin()
+        login.Show()
+        Dialogs.Pump(200)
+        sbSignUp(login, strId, "pw5678", seen)
+        Assert.Contains(seen, Function(s) s.Contains("멋진 아이디입니다"))
+        Assert.Contains("finish: 박신규 신규 공방 " & strId, seen)
+        Assert.Contains(seen, Function(s) s.StartsWith("frmNameAuthWaiting"))
+        Assert.Equal(strId, login.txtUserId.Text)
+
+        ' The id is taken now, and the new account signs in only once its identity check is done,
+        ' which the stand-in never completes.
+        Using dialogs As New Dialogs()
+            Dim step3 As New frmUserRegisterStep3()
+            step3.Show()
+            step3.txtUserId.Text = strId
+            Dialogs.Click(step3.btnDupliCheck)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("누군가 사용중인 아이디입니다"))
+            step3.Dispose()
+
+            login.txtUserPwd.Text = "pw5678"
+            Dialogs.Click(login.btnLogin)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("본인 인증을 완료한 후"))
+            Assert.NotEqual(DialogResult.OK, login.DialogResult)
+        End Using
+        login.Dispose()
+    End Sub
+End Class
