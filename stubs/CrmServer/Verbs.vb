@@ -50,7 +50,10 @@ Public Module Verbs
                 ' An insert that names an existing row by its key (an edit through the add
                 ' screen) writes that row.
                 rows = New List(Of DataRow)
-                If spec.Filters.Count > 0 AndAlso params.ContainsKey(spec.Filters(0)) AndAlso Not {"0", "-1", ""}.Contains(Canon(params(spec.Filters(0)))) Then
+                ' A key Col=Param is numbered in Col and looked up by Param (an insert that is given
+                ' another row's key under the key's own name, e.g. a refund of a payment).
+                Dim strKeyParam As String = If(spec.Filters.Count > 0, spec.Filters(0).Split("="c).Last().Trim(), "")
+                If spec.Filters.Count > 0 AndAlso params.ContainsKey(strKeyParam) AndAlso Not {"0", "-1", ""}.Contains(Canon(params(strKeyParam))) Then
                     rows = Matching(dt, {spec.Filters(0), "UserKey"}.ToList(), params, True)
                 End If
                 Dim row As DataRow
@@ -60,16 +63,28 @@ Public Module Verbs
                         Store.Put(row, kv.Key, kv.Value)
                     Next
                 Else
-                    row = Insert(dt, spec, params)
                     ' An insert whose answer reads joins is an INSERT ... SELECT: the joined values
-                    ' are stored in the new row, and where the first join finds no row nothing is.
+                    ' (read from the row as the call gives it) are stored in the new row, and where
+                    ' the first join finds no row nothing is.
+                    Dim rowGiven As DataRow = dt.NewRow()
+                    For Each kv In params
+                        Store.Put(rowGiven, kv.Key, kv.Value)
+                    Next
                     Dim joins As List(Of ColumnSpec) = spec.Columns.Where(Function(c) c.Source.Contains("[")).ToList()
-                    If joins.Count > 0 AndAlso Value(row, joins(0).Source) = "" Then
-                        dt.Rows.Remove(row)
+                    If joins.Count > 0 AndAlso Value(rowGiven, joins(0).Source) = "" Then
                         Return Answer(spec.Columns, New List(Of DataRow) From {dt.NewRow()}, Nothing)
                     End If
+                    row = Insert(dt, spec, params)
                     For Each col As ColumnSpec In joins
-                        Store.Put(row, col.Name, Value(row, col.Source))
+                        Store.Put(row, col.Name, Value(rowGiven, col.Source))
+                    Next
+                    ' A later column Name=#value is written as that value, Name=-Param as the
+                    ' parameter negated (a procedure that stores a reversal).
+                    For Each col As ColumnSpec In spec.Columns.Skip(1)
+                        If col.Source.StartsWith("#") Then Store.Put(row, col.Name, col.Source.Substring(1))
+                        If col.Source.StartsWith("-") AndAlso params.ContainsKey(col.Source.Substring(1)) Then
+                            Store.Put(row, col.Name, (-ToNumber(params(col.Source.Substring(1)))).ToString(CultureInfo.InvariantCulture))
+                        End If
                     Next
                 End If
                 Store.Save(dt)
@@ -131,7 +146,7 @@ Public Module Verbs
         If spec.Verb = "insert" AndAlso spec.Filters.Count > 0 Then
             ' The new key: one more than the greatest the table ever issued, so a removed row's key
             ' never comes back.
-            Dim strKey As String = spec.Filters(0)
+            Dim strKey As String = spec.Filters(0).Split("="c)(0).Trim()
             Dim decMax As Decimal = 0
             If dt.ExtendedProperties.ContainsKey("LastKey") Then decMax = ToNumber(dt.ExtendedProperties("LastKey").ToString())
             For Each r As DataRow In dt.Rows

@@ -127,9 +127,17 @@ Namespace RiverControl
             Return cbo.SelectedItem.ToString
         End Function
 
-        ''' <summary>The text of the selected item, or "" when none is selected.</summary>
+        ''' <summary>
+        ''' The text of the selected item, or "" when none is selected or the selection is the
+        ''' header a combo starts with ("... 선택" carrying 0, -1 or ""; callers send the result as
+        ''' a filter or a stored name).
+        ''' </summary>
         Public Shared Function fnGetComboTextValue(cbo As ComboBox) As String
             If cbo Is Nothing OrElse cbo.SelectedItem Is Nothing Then Return ""
+            If cbo.SelectedIndex = 0 AndAlso TypeOf cbo.SelectedItem Is RcCode AndAlso DirectCast(cbo.SelectedItem, RcCode).fnCodeRow Is Nothing Then
+                Dim objValue As Object = DirectCast(cbo.SelectedItem, RcCode).fnCode(0)
+                If objValue Is Nothing OrElse {"", "0", "-1"}.Contains(objValue.ToString) Then Return ""
+            End If
             Return cbo.SelectedItem.ToString
         End Function
 
