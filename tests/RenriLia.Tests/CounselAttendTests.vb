@@ -140,4 +140,33 @@ Public Class CounselAttendTests
             auto.Close()
         End Using
     End Sub
+
+    <Fact>
+    Public Sub CounselWithoutContentsOrReplyWithoutAnswerIsRefused()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim intMemberKey As Integer = fnAddMember("상담고객 빈칸", "")
+            Dim add As New frmMemberCounselAdd(intMemberKey, 0)
+            add.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(add.btnOk)
+            Assert.NotEqual(DialogResult.OK, add.DialogResult)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("상담 내용을 입력하여 주세요"))
+            add.txtCounselContents.Text = "답변 없는 상담"
+            Dialogs.Click(add.btnOk)
+            Assert.Equal(DialogResult.OK, add.DialogResult)
+            add.Dispose()
+
+            Dim row As DataRow = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT",
+                                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                    New SqlParameter("@MemberKey", intMemberKey)).Rows.Cast(Of DataRow)().Single()
+            Dim reply As New frmMemberCounselReply(intMemberKey, CInt(row("CounselKey")))
+            reply.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(reply.btnOk)
+            Assert.NotEqual(DialogResult.OK, reply.DialogResult)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("답변 내용을 입력하여 주세요"))
+            reply.Dispose()
+        End Using
+    End Sub
 End Class
