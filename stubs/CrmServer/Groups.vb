@@ -3,10 +3,9 @@
 ' answers one row. A column's source:
 '   count                 the rows of the group
 '   sum(Col), sum(Col)/N  the total of Col over the group (divided by N and rounded, e.g. thousands)
-'   day(Col), month(Col), year(Col), hour(Col), weekday(Col)  a part of a date (weekday 1 = Sunday),
-'                         a key
 '   #value                that value
-'   anything else         a stored or joined column, a key
+'   anything else         a key: a stored or joined column, or a part of a date (day(Col),
+'                         month(Col), year(Col), hour(Col), weekday(Col))
 ' Several lines of one procedure answer their rows one after another (a UNION), each with its own
 ' table and filters.
 Imports System.Globalization
@@ -47,22 +46,11 @@ Public Module Groups
         If strSource Is Nothing Then Return ""
         If strSource = "count" Then Return rows.Count.ToString(CultureInfo.InvariantCulture)
         If strSource.StartsWith("#") Then Return strSource.Substring(1)
-        Dim fn As Match = Regex.Match(strSource, "^(\w+)\((\w+)\)(?:/(\d+))?$")
+        Dim fn As Match = Regex.Match(strSource, "^sum\((\w+)\)(?:/(\d+))?$")
         If Not fn.Success Then Return Verbs.Value(rows(0), strSource)
-        If fn.Groups(1).Value = "sum" Then
-            Dim decSum As Decimal = rows.Sum(Function(r) Verbs.ToNumber(Verbs.Value(r, fn.Groups(2).Value)))
-            If fn.Groups(3).Success Then decSum = Math.Round(decSum / CDec(fn.Groups(3).Value))
-            Return decSum.ToString(CultureInfo.InvariantCulture)
-        End If
-        Dim dtm As DateTime = Verbs.ToDate(Verbs.Value(rows(0), fn.Groups(2).Value), rows(0))
-        Select Case fn.Groups(1).Value
-            Case "day" : Return dtm.Day.ToString()
-            Case "month" : Return dtm.Month.ToString()
-            Case "year" : Return dtm.Year.ToString()
-            Case "hour" : Return dtm.Hour.ToString()
-            Case "weekday" : Return (CInt(dtm.DayOfWeek) + 1).ToString()
-        End Select
-        Return ""
+        Dim decSum As Decimal = rows.Sum(Function(r) Verbs.ToNumber(Verbs.Value(r, fn.Groups(1).Value)))
+        If fn.Groups(2).Success Then decSum = Math.Round(decSum / CDec(fn.Groups(2).Value))
+        Return decSum.ToString(CultureInfo.InvariantCulture)
     End Function
 
     ' Keys in order: numbers by value, else as text.

@@ -232,6 +232,14 @@ Public Module Verbs
     ' The stored text of a column, or the plain value of its kind where it was never written.
     Friend Function Value(row As DataRow, strCol As String) As String
         If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
+        If strCol.StartsWith("#") Then Return strCol.Substring(1)
+        ' day(Col), month(Col), year(Col), hour(Col), weekday(Col): a part of a date (weekday 1 is
+        ' Sunday).
+        Dim part As Match = Regex.Match(strCol, "^(day|month|year|hour|weekday)\((\w+)\)$")
+        If part.Success Then
+            Dim dtm As DateTime = ToDate(Value(row, part.Groups(2).Value), row)
+            Return CStr(Choose(Array.IndexOf({"day", "month", "year", "hour", "weekday"}, part.Groups(1).Value) + 1, dtm.Day, dtm.Month, dtm.Year, dtm.Hour, CInt(dtm.DayOfWeek) + 1))
+        End If
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
         ' this row's (the stored procedures' join); "" where there is none. A number column adds up
         ' over all the rows that match (a total, such as a member's points). A+B adds two sources.

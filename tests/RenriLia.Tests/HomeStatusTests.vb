@@ -121,10 +121,36 @@ Public Class HomeStatusTests
             WaitFor(status.BackgroundWorker1)
             ' Daily, this month: today's point holds the two sales and their 24 thousand won.
             Dim daily As Dictionary(Of String, String) = Points(status, strProduct, 0)
+            Assert.Equal(New Date(Today.Year, Today.Month, 1).ToString("yyyy-MM-dd"), status.dtpPayDaily.fnGetStartDate())
             Assert.Equal(Today.Day & "일=2", daily("Series3"))
             Assert.Equal(Today.Day & "일=24", daily("Series4"))
             Assert.NotEqual("0건", status.txtStatusDailyA.Text)
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            frm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalesStatisticsLabelEachPeriodChoice()
+        Session.SignIn()
+        Dim strProduct As String = "기간상품-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strProduct, 3000)
+            intMemberKey = AddMember("기간회원-" & strTag)
+        End Using
+        Dim intHour As Integer = Now.Hour
+        Sell(intMemberKey, strProduct)
+
+        Dim status As New ucStatusPayment()
+        Using New Dialogs()
+            Dim frm As Form = Host(status)
+            status.TabControl1.SelectedTab = status.tabPayDaily
+            WaitFor(status.BackgroundWorker1)
+            ' Monthly, hourly and by weekday: the sale lands on this month, its hour and today.
+            Assert.Equal(Today.Month & "월=1", Points(status, strProduct, 1)("Series3"))
+            Assert.Contains(Points(status, strProduct, 2)("Series4"), {intHour & "시=3", Now.Hour & "시=3"})
+            Assert.Equal("일월화수목금토".Substring(CInt(Today.DayOfWeek), 1) & "=1", Points(status, strProduct, 3)("Series3"))
             frm.Dispose()
         End Using
     End Sub

@@ -6,7 +6,7 @@ Namespace RiverControl
         Inherits UserControl
 
         ' The designers name these view modes; a mode is kept and read back, and both dates are
-        ' shown in every mode.
+        ' shown in every mode; the one-period views (year, month, week, day) also set the term.
         Public Enum ViewMode
             [All]
             [AllYear]
@@ -97,6 +97,22 @@ Namespace RiverControl
             End Get
             Set(value As ViewMode)
                 mViewMode = value
+                ' A one-period view starts on this year, month, week (Sunday to Saturday) or day,
+                ' as fnSetDateThisMonth does.
+                Dim dteStart As Date = Date.Today
+                Select Case value
+                    Case ViewMode.Years
+                        dteStart = New Date(dteStart.Year, 1, 1)
+                        SetTerm(dteStart, dteStart.AddYears(1).AddDays(-1))
+                    Case ViewMode.View_MonthOnly, ViewMode.Months
+                        dteStart = dteStart.AddDays(1 - dteStart.Day)
+                        SetTerm(dteStart, dteStart.AddMonths(1).AddDays(-1))
+                    Case ViewMode.View_WeekOnly
+                        dteStart = dteStart.AddDays(-CInt(dteStart.DayOfWeek))
+                        SetTerm(dteStart, dteStart.AddDays(6))
+                    Case ViewMode.View_DateOnly, ViewMode.Days
+                        SetTerm(dteStart, dteStart)
+                End Select
             End Set
         End Property
 
