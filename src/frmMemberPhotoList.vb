@@ -144,8 +144,8 @@ Public Class frmMemberPhotoList
         Try
             Dim FuncUpdatePhoto = New fnUpdateListRealTemp(AddressOf UpdateList_Photo)
             ' Invoke runs UpdateList_Photo on the thread that owns the form and waits for it to
-            ' finish.
-            Invoke(FuncUpdatePhoto)
+            ' finish; before the window exists (Load under Mono) it runs here, on that same thread.
+            If IsHandleCreated Then Invoke(FuncUpdatePhoto) Else FuncUpdatePhoto()
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
