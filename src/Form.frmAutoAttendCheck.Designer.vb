@@ -311,7 +311,7 @@ Partial Class frmAutoAttendCheck
         Me.txtCardNumber.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.txtCardNumber.Location = New System.Drawing.Point(8, 80)
         Me.txtCardNumber.Name = "txtCardNumber"
-        Me.txtCardNumber.Size = New System.Drawing.Size(744, 32)
+        Me.txtCardNumber.Size = New System.Drawing.Size(744, 40)
         Me.txtCardNumber.TabIndex = 3
         Me.txtCardNumber.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
