@@ -46,6 +46,8 @@ Public Class ProcSpec
     Public Table As String
     Public Filters As New List(Of String)
     Public Columns As New List(Of ColumnSpec)
+    ' Writes the procedure makes in other tables (the line's sixth part; see Verbs.Effects).
+    Public Effects As New List(Of ColumnSpec)
     ' Further lines of the same group procedure: their rows follow this line's (a UNION).
     Public Also As New List(Of ProcSpec)
 End Class
@@ -66,6 +68,11 @@ Public Module Schema
             If parts.Length > 4 Then
                 For Each s As String In parts(4).Split(","c)
                     If s.Trim().Length > 0 Then spec.Columns.Add(New ColumnSpec(s))
+                Next
+            End If
+            If parts.Length > 5 Then
+                For Each s As String In parts(5).Split(","c)
+                    If s.Trim().Length > 0 Then spec.Effects.Add(New ColumnSpec(s))
                 Next
             End If
             If spec.Verb = "group" AndAlso Procs.ContainsKey(spec.Name) AndAlso Procs(spec.Name).Verb = "group" Then

@@ -86,6 +86,7 @@ Public Module Verbs
                             Store.Put(row, col.Name, (-ToNumber(params(col.Source.Substring(1)))).ToString(CultureInfo.InvariantCulture))
                         End If
                     Next
+                    Effects(spec, row)
                 End If
                 Store.Save(dt)
                 Return Answer(KeyColumns(spec), New List(Of DataRow) From {row}, Nothing)
@@ -158,6 +159,27 @@ Public Module Verbs
         dt.Rows.Add(row)
         Return row
     End Function
+
+    ' The writes a new row makes in other tables (a line's sixth part, the stored procedure's
+    ' UPDATE): TABLE.Col[Key] (and &Flag..., columns that row must hold True) of the rows whose Key
+    ' equals the new row's takes the source read on the new row; a source -Param or +Param changes
+    ' it by that much.
+    Private Sub Effects(spec As ProcSpec, row As DataRow)
+        For Each eff As ColumnSpec In spec.Effects
+            Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+)*)\]$")
+            Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
+            If {"0", "-1", ""}.Contains(strHere) Then Continue For
+            Dim dtThere As DataTable = Store.GetTable(m.Groups(1).Value)
+            Dim flags As String() = m.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim intSign As Integer = If(eff.Source.StartsWith("-"), -1, If(eff.Source.StartsWith("+"), 1, 0))
+            For Each r As DataRow In dtThere.Rows
+                If Canon(Value(r, m.Groups(3).Value)) <> strHere OrElse Not flags.All(Function(f) Canon(Value(r, f)) = "1") Then Continue For
+                Store.Put(r, m.Groups(2).Value, If(intSign = 0, Value(row, eff.Source),
+                    (ToNumber(Value(r, m.Groups(2).Value)) + intSign * ToNumber(Value(row, eff.Source.Substring(1)))).ToString(CultureInfo.InvariantCulture)))
+            Next
+            Store.Save(dtThere)
+        Next
+    End Sub
 
     ' An insert answers the columns the schema names, else its key column.
     Private Function KeyColumns(spec As ProcSpec) As List(Of ColumnSpec)

@@ -28,10 +28,11 @@ Namespace RiverControl
             Return item
         End Function
 
-        ''' <summary>The selected item's first value as a number; 0 when nothing is selected.</summary>
+        ''' <summary>The selected item's first value as a number; 0 when nothing is selected or the
+        ''' value is no number (a header item's "").</summary>
         Public Function fnGetSelectedKey() As Integer
             Dim objCode As Object = SelectedCode()
-            If objCode Is Nothing OrElse IsDBNull(objCode) Then Return 0
+            If objCode Is Nothing OrElse IsDBNull(objCode) OrElse Not IsNumeric(objCode) Then Return 0
             Return CInt(objCode)
         End Function
 

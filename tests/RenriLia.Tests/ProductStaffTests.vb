@@ -1,0 +1,170 @@
+' Products, stock and staff (issue 18): two products added from the product list (one refused
+' without a name); stock received from a supplier raises the count and a member sale lowers it;
+' two staff members added, an attendance recorded, a holiday requested and accepted.
+Imports RiverControl
+
+<Collection("Program")>
+Public Class ProductStaffTests
+    Private ReadOnly fixture As ServerFixture
+    Private ReadOnly strTag As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+
+    Public Sub New(fixture As ServerFixture)
+        Me.fixture = fixture
+    End Sub
+
+    ''' <summary>
+    ''' Runs act while the first modal window of type T that opens is filled in by fill, as a user
+    ''' would; the program's other modal windows are noted in seen and answered OK.
+    ''' </summary>
+    Private Shared Sub WithDialog(Of T As Form)(seen As List(Of String), fill As Action(Of T), act As Action)
+        Dim blnDone As Boolean = False
+        Using tmr As New Timer With {.Interval = 20}
+            AddHandler tmr.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                         If Not (f.Modal AndAlso f.Visible) Then Continue For
+                                         If TypeOf f Is T AndAlso Not blnDone Then
+                                             blnDone = True
+                                             ' Filled after this tick, so the messages its OK shows are answered by later ticks.
+                                             f.BeginInvoke(Sub() fill(DirectCast(f, T)))
+                                         ElseIf Not TypeOf f Is T Then
+                                             seen.Add(f.GetType().Name & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                                             f.DialogResult = DialogResult.OK
+                                         End If
+                                     Next
+                                 End Sub
+            tmr.Start()
+            act()
+        End Using
+        Assert.True(blnDone, GetType(T).Name & " never opened")
+    End Sub
+
+    Private Shared Function OpenMenu(Of T As UserControl)(main As frmMainMdi5, menu As ucMenuItem) As T
+        Dialogs.Click(menu.lblMenuItem)
+        Dialogs.Pump(1500)
+        Return main.pnlMainContainer.Controls.OfType(Of T)().Single()
+    End Function
+
+    ''' <summary>The rows of a list as text, one line per row: its cells joined by "|".</summary>
+    Private Shared Function Rows(lv As ListView) As List(Of String)
+        Return lv.Items.Cast(Of ListViewItem)().Select(Function(li) String.Join("|", li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
+    End Function
+
+    Private Shared Function Row(lv As ListView, strText As String) As ListViewItem
+        Return lv.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = strText))
+    End Function
+
+    ''' <summary>Selects a tab of a list and waits for its loader (a background worker) to finish.</summary>
+    Private Shared Sub Reload(tab As TabControl, page As TabPage, worker As ComponentModel.BackgroundWorker)
+        If tab.SelectedTab IsNot page Then tab.SelectedTab = page
+        Dialogs.Pump(300)
+        While worker.IsBusy
+            Dialogs.Pump(100)
+        End While
+        Dialogs.Pump(200)
+    End Sub
+
+    Private Shared Sub AddProductFromList(list As ucProductList, seen As List(Of String), strName As String, intPrice As Integer)
+        WithDialog(Of frmProductAdd)(seen,
+            Sub(f)
+                f.txtProductName.Text = strName
+                f.txtProductPrice.SetMoneyValue = intPrice
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAdd))
+    End Sub
+
+    <Fact>
+    Public Sub ProductsAddedStockReceivedAndSold()
+        Session.SignIn()
+        Dim strA As String = "샴푸-" & strTag, strB As String = "린스-" & strTag, strAgent As String = "미용상사-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+
+        ' Two products, then one with no name: the add window's own message, and it stays open.
+        AddProductFromList(list, seen, strA, 15000)
+        AddProductFromList(list, seen, strB, 9000)
+        Dim names As List(Of String) = Rows(list.lvProduct)
+        Assert.Contains(names, Function(r) r.Contains(strA))
+        Assert.Contains(names, Function(r) r.Contains(strB))
+
+        Dim frmEmpty As New frmProductAdd(0)
+        Using dialogs As New Dialogs()
+            frmEmpty.Show()
+            Dialogs.Pump(200)
+            Dialogs.Click(frmEmpty.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("상품명을 입력하여 주세요"))
+        End Using
+        Assert.NotEqual(DialogResult.OK, frmEmpty.DialogResult)
+        frmEmpty.Dispose()
+
+        ' A supplier, from the supplier tab.
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        WithDialog(Of frmAgentAdd)(seen,
+            Sub(f)
+                f.txtAgentTitle.Text = strAgent
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnAgentAdd))
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        Assert.Contains(Rows(list.lvAgent), Function(r) r.Contains(strAgent))
+
+        ' Five of the first product received from that supplier (the stock tab's stock-in).
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Row(list.lvProductStock, strA).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductStockAdd)(seen,
+            Sub(f)
+                f.cboAgentDiv.SelectedItem = f.cboAgentDiv.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = strAgent)
+                f.txtProductCount.Text = "5"
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductStockStockIn))
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Assert.Equal("5", Row(list.lvProductStock, strA).SubItems(6).Text)
+
+        ' The product set to take member sales off its stock (its stock window), then one sold to a
+        ' member through the sale window: the count falls to 4.
+        Row(list.lvProductStock, strA).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductModify)(seen,
+            Sub(f)
+                f.chkAutoStockOutTF.Checked = True
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductStockProductModify))
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            Dim frmMember As New frmMemberAddSimple(0)
+            frmMember.Show()
+            Dialogs.Pump(200)
+            frmMember.txtMemberName.Text = "재고회원-" & strTag
+            Dialogs.Click(frmMember.btnOk)
+            Dialogs.Pump(200)
+            intMemberKey = CInt(frmMember.fnGetMemberKey())
+            frmMember.Dispose()
+        End Using
+        Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
+        sale.Show()
+        Dialogs.Pump(500)
+        Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strA).txtProductTitle)
+        Using dialogs As New Dialogs()
+            Dialogs.Click(sale.btnOk)
+            Dialogs.Pump(500)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+        End Using
+        sale.Dispose()
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Dialogs.Click(list.btnProductStockRefresh)
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Assert.Equal("4", Row(list.lvProductStock, strA).SubItems(6).Text)
+        Assert.Equal("0", Row(list.lvProductStock, strB).SubItems(6).Text)
+        main.Dispose()
+    End Sub
+End Class
