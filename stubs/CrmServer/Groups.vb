@@ -2,7 +2,8 @@
 ' GROUP BY). The rows that match the filters are grouped by the columns that name a key; each group
 ' answers one row. A column's source:
 '   count                 the rows of the group
-'   sum(Col), sum(Col)/N  the total of Col over the group (divided by N and rounded, e.g. thousands)
+'   sum(Col), sum(Col)/N  the total of Col over the group (divided by N and rounded, e.g. thousands);
+'                         ...@Source=value: over the group's rows whose Source is that value
 '   #value                that value
 '   anything else         a key: a stored or joined column, or a part of a date (day(Col),
 '                         month(Col), year(Col), hour(Col), weekday(Col))
@@ -46,8 +47,9 @@ Public Module Groups
         If strSource Is Nothing Then Return ""
         If strSource = "count" Then Return rows.Count.ToString(CultureInfo.InvariantCulture)
         If strSource.StartsWith("#") Then Return strSource.Substring(1)
-        Dim fn As Match = Regex.Match(strSource, "^sum\((\w+)\)(?:/(\d+))?$")
+        Dim fn As Match = Regex.Match(strSource, "^sum\((\w+)\)(?:/(\d+))?(?:@(.+)=(\w+))?$")
         If Not fn.Success Then Return Verbs.Value(rows(0), strSource)
+        If fn.Groups(3).Success Then rows = rows.Where(Function(r) Verbs.Value(r, fn.Groups(3).Value) = fn.Groups(4).Value).ToList()
         Dim decSum As Decimal = rows.Sum(Function(r) Verbs.ToNumber(Verbs.Value(r, fn.Groups(1).Value)))
         If fn.Groups(2).Success Then decSum = Math.Round(decSum / CDec(fn.Groups(2).Value))
         Return decSum.ToString(CultureInfo.InvariantCulture)
