@@ -204,11 +204,11 @@ Partial Public Class ucCounselList
         update_list()
     End Sub
 
-    Private Sub txtSearchKeyword_KeyEnter(sender As Object, e As EventArgs) Handles txtSearchKeyword.KeyEnter
+    Private Sub txtSearchKeyword_KeyEnter(sender As Object, e As EventArgs) Handles txtSearchKeyword.KeyEnter, txtSearchKeywordGallery.KeyEnter
         update_list()
     End Sub
 
-    Private Sub btnKeywordSearch_Click(sender As Object, e As EventArgs) Handles btnKeywordSearch.Click
+    Private Sub btnKeywordSearch_Click(sender As Object, e As EventArgs) Handles btnKeywordSearch.Click, btnKeywordSearchGallery.Click
         update_list()
     End Sub
 
