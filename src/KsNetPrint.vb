@@ -1156,12 +1156,12 @@ Public Class KsNetPrint
                     strComSpeed = myEncode.GetString(responseBuffer, 14, 6).Trim
                 End If
             End If
-            If strComPort.Length = 0 Then strComPort = "0"
-            If strComSpeed.Length = 0 Then strComSpeed = "0"
 
         Catch ex As Exception
             fnErrorReport("FUNC_KSNET:fnGetKsCatPort", ex)
         End Try
+        If strComPort.Length = 0 Then strComPort = "0"
+        If strComSpeed.Length = 0 Then strComSpeed = "0"
 
         Return strComPort & ":" & strComSpeed
 

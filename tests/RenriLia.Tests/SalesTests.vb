@@ -76,6 +76,17 @@ Public Class SalesTests
         Return intKey
     End Function
 
+    ''' <summary>The sale window as FUNC_MEMBER.fnMemberPaymentAdd opens it (shown, so the test can work it), all groups, searched for this test's products.</summary>
+    Private Function OpenSale(intMemberKey As Integer) As frmMemberPaymentAddNew
+        Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
+        sale.Show()
+        Dialogs.Pump(300)
+        sale.txtSearchKeyword.Text = strTag
+        Dialogs.Click(sale.pnlCategory.Controls.OfType(Of RiverButton)().Single(Function(b) CInt(b.Tag) = -1))
+        Dialogs.Pump(200)
+        Return sale
+    End Function
+
     Private Shared Function Tile(pnl As Control, strName As String) As ucProductItem
         Return pnl.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strName)
     End Function
@@ -85,13 +96,17 @@ Public Class SalesTests
         Return lv.Items.Cast(Of ListViewItem)().Select(Function(li) String.Join("|", li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
     End Function
 
-    Private Shared Sub Reload(list As ucPaymentList)
-        Dialogs.Click(list.btnPaymentRefresh)
+    Private Shared Sub WaitFor(worker As ComponentModel.BackgroundWorker)
         Dialogs.Pump(300)
-        While list.BackgroundWorker1.IsBusy
+        While worker.IsBusy
             Dialogs.Pump(100)
         End While
         Dialogs.Pump(200)
+    End Sub
+
+    Private Shared Sub Reload(list As ucPaymentList)
+        Dialogs.Click(list.btnPaymentRefresh)
+        WaitFor(list.BackgroundWorker1)
     End Sub
 
     <Fact>
@@ -105,11 +120,8 @@ Public Class SalesTests
             intMemberKey = AddMember("판매회원-" & strTag)
         End Using
 
-        ' The sale window as FUNC_MEMBER.fnMemberPaymentAdd opens it (shown, so the test can work it).
         Dim seen As New List(Of String)
-        Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
-        sale.Show()
-        Dialogs.Pump(500)
+        Dim sale As frmMemberPaymentAddNew = OpenSale(intMemberKey)
         Dialogs.Click(Tile(sale.pnlMenu, strA).txtProductTitle)
         Dialogs.Click(Tile(sale.pnlMenu, strB).txtProductTitle)
         Dialogs.Pump(200)
@@ -133,10 +145,12 @@ Public Class SalesTests
         End Using
 
         ' The member's history (the member window, sales tab).
+        Dim infoBefore As List(Of frmMemberInfo) = Application.OpenForms.OfType(Of frmMemberInfo)().ToList()
         FUNC_MEMBER.fnMemberPopup(Nothing, intMemberKey)
-        Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Last()
+        Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Except(infoBefore).Single()
+        WaitFor(info.UcMemberInfoDetail1.BackgroundWorker1)
         info.UcMemberInfoDetail1.TabControl1.SelectedTab = info.UcMemberInfoDetail1.tabMemberPayNew
-        Dialogs.Pump(1500)
+        WaitFor(info.UcMemberInfoDetail1.BackgroundWorker1)
         Dim history As List(Of String) = Rows(info.UcMemberInfoDetail1.lvPayNewProduct)
         Assert.Contains(history, Function(r) r.Contains(strA & "|") AndAlso r.Contains("|2,000|0|10,000|") AndAlso r.Contains("현금"))
         Assert.Contains(history, Function(r) r.Contains(strB & "|") AndAlso r.Contains("|0|0|5,000|") AndAlso r.Contains("현금"))
@@ -191,6 +205,41 @@ Public Class SalesTests
         Assert.Contains("매출|3|5,000", status)
         Assert.Contains("현금|3|5,000", status)
         host.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub CardSaleIsDeclinedWhenTheTerminalCannotBeReached()
+        Session.SignIn()
+        Dim strC As String = "카드C-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strC, 3000)
+            intMemberKey = AddMember("카드회원-" & strTag)
+        End Using
+        ' The shop uses a card terminal (as sign-in sets it for a KSNET shop); the terminal's module isn't there.
+        VARS_KSNET.VAR_KSNET_VALID_TF = True
+        Try
+            Dim sale As frmMemberPaymentAddNew = OpenSale(intMemberKey)
+            Dialogs.Click(Tile(sale.pnlMenu, strC).txtProductTitle)
+            Dim seen As New List(Of String)
+            WithDialog(Of frmMemberPaymentAddMethod)(seen,
+                Sub(f)
+                    Dialogs.Click(f.btnPayMethod2)
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(sale.btnOk))
+            Dialogs.Pump(300)
+            Assert.Contains(seen, Function(s) s.Contains("결제실패"))
+            Assert.Contains(seen, Function(s) s.Contains("판매 정보만 등록하시겠습니까"))
+            Assert.DoesNotContain(seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+                                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
+            Assert.Equal(0, dt.Rows.Count)
+            sale.Dispose()
+        Finally
+            VARS_KSNET.VAR_KSNET_VALID_TF = False
+        End Try
     End Sub
 
     <Fact>
