@@ -1,0 +1,21 @@
+#!/usr/bin/env bash
+# Builds everything, then runs the tests under Xvfb, each test class in a process of its own with
+# its own server stand-in and its own user folders: the program keeps its state in globals and in
+# the user's settings, as a desktop program does. Closes on the counts.
+set -uo pipefail
+cd "$(dirname "$0")/.."
+dotnet build RenriLia.sln || exit 1
+passed=0; failed=0
+for cls in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)\s*$/\1/p' tests/RenriLia.Tests/*.vb); do
+    home=$(mktemp -d)
+    out=$(XDG_DATA_HOME="$home/data" XDG_CONFIG_HOME="$home/config" xvfb-run -a dotnet test \
+          tests/RenriLia.Tests/RenriLia.Tests.vbproj --no-build --filter "FullyQualifiedName~RenriLia.Tests.$cls." 2>&1)
+    echo "$out" | grep -v ": warning "
+    p=$(echo "$out" | sed -n 's/.*Passed: *\([0-9]*\),.*/\1/p' | tail -n 1)
+    f=$(echo "$out" | sed -n 's/.*Failed: *\([0-9]*\),.*/\1/p' | tail -n 1)
+    [ -n "$p$f" ] || f=1
+    passed=$((passed + ${p:-0})); failed=$((failed + ${f:-0}))
+    rm -rf "$home"
+done
+echo "$passed passed, $failed failed"
+[ "$failed" -eq 0 ] && [ "$passed" -gt 0 ]
