@@ -18,12 +18,17 @@ Public Class ProductStaffTests
     ''' </summary>
     Private Shared Sub WithDialog(Of T As Form)(seen As List(Of String), fill As Action(Of T), act As Action)
         Dim blnDone As Boolean = False
+        Dim sw As New Stopwatch()
         Using tmr As New Timer With {.Interval = 20}
             AddHandler tmr.Tick, Sub()
                                      For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                          If Not (f.Modal AndAlso f.Visible) Then Continue For
-                                         If TypeOf f Is T AndAlso Not blnDone Then
+                                         If TypeOf f Is T AndAlso blnDone Then
+                                             ' A window its OK left open (refused) is closed, so the test fails instead of waiting.
+                                             If sw.ElapsedMilliseconds > 5000 Then seen.Add(GetType(T).Name & " stayed open") : f.DialogResult = DialogResult.Cancel
+                                         ElseIf TypeOf f Is T Then
                                              blnDone = True
+                                             sw.Restart()
                                              ' Filled after this tick, so the messages its OK shows are answered by later ticks.
                                              f.BeginInvoke(Sub() fill(DirectCast(f, T)))
                                          ElseIf Not TypeOf f Is T Then
@@ -166,5 +171,124 @@ Public Class ProductStaffTests
         Assert.Equal("4", Row(list.lvProductStock, strA).SubItems(6).Text)
         Assert.Equal("0", Row(list.lvProductStock, strB).SubItems(6).Text)
         main.Dispose()
+    End Sub
+
+    Private Shared Sub AddStaffFromList(list As ucStaffList, seen As List(Of String), strName As String)
+        WithDialog(Of frmStaffAdd)(seen,
+            Sub(f)
+                f.txtLoginName.Text = strName
+                f.chkUseTF.Checked = False
+                f.chkMobileTF.Checked = False
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnStaffAdd))
+    End Sub
+
+    Private Shared Sub WaitList(list As ucStaffList)
+        Dialogs.Pump(300)
+        While list.BackgroundWorkerList.IsBusy
+            Dialogs.Pump(100)
+        End While
+        Dialogs.Pump(300)
+    End Sub
+
+    <Fact>
+    Public Sub StaffAddedAttendanceAndHolidayAccepted()
+        Session.SignIn()
+        Dim strA As String = "김직원-" & strTag, strB As String = "이직원-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucStaffList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucStaffList)(main, main.btnStaff)
+        End Using
+        WaitList(list)
+
+        ' Two staff members (no sign-in of their own), seen in the staff list.
+        AddStaffFromList(list, seen, strA)
+        AddStaffFromList(list, seen, strB)
+        WaitList(list)
+        Assert.Contains(seen, Function(s) s.Contains("새로운 직원이 등록되었습니다"))
+        Dim names As List(Of String) = Rows(list.lvStaff)
+        Assert.Contains(names, Function(r) r.Contains(strA))
+        Assert.Contains(names, Function(r) r.Contains(strB))
+
+        ' An attendance for the first, recorded from the attendance tab, seen in its list.
+        list.TabControl1.SelectedTab = list.tabStaffAttend
+        Row(list.lvStaff, strA).Selected = True
+        Dialogs.Pump(500)
+        WithDialog(Of frmStaffAttendAdd)(seen,
+            Sub(f)
+                f.txtAttendResult.Text = "정상 출근-" & strTag
+                f.chkAsk1No.Checked = True
+                f.chkAsk2No.Checked = True
+                f.chkAsk3No.Checked = True
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnStaffAttend))
+        Dialogs.Pump(500)
+        Assert.Contains(Rows(list.lvStaffAttend), Function(r) r.Contains("정상 출근-" & strTag))
+
+        ' A holiday request (the window a staff member requests from), then accepted on the holiday tab.
+        Dim intLoginKey As Integer = CInt(RcCode.fnCtype(Row(list.lvStaff, strA).Tag).fnCode("LoginKey"))
+        Dim req As New frmStaffHolidayRequest(intLoginKey, 0)
+        Using dialogs As New Dialogs()
+            req.Show()
+            Dialogs.Pump(300)
+            req.chkHolidayDiv1.Checked = True
+            req.txtUseDays.Text = "1"
+            req.txtUseReason.Text = "가족 행사-" & strTag
+            Dialogs.Click(req.btnOk)
+            Dialogs.Pump(300)
+            Assert.Equal(DialogResult.OK, req.DialogResult)
+        End Using
+        req.Dispose()
+        list.TabControl1.SelectedTab = list.tabStaffHoliday
+        Dialogs.Pump(500)
+        Dim holiday As ListViewItem = Row(list.lvStaffHoliday, "가족 행사-" & strTag)
+        Assert.Contains(holiday.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "신청")
+        holiday.Selected = True
+        Dialogs.Pump(200)
+        Using New Dialogs()
+            Dialogs.Click(list.btnStaffHolidayAccept)
+            Dialogs.Pump(500)
+        End Using
+        holiday = Row(list.lvStaffHoliday, "가족 행사-" & strTag)
+        Assert.Contains(holiday.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "승인")
+
+        ' An accepted holiday can't be accepted again: the list's own message.
+        holiday.Selected = True
+        Dialogs.Pump(200)
+        Using dialogs As New Dialogs()
+            Dialogs.Click(list.btnStaffHolidayAccept)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("신청 상태에서만 승인을 할 수 있습니다"))
+        End Using
+        main.Dispose()
+    End Sub
+
+    ''' <summary>The staff window refuses a member with no name, and one who signs in with a short ID.</summary>
+    <Fact>
+    Public Sub StaffAddRefusesNoNameAndShortId()
+        Session.SignIn()
+        Dim frm As New frmStaffAdd()
+        Using dialogs As New Dialogs()
+            frm.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("이름을 입력하여 주세요"))
+            frm.txtLoginName.Text = "박직원-" & strTag
+            frm.chkUseTF.Checked = True
+            frm.txtLoginId.Text = "abc"
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("아이디는 6~14자로 입력하여 주세요"))
+        End Using
+        Assert.NotEqual(DialogResult.OK, frm.DialogResult)
+        Assert.True(frm.btnOk.Enabled)
+        frm.Dispose()
     End Sub
 End Class
