@@ -313,7 +313,7 @@ Partial Public Class frmKiosk
     ''' Every question needs either Yes or No selected before saving. Only the Yes states are sent
     ''' to the procedure.
     ''' </summary>
-    Private Sub btnSave_Click(sender As Object, e As EventArgs)
+    Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
         intMessage = 5
 
         If chkAsk1Yes.SetOnOff <> True And chkAsk1No.SetOnOff <> True Then
@@ -346,54 +346,54 @@ Partial Public Class frmKiosk
     ''' <summary>
     ''' Each Yes/No pair is kept mutually exclusive, so at most one answer per question is on.
     ''' </summary>
-    Private Sub chkAsk1Yes_Click(sender As Object, e As EventArgs)
+    Private Sub chkAsk1Yes_Click(sender As Object, e As EventArgs) Handles chkAsk1Yes.Click
         sbHideMessage()
         intMessage = 5
         chkAsk1Yes.SetOnOff = True
         chkAsk1No.SetOnOff = False
     End Sub
 
-    Private Sub chkAsk1No_Click(sender As Object, e As EventArgs)
+    Private Sub chkAsk1No_Click(sender As Object, e As EventArgs) Handles chkAsk1No.Click
         sbHideMessage()
         intMessage = 5
         chkAsk1Yes.SetOnOff = False
         chkAsk1No.SetOnOff = True
     End Sub
 
-    Private Sub chkAsk2Yes_Click(sender As Object, e As EventArgs)
+    Private Sub chkAsk2Yes_Click(sender As Object, e As EventArgs) Handles chkAsk2Yes.Click
         sbHideMessage()
         intMessage = 5
         chkAsk2Yes.SetOnOff = True
         chkAsk2No.SetOnOff = False
     End Sub
 
-    Private Sub chkAsk2No_Click(sender As Object, e As EventArgs)
+    Private Sub chkAsk2No_Click(sender As Object, e As EventArgs) Handles chkAsk2No.Click
         sbHideMessage()
         intMessage = 5
         chkAsk2Yes.SetOnOff = False
         chkAsk2No.SetOnOff = True
     End Sub
 
-    Private Sub chkAsk3Yes_Click(sender As Object, e As EventArgs)
+    Private Sub chkAsk3Yes_Click(sender As Object, e As EventArgs) Handles chkAsk3Yes.Click
         sbHideMessage()
         intMessage = 5
         chkAsk3Yes.SetOnOff = True
         chkAsk3No.SetOnOff = False
     End Sub
 
-    Private Sub chkAsk3No_Click(sender As Object, e As EventArgs)
+    Private Sub chkAsk3No_Click(sender As Object, e As EventArgs) Handles chkAsk3No.Click
         sbHideMessage()
         intMessage = 5
         chkAsk3Yes.SetOnOff = False
         chkAsk3No.SetOnOff = True
     End Sub
 
-    Private Sub btnToStart_Click(sender As Object, e As EventArgs)
+    Private Sub btnToStart_Click(sender As Object, e As EventArgs) Handles btnToStart.Click
         intMessage = 0
         initMemberInput()
     End Sub
 
-    Private Sub btnBackToInput_Click(sender As Object, e As EventArgs)
+    Private Sub btnBackToInput_Click(sender As Object, e As EventArgs) Handles btnBackToInput.Click
         intMessage = 0
         initMemberInput()
     End Sub

@@ -132,7 +132,7 @@ Partial Public Class frmKiosk
         Me.WindowState = FormWindowState.Maximized
     End Sub
 
-    Private Sub mnuKioskConfig_Click(sender As Object, e As EventArgs)
+    Private Sub mnuKioskConfig_Click(sender As Object, e As EventArgs) Handles mnuKioskConfig.Click
         Try
 
             Dim f As New frmConfigAttend("C")
@@ -155,7 +155,7 @@ Partial Public Class frmKiosk
         Me.Close()
     End Sub
 
-    Private Sub txtMessage_Click(sender As Object, e As EventArgs)
+    Private Sub txtMessage_Click(sender As Object, e As EventArgs) Handles txtMessage.Click
         Call sbHideMessage()
     End Sub
     Private Sub sbPlayMessage(ByVal strFile As String)

@@ -263,17 +263,25 @@ Public Module Verbs
             Return CStr(Choose(Array.IndexOf({"day", "month", "year", "hour", "weekday"}, part.Groups(1).Value) + 1, dtm.Day, dtm.Month, dtm.Year, dtm.Hour, CInt(dtm.DayOfWeek) + 1))
         End If
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
-        ' this row's (the stored procedures' join); "" where there is none. A number column adds up
-        ' over all the rows that match (a total, such as a member's points). A+B adds two sources.
+        ' this row's (the stored procedures' join); "" where there is none. A number column other
+        ' than a key adds up over all the rows that match (a total, such as a member's points). A+B adds two sources.
         If strCol.Contains("+") Then Return strCol.Split("+"c).Sum(Function(s) ToNumber(Value(row, s.Trim()))).ToString(CultureInfo.InvariantCulture)
-        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(\w+)(?:=(\w+))?\]$")
+        ' Keys A/B/...: the first whose value here isn't empty names the row; KeyThere$=KeyHere: the
+        ' key there ends with the value here (a number given in part, such as a phone's last digits).
+        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[([\w$=/]+)\]$")
         If join.Success Then
-            Dim strHere As String = Canon(Value(row, If(join.Groups(4).Success, join.Groups(4).Value, join.Groups(3).Value)))
-            If {"0", "-1", ""}.Contains(strHere) Then Return ""
-            Dim matches As List(Of DataRow) = Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Where(Function(r) Canon(Value(r, join.Groups(3).Value)) = strHere).ToList()
-            If matches.Count = 0 Then Return ""
-            If ColumnSpec.KindOf(join.Groups(2).Value) <> "n" Then Return Value(matches(0), join.Groups(2).Value)
-            Return matches.Sum(Function(r) ToNumber(Value(r, join.Groups(2).Value))).ToString(CultureInfo.InvariantCulture)
+            For Each strKeys As String In join.Groups(3).Value.Split("/"c)
+                Dim strThere As String = strKeys.Split("="c)(0).TrimEnd("$"c)
+                Dim blnEnds As Boolean = strKeys.Contains("$=")
+                Dim strHere As String = Canon(Value(row, strKeys.Split("="c).Last()))
+                If {"0", "-1", ""}.Contains(strHere) Then Continue For
+                If blnEnds Then strHere = Value(row, strKeys.Split("="c).Last()).Trim()
+                Dim matches As List(Of DataRow) = Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Where(Function(r) If(blnEnds, Value(r, strThere).Trim().EndsWith(strHere), Canon(Value(r, strThere)) = strHere)).ToList()
+                If matches.Count = 0 Then Return ""
+                If ColumnSpec.KindOf(join.Groups(2).Value) <> "n" OrElse join.Groups(2).Value.EndsWith("Key") Then Return Value(matches(0), join.Groups(2).Value)
+                Return matches.Sum(Function(r) ToNumber(Value(r, join.Groups(2).Value))).ToString(CultureInfo.InvariantCulture)
+            Next
+            Return ""
         End If
         Dim strValue As String = Store.Stored(row, strCol)
         If strValue IsNot Nothing Then Return strValue

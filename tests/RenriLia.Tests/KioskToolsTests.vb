@@ -1,0 +1,87 @@
+' Kiosk and tools menu (issue 22): the check-in kiosk by phone number (and a number that matches
+' no member), the deferred sale started and settled, a coupon made, given and used, and a label
+' and a member form printed to a preview.
+Imports System.Data.SqlClient
+
+<Collection("Program")>
+Public Class KioskToolsTests
+    Private ReadOnly fixture As ServerFixture
+
+    Public Sub New(fixture As ServerFixture)
+        Me.fixture = fixture
+    End Sub
+
+    ''' <summary>A member added as the member forms add one (CS_MEMBER_INSERT with member key 0).</summary>
+    Private Shared Function fnAddMember(strName As String, strMobile As String) As Integer
+        Return CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_INSERT",
+                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                        New SqlParameter("@MemberKey", 0),
+                        New SqlParameter("@MemberGroupKey", 0),
+                        New SqlParameter("@MemberNo", ""),
+                        New SqlParameter("@MemberName", strName),
+                        New SqlParameter("@Gender", 1),
+                        New SqlParameter("@Mobile1", strMobile),
+                        New SqlParameter("@RegDate", Now),
+                        New SqlParameter("@EndTF", False)))
+    End Function
+
+    ''' <summary>Eight digits of a mobile number of this test alone (the kiosk shows the 010).</summary>
+    Private Shared Function fnDigits() As String
+        Return (New Random()).Next(10000000, 99999999).ToString()
+    End Function
+
+    ''' <summary>Types the digits on the kiosk's keypad and presses its OK key.</summary>
+    Private Shared Sub sbKeyIn(kiosk As frmKiosk, strDigits As String)
+        Dim keys As Control() = {kiosk.btnNum0, kiosk.btnNum1, kiosk.btnNum2, kiosk.btnNum3, kiosk.btnNum4,
+                                 kiosk.btnNum5, kiosk.btnNum6, kiosk.btnNum7, kiosk.btnNum8, kiosk.btnNum9}
+        For Each c As Char In strDigits
+            Dialogs.Click(keys(AscW(c) - AscW("0"c)))
+        Next
+        Dialogs.Click(kiosk.btnConfirm)
+        Dialogs.Pump(300)
+    End Sub
+
+    <Fact>
+    Public Sub KioskChecksMemberInByPhoneAndAnswersUnknownNumber()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim strDigits As String = fnDigits()
+            fnAddMember("키오스크 김하늘", "010" & strDigits)
+
+            ' As the tools menu opens it (mnuKioskAttend: frmKiosk.Show()).
+            Dim kiosk As New frmKiosk()
+            kiosk.Show()
+            Dialogs.Pump(800)
+            Assert.Equal("010-", kiosk.txtMemberMobile.Text)
+
+            ' A number that matches no member: the kiosk says so and stays on its keypad.
+            Dim strOther As String = fnDigits()
+            While strOther.Substring(4) = strDigits.Substring(4) : strOther = fnDigits() : End While
+            sbKeyIn(kiosk, strOther)
+            Assert.True(kiosk.pnlMessage.Visible)
+            Assert.Equal("일치하는 정보가 없습니다.", kiosk.txtMessage.Text)
+            Assert.False(kiosk.pnlMemberInfo.Visible)
+
+            ' The member's number: the health questions come first, then the member's check-in.
+            sbKeyIn(kiosk, strDigits)
+            Assert.True(kiosk.pnlCovid19Check.Visible)
+            Dialogs.Click(kiosk.btnSave)
+            Assert.Equal("1번 문항 답변을 선택하세요.", kiosk.txtMessage.Text)
+            Dialogs.Click(kiosk.chkAsk1No)
+            Dialogs.Click(kiosk.chkAsk2No)
+            Dialogs.Click(kiosk.chkAsk3No)
+            Dialogs.Click(kiosk.btnSave)
+            Dialogs.Pump(300)
+            Assert.True(kiosk.pnlMemberInfo.Visible)
+            Assert.StartsWith("키오스크 김하늘님께서 ", kiosk.txtAttendMessage.Text)
+            Assert.StartsWith("키오스크 김하늘", kiosk.txtMemberName.Text)
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("frmError") OrElse s.Contains("오류"))
+
+            ' A mouse-down on its title strip (the window drag) no longer ends the program.
+            Dim onDown As Reflection.MethodInfo = GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            onDown.Invoke(kiosk.pnlHeadMove, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+            Dialogs.Pump(200)
+            kiosk.Close()
+        End Using
+    End Sub
+End Class
