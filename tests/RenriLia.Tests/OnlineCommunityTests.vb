@@ -209,4 +209,30 @@ Public Class OnlineCommunityTests
             Assert.Contains(ans.Seen, Function(s) s.Contains("메모 등록이 완료되었습니다"))
         End Using
     End Sub
+    <Fact>
+    Public Sub OnlineNoticeShowsInNoticeList()
+        Session.SignIn()
+        Dim strTitle As String = "OC" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 휴무 안내"
+        Using ans As New ReserveTests.Answers()
+            ans.Fill(GetType(frmOnlineNoticeAdd)) = Sub(f)
+                                                        Dim add As frmOnlineNoticeAdd = CType(f, frmOnlineNoticeAdd)
+                                                        add.txtNoticeTitle.Text = strTitle
+                                                        add.txtNoticeContents.Text = "이번 주 일요일은 쉽니다."
+                                                        Dialogs.Click(add.btnOk)
+                                                    End Sub
+            ' A new shop has no member-app setting: the screen says so and opens the setting (left
+            ' as it is here), then its notice tab takes a new notice.
+            Dim list As New ucOnlineList()
+            Dim host As Form = fnHost(list)
+            WaitWorker(list.BackgroundWorker1)
+            Assert.Contains(ans.Seen, Function(s) s.Contains("설정을 완료하여 주세요"))
+            list.TabControl1.SelectedTab = list.tabNotice
+            WaitWorker(list.BackgroundWorker1)
+            Dialogs.Click(list.btnNoticeAdd)
+            WaitWorker(list.BackgroundWorker1)
+            Assert.Contains(list.lvNotice.Items.Cast(Of ListViewItem)(), Function(it) it.SubItems(1).Text = strTitle)
+            Assert.Contains(ans.Seen, Function(s) s.Contains("공지사항 작성이 완료되었습니다"))
+            host.Dispose()
+        End Using
+    End Sub
 End Class
