@@ -84,4 +84,72 @@ Public Class KioskToolsTests
             kiosk.Close()
         End Using
     End Sub
+
+    ''' <summary>Answers the modal windows that open while it runs with the given handler.</summary>
+    Private Shared Sub sbAnswer(answer As Action(Of Form), action As Action)
+        Using timer As New Timer With {.Interval = 100}
+            AddHandler timer.Tick, Sub()
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If f.Modal AndAlso f.Visible Then timer.Stop() : answer(f) : timer.Start()
+                                       Next
+                                   End Sub
+            timer.Start()
+            action()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DeferredSaleIsStartedForMemberAndSettled()
+        Session.SignIn()
+        Dim strRoom As String = "후불룸 " & fnDigits()
+        Dim strMember As String = "후불고객 " & fnDigits()
+        fnAddMember(strMember, "010" & fnDigits())
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVEROOM_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlParameter("@ReserveRoomKey", 0), New SqlParameter("@ReserveRoomName", strRoom), New SqlParameter("@RoomPwd", ""))
+
+        ' As the tools menu opens it (mnuInstallSalePay: frmInstallSalePay.Show()).
+        Dim frm As New frmInstallSalePay()
+        frm.Show()
+        Dialogs.Pump(1500)
+        Dim sale As ucInstallSalePay = frm.UcInstallSalePay1
+        Dim room As ucRoomItem = sale.pnlSales.Controls.OfType(Of ucRoomItem)().Single(Function(r) r.strRoomName = strRoom)
+
+        ' Settling a room that isn't in use is refused.
+        Using dialogs As New Dialogs()
+            Dialogs.Click(room.txtRoomName)
+            Dialogs.Click(sale.btnPay)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("이용중인 방이 아닙니다."))
+        End Using
+
+        ' Start: the member search opens; the member is found by name and picked (no membership to
+        ' deduct: its offer to register one is declined).
+        Dim seen As New List(Of String)
+        sbAnswer(Sub(f)
+                     seen.Add(f.GetType().Name)
+                     Dim search As frmMemberSearch = TryCast(f, frmMemberSearch)
+                     If search Is Nothing Then f.DialogResult = DialogResult.No : Return
+                     search.txtKeyword.Text = strMember
+                     Dialogs.Click(search.btnSearch)
+                     search.lvMember.Items(0).Selected = True
+                     Dialogs.Click(search.btnOk)
+                 End Sub, Sub()
+                              Dialogs.Click(sale.btnStart)
+                              Dialogs.Pump(500)
+                          End Sub)
+        Assert.Contains("frmMemberSearch", seen)
+        Assert.True(room.isStart)
+        Assert.Equal(strMember, room.strMemberName)
+
+        ' Settle: nothing to charge, no sale entered; the room is free again and the settled use
+        ' is in the recent list with its member and room.
+        Using dialogs As New Dialogs()
+            Dialogs.Click(sale.btnPay)
+            Dialogs.Pump(1500)
+            Assert.False(room.isStart)
+            Dim item As ListViewItem = sale.lvPaymentInstallSale.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = strRoom))
+            Assert.Contains(item.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(s) s.Text = strMember)
+        End Using
+        frm.Close()
+    End Sub
 End Class
