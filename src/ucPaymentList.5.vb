@@ -158,6 +158,7 @@ Partial Public Class ucPaymentList
                         Select Case intU
                             '0: 일반결제, 1: 기간제, 2:쿠폰제, 3:사용량제, 4:대여상품
                             Case 0
+                                li.SubItems.Add("판매").ForeColor = Color.MediumSeaGreen
                             Case 1
                                 li.SubItems.Add("기간").ForeColor = Color.DodgerBlue
                             Case 2

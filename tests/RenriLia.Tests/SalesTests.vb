@@ -163,6 +163,7 @@ Public Class SalesTests
         host.Show()
         Dialogs.Pump(500)
         list.TabControl1.SelectedTab = list.tabPayment
+        WaitFor(list.BackgroundWorker1)
         list.txtPayKeyword.Text = strTag
         Reload(list)
         Dim lines As List(Of String) = Rows(list.lvPaymentPaymentList)
@@ -199,6 +200,7 @@ Public Class SalesTests
         Assert.Contains(seen, Function(s) s.Contains("환불 처리가 완료되었습니다"))
         Reload(list)
         lines = Rows(list.lvPaymentPaymentList)
+        Assert.Contains(lines, Function(r) r.Contains("|판매|" & strA & "||1|"))
         Assert.Contains(lines, Function(r) r.Contains("[반납] " & strB))
         Assert.Contains(lines, Function(r) r.Contains("|판매회원-" & strTag & "|") AndAlso r.Contains("|환불|" & strA & "|") AndAlso r.Contains("|-10,000|"))
         status = Rows(list.lvPaymentPaymentStatus)
