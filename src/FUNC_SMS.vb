@@ -132,8 +132,13 @@ Module FUNC_SMS
                 .Add("@FreeTF", SqlDbType.Bit).Value = FreeTF
             End With
 
-            cnMain.Open()
-            result = cmdMain.ExecuteScalar()
+            If DBCONN.ConnectionStringMain.Length = 0 Then
+                ' No SQL Server named (the service answered no server list): the service takes the call, as DBCONN's do.
+                result = DBREQ.fnGetServerReqScalar(cmdMain.CommandText, cmdMain.Parameters.Cast(Of SqlParameter)().ToArray())
+            Else
+                cnMain.Open()
+                result = cmdMain.ExecuteScalar()
+            End If
         Catch ex As Exception
             result = -4
             fnErrorReport("FUNC_SMS:fnSmsSend", ex)
@@ -190,8 +195,13 @@ Module FUNC_SMS
                 .Add("@ImageLink", SqlDbType.VarChar).Value = ImageLink
             End With
 
-            cnMain.Open()
-            result = cmdMain.ExecuteScalar()
+            If DBCONN.ConnectionStringMain.Length = 0 Then
+                ' No SQL Server named (the service answered no server list): the service takes the call, as DBCONN's do.
+                result = DBREQ.fnGetServerReqScalar(cmdMain.CommandText, cmdMain.Parameters.Cast(Of SqlParameter)().ToArray())
+            Else
+                cnMain.Open()
+                result = cmdMain.ExecuteScalar()
+            End If
         Catch ex As Exception
             result = -4
             fnErrorReport("FUNC_SMS:fnTalkSend", ex)

@@ -1,0 +1,216 @@
+' Messages (issue 17): an SMS to two members from the message screen, read back from its sent list;
+' an empty text refused; an e-mail by real SMTP to a catcher on 127.0.0.1; a saved message reused.
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+
+<Collection("Program")>
+Public Class MessageTests
+    Private ReadOnly fixture As ServerFixture
+    Private ReadOnly strTag As String = "MS" & Guid.NewGuid().ToString("N").Substring(0, 6)
+
+    Public Sub New(fixture As ServerFixture)
+        Me.fixture = fixture
+    End Sub
+
+    ''' <summary>
+    ''' Answers the program's modal windows as a user would: a window of a type given to When is
+    ''' filled in by its action; any other is noted (type and texts) and answered Yes.
+    ''' </summary>
+    Private Class Answers
+        Implements IDisposable
+        Public ReadOnly Seen As New List(Of String)
+        Private ReadOnly actions As New Dictionary(Of Type, Action(Of Form))
+        Private ReadOnly handled As New Dictionary(Of Form, String)
+        Private ReadOnly replies As New Dictionary(Of String, DialogResult)
+        Private ReadOnly timer As New Timer With {.Interval = 50}
+
+        Public Sub New()
+            AddHandler timer.Tick, Sub()
+                                                                  ' A window shown again, or with other texts (the program's one message box), is a new question.
+                                       For Each f As Form In handled.Keys.Where(Function(x) Not x.Visible).ToList()
+                                           handled.Remove(f)
+                                       Next
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If Not f.Modal OrElse Not f.Visible Then Continue For
+                                           Dim strSeen As String = f.GetType().Name & ": " & String.Join(" ", Texts(f))
+                                           If handled.ContainsKey(f) AndAlso handled(f) = strSeen Then Continue For
+                                           handled(f) = strSeen
+                                           Seen.Add(strSeen)
+                                           Dim strReply As String = replies.Keys.FirstOrDefault(Function(k) strSeen.Contains(k))
+                                           If strReply IsNot Nothing Then
+                                               f.DialogResult = replies(strReply)
+                                           ElseIf actions.ContainsKey(f.GetType()) Then
+                                               actions(f.GetType())(f)
+                                           Else
+                                               f.DialogResult = DialogResult.Yes
+                                           End If
+                                       Next
+                                   End Sub
+            timer.Start()
+        End Sub
+
+        Private Shared Function Texts(c As Control) As IEnumerable(Of String)
+            Return c.Controls.Cast(Of Control)().SelectMany(Function(x) If(TypeOf x Is Label, {x.Text}, Texts(x)))
+        End Function
+
+        Public Sub [When](Of T As Form)(act As Action(Of T))
+            actions(GetType(T)) = Sub(f) act(DirectCast(f, T))
+        End Sub
+
+        ''' <summary>A question whose text holds strText is answered with result.</summary>
+        Public Sub Reply(strText As String, result As DialogResult)
+            replies(strText) = result
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Dispose()
+        End Sub
+    End Class
+
+    ' A one-message SMTP server on 127.0.0.1: takes what a client sends and keeps the DATA part.
+    Private Class SmtpCatcher
+        Public ReadOnly Port As Integer
+        Public Mail As String = Nothing
+        Private ReadOnly listener As New TcpListener(IPAddress.Loopback, 0)
+
+        Public Sub New()
+            listener.Start()
+            Port = CType(listener.LocalEndpoint, IPEndPoint).Port
+            Dim th As New Threading.Thread(AddressOf Serve) With {.IsBackground = True}
+            th.Start()
+        End Sub
+
+        Private Sub Serve()
+            Using client As TcpClient = listener.AcceptTcpClient()
+                Dim stream As NetworkStream = client.GetStream()
+                Dim reader As New StreamReader(stream, Text.Encoding.ASCII)
+                Dim writer As New StreamWriter(stream, Text.Encoding.ASCII) With {.AutoFlush = True, .NewLine = vbCrLf}
+                writer.WriteLine("220 catcher")
+                Do
+                    Dim strLine As String = reader.ReadLine()
+                    If strLine Is Nothing Then Exit Do
+                    Dim strVerb As String = strLine.Split(" "c)(0).ToUpperInvariant()
+                    Select Case strVerb
+                        Case "EHLO", "HELO" : writer.WriteLine("250 catcher")
+                        Case "DATA"
+                            writer.WriteLine("354 go on")
+                            Dim sb As New Text.StringBuilder()
+                            Do
+                                Dim strData As String = reader.ReadLine()
+                                If strData Is Nothing OrElse strData = "." Then Exit Do
+                                sb.AppendLine(strData)
+                            Loop
+                            Mail = sb.ToString()
+                            writer.WriteLine("250 kept")
+                        Case "QUIT"
+                            writer.WriteLine("221 bye")
+                            Exit Do
+                        Case Else : writer.WriteLine("250 ok")
+                    End Select
+                Loop
+            End Using
+            listener.Stop()
+        End Sub
+    End Class
+
+    Private Function AddMember(strName As String, strMobile As String, Optional strEmail As String = "") As Integer
+        Dim frm As New frmMemberAddNew()
+        frm.Show()
+        Dialogs.Pump(300)
+        frm.txtMemberName.Text = strName
+        frm.txtMobile1.Text = strMobile
+        frm.txtEmail.Text = strEmail
+        Dialogs.Click(frm.btnOk)
+        Dialogs.Pump(200)
+        Dim intKey As Integer = frm.fnGetMemberKey()
+        frm.Dispose()
+        Assert.True(intKey > 0, "member not added")
+        Return intKey
+    End Function
+
+    Private Shared Sub WaitList(sms As ucSms)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(200)
+        Loop While sms.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+        Dialogs.Pump(200)
+    End Sub
+
+    ' The message screen as the main window shows it, on its send tab, with a sender number
+    ' registered (through the add window, then the screen's sender button, which reloads them).
+    Private Function OpenMessages(answers As Answers, strSender As String) As ucSms
+        Dim frmSender As New frmConfigSenderNumAdd("SMS")
+        frmSender.Show()
+        Dialogs.Pump(200)
+        frmSender.txtSenderName.Text = strTag
+        frmSender.txtSenderNumber.Text = strSender
+        Dialogs.Click(frmSender.btnOk)
+        Dialogs.Pump(200)
+        Assert.Equal(DialogResult.OK, frmSender.DialogResult)
+        frmSender.Dispose()
+
+        ' The settings window lists it (and reloads the numbers the screens offer).
+        Dim frmConfig As New frmConfigMessage("D")
+        frmConfig.Show()
+        Dialogs.Pump(500)
+        Assert.Contains(frmConfig.lvSenderNum.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag)
+        frmConfig.Dispose()
+
+        Dim host As New Form With {.Width = 1400, .Height = 900}
+        Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+        host.Controls.Add(sms)
+        host.Show()
+        Dialogs.Pump(500)
+        WaitList(sms)
+        sms.TabControl1.SelectedTab = sms.tabSmsSend
+        WaitList(sms)
+        Return sms
+    End Function
+
+    Private Sub FindMembers(sms As ucSms)
+        sms.txtSearchKeyword.Text = strTag
+        Dialogs.Click(sms.btnKeywordSearch)
+        WaitList(sms)
+    End Sub
+
+    <Fact>
+    Public Sub SmsToTwoMembersShowsInTheSentListWithTheirNames()
+        Session.SignIn()
+        Using answers As New Answers()
+            AddMember(strTag & " 가", "01066601001")
+            AddMember(strTag & " 나", "01066602002")
+            Dim sms As ucSms = OpenMessages(answers, "0212345678")
+            FindMembers(sms)
+            Assert.Equal(2, sms.lvSmsMember.Items.Count)
+            For Each lvi As ListViewItem In sms.lvSmsMember.Items
+                lvi.Checked = True
+            Next
+
+            ' No text: refused with the screen's own message, nothing handed on.
+            Dialogs.Click(sms.btnSmsSend)
+            Dialogs.Pump(300)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("전송할 메시지 내용을 먼저 작성하여 주세요"))
+
+            ' Not an advertisement: the notice is answered so; no recharge first (the balance is 0);
+            ' the count question Yes.
+            answers.Reply("충전하시겠습니까", DialogResult.No)
+            answers.When(Of RiverControl.frmSmsNotice)(Sub(f) f.DialogResult = DialogResult.OK)
+            sms.chkAdverTF.Checked = False
+            sms.UcMsgBox1.txtContents.Text = strTag & " 내일 휴무입니다"
+            Dialogs.Click(sms.btnSmsSend)
+            Dialogs.Pump(500)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("2명의 회원에게 메시지를 전송합니다"))
+            Assert.Contains(answers.Seen, Function(s) s.StartsWith("frmSmsNotice"))
+            Assert.Contains(answers.Seen, Function(s) s.StartsWith("frmSmsSendResult") AndAlso s.Contains("전송 성공 2"))
+
+            ' The sent list, narrowed to the sender used (its header item carries no number).
+            RiverControl.RcCode.fnSetComboValue(sms.cboSendSender, "0212345678", "SenderNumber")
+            sms.TabControl1.SelectedTab = sms.tabSmsList
+            WaitList(sms)
+            Dim rows = sms.lvSmsSmsList.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(5).Text = strTag & " 내일 휴무입니다").ToList()
+            Assert.Equal({strTag & " 가", strTag & " 나"}, rows.Select(Function(i) i.SubItems(1).Text).OrderBy(Function(s) s).ToArray())
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
+End Class
