@@ -213,4 +213,31 @@ Public Class MessageTests
             sms.ParentForm.Dispose()
         End Using
     End Sub
+    <Fact>
+    Public Sub SavedMessageIsReusedInTheMessageBox()
+        Session.SignIn()
+        Using answers As New Answers()
+            Dim sms As ucSms = OpenMessages(answers, "0312345678")
+            Dim strText As String = strTag & " 이번 주 예약 안내"
+            ' The add window refuses an empty message with its own words, then saves the one typed.
+            answers.When(Of frmConfigSavedMessageAdd)(Sub(f) f.BeginInvoke(Sub()
+                                                                               Dialogs.Click(f.btnOk)
+                                                                               f.txtContents.Text = strText
+                                                                               Dialogs.Click(f.btnOk)
+                                                                           End Sub))
+            ' In the list: add one, pick it, take it.
+            answers.When(Of frmSavedMessageList)(Sub(f) f.BeginInvoke(Sub()
+                                                                          Dialogs.Click(f.btnMessageAdd)
+                                                                          Dim li As ListViewItem = f.lvMessage.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.Text = strText)
+                                                                          If li IsNot Nothing Then li.Selected = True
+                                                                          Dialogs.Click(f.btnOk)
+                                                                      End Sub))
+            Dialogs.Click(sms.btnSavedMessage)
+            Dialogs.Pump(300)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("메시지를 입력하여 주세요"))
+            Assert.Contains(answers.Seen, Function(s) s.Contains("새 메시지가 등록되었습니다"))
+            Assert.Equal(strText, sms.UcMsgBox1.txtContents.Text)
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
 End Class
