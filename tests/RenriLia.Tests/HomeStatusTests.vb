@@ -1,5 +1,6 @@
-' Home screen and statistics (issue 19): the home screen lists the members registered today; the
-' sales statistics count and sum a product's sales over the period chosen, and chart them.
+' Home screen and statistics (issue 19): the home screen lists the members registered today and
+' leaves today's sales out of yesterday's income; the sales statistics count and sum a product's
+' sales over the period chosen, and chart them.
 Imports System.Windows.Forms.DataVisualization.Charting
 
 <Collection("Program")>
@@ -74,6 +75,7 @@ Public Class HomeStatusTests
         status.chkStatusB.Checked = True
         status.chkStatusC.Checked = True
         status.cboProductDaily.SelectedIndex = status.cboProductDaily.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = strProduct)
+        WaitFor(status.BackgroundWorker1)
         Dialogs.Click(status.btnSearchDaily)
         WaitFor(status.BackgroundWorker1)
         Dim result As New Dictionary(Of String, String)
@@ -87,9 +89,13 @@ Public Class HomeStatusTests
     Public Sub HomeListsTodaysNewMembers()
         Session.SignIn()
         Dim strName As String = "홈회원-" & strTag
+        Dim strProduct As String = "홈상품-" & strTag
+        Dim intMemberKey As Integer
         Using New Dialogs()
-            AddMember(strName)
+            AddProduct(strProduct, 7000)
+            intMemberKey = AddMember(strName)
         End Using
+        Sell(intMemberKey, strProduct)
         Dim home As New ucHome()
         Using dialogs As New Dialogs()
             Dim frm As Form = Host(home)
@@ -97,6 +103,8 @@ Public Class HomeStatusTests
             Dim names As List(Of String) = home.lvMemberNew.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
             Assert.Contains(strName, names)
             Assert.Equal("인원 " & names.Count & "명", home.txtMemberNewCount.Text)
+            ' Yesterday's income leaves out today's sale.
+            Assert.DoesNotContain(home.lvPayment.Items.Cast(Of ListViewItem)(), Function(i) i.Text.Contains(strProduct))
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
             frm.Dispose()
         End Using
