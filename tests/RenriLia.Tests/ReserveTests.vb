@@ -185,7 +185,13 @@ Public Class ReserveTests
                 WaitList(list)
                 ans.Fill.Remove(GetType(frmMemberReserveAdd))
                 Assert.Contains(ans.Seen, Function(s) s.Contains("예약 수정이 완료되었습니다"))
-                room = fnSubjects(list.dayRoom.Appointments)
+                ' The list reloads once the booking window has closed; wait for it as a user would.
+                Dim swMove As Stopwatch = Stopwatch.StartNew()
+                Do
+                    room = fnSubjects(list.dayRoom.Appointments)
+                    If room.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 16:00") OrElse swMove.ElapsedMilliseconds > 10000 Then Exit Do
+                    WaitList(list)
+                Loop
                 Assert.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 16:00", room)
                 Assert.DoesNotContain(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 10:00", room)
 
