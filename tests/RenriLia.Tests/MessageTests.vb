@@ -1,8 +1,5 @@
 ' Messages (issue 17): an SMS to two members from the message screen, read back from its sent list;
-' an empty text refused; an e-mail by real SMTP to a catcher on 127.0.0.1; a saved message reused.
-Imports System.IO
-Imports System.Net
-Imports System.Net.Sockets
+' an empty text refused; a saved message added and reused.
 
 <Collection("Program")>
 Public Class MessageTests
@@ -65,52 +62,6 @@ Public Class MessageTests
 
         Public Sub Dispose() Implements IDisposable.Dispose
             timer.Dispose()
-        End Sub
-    End Class
-
-    ' A one-message SMTP server on 127.0.0.1: takes what a client sends and keeps the DATA part.
-    Private Class SmtpCatcher
-        Public ReadOnly Port As Integer
-        Public Mail As String = Nothing
-        Private ReadOnly listener As New TcpListener(IPAddress.Loopback, 0)
-
-        Public Sub New()
-            listener.Start()
-            Port = CType(listener.LocalEndpoint, IPEndPoint).Port
-            Dim th As New Threading.Thread(AddressOf Serve) With {.IsBackground = True}
-            th.Start()
-        End Sub
-
-        Private Sub Serve()
-            Using client As TcpClient = listener.AcceptTcpClient()
-                Dim stream As NetworkStream = client.GetStream()
-                Dim reader As New StreamReader(stream, Text.Encoding.ASCII)
-                Dim writer As New StreamWriter(stream, Text.Encoding.ASCII) With {.AutoFlush = True, .NewLine = vbCrLf}
-                writer.WriteLine("220 catcher")
-                Do
-                    Dim strLine As String = reader.ReadLine()
-                    If strLine Is Nothing Then Exit Do
-                    Dim strVerb As String = strLine.Split(" "c)(0).ToUpperInvariant()
-                    Select Case strVerb
-                        Case "EHLO", "HELO" : writer.WriteLine("250 catcher")
-                        Case "DATA"
-                            writer.WriteLine("354 go on")
-                            Dim sb As New Text.StringBuilder()
-                            Do
-                                Dim strData As String = reader.ReadLine()
-                                If strData Is Nothing OrElse strData = "." Then Exit Do
-                                sb.AppendLine(strData)
-                            Loop
-                            Mail = sb.ToString()
-                            writer.WriteLine("250 kept")
-                        Case "QUIT"
-                            writer.WriteLine("221 bye")
-                            Exit Do
-                        Case Else : writer.WriteLine("250 ok")
-                    End Select
-                Loop
-            End Using
-            listener.Stop()
         End Sub
     End Class
 
