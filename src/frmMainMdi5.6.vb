@@ -294,64 +294,64 @@ Partial Public Class frmMainMdi5
                                     memberInfo = New ucMemberInfo
                                     ' Sent to back so the preloaded screen stays behind whatever
                                     ' is showing.
-                                    memberInfo.SendToBack()
                                     memberInfo.Dock = DockStyle.Fill
                                     AddHandler memberInfo.MemberPhoneCall, AddressOf sbMemberPhoneCall
                                     pnlMainContainer.Controls.Add(memberInfo)
+                                    memberInfo.SendToBack()
                                 End If
                             Case 4
                                 '회원관리
                                 If btnMemberList.Visible AndAlso memberList Is Nothing Then
                                     memberList = New ucMemberList
-                                    memberList.SendToBack()
                                     memberList.Dock = DockStyle.Fill
                                     AddHandler memberList.MemberPhoneCall, AddressOf sbMemberPhoneCall
                                     pnlMainContainer.Controls.Add(memberList)
+                                    memberList.SendToBack()
                                 End If
                             Case 6
                                 '예약관리
                                 If btnReserve.Visible AndAlso reserve Is Nothing Then
                                     reserve = New ucReserveList
-                                    reserve.SendToBack()
                                     reserve.Dock = DockStyle.Fill
                                     AddHandler reserve.MemberPhoneCall, AddressOf sbMemberPhoneCall
                                     pnlMainContainer.Controls.Add(reserve)
+                                    reserve.SendToBack()
                                 End If
                             Case 8
                                 '상담예약관리
                                 If btnCounsel.Visible AndAlso counsel Is Nothing Then
                                     counsel = New ucCounselList
-                                    counsel.SendToBack()
                                     counsel.Dock = DockStyle.Fill
                                     AddHandler counsel.MemberPhoneCall, AddressOf sbMemberPhoneCall
                                     pnlMainContainer.Controls.Add(counsel)
+                                    counsel.SendToBack()
                                 End If
                             Case 10
                                 '출석관리
                                 If btnAttend.Visible AndAlso attend Is Nothing Then
                                     attend = New ucAttendList
-                                    attend.SendToBack()
                                     attend.Dock = DockStyle.Fill
                                     AddHandler attend.MemberPhoneCall, AddressOf sbMemberPhoneCall
                                     pnlMainContainer.Controls.Add(attend)
+                                    attend.SendToBack()
                                 End If
                             Case 12
                                 '결제관리
                                 If btnPayment.Visible AndAlso payment Is Nothing Then
                                     payment = New ucPaymentList
-                                    payment.SendToBack()
                                     payment.Dock = DockStyle.Fill
                                     AddHandler payment.MemberPhoneCall, AddressOf sbMemberPhoneCall
                                     pnlMainContainer.Controls.Add(payment)
+                                    payment.SendToBack()
                                 End If
                             Case 14
                                 '문자관리
                                 If btnMessage.Visible AndAlso sms Is Nothing Then
                                     sms = New ucSms
-                                    sms.SendToBack()
                                     sms.Dock = DockStyle.Fill
                                     AddHandler sms.MemberPhoneCall, AddressOf sbMemberPhoneCall
                                     pnlMainContainer.Controls.Add(sms)
+                                    sms.SendToBack()
                                 End If
                             Case 16
                                 '커뮤니티
@@ -359,9 +359,9 @@ Partial Public Class frmMainMdi5
                                     ' This screen gets no MemberPhoneCall handler, unlike the
                                     ' others.
                                     community = New ucCommunityList("")
-                                    community.SendToBack()
                                     community.Dock = DockStyle.Fill
                                     pnlMainContainer.Controls.Add(community)
+                                    community.SendToBack()
                                 End If
                         End Select
                     Catch ex As Exception
