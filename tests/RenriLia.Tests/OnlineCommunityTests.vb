@@ -101,22 +101,30 @@ Public Class OnlineCommunityTests
         CType(all.First(Function(c) TypeOf c Is Button AndAlso (c.Text.Contains("Open") OrElse c.Text.Contains("Save"))), Button).PerformClick()
     End Sub
 
+    ' Picks the file in Mono's file dialog once it has been open for a tick (it lists its folder on
+    ' a thread of its own first). The dialog keeps one window for all its showings.
+    Private Shared dlgSeen As Form
+    Private Shared Sub sbPickOpenFile(strPath As String)
+        Dim dlg As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType() Is fileDialogForm AndAlso f.Visible)
+        If dlg IsNot Nothing AndAlso dlg Is dlgSeen Then
+            dlgSeen = Nothing
+            sbPickFile(dlg, strPath)
+        Else
+            dlgSeen = dlg
+        End If
+    End Sub
+
     <Fact>
     Public Sub BoardArticlesCommentAndGroupMemoShowInTheirLists()
         Session.SignIn()
         Dim strTag As String = "OC" & Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim strFile As String = Path.Combine(Path.GetTempPath(), strTag & "-견적서.txt")
+        Dim strFile As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), strTag)).FullName, "견적서.txt")
         Dim strPick As String = strFile
         Using ftp As New LocalFtp(), ans As New ReserveTests.Answers()
-            ans.Fill(fileDialogForm) = Sub(f)
-                                           ' Mono's dialog lists its folder on a thread of its own first.
-                                           Dim wait As New Timer With {.Interval = 1500}
-                                           AddHandler wait.Tick, Sub()
-                                                                     wait.Dispose()
-                                                                     sbPickFile(f, strPick)
-                                                                 End Sub
-                                           wait.Start()
-                                       End Sub
+            ans.Fill(fileDialogForm) = Sub(f) Return
+            Dim picker As New Timer With {.Interval = 1500}
+            AddHandler picker.Tick, Sub() sbPickOpenFile(strPick)
+            picker.Start()
             ' A board, through the board list's own Add dialog.
             Dim cat As New frmBoardCategoryAdd()
             cat.Show()
@@ -171,7 +179,7 @@ Public Class OnlineCommunityTests
                                                            comments.AddRange(detail.pnlCommentList.Controls.OfType(Of ucComment)().Select(Function(c) c.txtCommentContents.Text))
                                                            strPick = strSaved
                                                            Dialogs.Click(detail.txtDocFileName)
-                                                           Dialogs.Pump(2500)
+                                                           Dialogs.Pump(500)
                                                            detail.DialogResult = DialogResult.OK
                                                        End Sub
             Dialogs.Click(list.btnBoardDetail)
@@ -207,6 +215,7 @@ Public Class OnlineCommunityTests
             Assert.Equal(strTag & " 거래처", memoRow.SubItems(1).Text)
             host.Dispose()
             Assert.Contains(ans.Seen, Function(s) s.Contains("메모 등록이 완료되었습니다"))
+            picker.Dispose()
         End Using
     End Sub
     <Fact>
@@ -233,6 +242,102 @@ Public Class OnlineCommunityTests
             Assert.Contains(list.lvNotice.Items.Cast(Of ListViewItem)(), Function(it) it.SubItems(1).Text = strTitle)
             Assert.Contains(ans.Seen, Function(s) s.Contains("공지사항 작성이 완료되었습니다"))
             host.Dispose()
+        End Using
+    End Sub
+
+    ' Fills and clicks a window shown as its caller shows it (non-modal here); answers its result.
+    Private Shared Function fnOk(frm As frm00ShowDialog, fill As Action) As DialogResult
+        frm.Show()
+        Dialogs.Pump(300)
+        fill()
+        Dialogs.Click(frm.btnOk)
+        Dialogs.Pump(300)
+        Dim result As DialogResult = frm.DialogResult
+        frm.Dispose()
+        Return result
+    End Function
+
+    <Fact>
+    Public Sub WindowsRefuseWhatTheyLackWithTheirOwnMessage()
+        Session.SignIn()
+        Dim strTag As String = "OC" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using dialogs As New Dialogs()
+            Dim cat As New frmBoardCategoryAdd()
+            Assert.Equal(DialogResult.OK, fnOk(cat, Sub() cat.txtCategoryName.Text = strTag & " 공지판"))
+
+            ' An article needs a board, a title and a body, in that order.
+            Dim add As New frmBoardArticleAdd(0, Nothing)
+            Assert.NotEqual(DialogResult.OK, fnOk(add, Sub()
+                                                           add.txtBoardTitle.Text = strTag & " 제목"
+                                                           add.txtBoardContents.Text = "내용"
+                                                       End Sub))
+            add = New frmBoardArticleAdd(0, Nothing)
+            Assert.NotEqual(DialogResult.OK, fnOk(add, Sub()
+                                                           ReserveTests.SelectText(add.cboBoardCategory, strTag & " 공지판")
+                                                           add.txtBoardContents.Text = "내용"
+                                                       End Sub))
+            Dim memo As New frmPrivateMemoAdd()
+            Assert.NotEqual(DialogResult.OK, fnOk(memo, Sub() Return))
+            Dim notice As New frmOnlineNoticeAdd(0)
+            Assert.NotEqual(DialogResult.OK, fnOk(notice, Sub() notice.txtNoticeTitle.Text = strTag & " 공지"))
+            ' A push to an app member needs ten characters at least.
+            Dim push As New frmAppMemberPush()
+            Assert.NotEqual(DialogResult.OK, fnOk(push, Sub() push.txtPushMsg.Text = "내일 뵐게요"))
+            push = New frmAppMemberPush()
+            Assert.Equal(DialogResult.OK, fnOk(push, Sub() push.txtPushMsg.Text = "내일 오전 10시에 뵙겠습니다."))
+
+            Assert.Equal({"게시판을 선택하여 주세요.", "제목을 입력하여 주세요.", "메모 내용을 입력하여 주세요.", "내용을 입력하여 주세요.", "메시지 내용을 10자 이상으로 입력하여 주세요."},
+                         dialogs.Seen.Skip(1).Select(Function(s) s.Substring(s.IndexOf(":"c) + 2).Trim()))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AttachmentOverFiveMegabytesIsRefusedAndAFileGoneFromTheServerIsTold()
+        Session.SignIn()
+        Dim strTag As String = "OC" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim strDir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), strTag)).FullName
+        Dim strBig As String = Path.Combine(strDir, "큰파일.bin")
+        Dim strSmall As String = Path.Combine(strDir, "작은파일.txt")
+        File.WriteAllBytes(strBig, New Byte(5 * 1024 * 1024) {})
+        File.WriteAllText(strSmall, "첨부")
+        Dim strPick As String = strBig
+        Using ftp As New LocalFtp(), ans As New ReserveTests.Answers()
+            ans.Fill(fileDialogForm) = Sub(f) Return
+            Dim picker As New Timer With {.Interval = 1500}
+            AddHandler picker.Tick, Sub() sbPickOpenFile(strPick)
+            picker.Start()
+            Dim cat As New frmBoardCategoryAdd()
+            Assert.Equal(DialogResult.OK, fnOk(cat, Sub() cat.txtCategoryName.Text = strTag & " 자료실"))
+            Dim add As New frmBoardArticleAdd(0, Nothing)
+            Assert.Equal(DialogResult.OK, fnOk(add, Sub()
+                                                        ReserveTests.SelectText(add.cboBoardCategory, strTag & " 자료실")
+                                                        add.txtBoardTitle.Text = strTag & " 자료"
+                                                        add.txtBoardContents.Text = "첨부합니다"
+                                                        Dialogs.Click(add.btnFileOpen)
+                                                        Dialogs.Pump(500)
+                                                        ' Over 5MB: refused, nothing attached.
+                                                        Assert.Equal("", add.txtBoardImageFile.Text)
+                                                        strPick = strSmall
+                                                        Dialogs.Click(add.btnFileOpen)
+                                                        Dialogs.Pump(500)
+                                                    End Sub))
+            Assert.Contains(ans.Seen, Function(s) s.Contains("첨부 문서는 최대 5MB까지 등록할 수 있습니다."))
+
+            ' The uploaded file is gone from the server: the download says so.
+            Dim uploaded() As String = Directory.GetFiles(Path.Combine(ftp.Root, "ftp"), "b_*.txt.crm", SearchOption.AllDirectories)
+            Assert.Single(uploaded)
+            Dim intKey As Integer = CInt(Path.GetFileName(uploaded(0)).Split("_"c, "."c)(1))
+            File.Delete(uploaded(0))
+            strPick = Path.Combine(ftp.Root, "받은파일.txt")
+            Dim detail As New frmBoardArticleDetail(0, intKey)
+            detail.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(detail.txtDocFileName)
+            Dialogs.Pump(500)
+            detail.Dispose()
+            Assert.Contains(ans.Seen, Function(s) s.Contains("유효기간이 만료되어 서버에 파일이 존재하지 않습니다."))
+            Assert.False(File.Exists(strPick))
+            picker.Dispose()
         End Using
     End Sub
 End Class
