@@ -164,6 +164,7 @@ Public Class OnlineCommunityTests
             Assert.Contains(strTag & " 글2", titles)
             Dim item As ListViewItem = list.lvBoard.Items.Cast(Of ListViewItem)().First(Function(it) it.SubItems(1).Text = strTag & " 글2")
             Assert.Equal("@", item.SubItems(2).Text)
+            ReserveTests.TryShot("online-board")
             item.Selected = True
             Dialogs.Pump(200)
 
@@ -176,6 +177,7 @@ Public Class OnlineCommunityTests
                                                            detail.txtCommentText.Text = strTag & " 댓글"
                                                            Dialogs.Click(detail.btnCommentAdd)
                                                            Dialogs.Pump(300)
+                                                           ReserveTests.TryShot("online-detail")
                                                            comments.AddRange(detail.pnlCommentList.Controls.OfType(Of ucComment)().Select(Function(c) c.txtCommentContents.Text))
                                                            strPick = strSaved
                                                            Dialogs.Click(detail.txtDocFileName)
@@ -213,6 +215,7 @@ Public Class OnlineCommunityTests
             WaitWorker(list.BackgroundWorker1)
             Dim memoRow As ListViewItem = list.lvMemo.Items.Cast(Of ListViewItem)().Single(Function(it) it.SubItems(2).Text = strTag & " 납품일 확인")
             Assert.Equal(strTag & " 거래처", memoRow.SubItems(1).Text)
+            ReserveTests.TryShot("online-memo")
             host.Dispose()
             Assert.Contains(ans.Seen, Function(s) s.Contains("메모 등록이 완료되었습니다"))
             picker.Dispose()
@@ -229,18 +232,27 @@ Public Class OnlineCommunityTests
                                                         add.txtNoticeContents.Text = "이번 주 일요일은 쉽니다."
                                                         Dialogs.Click(add.btnOk)
                                                     End Sub
-            ' A new shop has no member-app setting: the screen says so and opens the setting (left
-            ' as it is here), then its notice tab takes a new notice.
+            ' A new shop has no member-app setting: the screen says so and opens the setting, where
+            ' the app is chosen and turned on; then its notice tab takes a new notice.
+            ans.Fill(GetType(frmOnlineMemberAppConfig)) = Sub(f)
+                                                              Dim cfg As frmOnlineMemberAppConfig = CType(f, frmOnlineMemberAppConfig)
+                                                              ReserveTests.SelectText(cfg.cboAppDivKey, "회원앱 1")
+                                                              cfg.chkAppUseTF.Checked = True
+                                                              Dialogs.Click(cfg.btnOk)
+                                                          End Sub
             Dim list As New ucOnlineList()
             Dim host As Form = fnHost(list)
             WaitWorker(list.BackgroundWorker1)
             Assert.Contains(ans.Seen, Function(s) s.Contains("설정을 완료하여 주세요"))
             list.TabControl1.SelectedTab = list.tabNotice
             WaitWorker(list.BackgroundWorker1)
+            Assert.True(list.btnNoticeAdd.Enabled)
             Dialogs.Click(list.btnNoticeAdd)
             WaitWorker(list.BackgroundWorker1)
             Assert.Contains(list.lvNotice.Items.Cast(Of ListViewItem)(), Function(it) it.SubItems(1).Text = strTitle)
+            ReserveTests.TryShot("online-notice")
             Assert.Contains(ans.Seen, Function(s) s.Contains("공지사항 작성이 완료되었습니다"))
+            Assert.Contains(ans.Seen, Function(s) s.Contains("회원앱 설정이 완료되었습니다"))
             host.Dispose()
         End Using
     End Sub
