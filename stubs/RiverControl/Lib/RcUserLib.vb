@@ -437,7 +437,7 @@ Namespace RiverControl
                     Continue For
                 End Try
                 For Each t As Type In arrTypes
-                    If t.FullName IsNot Nothing AndAlso t.FullName.StartsWith(strName, StringComparison.OrdinalIgnoreCase) Then Return asm.Location
+                    If t.FullName IsNot Nothing AndAlso (t.FullName.StartsWith(strName, StringComparison.OrdinalIgnoreCase) OrElse t.Name.StartsWith(strName, StringComparison.OrdinalIgnoreCase)) Then Return asm.Location
                 Next
             Next
             Return ""

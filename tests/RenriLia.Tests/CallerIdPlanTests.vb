@@ -1,0 +1,138 @@
+' Caller ID and the usage plan (issue 23): incoming calls raised on the KT and LG U+ device
+' stand-ins show the program's caller popup (the member's, or the unknown caller's) and are
+' stored in the call records.
+Imports System.Data.SqlClient
+Imports System.IO
+
+<Collection("Program")>
+Public Class CallerIdPlanTests
+    Private ReadOnly fixture As ServerFixture
+
+    Public Sub New(fixture As ServerFixture)
+        Me.fixture = fixture
+    End Sub
+
+    ''' <summary>A member added as the member forms add one (CS_MEMBER_INSERT with member key 0).</summary>
+    Private Shared Function fnAddMember(strName As String, strMobile As String) As Integer
+        Return CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_INSERT",
+                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                        New SqlParameter("@MemberKey", 0),
+                        New SqlParameter("@MemberGroupKey", 0),
+                        New SqlParameter("@MemberNo", ""),
+                        New SqlParameter("@MemberName", strName),
+                        New SqlParameter("@Gender", 1),
+                        New SqlParameter("@Mobile1", strMobile),
+                        New SqlParameter("@RegDate", Now),
+                        New SqlParameter("@EndTF", False)))
+    End Function
+
+    ' The error reports (FUNC_COMMON.fnErrorReport) that the RiverControl stand-in logs.
+    Private Shared ReadOnly strReportLog As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
+    Private Shared Function fnReportLength() As Long
+        Return If(File.Exists(strReportLog), New FileInfo(strReportLog).Length, 0)
+    End Function
+    Private Shared Function fnReportsSince(lngFrom As Long) As String
+        If Not File.Exists(strReportLog) Then Return ""
+        Using fs As New FileStream(strReportLog, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
+            fs.Seek(lngFrom, SeekOrigin.Begin)
+            Return New StreamReader(fs).ReadToEnd()
+        End Using
+    End Function
+
+    Private Shared Function fnMobile() As String
+        Return "010" & (New Random()).Next(10000000, 99999999).ToString()
+    End Function
+
+    ''' <summary>The caller popups shown so far, each as its member name text, by phone number shown.</summary>
+    Private Shared Function fnPopupName(strPhone As String) As String
+        Dim frm = Application.OpenForms.OfType(Of frmMemberAlertNew)().LastOrDefault(Function(f) f.txtPhoneNumber.Text.Replace("-", "") = strPhone)
+        Return If(frm Is Nothing, Nothing, frm.txtMemberName.Text)
+    End Function
+
+    ''' <summary>The call records stored for a number (CS_MEMBER_CALL_SELECT, as the message screen's call list reads them).</summary>
+    Private Shared Function fnCalls(strPhone As String) As List(Of DataRow)
+        Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_CALL_SELECT",
+                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                New SqlParameter("@CallKey", 0),
+                                New SqlParameter("@MemberKey", 0))
+        Return dt.Rows.Cast(Of DataRow)().Where(Function(r) r("PhoneNumber").ToString() = strPhone).ToList()
+    End Function
+
+    ''' <summary>Opens the main window with caller ID set to the carrier given (A: KT, B: LG U+), as the
+    ''' settings of a shop with the device leave it; the settings are put back by the caller.</summary>
+    Private Shared Function fnMainWithCid(strDiv As String) As frmMainMdi5
+        Dim cfg = Global.RenriLia.My.MySettings.Default
+        cfg.CONFIG_CID_USEDIV = strDiv
+        cfg.CONFIG_CID_ID = "cid-" & strDiv
+        cfg.CONFIG_CID_PW = "pw"
+        cfg.CONFIG_CID_ALERT_TF = True
+        Dim main As New frmMainMdi5()
+        main.Show()
+        Dialogs.Pump(2000)
+        Return main
+    End Function
+
+    Private Shared Sub sbResetCid()
+        Dim cfg = Global.RenriLia.My.MySettings.Default
+        cfg.CONFIG_CID_USEDIV = ""
+        cfg.CONFIG_CID_ID = ""
+        cfg.CONFIG_CID_PW = ""
+    End Sub
+
+    <Fact>
+    Public Sub KtIncomingCallsShowMemberAndUnknownPopupsAndAreStored()
+        Session.SignIn()
+        Dim strMember As String = fnMobile(), strUnknown As String = fnMobile()
+        Dim strName As String = "발신회원" & strMember.Substring(7)
+        Dim intMemberKey As Integer = fnAddMember(strName, strMember)
+        Dim lngReports As Long = fnReportLength()
+        Using dialogs As New Dialogs()
+            Dim main As frmMainMdi5 = fnMainWithCid("A")
+            Try
+                Dim kt = main.Controls.OfType(Of AxKTPCBizLib.AxKTPCBizX)().Single()
+                kt.RaiseEventCID(New AxKTPCBizLib._IKTPCBizXEvents_EventCIDEvent(strMember, "0212345678", "201", "", ""))
+                Dialogs.Pump(500)
+                kt.RaiseEventCID(New AxKTPCBizLib._IKTPCBizXEvents_EventCIDEvent(strUnknown, "0212345678", "201", "", ""))
+                Dialogs.Pump(500)
+
+                Assert.Equal(strName, fnPopupName(strMember))
+                Assert.Equal("(미등록 번호)", fnPopupName(strUnknown))
+                Assert.Equal(intMemberKey, CInt(fnCalls(strMember).Single()("MemberKey")))
+                Assert.Equal(0, CInt(fnCalls(strUnknown).Single()("MemberKey")))
+                Assert.True(CBool(fnCalls(strUnknown).Single()("ReceiveTF")))
+                Assert.DoesNotContain("FUNC_CID", fnReportsSince(lngReports))
+            Finally
+                sbResetCid()
+                For Each frm In Application.OpenForms.OfType(Of frmMemberAlertNew)().ToList()
+                    frm.Close()
+                Next
+                main.Dispose()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LgRingEventShowsMemberPopupAndIsStored()
+        Session.SignIn()
+        Dim strMember As String = fnMobile()
+        Dim strName As String = "엘지회원" & strMember.Substring(7)
+        fnAddMember(strName, strMember)
+        Using dialogs As New Dialogs()
+            Dim main As frmMainMdi5 = fnMainWithCid("B")
+            Try
+                Dim lg = main.Controls.OfType(Of AxLGUBASEOPENAPILib.AxLGUBaseOpenApi)().Single()
+                lg.RaiseSendRingEvent(New AxLGUBASEOPENAPILib._DLGUBaseOpenApiEvents_SendRingEventEvent("RINGEVENT|ISDIAL:0|INEXTEN:07012345678|CALLERID:" & strMember))
+                Dialogs.Pump(500)
+
+                Assert.Equal(strName, fnPopupName(strMember))
+                Assert.Equal("07012345678", fnCalls(strMember).Single()("RcvTelNumber").ToString())
+            Finally
+                sbResetCid()
+                For Each frm In Application.OpenForms.OfType(Of frmMemberAlertNew)().ToList()
+                    frm.Close()
+                Next
+                main.Dispose()
+            End Try
+        End Using
+    End Sub
+End Class
