@@ -135,4 +135,63 @@ Public Class CallerIdPlanTests
             End Try
         End Using
     End Sub
+
+    ''' <summary>Answers the payment windows as a user extending the period fills them (three
+    ''' months, the payer's details as given, card), noting every modal window and closing the
+    ''' others (messages) with OK.</summary>
+    Private Shared Function fnPayDriver(seen As List(Of String)) As Timer
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If Not (f.Modal AndAlso f.Visible) OrElse f.Tag Is "done" Then Continue For
+                                       f.Tag = "done"
+                                       seen.Add(f.GetType().Name & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                                       Select Case True
+                                           Case TypeOf f Is frmUserUsePlanPay
+                                               Dim frm = DirectCast(f, frmUserUsePlanPay)
+                                               frm.cboPayMonth.SelectedIndex = 2
+                                               Dialogs.Click(frm.btnOk)
+                                           Case TypeOf f Is frmSmsPayStep2
+                                               Dim frm = DirectCast(f, frmSmsPayStep2)
+                                               frm.txtUserMobile.Text = "01012340000"
+                                               Dialogs.Click(frm.btnOk)
+                                           Case TypeOf f Is frmSmsPayStep3
+                                               Dim frm = DirectCast(f, frmSmsPayStep3)
+                                               Dialogs.Click(frm.btnPayMethod1)
+                                               Dialogs.Click(frm.btnOk)
+                                           Case Else
+                                               f.DialogResult = DialogResult.OK
+                                       End Select
+                                   Next
+                               End Sub
+        timer.Start()
+        Return timer
+    End Function
+
+    <Fact>
+    Public Sub UsagePeriodExtensionEndsNotPaid()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1500)
+        End Using
+        Try
+            Using driver As Timer = fnPayDriver(seen)
+                main.mnuUsePlanPay.PerformClick()
+            End Using
+            ' The request is recorded on the server: three months' extension by card, not paid.
+            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_PAY_SELECT",
+                                    New SqlParameter("@ProjectKey", 15),
+                                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            Dim pay As DataRow = dt.Rows.Cast(Of DataRow)().Last()
+            Assert.Equal("limitdate", pay("PayDiv").ToString())
+            Assert.False(CBool(pay("PayTF")))
+            Assert.Contains(seen, Function(s) s.StartsWith("frmSmsPayResult"))
+            Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
 End Class
