@@ -136,32 +136,22 @@ Public Class CallerIdPlanTests
         End Using
     End Sub
 
-    ''' <summary>Answers the payment windows as a user extending the period fills them (three
-    ''' months, the payer's details as given, card), noting every modal window and closing the
-    ''' others (messages) with OK.</summary>
-    Private Shared Function fnPayDriver(seen As List(Of String)) As Timer
+    ''' <summary>Answers the program's modal windows as a user fills them: each window of a type in
+    ''' fills is filled (once) by its action, every other is noted in seen and closed with OK.</summary>
+    Private Shared Function fnDriver(seen As List(Of String), fills As Dictionary(Of Type, Action(Of Form))) As Timer
+        Dim done As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If Not (f.Modal AndAlso f.Visible) OrElse f.Tag Is "done" Then Continue For
-                                       f.Tag = "done"
+                                       If Not (f.Modal AndAlso f.Visible) OrElse done.Contains(f) Then Continue For
+                                       done.Add(f)
                                        seen.Add(f.GetType().Name & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
-                                       Select Case True
-                                           Case TypeOf f Is frmUserUsePlanPay
-                                               Dim frm = DirectCast(f, frmUserUsePlanPay)
-                                               frm.cboPayMonth.SelectedIndex = 2
-                                               Dialogs.Click(frm.btnOk)
-                                           Case TypeOf f Is frmSmsPayStep2
-                                               Dim frm = DirectCast(f, frmSmsPayStep2)
-                                               frm.txtUserMobile.Text = "01012340000"
-                                               Dialogs.Click(frm.btnOk)
-                                           Case TypeOf f Is frmSmsPayStep3
-                                               Dim frm = DirectCast(f, frmSmsPayStep3)
-                                               Dialogs.Click(frm.btnPayMethod1)
-                                               Dialogs.Click(frm.btnOk)
-                                           Case Else
-                                               f.DialogResult = DialogResult.OK
-                                       End Select
+                                       If fills.ContainsKey(f.GetType()) Then
+                                           Dim dlg As Form = f
+                                           dlg.BeginInvoke(Sub() fills(dlg.GetType())(dlg))
+                                       Else
+                                           f.DialogResult = DialogResult.OK
+                                       End If
                                    Next
                                End Sub
         timer.Start()
@@ -178,7 +168,21 @@ Public Class CallerIdPlanTests
             Dialogs.Pump(1500)
         End Using
         Try
-            Using driver As Timer = fnPayDriver(seen)
+            ' Three months, the payer's details as given with a mobile number, by card.
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmUserUsePlanPay), Sub(f)
+                                                  DirectCast(f, frmUserUsePlanPay).cboPayMonth.SelectedIndex = 2
+                                                  Dialogs.Click(DirectCast(f, frmUserUsePlanPay).btnOk)
+                                              End Sub},
+                {GetType(frmSmsPayStep2), Sub(f)
+                                              DirectCast(f, frmSmsPayStep2).txtUserMobile.Text = "01012340000"
+                                              Dialogs.Click(DirectCast(f, frmSmsPayStep2).btnOk)
+                                          End Sub},
+                {GetType(frmSmsPayStep3), Sub(f)
+                                              Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnPayMethod1)
+                                              Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnOk)
+                                          End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
                 main.mnuUsePlanPay.PerformClick()
             End Using
             ' The request is recorded on the server: three months' extension by card, not paid.
@@ -190,6 +194,48 @@ Public Class CallerIdPlanTests
             Assert.False(CBool(pay("PayTF")))
             Assert.Contains(seen, Function(s) s.StartsWith("frmSmsPayResult"))
             Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NonMemberSaleFromTheNonMemberMenu()
+        Session.SignIn()
+        Dim strProduct As String = "비회원상품-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim main As New frmMainMdi5()
+        Using New Dialogs()
+            Dim frm As New frmProductAdd(0)
+            frm.Show()
+            Dialogs.Pump(200)
+            frm.txtProductName.Text = strProduct
+            frm.txtProductPrice.SetMoneyValue = 7000
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+            main.Show()
+            Dialogs.Pump(1500)
+        End Using
+        Dim seen As New List(Of String)
+        Try
+            ' The sale window: this test's product searched for in all groups, put in the cart and
+            ' paid in cash (the method window's default).
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmMemberPaymentAddNew), Sub(f)
+                                                      Dim sale = DirectCast(f, frmMemberPaymentAddNew)
+                                                      sale.txtSearchKeyword.Text = strProduct
+                                                      Dialogs.Click(sale.pnlCategory.Controls.OfType(Of RiverControl.RiverButton)().Single(Function(b) CInt(b.Tag) = -1))
+                                                      Dialogs.Pump(300)
+                                                      Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strProduct).txtProductTitle)
+                                                      Dialogs.Pump(200)
+                                                      seen.Add("price " & sale.txtPayPrice.Text)
+                                                      Dialogs.Click(sale.btnOk)
+                                                  End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                main.mnuNonPaymentAdd.PerformClick()
+            End Using
+            Assert.Contains("price 7,000", seen)
+            Assert.Contains(seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
         Finally
             main.Dispose()
         End Try
