@@ -236,6 +236,19 @@ Public Class CallerIdPlanTests
             End Using
             Assert.Contains("price 7,000", seen)
             Assert.Contains(seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+
+            ' The non-member sales list (its menu) holds the sale.
+            Dim rows As New List(Of String)
+            fills = New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmNonMemberPaymentList), Sub(f)
+                                                       Dialogs.Pump(500)
+                                                       rows.AddRange(DirectCast(f, frmNonMemberPaymentList).lvNonMemberPaymentList.Items.Cast(Of ListViewItem)().Select(Function(li) String.Join("|", li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text))))
+                                                       f.Close()
+                                                   End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                main.mnuNonMemberPayment.PerformClick()
+            End Using
+            Assert.Contains(rows, Function(r) r.Contains(strProduct) AndAlso r.Contains("7,000"))
         Finally
             main.Dispose()
         End Try
