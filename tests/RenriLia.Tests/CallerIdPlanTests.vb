@@ -217,6 +217,9 @@ Public Class CallerIdPlanTests
             Dialogs.Pump(1500)
         End Using
         Dim seen As New List(Of String)
+        ' The account's choice of sale window (set at sign-in): the newer one.
+        Dim intPayUi As Integer = VARS.VARS_PAY_UI_TYPE
+        VARS.VARS_PAY_UI_TYPE = 1
         Try
             ' The sale window: this test's product searched for in all groups, put in the cart and
             ' paid in cash (the method window's default).
@@ -250,6 +253,7 @@ Public Class CallerIdPlanTests
             End Using
             Assert.Contains(rows, Function(r) r.Contains(strProduct) AndAlso r.Contains("7,000"))
         Finally
+            VARS.VARS_PAY_UI_TYPE = intPayUi
             main.Dispose()
         End Try
     End Sub
