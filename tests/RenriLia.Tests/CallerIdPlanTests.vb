@@ -1,6 +1,8 @@
 ' Caller ID and the usage plan (issue 23): incoming calls raised on the KT and LG U+ device
 ' stand-ins show the program's caller popup (the member's, or the unknown caller's) and are
-' stored in the call records.
+' stored in the call records; extending the usage period ends not paid (the billing stand-in
+' answers unpaid) and the period window refuses no period; a non-member sale from the non-member
+' menu shows in the non-member sales list.
 Imports System.Data.SqlClient
 Imports System.IO
 
@@ -256,5 +258,20 @@ Public Class CallerIdPlanTests
             VARS.VARS_PAY_UI_TYPE = intPayUi
             main.Dispose()
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub UsagePeriodWindowRefusesNoPeriod()
+        Session.SignIn()
+        Dim frm As New frmUserUsePlanPay()
+        Using dialogs As New Dialogs()
+            frm.Show()
+            Dialogs.Pump(200)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("이용 기간을 선택해 주세요."))
+            Assert.NotEqual(DialogResult.OK, frm.DialogResult)
+        End Using
+        frm.Dispose()
     End Sub
 End Class
