@@ -100,6 +100,7 @@ Public Class CallerIdPlanTests
                 Assert.Equal(strName, fnPopupName(strMember))
                 Assert.Equal("(미등록 번호)", fnPopupName(strUnknown))
                 Assert.Equal(intMemberKey, CInt(fnCalls(strMember).Single()("MemberKey")))
+                Assert.Equal(strName, fnCalls(strMember).Single()("MemberName").ToString())
                 Assert.Equal(0, CInt(fnCalls(strUnknown).Single()("MemberKey")))
                 Assert.True(CBool(fnCalls(strUnknown).Single()("ReceiveTF")))
                 Assert.DoesNotContain("FUNC_CID", fnReportsSince(lngReports))
