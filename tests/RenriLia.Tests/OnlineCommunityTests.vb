@@ -220,6 +220,7 @@ Public Class OnlineCommunityTests
             Assert.Contains(ans.Seen, Function(s) s.Contains("메모 등록이 완료되었습니다"))
             picker.Dispose()
         End Using
+        Directory.Delete(Path.GetDirectoryName(strFile), True)
     End Sub
     <Fact>
     Public Sub OnlineNoticeShowsInNoticeList()
@@ -351,5 +352,6 @@ Public Class OnlineCommunityTests
             Assert.False(File.Exists(strPick))
             picker.Dispose()
         End Using
+        Directory.Delete(strDir, True)
     End Sub
 End Class
