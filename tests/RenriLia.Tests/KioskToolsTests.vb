@@ -87,10 +87,11 @@ Public Class KioskToolsTests
 
     ''' <summary>Answers the modal windows that open while it runs with the given handler.</summary>
     Private Shared Sub sbAnswer(answer As Action(Of Form), action As Action)
+        Dim answered As New HashSet(Of Form)
         Using timer As New Timer With {.Interval = 100}
             AddHandler timer.Tick, Sub()
                                        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                           If f.Modal AndAlso f.Visible Then timer.Stop() : answer(f) : timer.Start()
+                                           If f.Modal AndAlso f.Visible AndAlso answered.Add(f) Then answer(f)
                                        Next
                                    End Sub
             timer.Start()
