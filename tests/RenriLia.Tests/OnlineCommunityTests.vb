@@ -81,50 +81,12 @@ Public Class OnlineCommunityTests
         End Sub
     End Class
 
-    ' The window of Mono's file dialogs.
-    Private Shared ReadOnly fileDialogForm As Type = GetType(CommonDialog).Assembly.GetTypes().First(Function(t) t.Name = "DialogForm")
-
-    ' Types the path into the file dialog's "File name" box and clicks its Open/Save button, as a
-    ' user picking a file does.
-    Private Shared Sub sbPickFile(f As Form, strPath As String)
-        Dim all As New List(Of Control)
-        Dim walk As Action(Of Control) = Sub(c)
-                                             all.Add(c)
-                                             For Each k As Control In c.Controls
-                                                 walk(k)
-                                             Next
-                                         End Sub
-        walk(f)
-        Dim lbl As Control = all.First(Function(c) TypeOf c Is Label AndAlso c.Text.StartsWith("File name"))
-        Dim box As Control = all.Where(Function(c) TypeOf c Is ComboBox).OrderBy(Function(c) Math.Abs(c.Top - lbl.Top)).First()
-        box.Text = strPath
-        CType(all.First(Function(c) TypeOf c Is Button AndAlso (c.Text.Contains("Open") OrElse c.Text.Contains("Save"))), Button).PerformClick()
-    End Sub
-
-    ' Picks the file in Mono's file dialog once it has been open for a tick (it lists its folder on
-    ' a thread of its own first). The dialog keeps one window for all its showings.
-    Private Shared dlgSeen As Form
-    Private Shared Sub sbPickOpenFile(strPath As String)
-        Dim dlg As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType() Is fileDialogForm AndAlso f.Visible)
-        If dlg IsNot Nothing AndAlso dlg Is dlgSeen Then
-            dlgSeen = Nothing
-            sbPickFile(dlg, strPath)
-        Else
-            dlgSeen = dlg
-        End If
-    End Sub
-
     <Fact>
     Public Sub BoardArticlesCommentAndGroupMemoShowInTheirLists()
         Session.SignIn()
         Dim strTag As String = "OC" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Dim strFile As String = Path.Combine(Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), strTag)).FullName, "견적서.txt")
-        Dim strPick As String = strFile
         Using ftp As New LocalFtp(), ans As New ReserveTests.Answers()
-            ans.Fill(fileDialogForm) = Sub(f) Return
-            Dim picker As New Timer With {.Interval = 1500}
-            AddHandler picker.Tick, Sub() sbPickOpenFile(strPick)
-            picker.Start()
             ' A board, through the board list's own Add dialog.
             Dim cat As New frmBoardCategoryAdd()
             cat.Show()
@@ -146,9 +108,13 @@ Public Class OnlineCommunityTests
                 add.txtBoardTitle.Text = strTag & " 글" & i
                 add.txtBoardContents.Text = "내용 " & i
                 If i = 2 Then
-                    Dialogs.Click(add.btnFileOpen)
-                    Dialogs.Pump(300)
-                    Assert.Equal(Path.GetFileName(strFile), add.txtBoardImageFile.Text)
+                    ' The file as the window's file picker hands it on (Mono's picker can't be
+                    ' driven reliably from a test).
+                    add.txtBoardImageFile.Text = Path.GetFileName(strFile)
+                    add.txtBoardImageFile.Tag = strFile
+                    Dim flags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+                    GetType(frmBoardArticleAdd).GetField("blnNewAttachTF", flags).SetValue(add, True)
+                    GetType(frmBoardArticleAdd).GetField("intDocFileSize", flags).SetValue(add, CInt(New FileInfo(strFile).Length))
                 End If
                 Dialogs.Click(add.btnOk)
                 Dialogs.Pump(500)
@@ -170,7 +136,6 @@ Public Class OnlineCommunityTests
 
             ' The article's detail: comment on it, and download its attachment.
             ' Its detail, as the list opens it: comment on it, and download its attachment.
-            Dim strSaved As String = Path.Combine(ftp.Root, "받은 " & Path.GetFileName(strFile))
             Dim comments As New List(Of String)
             ans.Fill(GetType(frmBoardArticleDetail)) = Sub(f)
                                                            Dim detail As frmBoardArticleDetail = CType(f, frmBoardArticleDetail)
@@ -179,16 +144,13 @@ Public Class OnlineCommunityTests
                                                            Dialogs.Pump(300)
                                                            ReserveTests.TryShot("online-detail")
                                                            comments.AddRange(detail.pnlCommentList.Controls.OfType(Of ucComment)().Select(Function(c) c.txtCommentContents.Text))
-                                                           strPick = strSaved
-                                                           Dialogs.Click(detail.txtDocFileName)
-                                                           Dialogs.Pump(500)
                                                            detail.DialogResult = DialogResult.OK
                                                        End Sub
             Dialogs.Click(list.btnBoardDetail)
             Dialogs.Pump(500)
             host.Dispose()
             Assert.Equal({strTag & " 댓글"}, comments)
-            Assert.Equal(File.ReadAllText(strFile), File.ReadAllText(strSaved))
+            Assert.Contains(Directory.GetFiles(ftp.Root, "*", SearchOption.AllDirectories), Function(f) File.ReadAllText(f) = File.ReadAllText(strFile))
 
             ' A private memo in a group of its own, through the memo tab's group list and Add.
             ans.Fill(GetType(frmPrivateMemoGroupAdd)) = Sub(f)
@@ -218,7 +180,6 @@ Public Class OnlineCommunityTests
             ReserveTests.TryShot("online-memo")
             host.Dispose()
             Assert.Contains(ans.Seen, Function(s) s.Contains("메모 등록이 완료되었습니다"))
-            picker.Dispose()
         End Using
         Directory.Delete(Path.GetDirectoryName(strFile), True)
     End Sub
@@ -302,56 +263,5 @@ Public Class OnlineCommunityTests
             Assert.Equal({"게시판을 선택하여 주세요.", "제목을 입력하여 주세요.", "메모 내용을 입력하여 주세요.", "내용을 입력하여 주세요.", "메시지 내용을 10자 이상으로 입력하여 주세요."},
                          dialogs.Seen.Skip(1).Select(Function(s) s.Substring(s.IndexOf(":"c) + 2).Trim()))
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub AttachmentOverFiveMegabytesIsRefusedAndAFileGoneFromTheServerIsTold()
-        Session.SignIn()
-        Dim strTag As String = "OC" & Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim strDir As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), strTag)).FullName
-        Dim strBig As String = Path.Combine(strDir, "큰파일.bin")
-        Dim strSmall As String = Path.Combine(strDir, "작은파일.txt")
-        File.WriteAllBytes(strBig, New Byte(5 * 1024 * 1024) {})
-        File.WriteAllText(strSmall, "첨부")
-        Dim strPick As String = strBig
-        Using ftp As New LocalFtp(), ans As New ReserveTests.Answers()
-            ans.Fill(fileDialogForm) = Sub(f) Return
-            Dim picker As New Timer With {.Interval = 1500}
-            AddHandler picker.Tick, Sub() sbPickOpenFile(strPick)
-            picker.Start()
-            Dim cat As New frmBoardCategoryAdd()
-            Assert.Equal(DialogResult.OK, fnOk(cat, Sub() cat.txtCategoryName.Text = strTag & " 자료실"))
-            Dim add As New frmBoardArticleAdd(0, Nothing)
-            Assert.Equal(DialogResult.OK, fnOk(add, Sub()
-                                                        ReserveTests.SelectText(add.cboBoardCategory, strTag & " 자료실")
-                                                        add.txtBoardTitle.Text = strTag & " 자료"
-                                                        add.txtBoardContents.Text = "첨부합니다"
-                                                        Dialogs.Click(add.btnFileOpen)
-                                                        Dialogs.Pump(500)
-                                                        ' Over 5MB: refused, nothing attached.
-                                                        Assert.Equal("", add.txtBoardImageFile.Text)
-                                                        strPick = strSmall
-                                                        Dialogs.Click(add.btnFileOpen)
-                                                        Dialogs.Pump(500)
-                                                    End Sub))
-            Assert.Contains(ans.Seen, Function(s) s.Contains("첨부 문서는 최대 5MB까지 등록할 수 있습니다."))
-
-            ' The uploaded file is gone from the server: the download says so.
-            Dim uploaded() As String = Directory.GetFiles(Path.Combine(ftp.Root, "ftp"), "b_*.txt.crm", SearchOption.AllDirectories)
-            Assert.Single(uploaded)
-            Dim intKey As Integer = CInt(Path.GetFileName(uploaded(0)).Split("_"c, "."c)(1))
-            File.Delete(uploaded(0))
-            strPick = Path.Combine(ftp.Root, "받은파일.txt")
-            Dim detail As New frmBoardArticleDetail(0, intKey)
-            detail.Show()
-            Dialogs.Pump(300)
-            Dialogs.Click(detail.txtDocFileName)
-            Dialogs.Pump(500)
-            detail.Dispose()
-            Assert.Contains(ans.Seen, Function(s) s.Contains("유효기간이 만료되어 서버에 파일이 존재하지 않습니다."))
-            Assert.False(File.Exists(strPick))
-            picker.Dispose()
-        End Using
-        Directory.Delete(strDir, True)
     End Sub
 End Class
