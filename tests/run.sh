@@ -8,7 +8,7 @@ dotnet build RenriLia.sln || exit 1
 passed=0; failed=0
 for cls in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)\s*$/\1/p' tests/RenriLia.Tests/*.vb); do
     home=$(mktemp -d)
-    out=$(XDG_DATA_HOME="$home/data" XDG_CONFIG_HOME="$home/config" xvfb-run -a dotnet test \
+    out=$(XDG_DATA_HOME="$home/data" XDG_CONFIG_HOME="$home/config" timeout 900 xvfb-run -a dotnet test \
           tests/RenriLia.Tests/RenriLia.Tests.vbproj --no-build --filter "FullyQualifiedName~RenriLia.Tests.$cls." 2>&1)
     echo "$out" | grep -v ": warning "
     p=$(echo "$out" | sed -n 's/.*Passed: *\([0-9]*\),.*/\1/p' | tail -n 1)
