@@ -158,8 +158,13 @@ Public Class MessageTests
             ' The sent list, narrowed to the sender used (its header item carries no number).
             RiverControl.RcCode.fnSetComboValue(sms.cboSendSender, "0212345678", "SenderNumber")
             sms.TabControl1.SelectedTab = sms.tabSmsList
-            WaitList(sms)
-            Dim rows = sms.lvSmsSmsList.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(5).Text = strTag & " 내일 휴무입니다").ToList()
+            ' The list loads in the background; wait for it as a user would.
+            Dim rows As List(Of ListViewItem)
+            Dim swList As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitList(sms)
+                rows = sms.lvSmsSmsList.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(5).Text = strTag & " 내일 휴무입니다").ToList()
+            Loop While rows.Count < 2 AndAlso swList.ElapsedMilliseconds < 15000
             Assert.Equal({strTag & " 가", strTag & " 나"}, rows.Select(Function(i) i.SubItems(1).Text).OrderBy(Function(s) s).ToArray())
             sms.ParentForm.Dispose()
         End Using

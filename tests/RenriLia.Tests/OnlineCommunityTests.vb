@@ -124,8 +124,13 @@ Public Class OnlineCommunityTests
 
             Dim list As New ucCommunityList("tabBoard")
             Dim host As Form = fnHost(list)
-            WaitWorker(list.BackgroundWorker1)
-            Dim titles As List(Of String) = list.lvBoard.Items.Cast(Of ListViewItem)().Select(Function(it) it.SubItems(1).Text).ToList()
+            ' The list loads in the background; wait for it as a user would.
+            Dim titles As List(Of String)
+            Dim swList As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitWorker(list.BackgroundWorker1)
+                titles = list.lvBoard.Items.Cast(Of ListViewItem)().Select(Function(it) it.SubItems(1).Text).ToList()
+            Loop While titles.Where(Function(t) t.StartsWith(strTag)).Count() < 2 AndAlso swList.ElapsedMilliseconds < 15000
             Assert.Contains(strTag & " 글1", titles)
             Assert.Contains(strTag & " 글2", titles)
             Dim item As ListViewItem = list.lvBoard.Items.Cast(Of ListViewItem)().First(Function(it) it.SubItems(1).Text = strTag & " 글2")
