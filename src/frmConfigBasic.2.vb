@@ -205,6 +205,7 @@ Partial Public Class frmConfigBasic
 
             dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_TAG_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            VARS_COMBO.dtMemberTag = dt
 
             lvTag.BeginUpdate()
             lvTag.Items.Clear()

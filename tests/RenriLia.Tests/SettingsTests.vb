@@ -1,0 +1,144 @@
+' Issue 21 (settings): the settings windows read the account's settings from the server stand-in
+' and write them back, and the program follows them.
+<Collection("Program")>
+Public Class SettingsTests
+    Private ReadOnly fixture As ServerFixture
+
+    Public Sub New(fixture As ServerFixture)
+        Me.fixture = fixture
+    End Sub
+
+    ' Runs act while the modal windows it opens are answered as a user would: for a window that
+    ' fill answers with a step, the step runs (it fills the window and clicks its button; later
+    ' windows are answered meanwhile); each other one (a message) is noted in seen and closed with OK.
+    Private Shared Sub sbAnswering(seen As List(Of String), fill As Func(Of Form, Action), act As Action)
+        Dim handled As New HashSet(Of Form)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       handled.RemoveWhere(Function(f) Not f.Visible)
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If Not (f.Modal AndAlso f.Visible) OrElse handled.Contains(f) Then Continue For
+                                           handled.Add(f)
+                                           Dim filling As Action = fill(f)
+                                           If filling IsNot Nothing Then f.BeginInvoke(filling) : Continue For
+                                           seen.Add(f.GetType().Name & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                                           f.DialogResult = DialogResult.OK
+                                       Next
+                                   End Sub
+            timer.Start()
+            act()
+            Dialogs.Pump(300)
+        End Using
+    End Sub
+
+    Private Shared Sub sbSelect(lv As ListView, strTag As String)
+        lv.Items.Cast(Of ListViewItem)().First(Function(i) i.Tag.ToString() = strTag).Selected = True
+        Dialogs.Pump(200)
+    End Sub
+
+    Private Shared Function fnTexts(lv As ListView) As List(Of String)
+        Return lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
+    End Function
+
+    Private Shared Function fnTexts(cbo As ComboBox) As List(Of String)
+        Return cbo.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToList()
+    End Function
+
+    <Fact>
+    Public Sub SettingsAreKeptAndFollowed()
+        Session.SignIn()
+        Dim strTag As String = "ST" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim seen As New List(Of String)
+
+        ' Basic settings: a member group and a tag added through their add windows.
+        Dim basic As New frmConfigBasic()
+        basic.Show()
+        Dialogs.Pump(300)
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigGroupAdd, Sub()
+                                                                           DirectCast(f, frmConfigGroupAdd).txtGroupName.Text = strTag & " 그룹"
+                                                                           Dialogs.Click(DirectCast(f, frmConfigGroupAdd).btnOk)
+                                                                       End Sub, Nothing), Sub() Dialogs.Click(basic.btnGroupAdd))
+        sbSelect(basic.lvConfig, "T")
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigTagAdd, Sub()
+                                                                         DirectCast(f, frmConfigTagAdd).txtTagName.Text = strTag & " 태그"
+                                                                         Dialogs.Click(DirectCast(f, frmConfigTagAdd).btnOk)
+                                                                     End Sub, Nothing), Sub() Dialogs.Click(basic.btnTagAdd))
+        basic.Close()
+        Assert.Contains(seen, Function(s) s.Contains("새로운 그룹이 등록되었습니다"))
+        Assert.Contains(seen, Function(s) s.Contains("새로운 태그가 등록되었습니다"))
+
+        ' Closed and reopened: both kept.
+        basic = New frmConfigBasic()
+        basic.Show()
+        Dialogs.Pump(300)
+        Assert.Contains(strTag & " 그룹", fnTexts(basic.lvGroup))
+        sbSelect(basic.lvConfig, "T")
+        Assert.Contains(strTag & " 태그", fnTexts(basic.lvTag))
+        basic.Close()
+
+        ' The member screens offer them: the add window's group, the member list's tag.
+        Dim add As New frmMemberAddNew()
+        add.Show()
+        Dialogs.Pump(300)
+        Assert.Contains(strTag & " 그룹", fnTexts(add.cboMemberGroup))
+        add.Dispose()
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        Assert.Contains(strTag & " 태그", fnTexts(list.cboMemberTagAll))
+        host.Dispose()
+
+        ' System settings: the first extra item's name, saved, kept on reopening and followed.
+        Dim sys As New frmConfigSystem()
+        sys.Show()
+        Dialogs.Pump(300)
+        sys.txtEtc1Name.Text = strTag & " 항목"
+        sbAnswering(seen, Function(f) Nothing, Sub() Dialogs.Click(sys.btnOk))
+        sys.Dispose()
+        Assert.Contains(seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
+        Assert.Equal(strTag & " 항목", VARS_CUSTOMNAME.CUSTOM_NAME_ETC1)
+        sys = New frmConfigSystem()
+        sys.Show()
+        Dialogs.Pump(300)
+        Assert.Equal(strTag & " 항목", sys.txtEtc1Name.Text)
+        sys.Dispose()
+
+        ' Shop name: two shops added and one renamed in My Page, opened from the main window's top
+        ' bar; the main window's shop selector lists the new name.
+        Dim main As New frmMainMdi5()
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1500)
+        End Using
+        Dim strRenamed As String = strTag & " 본점"
+        Dim intShops As Integer = 0
+        sbAnswering(seen, Function(f) As Action
+                              If TypeOf f Is frmConfigShopInfo Then
+                                  Dim shop = DirectCast(f, frmConfigShopInfo)
+                                  Return Sub()
+                                             intShops += 1
+                                             shop.txtShopName.Text = If(shop.intShopKey = 0, strTag & " 매장" & intShops, strRenamed)
+                                             Dialogs.Click(shop.btnOk)
+                                         End Sub
+                              ElseIf TypeOf f Is frmConfigMyPage Then
+                                  Dim page = DirectCast(f, frmConfigMyPage)
+                                  Return Sub()
+                                             sbSelect(page.lvConfig, "J")
+                                             Dialogs.Click(page.btnShopAdd)
+                                             Dialogs.Click(page.btnShopAdd)
+                                             page.lvShop.Items.Cast(Of ListViewItem)().First(Function(i) i.Text.StartsWith(strTag)).Selected = True
+                                             Dialogs.Click(page.btnShopModify)
+                                             page.DialogResult = DialogResult.Cancel
+                                         End Sub
+                              End If
+                              Return Nothing
+                          End Function, Sub() Dialogs.Click(main.UcMainTopNew1.lblMyPage))
+        Assert.Contains(seen, Function(s) s.Contains("새로운 매장이 등록되었습니다"))
+        Assert.Contains(seen, Function(s) s.Contains("매장 정보가 변경되었습니다"))
+        Assert.True(main.sslShopKey.Visible)
+        Assert.Contains(strRenamed, main.sslShopKey.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
+        main.Dispose()
+    End Sub
+End Class
