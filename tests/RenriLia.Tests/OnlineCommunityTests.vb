@@ -179,8 +179,13 @@ Public Class OnlineCommunityTests
             Dialogs.Click(list.btnMemoGroup)
             Dialogs.Pump(500)
             Dialogs.Click(list.btnMemoAdd)
-            WaitWorker(list.BackgroundWorker1)
-            Dim memoRow As ListViewItem = list.lvMemo.Items.Cast(Of ListViewItem)().Single(Function(it) it.SubItems(2).Text = strTag & " 납품일 확인")
+            Dim memoRow As ListViewItem
+            Dim swMemo As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitWorker(list.BackgroundWorker1)
+                memoRow = list.lvMemo.Items.Cast(Of ListViewItem)().SingleOrDefault(Function(it) it.SubItems(2).Text = strTag & " 납품일 확인")
+            Loop While memoRow Is Nothing AndAlso swMemo.ElapsedMilliseconds < 15000
+            Assert.NotNull(memoRow)
             Assert.Equal(strTag & " 거래처", memoRow.SubItems(1).Text)
             ReserveTests.TryShot("online-memo")
             host.Dispose()
