@@ -48,72 +48,15 @@ Partial Public Class frmConfigReserve
     End Sub
 
     Private Sub btnReserveTypeRemove_Click(sender As Object, e As EventArgs) Handles btnReserveTypeRemove.Click
-        If intKey = 0 Then
-            FUNC_MSGBOX.ShowMsg("삭제할 예약 유형을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-        If FUNC_MSGBOX.ShowMsg("선택한 예약 유형을 삭제하시겠습니까?" & vbCrLf & "(마지막 확인 질문입니다.)", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = DialogResult.No Then Exit Sub
-        Try
-            Me.Cursor = Cursors.WaitCursor
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVETYPE_DELETE",
-                                               New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                               New SqlParameter("@ReserveTypeKey", intKey))) > 0 Then
-                intKey = 0
-                FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_DELETE, "[설정] 예약 유형 삭제", 0, 0, 0, 0, False)
-                FUNC_MSGBOX.ShowMsg("선택한 예약 유형이 삭제되었습니다.", MsgBoxStyle.Information)
-                update_reservetype()
-            Else
-                FUNC_MSGBOX.ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
-            End If
-        Catch ex As Exception
-            fnErrorReport(Me.Text, ex)
-        Finally
-            Me.Cursor = Cursors.Default
-        End Try
+        sbRemove("예약 유형", "예약 유형을", "예약 유형이", "CS_USER_RESERVETYPE_DELETE", "@ReserveTypeKey", AddressOf update_reservetype)
     End Sub
 
     Private Sub btnReserveTypeUp_Click(sender As Object, e As EventArgs) Handles btnReserveTypeUp.Click
-        If intKey = 0 Or lvReserveType.SelectedItems.Count = 0 Then
-            FUNC_MSGBOX.ShowMsg("순서를 변경할 예약 유형을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-        Try
-            Dim intKey2 As Integer = 0
-            If lvReserveType.SelectedItems(0).Index > 0 Then
-                intKey2 = CInt(RcCode.fnCtype(lvReserveType.Items(lvReserveType.SelectedItems(0).Index - 1).Tag).fnCodeRow("ReserveTypeKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVETYPE_UPDATE_SWAP",
-                                           New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                           New SqlParameter("@Key1", intKey),
-                                           New SqlParameter("@Key2", intKey2))
-                update_reservetype()
-            End If
-        Catch ex As Exception
-            fnErrorReport(Me.Text, ex)
-        Finally
-            Me.Cursor = Cursors.Default
-        End Try
+        sbSwap(lvReserveType, "ReserveTypeKey", "CS_USER_RESERVETYPE_UPDATE_SWAP", -1, "예약 유형을", AddressOf update_reservetype)
     End Sub
 
     Private Sub btnReserveTypeDown_Click(sender As Object, e As EventArgs) Handles btnReserveTypeDown.Click
-        If intKey = 0 Or lvReserveType.SelectedItems.Count = 0 Then
-            FUNC_MSGBOX.ShowMsg("순서를 변경할 예약 유형을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-        Try
-            Dim intKey2 As Integer = 0
-            If lvReserveType.SelectedItems(0).Index < lvReserveType.Items.Count - 1 Then
-                intKey2 = CInt(RcCode.fnCtype(lvReserveType.Items(lvReserveType.SelectedItems(0).Index + 1).Tag).fnCodeRow("ReserveTypeKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVETYPE_UPDATE_SWAP",
-                                           New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                           New SqlParameter("@Key1", intKey),
-                                           New SqlParameter("@Key2", intKey2))
-                update_reservetype()
-            End If
-        Catch ex As Exception
-            fnErrorReport(Me.Text, ex)
-        Finally
-            Me.Cursor = Cursors.Default
-        End Try
+        sbSwap(lvReserveType, "ReserveTypeKey", "CS_USER_RESERVETYPE_UPDATE_SWAP", 1, "예약 유형을", AddressOf update_reservetype)
     End Sub
 
 #End Region
@@ -162,72 +105,15 @@ Partial Public Class frmConfigReserve
     End Sub
 
     Private Sub btnReserveRoomRemove_Click(sender As Object, e As EventArgs) Handles btnReserveRoomRemove.Click
-        If intKey = 0 Then
-            FUNC_MSGBOX.ShowMsg("삭제할 예약 호실을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-        If FUNC_MSGBOX.ShowMsg("선택한 예약 호실을 삭제하시겠습니까?" & vbCrLf & "(마지막 확인 질문입니다.)", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = DialogResult.No Then Exit Sub
-        Try
-            Me.Cursor = Cursors.WaitCursor
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVEROOM_DELETE",
-                                               New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                               New SqlParameter("@ReserveRoomKey", intKey))) > 0 Then
-                intKey = 0
-                FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_DELETE, "[설정] 예약 호실 삭제", 0, 0, 0, 0, False)
-                FUNC_MSGBOX.ShowMsg("선택한 예약 호실이 삭제되었습니다.", MsgBoxStyle.Information)
-                update_reserveroom()
-            Else
-                FUNC_MSGBOX.ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
-            End If
-        Catch ex As Exception
-            fnErrorReport(Me.Text, ex)
-        Finally
-            Me.Cursor = Cursors.Default
-        End Try
+        sbRemove("예약 호실", "예약 호실을", "예약 호실이", "CS_USER_RESERVEROOM_DELETE", "@ReserveRoomKey", AddressOf update_reserveroom)
     End Sub
 
     Private Sub btnReserveRoomUp_Click(sender As Object, e As EventArgs) Handles btnReserveRoomUp.Click
-        If intKey = 0 Or lvReserveRoom.SelectedItems.Count = 0 Then
-            FUNC_MSGBOX.ShowMsg("순서를 변경할 예약 호실을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-        Try
-            Dim intKey2 As Integer = 0
-            If lvReserveRoom.SelectedItems(0).Index > 0 Then
-                intKey2 = CInt(RcCode.fnCtype(lvReserveRoom.Items(lvReserveRoom.SelectedItems(0).Index - 1).Tag).fnCodeRow("ReserveRoomKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVEROOM_UPDATE_SWAP",
-                                           New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                           New SqlParameter("@Key1", intKey),
-                                           New SqlParameter("@Key2", intKey2))
-                update_reserveroom()
-            End If
-        Catch ex As Exception
-            fnErrorReport(Me.Text, ex)
-        Finally
-            Me.Cursor = Cursors.Default
-        End Try
+        sbSwap(lvReserveRoom, "ReserveRoomKey", "CS_USER_RESERVEROOM_UPDATE_SWAP", -1, "예약 호실을", AddressOf update_reserveroom)
     End Sub
 
     Private Sub btnReserveRoomDown_Click(sender As Object, e As EventArgs) Handles btnReserveRoomDown.Click
-        If intKey = 0 Or lvReserveRoom.SelectedItems.Count = 0 Then
-            FUNC_MSGBOX.ShowMsg("순서를 변경할 예약 호실을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-        Try
-            Dim intKey2 As Integer = 0
-            If lvReserveRoom.SelectedItems(0).Index < lvReserveRoom.Items.Count - 1 Then
-                intKey2 = CInt(RcCode.fnCtype(lvReserveRoom.Items(lvReserveRoom.SelectedItems(0).Index + 1).Tag).fnCodeRow("ReserveRoomKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVEROOM_UPDATE_SWAP",
-                                           New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                           New SqlParameter("@Key1", intKey),
-                                           New SqlParameter("@Key2", intKey2))
-                update_reserveroom()
-            End If
-        Catch ex As Exception
-            fnErrorReport(Me.Text, ex)
-        Finally
-            Me.Cursor = Cursors.Default
-        End Try
+        sbSwap(lvReserveRoom, "ReserveRoomKey", "CS_USER_RESERVEROOM_UPDATE_SWAP", 1, "예약 호실을", AddressOf update_reserveroom)
     End Sub
 
 #End Region
@@ -276,72 +162,15 @@ Partial Public Class frmConfigReserve
     End Sub
 
     Private Sub btnCancelReasonRemove_Click(sender As Object, e As EventArgs) Handles btnCancelReasonRemove.Click
-        If intKey = 0 Then
-            FUNC_MSGBOX.ShowMsg("삭제할 취소 사유를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-        If FUNC_MSGBOX.ShowMsg("선택한 취소 사유를 삭제하시겠습니까?" & vbCrLf & "(마지막 확인 질문입니다.)", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = DialogResult.No Then Exit Sub
-        Try
-            Me.Cursor = Cursors.WaitCursor
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_CFG_CANCELREASON_DELETE",
-                                               New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                               New SqlParameter("@CancelReasonKey", intKey))) > 0 Then
-                intKey = 0
-                FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_DELETE, "[설정] 취소 사유 삭제", 0, 0, 0, 0, False)
-                FUNC_MSGBOX.ShowMsg("선택한 취소 사유가 삭제되었습니다.", MsgBoxStyle.Information)
-                update_cancelreason()
-            Else
-                FUNC_MSGBOX.ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
-            End If
-        Catch ex As Exception
-            fnErrorReport(Me.Text, ex)
-        Finally
-            Me.Cursor = Cursors.Default
-        End Try
+        sbRemove("취소 사유", "취소 사유를", "취소 사유가", "CS_CFG_CANCELREASON_DELETE", "@CancelReasonKey", AddressOf update_cancelreason)
     End Sub
 
     Private Sub btnCancelReasonUp_Click(sender As Object, e As EventArgs) Handles btnCancelReasonUp.Click
-        If intKey = 0 Or lvCancelReason.SelectedItems.Count = 0 Then
-            FUNC_MSGBOX.ShowMsg("순서를 변경할 취소 사유를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-        Try
-            Dim intKey2 As Integer = 0
-            If lvCancelReason.SelectedItems(0).Index > 0 Then
-                intKey2 = CInt(RcCode.fnCtype(lvCancelReason.Items(lvCancelReason.SelectedItems(0).Index - 1).Tag).fnCodeRow("CancelReasonKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_CFG_CANCELREASON_UPDATE_SWAP",
-                                           New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                           New SqlParameter("@Key1", intKey),
-                                           New SqlParameter("@Key2", intKey2))
-                update_cancelreason()
-            End If
-        Catch ex As Exception
-            fnErrorReport(Me.Text, ex)
-        Finally
-            Me.Cursor = Cursors.Default
-        End Try
+        sbSwap(lvCancelReason, "CancelReasonKey", "CS_CFG_CANCELREASON_UPDATE_SWAP", -1, "취소 사유를", AddressOf update_cancelreason)
     End Sub
 
     Private Sub btnCancelReasonDown_Click(sender As Object, e As EventArgs) Handles btnCancelReasonDown.Click
-        If intKey = 0 Or lvCancelReason.SelectedItems.Count = 0 Then
-            FUNC_MSGBOX.ShowMsg("순서를 변경할 취소 사유를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-        Try
-            Dim intKey2 As Integer = 0
-            If lvCancelReason.SelectedItems(0).Index < lvCancelReason.Items.Count - 1 Then
-                intKey2 = CInt(RcCode.fnCtype(lvCancelReason.Items(lvCancelReason.SelectedItems(0).Index + 1).Tag).fnCodeRow("CancelReasonKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_CFG_CANCELREASON_UPDATE_SWAP",
-                                           New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                           New SqlParameter("@Key1", intKey),
-                                           New SqlParameter("@Key2", intKey2))
-                update_cancelreason()
-            End If
-        Catch ex As Exception
-            fnErrorReport(Me.Text, ex)
-        Finally
-            Me.Cursor = Cursors.Default
-        End Try
+        sbSwap(lvCancelReason, "CancelReasonKey", "CS_CFG_CANCELREASON_UPDATE_SWAP", 1, "취소 사유를", AddressOf update_cancelreason)
     End Sub
 
 #End Region
@@ -379,19 +208,33 @@ Partial Public Class frmConfigReserve
     End Sub
 
     Private Sub btnProductUp_Click(sender As Object, e As EventArgs) Handles btnProductUp.Click
-        If intKey = 0 Or lvProduct.SelectedItems.Count = 0 Then
-            FUNC_MSGBOX.ShowMsg("순서를 변경할 상품을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
+        sbSwap(lvProduct, "ProductKey", "CS_USER_PRODUCT_OUTRESERVE_UPDATE_SWAP", -1, "상품을", AddressOf update_product)
+    End Sub
+
+    Private Sub btnProductDown_Click(sender As Object, e As EventArgs) Handles btnProductDown.Click
+        sbSwap(lvProduct, "ProductKey", "CS_USER_PRODUCT_OUTRESERVE_UPDATE_SWAP", 1, "상품을", AddressOf update_product)
+    End Sub
+#End Region
+
+#Region "삭제와 순서 변경"
+    ''' <summary>Deletes the selected row after the last confirmation and reloads the list.</summary>
+    Private Sub sbRemove(strName As String, strObject As String, strSubject As String, strProcName As String, strKeyParam As String, sbReload As Action)
+        If intKey = 0 Then
+            FUNC_MSGBOX.ShowMsg("삭제할 " & strObject & " 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
+        If FUNC_MSGBOX.ShowMsg("선택한 " & strObject & " 삭제하시겠습니까?" & vbCrLf & "(마지막 확인 질문입니다.)", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = DialogResult.No Then Exit Sub
         Try
-            Dim intKey2 As Integer = 0
-            If lvProduct.SelectedItems(0).Index > 0 Then
-                intKey2 = CInt(RcCode.fnCtype(lvProduct.Items(lvProduct.SelectedItems(0).Index - 1).Tag).fnCodeRow("ProductKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OUTRESERVE_UPDATE_SWAP",
-                                           New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                                           New SqlParameter("@Key1", intKey),
-                                           New SqlParameter("@Key2", intKey2))
-                update_product()
+            Me.Cursor = Cursors.WaitCursor
+            If CInt(DBCONN.fnGetExecProcScalar(0, strProcName,
+                                               New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                                               New SqlParameter(strKeyParam, intKey))) > 0 Then
+                intKey = 0
+                FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_DELETE, "[설정] " & strName & " 삭제", 0, 0, 0, 0, False)
+                FUNC_MSGBOX.ShowMsg("선택한 " & strSubject & " 삭제되었습니다.", MsgBoxStyle.Information)
+                sbReload()
+            Else
+                FUNC_MSGBOX.ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
             End If
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
@@ -400,20 +243,21 @@ Partial Public Class frmConfigReserve
         End Try
     End Sub
 
-    Private Sub btnProductDown_Click(sender As Object, e As EventArgs) Handles btnProductDown.Click
-        If intKey = 0 Or lvProduct.SelectedItems.Count = 0 Then
-            FUNC_MSGBOX.ShowMsg("순서를 변경할 상품을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
+    ''' <summary>Swaps the selected row with the one above (-1) or below (1) and reloads the list.</summary>
+    Private Sub sbSwap(lv As RiverLsitView, strKeyColumn As String, strProcName As String, intStep As Integer, strWhat As String, sbReload As Action)
+        If intKey = 0 Or lv.SelectedItems.Count = 0 Then
+            FUNC_MSGBOX.ShowMsg("순서를 변경할 " & strWhat & " 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
         Try
-            Dim intKey2 As Integer = 0
-            If lvProduct.SelectedItems(0).Index < lvProduct.Items.Count - 1 Then
-                intKey2 = CInt(RcCode.fnCtype(lvProduct.Items(lvProduct.SelectedItems(0).Index + 1).Tag).fnCodeRow("ProductKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OUTRESERVE_UPDATE_SWAP",
+            Dim intIndex As Integer = lv.SelectedItems(0).Index + intStep
+            If intIndex >= 0 AndAlso intIndex < lv.Items.Count Then
+                Dim intKey2 As Integer = CInt(RcCode.fnCtype(lv.Items(intIndex).Tag).fnCodeRow(strKeyColumn))
+                DBCONN.fnGetExecProcScalar(0, strProcName,
                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlParameter("@Key1", intKey),
                                            New SqlParameter("@Key2", intKey2))
-                update_product()
+                sbReload()
             End If
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
