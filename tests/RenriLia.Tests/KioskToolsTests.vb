@@ -153,4 +153,148 @@ Public Class KioskToolsTests
         End Using
         frm.Close()
     End Sub
+    ''' <summary>Saves a screenshot of the screen to /tmp/kiosk-NAME.png when KIOSK_SHOTS is set (a try by hand).</summary>
+    Private Shared Sub sbShot(strName As String)
+        If String.IsNullOrEmpty(Environment.GetEnvironmentVariable("KIOSK_SHOTS")) Then Return
+        Dialogs.Pump(300)
+        Process.Start("import", "-window root /tmp/kiosk-" & strName & ".png").WaitForExit()
+    End Sub
+
+    ''' <summary>
+    ''' Runs act while the program's modal windows are answered: one whose type has a handler is
+    ''' handed to it once (after the tick, so what it opens is answered too); the others are noted
+    ''' in seen and answered OK, as Dialogs does.
+    ''' </summary>
+    Private Shared Sub sbAnswerBy(seen As List(Of String), handlers As Dictionary(Of Type, Action(Of Form)), act As Action)
+        Dim handed As New HashSet(Of Form)
+        Using tmr As New Timer With {.Interval = 50}
+            AddHandler tmr.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                         If Not (f.Modal AndAlso f.Visible) Then Continue For
+                                         If handlers.ContainsKey(f.GetType()) Then
+                                             If Not handed.Add(f) Then Continue For
+                                             seen.Add(f.GetType().Name)
+                                             Dim dlg As Form = f
+                                             dlg.BeginInvoke(Sub()
+                                                                 Try
+                                                                     handlers(dlg.GetType())(dlg)
+                                                                 Catch ex As Exception
+                                                                     seen.Add(ex.ToString())
+                                                                     dlg.DialogResult = DialogResult.Cancel
+                                                                 End Try
+                                                             End Sub)
+                                         Else
+                                             seen.Add(f.GetType().Name & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                                             f.DialogResult = DialogResult.OK
+                                         End If
+                                     Next
+                                 End Sub
+            tmr.Start()
+            act()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CouponIsMadeGivenToMemberUsedInSaleAndRefusedOnceUsed()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strMember As String = "쿠폰고객 " & strTag
+        Dim intMemberKey As Integer = fnAddMember(strMember, "010" & fnDigits())
+        Dim strProduct As String = "쿠폰상품 " & strTag
+        Dim seen As New List(Of String)
+
+        ' A product to sell, and a sender number for the coupon's message.
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)),
+                   Sub()
+                       Dim prod As New frmProductAdd(0)
+                       prod.Show()
+                       Dialogs.Pump(200)
+                       prod.txtProductName.Text = strProduct
+                       prod.txtProductPrice.SetMoneyValue = 10000
+                       Dialogs.Click(prod.btnOk)
+                       Dialogs.Pump(200)
+                       prod.Dispose()
+                       Dim snd As New frmConfigSenderNumAdd("SMS")
+                       snd.Show()
+                       Dialogs.Pump(200)
+                       snd.txtSenderName.Text = "쿠폰 " & strTag
+                       snd.txtSenderNumber.Text = "0212345678"
+                       Dialogs.Click(snd.btnOk)
+                       Dialogs.Pump(200)
+                       snd.Dispose()
+                       ' The message settings window reloads the numbers the windows offer.
+                       Dim cfg As New frmConfigMessage("D")
+                       cfg.Show()
+                       Dialogs.Pump(500)
+                       cfg.Dispose()
+                   End Sub)
+
+        ' Made and given, as the member list's coupon button issues one (fnCouponPub(True)): the
+        ' coupon (2,000 off), the member ticked, the message sent.
+        Dim handlers As New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmCouponAdd), Sub(f)
+                                        Dim c As frmCouponAdd = DirectCast(f, frmCouponAdd)
+                                        c.txtCouponTitle.Text = "가입 쿠폰 " & strTag
+                                        c.rdoSaleType.Checked = False
+                                        c.txtSalePrice.SetMoneyValue = 2000
+                                        sbShot("coupon-add")
+                                        Dialogs.Click(c.btnOk)
+                                    End Sub},
+            {GetType(frmCouponMemberAdd), Sub(f)
+                                              Dim m As frmCouponMemberAdd = DirectCast(f, frmCouponMemberAdd)
+                                              m.lvMember.Items.Cast(Of ListViewItem)().Single(Function(i) CInt(RiverControl.RcCode.fnCtype(i.Tag).fnCodeRow("MemberKey")) = intMemberKey).Checked = True
+                                              sbShot("coupon-member")
+                                              Dialogs.Click(m.btnOk)
+                                          End Sub},
+            {GetType(frmCouponSmsSend), Sub(f)
+                                            Dim s As frmCouponSmsSend = DirectCast(f, frmCouponSmsSend)
+                                            sbShot("coupon-sms")
+                                            Dialogs.Click(s.btnOk)
+                                        End Sub}}
+        sbAnswerBy(seen, handlers, Sub() FUNC_COUPON.fnCouponPub(True, 0, "", "", ""))
+        Assert.Contains("frmCouponMemberAdd", seen)
+        Assert.True(seen.Any(Function(s) s.Contains("할인쿠폰 전송이 완료되었습니다")), String.Join(vbLf, seen))
+        Dim dtNumber As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_COUPON_NUMBER_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+        Dim strNumber As String = dtNumber.Rows.Cast(Of DataRow)().Single(Function(r) CInt(r("MemberKey")) = intMemberKey)("CouponNumber").ToString()
+
+        ' Used: the member's sale of the product applies the coupon by its number, paid in cash.
+        Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
+        sale.Show()
+        Dialogs.Pump(300)
+        sale.txtSearchKeyword.Text = strProduct
+        Dialogs.Click(sale.pnlCategory.Controls.OfType(Of RiverControl.RiverButton)().Single(Function(b) CInt(b.Tag) = -1))
+        Dialogs.Pump(200)
+        Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strProduct).txtProductTitle)
+        Dialogs.Pump(200)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmMemberCouponApply), Sub(f)
+                                                Dim a As frmMemberCouponApply = DirectCast(f, frmMemberCouponApply)
+                                                a.txtCouponNumber.Text = strNumber
+                                                Dialogs.Click(a.btnCouponValidate)
+                                                sbShot("coupon-apply")
+                                                Dialogs.Click(a.btnOk)
+                                            End Sub}},
+                   Sub()
+                       Dialogs.Click(sale.btnCouponApply)
+                       Dialogs.Pump(300)
+                   End Sub)
+        Assert.Equal("8,000", sale.txtPayPrice.Text)
+        Using dialogs As New Dialogs()
+            Dialogs.Click(sale.btnOk)
+            Dialogs.Pump(500)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+        End Using
+        sale.Dispose()
+
+        ' Shown as used, and refused: the same number offered again.
+        Dim again As New frmMemberCouponApply(intMemberKey, 10000)
+        again.Show()
+        Dialogs.Pump(200)
+        again.txtCouponNumber.Text = strNumber
+        Dialogs.Click(again.btnCouponValidate)
+        sbShot("coupon-used")
+        Assert.StartsWith("이미 사용한 할인쿠폰입니다. (", again.txtCouponStatus.Text)
+        Assert.True(again.txtCouponNumber.Enabled)
+        again.Dispose()
+    End Sub
 End Class

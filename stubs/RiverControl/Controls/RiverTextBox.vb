@@ -176,9 +176,10 @@ Namespace RiverControl
             Return decValue.ToString("#,##0" & If(intDecimals > 0, "." & New String("0"c, intDecimals), ""), CultureInfo.InvariantCulture)
         End Function
 
-        ' Re-formats the number with separators, keeping the caret at the same distance from the end.
+        ' Re-formats the number with separators, keeping the caret at the same distance from the end;
+        ' only in a box for numbers (SetInputNumber): titles, memos and codes set it on text boxes too.
         Private Sub FormatComma()
-            If mFormatting OrElse Not mInputAutoComma Then Return
+            If mFormatting OrElse Not mInputAutoComma OrElse Not mInputNumber Then Return
             Dim strText As String = Text
             Dim strClean As String = strText.Replace(",", "")
             If strClean.Length = 0 OrElse strClean = "-" OrElse strClean = "+" OrElse strClean.EndsWith(".") Then Return
