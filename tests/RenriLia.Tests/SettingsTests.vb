@@ -141,4 +141,67 @@ Public Class SettingsTests
         Assert.Contains(strRenamed, main.sslShopKey.DropDownItems.Cast(Of ToolStripItem)().Select(Function(i) i.Text))
         main.Dispose()
     End Sub
+
+    ' The settings windows refuse what they lack with their own messages and save nothing: empty
+    ' group, tag and shop names, the home page option without an address or without its duplicate
+    ' check, a wrong password. The home page address, once checked and saved, is kept and locked.
+    <Fact>
+    Public Sub SettingsWindowsRefuseWhatTheyLack()
+        Session.SignIn()
+        Dim strUrl As String = "st" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using dialogs As New Dialogs()
+            Dim group As New frmConfigGroupAdd()
+            Dim tag As New frmConfigTagAdd()
+            Dim shop As New frmConfigShopInfo()
+            Dim pwd As New frmUserPwdConfirm()
+            For Each f As Form In {group, tag, shop, pwd}
+                f.Show()
+                Dialogs.Pump(200)
+            Next
+            pwd.txtOldPwd.Text = "wrong-" & ServerFixture.UserPwd
+            For Each btn As Control In {group.btnOk, tag.btnOk, shop.btnOk, pwd.btnOk}
+                Dialogs.Click(btn)
+                Dialogs.Pump(200)
+            Next
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("그룹명을 입력하여 주세요"))
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("태그명을 입력하여 주세요"))
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("매장명을 입력하여 주세요"))
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("비밀번호를 확인하여 주세요"))
+            For Each f As Form In {group, tag, shop, pwd}
+                Assert.Equal(DialogResult.None, f.DialogResult)
+                f.Dispose()
+            Next
+
+            ' The home page option: refused without an address, then without the duplicate check.
+            Dim sys As New frmConfigSystem()
+            sys.Show()
+            Dialogs.Pump(300)
+            sys.chkVitaHomeTF.Checked = True
+            sys.txtOutReserveUrl.Text = ""
+            Dialogs.Click(sys.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("비타홈 주소를 입력하여 주세요"))
+            sys.txtOutReserveUrl.Text = strUrl
+            Dialogs.Click(sys.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("중복 여부를 확인하여 주세요"))
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
+            Dialogs.Click(sys.btnOutReserveUrlDupliCheck)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("사용하셔도 좋습니다"))
+            Dialogs.Click(sys.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
+            sys.Dispose()
+        End Using
+
+        ' Reopened: the address is the one saved, and locked.
+        Dim again As New frmConfigSystem()
+        again.Show()
+        Dialogs.Pump(300)
+        Assert.True(again.chkVitaHomeTF.Checked)
+        Assert.Equal(strUrl, again.txtOutReserveUrl.Text)
+        Assert.False(again.txtOutReserveUrl.Enabled)
+        again.Dispose()
+    End Sub
 End Class
