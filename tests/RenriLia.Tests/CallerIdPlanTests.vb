@@ -145,6 +145,8 @@ Public Class CallerIdPlanTests
         Dim done As New HashSet(Of Form)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
+                                   ' The program's message box is one form shown again for each message.
+                                   done.RemoveWhere(Function(f) Not f.Visible)
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                        If Not (f.Modal AndAlso f.Visible) OrElse done.Contains(f) Then Continue For
                                        done.Add(f)
@@ -274,5 +276,198 @@ Public Class CallerIdPlanTests
             Assert.NotEqual(DialogResult.OK, frm.DialogResult)
         End Using
         frm.Dispose()
+    End Sub
+
+    ''' <summary>The pay requests stored for the account (the billing stand-in's list, as My Page reads it).</summary>
+    Private Shared Function fnPays() As List(Of DataRow)
+        Return DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_PAY_SELECT",
+                        New SqlParameter("@ProjectKey", 15),
+                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)).Rows.Cast(Of DataRow)().ToList()
+    End Function
+
+    <Fact>
+    Public Sub SmsRechargeEndsNotPaidAndIsPaidAgainFromMyPage()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1500)
+        End Using
+        Dim strPayer As String = "충전자" & Guid.NewGuid().ToString("N").Substring(0, 4)
+        Dim shown As New List(Of String)
+        Try
+            ' 30,000 won, the payer's name given, by card (the method window's default).
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmSmsPayStep1), Sub(f)
+                                              DirectCast(f, frmSmsPayStep1).cboPayPrice.SelectedIndex = 2
+                                              Dialogs.Click(DirectCast(f, frmSmsPayStep1).btnOk)
+                                          End Sub},
+                {GetType(frmSmsPayStep2), Sub(f)
+                                              DirectCast(f, frmSmsPayStep2).txtUserName.Text = strPayer
+                                              Dialogs.Click(DirectCast(f, frmSmsPayStep2).btnOk)
+                                          End Sub},
+                {GetType(frmSmsPayStep3), Sub(f) Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnOk)},
+                {GetType(frmSmsPayResult), Sub(f)
+                                               Dim res = DirectCast(f, frmSmsPayResult)
+                                               Dialogs.Click(res.btnPayCheck)
+                                               shown.Add(String.Join("|", res.txtUserName.Text, res.txtPayPrice.Text, res.txtPayStatus.Text))
+                                               Dialogs.Click(res.btnOk)
+                                           End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                main.mnuMoneyRecharge.PerformClick()
+            End Using
+            Dim pay As DataRow = fnPays().Last()
+            Assert.Equal("sms", pay("PayDiv").ToString())
+            Assert.Equal(30000, CInt(pay("ReqPrice")))
+            Assert.Equal(strPayer, pay("UserName").ToString())
+            Assert.False(CBool(pay("PayTF")))
+            Assert.Equal(strPayer & "|30,000원 (VAT포함)|결제 대기 (결제가 확인되지 않았습니다)", shown.Single())
+            Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
+
+            ' My Page's payment list offers the open request again: the result window gets its
+            ' payer and price, and the program still finds it unpaid.
+            seen.Clear()
+            shown.Clear()
+            fills = New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmSmsPayResult), Sub(f)
+                                               Dim res = DirectCast(f, frmSmsPayResult)
+                                               shown.Add(String.Join("|", res.txtPayKey.Text, res.txtUserName.Text, res.txtPayPrice.Text))
+                                               Dialogs.Click(res.btnOk)
+                                           End Sub},
+                {GetType(frmConfigMyPage), Sub(f)
+                                               Dim page = DirectCast(f, frmConfigMyPage)
+                                               page.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) CStr(i.Tag) = "C").Selected = True
+                                               Dialogs.Pump(300)
+                                               page.lvPayment.Items.Cast(Of ListViewItem)().Single(Function(i) RiverControl.RcCode.fnCtype(i.Tag).fnCode("PayKey").ToString() = pay("PayKey").ToString()).Selected = True
+                                               Dialogs.Click(page.btnPay)
+                                               page.DialogResult = DialogResult.Cancel
+                                           End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(main.UcMainTopNew1.lblMyPage)
+            End Using
+            Assert.Equal(pay("PayKey").ToString() & "|" & strPayer & "|30,000원 (VAT포함)", shown.Single())
+            Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CardTerminalSignUpAndPurchaseFromServiceSettings()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim strEmail As String = "vat" & Guid.NewGuid().ToString("N").Substring(0, 6) & "@shop.test"
+        Dim frm As New frmConfigService("P")
+        Using New Dialogs()
+            frm.Show()
+            Dialogs.Pump(500)
+        End Using
+        Try
+            ' The steps: no terminal yet, sole trader, the trader's details; the offer to buy a
+            ' terminal at once is left for later.
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmKsNetVanCheck), Sub(f)
+                                                DirectCast(f, frmKsNetVanCheck).rdoVanDiv0.Checked = True
+                                                Dialogs.Click(DirectCast(f, frmKsNetVanCheck).btnOk)
+                                            End Sub},
+                {GetType(frmKsNetRegister), Sub(f)
+                                                DirectCast(f, frmKsNetRegister).rdoComDiv0.Checked = True
+                                                Dialogs.Click(DirectCast(f, frmKsNetRegister).btnOk)
+                                            End Sub},
+                {GetType(frmKsNetRegComDiv1), Sub(f)
+                                                  Dim reg = DirectCast(f, frmKsNetRegComDiv1)
+                                                  reg.txtCompanyTitle.Text = "테스트 공방"
+                                                  reg.txtOwnerName.Text = "김대표"
+                                                  reg.txtBusinessNum1.Text = "123"
+                                                  reg.txtBusinessNum2.Text = "45"
+                                                  reg.txtBusinessNum3.Text = "67890"
+                                                  reg.txtCompanyAddress.Text = "서울시 중구 1"
+                                                  reg.txtBusinessType.Text = "서비스"
+                                                  reg.txtBusinessItem.Text = "공방"
+                                                  reg.cboBankName.SelectedIndex = 1
+                                                  reg.txtBankAccount.Text = "123-456-7890"
+                                                  reg.txtBankOwner.Text = "김대표"
+                                                  reg.txtKsVatEmail.Text = strEmail
+                                                  Dialogs.Click(reg.btnOk)
+                                              End Sub},
+                {GetType(frmKsNetPrinterBuy), Sub(f)
+                                                  DirectCast(f, frmKsNetPrinterBuy).cboOptionDiv.SelectedIndex = 1
+                                                  Dialogs.Click(DirectCast(f, frmKsNetPrinterBuy).btnOk)
+                                              End Sub},
+                {GetType(frmSmsPayStep3), Sub(f) Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnOk)}}
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(frm.btnKsNetReg)
+            End Using
+            Assert.Contains(seen, Function(s) s.StartsWith("frmKsNetPreview"))
+            Assert.Contains(seen, Function(s) s.StartsWith("frmKsNetFinish"))
+            Assert.Contains(seen, Function(s) s.Contains("지금 단말기 구매를 진행하시겠습니까?"))
+            ' The request is stored and read back by the settings window (its VAT e-mail).
+            Assert.Equal(strEmail, frm.txtKsVatEmail.Text)
+            Assert.True(frm.txtKsVatEmail.Enabled)
+
+            ' The terminal bought from the terminal page (self-install), paid by card: recorded
+            ' unpaid, and the program says so.
+            seen.Clear()
+            frm.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) CStr(i.Tag) = "I").Selected = True
+            Dialogs.Pump(200)
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(frm.btnKsNetBuy)
+            End Using
+            Dim pay As DataRow = fnPays().Last()
+            Assert.Equal("ksnet", pay("PayDiv").ToString())
+            Assert.Equal(220000, CInt(pay("ReqPrice")))
+            Assert.False(CBool(pay("PayTF")))
+            Assert.Contains(seen, Function(s) s.StartsWith("frmSmsPayResult"))
+            Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
+
+            ' A shop already on the same card network is stopped before the details.
+            seen.Clear()
+            fills(GetType(frmKsNetVanCheck)) = Sub(f)
+                                                   DirectCast(f, frmKsNetVanCheck).rdoVanDiv2.Checked = True
+                                                   Dialogs.Click(DirectCast(f, frmKsNetVanCheck).btnOk)
+                                               End Sub
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(frm.btnKsNetReg)
+            End Using
+            Assert.Contains(seen, Function(s) s.Contains("기존 KSNET 가맹점은"))
+            Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmKsNetRegister"))
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PayServiceMerchantRequestShowsInServiceSettings()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim frm As New frmConfigService("S")
+        Using New Dialogs()
+            frm.Show()
+            Dialogs.Pump(500)
+        End Using
+        Try
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmInnoPayMerchantAddReq), Sub(f)
+                                                        Dim req = DirectCast(f, frmInnoPayMerchantAddReq)
+                                                        seen.Add("given " & req.txtUserName.Text)
+                                                        req.txtMid.Text = "mid" & Guid.NewGuid().ToString("N").Substring(0, 6)
+                                                        req.txtCompanyTitle.Text = "테스트 공방"
+                                                        req.txtBusinessNum1.Text = "123"
+                                                        req.txtBusinessNum2.Text = "45"
+                                                        req.txtBusinessNum3.Text = "67890"
+                                                        Dialogs.Click(req.btnOk)
+                                                    End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(frm.btnInnoPayMerchantAddReq)
+            End Using
+            Assert.Contains("given " & VARS.VARS_LOGIN_USER_NAME, seen)
+            Assert.Contains(seen, Function(s) s.Contains("가맹점 등록 요청이 접수되었습니다"))
+            ' The settings window reads the request back: asked for, and not to be asked again.
+            Assert.Equal("신청", frm.txtInnoPayStatus.Text)
+            Assert.False(frm.btnInnoPayMerchantAddReq.Enabled)
+        Finally
+            frm.Dispose()
+        End Try
     End Sub
 End Class
