@@ -268,7 +268,8 @@ Public Module Verbs
         If strCol.Contains("+") Then Return strCol.Split("+"c).Sum(Function(s) ToNumber(Value(row, s.Trim()))).ToString(CultureInfo.InvariantCulture)
         ' Keys A/B/...: the first whose value here isn't empty names the row; KeyThere$=KeyHere: the
         ' key there ends with the value here (a number given in part, such as a phone's last digits).
-        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[([\w$=/]+)\]$")
+        ' KeyHere may itself be a join (TABLE.Col[KeyThere=T2.Col2[Key]]: a row reached through another).
+        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[([\w$=/]+(?:\.\w+\[\w+\])?)\]$")
         If join.Success Then
             For Each strKeys As String In join.Groups(3).Value.Split("/"c)
                 Dim strThere As String = strKeys.Split("="c)(0).TrimEnd("$"c)

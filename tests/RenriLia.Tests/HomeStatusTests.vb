@@ -105,6 +105,8 @@ Public Class HomeStatusTests
             Assert.Equal("인원 " & names.Count & "명", home.txtMemberNewCount.Text)
             ' Yesterday's income leaves out today's sale.
             Assert.DoesNotContain(home.lvPayment.Items.Cast(Of ListViewItem)(), Function(i) i.Text.Contains(strProduct))
+            ' The month's payment calendar counts today's sale in its income.
+            Assert.DoesNotContain("수입 0원", home.txtCalendarStatus.Text)
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
             frm.Dispose()
         End Using
@@ -159,6 +161,103 @@ Public Class HomeStatusTests
             Assert.Equal(Today.Month & "월=1", Points(status, strProduct, 1)("Series3"))
             Assert.Contains(Points(status, strProduct, 2)("Series4"), {intHour & "시=3", Now.Hour & "시=3"})
             Assert.Equal("일월화수목금토".Substring(CInt(Today.DayOfWeek), 1) & "=1", Points(status, strProduct, 3)("Series3"))
+            frm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalesByGroupAndByStaffSumTheYearsMonths()
+        Session.SignIn()
+        Dim strGroup As String = "통계그룹-" & strTag
+        Dim strProduct As String = "그룹상품-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@GroupKey", 0), New SqlClient.SqlParameter("@GroupName", strGroup))
+            VARS_COMBO.dtMemberGroup = DBCONN.fnGetExecProcSelect(0, "CS_USER_GROUP_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            AddProduct(strProduct, 8000)
+            Dim frm As New frmMemberAddSimple(0)
+            frm.Show()
+            Dialogs.Pump(200)
+            frm.txtMemberName.Text = "그룹회원-" & strTag
+            frm.cboMemberGroup.SelectedIndex = frm.cboMemberGroup.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = strGroup)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            intMemberKey = CInt(frm.fnGetMemberKey())
+            frm.Dispose()
+        End Using
+        Sell(intMemberKey, strProduct)
+
+        Dim status As New ucStatusPayment()
+        Using dialogs As New Dialogs()
+            Dim frm As Form = Host(status)
+            WaitFor(status.BackgroundWorker1)
+            ' By group: the group's row holds the sale's 8 thousand won in this month and the year.
+            status.TabControl1.SelectedTab = status.tabPayGroup
+            WaitFor(status.BackgroundWorker1)
+            Dim row As ListViewItem = status.lvPayGraphGroup.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = strGroup)
+            Assert.Equal("8", row.SubItems(Today.Month).Text)
+            Assert.Equal("8", row.SubItems(13).Text)
+            Assert.Contains(status.chartGroup.Series.Cast(Of Series)(), Function(se) se.LegendText = strGroup AndAlso se.Points(Today.Month - 1).YValues(0) = 8)
+            ' By staff: the year's sales by who took them, with their totals row.
+            status.TabControl1.SelectedTab = status.tabPayUser
+            WaitFor(status.BackgroundWorker1)
+            Assert.Equal("합계", status.lvPayGraphUser.Items.Cast(Of ListViewItem)().Last().Text)
+            Assert.True(status.lvPayGraphUser.Items.Count > 1)
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            frm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PaymentCalendarDayMatchesThatDaysDetail()
+        Session.SignIn()
+        Dim strProduct As String = "정산상품-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strProduct, 6000)
+            intMemberKey = AddMember("정산회원-" & strTag)
+        End Using
+        Sell(intMemberKey, strProduct)
+
+        Using New Dialogs()
+            ' The day's detail lists the day's sales only, with their total.
+            Dim detail As New frmStatusPaymentDetail(Today)
+            detail.Show()
+            Dialogs.Pump(300)
+            Assert.Contains(detail.lvPayment.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(2).Text = strProduct)
+            Dim strTotal As String = detail.txtTotal.Text.Split(" "c)(0)
+            detail.Dispose()
+            Dim before As New frmStatusPaymentDetail(Today.AddDays(-1))
+            before.Show()
+            Dialogs.Pump(300)
+            Assert.DoesNotContain(before.lvPayment.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(2).Text = strProduct)
+            before.Dispose()
+
+            ' The sales statistics' payment calendar: today's income is that total.
+            Dim status As New ucStatusPayment()
+            Dim frm As Form = Host(status)
+            WaitFor(status.BackgroundWorker1)
+            Assert.Contains(status.lvStatusPayment.Items.Cast(Of ListViewItem)(), Function(i) i.Text = Today.Day.ToString() AndAlso i.SubItems(1).Text = strTotal)
+            frm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CounselStatisticsPeriodChoicesSetTheRange()
+        Session.SignIn()
+        Dim status As New ucStatusCounsel()
+        Using New Dialogs()
+            Dim frm As Form = Host(status)
+            WaitFor(status.BackgroundWorker1)
+            ' Monthly: this month; hourly and by weekday: this week, Sunday to Saturday.
+            status.cboStatusDiv.SelectedIndex = 1
+            WaitFor(status.BackgroundWorker1)
+            Dim dteFirst As New Date(Today.Year, Today.Month, 1)
+            Assert.Equal(dteFirst.ToString("yyyy-MM-dd") & "~" & dteFirst.AddMonths(1).AddDays(-1).ToString("yyyy-MM-dd"), status.dtpBookingDaily.fnGetStartDate() & "~" & status.dtpBookingDaily.fnGetEndDate())
+            status.cboStatusDiv.SelectedIndex = 2
+            WaitFor(status.BackgroundWorker1)
+            Dim dteSunday As Date = Today.AddDays(-CInt(Today.DayOfWeek))
+            Assert.Equal(dteSunday.ToString("yyyy-MM-dd") & "~" & dteSunday.AddDays(6).ToString("yyyy-MM-dd"), status.dtpBookingDaily.fnGetStartDate() & "~" & status.dtpBookingDaily.fnGetEndDate())
             frm.Dispose()
         End Using
     End Sub

@@ -112,6 +112,11 @@ Namespace RiverControl
                         SetTerm(dteStart, dteStart.AddDays(6))
                     Case ViewMode.View_DateOnly, ViewMode.Days
                         SetTerm(dteStart, dteStart)
+                    Case ViewMode.Day, ViewMode.Month, ViewMode.Week
+                        ' The same periods when a screen picks them at run time (a period choice);
+                        ' as a designer's first setting they leave the term on today.
+                        If IsHandleCreated Then fnSetViewMode = {ViewMode.Days, ViewMode.Months, ViewMode.View_WeekOnly}(Array.IndexOf({ViewMode.Day, ViewMode.Month, ViewMode.Week}, value))
+                        mViewMode = value
                 End Select
             End Set
         End Property
