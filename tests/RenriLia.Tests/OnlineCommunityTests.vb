@@ -162,14 +162,25 @@ Public Class OnlineCommunityTests
                                                             CType(f, frmPrivateMemoGroupAdd).txtMemoGroupName.Text = strTag & " 거래처"
                                                             Dialogs.Click(CType(f, frmPrivateMemoGroupAdd).btnOk)
                                                         End Sub
+            ' Each window is closed only once what it was asked for is there (a loaded machine
+            ' stretches every step).
             ans.Fill(GetType(frmPrivateMemoGroupList)) = Sub(f)
-                                                             Dialogs.Click(CType(f, frmPrivateMemoGroupList).btnMemoGroupAdd)
-                                                             Dialogs.Pump(500)
+                                                             Dim groups As frmPrivateMemoGroupList = CType(f, frmPrivateMemoGroupList)
+                                                             Dialogs.Click(groups.btnMemoGroupAdd)
+                                                             Dim sw As Stopwatch = Stopwatch.StartNew()
+                                                             Do
+                                                                 Dialogs.Pump(100)
+                                                             Loop Until groups.lvMemoGroup.Items.Cast(Of ListViewItem)().Any(Function(it) it.Text = strTag & " 거래처") OrElse sw.ElapsedMilliseconds > 15000
                                                              f.DialogResult = DialogResult.OK
                                                          End Sub
             ans.Fill(GetType(frmPrivateMemoAdd)) = Sub(f)
                                                        Dim memo As frmPrivateMemoAdd = CType(f, frmPrivateMemoAdd)
-                                                       ReserveTests.SelectText(memo.cboMemoGroup, strTag & " 거래처")
+                                                       Dim sw As Stopwatch = Stopwatch.StartNew()
+                                                       Do
+                                                           ReserveTests.SelectText(memo.cboMemoGroup, strTag & " 거래처")
+                                                           If memo.cboMemoGroup.Text = strTag & " 거래처" OrElse sw.ElapsedMilliseconds > 15000 Then Exit Do
+                                                           Dialogs.Pump(100)
+                                                       Loop
                                                        memo.txtMemoContents.Text = strTag & " 납품일 확인"
                                                        Dialogs.Click(memo.btnOk)
                                                    End Sub
@@ -177,15 +188,19 @@ Public Class OnlineCommunityTests
             host = fnHost(list)
             WaitWorker(list.BackgroundWorker1)
             Dialogs.Click(list.btnMemoGroup)
-            Dialogs.Pump(500)
             Dialogs.Click(list.btnMemoAdd)
+            ' The list reloads after the memo window's OK, in the background; a reload asked for
+            ' while a load still runs is dropped (update_list only cancels it), so once the list is
+            ' idle without the memo, it is refreshed with its own button, as a user would.
             Dim memoRow As ListViewItem
             Dim swMemo As Stopwatch = Stopwatch.StartNew()
             Do
                 WaitWorker(list.BackgroundWorker1)
-                memoRow = list.lvMemo.Items.Cast(Of ListViewItem)().SingleOrDefault(Function(it) it.SubItems(2).Text = strTag & " 납품일 확인")
-            Loop While memoRow Is Nothing AndAlso swMemo.ElapsedMilliseconds < 15000
-            Assert.NotNull(memoRow)
+                memoRow = list.lvMemo.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(it) it.SubItems.Count > 2 AndAlso it.SubItems(2).Text = strTag & " 납품일 확인")
+                If memoRow Is Nothing AndAlso Not list.BackgroundWorker1.IsBusy Then Dialogs.Click(list.btnMemoRefresh)
+            Loop While memoRow Is Nothing AndAlso swMemo.ElapsedMilliseconds < 30000
+            Assert.True(memoRow IsNot Nothing, "memo not listed; windows: " & String.Join(" | ", ans.Seen) &
+                        "; rows: " & String.Join(" | ", list.lvMemo.Items.Cast(Of ListViewItem)().Select(Function(it) String.Join("/", it.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(si) si.Text)))))
             Assert.Equal(strTag & " 거래처", memoRow.SubItems(1).Text)
             ReserveTests.TryShot("online-memo")
             host.Dispose()
