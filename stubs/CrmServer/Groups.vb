@@ -8,7 +8,8 @@
 '   anything else         a key: a stored or joined column, or a part of a date (day(Col),
 '                         month(Col), year(Col), hour(Col), weekday(Col))
 ' Several lines of one procedure answer their rows one after another (a UNION), each with its own
-' table and filters.
+' table and filters; a row whose keys and fixed values equal an earlier line's row adds its counts
+' and sums to it. A key Source@lo..hi answers a row for every value lo to hi (0 where none).
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 
@@ -16,8 +17,12 @@ Public Module Groups
 
     Public Function Run(spec As ProcSpec, params As Dictionary(Of String, String)) As DataTable
         Dim dtAnswer As DataTable = Nothing
+        Dim lineOf As New Dictionary(Of DataRow, ProcSpec)
         For Each part As ProcSpec In {spec}.Concat(spec.Also)
-            Dim keys As List(Of ColumnSpec) = part.Columns.Where(Function(c) IsKey(c.Source)).ToList()
+            ' A key Source@lo..hi: each group answers a row for every value lo to hi, its counts and
+            ' sums over that value's rows (a month without sales answers 0).
+            Dim spread As ColumnSpec = part.Columns.FirstOrDefault(Function(c) Regex.IsMatch(c.Source, "@\d+\.\.\d+$"))
+            Dim keys As List(Of ColumnSpec) = part.Columns.Where(Function(c) IsKey(c.Source) AndAlso c IsNot spread).ToList()
             Dim rows As List(Of DataRow) = Verbs.Matching(Store.GetTable(part.Table), part.Filters, params, False)
             Dim dtGroups As New DataTable()
             For Each col As ColumnSpec In part.Columns
@@ -25,17 +30,52 @@ Public Module Groups
             Next
             For Each grp In rows.GroupBy(Function(r) String.Join(ChrW(1), keys.Select(Function(c) Measure(c.Source, {r}.ToList())))).
                                  OrderBy(Function(g) Measure(keys.FirstOrDefault()?.Source, g.ToList()), New KeyOrder())
-                Dim drGroup As DataRow = dtGroups.NewRow()
-                For Each col As ColumnSpec In part.Columns
-                    drGroup(col.Name) = Measure(col.Source, grp.ToList())
+                Dim values As IEnumerable(Of String) = {""}
+                Dim spreadBy As Match = If(spread Is Nothing, Nothing, Regex.Match(spread.Source, "^(.+)@(\d+)\.\.(\d+)$"))
+                If spread IsNot Nothing Then values = Enumerable.Range(CInt(spreadBy.Groups(2).Value), CInt(spreadBy.Groups(3).Value) - CInt(spreadBy.Groups(2).Value) + 1).Select(Function(i) i.ToString(CultureInfo.InvariantCulture))
+                For Each strValue As String In values
+                    Dim some As List(Of DataRow) = If(spread Is Nothing, grp.ToList(), grp.Where(Function(r) Measure(spreadBy.Groups(1).Value, {r}.ToList()) = strValue).ToList())
+                    Dim drGroup As DataRow = dtGroups.NewRow()
+                    For Each col As ColumnSpec In part.Columns
+                        drGroup(col.Name) = If(col Is spread, strValue, Measure(col.Source, If(IsKey(col.Source), grp.ToList(), some)))
+                    Next
+                    dtGroups.Rows.Add(drGroup)
                 Next
-                dtGroups.Rows.Add(drGroup)
             Next
             Dim cols As List(Of ColumnSpec) = part.Columns.Select(Function(c) New ColumnSpec(c.Name & ":" & c.Kind)).ToList()
             Dim dtPart As DataTable = Verbs.Answer(cols, dtGroups.Rows.Cast(Of DataRow)().ToList(), Nothing)
+            ' A row whose keys and fixed values equal a row of an earlier line adds its counts and sums
+            ' to that row (the lines are one GROUP BY over several tables, e.g. a day's income and
+            ' spending).
+            If dtAnswer IsNot Nothing Then
+                For Each drNew As DataRow In dtPart.Rows.Cast(Of DataRow)().ToList()
+                    Dim drSame As DataRow = dtAnswer.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Same(lineOf(r), part, r, drNew))
+                    If drSame Is Nothing Then Continue For
+                    For Each col As ColumnSpec In part.Columns.Where(Function(c) Not IsKey(c.Source) AndAlso Not IsKey(lineOf(drSame).Columns.First(Function(o) o.Name = c.Name).Source))
+                        drSame(col.Name) = Verbs.ToNumber(drSame(col.Name).ToString()) + Verbs.ToNumber(drNew(col.Name).ToString())
+                    Next
+                    dtPart.Rows.Remove(drNew)
+                Next
+            End If
+            Dim intBefore As Integer = If(dtAnswer Is Nothing, 0, dtAnswer.Rows.Count)
             If dtAnswer Is Nothing Then dtAnswer = dtPart Else dtAnswer.Merge(dtPart)
+            For i As Integer = intBefore To dtAnswer.Rows.Count - 1
+                lineOf(dtAnswer.Rows(i)) = part
+            Next
         Next
         Return dtAnswer
+    End Function
+
+    ' Rows of two lines that name one group: every column is a key in both or in neither, and the
+    ' keys and the fixed values (#) of both are equal.
+    Private Function Same(lineA As ProcSpec, lineB As ProcSpec, drA As DataRow, drB As DataRow) As Boolean
+        If lineA Is lineB OrElse lineA.Columns.Count <> lineB.Columns.Count Then Return False
+        For Each colB As ColumnSpec In lineB.Columns
+            Dim colA As ColumnSpec = lineA.Columns.FirstOrDefault(Function(c) c.Name = colB.Name)
+            If colA Is Nothing OrElse IsKey(colA.Source) <> IsKey(colB.Source) Then Return False
+            If (IsKey(colB.Source) OrElse (colA.Source.StartsWith("#") AndAlso colB.Source.StartsWith("#"))) AndAlso drA(colB.Name).ToString() <> drB(colB.Name).ToString() Then Return False
+        Next
+        Return True
     End Function
 
     Private Function IsKey(strSource As String) As Boolean

@@ -213,7 +213,8 @@ Public Module Verbs
                 If params.TryGetValue(f.Split("~"c)(1).Trim(), strWord) AndAlso strWord.Trim().Length > 0 Then searches.Add({f.Split("~"c)(0), strWord.Trim().ToLowerInvariant()})
                 Continue For
             End If
-            Dim parts As String() = f.Split("="c)
+            ' The column is all before the last = (a join's key may hold one).
+            Dim parts As String() = If(f.Contains("="), {f.Substring(0, f.LastIndexOf("="c)), f.Substring(f.LastIndexOf("="c) + 1)}, {f})
             Dim strParam As String = parts(parts.Length - 1).Trim()
             If strParam.StartsWith("#") Then
                 given.Add({parts(0).Trim(), strParam.Substring(1)})

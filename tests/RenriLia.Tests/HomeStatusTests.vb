@@ -36,11 +36,12 @@ Public Class HomeStatusTests
         frm.Dispose()
     End Sub
 
-    Private Shared Sub Sell(intMemberKey As Integer, strProduct As String)
+    Private Shared Sub Sell(intMemberKey As Integer, strProduct As String, Optional strShop As String = "")
         Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
         Using dialogs As New Dialogs()
             sale.Show()
             Dialogs.Pump(500)
+            If strShop <> "" Then sale.cboShopKey.SelectedIndex = sale.cboShopKey.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = strShop)
             Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strProduct).txtProductTitle)
             Dialogs.Pump(200)
             Dialogs.Click(sale.btnOk)
@@ -216,6 +217,8 @@ Public Class HomeStatusTests
         Using New Dialogs()
             AddProduct(strProduct, 6000)
             intMemberKey = AddMember("정산회원-" & strTag)
+            ' A ledger expense of the day, as the account window stores it.
+            DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@AccountKey", 0), New SqlClient.SqlParameter("@AccountDiv", False), New SqlClient.SqlParameter("@AccountDetail", "재료비-" & strTag), New SqlClient.SqlParameter("@Price", 3000), New SqlClient.SqlParameter("@AccountDate", Now), New SqlClient.SqlParameter("@PayDate", Now), New SqlClient.SqlParameter("@PayTF", True))
         End Using
         Sell(intMemberKey, strProduct)
 
@@ -233,11 +236,14 @@ Public Class HomeStatusTests
             Assert.DoesNotContain(before.lvPayment.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(2).Text = strProduct)
             before.Dispose()
 
-            ' The sales statistics' payment calendar: today's income is that total.
+            ' The sales statistics' payment calendar: today's one row holds that total as income
+            ' and the expense as spending.
             Dim status As New ucStatusPayment()
             Dim frm As Form = Host(status)
             WaitFor(status.BackgroundWorker1)
-            Assert.Contains(status.lvStatusPayment.Items.Cast(Of ListViewItem)(), Function(i) i.Text = Today.Day.ToString() AndAlso i.SubItems(1).Text = strTotal)
+            Dim dayRow As ListViewItem = Assert.Single(status.lvStatusPayment.Items.Cast(Of ListViewItem)(), Function(i) i.Text = Today.Day.ToString())
+            Assert.Equal(strTotal, dayRow.SubItems(1).Text)
+            Assert.Equal("3,000", dayRow.SubItems(2).Text)
             frm.Dispose()
         End Using
     End Sub
@@ -258,6 +264,46 @@ Public Class HomeStatusTests
             WaitFor(status.BackgroundWorker1)
             Dim dteSunday As Date = Today.AddDays(-CInt(Today.DayOfWeek))
             Assert.Equal(dteSunday.ToString("yyyy-MM-dd") & "~" & dteSunday.AddDays(6).ToString("yyyy-MM-dd"), status.dtpBookingDaily.fnGetStartDate() & "~" & status.dtpBookingDaily.fnGetEndDate())
+            frm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SalesByShopSumEachShopsMonths()
+        Session.SignIn()
+        Dim strShopA As String = "가점-" & strTag
+        Dim strShopB As String = "나점-" & strTag
+        Dim strProduct As String = "매장상품-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            ' A head office with two shops (as My Page adds them), the shop list reloaded as at sign-in.
+            For Each strShop As String In {strShopA, strShopB}
+                DBCONN.fnGetExecProcScalar(0, "CS_USER_SHOPINFO_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ShopKey", 0), New SqlClient.SqlParameter("@ShopName", strShop))
+            Next
+            VARS_COMBO.dtShop = DBCONN.fnGetExecProcSelect(0, "CS_USER_SHOPINFO_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@RemoveTF", -1))
+            AddProduct(strProduct, 5000)
+            intMemberKey = AddMember("매장회원-" & strTag)
+        End Using
+        Sell(intMemberKey, strProduct, strShopA)
+        Sell(intMemberKey, strProduct, strShopA)
+        Sell(intMemberKey, strProduct, strShopB)
+
+        Dim status As New ucStatusPaymentForShop()
+        Using dialogs As New Dialogs()
+            Dim frm As Form = Host(status)
+            WaitFor(status.BackgroundWorker1)
+            ' All shops first, then each shop with its twelve months, in thousands.
+            Dim rows As List(Of ListViewItem) = status.lvPayGraphProduct.Items.Cast(Of ListViewItem)().ToList()
+            Assert.Equal("전체", rows(0).Text)
+            Assert.Equal("10", rows.Single(Function(i) i.Text = strShopA).SubItems(Today.Month).Text)
+            Assert.Equal("5", rows.Single(Function(i) i.Text = strShopB).SubItems(Today.Month).Text)
+            Assert.Equal("천원", rows.Single(Function(i) i.Text = strShopB).SubItems(14).Text)
+            ' A shop chosen in the list is charted beside all shops.
+            rows.Single(Function(i) i.Text = strShopA).Selected = True
+            Dialogs.Pump(300)
+            Assert.Equal(strShopA, status.chartPaymentMonth.Series("Series1").LegendText)
+            Assert.Equal(10.0, status.chartPaymentMonth.Series("Series1").Points(Today.Month - 1).YValues(0))
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
             frm.Dispose()
         End Using
     End Sub
