@@ -153,6 +153,17 @@ Public Class OnlineCommunityTests
                                                        End Sub
             Dialogs.Click(list.btnBoardDetail)
             Dialogs.Pump(500)
+            ' The board counts its two articles; a search by title finds the second alone, its
+            ' comment counted.
+            Assert.Contains(list.lvBoardDiv.Items.Cast(Of ListViewItem)(), Function(it) it.Text = strTag & " 자유게시판" AndAlso it.SubItems(1).Text = "(2)")
+            list.txtBoardKeyword.Text = strTag & " 글2"
+            Dialogs.Click(list.btnBoardSearch)
+            swList.Restart()
+            Do
+                WaitWorker(list.BackgroundWorker1)
+                titles = list.lvBoard.Items.Cast(Of ListViewItem)().Select(Function(it) it.SubItems(1).Text & "/" & it.SubItems(6).Text).ToList()
+            Loop Until titles.SequenceEqual({strTag & " 글2/1"}) OrElse swList.ElapsedMilliseconds > 15000
+            Assert.Equal({strTag & " 글2/1"}, titles)
             host.Dispose()
             Assert.Equal({strTag & " 댓글"}, comments)
             Assert.Contains(Directory.GetFiles(ftp.Root, "*", SearchOption.AllDirectories), Function(f) File.ReadAllText(f) = File.ReadAllText(strFile))
