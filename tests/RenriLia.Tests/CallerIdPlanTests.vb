@@ -470,4 +470,161 @@ Public Class CallerIdPlanTests
             frm.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PlanUpgradeAndMemberLimitMenusRefuseWhatCannotBeBought()
+        Session.SignIn()
+        Dim main As New frmMainMdi5()
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1500)
+        End Using
+        Try
+            ' The plan change: the window opens on the plans and refuses OK with none chosen.
+            Dim seen As New List(Of String)
+            Dim modes As New List(Of Boolean)
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmUserUsePlanUpgrade), Sub(f)
+                                                     Dim up = DirectCast(f, frmUserUsePlanUpgrade)
+                                                     modes.Add(up.rsUpgradeDiv.Checked)
+                                                     Dialogs.Click(up.btnOk)
+                                                     Dialogs.Pump(300)
+                                                     up.DialogResult = DialogResult.Cancel
+                                                 End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                main.mnuUsePlanUpgrade.PerformClick()
+            End Using
+            Assert.Contains(seen, Function(s) s.Contains("변경할 플랜을 선택하여 주세요."))
+
+            ' The member limit: the same window on the limits, and a free plan can't add one.
+            Dim seenLimit As New List(Of String)
+            Using driver As Timer = fnDriver(seenLimit, fills)
+                main.mnuUseMemberLimit.PerformClick()
+            End Using
+            Assert.Contains(seenLimit, Function(s) s.Contains("무료 요금제는 회원 제한을 추가할 수 없습니다."))
+            Assert.Equal({True, False}, modes)
+            ' Neither went on to the payer's details.
+            Assert.DoesNotContain(seen.Concat(seenLimit), Function(s) s.StartsWith("frmSmsPayStep2"))
+        Finally
+            main.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CallRecordIsNotedFromTheMessageScreensCallList()
+        Session.SignIn()
+        Dim strPhone As String = fnMobile()
+        Dim strMemo As String = "다시 전화 " & strPhone.Substring(7)
+        ' An incoming call as caller ID stores it (the device tests raise it on the stand-ins).
+        FUNC_CID.fnPhoneInsert(strPhone, "0212345678", True)
+        Dim seen As New List(Of String)
+        Dim host As New Form With {.Width = 1400, .Height = 900}
+        Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+        Using New Dialogs()
+            host.Controls.Add(sms)
+            host.Show()
+            Dialogs.Pump(500)
+            sms.TabControl1.SelectedTab = sms.tabCallList
+            ' A tab change while the first load runs only stops it: the list's refresh button then
+            ' loads it, as a user would click it.
+            Dim fnListed = Function() sms.lvSmsCallList.Items.Cast(Of ListViewItem)().Any(Function(i) RiverControl.RcCode.fnCtype(i.Tag).fnCodeRow("PhoneNumber").ToString() = strPhone)
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+                If Not sms.BackgroundWorker1.IsBusy AndAlso Not fnListed() Then Dialogs.Click(sms.btnCallRefresh)
+            Loop Until (fnListed() AndAlso Not sms.BackgroundWorker1.IsBusy) OrElse sw.ElapsedMilliseconds > 10000
+        End Using
+        Try
+            sms.lvSmsCallList.Items.Cast(Of ListViewItem)().Single(Function(i) RiverControl.RcCode.fnCtype(i.Tag).fnCodeRow("PhoneNumber").ToString() = strPhone).Selected = True
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmMemberCallModify), Sub(f)
+                                                   Dim frm = DirectCast(f, frmMemberCallModify)
+                                                   seen.Add("shown " & frm.txtReceiverDiv.Text & " " & frm.txtPhoneNumber.Text.Replace("-", ""))
+                                                   frm.chkCallReqTF.Checked = True
+                                                   frm.txtCallEtcMemo.Text = strMemo
+                                                   Dialogs.Click(frm.btnOk)
+                                               End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(sms.btnCallModify)
+            End Using
+            Assert.Contains("shown 수신 " & strPhone, seen)
+            Assert.Contains(seen, Function(s) s.Contains("통화 내역이 수정되었습니다."))
+            Dim rowCall As DataRow = fnCalls(strPhone).Single()
+            Assert.Equal(strMemo, rowCall("CallEtcMemo").ToString())
+            Assert.True(CBool(rowCall("CallReqTF")))
+        Finally
+            host.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub NonMemberMenuItems()
+        Session.SignIn()
+        Dim main As New frmMainMdi5()
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1500)
+        End Using
+        Dim strName As String = "방문객" & Guid.NewGuid().ToString("N").Substring(0, 4)
+        Try
+            ' Attendance: a visitor's name and the health questions answered, stored as the
+            ' non-member's entry.
+            Dim seen As New List(Of String)
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmNonMemberAttendAdd), Sub(f)
+                                                     Dim frm = DirectCast(f, frmNonMemberAttendAdd)
+                                                     frm.txtNonMemberName.Text = strName
+                                                     frm.chkAsk1No.Checked = True
+                                                     frm.chkAsk2No.Checked = True
+                                                     frm.chkAsk3No.Checked = True
+                                                     Dialogs.Click(DirectCast(f, frmNonMemberAttendAdd).btnOk)
+                                                 End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                main.mnuNonAttendAdd.PerformClick()
+            End Using
+            Assert.Contains(seen, Function(s) s.Contains("비회원 출입 등록이 완료되었습니다."))
+            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_NONMEMBER_ATTEND_SELECT",
+                                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                    New SqlParameter("@AttendKey", 0))
+            Assert.Single(dt.Rows.Cast(Of DataRow)(), Function(r) r("NonMemberName").ToString() = strName)
+
+            ' The display name: changed, and read back at the next sign-in's settings load.
+            seen.Clear()
+            fills = New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmNonMemberModify), Sub(f)
+                                                  seen.Add("old " & DirectCast(f, frmNonMemberModify).txtOldName.Text)
+                                                  DirectCast(f, frmNonMemberModify).txtNewName.Text = strName
+                                                  Dialogs.Click(DirectCast(f, frmNonMemberModify).btnOk)
+                                              End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                main.mnuNoMemberModify.PerformClick()
+            End Using
+            Assert.Contains("old 비회원", seen)
+            Assert.Contains(seen, Function(s) s.Contains("비회원 표시명이 변경되었습니다."))
+            VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER = ""
+            FUNC_LOGIN.sbLoginUserConfig()
+            Assert.Equal(strName, VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER)
+
+            ' Reservation, counsel, message and fax open their windows for a non-member.
+            Dim opened As New List(Of String)
+            Dim fnClose As Action(Of Form) = Sub(f)
+                                                 opened.Add(f.GetType().Name)
+                                                 f.DialogResult = DialogResult.Cancel
+                                             End Sub
+            fills = New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmMemberReserveAdd), fnClose}, {GetType(frmMemberCounselAdd), fnClose},
+                {GetType(frmSmsSendNoMember), fnClose}, {GetType(frmFaxSend), fnClose}}
+            Using driver As Timer = fnDriver(seen, fills)
+                main.mnuNonReserveAdd.PerformClick()
+                main.mnuNonCounselAdd.PerformClick()
+                main.mnuNonSmsSend.PerformClick()
+                main.mnuNonFaxSend.PerformClick()
+            End Using
+            Assert.Equal({"frmMemberReserveAdd", "frmMemberCounselAdd", "frmSmsSendNoMember", "frmFaxSend"}, opened)
+        Finally
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_NONMEMBER", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberName", "비회원"))
+            VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER = "비회원"
+            main.Dispose()
+        End Try
+    End Sub
 End Class
