@@ -92,7 +92,7 @@ Partial Class frmMemberAddByExcel
         Me.lblGuide.ForeColor = System.Drawing.Color.DimGray
         Me.lblGuide.Location = New System.Drawing.Point(8, 72)
         Me.lblGuide.Size = New System.Drawing.Size(976, 24)
-        Me.lblGuide.Text = "열 순서: 회원번호, 이름, 호칭, 별명, 그룹, 주소, 담당자, 휴대폰, 휴대폰2, 메모 (첫 줄은 제목)"
+        Me.lblGuide.Text = "첫 줄의 열 제목: 회원번호, 이름(필수), 호칭, 별명, 그룹, 주소, 담당자, 휴대폰(휴대폰1), 휴대폰2, 메모 (회원 목록의 엑셀 파일도 읽습니다)"
         Me.lblGuide.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.lblGuide.Name = "lblGuide"
         '

@@ -6,8 +6,11 @@ Imports System.Data.SqlClient
 ''' frmMemberAddByExcelResult.
 ''' </summary>
 Public Class frmMemberAddByExcel
-    ' 회원번호, 이름, 호칭, 별명, 그룹, 주소, 담당자, 휴대폰, 휴대폰2, 메모
+    ' 회원번호, 이름, 호칭, 별명, 그룹, 주소, 담당자, 휴대폰, 휴대폰2, 메모, each found by its heading:
+    ' the member list's Excel file heads the first mobile 휴대폰1, the result lists 휴대폰.
     Private Const COLUMN_COUNT As Integer = 10
+    Private ReadOnly arrHeadings As String()() = {New String() {"회원번호"}, New String() {"이름"}, New String() {"호칭"}, New String() {"별명"}, New String() {"그룹"},
+                                                  New String() {"주소"}, New String() {"담당자"}, New String() {"휴대폰", "휴대폰1"}, New String() {"휴대폰2"}, New String() {"메모"}}
 
     Private strFileName As String = ""
     Private dtExcel As DataTable
@@ -39,21 +42,34 @@ Public Class frmMemberAddByExcel
         btnOk.Enabled = False
         DataGrid1.DataSource = Nothing
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        sbLoadFile(OpenFileDialog1.FileName)
+    End Sub
+
+    ' Reads the file the picker chose; OK becomes available when it holds members.
+    Friend Sub sbLoadFile(FileName As String)
         Try
-            strFileName = OpenFileDialog1.FileName
+            strFileName = FileName
             txtFileName.Text = strFileName
             Dim ds As DataSet = RiverControl.RcExcel.fnGetExcelDataSet(strFileName, True)
             If ds.Tables.Count = 0 OrElse ds.Tables(0).Rows.Count = 0 Then
                 FUNC_MSGBOX.ShowMsg("선택한 엑셀 파일에 입력 가능한 데이터가 없습니다.", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
-            If ds.Tables(0).Columns.Count < COLUMN_COUNT Then
+            Dim arrFound As Integer() = arrHeadings.Select(Function(a) a.Max(Function(h) ds.Tables(0).Columns.IndexOf(h))).ToArray
+            If arrFound(1) < 0 Then
                 FUNC_MSGBOX.ShowMsg("입력 가능한 지정된 엑셀 파일이 아닙니다. 지정된 양식을 이용해주세요." & vbNewLine & lblGuide.Text, MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
 
-            ' Rows whose template cells are all empty are dropped, from the last row up.
-            Dim dtFile As DataTable = ds.Tables(0)
+            ' The columns laid in the order above (the result form reads them by place); rows
+            ' whose cells are all empty are dropped, from the last row up.
+            Dim dtFile As New DataTable
+            For Each a As String() In arrHeadings
+                dtFile.Columns.Add(a(0), GetType(Object))
+            Next
+            For Each r As DataRow In ds.Tables(0).Rows
+                dtFile.Rows.Add(arrFound.Select(Function(i) If(i < 0, "", r(i))).ToArray)
+            Next
             For i As Integer = dtFile.Rows.Count - 1 To 0 Step -1
                 Dim blnEmptyTF As Boolean = True
                 For j As Integer = 0 To COLUMN_COUNT - 1

@@ -291,9 +291,9 @@ Partial Public Class ucMemberList
                         .SubItems.Add(dr("AgeRangeName").ToString).ForeColor = Color.FromArgb(dr("AgeRangeTextColor"))
                         .SubItems.Add(RcUserLib.fnFormatPhoneNumber(dr("Mobile1").ToString, VARS_MOBILE_MASK_LIST_TF))
 
-                        ' A member with no consent record counts as undecided (-1), as in the
-                        ' consent edit form.
-                        Select Case IIf(IsDBNull(dr("AgreeStatus")), -1, dr("AgreeStatus"))
+                        ' A member with no consent record (no value) counts as undecided (-1), as
+                        ' in the consent edit form.
+                        Select Case IIf(dr("AgreeStatus").ToString.Length = 0, -1, dr("AgreeStatus"))
                             Case 1 : .SubItems.Add("동의").ForeColor = Color.MediumSeaGreen
                             Case 0 : .SubItems.Add("철회").ForeColor = Color.OrangeRed
                             Case Else : .SubItems.Add("미정").ForeColor = Color.Silver

@@ -119,4 +119,144 @@ Public Class MemberTests
         End Using
         Trace.Listeners.Remove(listener)
     End Sub
+    ' The rows of the list's tab given, freshly loaded as opening the tab loads them.
+    Private Function fnTab(list As ucMemberList, tab As TabPage, lv As ListView) As List(Of ListViewItem)
+        For Each page As TabPage In {list.tabMemberListAll, tab}
+            list.TabControl1.SelectedTab = page
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+        Next
+        Dialogs.Pump(200)
+        Return lv.Items.Cast(Of ListViewItem)().ToList()
+    End Function
+
+    Private Shared Function fnCell(lv As ListView, item As ListViewItem, strHeading As String) As String
+        Return item.SubItems(lv.Columns.Cast(Of ColumnHeader)().First(Function(c) c.Text = strHeading).Index).Text
+    End Function
+
+    ' An .xlsx sheet (MiniExcel, as the program's Excel path writes one): the headings, then the rows.
+    Private Shared Function fnSheet(headings As String(), rows As IEnumerable(Of Dictionary(Of String, String))) As String
+        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "members-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim sheet As New List(Of Dictionary(Of String, Object))
+        For Each r As Dictionary(Of String, String) In {headings.ToDictionary(Function(h) h, Function(h) h)}.Concat(rows)
+            sheet.Add(Enumerable.Range(0, headings.Length).ToDictionary(Function(i) "C" & i, Function(i) CObj(If(r.ContainsKey(headings(i)), r(headings(i)), ""))))
+        Next
+        MiniExcelLibs.MiniExcel.SaveAs(strFile, sheet, printHeader:=False)
+        Return strFile
+    End Function
+
+    ' Issue 13/22: members imported from an Excel file laid out as the member list's own Excel
+    ' button writes it (its headings, the mobile under 휴대폰1): each lands in its own column, a row
+    ' without a name is listed as failed with its reason, and a file with no 이름 column is refused.
+    <Fact>
+    Public Sub ImportMembersFromExcel()
+        Session.SignIn()
+        Dim strTag As String = "MX" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        Dim headings As String() = list.lvMemberListAll.Columns.Cast(Of ColumnHeader)().Where(Function(c) c.Width > 0).Select(Function(c) c.Text).ToArray()
+        Dim rows As New List(Of Dictionary(Of String, String))
+        For i As Integer = 1 To 3
+            rows.Add(New Dictionary(Of String, String) From {{"이름", strTag & " " & i}, {"휴대폰1", "010-5553-000" & i}, {"메모", strTag & " 메모" & i}})
+        Next
+        rows.Add(New Dictionary(Of String, String) From {{"휴대폰1", "010-5553-0009"}})
+        Dim strFile As String = fnSheet(headings, rows)
+        Dim strBadFile As String = fnSheet({"성함", "휴대폰"}, {New Dictionary(Of String, String) From {{"성함", strTag}}})
+        Try
+            Using dialogs As New Dialogs(DialogResult.Yes)
+                ' As fnMemberAddExcel opens it; the file as the window's picker hands it on.
+                Dim frm As New frmMemberAddByExcel("")
+                frm.Show()
+                Dialogs.Pump(300)
+                frm.sbLoadFile(strBadFile)
+                Assert.False(frm.btnOk.Enabled)
+                Assert.Contains(dialogs.Seen, Function(s) s.Contains("지정된 양식을 이용해주세요"))
+
+                frm.sbLoadFile(strFile)
+                Assert.Equal(4, frm.DataGrid1.Rows.Count)
+                ReserveTests.TryShot("members-import")
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(300)
+                Assert.Equal(DialogResult.OK, frm.DialogResult)
+                Dim result As New frmMemberAddByExcelResult(frm.fnGetSuccessResult, frm.fnGetFailResult)
+                result.Show()
+                Dialogs.Pump(300)
+                ReserveTests.TryShot("members-import-result")
+                Assert.Equal({strTag & " 1", strTag & " 2", strTag & " 3"}, result.lvSuccess.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToArray())
+                Assert.Equal("010-5553-0001", fnCell(result.lvSuccess, result.lvSuccess.Items(0), "휴대폰"))
+                Dim fail As ListViewItem = result.lvFail.Items.Cast(Of ListViewItem)().Single()
+                Assert.Equal("이름 없음", fnCell(result.lvFail, fail, "실패사유"))
+                result.Dispose()
+                frm.Dispose()
+
+                ' In the member list, each with its mobile and memo in their own columns.
+                Dim found As List(Of ListViewItem) = fnFind(list, strTag)
+                ReserveTests.TryShot("members-import-list")
+                Assert.Equal(3, found.Count)
+                For Each item As ListViewItem In found
+                    Dim strNo As String = item.SubItems(1).Text.Substring(strTag.Length + 1)
+                    Assert.Equal("010-5553-000" & strNo, fnCell(list.lvMemberListAll, item, "휴대폰1"))
+                    Assert.Equal(strTag & " 메모" & strNo, fnCell(list.lvMemberListAll, item, "메모"))
+                Next
+            End Using
+        Finally
+            host.Dispose()
+            IO.File.Delete(strFile)
+            IO.File.Delete(strBadFile)
+        End Try
+    End Sub
+
+    ' Issue 13: what the member window keeps apart from the member shows in the list's company and
+    ' privacy tabs: a company saved with the member, and consent as undecided (미정) until a consent
+    ' record is saved in the consent window, then as its status.
+    <Fact>
+    Public Sub CompanyAndConsentShowInTheirLists()
+        Session.SignIn()
+        Dim strTag As String = "MC" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using dialogs As New Dialogs()
+            Dim frm As New frmMemberAddNew()
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.txtMemberName.Text = strTag
+            frm.txtMobile1.Text = "01055504004"
+            frm.txtCompanyTitle.Text = strTag & " 상사"
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            Dim intKey As Integer = frm.fnGetMemberKey()
+            frm.Dispose()
+            Assert.True(intKey > 0)
+
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            Dialogs.Pump(500)
+            list.txtSearchKeywordCompany.Text = strTag
+            Dim company As ListViewItem = fnTab(list, list.tabCompanyList, list.lvMemberListCompany).Single()
+            ReserveTests.TryShot("members-company")
+            Assert.Contains(company.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = strTag & " 상사")
+
+            list.txtMemberSearchPrivacy.Text = strTag
+            Dim lvPrivacy As ListView = list.lvMemberListPrivacy
+            Dim intStatus As Integer = lvPrivacy.Columns.Cast(Of ColumnHeader)().First(Function(c) c.Text = "동의상태").Index
+            Assert.Equal("미정", fnTab(list, list.tabMemberPrivacy, lvPrivacy).Single().SubItems(intStatus).Text)
+
+            Dim consent As New frmMemberMsgRcvInfoModify(intKey)
+            consent.Show()
+            Dialogs.Pump(300)
+            consent.rsAgreeStatus.fnSetValue = 1
+            Dialogs.Click(consent.btnOk)
+            Dialogs.Pump(200)
+            consent.Dispose()
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("회원 동의 상태가 변경되었습니다"))
+            Assert.Equal("동의", fnTab(list, list.tabMemberPrivacy, lvPrivacy).Single().SubItems(intStatus).Text)
+            ReserveTests.TryShot("members-privacy")
+            host.Dispose()
+        End Using
+    End Sub
 End Class
