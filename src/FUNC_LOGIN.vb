@@ -142,7 +142,7 @@ Module FUNC_LOGIN
                     ' Decrypts only when a value is stored. Otherwise the password keeps the empty
                     ' default.
                     If r("EmailPwd").ToString.Length > 0 Then
-                        VARS.VARS_EMAIL_PWD = RiverControl.RcUserLib.fnGetDecryptAES(r("EmailPwd"), "<EMAIL_AES_KEY>")
+                        VARS.VARS_EMAIL_PWD = RiverControl.RcUserLib.fnGetDecryptAES(r("EmailPwd"), "zensatec")
                     End If
 
                     ' This checks the raw column, not the variable. It has to follow the EmailId

@@ -309,7 +309,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
             End Try
         End If
         If chkSmsSendTF.Checked Then
-            If RiverControl.RcCode.fnCtype(cboSender.SelectedItem).fnCode("SenderNumber").ToString.Length = 0 Then
+            If cboSender.SelectedItem Is Nothing OrElse RiverControl.RcCode.fnCtype(cboSender.SelectedItem).fnCode("SenderNumber").ToString.Length = 0 Then
                 FUNC_MSGBOX.ShowMsg("발신번호를 선택하여 주세요.", MsgBoxStyle.Exclamation)
                 fnFormValidCheck = False
                 Exit Function
@@ -381,7 +381,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
                         ' UpdateList_MemberList, not from lvMember. Columns are replaced in source
                         ' order, so a value that itself contains a later macro name gets that name
                         ' replaced too.
-                        strMacroValue = lvSourceList.Items(RiverControl.RcCode.fnCtype(lvItem.Tag).fnText).SubItems(col.Index).Text
+                        strMacroValue = lvSourceList.Items(CInt(RiverControl.RcCode.fnCtype(lvItem.Tag).fnText)).SubItems(col.Index).Text
                         strEmailTitle = strEmailTitle.Replace(strMacroName, strMacroValue)
                         strEmailContents = strEmailContents.Replace(strMacroName, strMacroValue)
                     Next

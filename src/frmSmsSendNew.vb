@@ -1100,7 +1100,7 @@ Public Class frmSmsSendNew
                                     ' source row stored in the tag's fnText at load time.
                                     If chColumn.Text <> "이름" Then
                                         strMacro = "{" & chColumn.Text.Replace(" ", "") & "}"
-                                        strValue = lvSourceList.Items(RcCode.fnCtype(lvi.Tag).fnText).SubItems(chColumn.Index).Text
+                                        strValue = lvSourceList.Items(CInt(RcCode.fnCtype(lvi.Tag).fnText)).SubItems(chColumn.Index).Text
                                         strContents = strContents.Replace(strMacro, strValue)
                                     End If
                                 Next

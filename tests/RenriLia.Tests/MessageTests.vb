@@ -1,5 +1,9 @@
 ' Messages (issue 17): an SMS to two members from the message screen, read back from its sent list;
-' an empty text refused; a saved message added and reused.
+' an empty text refused; a saved message added and reused; an e-mail by real SMTP to a catcher on
+' 127.0.0.1, named in the program's mail settings.
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
 
 <Collection("Program")>
 Public Class MessageTests
@@ -62,6 +66,50 @@ Public Class MessageTests
 
         Public Sub Dispose() Implements IDisposable.Dispose
             timer.Dispose()
+        End Sub
+    End Class
+
+    ' A one-message SMTP server on 127.0.0.1: takes what a client sends and keeps the DATA part.
+    Private Class SmtpCatcher
+        Public ReadOnly Port As Integer
+        Public Mail As String = Nothing
+        Private ReadOnly listener As New TcpListener(IPAddress.Loopback, 0)
+
+        Public Sub New()
+            listener.Start()
+            Port = CType(listener.LocalEndpoint, IPEndPoint).Port
+            Dim th As New Threading.Thread(AddressOf Serve) With {.IsBackground = True}
+            th.Start()
+        End Sub
+
+        Private Sub Serve()
+            Using client As TcpClient = listener.AcceptTcpClient()
+                Dim stream As NetworkStream = client.GetStream()
+                Dim reader As New StreamReader(stream, Text.Encoding.UTF8)
+                Dim writer As New StreamWriter(stream, Text.Encoding.ASCII) With {.AutoFlush = True, .NewLine = vbCrLf}
+                writer.WriteLine("220 catcher")
+                Do
+                    Dim strLine As String = reader.ReadLine()
+                    If strLine Is Nothing Then Exit Do
+                    Select Case strLine.Split(" "c)(0).ToUpperInvariant()
+                        Case "DATA"
+                            writer.WriteLine("354 go on")
+                            Dim sb As New Text.StringBuilder()
+                            Do
+                                Dim strData As String = reader.ReadLine()
+                                If strData Is Nothing OrElse strData = "." Then Exit Do
+                                sb.Append(strData).Append(vbLf)
+                            Loop
+                            Mail = sb.ToString()
+                            writer.WriteLine("250 kept")
+                        Case "QUIT"
+                            writer.WriteLine("221 bye")
+                            Exit Do
+                        Case Else : writer.WriteLine("250 ok")
+                    End Select
+                Loop
+            End Using
+            listener.Stop()
         End Sub
     End Class
 
@@ -194,6 +242,77 @@ Public Class MessageTests
             Assert.Contains(answers.Seen, Function(s) s.Contains("새 메시지가 등록되었습니다"))
             Assert.Equal(strText, sms.UcMsgBox1.txtContents.Text)
             sms.ParentForm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmailToAMemberReachesTheSmtpServerTheSettingsName()
+        Session.SignIn()
+        Dim catcher As New SmtpCatcher()
+        Using answers As New Answers()
+            ' The mail settings, typed by hand on their page, then read at the next sign-in.
+            Dim frmService As New frmConfigService("E")
+            frmService.Show()
+            Dialogs.Pump(500)
+            frmService.cboEmailServer.SelectedIndex = frmService.cboEmailServer.Items.Count - 1
+            frmService.txtSmtpServer.Text = "127.0.0.1"
+            frmService.txtSmtpPort.Text = catcher.Port.ToString()
+            frmService.chkSmtpSslTF.Checked = False
+            frmService.txtEmailId.Text = "shop@example.com"
+            frmService.txtEmailPwd.Text = "pw" & strTag
+            frmService.txtEmailSender.Text = "shop@example.com"
+            Dialogs.Click(frmService.btnOk)
+            Dialogs.Pump(300)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
+            frmService.Dispose()
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            Assert.Equal("pw" & strTag, VARS.VARS_EMAIL_PWD)
+
+            Dim strMail As String = strTag & "mail@example.com"
+            AddMember(strTag & " 메일", "01066603003", strMail)
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            Dialogs.Pump(500)
+            list.txtMemberSearchAll.Text = strTag & " 메일"
+            Dialogs.Click(list.btnMemberSearchAll)
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While (list.BackgroundWorker1.IsBusy OrElse list.lvMemberListAll.Items.Count = 0) AndAlso sw.ElapsedMilliseconds < 10000
+            list.lvMemberListAll.Items(0).Selected = True
+            Dialogs.Pump(200)
+            ' No title: refused with the window's own words; then sent without the SMS notice.
+            answers.When(Of frmEmailSend)(Sub(f) f.BeginInvoke(Sub()
+                                                                   f.txtContents.Text = strTag & " 다음 주 휴무입니다"
+                                                                   Dialogs.Click(f.btnOk)
+                                                                   f.txtEmailTitle.Text = strTag & " 안내"
+                                                                   f.chkSmsSendTF.Checked = False
+                                                                   Dialogs.Click(f.btnOk)
+                                                               End Sub))
+            Dialogs.Click(list.btnEmailSend)
+            Dialogs.Pump(500)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("메일 제목을 작성하여 주세요"))
+            Assert.Contains(answers.Seen, Function(s) s.Contains("1건의 메일 전송이 완료되었습니다"))
+            ' The catcher holds the member's mail: addressed to the member, the text in its body.
+            Dim strHead As String = catcher.Mail.Substring(0, catcher.Mail.IndexOf(vbLf & vbLf))
+            Dim strBody As String = Text.Encoding.UTF8.GetString(Convert.FromBase64String(catcher.Mail.Substring(strHead.Length).Trim()))
+            Assert.Contains("<" & strMail & ">", strHead)
+            Assert.Contains(strTag & " 다음 주 휴무입니다", strBody)
+            host.Dispose()
+
+            ' The message screen's e-mail tab lists it as sent, under the member's name.
+            Dim hostSms As New Form With {.Width = 1400, .Height = 900}
+            Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+            hostSms.Controls.Add(sms)
+            hostSms.Show()
+            WaitList(sms)
+            sms.TabControl1.SelectedTab = sms.tabEmailList
+            WaitList(sms)
+            Dim row As ListViewItem = sms.lvSmsEmailList.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(5).Text = strTag & " 안내")
+            Assert.Equal({strTag & " 메일", strMail, "성공"}, {row.SubItems(2).Text, row.SubItems(3).Text, row.SubItems(4).Text})
+            hostSms.Dispose()
         End Using
     End Sub
 End Class
