@@ -1,6 +1,6 @@
 ' Issue 20 (online members, member app, community and boards): board articles (one with an
-' attachment over FTP, uploaded and downloaded again), a comment, a private memo in a group and an
-' online notice, through the program's own windows against the server stand-in and a local FTP
+' attachment over FTP, uploaded and downloaded again), a comment, a private memo in a group, an
+' online notice, an album and a home page gallery photo (both uploaded over FTP), through the program's own windows against the server stand-in and a local FTP
 ' server (Debian's vsftpd, run here on a free port of 127.0.0.1 in a temp folder).
 Imports System.IO
 Imports System.Net
@@ -219,11 +219,25 @@ Public Class OnlineCommunityTests
         End Using
         Directory.Delete(Path.GetDirectoryName(strFile), True)
     End Sub
+    ' Waits for the list's background loads until the condition holds (15 s at most).
+    Private Shared Function fnWaitFor(worker As ComponentModel.BackgroundWorker, cond As Func(Of Boolean)) As Boolean
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            WaitWorker(worker)
+        Loop Until cond() OrElse sw.ElapsedMilliseconds > 15000
+        Return cond()
+    End Function
+
     <Fact>
-    Public Sub OnlineNoticeShowsInNoticeList()
+    Public Sub OnlineNoticeAlbumAndGalleryShowInTheirLists()
         Session.SignIn()
-        Dim strTitle As String = "OC" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 휴무 안내"
-        Using ans As New ReserveTests.Answers()
+        Dim strTag As String = "OC" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim strTitle As String = strTag & " 휴무 안내"
+        Dim strJpg As String = Path.Combine(Path.GetTempPath(), strTag & ".jpg")
+        Using bmp As New Drawing.Bitmap(1200, 800)
+            bmp.Save(strJpg, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Using ftp As New LocalFtp(), ans As New ReserveTests.Answers()
             ans.Fill(GetType(frmOnlineNoticeAdd)) = Sub(f)
                                                         Dim add As frmOnlineNoticeAdd = CType(f, frmOnlineNoticeAdd)
                                                         add.txtNoticeTitle.Text = strTitle
@@ -231,13 +245,23 @@ Public Class OnlineCommunityTests
                                                         Dialogs.Click(add.btnOk)
                                                     End Sub
             ' A new shop has no member-app setting: the screen says so and opens the setting, where
-            ' the app is chosen and turned on; then its notice tab takes a new notice.
+            ' the app is chosen and turned on with its album; then its notice tab takes a new
+            ' notice, and its album tab an album of one photo (as the window's picker adds it).
             ans.Fill(GetType(frmOnlineMemberAppConfig)) = Sub(f)
                                                               Dim cfg As frmOnlineMemberAppConfig = CType(f, frmOnlineMemberAppConfig)
                                                               ReserveTests.SelectText(cfg.cboAppDivKey, "회원앱 1")
                                                               cfg.chkAppUseTF.Checked = True
+                                                              cfg.chkUseAlbumTF.Checked = True
                                                               Dialogs.Click(cfg.btnOk)
                                                           End Sub
+            ans.Fill(GetType(frmOnlineAlbumAdd)) = Sub(f)
+                                                       Dim album As frmOnlineAlbumAdd = CType(f, frmOnlineAlbumAdd)
+                                                       album.txtAlbumName.Text = strTag & " 가을 소풍"
+                                                       album.txtAlbumContents.Text = "소풍 사진"
+                                                       album.lvAlbumPhoto.Items.Add("1", 0).Tag = strJpg
+                                                       album.lvAlbumPhoto.Items(0).SubItems.Add(Path.GetFileName(strJpg))
+                                                       Dialogs.Click(album.btnOk)
+                                                   End Sub
             Dim list As New ucOnlineList()
             Dim host As Form = fnHost(list)
             WaitWorker(list.BackgroundWorker1)
@@ -246,13 +270,42 @@ Public Class OnlineCommunityTests
             WaitWorker(list.BackgroundWorker1)
             Assert.True(list.btnNoticeAdd.Enabled)
             Dialogs.Click(list.btnNoticeAdd)
-            WaitWorker(list.BackgroundWorker1)
-            Assert.Contains(list.lvNotice.Items.Cast(Of ListViewItem)(), Function(it) it.SubItems(1).Text = strTitle)
+            Assert.True(fnWaitFor(list.BackgroundWorker1, Function() list.lvNotice.Items.Cast(Of ListViewItem)().Any(Function(it) it.SubItems(1).Text = strTitle)))
             ReserveTests.TryShot("online-notice")
             Assert.Contains(ans.Seen, Function(s) s.Contains("공지사항 작성이 완료되었습니다"))
             Assert.Contains(ans.Seen, Function(s) s.Contains("회원앱 설정이 완료되었습니다"))
+
+            ' The album is listed with its photo count; its photo is uploaded at most 900 wide.
+            list.TabControl1.SelectedTab = list.tabAlbum
+            WaitWorker(list.BackgroundWorker1)
+            Dialogs.Click(list.btnAlbumAdd)
+            Assert.True(fnWaitFor(list.BackgroundWorker1, Function() list.lvAlbum.Items.Cast(Of ListViewItem)().Any(Function(it) it.SubItems(1).Text = strTag & " 가을 소풍" AndAlso it.SubItems(2).Text = "1")))
+            ReserveTests.TryShot("online-album")
             host.Dispose()
+            Dim strUploaded As String = Directory.GetFiles(Path.Combine(ftp.Root, "ftp", "album"), "*.jpg", SearchOption.AllDirectories).Single()
+            Using img As Drawing.Image = Drawing.Image.FromFile(strUploaded)
+                Assert.Equal({900, 600}, {img.Width, img.Height})
+            End Using
+
+            ' A home page gallery photo, from the system settings' gallery: uploaded as picked.
+            ans.Fill(GetType(frmVitaHomeGalleryAdd)) = Sub(f)
+                                                           Dim gallery As frmVitaHomeGalleryAdd = CType(f, frmVitaHomeGalleryAdd)
+                                                           gallery.txtGalleryTitle.Text = strTag & " 매장 전경"
+                                                           gallery.txtGalleryFileName.Text = Path.GetFileName(strJpg)
+                                                           gallery.txtGalleryFileName.Tag = strJpg
+                                                           GetType(frmVitaHomeGalleryAdd).GetField("blnNewAttachTF", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(gallery, True)
+                                                           Dialogs.Click(gallery.btnOk)
+                                                       End Sub
+            Dim sys As New frmConfigSystem()
+            sys.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(sys.btnGalleryAdd)
+            Dialogs.Pump(300)
+            Assert.Contains(sys.lvGallery.Items.Cast(Of ListViewItem)(), Function(it) it.Text = strTag & " 매장 전경")
+            sys.Dispose()
+            Assert.Equal(File.ReadAllBytes(strJpg), File.ReadAllBytes(Directory.GetFiles(Path.Combine(ftp.Root, "ftp", "gallery"), "*.jpg", SearchOption.AllDirectories).Single()))
         End Using
+        File.Delete(strJpg)
     End Sub
 
     ' Fills and clicks a window shown as its caller shows it (non-modal here); answers its result.
