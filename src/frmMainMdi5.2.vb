@@ -356,7 +356,7 @@ Partial Public Class frmMainMdi5
                 If ShowMsg("유효기간 만료 예정인 발신번호가 있습니다. 지금 유효기간을 연장하시겠습니까?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = Windows.Forms.DialogResult.Yes Then
 
                     '유효기간 연장
-                    Dim frmView As New frmConfigSenderNumAdd(intExpireCount, True)
+                    Dim frmView As New frmConfigMessage("D")
                     frmView.ShowDialog()
                 End If
             End If

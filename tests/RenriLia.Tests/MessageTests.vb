@@ -214,6 +214,16 @@ Public Class MessageTests
                 rows = sms.lvSmsSmsList.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(5).Text = strTag & " 내일 휴무입니다").ToList()
             Loop While rows.Count < 2 AndAlso swList.ElapsedMilliseconds < 15000
             Assert.Equal({strTag & " 가", strTag & " 나"}, rows.Select(Function(i) i.SubItems(1).Text).OrderBy(Function(s) s).ToArray())
+
+            ' The detail window, opened on one of them, shows that one.
+            Dim strDetail As String = Nothing
+            answers.When(Of frmSmsDetail)(Sub(f)
+                                              strDetail = f.txtMemberName.Text & "|" & f.txtMessage.Text
+                                              f.DialogResult = DialogResult.OK
+                                          End Sub)
+            rows.Single(Function(i) i.SubItems(1).Text = strTag & " 나").Selected = True
+            Dialogs.Click(sms.btnSmsDetail)
+            Assert.Equal(strTag & " 나|" & strTag & " 내일 휴무입니다", strDetail)
             sms.ParentForm.Dispose()
         End Using
     End Sub
