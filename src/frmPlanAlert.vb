@@ -3,12 +3,16 @@ Imports System.Runtime.InteropServices
 Imports RiverControl
 
 Public Class frmPlanAlert
-    <DllImport("user32", EntryPoint:="SendMessageA", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)>
-    Private Shared Function SendMessage(ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+    ' user32 can't be had under Mono (its call ended the program): the window's own capture and
+    ' message handling do the same.
+    Private Function SendMessage(ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+        Dim msg As Message = Message.Create(New IntPtr(hwnd), wMsg, New IntPtr(wParam), New IntPtr(lParam))
+        DefWndProc(msg)
+        Return msg.Result.ToInt32()
     End Function
-
-    <DllImport("user32", EntryPoint:="ReleaseCapture", CharSet:=CharSet.Ansi, SetLastError:=True, ExactSpelling:=True)>
-    Private Shared Function ReleaseCapture() As Long
+    Private Function ReleaseCapture() As Long
+        Capture = False
+        Return 1
     End Function
 
     Private Const HTCAPTION = 2

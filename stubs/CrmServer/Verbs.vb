@@ -198,9 +198,10 @@ Public Module Verbs
             ' Col1+Col2~Param: a keyword search; the row has the parameter's text in one of the
             ' columns (an empty keyword doesn't narrow).
             ' Col>=Param, Col<=Param: a range (dates or numbers); a date bound with no time of day
-            ' takes in that whole day. Col>=now-Param: within the last Param days.
-            If f.Contains(">=") OrElse f.Contains("<=") Then
-                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>])=\s*(now-)?(\w+)$")
+            ' takes in that whole day. Col>=now-Param: within the last Param days. Col<Param,
+            ' Col>Param: the bound itself left out (times that meet but don't overlap).
+            If f.Contains(">") OrElse f.Contains("<") Then
+                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>]=?)\s*(now-)?(\w+)$")
                 Dim strBound As String = Nothing
                 If range.Success AndAlso params.TryGetValue(range.Groups(4).Value, strBound) AndAlso strBound.Trim().Length > 0 Then
                     If range.Groups(3).Success Then strBound = Today.AddDays(-ToNumber(strBound)).ToString("s", CultureInfo.InvariantCulture)
@@ -300,11 +301,13 @@ Public Module Verbs
     Private Function InRange(strValue As String, strOp As String, strBound As String, row As DataRow) As Boolean
         Dim decValue, decBound As Decimal
         If Decimal.TryParse(strValue, NumberStyles.Number, CultureInfo.InvariantCulture, decValue) AndAlso Decimal.TryParse(strBound, NumberStyles.Number, CultureInfo.InvariantCulture, decBound) Then
-            Return If(strOp = ">", decValue >= decBound, decValue <= decBound)
+            Return If(strOp.StartsWith(">"), decValue >= decBound, decValue <= decBound)
         End If
         Dim dtmValue As DateTime = ToDate(strValue, row)
         Dim dtmBound As DateTime = ToDate(strBound, Nothing)
-        If strOp = ">" Then Return dtmValue >= dtmBound
+        If strOp = ">" Then Return dtmValue > dtmBound
+        If strOp = "<" Then Return dtmValue < dtmBound
+        If strOp = ">=" Then Return dtmValue >= dtmBound
         If dtmBound = dtmBound.Date Then Return dtmValue < dtmBound.AddDays(1)
         Return dtmValue <= dtmBound
     End Function

@@ -267,4 +267,118 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
+
+    ' Picks the list's item whose code is the value given (an hour or a minute of the booking form).
+    Private Shared Sub SelectCode(lb As ListBox, intValue As Integer)
+        lb.SelectedIndex = Enumerable.Range(0, lb.Items.Count).First(Function(i) CInt(RiverControl.RcCode.fnCtype(lb.Items(i)).fnCode(0)) = intValue)
+    End Sub
+
+    ' A booking form for the member on the day given, from one time to another (hours and minutes).
+    Private Shared Function fnBookingForm(intMemberKey As Integer, dtpDay As Date, intFromH As Integer, intFromM As Integer, intToH As Integer, intToM As Integer, Optional strStaff As String = "") As frmMemberReserveAdd
+        Dim frm As New frmMemberReserveAdd(intMemberKey, 0, dtpDay.AddHours(intFromH).AddMinutes(intFromM).ToString("yyyy-MM-dd HH:mm:ss"), "", "", "")
+        frm.Show()
+        Dialogs.Pump(500)
+        If strStaff.Length > 0 Then SelectText(frm.cboReserveUserName, strStaff)
+        SelectCode(frm.lbReserveTimeHour, intFromH)
+        SelectCode(frm.lbReserveTimeMinute, intFromM)
+        SelectCode(frm.lbReserveEndHour, intToH)
+        SelectCode(frm.lbReserveEndMinute, intToM)
+        Return frm
+    End Function
+
+    ' The double-booking check of the booking form: a booking that overlaps another of the same
+    ' staff member is counted, and on Yes the clash window lists the other booking; one that only
+    ' meets it (ends where the next begins) has none.
+    <Fact>
+    Public Sub DoubleBookingCheckFindsOverlapsOnly()
+        Session.SignIn()
+        Dim strTag As String = "RD" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(60 + New Random().Next(0, 3000))
+        Dim intKeyA, intKeyB As Integer
+        ' Bookings have an end time (the reservation settings' end-time option, as they leave it).
+        VARS_RESERVE.VARS_RESERVE_END_TIME_TF = True
+        Try
+            Using ans As New Answers()
+                intKeyA = fnAddMember(strTag & " 가", "01066604004")
+                intKeyB = fnAddMember(strTag & " 나", "01066605005")
+                ' The staff member both are booked with, added in the staff window; the program's
+                ' lists are read again as at sign-in.
+                Dim staff As New frmStaffAdd()
+                staff.Show()
+                Dialogs.Pump(300)
+                staff.txtLoginName.Text = strTag & " 직원"
+                staff.chkUseTF.Checked = False
+                staff.chkMobileTF.Checked = False
+                Dialogs.Click(staff.btnOk)
+                Dialogs.Pump(300)
+                staff.Dispose()
+                VARS_COMBO.fnInitDataSet()
+                Dim frmA As frmMemberReserveAdd = fnBookingForm(intKeyA, dtpDay, 10, 0, 11, 0, strTag & " 직원")
+                Dialogs.Click(frmA.btnOk)
+                Dialogs.Pump(300)
+                Assert.Contains(ans.Seen, Function(s) s.Contains("예약 접수가 완료되었습니다"))
+                frmA.Dispose()
+            End Using
+
+            Dim frmB As frmMemberReserveAdd = fnBookingForm(intKeyB, dtpDay, 10, 30, 11, 30, strTag & " 직원")
+            Dim clash As New List(Of String)
+            Using ans As New Answers()
+                ans.Fill(GetType(RiverControl.frmMessageBox)) = Sub(f)
+                                                                    clash.Add(String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                                                                    f.DialogResult = DialogResult.Yes
+                                                                End Sub
+                ans.Fill(GetType(frmMemberReserveDupliCheck)) = Sub(f)
+                                                                    Dim lv As ListView = CType(f, frmMemberReserveDupliCheck).lvReserve
+                                                                    clash.AddRange(lv.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(2).Text))
+                                                                    TryShot("duplicheck")
+                                                                    f.DialogResult = DialogResult.OK
+                                                                End Sub
+                Dialogs.Click(frmB.btnDupliCheck)
+                Dialogs.Pump(300)
+            End Using
+            Assert.Contains(clash, Function(s) s.Contains("1건의 중복 예약이 있습니다"))
+            Assert.Contains(dtpDay.ToString("yyyy-MM-dd") & " 10:00 " & strTag & " 가", clash)
+
+            Using ans As New Answers()
+                SelectCode(frmB.lbReserveTimeHour, 11)
+                SelectCode(frmB.lbReserveTimeMinute, 0)
+                SelectCode(frmB.lbReserveEndHour, 12)
+                Dialogs.Click(frmB.btnDupliCheck)
+                Dialogs.Pump(300)
+                Assert.Contains(ans.Seen, Function(s) s.Contains("중복된 예약건이 없습니다."))
+            End Using
+            frmB.Dispose()
+        Finally
+            VARS_RESERVE.VARS_RESERVE_END_TIME_TF = False
+        End Try
+    End Sub
+
+    ' A repeating booking (the repeat window: weekly, until three weeks on) stores the booking and
+    ' each repeat, at its time, in one group.
+    <Fact>
+    Public Sub RepeatingBookingStoresEachRepeat()
+        Session.SignIn()
+        Dim strTag As String = "RL" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(60 + New Random().Next(0, 3000))
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember(strTag & " 라", "01066606006")
+            ans.Fill(GetType(frmPlanLoopSet)) = Sub(f)
+                                                    Dim loopSet As frmPlanLoopSet = CType(f, frmPlanLoopSet)
+                                                    loopSet.cboLoopType.SelectedIndex = 1
+                                                    loopSet.numInterval.Value = 1
+                                                    loopSet.dtpEndDate.Value = dtpDay.AddDays(21)
+                                                    TryShot("loopset")
+                                                    Dialogs.Click(loopSet.btnOk)
+                                                End Sub
+            Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpDay, 15, 30, 16, 30)
+            Dialogs.Click(frm.btnSaveLoop)
+            Dialogs.Pump(300)
+            Assert.Contains(ans.Seen, Function(s) s.Contains("예약 접수가 완료되었습니다"))
+            frm.Dispose()
+            Dim dtSaved As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey))
+            Assert.Equal({0, 7, 14, 21}.Select(Function(d) dtpDay.AddDays(d).AddHours(15.5)).ToList(), dtSaved.Rows.Cast(Of DataRow)().Select(Function(r) CDate(r("ReserveDate"))).OrderBy(Function(d) d).ToList())
+            Assert.Single(dtSaved.Rows.Cast(Of DataRow)().Select(Function(r) r("ReserveGroupKey").ToString()).Distinct())
+            Assert.NotEqual("0", dtSaved.Rows(0)("ReserveGroupKey").ToString())
+        End Using
+    End Sub
 End Class
