@@ -297,4 +297,121 @@ Public Class KioskToolsTests
         Assert.True(again.txtCouponNumber.Enabled)
         again.Dispose()
     End Sub
+    ''' <summary>
+    ''' The pages of the document a print preview window shows, drawn as the preview draws them but
+    ''' onto A4 images at 100 dots per inch (the system preview needs a printer, and this machine
+    ''' has none); the window is then closed. Saved to /tmp/kiosk-NAME-N.png on a try by hand.
+    ''' </summary>
+    Private Shared Function fnPreviewPages(preview As PrintPreviewDialog, strName As String) As List(Of Drawing.Bitmap)
+        sbShot(strName & "-preview")
+        Dim doc As Drawing.Printing.PrintDocument = preview.Document
+        Dim fnCall As Action(Of String, Object) = Sub(strMethod, arg) GetType(Drawing.Printing.PrintDocument).GetMethod(strMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(doc, {arg})
+        Dim pages As New List(Of Drawing.Bitmap)
+        fnCall("OnBeginPrint", New Drawing.Printing.PrintEventArgs())
+        Dim e As Drawing.Printing.PrintPageEventArgs
+        Do
+            Dim bmp As New Drawing.Bitmap(827, 1169)
+            bmp.SetResolution(100, 100)
+            Using g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
+                g.Clear(Drawing.Color.White)
+                e = New Drawing.Printing.PrintPageEventArgs(g, New Drawing.Rectangle(100, 100, 627, 969), New Drawing.Rectangle(0, 0, 827, 1169), Nothing)
+                fnCall("OnPrintPage", e)
+            End Using
+            pages.Add(bmp)
+        Loop While e.HasMorePages AndAlso pages.Count < 20
+        fnCall("OnEndPrint", New Drawing.Printing.PrintEventArgs())
+        If Not String.IsNullOrEmpty(Environment.GetEnvironmentVariable("KIOSK_SHOTS")) Then
+            For i As Integer = 0 To pages.Count - 1
+                pages(i).Save("/tmp/kiosk-" & strName & "-" & (i + 1) & ".png", Drawing.Imaging.ImageFormat.Png)
+            Next
+        End If
+        preview.DialogResult = DialogResult.Cancel
+        Return pages
+    End Function
+
+    ''' <summary>The count of dark pixels in the part of the image given (fractions of its size).</summary>
+    Private Shared Function fnInk(bmp As Drawing.Bitmap, x0 As Double, y0 As Double, x1 As Double, y1 As Double) As Integer
+        Dim n As Integer = 0
+        For x As Integer = CInt(bmp.Width * x0) To CInt(bmp.Width * x1) - 1
+            For y As Integer = CInt(bmp.Height * y0) To CInt(bmp.Height * y1) - 1
+                If bmp.GetPixel(x, y).GetBrightness() < 0.5 Then n += 1
+            Next
+        Next
+        Return n
+    End Function
+
+    <Fact>
+    Public Sub LabelIsMadeAndMembersAddressPrintedToPreview()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strMember As String = "라벨고객 " & strTag
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", 0),
+                                   New SqlParameter("@MemberName", strMember), New SqlParameter("@Gender", 1), New SqlParameter("@RegDate", Now),
+                                   New SqlParameter("@MemberZip", "06236"), New SqlParameter("@MemberAddr", "서울 강남구 테헤란로 1"))
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        ' The member found on the list's address tab (searched by name) and ticked.
+        Dim fnRow As Func(Of ListViewItem) = Function() list.lvMemberListAddr.Items.Cast(Of ListViewItem)().SingleOrDefault(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = strMember))
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        list.TabControl1.SelectedTab = list.tabMemberListAddr
+        Do
+            Dialogs.Pump(200)
+            If Not list.BackgroundWorker1.IsBusy AndAlso fnRow() Is Nothing Then
+                list.txtMemberSearchAddr.Text = strMember
+                Dialogs.Click(list.btnMemberSearchAddr)
+            End If
+        Loop While (list.BackgroundWorker1.IsBusy OrElse fnRow() Is Nothing) AndAlso sw.ElapsedMilliseconds < 15000
+        fnRow().Checked = True
+
+        ' The label list (its button on the address tab): a new label, 2 across and 5 down.
+        Dim strLabel As String = "주소라벨 " & strTag
+        Dim seen As New List(Of String)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmLabelList), Sub(f)
+                                        Dim lst As frmLabelList = DirectCast(f, frmLabelList)
+                                        Dialogs.Click(lst.btnLabelAdd)
+                                        Dialogs.Pump(300)
+                                        sbShot("label-list")
+                                        lst.DialogResult = DialogResult.OK
+                                        Assert.Contains(lst.lvLabel.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strLabel AndAlso i.SubItems(1).Text = "2 × 5")
+                                    End Sub},
+            {GetType(frmLabelAdd), Sub(f)
+                                       Dim a As frmLabelAdd = DirectCast(f, frmLabelAdd)
+                                       a.txtLabelName.Text = strLabel
+                                       a.txtLabelWidth.Text = "9"
+                                       a.txtLabelHeight.Text = "5"
+                                       a.txtCountX.Text = "2"
+                                       a.txtCountY.Text = "5"
+                                       a.txtMarginTop.Text = "1"
+                                       a.txtMarginLeft.Text = "1"
+                                       a.txtGapHorizon.Text = "0"
+                                       a.txtGapVertical.Text = "0"
+                                       sbShot("label-add")
+                                       Dialogs.Click(a.btnOk)
+                                   End Sub}},
+                   Sub() Dialogs.Click(list.btnAddrLabelList))
+        Assert.True(seen.Any(Function(s) s.Contains("새로운 라벨이 등록되었습니다.")), String.Join(vbLf, seen))
+        Assert.DoesNotContain(seen, Function(s) s.Contains("Exception"))
+
+        ' Printed: the label picked, to the preview; the member's label is drawn in the first
+        ' place (top left), the rest of the page stays blank.
+        Dim pages As List(Of Drawing.Bitmap) = Nothing
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(frmLabelPrint), Sub(f)
+                                         Dim p As frmLabelPrint = DirectCast(f, frmLabelPrint)
+                                         p.cboLabel.SelectedItem = p.cboLabel.Items.Cast(Of Object)().Single(Function(o) o.ToString() = strLabel)
+                                         sbShot("label-print")
+                                         Dialogs.Click(p.btnOk)
+                                     End Sub},
+            {GetType(PrintPreviewDialog), Sub(f) pages = fnPreviewPages(DirectCast(f, PrintPreviewDialog), "label")}},
+                   Sub() Dialogs.Click(list.btnAddrLabelPrint))
+        Assert.True(pages IsNot Nothing, String.Join(vbLf, seen))
+        Assert.Equal(1, pages.Count)
+        Assert.True(fnInk(pages(0), 0.05, 0.03, 0.45, 0.2) > 100)
+        Assert.Equal(0, fnInk(pages(0), 0.5, 0.03, 0.95, 0.95))
+        host.Dispose()
+    End Sub
 End Class
