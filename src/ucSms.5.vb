@@ -83,7 +83,7 @@ Partial Public Class ucSms
                                                         , New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                         , New SqlClient.SqlParameter("@MemberKey", btnSmsSearchMember.Tag) _
                                                         , New SqlClient.SqlParameter("@SendDay", IIf(rsShowDivTF.Checked, CDate(dtpSendDate.fnGetStartDate).Day, 0)) _
-                                                        , New SqlClient.SqlParameter("@Sender", cboSendSender.fnGetSelectedRcCode.fnCode("SenderNumber").ToString.Replace("-", "")) _
+                                                        , New SqlClient.SqlParameter("@Sender", Convert.ToString(cboSendSender.fnGetSelectedRcCode.fnCode("SenderNumber")).Replace("-", "")) _
                                                         , New SqlClient.SqlParameter("@SendDate", CDate(dtpSendDate.fnGetStartDate).ToString("yyyyMM")) _
                                                         , New SqlClient.SqlParameter("@Keyword", txtSmsKeyword.Text) _
                                                         , New SqlClient.SqlParameter("@SendingViewTF", chkSendingViewTF.Checked) _

@@ -203,8 +203,7 @@ Public Class MessageTests
             Assert.Contains(answers.Seen, Function(s) s.StartsWith("frmSmsNotice"))
             Assert.Contains(answers.Seen, Function(s) s.StartsWith("frmSmsSendResult") AndAlso s.Contains("전송 성공 2"))
 
-            ' The sent list, narrowed to the sender used (its header item carries no number).
-            RiverControl.RcCode.fnSetComboValue(sms.cboSendSender, "0212345678", "SenderNumber")
+            ' The sent list, as it opens (all senders).
             sms.TabControl1.SelectedTab = sms.tabSmsList
             ' The list loads in the background; wait for it as a user would.
             Dim rows As List(Of ListViewItem)
@@ -285,12 +284,17 @@ Public Class MessageTests
             host.Controls.Add(list)
             host.Show()
             Dialogs.Pump(500)
-            list.txtMemberSearchAll.Text = strTag & " 메일"
-            Dialogs.Click(list.btnMemberSearchAll)
+            ' Searched once the list's first load is done (a search clicked during it isn't run).
             Dim sw As Stopwatch = Stopwatch.StartNew()
             Do
                 Dialogs.Pump(200)
-            Loop While (list.BackgroundWorker1.IsBusy OrElse list.lvMemberListAll.Items.Count = 0) AndAlso sw.ElapsedMilliseconds < 10000
+            Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 15000
+            list.txtMemberSearchAll.Text = strTag & " 메일"
+            Dialogs.Click(list.btnMemberSearchAll)
+            sw.Restart()
+            Do
+                Dialogs.Pump(200)
+            Loop While (list.BackgroundWorker1.IsBusy OrElse list.lvMemberListAll.Items.Count = 0) AndAlso sw.ElapsedMilliseconds < 15000
             list.lvMemberListAll.Items(0).Selected = True
             Dialogs.Pump(200)
             ' No title: refused with the window's own words; then sent without the SMS notice.
