@@ -283,10 +283,10 @@ Module FUNC_LOGIN
             If dt.Rows.Count > 0 Then
                 For Each r As DataRow In dt.Rows
                     If r("BaroErpId").ToString.Length > 0 Then
-                        VARS_BAROERP.VAR_BAROERP_ID = RiverControl.RcUserLib.fnGetDecryptAES(r("BaroErpId"), "<BAROERP_AES_KEY>")
+                        VARS_BAROERP.VAR_BAROERP_ID = RiverControl.RcUserLib.fnGetDecryptAES(r("BaroErpId"), "vcrm")
                     End If
                     If r("BaroErpPwd").ToString.Length > 0 Then
-                        VARS_BAROERP.VAR_BAROERP_PWD = RiverControl.RcUserLib.fnGetDecryptAES(r("BaroErpPwd"), "<BAROERP_AES_KEY>")
+                        VARS_BAROERP.VAR_BAROERP_PWD = RiverControl.RcUserLib.fnGetDecryptAES(r("BaroErpPwd"), "vcrm")
                     End If
                 Next
             Else

@@ -91,7 +91,7 @@ Partial Public Class frmConfigService
             ' Stores False whenever the option is disabled, even if the box is still ticked.
             My.Settings.CONFIG_KSCAT_USE_TF = chkKsCatUseTF.Checked And chkKsCatUseTF.Enabled
             My.Settings.CONFIG_KSCAT_ID = cboKsCatId.fnGetSelectedCode
-            My.Settings.CONFIG_KSCAT_PRINT_TF = IIf(cboKsCatId.fnGetSelectedRcCode.fnCode("PrintTF").ToString.Length = 0, False, CBool(cboKsCatId.fnGetSelectedRcCode.fnCode("PrintTF")))
+            My.Settings.CONFIG_KSCAT_PRINT_TF = IIf(Convert.ToString(cboKsCatId.fnGetSelectedRcCode.fnCode("PrintTF")).Length = 0, False, CBool(cboKsCatId.fnGetSelectedRcCode.fnCode("PrintTF")))
             My.Settings.CONFIG_KSCAT_IP = txtKsCatIp.Text()
             ' CInt throws on empty or non-numeric port text. The Catch below reports it, and
             ' My.Settings.Save is never reached.

@@ -204,4 +204,69 @@ Public Class SettingsTests
         Assert.False(again.txtOutReserveUrl.Enabled)
         again.Dispose()
     End Sub
+
+    ' What the other settings windows save comes back on reopening: the service settings (the
+    ' unregistered-number message, the ERP account, the mail password), a bank chosen from the
+    ' service's list in the basic settings, and a label removed from the receipt settings stays gone.
+    <Fact>
+    Public Sub OtherSettingsAreKept()
+        Session.SignIn()
+        Dim strTag As String = "SK" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim seen As New List(Of String)
+        Dim svc As New frmConfigService("")
+        svc.Show()
+        Dialogs.Pump(500)
+        svc.txtUnRegSmsMessage.Text = strTag & " 부재중"
+        svc.txtBaroErpId.Text = strTag & "erp"
+        svc.txtEmailId.Text = strTag & "@shop.test"
+        svc.txtEmailPwd.Text = strTag & "pw"
+        sbAnswering(seen, Function(f) Nothing, Sub() Dialogs.Click(svc.btnOk))
+        svc.Dispose()
+        Assert.Contains(seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
+        svc = New frmConfigService("")
+        svc.Show()
+        Dialogs.Pump(500)
+        Assert.Equal({strTag & " 부재중", strTag & "erp", strTag & "pw"}, {svc.txtUnRegSmsMessage.Text, svc.txtBaroErpId.Text, svc.txtEmailPwd.Text})
+        svc.Dispose()
+
+        Dim basic As New frmConfigBasic()
+        basic.Show()
+        Dialogs.Pump(300)
+        sbSelect(basic.lvConfig, "A")
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigBankAdd, Sub()
+                                                                          Dim bank = DirectCast(f, frmConfigBankAdd)
+                                                                          bank.cboBankSmsKey.SelectedIndex = 1
+                                                                          bank.txtBankName.Text = strTag & " 통장"
+                                                                          Dialogs.Click(bank.btnOk)
+                                                                      End Sub, Nothing), Sub() Dialogs.Click(basic.btnBankAdd))
+        Dim row As ListViewItem = basic.lvBank.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = strTag & " 통장")
+        Assert.Equal("은행 1", row.SubItems(1).Text)
+        basic.Dispose()
+
+        Dim receipt As New frmConfigReceipt()
+        receipt.Show()
+        Dialogs.Pump(500)
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormAdd, Sub()
+                                                                          Dim label = DirectCast(f, frmConfigFormAdd)
+                                                                          label.txtFormName.Text = strTag & " 라벨"
+                                                                          label.txtFormWidth.Text = "50"
+                                                                          label.txtFormHeight.Text = "30"
+                                                                          Dialogs.Click(label.btnOk)
+                                                                      End Sub, Nothing), Sub() Dialogs.Click(receipt.btnLabelAdd))
+        Assert.Contains(strTag & " 라벨", fnTexts(receipt.lvLabel))
+        sbSelect(receipt.lvConfig, "G")
+        receipt.lvLabel.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = strTag & " 라벨").Selected = True
+        Dialogs.Pump(200)
+        Using dialogs As New Dialogs()
+            Dialogs.Click(receipt.btnLabelRemove)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("선택한 라벨이 삭제되었습니다"))
+        End Using
+        receipt.Dispose()
+        receipt = New frmConfigReceipt()
+        receipt.Show()
+        Dialogs.Pump(500)
+        Assert.DoesNotContain(strTag & " 라벨", fnTexts(receipt.lvLabel))
+        receipt.Dispose()
+    End Sub
 End Class
