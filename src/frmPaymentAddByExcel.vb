@@ -39,8 +39,13 @@ Public Class frmPaymentAddByExcel
         btnOk.Enabled = False
         DataGrid1.DataSource = Nothing
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        sbLoadFile(OpenFileDialog1.FileName)
+    End Sub
+
+    ' Reads the file the picker chose; OK becomes available when it holds rows.
+    Friend Sub sbLoadFile(FileName As String)
         Try
-            strFileName = OpenFileDialog1.FileName
+            strFileName = FileName
             txtFileName.Text = strFileName
             Dim ds As DataSet = RiverControl.RcExcel.fnGetExcelDataSet(strFileName, True)
             If ds.Tables.Count = 0 OrElse ds.Tables(0).Rows.Count = 0 Then
@@ -171,6 +176,7 @@ Public Class frmPaymentAddByExcel
                                       New SqlParameter("@PaymentKey", 0),
                                       New SqlParameter("@MemberKey", intMemberKey),
                                       New SqlParameter("@ProductKey", CInt(drProduct("ProductKey"))),
+                                      New SqlParameter("@ProductName", drProduct("ProductName").ToString),
                                       New SqlParameter("@OptionName", r(3).ToString.Trim),
                                       New SqlParameter("@ProductType", intProductType),
                                       New SqlParameter("@PayCount", intPayCount),

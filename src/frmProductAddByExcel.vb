@@ -27,8 +27,13 @@ Public Class frmProductAddByExcel
         btnOk.Enabled = False
         DataGrid1.DataSource = Nothing
         If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        sbLoadFile(OpenFileDialog1.FileName)
+    End Sub
+
+    ' Reads the file the picker chose; OK becomes available when it holds rows.
+    Friend Sub sbLoadFile(FileName As String)
         Try
-            strFileName = OpenFileDialog1.FileName
+            strFileName = FileName
             txtFileName.Text = strFileName
             Dim ds As DataSet = RiverControl.RcExcel.fnGetExcelDataSet(strFileName, True)
             If ds.Tables.Count = 0 OrElse ds.Tables(0).Rows.Count = 0 Then

@@ -414,4 +414,113 @@ Public Class KioskToolsTests
         Assert.Equal(0, fnInk(pages(0), 0.5, 0.03, 0.95, 0.95))
         host.Dispose()
     End Sub
+    ''' <summary>An .xlsx sheet (MiniExcel, as the program reads one): the headings, then the rows.</summary>
+    Private Shared Function fnSheet(rows As String()()) As String
+        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "kiosk-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim sheet As List(Of Dictionary(Of String, Object)) = rows.Select(Function(r) Enumerable.Range(0, r.Length).ToDictionary(Function(i) "C" & i, Function(i) CObj(r(i)))).ToList()
+        MiniExcelLibs.MiniExcel.SaveAs(strFile, sheet, printHeader:=False)
+        Return strFile
+    End Function
+
+    ''' <summary>Waits for a list's background load to finish.</summary>
+    Private Shared Sub sbWait(worker As ComponentModel.BackgroundWorker)
+        Dialogs.Pump(300)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        While worker.IsBusy AndAlso sw.ElapsedMilliseconds < 15000
+            Dialogs.Pump(100)
+        End While
+        Dialogs.Pump(200)
+    End Sub
+
+    Private Shared Function fnRows(lv As ListView) As List(Of String)
+        Return lv.Items.Cast(Of ListViewItem)().Select(Function(li) String.Join("|", li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
+    End Function
+
+    <Fact>
+    Public Sub ProductsAndSalesImportedFromExcelShowInTheirLists()
+        Session.SignIn()
+        Dim strTag As String = "XL" & fnDigits()
+        Dim strMember As String = "엑셀고객 " & strTag
+        fnAddMember(strMember, "010" & fnDigits())
+        Dim strProductFile As String = fnSheet({
+            New String() {"상품분류", "상품명", "판매금액", "입고금액", "바코드", "상품설명"},
+            New String() {"", "엑셀상품A " & strTag, "12,000", "8000", "8801234567890", "설명A"},
+            New String() {"", "엑셀상품B " & strTag, "5000", "3000", "", ""},
+            New String() {"", "", "1000", "", "", "이름 없는 줄"}})
+        Dim strToday As String = Now.ToString("yyyy-MM-dd")
+        Dim strSaleFile As String = fnSheet({
+            New String() {"이름", "회원번호", "상품명", "옵션명", "수량", "할인금액", "미수금액", "납부금액", "납부방법", "카드사/은행", "담당자", "메모", "판매일자", "납부일자"},
+            New String() {strMember, "", "엑셀상품A " & strTag, "", "2", "0", "0", "24000", "현금", "", "", "엑셀판매", strToday, strToday},
+            New String() {"없는고객 " & strTag, "", "엑셀상품B " & strTag, "", "1", "0", "0", "5000", "현금", "", "", "", strToday, strToday}})
+        Try
+            Using dialogs As New Dialogs(DialogResult.Yes)
+                ' Products, as the tools menu opens the window (mnuProductExcelAdd); the file as
+                ' its picker hands it on. The row with no name is refused with its reason.
+                Dim prod As New frmProductAddByExcel("")
+                prod.Show()
+                Dialogs.Pump(300)
+                prod.sbLoadFile(strProductFile)
+                Assert.True(prod.btnOk.Enabled)
+                sbShot("excel-products")
+                Dialogs.Click(prod.btnOk)
+                Dialogs.Pump(300)
+                Assert.Contains(dialogs.Seen, Function(s) s.Contains("2건의 상품 등록이 완료되었습니다. (실패: 1건"))
+                prod.Dispose()
+
+                ' Sales (mnuPaymentExcelAdd): the member's sale is registered, the one of an
+                ' unknown member is not; the result window lists both.
+                Dim pay As New frmPaymentAddByExcel("")
+                pay.Show()
+                Dialogs.Pump(300)
+                pay.sbLoadFile(strSaleFile)
+                Dialogs.Click(pay.btnOk)
+                Dialogs.Pump(300)
+                Assert.Equal(DialogResult.OK, pay.DialogResult)
+                Dim result As New frmPaymentAddByExcelResult(pay.fnGetSuccessResult, pay.fnGetFailResult)
+                result.Show()
+                Dialogs.Pump(300)
+                sbShot("excel-sales-result")
+                Assert.Equal({"|" & strMember & "|엑셀상품A " & strTag & "|24000|현금|" & strToday}, fnRows(result.lvSuccess))
+                Assert.Equal({"|없는고객 " & strTag & "|엑셀상품B " & strTag & "|5000|현금|" & strToday & "|회원 없음"}, fnRows(result.lvFail))
+                result.Dispose()
+                pay.Dispose()
+            End Using
+
+            ' The product list shows the two products with their prices.
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim products As New ucProductList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(products)
+            host.Show()
+            sbWait(products.BackgroundWorker1)
+            products.txtSearchKeyword.Text = strTag
+            Dialogs.Click(products.btnKeywordSearch)
+            sbWait(products.BackgroundWorker1)
+            sbShot("excel-product-list")
+            Dim lines As List(Of String) = fnRows(products.lvProduct)
+            Assert.Equal(2, lines.Count)
+            Assert.Contains(lines, Function(l) l.Contains("엑셀상품A " & strTag & "|") AndAlso l.Contains("|12,000|"))
+            host.Dispose()
+
+            ' The payment list shows the sale: its member, product and amount.
+            Dim host2 As New Form With {.Width = 1300, .Height = 800}
+            Dim payments As New ucPaymentList With {.Dock = DockStyle.Fill}
+            host2.Controls.Add(payments)
+            host2.Show()
+            Dialogs.Pump(500)
+            payments.TabControl1.SelectedTab = payments.tabPayment
+            sbWait(payments.BackgroundWorker1)
+            payments.txtPayKeyword.Text = strTag
+            Dialogs.Click(payments.btnPaymentRefresh)
+            sbWait(payments.BackgroundWorker1)
+            sbShot("excel-payment-list")
+            Dim sale As String = fnRows(payments.lvPaymentPaymentList).Single()
+            Assert.Contains("|" & strMember & "|", sale)
+            Assert.Contains("엑셀상품A " & strTag, sale)
+            Assert.Contains("24,000", sale)
+            host2.Dispose()
+        Finally
+            IO.File.Delete(strProductFile)
+            IO.File.Delete(strSaleFile)
+        End Try
+    End Sub
 End Class
