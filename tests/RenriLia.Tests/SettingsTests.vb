@@ -207,7 +207,8 @@ Public Class SettingsTests
 
     ' What the other settings windows save comes back on reopening: the service settings (the
     ' unregistered-number message, the ERP account, the mail password), a bank chosen from the
-    ' service's list in the basic settings, and a label removed from the receipt settings stays gone.
+    ' service's list in the basic settings, a label removed from the receipt settings stays gone,
+    ' and the agreements.
     <Fact>
     Public Sub OtherSettingsAreKept()
         Session.SignIn()
@@ -268,5 +269,25 @@ Public Class SettingsTests
         Dialogs.Pump(500)
         Assert.DoesNotContain(strTag & " 라벨", fnTexts(receipt.lvLabel))
         receipt.Dispose()
+
+        ' The agreements, saved twice (the second save changes the first), read back as saved.
+        For Each strText As String In {strTag & " 약관", strTag & " 새 약관"}
+            Dim agree As New frmConfigAgreement()
+            agree.Show()
+            Dialogs.Pump(300)
+            agree.chkUseDefaultTF.Checked = False
+            agree.txtAgreement.Text = strText
+            agree.txtExtraAgreeTitle.Text = strText & " 동의"
+            seen.Clear()
+            sbAnswering(seen, Function(f) Nothing, Sub() Dialogs.Click(agree.btnOk))
+            Assert.Contains(seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
+            agree.Dispose()
+        Next
+        Dim again As New frmConfigAgreement()
+        again.Show()
+        Dialogs.Pump(300)
+        Assert.False(again.chkUseDefaultTF.Checked)
+        Assert.Equal({strTag & " 새 약관", strTag & " 새 약관 동의"}, {again.txtAgreement.Text, again.txtExtraAgreeTitle.Text})
+        again.Dispose()
     End Sub
 End Class
