@@ -308,6 +308,41 @@ Public Class OnlineCommunityTests
         File.Delete(strJpg)
     End Sub
 
+    <Fact>
+    Public Sub FriendAddedFromTheFriendsListShowsAsItsTile()
+        Session.SignIn()
+        Dim strTag As String = "OC" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intMember As Integer
+        Using New Dialogs()
+            intMember = ReserveTests.fnAddMember(strTag & " 가", "01011112222")
+            ReserveTests.fnAddMember(strTag & " 나", "01033334444")
+        End Using
+        ' The add tile opens the relation window: the other member is found through the member
+        ' search and a relation chosen from the service's list.
+        Using ans As New ReserveTests.Answers()
+            ans.Fill(GetType(frmMemberSearch)) = Sub(f)
+                                                     Dim search As frmMemberSearch = CType(f, frmMemberSearch)
+                                                     search.txtKeyword.Text = strTag & " 나"
+                                                     Dialogs.Click(search.btnSearch)
+                                                     search.lvMember.Items(0).Selected = True
+                                                     Dialogs.Click(search.btnOk)
+                                                 End Sub
+            ans.Fill(GetType(frmMemberFriendAdd)) = Sub(f)
+                                                        Dim add As frmMemberFriendAdd = CType(f, frmMemberFriendAdd)
+                                                        Dialogs.Click(add.btnMemberSelect)
+                                                        ReserveTests.SelectText(add.cboRelationship, "자녀")
+                                                        If add.cboRelationship.SelectedIndex < 0 Then add.DialogResult = DialogResult.Cancel : Return
+                                                        Dialogs.Click(add.btnOk)
+                                                    End Sub
+            Dim friends As New ucFriendsList()
+            Dim host As Form = fnHost(friends)
+            friends.fnSetMemberKey(intMember)
+            Dialogs.Click(friends.pnlMemberFriends.Controls.OfType(Of ucFriendItem)().Single().lblMemberName)
+            Assert.Equal({"자녀 " & strTag & " 나", "관계 등록"}, friends.pnlMemberFriends.Controls.OfType(Of ucFriendItem)().Select(Function(t) t.lblMemberName.Text))
+            host.Dispose()
+        End Using
+    End Sub
+
     ' Fills and clicks a window shown as its caller shows it (non-modal here); answers its result.
     Private Shared Function fnOk(frm As frm00ShowDialog, fill As Action) As DialogResult
         frm.Show()
