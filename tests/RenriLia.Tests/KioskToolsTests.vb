@@ -523,4 +523,76 @@ Public Class KioskToolsTests
             IO.File.Delete(strSaleFile)
         End Try
     End Sub
+    <Fact>
+    Public Sub KioskPaymentScreenShowsTheSaleAndCardIsDeclined()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strProduct As String = "키오스크상품 " & strTag
+        Dim intMemberKey As Integer = fnAddMember("키오스크결제 " & strTag, "010" & fnDigits())
+        Dim seen As New List(Of String)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)),
+                   Sub()
+                       Dim prod As New frmProductAdd(0)
+                       prod.Show()
+                       Dialogs.Pump(200)
+                       prod.txtProductName.Text = strProduct
+                       prod.txtProductPrice.SetMoneyValue = 3000
+                       Dialogs.Click(prod.btnOk)
+                       Dialogs.Pump(200)
+                       prod.Dispose()
+                   End Sub)
+
+        ' As the tools menu opens it (mnuKioskPayment: the window's default instance, shown).
+        Dim myForms As Object = GetType(frmKioskPayment).Assembly.GetType("RenriLia.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim kiosk As frmKioskPayment = DirectCast(myForms.GetType().GetProperty("frmKioskPayment").GetValue(myForms), frmKioskPayment)
+        kiosk.Show()
+        Dialogs.Pump(500)
+        Assert.True(frmKioskPayment.fnValidKiosk())
+
+        ' The member's sale window: the product picked shows on the kiosk as one line with its
+        ' count and price.
+        Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
+        sale.Show()
+        Dialogs.Pump(300)
+        sale.txtSearchKeyword.Text = strProduct
+        Dialogs.Click(sale.pnlCategory.Controls.OfType(Of RiverControl.RiverButton)().Single(Function(b) CInt(b.Tag) = -1))
+        Dialogs.Pump(200)
+        Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strProduct).txtProductTitle)
+        Dialogs.Pump(300)
+        Dim line As ucKioskPayItem = kiosk.pnlProducts.Controls.OfType(Of ucKioskPayItem)().Single()
+        Assert.Equal(strProduct, line.lblProductName.Text)
+        Assert.Equal("1개", line.lblProductCount.Text)
+        Assert.Equal("3,000원", line.lblProductPrice.Text)
+        Assert.Equal("3,000", kiosk.txtPayPrice.Text)
+        If Not String.IsNullOrEmpty(Environment.GetEnvironmentVariable("KIOSK_SHOTS")) Then
+            kiosk.BringToFront()
+            sbShot("kiosk-pay-order")
+            sale.BringToFront()
+        End If
+
+        ' Paid by card: the shop's terminal (as sign-in sets it for a KSNET shop) declines; the
+        ' sale window says so, no sale is made, and the kiosk keeps the order without its thanks.
+        VARS_KSNET.VAR_KSNET_VALID_TF = True
+        Try
+            sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmMemberPaymentAddMethod), Sub(f)
+                                                         Dim m As frmMemberPaymentAddMethod = DirectCast(f, frmMemberPaymentAddMethod)
+                                                         Dialogs.Click(m.btnPayMethod2)
+                                                         Dialogs.Click(m.btnOk)
+                                                     End Sub}},
+                       Sub()
+                           Dialogs.Click(sale.btnOk)
+                           Dialogs.Pump(800)
+                       End Sub)
+        Finally
+            VARS_KSNET.VAR_KSNET_VALID_TF = False
+        End Try
+        sbShot("kiosk-pay-declined")
+        Assert.True(seen.Any(Function(s) s.Contains("결제실패")), String.Join(vbLf, seen))
+        Assert.DoesNotContain(seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+        Assert.False(kiosk.pnlMessage.Visible)
+        Assert.Equal(strProduct, kiosk.pnlProducts.Controls.OfType(Of ucKioskPayItem)().Single().lblProductName.Text)
+        sale.Dispose()
+        kiosk.Close()
+    End Sub
 End Class
