@@ -207,8 +207,8 @@ Public Class SettingsTests
 
     ' What the other settings windows save comes back on reopening: the service settings (the
     ' unregistered-number message, the ERP account, the mail password), a bank chosen from the
-    ' service's list in the basic settings, a label removed from the receipt settings stays gone,
-    ' and the agreements.
+    ' service's list in the basic settings, a label removed from the receipt settings stays gone, a
+    ' shared form taken in, and the agreements.
     <Fact>
     Public Sub OtherSettingsAreKept()
         Session.SignIn()
@@ -268,6 +268,22 @@ Public Class SettingsTests
         receipt.Show()
         Dialogs.Pump(500)
         Assert.DoesNotContain(strTag & " 라벨", fnTexts(receipt.lvLabel))
+
+        ' A form marked shared is offered in the shared forms and taken in as a form of one's own.
+        sbSelect(receipt.lvConfig, "B")
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormAdd, Sub()
+                                                                          Dim form = DirectCast(f, frmConfigFormAdd)
+                                                                          form.txtFormName.Text = strTag & " 공유폼"
+                                                                          form.chkShareTF.Checked = True
+                                                                          Dialogs.Click(form.btnOk)
+                                                                      End Sub, Nothing), Sub() Dialogs.Click(receipt.btnFormAdd))
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormAddShare, Sub()
+                                                                               Dim share = DirectCast(f, frmConfigFormAddShare)
+                                                                               share.lvForm.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = strTag & " 공유폼").Selected = True
+                                                                               Dialogs.Pump(200)
+                                                                               Dialogs.Click(share.btnLoadBackground)
+                                                                           End Sub, Nothing), Sub() Dialogs.Click(receipt.btnFormAddShare))
+        Assert.Equal(2, fnTexts(receipt.lvForm).Where(Function(t) t = strTag & " 공유폼").Count())
         receipt.Dispose()
 
         ' The agreements, saved twice (the second save changes the first), read back as saved.
