@@ -206,7 +206,8 @@ Public Class SettingsTests
     End Sub
 
     ' What the other settings windows save comes back on reopening: the service settings (the
-    ' unregistered-number message, the ERP account, the mail password), a bank chosen from the
+    ' unregistered-number message, the ERP account, the mail password), a group's marketing
+    ' message (picked and removed again), a bank chosen from the
     ' service's list in the basic settings, a label removed from the receipt settings stays gone, a
     ' shared form taken in, and the agreements.
     <Fact>
@@ -229,6 +230,26 @@ Public Class SettingsTests
         Dialogs.Pump(500)
         Assert.Equal({strTag & " 부재중", strTag & "erp", strTag & "pw"}, {svc.txtUnRegSmsMessage.Text, svc.txtBaroErpId.Text, svc.txtEmailPwd.Text})
         svc.Dispose()
+
+        ' A group's marketing message, added from the group window, can be picked and removed.
+        Dim group As New frmConfigGroupAdd()
+        group.Show()
+        Dialogs.Pump(300)
+        group.txtGroupName.Text = strTag & " 마케팅"
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigGroupMarketingSmsAdd, Sub()
+                                                                                       Dim sms = DirectCast(f, frmConfigGroupMarketingSmsAdd)
+                                                                                       sms.chkUseTF.Checked = False
+                                                                                       Dialogs.Click(sms.btnOk)
+                                                                                   End Sub, Nothing), Sub() Dialogs.Click(group.btnMarketingSmsAdd))
+        group.lvMarketingSms.Items(0).Selected = True
+        Dialogs.Pump(200)
+        Using dialogs As New Dialogs()
+            Dialogs.Click(group.btnMarketingSmsRemove)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("마케팅 문자가 삭제되었습니다"))
+        End Using
+        Assert.Empty(group.lvMarketingSms.Items)
+        group.Dispose()
 
         Dim basic As New frmConfigBasic()
         basic.Show()
