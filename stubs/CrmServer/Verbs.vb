@@ -230,11 +230,20 @@ Public Module Verbs
         Dim rows As New List(Of DataRow)
         If blnNeedOne AndAlso given.Count = 0 Then Return rows
         For Each row As DataRow In dt.Rows
-            If given.All(Function(f) Canon(Value(row, f(0))) = Canon(f(1))) AndAlso
+            If given.All(Function(f) Holds(row, f(0), f(1))) AndAlso
                searches.All(Function(f) f(0).Split("+"c).Any(Function(c) Value(row, c.Trim()).ToLowerInvariant().Contains(f(1)))) AndAlso
                ranges.All(Function(f) InRange(Value(row, f(0)), f(1), f(2), row)) Then rows.Add(row)
         Next
         Return rows
+    End Function
+
+    ' A filter on a join TABLE.Col[Key] holds where any row of TABLE joined to this one has the
+    ' value (one of a plan's members); other filters compare the column's own value.
+    Private Function Holds(row As DataRow, strCol As String, strValue As String) As Boolean
+        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(\w+)\]$")
+        If Not join.Success Then Return Canon(Value(row, strCol)) = Canon(strValue)
+        Dim strHere As String = Canon(Value(row, join.Groups(3).Value))
+        Return Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Any(Function(r) Canon(Value(r, join.Groups(3).Value)) = strHere AndAlso Canon(Value(r, join.Groups(2).Value)) = Canon(strValue))
     End Function
 
     ' One row: the count of the rows (or, for sum, the total of the first column's source) in the

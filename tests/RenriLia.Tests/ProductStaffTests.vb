@@ -291,4 +291,62 @@ Public Class ProductStaffTests
         Assert.True(frm.btnOk.Enabled)
         frm.Dispose()
     End Sub
+
+    ''' <summary>
+    ''' A staff member's working hours taken from another's (the hours window's button, the other
+    ''' picked in the staff search window) are saved as the first's, and the other's stay their own.
+    ''' </summary>
+    <Fact>
+    Public Sub WorkingHoursTakenFromAnotherStaffMember()
+        Session.SignIn()
+        Dim strA As String = "정직원-" & strTag, strB As String = "최직원-" & strTag
+        Using ans As New ReserveTests.Answers()
+            For Each strName As String In {strA, strB}
+                Dim add As New frmStaffAdd()
+                add.Show()
+                Dialogs.Pump(300)
+                add.txtLoginName.Text = strName
+                add.chkUseTF.Checked = False
+                add.chkMobileTF.Checked = False
+                Dialogs.Click(add.btnOk)
+                Dialogs.Pump(300)
+                add.Dispose()
+            Next
+            Dim dtStaff As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            Dim intA As Integer = CInt(dtStaff.Select("LoginName = '" & strA & "'").Single()("LoginKey"))
+            Dim intB As Integer = CInt(dtStaff.Select("LoginName = '" & strB & "'").Single()("LoginKey"))
+
+            ' The first's hours: Monday from 10:30.
+            Dim ruleA As New frmStaffAttendRule(intA)
+            ruleA.Show()
+            Dialogs.Pump(300)
+            ruleA.dtpMonStart.Value = New Date(2020, 1, 1, 10, 30, 0)
+            Dialogs.Click(ruleA.btnOk)
+            Dialogs.Pump(300)
+            Assert.Contains(ans.Seen, Function(s) s.Contains("근무 시간이 변경되었습니다."))
+            ruleA.Dispose()
+
+            ans.Fill(GetType(frmStaffSearch)) = Sub(f)
+                                                    Dim search As frmStaffSearch = CType(f, frmStaffSearch)
+                                                    search.lvStaff.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = strA).Selected = True
+                                                    ReserveTests.TryShot("staffsearch")
+                                                    Dialogs.Click(search.btnOk)
+                                                End Sub
+            Dim ruleB As New frmStaffAttendRule(intB)
+            ruleB.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(ruleB.btnGetOtherStaff)
+            Dialogs.Pump(500)
+            Assert.Contains(ans.Seen, Function(s) s.Contains(strA & " 직원의 근무시간 설정을 가져옵니다."))
+            Assert.Equal("10:30", ruleB.dtpMonStart.Value.ToString("HH:mm"))
+            Dialogs.Click(ruleB.btnOk)
+            Dialogs.Pump(300)
+            ruleB.Dispose()
+
+            For Each intKey As Integer In {intA, intB}
+                Dim dtRule As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_ATTENDRULE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LoginKey", intKey))
+                Assert.Equal("10:30", CDate(dtRule.Rows.Cast(Of DataRow)().Single()("MonStart")).ToString("HH:mm"))
+            Next
+        End Using
+    End Sub
 End Class

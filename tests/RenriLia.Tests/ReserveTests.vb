@@ -381,4 +381,133 @@ Public Class ReserveTests
             Assert.NotEqual("0", dtSaved.Rows(0)("ReserveGroupKey").ToString())
         End Using
     End Sub
+
+    ' The main window's minute tick raises the coming-up alerts: a booking five minutes ahead (its
+    ' member and time), and the time table's bell five minutes ahead; a text message from a
+    ' member's mobile on the caller-ID line raises the message alert with the member and the text.
+    <Fact>
+    Public Sub MainWindowRaisesComingUpAndMessageAlerts()
+        Session.SignIn()
+        Dim strTag As String = "RA" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cfg = Global.RenriLia.My.MySettings.Default
+        ' The shop's settings: reservation and bell alerts, a one-minute booking grid, KT caller ID
+        ' with message alerts.
+        VARS_RESERVE.VARS_RESERVE_POPUP_TF = True
+        VARS_RESERVE.VARS_RESERVE_MINUTE_GAP = 1
+        Dim blnAheadWas As Boolean = cfg.CONFIG_TIME_POPUP_AHEAD_TF, blnSmsWas As Boolean = cfg.CONFIG_SMS_ALERT_TF
+        cfg.CONFIG_TIME_POPUP_AHEAD_TF = True
+        cfg.CONFIG_CID_USEDIV = "A"
+        cfg.CONFIG_CID_ID = "cid-A"
+        cfg.CONFIG_CID_PW = "pw"
+        cfg.CONFIG_SMS_ALERT_TF = True
+        Dim main As frmMainMdi5 = Nothing
+        Try
+            Using ans As New Answers()
+                Dim strMobile As String = "010" & (New Random()).Next(10000000, 99999999).ToString()
+                Dim intKey As Integer = fnAddMember(strTag & " 마", strMobile)
+                ' Six minutes on from the start of this minute: five ahead at the next minute tick.
+                While Now.Second > 40
+                    Dialogs.Pump(500)
+                End While
+                Dim dtpAt As Date = Now.Date.AddHours(Now.Hour).AddMinutes(Now.Minute + 6)
+                Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpAt.Date, dtpAt.Hour, dtpAt.Minute, dtpAt.Hour, dtpAt.Minute)
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(300)
+                frm.Dispose()
+                ' A time table whose bell rings then (the time table window's start sets it going).
+                Dim intDiv As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_TIME_TIMEDIV_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TimeDivName", strTag), New SqlClient.SqlParameter("@ActiveTF", True)))
+                DBCONN.fnGetExecProcScalar(0, "CS_TIME_TIMETABLE_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TimeDivKey", intDiv),
+                                           New SqlClient.SqlParameter("@TimeTableName", strTag & " 2교시"), New SqlClient.SqlParameter("@ChimeTime", dtpAt), New SqlClient.SqlParameter("@WeekDate", CInt(dtpAt.DayOfWeek)))
+                VARS.VARS_TIME_START_TF = True
+
+                main = New frmMainMdi5()
+                main.Show()
+                ' The caller-ID device joins the window once its start-up has run.
+                Dim swStart As Stopwatch = Stopwatch.StartNew()
+                Do
+                    Dialogs.Pump(500)
+                Loop Until main.Controls.OfType(Of AxKTPCBizLib.AxKTPCBizX)().Any() OrElse swStart.ElapsedMilliseconds > 20000
+                Dim kt = main.Controls.OfType(Of AxKTPCBizLib.AxKTPCBizX)().Single()
+                kt.RaiseEventSMS(New AxKTPCBizLib._IKTPCBizXEvents_EventSMSEvent(strMobile, "0212345678", strTag & " 내일 방문 가능할까요?"))
+                Dialogs.Pump(500)
+                Dim sms As frmMemberAlertSms = Application.OpenForms.OfType(Of frmMemberAlertSms)().First(Function(f) f.txtMemberName.Text = strTag & " 마")
+                Assert.Equal(strTag & " 내일 방문 가능할까요?", sms.txtMessage.Text)
+
+                Dim sw As Stopwatch = Stopwatch.StartNew()
+                While sw.ElapsedMilliseconds < 90000 AndAlso Not (Application.OpenForms.OfType(Of frmMemberReserveAlert)().Any(Function(f) f.txtMemberName.Text = strTag & " 마") AndAlso Application.OpenForms.OfType(Of frmTimeTableAlertAhead)().Any())
+                    Dialogs.Pump(200)
+                End While
+                TryShot("alerts")
+                Dim reserve As frmMemberReserveAlert = Application.OpenForms.OfType(Of frmMemberReserveAlert)().First(Function(f) f.txtMemberName.Text = strTag & " 마")
+                Assert.StartsWith(dtpAt.ToString("yyyy-MM-dd HH:mm"), reserve.txtReserveDate.Text)
+                Assert.NotEmpty(Application.OpenForms.OfType(Of frmTimeTableAlertAhead)())
+            End Using
+        Finally
+            VARS_RESERVE.VARS_RESERVE_POPUP_TF = False
+            VARS_RESERVE.VARS_RESERVE_MINUTE_GAP = 5
+            VARS.VARS_TIME_START_TF = False
+            cfg.CONFIG_TIME_POPUP_AHEAD_TF = blnAheadWas
+            cfg.CONFIG_SMS_ALERT_TF = blnSmsWas
+            cfg.CONFIG_CID_USEDIV = ""
+            cfg.CONFIG_CID_ID = ""
+            cfg.CONFIG_CID_PW = ""
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(a) TypeOf a Is frmMemberAlertSms OrElse TypeOf a Is frmMemberReserveAlert OrElse TypeOf a Is frmTimeTableAlertAhead).ToList()
+                f.Close()
+            Next
+            If main IsNot Nothing Then main.Dispose()
+        End Try
+    End Sub
+
+    ' A member joined to a plan from the member's window (the plan tab's add button, the plan
+    ' picked in the plan window) sees it in the member's plan list; another member doesn't.
+    <Fact>
+    Public Sub PlanPickedForMemberShowsInMemberPlans()
+        Session.SignIn()
+        Dim strTag As String = "RM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New Answers()
+            Dim intKeyA As Integer = fnAddMember(strTag & " 바", "01066607007")
+            Dim intKeyB As Integer = fnAddMember(strTag & " 사", "01066608008")
+            ans.Fill(GetType(frmPlanAdd)) = Sub(f)
+                                                CType(f, frmPlanAdd).txtPlanTitle.Text = strTag & " 두피 상담"
+                                                Dialogs.Click(CType(f, frmPlanAdd).btnOk)
+                                            End Sub
+            Dim add As New frmPlanAdd(Today.AddHours(23))
+            add.ShowDialog()
+            add.Dispose()
+
+            Dim host As New Form()
+            host.Show()
+            Dim fnPlans = Function(intKey As Integer) As List(Of String)
+                              FUNC_MEMBER.fnMemberPopup(host, intKey)
+                              Dialogs.Pump(1000)
+                              Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Last()
+                              Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
+                              detail.TabControl1.SelectedTab = detail.tabMemberPlan
+                              Dim sw As Stopwatch = Stopwatch.StartNew()
+                              Do
+                                  Dialogs.Pump(200)
+                              Loop While detail.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+                              If intKey = intKeyA Then
+                                  ans.Fill(GetType(frmPlanAddMember)) = Sub(f)
+                                                                            Dim pick As frmPlanAddMember = CType(f, frmPlanAddMember)
+                                                                            pick.lvPlan.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = strTag & " 두피 상담").Selected = True
+                                                                            TryShot("planaddmember")
+                                                                            Dialogs.Click(pick.btnOk)
+                                                                        End Sub
+                                  Dialogs.Click(detail.btnMemberPlanAdd)
+                                  sw.Restart()
+                                  Do
+                                      Dialogs.Pump(200)
+                                  Loop While (detail.BackgroundWorker1.IsBusy OrElse detail.lvMemberInfoPlan.Items.Count = 0) AndAlso sw.ElapsedMilliseconds < 10000
+                                  TryShot("memberplans")
+                              End If
+                              Dim lst As List(Of String) = detail.lvMemberInfoPlan.Items.Cast(Of ListViewItem)().SelectMany(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text)).ToList()
+                              info.Dispose()
+                              Return lst
+                          End Function
+            Assert.Contains(strTag & " 두피 상담", fnPlans(intKeyA))
+            Assert.DoesNotContain(strTag & " 두피 상담", fnPlans(intKeyB))
+            host.Dispose()
+        End Using
+    End Sub
 End Class
