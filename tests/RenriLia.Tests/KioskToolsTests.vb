@@ -595,4 +595,64 @@ Public Class KioskToolsTests
         sale.Dispose()
         kiosk.Close()
     End Sub
+    <Fact>
+    Public Sub MemberFormIsPrintedToAFileWithTheMembersName()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strMember As String = "서식고객 " & strTag
+        Dim intMemberKey As Integer = fnAddMember(strMember, "010" & fnDigits())
+        ' A member form as the form editor saves one: a bordered box that prints the member's name.
+        Dim strForm As String = "회원 서식 " & strTag
+        Dim intFormKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_FORM_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@FormKey", 0),
+                                   New SqlParameter("@FormDiv", 1), New SqlParameter("@FormName", strForm), New SqlParameter("@FormLandscape", False),
+                                   New SqlParameter("@FormWidth", 210), New SqlParameter("@FormHeight", 297), New SqlParameter("@FormType", 0),
+                                   New SqlParameter("@FontName", "돋움"), New SqlParameter("@FontSize", 12), New SqlParameter("@FontStyle", 0),
+                                   New SqlParameter("@UseTF", True), New SqlParameter("@ShareTF", False)))
+        Dim values As Object(,) = {{"FormKey", intFormKey}, {"ItemKey", 0}, {"ItemType", 2}, {"MemberItemKey", 1}, {"ProductItemKey", 0}, {"CounselAnswerKey", 0},
+                                   {"PrintItemName", ""}, {"LocationX", 20}, {"LocationY", 20}, {"BackColor", -1}, {"BoxWidth", 80}, {"BoxHeight", 15},
+                                   {"BorderLeftTF", True}, {"BorderTopTF", True}, {"BorderRightTF", True}, {"BorderBottomTF", True}, {"BorderStyle", 2},
+                                   {"BorderColor", Drawing.Color.Black.ToArgb()}, {"FontName", "돋움"}, {"FontSize", 12}, {"FontStyle", 0},
+                                   {"TextColor", Drawing.Color.Black.ToArgb()}, {"TextAlign", 1}, {"TextVAlign", 2}, {"PaddingTF", False}, {"UseTF", True}}
+        Dim params As New List(Of SqlParameter) From {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
+        For i As Integer = 0 To values.GetLength(0) - 1
+            params.Add(New SqlParameter("@" & values(i, 0).ToString(), values(i, 1)))
+        Next
+        DBCONN.fnGetExecProcScalar(0, "CS_FORM_ITEM_INSERT", params.ToArray())
+
+        ' As the member window's form button opens it (fnMemberFormPrint), the form picked and
+        ' sent on as an image file (the path of its text-message button).
+        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "kiosk-form-" & strTag & ".jpg")
+        Try
+            Using dialogs As New Dialogs()
+                Dim frm As New frmMemberFormPrint(intMemberKey, 0, 0, 0)
+                frm.BuyerFax = ""
+                frm.BuyerFaxFileName = strFile
+                frm.Show()
+                Dialogs.Pump(300)
+                Assert.Equal(strMember, frm.txtMemberName.Text)
+                frm.lvForm.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = strForm).Selected = True
+                sbShot("member-form")
+                Dialogs.Click(frm.btnSmsSend)
+                Dialogs.Pump(200)
+                Assert.Equal(DialogResult.OK, frm.DialogResult)
+                Assert.Equal(2, frm.fnGetResult())
+                Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("frmError"))
+                frm.Dispose()
+            End Using
+
+            ' The page: the box drawn where the form puts it (20 mm in, 80 x 15 mm), nothing
+            ' elsewhere; what it prints is the member's name.
+            Using page As New Drawing.Bitmap(strFile)
+                If Not String.IsNullOrEmpty(Environment.GetEnvironmentVariable("KIOSK_SHOTS")) Then page.Save("/tmp/kiosk-member-form-page.png", Drawing.Imaging.ImageFormat.Png)
+                Assert.True(fnInk(page, 0.09, 0.06, 0.48, 0.12) > 100)
+                Assert.Equal(0, fnInk(page, 0.55, 0.2, 0.95, 0.95))
+            End Using
+            ' (Mono's drawing leaves out text laid out in millimetres, so the name is read as the page
+            ' reads it: the box's member column, looked up in the member's data.)
+            Dim item As DataRow = DBCONN.fnGetExecProcSelect(0, "CS_FORM_ITEM_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@FormKey", intFormKey)).Rows(0)
+            Assert.Equal(strMember, (New PrintForm(intFormKey, intMemberKey)).fnGetMemberInfo(item("MemberColumn").ToString()))
+        Finally
+            IO.File.Delete(strFile)
+        End Try
+    End Sub
 End Class
