@@ -74,6 +74,7 @@ Partial Class frmPlanAddMember
         '
         Me.dtpStartDate.Location = New System.Drawing.Point(120, 40)
         Me.dtpStartDate.Size = New System.Drawing.Size(128, 24)
+        Me.dtpStartDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.dtpStartDate.Name = "dtpStartDate"
         Me.dtpStartDate.TabIndex = 0
         '
@@ -81,6 +82,7 @@ Partial Class frmPlanAddMember
         '
         Me.dtpEndDate.Location = New System.Drawing.Point(256, 40)
         Me.dtpEndDate.Size = New System.Drawing.Size(128, 24)
+        Me.dtpEndDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.dtpEndDate.Name = "dtpEndDate"
         Me.dtpEndDate.TabIndex = 1
         '

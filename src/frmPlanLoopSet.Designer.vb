@@ -115,6 +115,7 @@ Partial Class frmPlanLoopSet
         Me.dtpStartDate.Location = New System.Drawing.Point(120, 104)
         Me.dtpStartDate.Size = New System.Drawing.Size(192, 24)
         Me.dtpStartDate.Enabled = False
+        Me.dtpStartDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.dtpStartDate.Name = "dtpStartDate"
         Me.dtpStartDate.TabIndex = 2
         '
@@ -132,6 +133,7 @@ Partial Class frmPlanLoopSet
         '
         Me.dtpEndDate.Location = New System.Drawing.Point(120, 136)
         Me.dtpEndDate.Size = New System.Drawing.Size(192, 24)
+        Me.dtpEndDate.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
         Me.dtpEndDate.Name = "dtpEndDate"
         Me.dtpEndDate.TabIndex = 3
         '
