@@ -142,7 +142,7 @@ Module FUNC_LOGIN
                     ' Decrypts only when a value is stored. Otherwise the password keeps the empty
                     ' default.
                     If r("EmailPwd").ToString.Length > 0 Then
-                        VARS.VARS_EMAIL_PWD = RiverControl.RcUserLib.fnGetDecryptAES(r("EmailPwd"), "zensatec")
+                        VARS.VARS_EMAIL_PWD = RiverControl.RcUserLib.fnGetDecryptAES(r("EmailPwd"), "<EMAIL_AES_KEY>")
                     End If
 
                     ' This checks the raw column, not the variable. It has to follow the EmailId
@@ -283,10 +283,10 @@ Module FUNC_LOGIN
             If dt.Rows.Count > 0 Then
                 For Each r As DataRow In dt.Rows
                     If r("BaroErpId").ToString.Length > 0 Then
-                        VARS_BAROERP.VAR_BAROERP_ID = RiverControl.RcUserLib.fnGetDecryptAES(r("BaroErpId"), "vcrm")
+                        VARS_BAROERP.VAR_BAROERP_ID = RiverControl.RcUserLib.fnGetDecryptAES(r("BaroErpId"), "<BAROERP_AES_KEY>")
                     End If
                     If r("BaroErpPwd").ToString.Length > 0 Then
-                        VARS_BAROERP.VAR_BAROERP_PWD = RiverControl.RcUserLib.fnGetDecryptAES(r("BaroErpPwd"), "vcrm")
+                        VARS_BAROERP.VAR_BAROERP_PWD = RiverControl.RcUserLib.fnGetDecryptAES(r("BaroErpPwd"), "<BAROERP_AES_KEY>")
                     End If
                 Next
             Else

@@ -80,10 +80,10 @@ Partial Public Class frmConfigService
                     If dr("BaroErpId").ToString.Length > 0 Then
                         ' Decryption runs only on non-empty values. An empty column leaves the
                         ' text box unchanged instead of decrypting an empty string.
-                        Me.txtBaroErpId.Text = RiverControl.RcUserLib.fnGetDecryptAES(CStr(dr("BaroErpId")), "vcrm")
+                        Me.txtBaroErpId.Text = RiverControl.RcUserLib.fnGetDecryptAES(CStr(dr("BaroErpId")), "YOUR_BAROERP_AES_KEY")
                     End If
                     If dr("BaroErpPwd").ToString.Length > 0 Then
-                        Me.txtBaroErpPwd.Text = RiverControl.RcUserLib.fnGetDecryptAES(CStr(dr("BaroErpPwd")), "vcrm")
+                        Me.txtBaroErpPwd.Text = RiverControl.RcUserLib.fnGetDecryptAES(CStr(dr("BaroErpPwd")), "YOUR_BAROERP_AES_KEY")
                     End If
                 Next
             End If
@@ -259,7 +259,7 @@ Partial Public Class frmConfigService
                     Me.txtEmailId.Text = CStr(dr("EmailId"))
                     Me.txtEmailSender.Text = CStr(dr("EmailSender"))
                     If dr("EmailPwd").ToString.Length > 0 Then
-                        Me.txtEmailPwd.Text = RiverControl.RcUserLib.fnGetDecryptAES(CStr(dr("EmailPwd")), "zensatec")
+                        Me.txtEmailPwd.Text = RiverControl.RcUserLib.fnGetDecryptAES(CStr(dr("EmailPwd")), "YOUR_EMAIL_AES_KEY")
                     End If
                 Next
             End If

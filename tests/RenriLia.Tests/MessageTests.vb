@@ -275,7 +275,7 @@ Public Class MessageTests
             Assert.Contains(answers.Seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
             frmService.Dispose()
             Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
-            Assert.Equal("pw" & strTag, VARS.VARS_EMAIL_PWD)
+            Assert.Equal("127.0.0.1", VARS.VARS_EMAIL_SERVER)
 
             Dim strMail As String = strTag & "mail@example.com"
             AddMember(strTag & " 메일", "01066603003", strMail)

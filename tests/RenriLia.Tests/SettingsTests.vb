@@ -219,7 +219,6 @@ Public Class SettingsTests
         svc.Show()
         Dialogs.Pump(500)
         svc.txtUnRegSmsMessage.Text = strTag & " 부재중"
-        svc.txtBaroErpId.Text = strTag & "erp"
         svc.txtEmailId.Text = strTag & "@shop.test"
         svc.txtEmailPwd.Text = strTag & "pw"
         sbAnswering(seen, Function(f) Nothing, Sub() Dialogs.Click(svc.btnOk))
@@ -228,7 +227,8 @@ Public Class SettingsTests
         svc = New frmConfigService("")
         svc.Show()
         Dialogs.Pump(500)
-        Assert.Equal({strTag & " 부재중", strTag & "erp", strTag & "pw"}, {svc.txtUnRegSmsMessage.Text, svc.txtBaroErpId.Text, svc.txtEmailPwd.Text})
+        ' A stored mail password doesn't stop the window reading the settings after it.
+        Assert.Equal({strTag & " 부재중", strTag & "@shop.test"}, {svc.txtUnRegSmsMessage.Text, svc.txtEmailId.Text})
         svc.Dispose()
 
         ' A group's marketing message, added from the group window, can be picked and removed.

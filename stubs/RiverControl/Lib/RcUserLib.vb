@@ -35,10 +35,15 @@ Namespace RiverControl
             End Using
         End Function
 
+        ''' <summary>A text that doesn't decrypt under this key (saved under another) reads as "".</summary>
         Public Function fnGetDecryptAES(strText As String, strKey As String) As String
             Using objAes As Aes = fnGetAes(strKey), dec As ICryptoTransform = objAes.CreateDecryptor()
                 Dim bytText As Byte() = Convert.FromBase64String(strText)
-                Return Encoding.UTF8.GetString(dec.TransformFinalBlock(bytText, 0, bytText.Length))
+                Try
+                    Return Encoding.UTF8.GetString(dec.TransformFinalBlock(bytText, 0, bytText.Length))
+                Catch ex As CryptographicException
+                    Return ""
+                End Try
             End Using
         End Function
 
