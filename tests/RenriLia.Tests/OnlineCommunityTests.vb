@@ -383,8 +383,12 @@ Public Class OnlineCommunityTests
             Assert.NotEqual(DialogResult.OK, fnOk(push, Sub() push.txtPushMsg.Text = "내일 뵐게요"))
             push = New frmAppMemberPush()
             Assert.Equal(DialogResult.OK, fnOk(push, Sub() push.txtPushMsg.Text = "내일 오전 10시에 뵙겠습니다."))
+            ' Points sent to the point app (the main menu's window) need the point app set up first.
+            Dim point As frmAppPointSend = VARS_FORM.frmAppPoint
+            Assert.NotEqual(DialogResult.OK, fnOk(point, Sub() point.txtRegPoint.SetMoneyValue = 500))
 
-            Assert.Equal({"게시판을 선택하여 주세요.", "제목을 입력하여 주세요.", "메모 내용을 입력하여 주세요.", "내용을 입력하여 주세요.", "메시지 내용을 10자 이상으로 입력하여 주세요."},
+            Assert.Equal({"게시판을 선택하여 주세요.", "제목을 입력하여 주세요.", "메모 내용을 입력하여 주세요.", "내용을 입력하여 주세요.", "메시지 내용을 10자 이상으로 입력하여 주세요.",
+                          "현재 포인트앱 사용이 설정되지 않았습니다. 먼저 포인트앱 설정을 하여주세요."},
                          dialogs.Seen.Skip(1).Select(Function(s) s.Substring(s.IndexOf(":"c) + 2).Trim()))
         End Using
     End Sub
