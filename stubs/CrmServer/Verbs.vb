@@ -17,12 +17,20 @@ Public Module Verbs
             Case "empty"
                 Return Answer(spec.Columns, New List(Of DataRow), Nothing)
             Case "config"
+                ' One row from the plain names, then one for each further set the file holds
+                ' under the names ending .2, .3, ... (the first column's name tells that it's there).
                 Dim dtConfig As New DataTable("config")
-                Dim row As DataRow = dtConfig.NewRow()
-                For Each col As ColumnSpec In spec.Columns
-                    Store.Put(row, col.Name, If(Config.ContainsKey(col.Source), Config(col.Source), ""))
-                Next
-                Return Answer(spec.Columns, New List(Of DataRow) From {row}, Nothing)
+                Dim configRows As New List(Of DataRow)
+                Dim strSuffix As String = ""
+                Do
+                    Dim row As DataRow = dtConfig.NewRow()
+                    For Each col As ColumnSpec In spec.Columns
+                        Store.Put(row, col.Name, If(Config.ContainsKey(col.Source & strSuffix), Config(col.Source & strSuffix), ""))
+                    Next
+                    configRows.Add(row)
+                    strSuffix = "." & (configRows.Count + 1)
+                Loop While Config.ContainsKey(spec.Columns(0).Source & strSuffix)
+                Return Answer(spec.Columns, configRows, Nothing)
         End Select
 
         Dim dt As DataTable = Store.GetTable(spec.Table)
