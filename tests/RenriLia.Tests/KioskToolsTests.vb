@@ -655,4 +655,36 @@ Public Class KioskToolsTests
             IO.File.Delete(strFile)
         End Try
     End Sub
+    <Fact>
+    Public Sub KioskAsksWhichMembershipAndRefusesNone()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim intMemberKey As Integer = fnAddMember("회원권고객 " & strTag, "010" & fnDigits())
+        ' Two memberships of the member, as the sale window records them: ten visits, and a month.
+        Dim fnSell As Func(Of String, Integer, Integer, Integer) =
+            Function(strName, intType, intCount) CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@ProductKey", 0),
+                                New SqlParameter("@ProductName", strName), New SqlParameter("@ProductType", intType), New SqlParameter("@PayCount", 1),
+                                New SqlParameter("@RemainCount", intCount), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1))))
+        fnSell("10회권 " & strTag, 2, 10)
+        Dim intMonthKey As Integer = fnSell("1개월권 " & strTag, 1, 0)
+
+        ' As the kiosk opens it for a member with more than one membership.
+        Using dialogs As New Dialogs()
+            Dim pick As New frmKioskProductSelect(intMemberKey)
+            pick.Show()
+            Dialogs.Pump(300)
+            Assert.Equal({"10회권 " & strTag & "|10회", "1개월권 " & strTag & "|"}, fnRows(pick.lvMember).Select(Function(r) r.Substring(0, r.LastIndexOf("|"c))).ToArray())
+            Dialogs.Click(pick.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("회원권을 선택하여 주세요."))
+            Assert.NotEqual(DialogResult.OK, pick.DialogResult)
+            pick.lvMember.Items(1).Selected = True
+            sbShot("kiosk-membership")
+            Dialogs.Click(pick.btnOk)
+            Assert.Equal(DialogResult.OK, pick.DialogResult)
+            Assert.Equal(intMonthKey, pick.fnGetPaymentKey())
+            pick.Dispose()
+        End Using
+    End Sub
 End Class
