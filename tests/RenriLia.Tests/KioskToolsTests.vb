@@ -1,6 +1,6 @@
 ' Kiosk and tools menu (issue 22): the check-in kiosk by phone number (and a number that matches
 ' no member), the deferred sale started and settled, a coupon made, given and used, and a label
-' and a member form printed to a preview.
+' and a member form printed to a preview or a file.
 Imports System.Data.SqlClient
 
 <Collection("Program")>
@@ -686,5 +686,49 @@ Public Class KioskToolsTests
             Assert.Equal(intMonthKey, pick.fnGetPaymentKey())
             pick.Dispose()
         End Using
+    End Sub
+    <Fact>
+    Public Sub ProductFormDrawsTheProductsBarcode()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim intProductKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlParameter("@ProductKey", 0), New SqlParameter("@ProductName", "바코드상품 " & strTag), New SqlParameter("@ProductPrice", 1000),
+                                   New SqlParameter("@BarCode", "12" & strTag), New SqlParameter("@UseTF", True)))
+        ' A label form as the form editor saves one: one box holding the product's barcode (item 9).
+        Dim intFormKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_FORM_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@FormKey", 0),
+                                   New SqlParameter("@FormDiv", 2), New SqlParameter("@FormName", "바코드 라벨 " & strTag), New SqlParameter("@FormLandscape", False),
+                                   New SqlParameter("@FormWidth", 60), New SqlParameter("@FormHeight", 30), New SqlParameter("@FormType", 0),
+                                   New SqlParameter("@FontName", "돋움"), New SqlParameter("@FontSize", 10), New SqlParameter("@FontStyle", 0),
+                                   New SqlParameter("@UseTF", True), New SqlParameter("@ShareTF", False)))
+        Dim values As Object(,) = {{"FormKey", intFormKey}, {"ItemKey", 0}, {"ItemType", 5}, {"MemberItemKey", 0}, {"ProductItemKey", 9}, {"CounselAnswerKey", 0},
+                                   {"PrintItemName", ""}, {"LocationX", 10}, {"LocationY", 10}, {"BackColor", -1}, {"BoxWidth", 40}, {"BoxHeight", 15},
+                                   {"BorderLeftTF", False}, {"BorderTopTF", False}, {"BorderRightTF", False}, {"BorderBottomTF", False}, {"BorderStyle", 1},
+                                   {"BorderColor", Drawing.Color.Black.ToArgb()}, {"FontName", "돋움"}, {"FontSize", 10}, {"FontStyle", 0},
+                                   {"TextColor", Drawing.Color.Black.ToArgb()}, {"TextAlign", 2}, {"TextVAlign", 2}, {"PaddingTF", False}, {"UseTF", True}}
+        Dim params As New List(Of SqlParameter) From {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
+        For i As Integer = 0 To values.GetLength(0) - 1
+            params.Add(New SqlParameter("@" & values(i, 0).ToString(), values(i, 1)))
+        Next
+        DBCONN.fnGetExecProcScalar(0, "CS_FORM_ITEM_INSERT", params.ToArray())
+
+        ' The page as the form is laid out for the product (the product form window's PrintForm),
+        ' drawn to an image: the barcode's bars fill its box and nothing is outside it.
+        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "kiosk-barcode-" & strTag & ".jpg")
+        Try
+            Using New Dialogs()
+                Dim prt As New PrintForm(intFormKey, 0, 0, 0, 0, intProductKey, 1)
+                prt.sbPrintPageFax(strFile)
+            End Using
+            Using page As New Drawing.Bitmap(strFile)
+                If Not String.IsNullOrEmpty(Environment.GetEnvironmentVariable("KIOSK_SHOTS")) Then page.Save("/tmp/kiosk-barcode-page.png", Drawing.Imaging.ImageFormat.Png)
+                ' The box: 10 to 50 mm across, 10 to 25 mm down an A4 page.
+                Dim intInk As Integer = fnInk(page, 10 / 210, 10 / 297, 50 / 210, 25 / 297)
+                Dim intBox As Integer = CInt(page.Width * 40 / 210) * CInt(page.Height * 15 / 297)
+                Assert.InRange(intInk, intBox \ 10, intBox * 3 \ 4)
+                Assert.Equal(0, fnInk(page, 0.3, 0.1, 0.95, 0.95))
+            End Using
+        Finally
+            IO.File.Delete(strFile)
+        End Try
     End Sub
 End Class
