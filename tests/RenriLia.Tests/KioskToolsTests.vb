@@ -1,6 +1,8 @@
 ' Kiosk and tools menu (issue 22): the check-in kiosk by phone number (and a number that matches
-' no member), the deferred sale started and settled, a coupon made, given and used, and a label
-' and a member form printed to a preview or a file.
+' no member) and its membership choice, the kiosk payment screen with a declined card, the deferred
+' sale started and settled, a coupon made, given, used and refused once used, a label and a member
+' form printed to a preview or a file, a product label's barcode, and products and sales imported
+' from Excel.
 Imports System.Data.SqlClient
 
 <Collection("Program")>
