@@ -627,4 +627,71 @@ Public Class CallerIdPlanTests
             main.Dispose()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TopBarSwitchesShopShowsBoardAndLogsOut()
+        Session.SignIn()
+        ' Two shops of the head company, as the shop register window adds them.
+        Dim strTag As String = Guid.NewGuid().ToString("N").Substring(0, 4)
+        Dim intShops As New List(Of Integer)
+        For Each strShop As String In {"강남점", "부산점"}
+            intShops.Add(CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_INSERT_HEAD",
+                                New SqlParameter("@HeadUserKey", VARS.VARS_LOGIN_HEADUSER_KEY),
+                                New SqlParameter("@UserName", "점장"),
+                                New SqlParameter("@UserMobile", "01099990000"),
+                                New SqlParameter("@UserEmailId", strShop & strTag & "@shop.test"),
+                                New SqlParameter("@UserPwd", ""),
+                                New SqlParameter("@HeadCompanyName", strShop & strTag),
+                                New SqlParameter("@UserDivKey", 0),
+                                New SqlParameter("@AddressSido", ""),
+                                New SqlParameter("@HeadEtcMemo", ""),
+                                New SqlParameter("@StatusUseTF", True))))
+        Next
+        Dim seen As New List(Of String)
+        ' One driver answers the program's windows throughout: the new shop's greeting comes from
+        ' the main window's timer, whenever it ticks.
+        Dim fills As New Dictionary(Of Type, Action(Of Form))
+        Dim driver As Timer = fnDriver(seen, fills)
+        Dim main As New frmMainMdi5()
+        main.Show()
+        Dialogs.Pump(1500)
+        Dim top As ucMainTopNew = main.UcMainTopNew1
+        Try
+            ' The shop switch lists the shops; the second is chosen and becomes the current shop.
+            Assert.True(top.lblHeadUser.Visible)
+            Dialogs.Click(top.lblHeadUser)
+            Dialogs.Pump(200)
+            ' The menu's item clicked, as the mouse raises it on the menu.
+            Dim item As ToolStripItem = top.cmsHeadUser.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "부산점" & strTag)
+            GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(top.cmsHeadUser, {New ToolStripItemClickedEventArgs(item)})
+            Dialogs.Pump(500)
+            Assert.Equal(intShops(1), VARS.VARS_LOGIN_USER_KEY)
+            Assert.Equal("부산점" & strTag, top.lblCompanyTitle.Text)
+            Assert.False(top.cmsHeadUser.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "부산점" & strTag).Enabled)
+            Assert.True(top.cmsHeadUser.Items.Cast(Of ToolStripItem)().Single(Function(i) i.Text = "강남점" & strTag).Enabled)
+
+            ' The customer board opens in the main panel.
+            Dialogs.Click(top.lblCustomerBoard)
+            Dialogs.Pump(500)
+            Assert.Contains(main.pnlMainContainer.Controls.Cast(Of Control)(), Function(c) TypeOf c Is ucCustomerCenter)
+
+            ' Logout: the main window hides, the login window asks again, and signing in brings
+            ' the main window back for the account.
+            Dim shownLogin As New List(Of Boolean)
+            fills(GetType(frmLogin)) = Sub(f)
+                                           Dim login = DirectCast(f, frmLogin)
+                                           shownLogin.Add(main.Visible OrElse VARS.VARS_LOGIN_USER_KEY <> 0)
+                                           login.txtUserId.Text = ServerFixture.UserId
+                                           login.txtUserPwd.Text = ServerFixture.UserPwd
+                                           Dialogs.Click(login.btnLogin)
+                                       End Sub
+            Dialogs.Click(top.lblLogout)
+            Assert.Equal({False}, shownLogin)
+            Assert.Equal(ServerFixture.UserKey, VARS.VARS_LOGIN_USER_KEY)
+            Assert.True(main.Visible)
+        Finally
+            main.Dispose()
+            driver.Dispose()
+        End Try
+    End Sub
 End Class
