@@ -294,7 +294,7 @@ Partial Public Class frmConfigService
                             ' offers to start the terminal purchase.
                             update_info()
                             If ShowMsg("지금 단말기 구매를 진행하시겠습니까?" & vbCrLf & "(단말기 미구매시 가맹점 등록 진행이 되지 않습니다.)", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = Windows.Forms.DialogResult.Yes Then
-                                btnKsNetBuy.PerformClick()
+                                btnKsNetBuy_Click(btnKsNetBuy, EventArgs.Empty)
                             End If
                         End If
                     End If

@@ -364,8 +364,8 @@ Public Class CallerIdPlanTests
             Dialogs.Pump(500)
         End Using
         Try
-            ' The steps: no terminal yet, sole trader, the trader's details; the offer to buy a
-            ' terminal at once is left for later.
+            ' The steps: no terminal yet, sole trader, the trader's details; then the offer to buy
+            ' a terminal at once is taken (self-install, paid by card).
             Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
                 {GetType(frmKsNetVanCheck), Sub(f)
                                                 DirectCast(f, frmKsNetVanCheck).rdoVanDiv0.Checked = True
@@ -395,7 +395,8 @@ Public Class CallerIdPlanTests
                                                   DirectCast(f, frmKsNetPrinterBuy).cboOptionDiv.SelectedIndex = 1
                                                   Dialogs.Click(DirectCast(f, frmKsNetPrinterBuy).btnOk)
                                               End Sub},
-                {GetType(frmSmsPayStep3), Sub(f) Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnOk)}}
+                {GetType(frmSmsPayStep3), Sub(f) Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnOk)},
+                {GetType(RiverControl.frmMessageBox), Sub(f) f.DialogResult = If(f.Controls.OfType(Of Label)().Any(Function(l) l.Text.Contains("단말기 구매를 진행")), DialogResult.Yes, DialogResult.OK)}}
             Using driver As Timer = fnDriver(seen, fills)
                 Dialogs.Click(frm.btnKsNetReg)
             End Using
@@ -405,15 +406,7 @@ Public Class CallerIdPlanTests
             ' The request is stored and read back by the settings window (its VAT e-mail).
             Assert.Equal(strEmail, frm.txtKsVatEmail.Text)
             Assert.True(frm.txtKsVatEmail.Enabled)
-
-            ' The terminal bought from the terminal page (self-install), paid by card: recorded
-            ' unpaid, and the program says so.
-            seen.Clear()
-            frm.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) CStr(i.Tag) = "I").Selected = True
-            Dialogs.Pump(200)
-            Using driver As Timer = fnDriver(seen, fills)
-                Dialogs.Click(frm.btnKsNetBuy)
-            End Using
+            ' The terminal bought: recorded unpaid, and the program says so.
             Dim pay As DataRow = fnPays().Last()
             Assert.Equal("ksnet", pay("PayDiv").ToString())
             Assert.Equal(220000, CInt(pay("ReqPrice")))
