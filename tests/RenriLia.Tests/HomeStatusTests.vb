@@ -97,6 +97,16 @@ Public Class HomeStatusTests
             intMemberKey = AddMember(strName)
         End Using
         Sell(intMemberKey, strProduct)
+        ' Two bookings tomorrow; one is cancelled, and the list of coming bookings leaves it out.
+        Dim intKeys As New List(Of Integer)
+        For Each intHour As Integer In {10, 11}
+            intKeys.Add(CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_INSERT",
+                                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                         New SqlClient.SqlParameter("@MemberKey", intMemberKey),
+                                                         New SqlClient.SqlParameter("@ReserveStatus", "예약중"),
+                                                         New SqlClient.SqlParameter("@ReserveDate", Today.AddDays(1).AddHours(intHour)))))
+        Next
+        Assert.True(FUNC_RESERVE.fnMemberReserveCancel(intKeys(1), ""))
         Dim home As New ucHome()
         Using dialogs As New Dialogs()
             Dim frm As Form = Host(home)
@@ -104,6 +114,7 @@ Public Class HomeStatusTests
             Dim names As List(Of String) = home.lvMemberNew.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToList()
             Assert.Contains(strName, names)
             Assert.Equal("인원 " & names.Count & "명", home.txtMemberNewCount.Text)
+            Assert.Equal(1, home.lvReserve.Items.Cast(Of ListViewItem)().Count(Function(i) i.Text.StartsWith(strName)))
             ' Yesterday's income leaves out today's sale.
             Assert.DoesNotContain(home.lvPayment.Items.Cast(Of ListViewItem)(), Function(i) i.Text.Contains(strProduct))
             ' The month's payment calendar counts today's sale in its income.
