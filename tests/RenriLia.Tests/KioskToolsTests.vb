@@ -144,6 +144,15 @@ Public Class KioskToolsTests
         Assert.True(room.isStart)
         Assert.Equal(strMember, room.strMemberName)
 
+        ' A memo for the room in use, through its memo window.
+        sbAnswer(Sub(f)
+                     Dim memo As frmInstallSaleMemoInput = TryCast(f, frmInstallSaleMemoInput)
+                     If memo Is Nothing Then Return
+                     memo.txtMemo.Text = "창가 자리"
+                     Dialogs.Click(memo.btnOk)
+                 End Sub, Sub() Dialogs.Click(sale.btnMemoInput))
+        Assert.Equal("창가 자리", room.strEtcMemo)
+
         ' Settle: nothing to charge, no sale entered; the room is free again and the settled use
         ' is in the recent list with its member and room.
         Using dialogs As New Dialogs()
