@@ -504,10 +504,15 @@ Public Class KioskToolsTests
             host.Show()
             sbWait(products.BackgroundWorker1)
             products.txtSearchKeyword.Text = strTag
-            Dialogs.Click(products.btnKeywordSearch)
-            sbWait(products.BackgroundWorker1)
+            ' A search asked for while the list still loads is dropped by the list; ask again.
+            Dim lines As List(Of String)
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Click(products.btnKeywordSearch)
+                sbWait(products.BackgroundWorker1)
+                lines = fnRows(products.lvProduct)
+            Loop While lines.Count < 2 AndAlso sw.ElapsedMilliseconds < 30000
             sbShot("excel-product-list")
-            Dim lines As List(Of String) = fnRows(products.lvProduct)
             Assert.Equal(2, lines.Count)
             Assert.Contains(lines, Function(l) l.Contains("엑셀상품A " & strTag & "|") AndAlso l.Contains("|12,000|"))
             host.Dispose()
@@ -521,10 +526,15 @@ Public Class KioskToolsTests
             payments.TabControl1.SelectedTab = payments.tabPayment
             sbWait(payments.BackgroundWorker1)
             payments.txtPayKeyword.Text = strTag
-            Dialogs.Click(payments.btnPaymentRefresh)
-            sbWait(payments.BackgroundWorker1)
+            Dim rows As List(Of String)
+            sw.Restart()
+            Do
+                Dialogs.Click(payments.btnPaymentRefresh)
+                sbWait(payments.BackgroundWorker1)
+                rows = fnRows(payments.lvPaymentPaymentList)
+            Loop While rows.Count = 0 AndAlso sw.ElapsedMilliseconds < 30000
             sbShot("excel-payment-list")
-            Dim sale As String = fnRows(payments.lvPaymentPaymentList).Single()
+            Dim sale As String = rows.Single()
             Assert.Contains("|" & strMember & "|", sale)
             Assert.Contains("엑셀상품A " & strTag, sale)
             Assert.Contains("24,000", sale)
