@@ -25,8 +25,13 @@ Public Class MemberTests
     ' The All tab's rows for a search typed in its box, after the list reloads.
     Private Function fnFind(list As ucMemberList, strKeyword As String) As List(Of ListViewItem)
         list.txtMemberSearchAll.Text = strKeyword
-        Dialogs.Click(list.btnMemberSearchAll)
+        ' The list drops a search asked for while it still loads: wait for it first.
         Dim sw As Stopwatch = Stopwatch.StartNew()
+        While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+            Dialogs.Pump(100)
+        End While
+        Dialogs.Click(list.btnMemberSearchAll)
+        sw.Restart()
         Do
             Dialogs.Pump(200)
         Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
@@ -122,8 +127,12 @@ Public Class MemberTests
     ' The rows of the list's tab given, freshly loaded as opening the tab loads them.
     Private Function fnTab(list As ucMemberList, tab As TabPage, lv As ListView) As List(Of ListViewItem)
         For Each page As TabPage In {list.tabMemberListAll, tab}
-            list.TabControl1.SelectedTab = page
             Dim sw As Stopwatch = Stopwatch.StartNew()
+            While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+                Dialogs.Pump(100)
+            End While
+            list.TabControl1.SelectedTab = page
+            sw.Restart()
             Do
                 Dialogs.Pump(200)
             Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
