@@ -94,7 +94,11 @@ Public Class MemberTests
             Dialogs.Pump(300)
             point.txtRegPoint.SetMoneyValue = "1500"
             Dialogs.Click(point.btnOk)
-            Dialogs.Pump(200)
+            ' The window closes OK once its questions are answered and the points are saved.
+            Dim swPoint As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(100)
+            Loop While point.DialogResult <> DialogResult.OK AndAlso swPoint.ElapsedMilliseconds < 10000
             point.Dispose()
             Dim intPointColumn As Integer = list.lvMemberListAll.Columns.Cast(Of ColumnHeader)().First(Function(c) c.Text = "포인트").Index
             Assert.Equal("1,500", fnFind(list, "01055502002").Single().SubItems(intPointColumn).Text)

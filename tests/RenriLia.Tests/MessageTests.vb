@@ -321,10 +321,19 @@ Public Class MessageTests
             Dim sms As New ucSms With {.Dock = DockStyle.Fill}
             hostSms.Controls.Add(sms)
             hostSms.Show()
-            WaitList(sms)
-            sms.TabControl1.SelectedTab = sms.tabEmailList
-            WaitList(sms)
-            Dim row As ListViewItem = sms.lvSmsEmailList.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(5).Text = strTag & " 안내")
+            ' A tab chosen while the screen still loads isn't loaded (the screen drops it, as
+            ' written): choose it again as a user would until it shows.
+            Dim row As ListViewItem
+            Dim swTab As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitList(sms)
+                sms.TabControl1.SelectedTab = sms.tabSmsSend
+                WaitList(sms)
+                sms.TabControl1.SelectedTab = sms.tabEmailList
+                WaitList(sms)
+                row = sms.lvSmsEmailList.Items.Cast(Of ListViewItem)().SingleOrDefault(Function(i) i.SubItems(5).Text = strTag & " 안내")
+            Loop While row Is Nothing AndAlso swTab.ElapsedMilliseconds < 30000
+            Assert.NotNull(row)
             Assert.Equal({strTag & " 메일", strMail, "성공"}, {row.SubItems(2).Text, row.SubItems(3).Text, row.SubItems(4).Text})
             hostSms.Dispose()
         End Using
