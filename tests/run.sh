@@ -6,22 +6,28 @@ set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build RenriLia.sln || exit 1
 passed=0; failed=0
-# A class that fails is run once more: the windows load their lists in the background, so a few
+# A test that fails is run once more: the windows load their lists in the background, so a few
 # steps wait on timing that a loaded machine can stretch.
 run_class() {
     home=$(mktemp -d)
     out=$(XDG_DATA_HOME="$home/data" XDG_CONFIG_HOME="$home/config" timeout 900 xvfb-run -a dotnet test \
-          tests/RenriLia.Tests/RenriLia.Tests.vbproj --no-build --filter "FullyQualifiedName~RenriLia.Tests.$1." 2>&1)
+          tests/RenriLia.Tests/RenriLia.Tests.vbproj --no-build --filter "FullyQualifiedName=RenriLia.Tests.$1" 2>&1)
     rm -rf "$home"
     echo "$out" | grep -v ": warning "
     p=$(echo "$out" | sed -n 's/.*Passed: *\([0-9]*\),.*/\1/p' | tail -n 1)
     f=$(echo "$out" | sed -n 's/.*Failed: *\([0-9]*\),.*/\1/p' | tail -n 1)
     [ -n "$p$f" ] || f=1
 }
-for cls in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)\s*$/\1/p' tests/RenriLia.Tests/*.vb); do
-    run_class "$cls"
-    if [ "${f:-0}" -gt 0 ]; then echo "$cls failed; running it once more"; run_class "$cls"; fi
-    passed=$((passed + ${p:-0})); failed=$((failed + ${f:-0}))
+# Each test runs in a process of its own: windows a test leaves behind keep their timers and
+# background workers busy, which slows the tests after it in the same process.
+for file in tests/RenriLia.Tests/*.vb; do
+    cls=$(sed -n 's/^Public Class \([A-Za-z]*Tests\)\s*$/\1/p' "$file")
+    [ -n "$cls" ] || continue
+    for name in $(grep -A1 '<Fact>' "$file" | sed -n 's/^ *Public Sub \([A-Za-z]*\)().*/\1/p'); do
+        run_class "$cls.$name"
+        if [ "${f:-0}" -gt 0 ]; then echo "$cls.$name failed; running it once more"; run_class "$cls.$name"; fi
+        passed=$((passed + ${p:-0})); failed=$((failed + ${f:-0}))
+    done
 done
 echo "$passed passed, $failed failed"
 [ "$failed" -eq 0 ] && [ "$passed" -gt 0 ]
