@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Builds everything, then runs the tests under Xvfb, each test class in a process of its own with
+# Builds everything, then runs the tests under Xvfb, each test in a process of its own with
 # its own server stand-in and its own user folders: the program keeps its state in globals and in
 # the user's settings, as a desktop program does. Closes on the counts.
 set -uo pipefail
