@@ -1,6 +1,8 @@
 ' Messages (issue 17): an SMS to two members from the message screen, read back from its sent list;
 ' an empty text refused; a saved message added and reused; an e-mail by real SMTP to a catcher on
-' 127.0.0.1, named in the program's mail settings.
+' 127.0.0.1, named in the program's mail settings. Issue 10: a Kakao notification-talk template
+' asked for from the message settings (its checks; the gateway, which can't be had, refuses it and
+' nothing is stored); a link button set on the message box and sent with a friend talk.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -173,6 +175,17 @@ Public Class MessageTests
         WaitList(sms)
     End Sub
 
+    ' The shop's Kakao channel as the program stores it once Kakao has registered it (the
+    ' registration itself is Kakao's and can't be had here): the test's own call.
+    Private Function StoreChannel() As String
+        Dim strSenderKey As String = "sk" & strTag
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_KAKAO_INSERT",
+                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlClient.SqlParameter("@YellowId", "ch" & strTag),
+                                   New SqlClient.SqlParameter("@SenderKey", strSenderKey))
+        Return strSenderKey
+    End Function
+
     <Fact>
     Public Sub SmsToTwoMembersShowsInTheSentListWithTheirNames()
         Session.SignIn()
@@ -336,6 +349,135 @@ Public Class MessageTests
             Assert.NotNull(row)
             Assert.Equal({strTag & " 메일", strMail, "성공"}, {row.SubItems(2).Text, row.SubItems(3).Text, row.SubItems(4).Text})
             hostSms.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TalkTemplateAddChecksItsInputsAndStoresNothingTheGatewayRefuses()
+        Session.SignIn()
+        Using answers As New Answers()
+            StoreChannel()
+            ' The plan's template option (the plan stand-in grants none): the test's own call.
+            VARS_USEPLAN.VARS_PRICE_TALK_TEMPLATE_TF = True
+            Dim frmConfig As New frmConfigMessage("D")
+            frmConfig.Show()
+            Dialogs.Pump(500)
+            frmConfig.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "카카오톡 템플릿").Selected = True
+            Dialogs.Pump(300)
+            Assert.True(frmConfig.pnlTalkTemplateAddTF.Enabled)
+
+            ' The gateway doesn't know the channel (none can be had): the settings say so.
+            Dialogs.Click(frmConfig.btnTemplateAdd)
+            Dialogs.Pump(300)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("카카오채널이 차단 또는 삭제되었습니다"))
+
+            ' The channel in service, as the gateway would answer: the window's own checks in
+            ' turn, then the request, which the gateway refuses.
+            GetType(frmConfigMessage).GetField("blnKakaoSenderStatus", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(frmConfig, True)
+            Dim strName As String = strTag & " 예약 확인"
+            Dim result As DialogResult = DialogResult.None
+            answers.When(Of frmConfigTalkTemplateAdd)(Sub(f) f.BeginInvoke(Sub()
+                                                                                Dialogs.Click(f.btnOk)
+                                                                                f.txtTempName.Text = strName
+                                                                                Dialogs.Click(f.btnOk)
+                                                                                f.txtTempMessage.Text = String.Concat(Enumerable.Repeat("{이름}", 30))
+                                                                                Dialogs.Click(f.btnOk)
+                                                                                f.txtTempMessage.Text = "#{이름}님 #{일시} 예약이 확인되었습니다."
+                                                                                f.chkButtonTF.Checked = True
+                                                                                f.txtButtonName.Text = "예"
+                                                                                Dialogs.Click(f.btnOk)
+                                                                                f.txtButtonName.Text = "예약 보기"
+                                                                                Dialogs.Click(f.btnOk)
+                                                                                f.txtButtonLink.Text = "https://shop.example/r"
+                                                                                Dialogs.Click(f.btnOk)
+                                                                                result = f.DialogResult
+                                                                                Dialogs.Click(f.btnCancel)
+                                                                            End Sub))
+            Dialogs.Click(frmConfig.btnTemplateAdd)
+            Dialogs.Pump(300)
+            For Each strText As String In {"템플릿 이름을 입력하여 주세요", "템플릿 내용을 입력하여 주세요", "너무 많은 변수를 입력하였습니다",
+                                          "버튼 이름을 2자 이상으로 입력하여 주세요", "버튼 클릭시 연결된 주소를 입력하여 주세요",
+                                          "알림톡 템플릿을 등록하시겠습니까", "템플릿을 등록할 수 없습니다"}
+                Assert.Contains(answers.Seen, Function(s) s.Contains(strText))
+            Next
+            Assert.DoesNotContain(answers.Seen, Function(s) s.Contains("템플릿 등록 신청이 완료되었습니다"))
+            Assert.NotEqual(DialogResult.OK, result)
+
+            ' Nothing stored: the template list, loaded again, holds no such template.
+            frmConfig.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "카카오톡 관리").Selected = True
+            frmConfig.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "카카오톡 템플릿").Selected = True
+            Dialogs.Pump(300)
+            Assert.DoesNotContain(frmConfig.lvKakaoTemplate.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strName)
+            frmConfig.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KakaoLinkButtonShowsInTheBoxAndGoesOutWithTheTalk()
+        Session.SignIn()
+        Using answers As New Answers()
+            StoreChannel()
+            ' The program reads the channel when the shop signs in.
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            Assert.Equal("sk" & strTag, VARS.VARS_KAKAO_SENDER_KEY)
+            AddMember(strTag & " 톡", "01066604004")
+            Dim sms As ucSms = OpenMessages(answers, "0512345678")
+            FindMembers(sms)
+            Assert.Equal(1, sms.lvSmsMember.Items.Count)
+            sms.lvSmsMember.Items(0).Checked = True
+
+            ' The talk side of the box's switch, then its button: a name with no address is
+            ' refused by the button window; with both, the box shows the button.
+            Dim box As ucMsgBox = sms.UcMsgBox1
+            box.rsMessageDiv.Checked = False
+            Dialogs.Pump(200)
+            Assert.True(box.btnAttachLinkButton.Enabled)
+            answers.When(Of frmKakaoButtonSet)(Sub(f) f.BeginInvoke(Sub()
+                                                                        f.txtButtonName.Text = "예약하기"
+                                                                        Dialogs.Click(f.btnOk)
+                                                                        f.txtButtonUrl.Text = "https://shop.example/book"
+                                                                        Dialogs.Click(f.btnOk)
+                                                                    End Sub))
+            Dialogs.Click(box.btnAttachLinkButton)
+            Dialogs.Pump(300)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("연결 주소를 입력하여 주세요"))
+            Assert.True(box.pnlKakaoButton.Visible)
+            Assert.Equal("예약하기", box.txtKaKaoButton.Text)
+            Assert.Equal("해제", box.btnAttachLinkButton.Text)
+
+            ' Sent as a friend talk (the Kakao notice answered Yes; no recharge first).
+            answers.Reply("충전하시겠습니까", DialogResult.No)
+            box.txtContents.Text = strTag & " 예약 링크입니다"
+            Dialogs.Click(sms.btnSmsSend)
+            Dialogs.Pump(500)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("카카오 친구로 추가하지 않은 경우"))
+            Assert.Contains(answers.Seen, Function(s) s.StartsWith("frmSmsSendResult") AndAlso s.Contains("전송 성공 1"))
+
+            ' The talk list holds it, with the button the box handed on.
+            sms.TabControl1.SelectedTab = sms.tabTalk
+            Dim row As ListViewItem = Nothing
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitList(sms)
+                row = sms.lvSmsTalkList.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) RiverControl.RcCode.fnCtype(i.Tag).fnCodeRow("Message").ToString() = strTag & " 예약 링크입니다")
+                If row Is Nothing Then
+                    sms.TabControl1.SelectedTab = sms.tabSmsSend
+                    WaitList(sms)
+                    sms.TabControl1.SelectedTab = sms.tabTalk
+                End If
+            Loop While row Is Nothing AndAlso sw.ElapsedMilliseconds < 30000
+            Assert.NotNull(row)
+            Dim rc As RiverControl.RcCode = RiverControl.RcCode.fnCtype(row.Tag)
+            Assert.Equal({"예약하기", "https://shop.example/book"}, {rc.fnCodeRow("ButtonName").ToString(), rc.fnCodeRow("ButtonUrl").ToString()})
+
+            ' The attach button, now 해제, takes the button off again.
+            sms.TabControl1.SelectedTab = sms.tabSmsSend
+            WaitList(sms)
+            Dialogs.Click(box.btnAttachLinkButton)
+            Assert.False(box.pnlKakaoButton.Visible)
+            Assert.Equal("버튼", box.btnAttachLinkButton.Text)
+            Assert.Equal("", box.fnGetKakaoButtonName())
+            sms.ParentForm.Dispose()
         End Using
     End Sub
 End Class
