@@ -177,6 +177,8 @@ Public Module Verbs
             Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+)*)\]$")
             Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
             If {"0", "-1", ""}.Contains(strHere) Then Continue For
+            ' A source that reads a join writes nothing where the join finds no row (an UPDATE ... FROM).
+            If eff.Source.Contains("[") AndAlso Value(row, eff.Source) = "" Then Continue For
             Dim dtThere As DataTable = Store.GetTable(m.Groups(1).Value)
             Dim flags As String() = m.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
             Dim intSign As Integer = If(eff.Source.StartsWith("-"), -1, If(eff.Source.StartsWith("+"), 1, 0))

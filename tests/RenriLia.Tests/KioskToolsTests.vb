@@ -176,7 +176,7 @@ Public Class KioskToolsTests
     ''' handed to it once (after the tick, so what it opens is answered too); the others are noted
     ''' in seen and answered OK, as Dialogs does.
     ''' </summary>
-    Private Shared Sub sbAnswerBy(seen As List(Of String), handlers As Dictionary(Of Type, Action(Of Form)), act As Action)
+    Private Shared Sub sbAnswerBy(seen As List(Of String), handlers As Dictionary(Of Type, Action(Of Form)), act As Action, Optional answer As Func(Of String, DialogResult) = Nothing)
         Dim handed As New HashSet(Of Form)
         Using tmr As New Timer With {.Interval = 50}
             AddHandler tmr.Tick, Sub()
@@ -195,8 +195,9 @@ Public Class KioskToolsTests
                                                                  End Try
                                                              End Sub)
                                          Else
-                                             seen.Add(f.GetType().Name & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
-                                             f.DialogResult = DialogResult.OK
+                                             Dim strSeen As String = f.GetType().Name & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text))
+                                             seen.Add(strSeen)
+                                             f.DialogResult = If(answer Is Nothing, DialogResult.OK, answer(strSeen))
                                          End If
                                      Next
                                  End Sub
@@ -751,5 +752,165 @@ Public Class KioskToolsTests
         Finally
             IO.File.Delete(strFile)
         End Try
+    End Sub
+    <Fact>
+    Public Sub DeferredSaleRoomTakesTheMembershipPickedOfTwo()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strMember As String = "시간권고객 " & strTag
+        Dim intMemberKey As Integer = fnAddMember(strMember, "010" & fnDigits())
+        Dim strRoom As String = "시간권룸 " & strTag
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVEROOM_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlParameter("@ReserveRoomKey", 0), New SqlParameter("@ReserveRoomName", strRoom), New SqlParameter("@RoomPwd", ""))
+        ' The member holds a ten-visit membership already (not one of time).
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@ProductKey", 0),
+                                   New SqlParameter("@ProductName", "10회권 " & strTag), New SqlParameter("@ProductType", 2), New SqlParameter("@PayCount", 1),
+                                   New SqlParameter("@RemainCount", 10), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1)))
+
+        ' Two time products, as the product window makes them: ten hours, and ninety minutes.
+        Dim strHours As String = "10시간권 " & strTag
+        Dim strMinutes As String = "90분권 " & strTag
+        Dim seen As New List(Of String)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)),
+                   Sub()
+                       For Each p As Object() In {New Object() {strHours, 10, False}, New Object() {strMinutes, 90, True}}
+                           Dim prod As New frmProductAdd(0)
+                           prod.Show()
+                           Dialogs.Pump(200)
+                           prod.txtProductName.Text = CStr(p(0))
+                           prod.txtProductPrice.SetMoneyValue = 5000
+                           Dialogs.Click(prod.rdoProductType4)
+                           prod.nudLimitTime.Value = CInt(p(1))
+                           prod.chkLimitMinuteTF.Checked = CBool(p(2))
+                           Dialogs.Click(prod.btnOk)
+                           Dialogs.Pump(200)
+                           prod.Dispose()
+                       Next
+                   End Sub)
+
+        ' As the tools menu opens it (mnuInstallSalePay: frmInstallSalePay.Show()).
+        Dim frm As New frmInstallSalePay()
+        frm.Show()
+        Dialogs.Pump(1500)
+        Dim sale As ucInstallSalePay = frm.UcInstallSalePay1
+        Dim room As ucRoomItem = sale.pnlSales.Controls.OfType(Of ucRoomItem)().Single(Function(r) r.strRoomName = strRoom)
+        Dialogs.Click(room.txtRoomName)
+
+        ' The member search as the room's start opens it: the member found by name and picked.
+        Dim fnPickMember As Action(Of Form) = Sub(f)
+                                                  Dim search As frmMemberSearch = DirectCast(f, frmMemberSearch)
+                                                  search.txtKeyword.Text = strMember
+                                                  Dialogs.Click(search.btnSearch)
+                                                  search.lvMember.Items(0).Selected = True
+                                                  Dialogs.Click(search.btnOk)
+                                              End Sub
+        ' The membership window as the member's membership button opens it: a product of time
+        ' picked and paid in cash.
+        Dim fnSellService As Func(Of String, Action(Of Form)) =
+            Function(strProduct) Sub(f)
+                                     Dim svc As frmMemberPaymentAddServiceNew = DirectCast(f, frmMemberPaymentAddServiceNew)
+                                     svc.txtSearchKeyword.Text = strProduct
+                                     Dialogs.Click(svc.pnlCategory.Controls.OfType(Of RiverControl.RiverButton)().Single(Function(b) CInt(b.Tag) = -1))
+                                     Dialogs.Click(svc.btnProductType3)
+                                     Dialogs.Pump(200)
+                                     Dialogs.Click(svc.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strProduct).txtProductTitle)
+                                     Dialogs.Pump(200)
+                                     sbShot("room-membership-sale")
+                                     Dialogs.Click(svc.btnOk)
+                                 End Sub
+
+        ' Started for the member, who holds no membership of time: the room offers to register one;
+        ' taken, the one sold is the room's at once (no choice to make).
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+                       {GetType(frmMemberSearch), fnPickMember},
+                       {GetType(frmMemberPaymentAddServiceNew), fnSellService(strHours)}},
+                   Sub()
+                       Dialogs.Click(sale.btnStart)
+                       Dialogs.Pump(800)
+                   End Sub,
+                   Function(s) If(s.Contains("회원권을 등록하시겠습니까?"), DialogResult.Yes, DialogResult.OK))
+        Assert.True(seen.Any(Function(s) s.Contains("현재등록된 유효한 회원권이 없는 회원입니다.")), String.Join(vbLf, seen))
+        Assert.DoesNotContain("frmInstallSaleProductSelect", seen)
+        sbShot("room-one-membership")
+        Assert.True(room.isStart)
+        Assert.Equal(strHours, room.strProductName)
+        Assert.Equal(strHours, room.txtProductName.Text)
+        Assert.Equal(10, room.intRemainTime)
+        Assert.False(room.blnLimitMinuteTF)
+        Assert.EndsWith(" / 10시간", room.txtPeriodTime.Text)
+        Dim intHoursKey As Integer = room.intPaymentKey
+
+        ' A second membership of time, sold from the member's window.
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmMemberPaymentAddServiceNew), fnSellService(strMinutes)}},
+                   Sub() Assert.True(FUNC_MEMBER.fnMemberPaymentServiceAdd(frm, intMemberKey)))
+
+        ' The member chosen again for the room: the window lists both and hands on the one picked.
+        Dim rows As List(Of String) = Nothing
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+                       {GetType(frmMemberSearch), fnPickMember},
+                       {GetType(frmInstallSaleProductSelect), Sub(f)
+                                                                  Dim pick As frmInstallSaleProductSelect = DirectCast(f, frmInstallSaleProductSelect)
+                                                                  rows = fnRows(pick.lvProduct)
+                                                                  pick.lvProduct.Items(1).Selected = True
+                                                                  sbShot("room-membership-pick")
+                                                                  Dialogs.Click(pick.btnOk)
+                                                              End Sub}},
+                   Sub()
+                       Dialogs.Click(sale.btnMemberSelect)
+                       Dialogs.Pump(800)
+                   End Sub)
+        Assert.True(rows IsNot Nothing, String.Join(vbLf, seen))
+        Assert.Equal({strHours & "|10", strMinutes & "|90"}, rows.Select(Function(r) r.Substring(0, r.LastIndexOf("|"c))).ToArray())
+        sbShot("room-two-memberships")
+        Assert.Equal(strMinutes, room.strProductName)
+        Assert.Equal(strMinutes, room.txtProductName.Text)
+        Assert.Equal(90, room.intRemainTime)
+        Assert.True(room.blnLimitMinuteTF)
+        Assert.EndsWith(" / 90분", room.txtPeriodTime.Text)
+        Assert.NotEqual(intHoursKey, room.intPaymentKey)
+        Assert.DoesNotContain(seen, Function(s) s.Contains("frmError"))
+        frm.Close()
+    End Sub
+    <Fact>
+    Public Sub RoomsMembershipChoiceRefusesNoneAndSpentOrLapsedOnes()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim intMemberKey As Integer = fnAddMember("시간권선택 " & strTag, "010" & fnDigits())
+        ' Three memberships of time, as the membership window records them: one spent, one past its
+        ' limit date, one of five hours.
+        Dim fnSell As Func(Of String, Integer, Date, Integer) =
+            Function(strName, intTime, dtmLimit) CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@ProductKey", 0),
+                                New SqlParameter("@ProductName", strName), New SqlParameter("@ProductType", 3), New SqlParameter("@PayCount", 1),
+                                New SqlParameter("@RemainTime", intTime), New SqlParameter("@SellDate", Now.AddMonths(-2)), New SqlParameter("@LimitDate", dtmLimit)))
+        fnSell("다쓴권 " & strTag, 0, Now.AddMonths(1))
+        fnSell("지난권 " & strTag, 5, Now.AddDays(-1))
+        Dim intKey As Integer = fnSell("5시간권 " & strTag, 5, Now.AddMonths(1))
+
+        ' As the room opens it for a member with more than one: the spent and lapsed ones are grey.
+        Using dialogs As New Dialogs()
+            Dim pick As New frmInstallSaleProductSelect(intMemberKey)
+            pick.Show()
+            Dialogs.Pump(300)
+            Assert.Equal({Drawing.Color.Silver, Drawing.Color.Silver, pick.lvProduct.ForeColor}, pick.lvProduct.Items.Cast(Of ListViewItem)().Select(Function(i) i.ForeColor).ToArray())
+            Dialogs.Click(pick.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("회원권을 선택하여 주세요."))
+            For i As Integer = 0 To 1
+                dialogs.Seen.Clear()
+                pick.lvProduct.Items(i).Selected = True
+                Dialogs.Click(pick.btnOk)
+                Dialogs.Pump(200)
+                Assert.Contains(dialogs.Seen, Function(s) s.Contains("남은 시간이 없거나 유효기간이 지난 회원권입니다."))
+                Assert.NotEqual(DialogResult.OK, pick.DialogResult)
+            Next
+            pick.lvProduct.Items(2).Selected = True
+            Dialogs.Click(pick.btnOk)
+            Assert.Equal(DialogResult.OK, pick.DialogResult)
+            Assert.Equal(intKey, pick.intPaymentKey)
+            Assert.Equal(5, pick.intRemainTime)
+            pick.Dispose()
+        End Using
     End Sub
 End Class
