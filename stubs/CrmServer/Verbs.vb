@@ -169,12 +169,12 @@ Public Module Verbs
     End Function
 
     ' The writes a new row makes in other tables (a line's sixth part, the stored procedure's
-    ' UPDATE): TABLE.Col[Key] (and &Flag..., columns that row must hold True) of the rows whose Key
+    ' UPDATE): TABLE.Col[Key] (and &Flag..., columns that row must hold True, or &Col#value) of the rows whose Key
     ' equals the new row's takes the source read on the new row; a source -Param or +Param changes
     ' it by that much.
     Private Sub Effects(spec As ProcSpec, row As DataRow)
         For Each eff As ColumnSpec In spec.Effects
-            Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+)*)\]$")
+            Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+(?:#\w+)?)*)\]$")
             Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
             If {"0", "-1", ""}.Contains(strHere) Then Continue For
             ' A source that reads a join writes nothing where the join finds no row (an UPDATE ... FROM).
@@ -183,7 +183,7 @@ Public Module Verbs
             Dim flags As String() = m.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
             Dim intSign As Integer = If(eff.Source.StartsWith("-"), -1, If(eff.Source.StartsWith("+"), 1, 0))
             For Each r As DataRow In dtThere.Rows
-                If Canon(Value(r, m.Groups(3).Value)) <> strHere OrElse Not flags.All(Function(f) Canon(Value(r, f)) = "1") Then Continue For
+                If Canon(Value(r, m.Groups(3).Value)) <> strHere OrElse Not flags.All(Function(f) Canon(Value(r, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
                 Store.Put(r, m.Groups(2).Value, If(intSign = 0, Value(row, eff.Source),
                     (ToNumber(Value(r, m.Groups(2).Value)) + intSign * ToNumber(Value(row, eff.Source.Substring(1)))).ToString(CultureInfo.InvariantCulture)))
             Next

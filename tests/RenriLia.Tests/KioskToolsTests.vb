@@ -869,6 +869,33 @@ Public Class KioskToolsTests
         Assert.True(room.blnLimitMinuteTF)
         Assert.EndsWith(" / 90분", room.txtPeriodTime.Text)
         Assert.NotEqual(intHoursKey, room.intPaymentKey)
+
+        ' Settled: the time is taken off the membership picked (its window shows it and its time).
+        Dim strDeduct As String = Nothing
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+                       {GetType(frmMemberCouponUseAdd), Sub(f)
+                                                            Dim use As frmMemberCouponUseAdd = DirectCast(f, frmMemberCouponUseAdd)
+                                                            strDeduct = use.txtProductName.Text & "|" & use.txtProductUseInfo.Text
+                                                            sbShot("room-membership-deduct")
+                                                            Dialogs.Click(use.btnOk)
+                                                        End Sub}},
+                   Sub()
+                       Dialogs.Click(sale.btnPay)
+                       Dialogs.Pump(800)
+                   End Sub)
+        Assert.Equal(strMinutes & "|1시간 30분 남음", strDeduct)
+        Assert.Contains(seen, Function(s) s.Contains("쿠폰 차감이 완료되었습니다."))
+        Assert.False(room.isStart)
+        ' The settled use in the recent list: the membership, the hour its window takes off by
+        ' default, and what is left of it.
+        Dim strUse As String = Nothing
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(200)
+            If Not sale.BackgroundWorker1.IsBusy Then strUse = fnRows(sale.lvPaymentInstallSale).FirstOrDefault(Function(r) r.Contains("|" & strRoom & "|"))
+        Loop While strUse Is Nothing AndAlso sw.ElapsedMilliseconds < 30000
+        sbShot("room-settled")
+        Assert.Contains("|" & strMinutes & "|60분|30분|" & strRoom & "|", strUse)
         Assert.DoesNotContain(seen, Function(s) s.Contains("frmError"))
         frm.Close()
     End Sub
