@@ -1,6 +1,7 @@
 ' Kiosk and tools menu (issue 22): the check-in kiosk by phone number (and a number that matches
 ' no member) and its membership choice, the kiosk payment screen with a declined card, the deferred
-' sale started and settled, a coupon made, given, used and refused once used, a label and a member
+' sale started and settled (and a room's time membership taken alone, or picked of two, and its time
+' taken off at settlement; the choice's refusals), a coupon made, given, used and refused once used, a label and a member
 ' form printed to a preview or a file, a product label's barcode, and products and sales imported
 ' from Excel.
 Imports System.Data.SqlClient
