@@ -33,17 +33,6 @@ Public Class frmKioskPayment
     Private intMessage As Integer = 5
     Private player As WMPLib.WindowsMediaPlayer = New WMPLib.WindowsMediaPlayerClass
 
-    ' user32 can't be had under Mono (its call ended the program): the window's own capture and
-    ' message handling do the same.
-    Private Function SendMessage(ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
-        Dim msg As Message = Message.Create(New IntPtr(hwnd), wMsg, New IntPtr(wParam), New IntPtr(lParam))
-        DefWndProc(msg)
-        Return msg.Result.ToInt32()
-    End Function
-    Private Function ReleaseCapture() As Long
-        Capture = False
-        Return 1
-    End Function
     Const HTCAPTION As Integer = 2
     Const WM_NCLBUTTONDOWN As Integer = &HA1
 

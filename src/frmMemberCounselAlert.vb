@@ -9,17 +9,6 @@ Public Class frmMemberCounselAlert
     ' Windows API
     Const HTCAPTION = 2
     Const WM_NCLBUTTONDOWN = 161
-    ' user32 can't be had under Mono (its call ended the program): the window's own capture and
-    ' message handling do the same.
-    Private Function SendMessage(ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
-        Dim msg As Message = Message.Create(New IntPtr(hwnd), wMsg, New IntPtr(wParam), New IntPtr(lParam))
-        DefWndProc(msg)
-        Return msg.Result.ToInt32()
-    End Function
-    Private Function ReleaseCapture() As Long
-        Capture = False
-        Return 1
-    End Function
 
     ' 창 이동
     Private Sub frmLogin_MouseDown(sender As Object, e As MouseEventArgs) Handles lblFormTitle.MouseDown, pnlMove.MouseDown

@@ -3,17 +3,6 @@ Imports System.Runtime.InteropServices
 Imports RiverControl
 
 Public Class frmPlanAlert
-    ' user32 can't be had under Mono (its call ended the program): the window's own capture and
-    ' message handling do the same.
-    Private Function SendMessage(ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
-        Dim msg As Message = Message.Create(New IntPtr(hwnd), wMsg, New IntPtr(wParam), New IntPtr(lParam))
-        DefWndProc(msg)
-        Return msg.Result.ToInt32()
-    End Function
-    Private Function ReleaseCapture() As Long
-        Capture = False
-        Return 1
-    End Function
 
     Private Const HTCAPTION = 2
     Private Const WM_NCLBUTTONDOWN = &HA1
