@@ -2,7 +2,9 @@
 ' stand-ins show the program's caller popup (the member's, or the unknown caller's) and are
 ' stored in the call records; extending the usage period ends not paid (the billing stand-in
 ' answers unpaid) and the period window refuses no period; a non-member sale from the non-member
-' menu shows in the non-member sales list.
+' menu shows in the non-member sales list. The service settings' card terminal sign-up (sole
+' trader and corporation), receipt paper once the terminal is reviewed, and the sender number
+' papers from the message settings (issue 9).
 Imports System.Data.SqlClient
 Imports System.IO
 
@@ -427,6 +429,286 @@ Public Class CallerIdPlanTests
             Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmKsNetRegister"))
         Finally
             frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CorporationCardTerminalSignUpFromServiceSettings()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim strEmail As String = "corp" & Guid.NewGuid().ToString("N").Substring(0, 6) & "@shop.test"
+        Dim frm As New frmConfigService("P")
+        Using New Dialogs()
+            frm.Show()
+            Dialogs.Pump(500)
+        End Using
+        Try
+            ' On another card network, a corporation; its details with a short corporate number
+            ' first (refused), then the whole number. The offer to buy a terminal is declined.
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmKsNetVanCheck), Sub(f)
+                                                DirectCast(f, frmKsNetVanCheck).rdoVanDiv1.Checked = True
+                                                Dialogs.Click(DirectCast(f, frmKsNetVanCheck).btnOk)
+                                            End Sub},
+                {GetType(frmKsNetRegister), Sub(f)
+                                                DirectCast(f, frmKsNetRegister).rdoComDiv1.Checked = True
+                                                Dialogs.Click(DirectCast(f, frmKsNetRegister).btnOk)
+                                            End Sub},
+                {GetType(frmKsNetRegComDiv2), Sub(f)
+                                                  Dim reg = DirectCast(f, frmKsNetRegComDiv2)
+                                                  seen.Add("mobile " & reg.txtOwnerMobile.Text)
+                                                  reg.txtCompanyTitle.Text = "(주)테스트 공방"
+                                                  reg.txtOwnerName.Text = "김대표"
+                                                  reg.txtBusinessNum1.Text = "123"
+                                                  reg.txtBusinessNum2.Text = "81"
+                                                  reg.txtBusinessNum3.Text = "67890"
+                                                  reg.txtCorpNum1.Text = "11011"
+                                                  reg.txtCorpNum2.Text = "1234567"
+                                                  reg.txtCompanyAddress.Text = "서울시 중구 2"
+                                                  reg.txtBusinessType.Text = "서비스"
+                                                  reg.txtBusinessItem.Text = "공방"
+                                                  reg.cboBankName.SelectedIndex = 2
+                                                  reg.txtBankAccount.Text = "222-333-4444"
+                                                  reg.txtBankOwner.Text = "(주)테스트 공방"
+                                                  reg.txtKsVatEmail.Text = strEmail
+                                                  Dialogs.Click(reg.btnOk)
+                                                  Dialogs.Pump(200)
+                                                  reg.txtCorpNum1.Text = "110111"
+                                                  Dialogs.Click(reg.btnOk)
+                                              End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(frm.btnKsNetReg)
+            End Using
+            Assert.Contains("mobile " & VARS.VARS_LOGIN_USER_MOBILE, seen)
+            Assert.Contains(seen, Function(s) s.Contains("법인등록번호를 정확히 입력하여 주세요."))
+            Assert.Contains(seen, Function(s) s.StartsWith("frmKsNetFinish"))
+            Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmKsNetRegComDiv1") OrElse s.StartsWith("frmKsNetPrinterBuy"))
+            ' Stored once, as a corporation on the other network, and read back by the settings
+            ' window (its VAT e-mail).
+            Dim rows = DBCONN.fnGetExecProcSelect(0, "CS_USER_KSCAT_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)).Rows.Cast(Of DataRow)().Where(Function(r) r("KsVatEmail").ToString() = strEmail).ToList()
+            Assert.Single(rows)
+            Assert.Equal({"1", "1", "110111-1234567", "123-81-67890", "(주)테스트 공방"}, {"ComDiv", "VanDiv", "CorpNum", "BusinessNum", "CompanyTitle"}.Select(Function(c) rows(0)(c).ToString()))
+            Assert.Equal(strEmail, frm.txtKsVatEmail.Text)
+            Assert.True(frm.txtKsVatEmail.Enabled)
+        Finally
+            frm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptPaperRequestOnceTheTerminalIsReviewed()
+        Session.SignIn()
+        Dim strAddress As String = "서울시 중구 용지로 " & Guid.NewGuid().ToString("N").Substring(0, 6)
+        ' A terminal sign-up on record (as the sign-up windows store it): the test's own call.
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_KSCAT_INSERT",
+                                   New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlParameter("@VanDiv", 0),
+                                   New SqlParameter("@ComDiv", 0),
+                                   New SqlParameter("@CompanyTitle", "테스트 공방"),
+                                   New SqlParameter("@KsVatEmail", "paper@shop.test"))
+        Dim seen As New List(Of String)
+        Dim frm As frmConfigService = Nothing
+        Try
+            ' Not yet reviewed: the settings window offers no paper.
+            Using New Dialogs()
+                frm = New frmConfigService("P")
+                frm.Show()
+                Dialogs.Pump(500)
+            End Using
+            Assert.False(frm.btnPrintPaperReq.Enabled)
+            frm.Dispose()
+
+            ' The card company's review passed (a service that can't be had): the test's own call.
+            DBCONN.fnGetExecProcScalar(0, "CS_USER_KSCAT_UPDATE",
+                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@KsCatStatus", "K"),
+                                       New SqlParameter("@KsCatStatusText", "가맹 완료"))
+            Using New Dialogs()
+                frm = New frmConfigService("P")
+                frm.Show()
+                Dialogs.Pump(500)
+            End Using
+            Assert.Equal("가맹 완료", frm.txtKsCatStatus.Text)
+            Assert.True(frm.btnPrintPaperReq.Enabled)
+            Assert.False(frm.btnKsNetReg.Enabled)
+
+            ' The request: refused with no count chosen, then two boxes to the address given.
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmKsNetPrintPaperReq), Sub(f)
+                                                     Dim req = DirectCast(f, frmKsNetPrintPaperReq)
+                                                     seen.Add("to " & req.txtRecvName.Text & " " & req.txtRecvMobile.Text)
+                                                     req.txtRecvAddress.Text = strAddress
+                                                     Dialogs.Click(req.btnOk)
+                                                     Dialogs.Pump(200)
+                                                     req.cboPaperCount.SelectedIndex = 2
+                                                     Dialogs.Click(req.btnOk)
+                                                 End Sub}}
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(frm.btnPrintPaperReq)
+            End Using
+            Assert.Contains("to " & VARS.VARS_LOGIN_USER_NAME & " " & VARS.VARS_LOGIN_USER_MOBILE, seen)
+            Assert.Contains(seen, Function(s) s.Contains("신청 수량을 선택하여 주세요."))
+            Assert.Contains(seen, Function(s) s.Contains("영수증 용지 신청이 접수되었습니다."))
+            ' The stand-in holds the request once (no window of the program lists them).
+            Dim dtPaper As New DataTable()
+            dtPaper.ReadXml(Path.Combine(fixture.DataFolder, "USER_KSCAT_PAPER.xml"))
+            Dim paper As DataRow = dtPaper.Rows.Cast(Of DataRow)().Single(Function(r) r("RecvAddress").ToString() = strAddress)
+            Assert.Equal({VARS.VARS_LOGIN_USER_KEY.ToString(), "2", VARS.VARS_LOGIN_USER_MOBILE}, {paper("UserKey").ToString(), paper("PaperCount").ToString(), paper("RecvMobile").ToString()})
+        Finally
+            ' The review state put back, so the sign-up stays open to the other tests.
+            DBCONN.fnGetExecProcScalar(0, "CS_USER_KSCAT_UPDATE",
+                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@KsCatStatus", ""),
+                                       New SqlParameter("@KsCatStatusText", ""))
+            If frm IsNot Nothing Then frm.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Runs Debian's vsftpd on a free port of 127.0.0.1 with anonymous uploads into folder\ftp,
+    ''' as start.sh runs it for the stand-in, and points the program's FTP settings at it.</summary>
+    Private Shared Function fnStartFtp(strFolder As String) As Process
+        Directory.CreateDirectory(Path.Combine(strFolder, "ftp"))
+        Directory.CreateDirectory(Path.Combine(strFolder, "empty"))
+        Dim tcp As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        tcp.Start()
+        Dim intPort As Integer = CType(tcp.LocalEndpoint, Net.IPEndPoint).Port
+        tcp.Stop()
+        Dim strConf As String = Path.Combine(strFolder, "vsftpd.conf")
+        File.WriteAllText(strConf, String.Join(vbLf, {
+            "listen=YES", "listen_ipv6=NO", "listen_address=127.0.0.1", "listen_port=" & intPort, "background=NO",
+            "run_as_launching_user=YES", "anonymous_enable=YES", "local_enable=NO", "no_anon_password=YES",
+            "anon_root=" & Path.Combine(strFolder, "ftp"), "write_enable=YES", "anon_upload_enable=YES",
+            "anon_mkdir_write_enable=YES", "anon_other_write_enable=YES", "anon_world_readable_only=NO",
+            "pasv_enable=YES", "pasv_address=127.0.0.1", "secure_chroot_dir=" & Path.Combine(strFolder, "empty"),
+            "seccomp_sandbox=NO", "xferlog_enable=NO", "utf8_filesystem=YES"}) & vbLf)
+        Dim ftpd As Process = Process.Start(New ProcessStartInfo("/usr/sbin/vsftpd", strConf) With {.UseShellExecute = False})
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Try
+                Using New Net.Sockets.TcpClient("127.0.0.1", intPort)
+                End Using
+                Exit Do
+            Catch ex As Net.Sockets.SocketException
+                Threading.Thread.Sleep(100)
+            End Try
+        Loop While sw.ElapsedMilliseconds < 10000
+        VARS_FTP.initFtpInfo()
+        VARS_FTP.FtpHostname = "127.0.0.1"
+        VARS_FTP.FtpPort = intPort
+        Return ftpd
+    End Function
+
+    <Fact>
+    Public Sub SenderNumberDocumentsFromMessageSettings()
+        Session.SignIn()
+        Dim strTag As String = "서류" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim strNumber As String = "02" & (New Random()).Next(10000000, 99999999).ToString()
+        Dim strFolder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "renrilia-doc-" & Guid.NewGuid().ToString("N"))).FullName
+        ' A photo too small to read (under 50 KB) and a PDF scan of the papers.
+        Dim strSmall As String = Path.Combine(strFolder, "사업자등록증.jpg")
+        File.WriteAllBytes(strSmall, New Byte(20 * 1024 - 1) {})
+        Dim strPdf As String = Path.Combine(strFolder, "서류.pdf")
+        File.WriteAllText(strPdf, "%PDF-1.4" & vbLf & "% " & strTag & vbLf & "%%EOF" & vbLf)
+        Dim ftpd As Process = fnStartFtp(strFolder)
+        Dim seen As New List(Of String)
+        Dim host As New Form With {.Width = 1400, .Height = 900}
+        Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+        Try
+            ' A landline sender number, added by its window as the settings add it.
+            Using New Dialogs()
+                Dim frmSender As New frmConfigSenderNumAdd("ARS")
+                frmSender.Show()
+                Dialogs.Pump(200)
+                frmSender.txtSenderName.Text = strTag
+                frmSender.txtSenderNumber.Text = strNumber
+                Dialogs.Click(frmSender.btnOk)
+                Dialogs.Pump(200)
+                frmSender.Dispose()
+                host.Controls.Add(sms)
+                host.Show()
+                Dialogs.Pump(500)
+            End Using
+
+            ' The message screen's sender button opens the settings; the number is picked and its
+            ' papers are attached: the notice, a small photo refused, the PDF taken for the
+            ' registration and (after its question) for the service certificate; then sent.
+            Dim files As New Queue(Of String)({strSmall, strPdf, strPdf})
+            Dim doc As frmConfigSenderNumDocAdd = Nothing
+            Dim intSenderKey As Integer = 0
+            Dim fnRow = Function(cfg As frmConfigMessage) cfg.lvSenderNum.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = strTag)
+            Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
+                {GetType(frmConfigMessage), Sub(f)
+                                                Dim cfg = DirectCast(f, frmConfigMessage)
+                                                intSenderKey = CInt(RiverControl.RcCode.fnCtype(fnRow(cfg).Tag).fnCodeRow("SenderKey"))
+                                                seen.Add("listed " & fnRow(cfg).SubItems(2).Text)
+                                                fnRow(cfg).Selected = True
+                                                Dialogs.Pump(100)
+                                                Dialogs.Click(cfg.btnSenderDocAdd)
+                                                seen.Add("listed " & fnRow(cfg).SubItems(2).Text)
+                                                ' Papers under review aren't taken again.
+                                                fnRow(cfg).Selected = True
+                                                Dialogs.Pump(100)
+                                                Dialogs.Click(cfg.btnSenderDocAdd)
+                                                cfg.DialogResult = DialogResult.Cancel
+                                            End Sub},
+                {GetType(frmConfigSenderNumDocAdd), Sub(f)
+                                                        If doc IsNot Nothing Then
+                                                            seen.Add("papers asked again")
+                                                            f.DialogResult = DialogResult.Cancel
+                                                            Return
+                                                        End If
+                                                        doc = DirectCast(f, frmConfigSenderNumDocAdd)
+                                                        seen.Add("kind " & doc.txtSenderDiv.Text)
+                                                        Dialogs.Click(doc.btnImageCompany)
+                                                        seen.Add("company " & doc.txtImageCompany.Text)
+                                                        Dialogs.Click(doc.btnImageCompany)
+                                                        Dialogs.Click(doc.btnImageCert)
+                                                        seen.Add("company " & doc.txtImageCompany.Text & " " & doc.btnImageCompany.Text & ", cert " & doc.txtImageCert.Text & " " & doc.btnImageCert.Text)
+                                                        Dialogs.Click(doc.btnOk)
+                                                    End Sub},
+                {GetType(CommonDialog).GetNestedType("DialogForm", flags), Sub(f)
+                                                                                ' The folder typed in the dialog's name box and opened,
+                                                                                ' then the file's name and Open.
+                                                                                Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(doc.OpenFileDialog1), ComboBox)
+                                                                                Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(doc.OpenFileDialog1), Button)
+                                                                                ' (The dialog is shown again with its last answer still set.)
+                                                                                f.DialogResult = DialogResult.None
+                                                                                cboName.Text = strFolder
+                                                                                Dialogs.Click(btnOpen)
+                                                                                ' (The folder loads in the background and clears the box.)
+                                                                                Dim strFile As String = Path.GetFileName(files.Dequeue())
+                                                                                Dim sw As Stopwatch = Stopwatch.StartNew()
+                                                                                Do
+                                                                                    Dialogs.Pump(200)
+                                                                                    cboName.Text = strFile
+                                                                                    Dialogs.Click(btnOpen)
+                                                                                Loop Until f.DialogResult = DialogResult.OK OrElse sw.ElapsedMilliseconds > 10000
+                                                                            End Sub},
+                {GetType(MessageBox).Assembly.GetType("System.Windows.Forms.MessageBox+MessageBoxForm"), Sub(f) f.DialogResult = DialogResult.Yes},
+                {GetType(RiverControl.frmMessageBox), Sub(f) f.DialogResult = If(f.Controls.OfType(Of Label)().Any(Function(l) l.Text.Contains("통신서비스 이용증명원을 첨부")), DialogResult.Yes, DialogResult.OK)}}
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(sms.btnSenderList)
+            End Using
+            Assert.Contains("kind 일반번호", seen)
+            ' The notice once, before the first file only.
+            Assert.Single(seen, Function(s) s.StartsWith("frmKsNetDocumentNotice"))
+            Assert.Contains(seen, Function(s) s.Contains("첨부파일은 50KB 이상의 선명한 이미지를 등록하여 주세요."))
+            Assert.Contains("company ", seen)
+            Assert.Contains("company 서류.pdf 전송 완료, cert 서류.pdf 전송 완료", seen)
+            Assert.Contains(seen, Function(s) s.Contains("발신번호 서류가 등록되었습니다"))
+            ' Uploaded where the reviewers look, and the list shows the papers under review.
+            Assert.Equal({"listed 서류미제출", "listed 확인중"}, seen.Where(Function(s) s.StartsWith("listed ")))
+            Assert.Contains(seen, Function(s) s.Contains("현재 제출하신 서류를 검토중입니다."))
+            Dim uploaded As String() = Directory.GetFiles(Path.Combine(strFolder, "ftp"), "*", SearchOption.AllDirectories)
+            Dim strDir As String = Path.Combine(strFolder, "ftp", "sender", (VARS.VARS_LOGIN_USER_KEY Mod 10).ToString(), VARS.VARS_LOGIN_USER_KEY.ToString())
+            Assert.Equal({Path.Combine(strDir, intSenderKey & "_1사업자등록증.pdf"), Path.Combine(strDir, intSenderKey & "_2이용증명원.pdf")}, uploaded.OrderBy(Function(u) u))
+            Assert.All(uploaded, Sub(u) Assert.Equal(File.ReadAllText(strPdf), File.ReadAllText(u)))
+        Finally
+            host.Dispose()
+            If Not ftpd.HasExited Then ftpd.Kill()
+            VARS_FTP.initFtpInfo()
+            Directory.Delete(strFolder, True)
         End Try
     End Sub
 
