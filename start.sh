@@ -43,6 +43,7 @@ pasv_min_port=30000
 pasv_max_port=30100
 secure_chroot_dir=$RUN/ftp-empty
 seccomp_sandbox=NO
+utf8_filesystem=YES
 xferlog_enable=NO
 EOF
 
