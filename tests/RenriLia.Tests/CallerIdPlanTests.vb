@@ -564,40 +564,6 @@ Public Class CallerIdPlanTests
         End Try
     End Sub
 
-    ''' <summary>Runs Debian's vsftpd on a free port of 127.0.0.1 with anonymous uploads into folder\ftp,
-    ''' as start.sh runs it for the stand-in, and points the program's FTP settings at it.</summary>
-    Private Shared Function fnStartFtp(strFolder As String) As Process
-        Directory.CreateDirectory(Path.Combine(strFolder, "ftp"))
-        Directory.CreateDirectory(Path.Combine(strFolder, "empty"))
-        Dim tcp As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        tcp.Start()
-        Dim intPort As Integer = CType(tcp.LocalEndpoint, Net.IPEndPoint).Port
-        tcp.Stop()
-        Dim strConf As String = Path.Combine(strFolder, "vsftpd.conf")
-        File.WriteAllText(strConf, String.Join(vbLf, {
-            "listen=YES", "listen_ipv6=NO", "listen_address=127.0.0.1", "listen_port=" & intPort, "background=NO",
-            "run_as_launching_user=YES", "anonymous_enable=YES", "local_enable=NO", "no_anon_password=YES",
-            "anon_root=" & Path.Combine(strFolder, "ftp"), "write_enable=YES", "anon_upload_enable=YES",
-            "anon_mkdir_write_enable=YES", "anon_other_write_enable=YES", "anon_world_readable_only=NO",
-            "pasv_enable=YES", "pasv_address=127.0.0.1", "secure_chroot_dir=" & Path.Combine(strFolder, "empty"),
-            "seccomp_sandbox=NO", "xferlog_enable=NO", "utf8_filesystem=YES"}) & vbLf)
-        Dim ftpd As Process = Process.Start(New ProcessStartInfo("/usr/sbin/vsftpd", strConf) With {.UseShellExecute = False})
-        Dim sw As Stopwatch = Stopwatch.StartNew()
-        Do
-            Try
-                Using New Net.Sockets.TcpClient("127.0.0.1", intPort)
-                End Using
-                Exit Do
-            Catch ex As Net.Sockets.SocketException
-                Threading.Thread.Sleep(100)
-            End Try
-        Loop While sw.ElapsedMilliseconds < 10000
-        VARS_FTP.initFtpInfo()
-        VARS_FTP.FtpHostname = "127.0.0.1"
-        VARS_FTP.FtpPort = intPort
-        Return ftpd
-    End Function
-
     <Fact>
     Public Sub SenderNumberDocumentsFromMessageSettings()
         Session.SignIn()
@@ -609,7 +575,7 @@ Public Class CallerIdPlanTests
         File.WriteAllBytes(strSmall, New Byte(20 * 1024 - 1) {})
         Dim strPdf As String = Path.Combine(strFolder, "서류.pdf")
         File.WriteAllText(strPdf, "%PDF-1.4" & vbLf & "% " & strTag & vbLf & "%%EOF" & vbLf)
-        Dim ftpd As Process = fnStartFtp(strFolder)
+        Dim ftp As New OnlineCommunityTests.LocalFtp()
         Dim seen As New List(Of String)
         Dim host As New Form With {.Width = 1400, .Height = 900}
         Dim sms As New ucSms With {.Dock = DockStyle.Fill}
@@ -700,14 +666,13 @@ Public Class CallerIdPlanTests
             ' Uploaded where the reviewers look, and the list shows the papers under review.
             Assert.Equal({"listed 서류미제출", "listed 확인중"}, seen.Where(Function(s) s.StartsWith("listed ")))
             Assert.Contains(seen, Function(s) s.Contains("현재 제출하신 서류를 검토중입니다."))
-            Dim uploaded As String() = Directory.GetFiles(Path.Combine(strFolder, "ftp"), "*", SearchOption.AllDirectories)
-            Dim strDir As String = Path.Combine(strFolder, "ftp", "sender", (VARS.VARS_LOGIN_USER_KEY Mod 10).ToString(), VARS.VARS_LOGIN_USER_KEY.ToString())
+            Dim uploaded As String() = Directory.GetFiles(Path.Combine(ftp.Root, "ftp"), "*", SearchOption.AllDirectories)
+            Dim strDir As String = Path.Combine(ftp.Root, "ftp", "sender", (VARS.VARS_LOGIN_USER_KEY Mod 10).ToString(), VARS.VARS_LOGIN_USER_KEY.ToString())
             Assert.Equal({Path.Combine(strDir, intSenderKey & "_1사업자등록증.pdf"), Path.Combine(strDir, intSenderKey & "_2이용증명원.pdf")}, uploaded.OrderBy(Function(u) u))
             Assert.All(uploaded, Sub(u) Assert.Equal(File.ReadAllText(strPdf), File.ReadAllText(u)))
         Finally
             host.Dispose()
-            If Not ftpd.HasExited Then ftpd.Kill()
-            VARS_FTP.initFtpInfo()
+            ftp.Dispose()
             Directory.Delete(strFolder, True)
         End Try
     End Sub

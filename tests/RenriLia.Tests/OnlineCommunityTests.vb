@@ -33,7 +33,7 @@ Public Class OnlineCommunityTests
 
     ' Runs vsftpd on a free port with anonymous uploads into a temp folder, as start.sh does, and
     ' points the program's FTP settings at it (the stand-in hands out start.sh's port).
-    Private Class LocalFtp
+    Friend Class LocalFtp
         Implements IDisposable
         Public ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "renrilia-ftp-" & Guid.NewGuid().ToString("N"))
         Private ReadOnly ftpd As Process
@@ -53,7 +53,7 @@ Public Class OnlineCommunityTests
                 "anon_root=" & Path.Combine(Root, "ftp"), "write_enable=YES", "anon_upload_enable=YES",
                 "anon_mkdir_write_enable=YES", "anon_other_write_enable=YES", "anon_world_readable_only=NO",
                 "anon_umask=022", "pasv_enable=YES", "pasv_address=127.0.0.1",
-                "secure_chroot_dir=" & Path.Combine(Root, "empty"), "seccomp_sandbox=NO", "xferlog_enable=NO"}) & vbLf)
+                "secure_chroot_dir=" & Path.Combine(Root, "empty"), "seccomp_sandbox=NO", "xferlog_enable=NO", "utf8_filesystem=YES"}) & vbLf)
             ftpd = Process.Start(New ProcessStartInfo("/usr/sbin/vsftpd", strConf) With {.UseShellExecute = False})
             For i As Integer = 1 To 50
                 Try
