@@ -754,6 +754,7 @@ Public Class KioskToolsTests
             IO.File.Delete(strFile)
         End Try
     End Sub
+
     <Fact>
     Public Sub DeferredSaleRoomTakesTheMembershipPickedOfTwo()
         Session.SignIn()
