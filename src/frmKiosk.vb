@@ -120,7 +120,6 @@ Partial Public Class frmKiosk
     Private Const WM_NCLBUTTONDOWN As Integer = &HA1
     Private Const HTCAPTION As Integer = 2
 
-
     Public Event MemberAttend As MemberAttendEventHandler
 
     ''' <summary>

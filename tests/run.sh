@@ -8,7 +8,7 @@ dotnet build RenriLia.sln || exit 1
 passed=0; failed=0
 # A test that fails is run once more: the windows load their lists in the background, so a few
 # steps wait on timing that a loaded machine can stretch.
-run_class() {
+run_test() {
     home=$(mktemp -d)
     out=$(XDG_DATA_HOME="$home/data" XDG_CONFIG_HOME="$home/config" timeout 900 xvfb-run -a dotnet test \
           tests/RenriLia.Tests/RenriLia.Tests.vbproj --no-build --filter "FullyQualifiedName=RenriLia.Tests.$1" 2>&1)
@@ -24,8 +24,8 @@ for file in tests/RenriLia.Tests/*.vb; do
     cls=$(sed -n 's/^Public Class \([A-Za-z]*Tests\)\s*$/\1/p' "$file")
     [ -n "$cls" ] || continue
     for name in $(grep -A1 '<Fact>' "$file" | sed -n 's/^ *Public Sub \([A-Za-z]*\)().*/\1/p'); do
-        run_class "$cls.$name"
-        if [ "${f:-0}" -gt 0 ]; then echo "$cls.$name failed; running it once more"; run_class "$cls.$name"; fi
+        run_test "$cls.$name"
+        if [ "${f:-0}" -gt 0 ]; then echo "$cls.$name failed; running it once more"; run_test "$cls.$name"; fi
         passed=$((passed + ${p:-0})); failed=$((failed + ${f:-0}))
     done
 done

@@ -320,7 +320,8 @@ Public Module Verbs
     Private Function InRange(strValue As String, strOp As String, strBound As String, row As DataRow) As Boolean
         Dim decValue, decBound As Decimal
         If Decimal.TryParse(strValue, NumberStyles.Number, CultureInfo.InvariantCulture, decValue) AndAlso Decimal.TryParse(strBound, NumberStyles.Number, CultureInfo.InvariantCulture, decBound) Then
-            Return If(strOp.StartsWith(">"), decValue >= decBound, decValue <= decBound)
+            Dim intCompare As Integer = decValue.CompareTo(decBound)
+            Return If(strOp.StartsWith(">"), intCompare > 0, intCompare < 0) OrElse (strOp.EndsWith("=") AndAlso intCompare = 0)
         End If
         Dim dtmValue As DateTime = ToDate(strValue, row)
         Dim dtmBound As DateTime = ToDate(strBound, Nothing)

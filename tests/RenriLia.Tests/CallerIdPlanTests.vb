@@ -287,6 +287,16 @@ Public Class CallerIdPlanTests
                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)).Rows.Cast(Of DataRow)().ToList()
     End Function
 
+    ''' <summary>The service settings shown on a page, once loaded.</summary>
+    Private Shared Function fnServiceSettings(strPage As String) As frmConfigService
+        Dim frm As New frmConfigService(strPage)
+        Using New Dialogs()
+            frm.Show()
+            Dialogs.Pump(500)
+        End Using
+        Return frm
+    End Function
+
     <Fact>
     Public Sub SmsRechargeEndsNotPaidAndIsPaidAgainFromMyPage()
         Session.SignIn()
@@ -360,11 +370,7 @@ Public Class CallerIdPlanTests
         Session.SignIn()
         Dim seen As New List(Of String)
         Dim strEmail As String = "vat" & Guid.NewGuid().ToString("N").Substring(0, 6) & "@shop.test"
-        Dim frm As New frmConfigService("P")
-        Using New Dialogs()
-            frm.Show()
-            Dialogs.Pump(500)
-        End Using
+        Dim frm As frmConfigService = fnServiceSettings("P")
         Try
             ' The steps: no terminal yet, sole trader, the trader's details; then the offer to buy
             ' a terminal at once is taken (self-install, paid by card).
@@ -437,11 +443,7 @@ Public Class CallerIdPlanTests
         Session.SignIn()
         Dim seen As New List(Of String)
         Dim strEmail As String = "corp" & Guid.NewGuid().ToString("N").Substring(0, 6) & "@shop.test"
-        Dim frm As New frmConfigService("P")
-        Using New Dialogs()
-            frm.Show()
-            Dialogs.Pump(500)
-        End Using
+        Dim frm As frmConfigService = fnServiceSettings("P")
         Try
             ' On another card network, a corporation; its details with a short corporate number
             ' first (refused), then the whole number. The offer to buy a terminal is declined.
@@ -510,11 +512,7 @@ Public Class CallerIdPlanTests
         Dim frm As frmConfigService = Nothing
         Try
             ' Not yet reviewed: the settings window offers no paper.
-            Using New Dialogs()
-                frm = New frmConfigService("P")
-                frm.Show()
-                Dialogs.Pump(500)
-            End Using
+            frm = fnServiceSettings("P")
             Assert.False(frm.btnPrintPaperReq.Enabled)
             frm.Dispose()
 
@@ -523,11 +521,7 @@ Public Class CallerIdPlanTests
                                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlParameter("@KsCatStatus", "K"),
                                        New SqlParameter("@KsCatStatusText", "가맹 완료"))
-            Using New Dialogs()
-                frm = New frmConfigService("P")
-                frm.Show()
-                Dialogs.Pump(500)
-            End Using
+            frm = fnServiceSettings("P")
             Assert.Equal("가맹 완료", frm.txtKsCatStatus.Text)
             Assert.True(frm.btnPrintPaperReq.Enabled)
             Assert.False(frm.btnKsNetReg.Enabled)
@@ -681,11 +675,7 @@ Public Class CallerIdPlanTests
     Public Sub PayServiceMerchantRequestShowsInServiceSettings()
         Session.SignIn()
         Dim seen As New List(Of String)
-        Dim frm As New frmConfigService("S")
-        Using New Dialogs()
-            frm.Show()
-            Dialogs.Pump(500)
-        End Using
+        Dim frm As frmConfigService = fnServiceSettings("S")
         Try
             Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
                 {GetType(frmInnoPayMerchantAddReq), Sub(f)

@@ -445,6 +445,27 @@ Public Class KioskToolsTests
         Dialogs.Pump(200)
     End Sub
 
+    ' A form as the form editor saves one (kind 1 member, 2 label; size in mm) with one box whose
+    ' kind, place, borders and alignment are given; the rest as the editor's defaults. Its key.
+    Private Shared Function fnAddFormWithBox(intFormDiv As Integer, strFormName As String, intWidth As Integer, intHeight As Integer, intFontSize As Integer, box As Object(,)) As Integer
+        Dim intFormKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_FORM_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@FormKey", 0),
+                                   New SqlParameter("@FormDiv", intFormDiv), New SqlParameter("@FormName", strFormName), New SqlParameter("@FormLandscape", False),
+                                   New SqlParameter("@FormWidth", intWidth), New SqlParameter("@FormHeight", intHeight), New SqlParameter("@FormType", 0),
+                                   New SqlParameter("@FontName", "돋움"), New SqlParameter("@FontSize", intFontSize), New SqlParameter("@FontStyle", 0),
+                                   New SqlParameter("@UseTF", True), New SqlParameter("@ShareTF", False)))
+        Dim values As Object(,) = {{"FormKey", intFormKey}, {"ItemKey", 0}, {"CounselAnswerKey", 0}, {"PrintItemName", ""}, {"BackColor", -1},
+                                   {"BorderColor", Drawing.Color.Black.ToArgb()}, {"FontName", "돋움"}, {"FontSize", intFontSize}, {"FontStyle", 0},
+                                   {"TextColor", Drawing.Color.Black.ToArgb()}, {"TextVAlign", 2}, {"PaddingTF", False}, {"UseTF", True}}
+        Dim params As New List(Of SqlParameter) From {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
+        For Each pairs As Object(,) In {values, box}
+            For i As Integer = 0 To pairs.GetLength(0) - 1
+                params.Add(New SqlParameter("@" & pairs(i, 0).ToString(), pairs(i, 1)))
+            Next
+        Next
+        DBCONN.fnGetExecProcScalar(0, "CS_FORM_ITEM_INSERT", params.ToArray())
+        Return intFormKey
+    End Function
+
     Private Shared Function fnRows(lv As ListView) As List(Of String)
         Return lv.Items.Cast(Of ListViewItem)().Select(Function(li) String.Join("|", li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToList()
     End Function
@@ -626,21 +647,9 @@ Public Class KioskToolsTests
         Dim intMemberKey As Integer = fnAddMember(strMember, "010" & fnDigits())
         ' A member form as the form editor saves one: a bordered box that prints the member's name.
         Dim strForm As String = "회원 서식 " & strTag
-        Dim intFormKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_FORM_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@FormKey", 0),
-                                   New SqlParameter("@FormDiv", 1), New SqlParameter("@FormName", strForm), New SqlParameter("@FormLandscape", False),
-                                   New SqlParameter("@FormWidth", 210), New SqlParameter("@FormHeight", 297), New SqlParameter("@FormType", 0),
-                                   New SqlParameter("@FontName", "돋움"), New SqlParameter("@FontSize", 12), New SqlParameter("@FontStyle", 0),
-                                   New SqlParameter("@UseTF", True), New SqlParameter("@ShareTF", False)))
-        Dim values As Object(,) = {{"FormKey", intFormKey}, {"ItemKey", 0}, {"ItemType", 2}, {"MemberItemKey", 1}, {"ProductItemKey", 0}, {"CounselAnswerKey", 0},
-                                   {"PrintItemName", ""}, {"LocationX", 20}, {"LocationY", 20}, {"BackColor", -1}, {"BoxWidth", 80}, {"BoxHeight", 15},
-                                   {"BorderLeftTF", True}, {"BorderTopTF", True}, {"BorderRightTF", True}, {"BorderBottomTF", True}, {"BorderStyle", 2},
-                                   {"BorderColor", Drawing.Color.Black.ToArgb()}, {"FontName", "돋움"}, {"FontSize", 12}, {"FontStyle", 0},
-                                   {"TextColor", Drawing.Color.Black.ToArgb()}, {"TextAlign", 1}, {"TextVAlign", 2}, {"PaddingTF", False}, {"UseTF", True}}
-        Dim params As New List(Of SqlParameter) From {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
-        For i As Integer = 0 To values.GetLength(0) - 1
-            params.Add(New SqlParameter("@" & values(i, 0).ToString(), values(i, 1)))
-        Next
-        DBCONN.fnGetExecProcScalar(0, "CS_FORM_ITEM_INSERT", params.ToArray())
+        Dim intFormKey As Integer = fnAddFormWithBox(1, strForm, 210, 297, 12, {{"ItemType", 2}, {"MemberItemKey", 1}, {"ProductItemKey", 0}, {"LocationX", 20}, {"LocationY", 20},
+                         {"BoxWidth", 80}, {"BoxHeight", 15}, {"BorderLeftTF", True}, {"BorderTopTF", True}, {"BorderRightTF", True},
+                         {"BorderBottomTF", True}, {"BorderStyle", 2}, {"TextAlign", 1}})
 
         ' As the member window's form button opens it (fnMemberFormPrint), the form picked and
         ' sent on as an image file (the path of its text-message button).
@@ -718,21 +727,9 @@ Public Class KioskToolsTests
                                    New SqlParameter("@ProductKey", 0), New SqlParameter("@ProductName", "바코드상품 " & strTag), New SqlParameter("@ProductPrice", 1000),
                                    New SqlParameter("@BarCode", "12" & strTag), New SqlParameter("@UseTF", True)))
         ' A label form as the form editor saves one: one box holding the product's barcode (item 9).
-        Dim intFormKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_FORM_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@FormKey", 0),
-                                   New SqlParameter("@FormDiv", 2), New SqlParameter("@FormName", "바코드 라벨 " & strTag), New SqlParameter("@FormLandscape", False),
-                                   New SqlParameter("@FormWidth", 60), New SqlParameter("@FormHeight", 30), New SqlParameter("@FormType", 0),
-                                   New SqlParameter("@FontName", "돋움"), New SqlParameter("@FontSize", 10), New SqlParameter("@FontStyle", 0),
-                                   New SqlParameter("@UseTF", True), New SqlParameter("@ShareTF", False)))
-        Dim values As Object(,) = {{"FormKey", intFormKey}, {"ItemKey", 0}, {"ItemType", 5}, {"MemberItemKey", 0}, {"ProductItemKey", 9}, {"CounselAnswerKey", 0},
-                                   {"PrintItemName", ""}, {"LocationX", 10}, {"LocationY", 10}, {"BackColor", -1}, {"BoxWidth", 40}, {"BoxHeight", 15},
-                                   {"BorderLeftTF", False}, {"BorderTopTF", False}, {"BorderRightTF", False}, {"BorderBottomTF", False}, {"BorderStyle", 1},
-                                   {"BorderColor", Drawing.Color.Black.ToArgb()}, {"FontName", "돋움"}, {"FontSize", 10}, {"FontStyle", 0},
-                                   {"TextColor", Drawing.Color.Black.ToArgb()}, {"TextAlign", 2}, {"TextVAlign", 2}, {"PaddingTF", False}, {"UseTF", True}}
-        Dim params As New List(Of SqlParameter) From {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
-        For i As Integer = 0 To values.GetLength(0) - 1
-            params.Add(New SqlParameter("@" & values(i, 0).ToString(), values(i, 1)))
-        Next
-        DBCONN.fnGetExecProcScalar(0, "CS_FORM_ITEM_INSERT", params.ToArray())
+        Dim intFormKey As Integer = fnAddFormWithBox(2, "바코드 라벨 " & strTag, 60, 30, 10, {{"ItemType", 5}, {"MemberItemKey", 0}, {"ProductItemKey", 9}, {"LocationX", 10}, {"LocationY", 10},
+                         {"BoxWidth", 40}, {"BoxHeight", 15}, {"BorderLeftTF", False}, {"BorderTopTF", False}, {"BorderRightTF", False},
+                         {"BorderBottomTF", False}, {"BorderStyle", 1}, {"TextAlign", 2}})
 
         ' The page as the form is laid out for the product (the product form window's PrintForm),
         ' drawn to an image: the barcode's bars fill its box and nothing is outside it.
