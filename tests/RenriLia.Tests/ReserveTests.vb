@@ -101,119 +101,111 @@ Public Class ReserveTests
     Public Sub SetUpBookMoveCancelAndPlan()
         Session.SignIn()
         Dim strTag As String = "RT" & Guid.NewGuid().ToString("N").Substring(0, 6)
-        Dim reports As New IO.StringWriter()
-        Dim listener As New TextWriterTraceListener(reports)
-        Trace.Listeners.Add(listener)
-        Try
-            Using ans As New Answers()
-                ' A room and a type, through the reservation settings' own Add dialogs.
-                ans.Fill(GetType(frmConfigReserveTypeAdd)) = Sub(f)
-                                                                 CType(f, frmConfigReserveTypeAdd).txtReserveTypeName.Text = strTag & " 커트"
-                                                                 Dialogs.Click(CType(f, frmConfigReserveTypeAdd).btnOk)
-                                                             End Sub
-                ans.Fill(GetType(frmConfigReserveRoomAdd)) = Sub(f)
-                                                                 CType(f, frmConfigReserveRoomAdd).txtReserveRoomName.Text = strTag & " 1호실"
-                                                                 Dialogs.Click(CType(f, frmConfigReserveRoomAdd).btnOk)
-                                                             End Sub
-                Dim cfg As New frmConfigReserve("B")
-                cfg.Show()
-                Dialogs.Pump(500)
-                Dialogs.Click(cfg.btnReserveTypeAdd)
-                Dialogs.Pump(500)
-                Dialogs.Click(cfg.btnReserveRoomAdd)
-                Dialogs.Pump(500)
-                ans.Fill(GetType(frmConfigReserveCancelReasonAdd)) = Sub(f)
-                                                                         CType(f, frmConfigReserveCancelReasonAdd).txtCancelReasonName.Text = strTag & " 고객 사정"
-                                                                         Dialogs.Click(CType(f, frmConfigReserveCancelReasonAdd).btnOk)
-                                                                     End Sub
-                Dialogs.Click(cfg.btnCancelReasonAdd)
-                Dialogs.Pump(500)
-                Assert.Contains(cfg.lvCancelReason.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 고객 사정")
-                Assert.Contains(cfg.lvReserveType.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 커트")
-                Assert.Contains(cfg.lvReserveRoom.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 1호실")
-                cfg.Dispose()
-
-                Dim intKeyA As Integer = fnAddMember(strTag & " 가", "01066601001")
-                Dim intKeyB As Integer = fnAddMember(strTag & " 나", "01066602002")
-                Assert.True(intKeyA > 0 AndAlso intKeyB > 0)
-
-                ' Two bookings tomorrow at 10:00 and 14:00, in the new room and type.
-                Dim dtpDay As Date = Today.AddDays(1)
-                ans.Fill(GetType(frmMemberReserveAdd)) = Sub(f)
-                                                             Dim frm As frmMemberReserveAdd = CType(f, frmMemberReserveAdd)
-                                                             SelectText(frm.cboReserveType, strTag & " 커트")
-                                                             Dialogs.Click(frm.btnOk)
+        Using ans As New Answers()
+            ' A room and a type, through the reservation settings' own Add dialogs.
+            ans.Fill(GetType(frmConfigReserveTypeAdd)) = Sub(f)
+                                                             CType(f, frmConfigReserveTypeAdd).txtReserveTypeName.Text = strTag & " 커트"
+                                                             Dialogs.Click(CType(f, frmConfigReserveTypeAdd).btnOk)
                                                          End Sub
-                Dim host As New Form With {.Width = 1300, .Height = 850}
-                host.Show()
-                Assert.True(FUNC_RESERVE.fnMemberReserveAdd(host, intKeyA, 0, dtpDay.AddHours(10).ToString("yyyy-MM-dd HH:mm:ss"), "", "", strTag & " 1호실"))
-                Assert.True(FUNC_RESERVE.fnMemberReserveAdd(host, intKeyB, 0, dtpDay.AddHours(14).ToString("yyyy-MM-dd HH:mm:ss"), "", "", strTag & " 1호실"))
-                ans.Fill.Remove(GetType(frmMemberReserveAdd))
-                Assert.Contains(ans.Seen, Function(s) s.Contains("예약 접수가 완료되었습니다"))
+            ans.Fill(GetType(frmConfigReserveRoomAdd)) = Sub(f)
+                                                             CType(f, frmConfigReserveRoomAdd).txtReserveRoomName.Text = strTag & " 1호실"
+                                                             Dialogs.Click(CType(f, frmConfigReserveRoomAdd).btnOk)
+                                                         End Sub
+            Dim cfg As New frmConfigReserve("B")
+            cfg.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(cfg.btnReserveTypeAdd)
+            Dialogs.Pump(500)
+            Dialogs.Click(cfg.btnReserveRoomAdd)
+            Dialogs.Pump(500)
+            ans.Fill(GetType(frmConfigReserveCancelReasonAdd)) = Sub(f)
+                                                                     CType(f, frmConfigReserveCancelReasonAdd).txtCancelReasonName.Text = strTag & " 고객 사정"
+                                                                     Dialogs.Click(CType(f, frmConfigReserveCancelReasonAdd).btnOk)
+                                                                 End Sub
+            Dialogs.Click(cfg.btnCancelReasonAdd)
+            Dialogs.Pump(500)
+            Assert.Contains(cfg.lvCancelReason.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 고객 사정")
+            Assert.Contains(cfg.lvReserveType.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 커트")
+            Assert.Contains(cfg.lvReserveRoom.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 1호실")
+            cfg.Dispose()
 
-                ' Both on the room day view of tomorrow and on the month view.
-                Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
-                host.Controls.Add(list)
-                Dialogs.Pump(500)
-                WaitList(list)
-                list.TabControl1.SelectedTab = list.tabRoom
-                WaitList(list)
-                list.dtpReserveDateRoom.fnSetStartDate = dtpDay
-                WaitList(list)
-                TryShot("room")
-                Dim room As List(Of String) = fnSubjects(list.dayRoom.Appointments)
-                Assert.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 10:00", room)
-                Assert.Contains(strTag & " 나@" & dtpDay.ToString("yyyy-MM-dd") & " 14:00", room)
-                list.TabControl1.SelectedTab = list.tabTable
-                WaitList(list)
-                TryShot("month")
-                Dim month As List(Of String) = fnSubjects(list.UcCalendar1.getCalendar.Appointments)
-                Assert.Contains(month, Function(s) s.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 10:00"))
-                Assert.Contains(month, Function(s) s.Contains(strTag & " 나@" & dtpDay.ToString("yyyy-MM-dd") & " 14:00"))
+            Dim intKeyA As Integer = fnAddMember(strTag & " 가", "01066601001")
+            Dim intKeyB As Integer = fnAddMember(strTag & " 나", "01066602002")
+            Assert.True(intKeyA > 0 AndAlso intKeyB > 0)
 
-                ' Move: 가 dragged from 10:00 to 16:00 in its room; the booking window opens with the
-                ' new time and saves it.
-                list.TabControl1.SelectedTab = list.tabRoom
-                WaitList(list)
-                Dim rA As Drawing.Rectangle = fnBounds(list.dayRoom, strTag & " 가")
-                Dim rB As Drawing.Rectangle = fnBounds(list.dayRoom, strTag & " 나")
-                Dim intY16 As Integer = rB.Top + (rB.Top - rA.Top) \ 2 + 2
-                ans.Fill(GetType(frmMemberReserveAdd)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveAdd).btnOk)
-                Mouse(list.dayRoom, "OnMouseDown", rA.Left + 20, rA.Top + 3)
-                Mouse(list.dayRoom, "OnMouseMove", rA.Left + 20, intY16)
-                Mouse(list.dayRoom, "OnMouseUp", rA.Left + 20, intY16)
-                WaitList(list)
-                ans.Fill.Remove(GetType(frmMemberReserveAdd))
-                Assert.Contains(ans.Seen, Function(s) s.Contains("예약 수정이 완료되었습니다"))
-                ' The list reloads once the booking window has closed; wait for it as a user would.
-                Dim swMove As Stopwatch = Stopwatch.StartNew()
-                Do
-                    room = fnSubjects(list.dayRoom.Appointments)
-                    If room.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 16:00") OrElse swMove.ElapsedMilliseconds > 10000 Then Exit Do
-                    WaitList(list)
-                Loop
-                Assert.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 16:00", room)
-                Assert.DoesNotContain(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 10:00", room)
+            ' Two bookings tomorrow at 10:00 and 14:00, in the new room and type.
+            Dim dtpDay As Date = Today.AddDays(1)
+            ans.Fill(GetType(frmMemberReserveAdd)) = Sub(f)
+                                                         Dim frm As frmMemberReserveAdd = CType(f, frmMemberReserveAdd)
+                                                         SelectText(frm.cboReserveType, strTag & " 커트")
+                                                         Dialogs.Click(frm.btnOk)
+                                                     End Sub
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            host.Show()
+            Assert.True(FUNC_RESERVE.fnMemberReserveAdd(host, intKeyA, 0, dtpDay.AddHours(10).ToString("yyyy-MM-dd HH:mm:ss"), "", "", strTag & " 1호실"))
+            Assert.True(FUNC_RESERVE.fnMemberReserveAdd(host, intKeyB, 0, dtpDay.AddHours(14).ToString("yyyy-MM-dd HH:mm:ss"), "", "", strTag & " 1호실"))
+            ans.Fill.Remove(GetType(frmMemberReserveAdd))
+            Assert.Contains(ans.Seen, Function(s) s.Contains("예약 접수가 완료되었습니다"))
 
-                ' Cancel: 나 selected, its status changed to cancelled with the reason set up above.
-                rB = fnBounds(list.dayRoom, strTag & " 나")
-                Mouse(list.dayRoom, "OnMouseDown", rB.Left + 20, rB.Top + 3)
-                Mouse(list.dayRoom, "OnMouseUp", rB.Left + 20, rB.Top + 3)
-                ans.Fill(GetType(frmMemberReserveStatusModify)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveStatusModify).btnStatusCencel)
-                ans.Fill(GetType(frmMemberReserveCancelReason)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveCancelReason).FlowLayoutPanel1.Controls.Cast(Of Control)().First(Function(b) b.Text = strTag & " 고객 사정"))
-                Dialogs.Click(list.btnRoomReserveStatus)
+            ' Both on the room day view of tomorrow and on the month view.
+            Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            Dialogs.Pump(500)
+            WaitList(list)
+            list.TabControl1.SelectedTab = list.tabRoom
+            WaitList(list)
+            list.dtpReserveDateRoom.fnSetStartDate = dtpDay
+            WaitList(list)
+            TryShot("room")
+            Dim room As List(Of String) = fnSubjects(list.dayRoom.Appointments)
+            Assert.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 10:00", room)
+            Assert.Contains(strTag & " 나@" & dtpDay.ToString("yyyy-MM-dd") & " 14:00", room)
+            list.TabControl1.SelectedTab = list.tabTable
+            WaitList(list)
+            TryShot("month")
+            Dim month As List(Of String) = fnSubjects(list.UcCalendar1.getCalendar.Appointments)
+            Assert.Contains(month, Function(s) s.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 10:00"))
+            Assert.Contains(month, Function(s) s.Contains(strTag & " 나@" & dtpDay.ToString("yyyy-MM-dd") & " 14:00"))
+
+            ' Move: 가 dragged from 10:00 to 16:00 in its room; the booking window opens with the
+            ' new time and saves it.
+            list.TabControl1.SelectedTab = list.tabRoom
+            WaitList(list)
+            Dim rA As Drawing.Rectangle = fnBounds(list.dayRoom, strTag & " 가")
+            Dim rB As Drawing.Rectangle = fnBounds(list.dayRoom, strTag & " 나")
+            Dim intY16 As Integer = rB.Top + (rB.Top - rA.Top) \ 2 + 2
+            ans.Fill(GetType(frmMemberReserveAdd)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveAdd).btnOk)
+            Mouse(list.dayRoom, "OnMouseDown", rA.Left + 20, rA.Top + 3)
+            Mouse(list.dayRoom, "OnMouseMove", rA.Left + 20, intY16)
+            Mouse(list.dayRoom, "OnMouseUp", rA.Left + 20, intY16)
+            WaitList(list)
+            ans.Fill.Remove(GetType(frmMemberReserveAdd))
+            Assert.Contains(ans.Seen, Function(s) s.Contains("예약 수정이 완료되었습니다"))
+            ' The list reloads once the booking window has closed; wait for it as a user would.
+            Dim swMove As Stopwatch = Stopwatch.StartNew()
+            Do
+                room = fnSubjects(list.dayRoom.Appointments)
+                If room.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 16:00") OrElse swMove.ElapsedMilliseconds > 10000 Then Exit Do
                 WaitList(list)
-                TryShot("cancel")
-                Dim rowB As DataRow = list.dayRoom.Appointments.Cast(Of RiverSchedule.Data.Appointment)().Select(Function(a) CType(a.Tag, DataRow)).First(Function(r) r("MemberKey") = intKeyB)
-                Assert.Equal("취소", rowB("ReserveStatus"))
-                Assert.Equal(strTag & " 고객 사정", rowB("CancelReasonText"))
-                Assert.Contains("취소 " & strTag & " 나@" & dtpDay.ToString("yyyy-MM-dd") & " 14:00", fnSubjects(list.dayRoom.Appointments))
-                host.Dispose()
-            End Using
-        Finally
-            Trace.Listeners.Remove(listener)
-            IO.File.WriteAllText("/tmp/reserve/reports.txt", reports.ToString())
-        End Try
+            Loop
+            Assert.Contains(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 16:00", room)
+            Assert.DoesNotContain(strTag & " 가@" & dtpDay.ToString("yyyy-MM-dd") & " 10:00", room)
+
+            ' Cancel: 나 selected, its status changed to cancelled with the reason set up above.
+            rB = fnBounds(list.dayRoom, strTag & " 나")
+            Mouse(list.dayRoom, "OnMouseDown", rB.Left + 20, rB.Top + 3)
+            Mouse(list.dayRoom, "OnMouseUp", rB.Left + 20, rB.Top + 3)
+            ans.Fill(GetType(frmMemberReserveStatusModify)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveStatusModify).btnStatusCencel)
+            ans.Fill(GetType(frmMemberReserveCancelReason)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveCancelReason).FlowLayoutPanel1.Controls.Cast(Of Control)().First(Function(b) b.Text = strTag & " 고객 사정"))
+            Dialogs.Click(list.btnRoomReserveStatus)
+            WaitList(list)
+            TryShot("cancel")
+            Dim rowB As DataRow = list.dayRoom.Appointments.Cast(Of RiverSchedule.Data.Appointment)().Select(Function(a) CType(a.Tag, DataRow)).First(Function(r) r("MemberKey") = intKeyB)
+            Assert.Equal("취소", rowB("ReserveStatus"))
+            Assert.Equal(strTag & " 고객 사정", rowB("CancelReasonText"))
+            Assert.Contains("취소 " & strTag & " 나@" & dtpDay.ToString("yyyy-MM-dd") & " 14:00", fnSubjects(list.dayRoom.Appointments))
+            host.Dispose()
+        End Using
     End Sub
 
     ' A booking with no start time chosen is refused with the window's own message, and nothing
