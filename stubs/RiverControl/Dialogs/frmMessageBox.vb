@@ -73,7 +73,8 @@ Namespace RiverControl
 
         Protected Overrides Sub OnShown(e As EventArgs)
             MyBase.OnShown(e)
-            If _blnSoundTF AndAlso _sound IsNot Nothing Then
+            ' Where there is no sound device, Mono's player never ends: nothing plays then.
+            If _blnSoundTF AndAlso _sound IsNot Nothing AndAlso RcSound.fnHasSoundDevice() Then
                 Try
                     _sound.Play()
                 Catch ex As Exception

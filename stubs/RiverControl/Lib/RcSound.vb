@@ -23,8 +23,13 @@ Namespace RiverControl
                     Exit Sub
                 End If
             Next
-            SystemSounds.Exclamation.Play()
+            If fnHasSoundDevice() Then SystemSounds.Exclamation.Play()
         End Sub
+
+        ''' <summary>Whether a system sound can play: Mono's player never ends where Linux has no sound device.</summary>
+        Public Shared Function fnHasSoundDevice() As Boolean
+            Return Environment.OSVersion.Platform <> PlatformID.Unix OrElse Directory.Exists("/dev/snd")
+        End Function
 
         Private Function fnFindOnPath(strName As String) As String
             For Each strDir As String In If(Environment.GetEnvironmentVariable("PATH"), "").Split(Path.PathSeparator)
