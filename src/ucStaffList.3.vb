@@ -137,7 +137,7 @@ Partial Public Class ucStaffList
             ' Resets paging so that update_listview in RunWorkerCompleted starts from the first
             ' row of the new result.
             intCurIndex = 0
-            Me.lvStaff.Items.Clear()
+            Me.Invoke(Sub() Me.lvStaff.Items.Clear())
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally
@@ -153,12 +153,6 @@ Partial Public Class ucStaffList
 #End Region
 
     Private Sub update_listview(Optional blnLoadAllTF As Boolean = False)
-        Try
-            ' With zero rows the method returns here, so txtMemberCount is not updated.
-            If dtStaff.Rows.Count = 0 Then Exit Sub
-        Catch ex As Exception
-        End Try
-
         Try
             Me.Cursor = Cursors.WaitCursor
             Me.lvStaff.BeginUpdate()
@@ -304,7 +298,7 @@ Partial Public Class ucStaffList
         Try
             ' Paging restarts from row 0 because the sort order is about to change.
             intCurIndex = 0
-            Me.lvStaff.Items.Clear()
+            Me.Invoke(Sub() Me.lvStaff.Items.Clear())
 
             ' Drops the first two characters of the column Tag. A Tag of "xxBirthYear" gives
             ' "BirthYear". The rest must be a column name in dtStaff, or the DataView sort fails.

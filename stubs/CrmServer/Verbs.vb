@@ -68,7 +68,7 @@ Public Module Verbs
                 If rows.Count > 0 Then
                     row = rows(0)
                     For Each kv In params
-                        Store.Put(row, kv.Key, kv.Value)
+                        If Not Keeps(spec, kv) Then Store.Put(row, kv.Key, kv.Value)
                     Next
                 Else
                     ' An insert whose answer reads joins is an INSERT ... SELECT: the joined values
@@ -102,7 +102,7 @@ Public Module Verbs
                 rows = Matching(dt, spec.Filters, params, True)
                 For Each row As DataRow In rows
                     For Each kv In params
-                        If Not spec.Filters.Any(Function(f) f.Split("="c).Last().Trim().Equals(kv.Key, StringComparison.OrdinalIgnoreCase)) Then Store.Put(row, kv.Key, kv.Value)
+                        If Not spec.Filters.Any(Function(f) f.Split("="c).Last().Trim().Equals(kv.Key, StringComparison.OrdinalIgnoreCase)) AndAlso Not Keeps(spec, kv) Then Store.Put(row, kv.Key, kv.Value)
                     Next
                     ' A later column Name=#value is written as that value (a status the procedure sets).
                     For Each col As ColumnSpec In spec.Columns.Skip(1).Where(Function(c) c.Source.StartsWith("#"))
@@ -191,6 +191,12 @@ Public Module Verbs
         Next
     End Sub
 
+    ' A column Name=Name? of an insert or update keeps its value where the call gives it empty (a
+    ' password left blank on an edit).
+    Private Function Keeps(spec As ProcSpec, kv As KeyValuePair(Of String, String)) As Boolean
+        Return kv.Value = "" AndAlso spec.Columns.Any(Function(c) c.Name.Equals(kv.Key, StringComparison.OrdinalIgnoreCase) AndAlso c.Source.EndsWith("?"))
+    End Function
+
     ' An insert answers the columns the schema names, else its key column.
     Private Function KeyColumns(spec As ProcSpec) As List(Of ColumnSpec)
         If spec.Columns.Count > 0 OrElse spec.Filters.Count = 0 Then Return spec.Columns
@@ -205,6 +211,13 @@ Public Module Verbs
         Dim searches As New List(Of String())
         Dim ranges As New List(Of String())
         For Each f As String In filters
+            ' Filter?Param=value: the filter holds only where the call gives Param as that value
+            ' (one choice of a list, such as 재직 or 퇴사).
+            If f.Contains("?") Then
+                Dim strWhen As String() = f.Substring(f.IndexOf("?"c) + 1).Split("="c)
+                If Not params.ContainsKey(strWhen(0).Trim()) OrElse Canon(params(strWhen(0).Trim())) <> Canon(strWhen(1)) Then Continue For
+                f = f.Substring(0, f.IndexOf("?"c)).Trim()
+            End If
             ' Col1+Col2~Param: a keyword search; the row has the parameter's text in one of the
             ' columns (an empty keyword doesn't narrow).
             ' Col>=Param, Col<=Param: a range (dates or numbers); a date bound with no time of day
@@ -227,8 +240,9 @@ Public Module Verbs
             ' The column is all before the last = (a join's key may hold one).
             Dim parts As String() = If(f.Contains("="), {f.Substring(0, f.LastIndexOf("="c)), f.Substring(f.LastIndexOf("="c) + 1)}, {f})
             Dim strParam As String = parts(parts.Length - 1).Trim()
+            ' Col!=#value: the rows whose column isn't that value.
             If strParam.StartsWith("#") Then
-                given.Add({parts(0).Trim(), strParam.Substring(1)})
+                given.Add({parts(0).Trim().TrimEnd("!"c), strParam.Substring(1), If(parts(0).Trim().EndsWith("!"), "!", "")})
                 Continue For
             End If
             If Not params.ContainsKey(strParam) Then Continue For
@@ -240,7 +254,7 @@ Public Module Verbs
         Dim rows As New List(Of DataRow)
         If blnNeedOne AndAlso given.Count = 0 Then Return rows
         For Each row As DataRow In dt.Rows
-            If given.All(Function(f) Holds(row, f(0), f(1))) AndAlso
+            If given.All(Function(f) Holds(row, f(0), f(1)) <> (f.Length > 2 AndAlso f(2) = "!")) AndAlso
                searches.All(Function(f) f(0).Split("+"c).Any(Function(c) Value(row, c.Trim()).ToLowerInvariant().Contains(f(1)))) AndAlso
                ranges.All(Function(f) InRange(Value(row, f(0)), f(1), f(2), row)) Then rows.Add(row)
         Next

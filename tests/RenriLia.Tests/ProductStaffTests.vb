@@ -1,6 +1,7 @@
 ' Products, stock and staff (issue 18): two products added from the product list (one refused
 ' without a name); stock received from a supplier raises the count and a member sale lowers it;
-' two staff members added, an attendance recorded, a holiday requested and accepted.
+' two staff members added, an attendance recorded, a holiday entered and accepted, one removed;
+' a staff member signs in with their own permissions.
 Imports RiverControl
 
 <Collection("Program")>
@@ -231,20 +232,17 @@ Public Class ProductStaffTests
         Dialogs.Pump(500)
         Assert.Contains(Rows(list.lvStaffAttend), Function(r) r.Contains("정상 출근-" & strTag))
 
-        ' A holiday request (the window a staff member requests from), then accepted on the holiday tab.
-        Dim intLoginKey As Integer = CInt(RcCode.fnCtype(Row(list.lvStaff, strA).Tag).fnCode("LoginKey"))
-        Dim req As New frmStaffHolidayRequest(intLoginKey, 0)
-        Using dialogs As New Dialogs()
-            req.Show()
-            Dialogs.Pump(300)
-            req.chkHolidayDiv1.Checked = True
-            req.txtUseDays.Text = "1"
-            req.txtUseReason.Text = "가족 행사-" & strTag
-            Dialogs.Click(req.btnOk)
-            Dialogs.Pump(300)
-            Assert.Equal(DialogResult.OK, req.DialogResult)
-        End Using
-        req.Dispose()
+        ' A holiday the owner enters from the staff list (a request until accepted), then accepted on the holiday tab.
+        Row(list.lvStaff, strA).Selected = True
+        Dialogs.Pump(300)
+        WithDialog(Of frmStaffHolidayAdd)(seen,
+            Sub(f)
+                f.chkHolidayDiv1.Checked = True
+                f.txtUseDays.Text = "1"
+                f.txtUseReason.Text = "가족 행사-" & strTag
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnStaffHoliday))
         list.TabControl1.SelectedTab = list.tabStaffHoliday
         Dialogs.Pump(500)
         Dim holiday As ListViewItem = Row(list.lvStaffHoliday, "가족 행사-" & strTag)
@@ -266,7 +264,73 @@ Public Class ProductStaffTests
             Dialogs.Pump(300)
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("신청 상태에서만 승인을 할 수 있습니다"))
         End Using
+
+        ' The second removed from the list: the first stays, and the count follows.
+        Row(list.lvStaff, strB).Selected = True
+        Dialogs.Pump(300)
+        Using New Dialogs()
+            Dialogs.Click(list.btnStaffRemove)
+            WaitList(list)
+        End Using
+        names = Rows(list.lvStaff)
+        Assert.Contains(names, Function(r) r.Contains(strA))
+        Assert.DoesNotContain(names, Function(r) r.Contains(strB))
+        Assert.Equal(names.Count & "명", list.txtMemberCount.Text)
         main.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' Two staff members with sign-ins of their own: one signs in through the login window and gets
+    ''' the menus ticked for them, not the other's nor the owner's, after an edit that left the
+    ''' password boxes blank; a wrong password is refused.
+    ''' </summary>
+    <Fact>
+    Public Sub StaffMemberSignsInWithOwnPermissions()
+        Session.SignIn()
+        Dim strIdP As String = "park" & strTag, strIdL As String = "lee" & strTag
+        Using New Dialogs()
+            For Each strId As String In {strIdP, strIdL}
+                Dim add As New frmStaffAdd()
+                add.Show()
+                Dialogs.Pump(300)
+                add.txtLoginName.Text = strId
+                add.chkUseTF.Checked = True
+                add.txtLoginId.Text = strId
+                Dialogs.Click(add.btnDupliCheck)
+                add.txtLoginPwd.Text = "pw" & strId
+                add.txtLoginPwd2.Text = "pw" & strId
+                add.chkMenuStatusTF.Checked = (strId = strIdL)
+                add.chkMenuProductTF.Checked = (strId = strIdP)
+                Dialogs.Click(add.btnOk)
+                Dialogs.Pump(300)
+                Assert.Equal(DialogResult.OK, add.DialogResult)
+                add.Dispose()
+            Next
+        End Using
+        Dim dtStaff As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+        Dim intP As Integer = CInt(dtStaff.Select("LoginName = '" & strIdP & "'").Single()("LoginKey"))
+
+        ' Park's details saved again with the password boxes left blank.
+        Using New Dialogs()
+            Dim edit As New frmStaffAdd(intP)
+            edit.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(edit.btnOk)
+            Dialogs.Pump(300)
+            Assert.Equal(DialogResult.OK, edit.DialogResult)
+            edit.Dispose()
+        End Using
+
+        Using dialogs As New Dialogs()
+            Session.fnLogin(strIdP, "wrong-pw").Dispose()
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("일치하는 정보가 없습니다"))
+            Session.fnLogin(strIdP, "pw" & strIdP).Dispose()
+        End Using
+        Assert.Equal(ServerFixture.UserKey, VARS.VARS_LOGIN_USER_KEY)
+        Assert.Equal(intP, VARS.VARS_LOGIN_LOGINUSER_KEY)
+        Assert.False(VARS_MENUUSE.VARS_ADMIN_PERMIT_TF)
+        Assert.True(VARS_MENUUSE.VARS_MENU_PRODUCT_TF)
+        Assert.False(VARS_MENUUSE.VARS_MENU_STATUS_TF)
     End Sub
 
     ''' <summary>The staff window refuses a member with no name, and one who signs in with a short ID.</summary>
