@@ -265,17 +265,39 @@ Public Class ProductStaffTests
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("신청 상태에서만 승인을 할 수 있습니다"))
         End Using
 
-        ' The second removed from the list: the first stays, and the count follows.
+        ' The second retired: the list (재직 by default) leaves them out, 퇴사 lists them alone.
+        Dim intB As Integer = CInt(RcCode.fnCtype(Row(list.lvStaff, strB).Tag).fnCode("LoginKey"))
+        Using New Dialogs()
+            Dim edit As New frmStaffAdd(intB)
+            edit.Show()
+            Dialogs.Pump(500)
+            edit.chkEndTF.Checked = True
+            Dialogs.Click(edit.btnOk)
+            Dialogs.Pump(300)
+            edit.Dispose()
+        End Using
+        Dialogs.Click(list.btnKeywordSearch)
+        WaitList(list)
+        Assert.DoesNotContain(Rows(list.lvStaff), Function(r) r.Contains(strB))
+        list.cboStaffStatus.SelectedIndex = 2
+        Dialogs.Click(list.btnKeywordSearch)
+        WaitList(list)
+        Assert.Contains(Rows(list.lvStaff), Function(r) r.Contains(strB))
+        Assert.DoesNotContain(Rows(list.lvStaff), Function(r) r.Contains(strA))
+
+        ' The retired one removed: the list empties and its count follows; the first stays.
         Row(list.lvStaff, strB).Selected = True
         Dialogs.Pump(300)
         Using New Dialogs()
             Dialogs.Click(list.btnStaffRemove)
             WaitList(list)
         End Using
-        names = Rows(list.lvStaff)
-        Assert.Contains(names, Function(r) r.Contains(strA))
-        Assert.DoesNotContain(names, Function(r) r.Contains(strB))
-        Assert.Equal(names.Count & "명", list.txtMemberCount.Text)
+        Assert.Empty(Rows(list.lvStaff))
+        Assert.Equal("0명", list.txtMemberCount.Text)
+        list.cboStaffStatus.SelectedIndex = 1
+        Dialogs.Click(list.btnKeywordSearch)
+        WaitList(list)
+        Assert.Contains(Rows(list.lvStaff), Function(r) r.Contains(strA))
         main.Dispose()
     End Sub
 
