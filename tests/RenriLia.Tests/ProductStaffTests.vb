@@ -304,7 +304,8 @@ Public Class ProductStaffTests
     ''' <summary>
     ''' Two staff members with sign-ins of their own: one signs in through the login window and gets
     ''' the menus ticked for them, not the other's nor the owner's, after an edit that left the
-    ''' password boxes blank; a wrong password is refused.
+    ''' password boxes blank; a wrong password is refused, and the password check before a removal
+    ''' takes theirs.
     ''' </summary>
     <Fact>
     Public Sub StaffMemberSignsInWithOwnPermissions()
@@ -353,6 +354,20 @@ Public Class ProductStaffTests
         Assert.False(VARS_MENUUSE.VARS_ADMIN_PERMIT_TF)
         Assert.True(VARS_MENUUSE.VARS_MENU_PRODUCT_TF)
         Assert.False(VARS_MENUUSE.VARS_MENU_STATUS_TF)
+
+        ' The password check before a removal takes the staff member's own password, not the owner's.
+        For Each strPwd As String In {ServerFixture.UserPwd, "pw" & strIdP}
+            Dim confirm As New frmUserPwdConfirm()
+            Using New Dialogs()
+                confirm.Show()
+                Dialogs.Pump(200)
+                confirm.txtOldPwd.Text = strPwd
+                Dialogs.Click(confirm.btnOk)
+                Dialogs.Pump(300)
+            End Using
+            Assert.Equal(strPwd <> ServerFixture.UserPwd, confirm.DialogResult = DialogResult.OK)
+            confirm.Dispose()
+        Next
     End Sub
 
     ''' <summary>The staff window refuses a member with no name, and one who signs in with a short ID.</summary>
