@@ -6,7 +6,11 @@ Imports System.Text.RegularExpressions
 
 Public Module Verbs
 
+    ' The call's parameters, which a join's key @Param reads.
+    Private CallParams As New Dictionary(Of String, String)
+
     Public Function Run(strProc As String, params As Dictionary(Of String, String)) As DataTable
+        CallParams = params
         Dim spec As ProcSpec = Nothing
         If Not Schema.Procs.TryGetValue(strProc, spec) Then
             Console.WriteLine("MISSING {0}: {1}", strProc, String.Join(", ", params.Select(Function(kv) kv.Key & "=" & kv.Value)))
@@ -276,6 +280,7 @@ Public Module Verbs
     Friend Function Value(row As DataRow, strCol As String) As String
         If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
         If strCol.StartsWith("#") Then Return strCol.Substring(1)
+        If strCol.StartsWith("@") Then Return If(CallParams.ContainsKey(strCol.Substring(1)), CallParams(strCol.Substring(1)), "")
         ' day(Col), month(Col), year(Col), hour(Col), weekday(Col): a part of a date (weekday 1 is
         ' Sunday).
         Dim part As Match = Regex.Match(strCol, "^(day|month|year|hour|weekday)\((\w+)\)$")
@@ -290,15 +295,20 @@ Public Module Verbs
         ' Keys A/B/...: the first whose value here isn't empty names the row; KeyThere$=KeyHere: the
         ' key there ends with the value here (a number given in part, such as a phone's last digits).
         ' KeyHere may itself be a join (TABLE.Col[KeyThere=T2.Col2[Key]]: a row reached through another).
-        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[([\w$=/]+(?:\.\w+\[\w+\])?)\]$")
+        ' Key&Key2There=Key2Here: every pair holds; a KeyHere @Param is the call's parameter (a row of
+        ' a service list joined to the account's own row of it).
+        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(.+)\]$")
         If join.Success Then
             For Each strKeys As String In join.Groups(3).Value.Split("/"c)
-                Dim strThere As String = strKeys.Split("="c)(0).TrimEnd("$"c)
-                Dim blnEnds As Boolean = strKeys.Contains("$=")
-                Dim strHere As String = Canon(Value(row, strKeys.Split("="c).Last()))
+                Dim pairs As String() = Regex.Split(strKeys, "&(?![^\[]*\])")
+                Dim fnHere = Function(strPair As String) strPair.Substring(strPair.IndexOf("="c) + 1)
+                Dim strThere As String = pairs(0).Split("="c)(0).TrimEnd("$"c)
+                Dim blnEnds As Boolean = pairs(0).Contains("$=")
+                Dim strHere As String = Canon(Value(row, fnHere(pairs(0))))
                 If {"0", "-1", ""}.Contains(strHere) Then Continue For
-                If blnEnds Then strHere = Value(row, strKeys.Split("="c).Last()).Trim()
-                Dim matches As List(Of DataRow) = Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Where(Function(r) If(blnEnds, Value(r, strThere).Trim().EndsWith(strHere), Canon(Value(r, strThere)) = strHere)).ToList()
+                If blnEnds Then strHere = Value(row, fnHere(pairs(0))).Trim()
+                Dim matches As List(Of DataRow) = Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Where(Function(r) If(blnEnds, Value(r, strThere).Trim().EndsWith(strHere), Canon(Value(r, strThere)) = strHere) AndAlso
+                    pairs.Skip(1).All(Function(p) Canon(Value(r, p.Split("="c)(0))) = Canon(Value(row, fnHere(p))))).ToList()
                 If matches.Count = 0 Then Return ""
                 If ColumnSpec.KindOf(join.Groups(2).Value) <> "n" OrElse join.Groups(2).Value.EndsWith("Key") Then Return Value(matches(0), join.Groups(2).Value)
                 Return matches.Sum(Function(r) ToNumber(Value(r, join.Groups(2).Value))).ToString(CultureInfo.InvariantCulture)
