@@ -56,6 +56,7 @@ Partial Class ucSms
         Me.TabControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.TabControl1.Size = New System.Drawing.Size(1416, 663)
         Me.TabControl1.Controls.Add(Me.tabSmsSend)
         Me.TabControl1.Controls.Add(Me.tabCoupon)
         Me.TabControl1.Controls.Add(Me.tabSmsList)
@@ -74,7 +75,6 @@ Partial Class ucSms
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.Padding = New System.Drawing.Point(12, 8)
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(1416, 663)
         Me.TabControl1.TabIndex = 0
         '
         'tabCoupon

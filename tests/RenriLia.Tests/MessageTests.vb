@@ -1,8 +1,10 @@
-' Messages (issue 17): an SMS to two members from the message screen, read back from its sent list;
+' Messages (issue 17): an SMS to two members from the message screen, read back from its sent list
+' (issue 28: its sender registered from the message settings, the send tab laid out as designed);
 ' an empty text refused; a saved message added and reused; an e-mail by real SMTP to a catcher on
 ' 127.0.0.1, named in the program's mail settings. Issue 10: a Kakao notification-talk template
 ' asked for from the message settings (its checks; the gateway, which can't be had, refuses it and
-' nothing is stored); a link button set on the message box and sent with a friend talk.
+' nothing is stored); a link button set on the message box and sent with a friend talk. Issue 28:
+' the automatic message kinds listed by group, one changed and kept for this account alone.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -138,26 +140,30 @@ Public Class MessageTests
         Dialogs.Pump(200)
     End Sub
 
-    ' The message screen as the main window shows it, on its send tab, with a sender number
-    ' registered (through the add window, then the screen's sender button, which reloads them).
-    Private Function OpenMessages(answers As Answers, strSender As String) As ucSms
-        Dim frmSender As New frmConfigSenderNumAdd("SMS")
-        frmSender.Show()
-        Dialogs.Pump(200)
-        frmSender.txtSenderName.Text = strTag
-        frmSender.txtSenderNumber.Text = strSender
-        Dialogs.Click(frmSender.btnOk)
-        Dialogs.Pump(200)
-        Assert.Equal(DialogResult.OK, frmSender.DialogResult)
-        frmSender.Dispose()
-
-        ' The settings window lists it (and reloads the numbers the screens offer).
+    ' A sender number registered as a user registers one: the message settings' landline button,
+    ' its add window filled in, its papers window left for later (the settings then list it and
+    ' reload the numbers the screens offer). The plan's sender limit lets it in.
+    Private Sub RegisterSender(answers As Answers, strSender As String)
+        ' Its OK is pressed once the answering tick is done, so that the message it shows is answered.
+        answers.When(Of frmConfigSenderNumAdd)(Sub(f)
+                                                   f.txtSenderName.Text = strTag
+                                                   f.txtSenderNumber.Text = strSender
+                                                   f.BeginInvoke(Sub() Dialogs.Click(f.btnOk))
+                                               End Sub)
+        answers.When(Of frmConfigSenderNumDocAdd)(Sub(f) f.DialogResult = DialogResult.Cancel)
         Dim frmConfig As New frmConfigMessage("D")
         frmConfig.Show()
         Dialogs.Pump(500)
+        Dialogs.Click(frmConfig.btnSenderNumAdd)
+        Dialogs.Pump(300)
+        Assert.DoesNotContain(answers.Seen, Function(s) s.Contains("발신번호는 최대"))
         Assert.Contains(frmConfig.lvSenderNum.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag)
         frmConfig.Dispose()
+    End Sub
 
+    ' The message screen as the main window shows it, on its send tab, with a sender number registered.
+    Private Function OpenMessages(answers As Answers, strSender As String) As ucSms
+        RegisterSender(answers, strSender)
         Dim host As New Form With {.Width = 1400, .Height = 900}
         Dim sms As New ucSms With {.Dock = DockStyle.Fill}
         host.Controls.Add(sms)
@@ -193,6 +199,11 @@ Public Class MessageTests
             AddMember(strTag & " 가", "01066601001")
             AddMember(strTag & " 나", "01066602002")
             Dim sms As ucSms = OpenMessages(answers, "0212345678")
+            ' The send tab as designed: the message box above the count, receiver, sender, booking
+            ' and option rows and the send button, none of them under it.
+            For Each c As Control In {sms.txtMemberCount, sms.cboReceiver, sms.cboSender, sms.chkReserveTF, sms.chkAdverTF, sms.btnSmsSend}
+                Assert.False(c.Bounds.IntersectsWith(sms.UcMsgBox1.Bounds), c.Name & " lies under the message box " & sms.UcMsgBox1.Bounds.ToString())
+            Next
             FindMembers(sms)
             Assert.Equal(2, sms.lvSmsMember.Items.Count)
             For Each lvi As ListViewItem In sms.lvSmsMember.Items
@@ -226,6 +237,7 @@ Public Class MessageTests
                 rows = sms.lvSmsSmsList.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(5).Text = strTag & " 내일 휴무입니다").ToList()
             Loop While rows.Count < 2 AndAlso swList.ElapsedMilliseconds < 15000
             Assert.Equal({strTag & " 가", strTag & " 나"}, rows.Select(Function(i) i.SubItems(1).Text).OrderBy(Function(s) s).ToArray())
+            Assert.Equal({"전송중", "전송중"}, rows.Select(Function(i) i.SubItems(4).Text).ToArray())
 
             ' The detail window, opened on one of them, shows that one.
             Dim strDetail As String = Nothing
@@ -239,6 +251,59 @@ Public Class MessageTests
             sms.ParentForm.Dispose()
         End Using
     End Sub
+    ' Issue 28: the automatic messages' kinds are the service's list (data/VITAMIN_AUTOSMS), each
+    ' shown with the account's own setting of it.
+    <Fact>
+    Public Sub AutoMessageKindsAreListedByGroupAndAKindChangedIsKept()
+        Session.SignIn()
+        ' Another account's setting of the fourth kind, which this account's list must not show.
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOSMS_INSERT",
+                                   New SqlClient.SqlParameter("@UserKey", ServerFixture.UserKey + 100),
+                                   New SqlClient.SqlParameter("@SmsType", 4),
+                                   New SqlClient.SqlParameter("@UseTF", True),
+                                   New SqlClient.SqlParameter("@SmsMessage", "다른 매장"))
+        Using answers As New Answers()
+            RegisterSender(answers, "0412345678")
+            Dim frm As New frmConfigMessage("G")
+            frm.Show()
+            Dialogs.Pump(500)
+            Dim fnRows = Function() frm.lvAutoSms.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.SubItems(3).Text).ToArray()
+            Assert.Equal({"분류", "분류 1", "분류 2"}, frm.cboSmsMsgGroup.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray())
+            Assert.Equal(6, frm.lvAutoSms.Items.Count)
+            ' The second group: its three kinds alone, none in use yet.
+            frm.cboSmsMsgGroup.SelectedIndex = 2
+            Dialogs.Pump(200)
+            Assert.Equal({"문자 알림 4|미사용", "문자 알림 5|미사용", "문자 알림 6|미사용"}, fnRows())
+
+            ' The fourth kind put in use with the registered number and a text of the test's own.
+            Dim strText As String = strTag & " {이름}님 감사합니다"
+            answers.When(Of frmConfigAutoSmsEdit)(Sub(f)
+                                                      f.chkUseTF.Checked = True
+                                                      RiverControl.RcCode.fnSetComboValue(f.cboSender, "0412345678", "SenderNumber")
+                                                      f.txtSmsMessage.Text = strText
+                                                      f.BeginInvoke(Sub() Dialogs.Click(f.btnOk))
+                                                  End Sub)
+            frm.lvAutoSms.Items(0).Selected = True
+            Dialogs.Click(frm.btnAutoSmsModify)
+            Dialogs.Pump(300)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("자동 발송 문자 설정이 변경되었습니다"))
+            ' In use, with a number the service hasn't verified yet (its papers are for later).
+            Assert.Equal({"문자 알림 4|발신번호오류", "문자 알림 5|미사용", "문자 알림 6|미사용"}, fnRows())
+            Assert.Equal("041-234-5678", frm.lvAutoSms.Items(0).SubItems(2).Text)
+
+            ' Opened again, the kind shows what was kept.
+            Dim strKept As String = Nothing
+            answers.When(Of frmConfigAutoSmsEdit)(Sub(f)
+                                                      strKept = f.chkUseTF.Checked & "|" & f.txtSmsMessage.Text
+                                                      f.DialogResult = DialogResult.Cancel
+                                                  End Sub)
+            frm.lvAutoSms.Items(0).Selected = True
+            Dialogs.Click(frm.btnAutoSmsModify)
+            Assert.Equal("True|" & strText, strKept)
+            frm.Dispose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub SavedMessageIsReusedInTheMessageBox()
         Session.SignIn()

@@ -1,6 +1,7 @@
 ' Runs the server stand-in (stubs/CrmServer) on 127.0.0.1 for the tests, in a fresh data folder,
 ' and points the program's DBREQ at it. The account the tests sign in with is the tests' own data:
-' its identity check is marked done and its usage period runs a month past today.
+' its identity check is marked done and its usage period runs a month past today; its plan is
+' the one the sign-up gives a new account (PriceKey 1 of the service's plans, data/VITAMIN_PRICETABLE).
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -17,11 +18,11 @@ Public Class ServerFixture
     Public Sub New()
         Directory.CreateDirectory(DataFolder)
         Dim dtUser As New DataTable("USER")
-        For Each strCol As String In {"_Time", "UserKey", "UserEmailId", "UserPwd", "UserName", "CompanyTitle", "UserMobile", "NameAuthTF", "LimitDate"}
+        For Each strCol As String In {"_Time", "UserKey", "UserEmailId", "UserPwd", "UserName", "CompanyTitle", "UserMobile", "NameAuthTF", "LimitDate", "PriceKey"}
             dtUser.Columns.Add(strCol)
         Next
         dtUser.Rows.Add(Now.ToString("s"), UserKey, UserId, RiverControl.RcUserLib.fnGetMD5("ho" & UserPwd & "use"),
-                        "김대표", "테스트 공방", "01012345678", "True", Now.AddMonths(1).ToString("s"))
+                        "김대표", "테스트 공방", "01012345678", "True", Now.AddMonths(1).ToString("s"), "1")
         dtUser.WriteXml(Path.Combine(DataFolder, "USER.xml"), XmlWriteMode.WriteSchema)
 
         Dim tcp As New TcpListener(IPAddress.Loopback, 0)
