@@ -1,7 +1,8 @@
 ' Caller ID and the usage plan (issue 23): incoming calls raised on the KT and LG U+ device
 ' stand-ins show the program's caller popup (the member's, or the unknown caller's) and are
-' stored in the call records; extending the usage period ends not paid (the billing stand-in
-' answers unpaid) and the period window refuses no period; a non-member sale from the non-member
+' stored in the call records; extending the usage period, changing the plan and raising the member
+' limit go the paid way and end not paid (the billing stand-in answers unpaid), the plan and the
+' period unchanged (issues 28, 38), and the period window refuses no period; a non-member sale from the non-member
 ' menu shows in the non-member sales list. The service settings' card terminal sign-up (sole
 ' trader and corporation), receipt paper once the terminal is reviewed, and the sender number
 ' papers from the message settings (issue 9).
@@ -165,42 +166,60 @@ Public Class CallerIdPlanTests
         Return timer
     End Function
 
+    ''' <summary>The account's usage period and plan as the program reads them.</summary>
+    Private Shared Function fnUseInfo() As String
+        Dim r As DataRow = DBCONN.fnGetExecProcSelect(0, "CS_USER_USEINFO_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)).Rows(0)
+        Return CDate(r("LimitDate")).ToString("s") & "|" & r("PriceKey").ToString()
+    End Function
+
+    ''' <summary>The payer's details as given with a mobile number, then by card.</summary>
+    Private Shared Sub sbPayerByCard(fills As Dictionary(Of Type, Action(Of Form)))
+        fills(GetType(frmSmsPayStep2)) = Sub(f)
+                                             DirectCast(f, frmSmsPayStep2).txtUserMobile.Text = "01012340000"
+                                             Dialogs.Click(DirectCast(f, frmSmsPayStep2).btnOk)
+                                         End Sub
+        fills(GetType(frmSmsPayStep3)) = Sub(f)
+                                             Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnPayMethod1)
+                                             Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnOk)
+                                         End Sub
+    End Sub
+
+    ' Issue 28: the window shows the account's plan and its fee (the service's plan list), so a
+    ' month's extension goes the paid way; it ends unpaid and the period stays as it was.
     <Fact>
     Public Sub UsagePeriodExtensionEndsNotPaid()
         Session.SignIn()
         Dim seen As New List(Of String)
+        Dim shown As New List(Of String)
         Dim main As New frmMainMdi5()
         Using New Dialogs()
             main.Show()
             Dialogs.Pump(1500)
         End Using
+        Dim strBefore As String = fnUseInfo()
         Try
-            ' Three months, the payer's details as given with a mobile number, by card.
+            ' One month, the payer's details as given with a mobile number, by card.
             Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
                 {GetType(frmUserUsePlanPay), Sub(f)
-                                                  DirectCast(f, frmUserUsePlanPay).cboPayMonth.SelectedIndex = 2
-                                                  Dialogs.Click(DirectCast(f, frmUserUsePlanPay).btnOk)
-                                              End Sub},
-                {GetType(frmSmsPayStep2), Sub(f)
-                                              DirectCast(f, frmSmsPayStep2).txtUserMobile.Text = "01012340000"
-                                              Dialogs.Click(DirectCast(f, frmSmsPayStep2).btnOk)
-                                          End Sub},
-                {GetType(frmSmsPayStep3), Sub(f)
-                                              Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnPayMethod1)
-                                              Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnOk)
-                                          End Sub}}
+                                                  Dim ext = DirectCast(f, frmUserUsePlanPay)
+                                                  ext.cboPayMonth.SelectedIndex = 1
+                                                  shown.Add(String.Join("|", ext.txtPriceName.Text, ext.txtMonthPrice.Text, ext.cboPayMonth.Text, ext.txtPaymentMoney.Text))
+                                                  Dialogs.Click(ext.btnOk)
+                                              End Sub}}
+            sbPayerByCard(fills)
             Using driver As Timer = fnDriver(seen, fills)
                 main.mnuUsePlanPay.PerformClick()
             End Using
-            ' The request is recorded on the server: three months' extension by card, not paid.
-            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_PAY_SELECT",
-                                    New SqlParameter("@ProjectKey", 15),
-                                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
-            Dim pay As DataRow = dt.Rows.Cast(Of DataRow)().Last()
+            Assert.Equal("플랜 1|11,000원|1개월|11,000", shown.Single())
+            ' The request is recorded on the server: a month's extension by card, not paid.
+            Dim pay As DataRow = fnPays().Last()
             Assert.Equal("limitdate", pay("PayDiv").ToString())
+            Assert.Equal(11000, CInt(pay("ReqPrice")))
             Assert.False(CBool(pay("PayTF")))
             Assert.Contains(seen, Function(s) s.StartsWith("frmSmsPayResult"))
             Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
+            Assert.DoesNotContain(seen, Function(s) s.Contains("무료 결제"))
+            Assert.Equal(strBefore, fnUseInfo())
         Finally
             main.Dispose()
         End Try
@@ -338,7 +357,16 @@ Public Class CallerIdPlanTests
             Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
 
             ' My Page's payment list offers the open request again: the result window gets its
-            ' payer and price, and the program still finds it unpaid.
+            ' payer and price, and the program still finds it unpaid. The list names each kind
+            ' (issue 38) and leaves out a request the service cancelled (its own call here).
+            DBCONN.fnGetExecProcScalar(1, "CO_CALROFEN..CS_PAY_INSERT",
+                                       New SqlParameter("@ProjectKey", 15),
+                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@PayDiv", "sms"),
+                                       New SqlParameter("@ReqPrice", 10000),
+                                       New SqlParameter("@UserName", strPayer & "취소"),
+                                       New SqlParameter("@CancelTF", True))
+            Dim listed As New List(Of String)
             seen.Clear()
             shown.Clear()
             fills = New Dictionary(Of Type, Action(Of Form)) From {
@@ -351,6 +379,7 @@ Public Class CallerIdPlanTests
                                                Dim page = DirectCast(f, frmConfigMyPage)
                                                page.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) CStr(i.Tag) = "C").Selected = True
                                                Dialogs.Pump(300)
+                                               listed.AddRange(page.lvPayment.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text & "|" & i.SubItems(3).Text))
                                                page.lvPayment.Items.Cast(Of ListViewItem)().Single(Function(i) RiverControl.RcCode.fnCtype(i.Tag).fnCode("PayKey").ToString() = pay("PayKey").ToString()).Selected = True
                                                Dialogs.Click(page.btnPay)
                                                page.DialogResult = DialogResult.Cancel
@@ -358,6 +387,8 @@ Public Class CallerIdPlanTests
             Using driver As Timer = fnDriver(seen, fills)
                 Dialogs.Click(main.UcMainTopNew1.lblMyPage)
             End Using
+            Assert.Contains("잔액 충전|" & strPayer, listed)
+            Assert.DoesNotContain(strPayer & "취소", String.Join(",", listed))
             Assert.Equal(pay("PayKey").ToString() & "|" & strPayer & "|30,000원 (VAT포함)", shown.Single())
             Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
         Finally
@@ -405,6 +436,20 @@ Public Class CallerIdPlanTests
                                               End Sub},
                 {GetType(frmSmsPayStep3), Sub(f) Dialogs.Click(DirectCast(f, frmSmsPayStep3).btnOk)},
                 {GetType(RiverControl.frmMessageBox), Sub(f) f.DialogResult = If(f.Controls.OfType(Of Label)().Any(Function(l) l.Text.Contains("단말기 구매를 진행")), DialogResult.Yes, DialogResult.OK)}}
+            ' A shop already on the same card network is stopped before the details.
+            Dim fillVan As Action(Of Form) = fills(GetType(frmKsNetVanCheck))
+            fills(GetType(frmKsNetVanCheck)) = Sub(f)
+                                                   DirectCast(f, frmKsNetVanCheck).rdoVanDiv2.Checked = True
+                                                   Dialogs.Click(DirectCast(f, frmKsNetVanCheck).btnOk)
+                                               End Sub
+            Using driver As Timer = fnDriver(seen, fills)
+                Dialogs.Click(frm.btnKsNetReg)
+            End Using
+            Assert.Contains(seen, Function(s) s.Contains("기존 KSNET 가맹점은"))
+            Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmKsNetRegister"))
+
+            seen.Clear()
+            fills(GetType(frmKsNetVanCheck)) = fillVan
             Using driver As Timer = fnDriver(seen, fills)
                 Dialogs.Click(frm.btnKsNetReg)
             End Using
@@ -422,17 +467,9 @@ Public Class CallerIdPlanTests
             Assert.Contains(seen, Function(s) s.StartsWith("frmSmsPayResult"))
             Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
 
-            ' A shop already on the same card network is stopped before the details.
-            seen.Clear()
-            fills(GetType(frmKsNetVanCheck)) = Sub(f)
-                                                   DirectCast(f, frmKsNetVanCheck).rdoVanDiv2.Checked = True
-                                                   Dialogs.Click(DirectCast(f, frmKsNetVanCheck).btnOk)
-                                               End Sub
-            Using driver As Timer = fnDriver(seen, fills)
-                Dialogs.Click(frm.btnKsNetReg)
-            End Using
-            Assert.Contains(seen, Function(s) s.Contains("기존 KSNET 가맹점은"))
-            Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmKsNetRegister"))
+            ' The request awaits the service's review: the settings say so and offer no second sign-up.
+            Assert.Equal("심사 중", frm.txtKsCatStatus.Text)
+            Assert.False(frm.btnKsNetReg.Enabled)
         Finally
             frm.Dispose()
         End Try
@@ -701,40 +738,66 @@ Public Class CallerIdPlanTests
         End Try
     End Sub
 
+    ' Issue 38: the plan change lists the service's plans and the member limit its tiers; each
+    ' refuses OK with none chosen, then goes the paid way and ends unpaid, the plan and the period
+    ' as they were.
     <Fact>
-    Public Sub PlanUpgradeAndMemberLimitMenusRefuseWhatCannotBeBought()
+    Public Sub PlanChangeAndMemberLimitEndUnpaidWithThePlanAndPeriodUnchanged()
         Session.SignIn()
         Dim main As New frmMainMdi5()
         Using New Dialogs()
             main.Show()
             Dialogs.Pump(1500)
         End Using
+        Dim strBefore As String = fnUseInfo()
         Try
-            ' The plan change: the window opens on the plans and refuses OK with none chosen.
+            ' The plan change: the current plan, the list, OK refused with none chosen, then the
+            ' second plan.
             Dim seen As New List(Of String)
-            Dim modes As New List(Of Boolean)
+            Dim shown As New List(Of String)
             Dim fills As New Dictionary(Of Type, Action(Of Form)) From {
                 {GetType(frmUserUsePlanUpgrade), Sub(f)
                                                      Dim up = DirectCast(f, frmUserUsePlanUpgrade)
-                                                     modes.Add(up.rsUpgradeDiv.Checked)
+                                                     shown.Add(String.Join("|", up.rsUpgradeDiv.Checked, up.txtPriceName.Text, up.txtMonthPrice.Text,
+                                                                           String.Join(",", up.lvPricceTable.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & " " & i.SubItems(1).Text)),
+                                                                           String.Join(",", up.cboPremiumPrice.Items.Cast(Of Object)())))
                                                      Dialogs.Click(up.btnOk)
                                                      Dialogs.Pump(300)
-                                                     up.DialogResult = DialogResult.Cancel
+                                                     up.cboPremiumPrice.SelectedIndex = 2
+                                                     shown.Add(up.txtMonthPriceAfter.Text & "|" & (up.txtPaymentMoney.GetMoneyValueInt > 0))
+                                                     Dialogs.Click(up.btnOk)
                                                  End Sub}}
+            sbPayerByCard(fills)
             Using driver As Timer = fnDriver(seen, fills)
                 main.mnuUsePlanUpgrade.PerformClick()
             End Using
+            Assert.Equal({"True|플랜 1|11,000원|플랜 1 11,000,플랜 2 33,000,플랜 3 55,000|플랜 선택,플랜 1,플랜 2,플랜 3", "33,000|True"}, shown)
             Assert.Contains(seen, Function(s) s.Contains("변경할 플랜을 선택하여 주세요."))
+            Assert.Contains(seen, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
+            Assert.Equal("pricetable", fnPays().Last()("PayDiv").ToString())
 
-            ' The member limit: the same window on the limits, and a free plan can't add one.
+            ' The member limit: the same window on the tiers, the first above the plan's limit.
             Dim seenLimit As New List(Of String)
+            shown.Clear()
+            fills(GetType(frmUserUsePlanUpgrade)) = Sub(f)
+                                                        Dim up = DirectCast(f, frmUserUsePlanUpgrade)
+                                                        shown.Add(String.Join("|", up.rsUpgradeDiv.Checked, up.lvMemberLimit.Items(0).SubItems(1).Text, up.lvMemberLimit.Items(0).SubItems(7).Text,
+                                                                              up.cboPriceMemberLimit.Items.Count, up.cboPriceMemberLimit.Items(1).ToString()))
+                                                        Dialogs.Click(up.btnOk)
+                                                        Dialogs.Pump(300)
+                                                        up.cboPriceMemberLimit.SelectedIndex = 1
+                                                        shown.Add(up.txtMonthPriceAfter.Text & "|" & (up.txtPaymentMoney.GetMoneyValueInt > 0))
+                                                        Dialogs.Click(up.btnOk)
+                                                    End Sub
             Using driver As Timer = fnDriver(seenLimit, fills)
                 main.mnuUseMemberLimit.PerformClick()
             End Using
-            Assert.Contains(seenLimit, Function(s) s.Contains("무료 요금제는 회원 제한을 추가할 수 없습니다."))
-            Assert.Equal({True, False}, modes)
-            ' Neither went on to the payer's details.
-            Assert.DoesNotContain(seen.Concat(seenLimit), Function(s) s.StartsWith("frmSmsPayStep2"))
+            Assert.Equal({"False|5,000|100,000|8|단계 1(5,000명)", "16,500|True"}, shown)
+            Assert.Contains(seenLimit, Function(s) s.Contains("변경할 플랜을 선택하여 주세요."))
+            Assert.DoesNotContain(seenLimit, Function(s) s.Contains("무료 요금제는"))
+            Assert.Contains(seenLimit, Function(s) s.Contains("결제 처리가 되지 않았습니다."))
+            Assert.Equal("limitmember", fnPays().Last()("PayDiv").ToString())
+            Assert.Equal(strBefore, fnUseInfo())
         Finally
             main.Dispose()
         End Try
