@@ -850,6 +850,43 @@ Public Class CallerIdPlanTests
         End Try
     End Sub
 
+    ' Issue 37: the message screen's call list narrows by its dates and its keyword: of a number's
+    ' call today, its call of months ago (stored by the test's own call) and another number's call
+    ' today, the number typed finds today's alone.
+    <Fact>
+    Public Sub CallListNarrowsByDateAndKeyword()
+        Session.SignIn()
+        Dim strPhone As String = fnMobile()
+        Dim strOther As String = fnMobile()
+        FUNC_CID.fnPhoneInsert(strPhone, "0212345678", True)
+        FUNC_CID.fnPhoneInsert(strOther, "0212345678", True)
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_CALL_INSERT",
+                                   New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlParameter("@PhoneNumber", strPhone),
+                                   New SqlParameter("@RegDate", Now.AddDays(-100)))
+        Dim host As New Form With {.Width = 1400, .Height = 900}
+        Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+        Try
+            Using New Dialogs()
+                host.Controls.Add(sms)
+                host.Show()
+                Dialogs.Pump(500)
+                sms.TabControl1.SelectedTab = sms.tabCallList
+                sms.txtCallKeyword.Text = strPhone
+                ' A search asked for while the list still loads is dropped by the list: asked again until shown.
+                Dim fnRows = Function() sms.lvSmsCallList.Items.Cast(Of ListViewItem)().Select(Function(i) RiverControl.RcCode.fnCtype(i.Tag).fnCodeRow("PhoneNumber").ToString()).ToList()
+                Dim sw As Stopwatch = Stopwatch.StartNew()
+                Do
+                    Dialogs.Pump(200)
+                    If Not sms.BackgroundWorker1.IsBusy AndAlso Not fnRows().Contains(strPhone) Then Dialogs.Click(sms.btnCallRefresh)
+                Loop Until (fnRows().Contains(strPhone) AndAlso Not sms.BackgroundWorker1.IsBusy) OrElse sw.ElapsedMilliseconds > 10000
+                Assert.Equal({strPhone}, fnRows())
+            End Using
+        Finally
+            host.Dispose()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub NonMemberMenuItems()
         Session.SignIn()
