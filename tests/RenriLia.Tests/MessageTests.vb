@@ -140,10 +140,10 @@ Public Class MessageTests
         Dialogs.Pump(200)
     End Sub
 
-    ' A sender number registered as a user registers one: the message settings' landline button,
-    ' its add window filled in, its papers window left for later (the settings then list it and
-    ' reload the numbers the screens offer). The plan's sender limit lets it in.
-    Private Sub RegisterSender(answers As Answers, strSender As String)
+    ' A sender number registered as a user registers one, from the message settings: their landline
+    ' button, its add window filled in, its papers window left for later (the settings then list it
+    ' and reload the numbers the screens offer). The plan's sender limit lets it in.
+    Private Sub RegisterSender(answers As Answers, strSender As String, frmConfig As frmConfigMessage)
         ' Its OK is pressed once the answering tick is done, so that the message it shows is answered.
         answers.When(Of frmConfigSenderNumAdd)(Sub(f)
                                                    f.txtSenderName.Text = strTag
@@ -151,19 +151,16 @@ Public Class MessageTests
                                                    f.BeginInvoke(Sub() Dialogs.Click(f.btnOk))
                                                End Sub)
         answers.When(Of frmConfigSenderNumDocAdd)(Sub(f) f.DialogResult = DialogResult.Cancel)
-        Dim frmConfig As New frmConfigMessage("D")
-        frmConfig.Show()
-        Dialogs.Pump(500)
         Dialogs.Click(frmConfig.btnSenderNumAdd)
         Dialogs.Pump(300)
         Assert.DoesNotContain(answers.Seen, Function(s) s.Contains("발신번호는 최대"))
         Assert.Contains(frmConfig.lvSenderNum.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag)
-        frmConfig.Dispose()
     End Sub
 
-    ' The message screen as the main window shows it, on its send tab, with a sender number registered.
+    ' The message screen as the main window shows it, on its send tab, with a sender number
+    ' registered from the screen's own sender button (the message settings), which readies the
+    ' message box and the send button.
     Private Function OpenMessages(answers As Answers, strSender As String) As ucSms
-        RegisterSender(answers, strSender)
         Dim host As New Form With {.Width = 1400, .Height = 900}
         Dim sms As New ucSms With {.Dock = DockStyle.Fill}
         host.Controls.Add(sms)
@@ -172,6 +169,13 @@ Public Class MessageTests
         WaitList(sms)
         sms.TabControl1.SelectedTab = sms.tabSmsSend
         WaitList(sms)
+        answers.When(Of frmConfigMessage)(Sub(f) f.BeginInvoke(Sub()
+                                                                   RegisterSender(answers, strSender, f)
+                                                                   f.Close()
+                                                               End Sub))
+        Dialogs.Click(sms.btnSenderList)
+        Dialogs.Pump(300)
+        Assert.True(sms.btnSmsSend.Enabled, "the send button stays disabled")
         Return sms
     End Function
 
@@ -263,10 +267,12 @@ Public Class MessageTests
                                    New SqlClient.SqlParameter("@UseTF", True),
                                    New SqlClient.SqlParameter("@SmsMessage", "다른 매장"))
         Using answers As New Answers()
-            RegisterSender(answers, "0412345678")
-            Dim frm As New frmConfigMessage("G")
+            Dim frm As New frmConfigMessage("D")
             frm.Show()
             Dialogs.Pump(500)
+            RegisterSender(answers, "0412345678", frm)
+            frm.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) CStr(i.Tag) = "G").Selected = True
+            Dialogs.Pump(300)
             Dim fnRows = Function() frm.lvAutoSms.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.SubItems(3).Text).ToArray()
             Assert.Equal({"분류", "분류 1", "분류 2"}, frm.cboSmsMsgGroup.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray())
             Assert.Equal(6, frm.lvAutoSms.Items.Count)
