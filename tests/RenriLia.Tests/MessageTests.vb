@@ -4,7 +4,8 @@
 ' 127.0.0.1, named in the program's mail settings. Issue 10: a Kakao notification-talk template
 ' asked for from the message settings (its checks; the gateway, which can't be had, refuses it and
 ' nothing is stored); a link button set on the message box and sent with a friend talk. Issue 28:
-' the automatic message kinds listed by group, one changed and kept for this account alone.
+' the automatic message kinds listed by group, one changed and kept for this account alone; the
+' notification talks' kinds by group.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -306,6 +307,13 @@ Public Class MessageTests
             frm.lvAutoSms.Items(0).Selected = True
             Dialogs.Click(frm.btnAutoSmsModify)
             Assert.Equal("True|" & strText, strKept)
+
+            ' The notification talks' kinds (data/VITAMIN_AUTOTALK) by group the same way.
+            frm.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) CStr(i.Tag) = "H").Selected = True
+            Dialogs.Pump(300)
+            frm.cboTalkMsgGroup.SelectedIndex = 2
+            Dialogs.Pump(200)
+            Assert.Equal({"카카오톡 알림 3|미사용", "카카오톡 알림 4|미사용"}, frm.lvTalk.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.SubItems(2).Text).ToArray())
             frm.Dispose()
         End Using
     End Sub
