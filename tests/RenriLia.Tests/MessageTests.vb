@@ -253,6 +253,23 @@ Public Class MessageTests
             rows.Single(Function(i) i.SubItems(1).Text = strTag & " 나").Selected = True
             Dialogs.Click(sms.btnSmsDetail)
             Assert.Equal(strTag & " 나|" & strTag & " 내일 휴무입니다", strDetail)
+
+            ' The message statistics of this month count the two by day and kind, not an SMS of a
+            ' month ago (stored by the test's own call, as the send stores one).
+            DBCONN.fnGetExecProcScalar(0, "CS_SMS_SEND",
+                                       New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@Phone", "01066601001"),
+                                       New SqlClient.SqlParameter("@Message", "지난달"),
+                                       New SqlClient.SqlParameter("@SendDiv", "S"),
+                                       New SqlClient.SqlParameter("@SendDate", Now.AddMonths(-1)))
+            sms.TabControl1.SelectedTab = sms.tabMsgStatus
+            Dim stats As List(Of String)
+            swList.Restart()
+            Do
+                WaitList(sms)
+                stats = sms.lvSmsMsgStatus.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.SubItems(1).Text & "|" & i.SubItems(7).Text).ToList()
+            Loop While stats.Count = 0 AndAlso swList.ElapsedMilliseconds < 15000
+            Assert.Equal({Now.Day & "일|2|2"}, stats)
             sms.ParentForm.Dispose()
         End Using
     End Sub
