@@ -852,7 +852,7 @@ Public Class CallerIdPlanTests
 
     ' Issue 37: the message screen's call list narrows by its dates and its keyword: of a number's
     ' call today, its call of months ago (stored by the test's own call) and another number's call
-    ' today, the number typed finds today's alone.
+    ' today, the number typed finds today's alone; the call statistics count today's two by day.
     <Fact>
     Public Sub CallListNarrowsByDateAndKeyword()
         Session.SignIn()
@@ -881,6 +881,18 @@ Public Class CallerIdPlanTests
                     If Not sms.BackgroundWorker1.IsBusy AndAlso Not fnRows().Contains(strPhone) Then Dialogs.Click(sms.btnCallRefresh)
                 Loop Until (fnRows().Contains(strPhone) AndAlso Not sms.BackgroundWorker1.IsBusy) OrElse sw.ElapsedMilliseconds > 10000
                 Assert.Equal({strPhone}, fnRows())
+
+                ' The call statistics of the period shown count today's two received calls, not
+                ' the one of months ago.
+                sms.TabControl1.SelectedTab = sms.tabCallStatus
+                Dim stats As New List(Of String)
+                sw.Restart()
+                Do
+                    Dialogs.Pump(200)
+                    If Not sms.BackgroundWorker1.IsBusy Then stats = sms.lvSmsCallStatus.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.Text, i.SubItems(1).Text, i.SubItems(2).Text, i.SubItems(4).Text)).ToList()
+                    If Not sms.BackgroundWorker1.IsBusy AndAlso stats.Count = 0 Then Dialogs.Click(sms.btnCallStatusRefresh)
+                Loop Until stats.Count > 0 OrElse sw.ElapsedMilliseconds > 10000
+                Assert.Equal({Now.Day & "일|2|0|2"}, stats)
             End Using
         Finally
             host.Dispose()
