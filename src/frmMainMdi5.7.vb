@@ -215,8 +215,8 @@ Partial Public Class frmMainMdi5
     Public Sub sbNotifyTermination()
         Try
             ' This must use the same connection string the listener was started with, or that
-            ' listener is not stopped.
-            SqlClient.SqlDependency.Stop(DBCONN.ConnectionStringNotify)
+            ' listener is not stopped. Where the service names no SQL Server, none was started.
+            If DBCONN.ConnectionStringNotify.Length > 0 Then SqlClient.SqlDependency.Stop(DBCONN.ConnectionStringNotify)
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
