@@ -67,7 +67,8 @@ Public Module Verbs
                 Dim row As DataRow
                 If rows.Count > 0 Then
                     row = rows(0)
-                    For Each kv In params
+                    ' A later column Name=once is written only when the row is made (opening points).
+                    For Each kv In params.Where(Function(p) Not spec.Columns.Skip(1).Any(Function(c) c.Source = "once" AndAlso c.Name.Equals(p.Key, StringComparison.OrdinalIgnoreCase)))
                         Store.Put(row, kv.Key, kv.Value)
                     Next
                 Else
@@ -100,9 +101,34 @@ Public Module Verbs
                 Return Answer(KeyColumns(spec), New List(Of DataRow) From {row}, Nothing)
             Case "update", "save"
                 rows = Matching(dt, spec.Filters, params, True)
+                ' Later columns Col=Param?Flag: only these are written, each where the parameter Flag
+                ' is true; Col may be TABLE.Col[Key], the joined row (made where there is none).
+                Dim flagged As List(Of ColumnSpec) = spec.Columns.Skip(1).Where(Function(c) c.Source.Contains("?")).ToList()
                 For Each row As DataRow In rows
+                    For Each col As ColumnSpec In flagged
+                        Dim strParam As String = col.Source.Split("?"c)(0), strFlag As String = col.Source.Split("?"c)(1)
+                        If Not params.ContainsKey(strFlag) OrElse ToNumber(params(strFlag)) = 0 OrElse Not params.ContainsKey(strParam) Then Continue For
+                        Dim join As Match = Regex.Match(col.Name, "^(\w+)\.(\w+)\[(\w+)\]$")
+                        If Not join.Success Then
+                            Store.Put(row, col.Name, params(strParam))
+                            Continue For
+                        End If
+                        Dim dtThere As DataTable = Store.GetTable(join.Groups(1).Value)
+                        Dim strHere As String = Canon(Value(row, join.Groups(3).Value))
+                        Dim there As List(Of DataRow) = dtThere.Rows.Cast(Of DataRow)().Where(Function(r) Canon(Value(r, join.Groups(3).Value)) = strHere).ToList()
+                        If there.Count = 0 Then
+                            Dim rowNew As DataRow = dtThere.NewRow()
+                            Store.Put(rowNew, "_Time", Now.ToString("s", CultureInfo.InvariantCulture))
+                            Store.Put(rowNew, "UserKey", Value(row, "UserKey"))
+                            Store.Put(rowNew, join.Groups(3).Value, Value(row, join.Groups(3).Value))
+                            dtThere.Rows.Add(rowNew)
+                            there.Add(rowNew)
+                        End If
+                        there.ForEach(Sub(r) Store.Put(r, join.Groups(2).Value, params(strParam)))
+                        Store.Save(dtThere)
+                    Next
                     For Each kv In params
-                        If Not spec.Filters.Any(Function(f) f.Split("="c).Last().Trim().Equals(kv.Key, StringComparison.OrdinalIgnoreCase)) Then Store.Put(row, kv.Key, kv.Value)
+                        If flagged.Count = 0 AndAlso Not spec.Filters.Any(Function(f) f.Split("="c).Last().Trim().Equals(kv.Key, StringComparison.OrdinalIgnoreCase)) Then Store.Put(row, kv.Key, kv.Value)
                     Next
                     ' A later column Name=#value is written as that value (a status the procedure sets).
                     For Each col As ColumnSpec In spec.Columns.Skip(1).Where(Function(c) c.Source.StartsWith("#"))
