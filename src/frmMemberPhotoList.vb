@@ -270,7 +270,11 @@ Public Class frmMemberPhotoList
                     grp_resizer.Dispose()
                     img_ori.Dispose()
 
-                    img_resizer.Save(localLoc, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    ' Written through a stream: Mono's image saver takes the path's backslashes as
+                    ' part of the name, where the upload that reads it back maps them to folders.
+                    Using fs As New FileStream(localLoc, FileMode.Create)
+                        img_resizer.Save(fs, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    End Using
                     img_resizer.Dispose()
 
                     ' The source stream stays open until after the copy and save, because an image
@@ -488,7 +492,9 @@ Public Class frmMemberPhotoList
             ' The image object is the full downloaded picture, not the stretched on-screen box, so
             ' it is saved at its original pixel size. The temp file name differs from the
             ' MemberTemp_ file used for uploads.
-            picMemberPhoto.Image.Save(localLoc, System.Drawing.Imaging.ImageFormat.Jpeg)
+            Using fs As New FileStream(localLoc, FileMode.Create)
+                picMemberPhoto.Image.Save(fs, System.Drawing.Imaging.ImageFormat.Jpeg)
+            End Using
 
             Using client = New FtpClient(VARS_FTP.FtpHostname, VARS_FTP.FtpPort, VARS_FTP.FtpUsername, VARS_FTP.FtpPassword)
 

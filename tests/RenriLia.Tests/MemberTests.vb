@@ -272,4 +272,57 @@ Public Class MemberTests
             host.Dispose()
         End Using
     End Sub
+    ' Issue 31: a new photo through the photo window's own button and its file picker: resized,
+    ' uploaded over FTP as the member's picture and as the photo's own copy, and listed.
+    <Fact>
+    Public Sub NewPhotoUploadsAndIsListed()
+        Session.SignIn()
+        Dim strTag As String = "MP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intKey As Integer
+        Using New Dialogs()
+            intKey = fnAdd(strTag, "01055506006")
+        End Using
+        Dim strFolder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "renrilia-photo-" & Guid.NewGuid().ToString("N"))).FullName
+        Using bmp As New Drawing.Bitmap(1200, 800)
+            bmp.Save(IO.Path.Combine(strFolder, "사진.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        ' The program's folder and its Temp folder, as Main makes them (the window names its temp
+        ' file with backslashes, which MONO_IOMAP=all maps to folders, as start.sh runs it).
+        Dim strOldPath As String = VARS.VARS_PATH
+        VARS.VARS_PATH = IO.Path.Combine(strFolder, "RenriLia")
+        IO.Directory.CreateDirectory(IO.Path.Combine(VARS.VARS_PATH, "Temp"))
+        Using ftp As New OnlineCommunityTests.LocalFtp(), ans As New ReserveTests.Answers()
+            Dim frm As New frmMemberPhotoList(intKey)
+            ans.Fill(GetType(CommonDialog).GetNestedType("DialogForm", flags)) =
+                Sub(f)
+                    ' The folder typed in the picker's name box and opened, then the file's name.
+                    Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(frm.OpenFileDialog1), ComboBox)
+                    Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(frm.OpenFileDialog1), Button)
+                    cboName.Text = strFolder
+                    Dialogs.Click(btnOpen)
+                    Dim sw As Stopwatch = Stopwatch.StartNew()
+                    Do
+                        Dialogs.Pump(200)
+                        cboName.Text = "사진.jpg"
+                        Dialogs.Click(btnOpen)
+                    Loop Until f.DialogResult = DialogResult.OK OrElse sw.ElapsedMilliseconds > 10000
+                End Sub
+            frm.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnPhotoAdd)
+            Dialogs.Pump(500)
+            Assert.Contains(ans.Seen, Function(s) s.Contains("이미지 업로드가 완료되었습니다"))
+            Dim strDir As String = IO.Path.Combine(ftp.Root, "ftp", "member", CStr(VARS.VARS_LOGIN_USER_KEY))
+            Using img As Drawing.Image = Drawing.Image.FromFile(IO.Path.Combine(strDir, "m_" & intKey & ".jpg"))
+                Assert.Equal(New Drawing.Size(900, 600), img.Size)
+            End Using
+            Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(strDir, "History"), "p_*.jpg"))
+            Assert.Equal(1, frm.pnlPhotoList.Controls.Count)
+            Assert.Equal("1건의 사진이 등록됨", frm.txtPhotoCount.Text)
+            frm.Dispose()
+        End Using
+        VARS.VARS_PATH = strOldPath
+        IO.Directory.Delete(strFolder, True)
+    End Sub
 End Class
