@@ -43,10 +43,12 @@ Namespace RiverControl
             Return objCode.ToString
         End Function
 
-        ''' <summary>The selected item's text; without a selection, the text typed in the box.</summary>
+        ''' <summary>The selected item's text, "" for the header a combo starts with ("... 선택": the
+        ''' callers store it as a name or join it into a title only when not empty); without a
+        ''' selection, the text typed in the box.</summary>
         Public Function fnGetSelectedText() As String
             If SelectedItem Is Nothing Then Return Text
-            Return GetItemText(SelectedItem)
+            Return RcCode.fnGetComboTextValue(Me)
         End Function
 
         Public Function fnGetSelectedRcCode() As RcCode
