@@ -13,6 +13,15 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        ' Mono's settings provider writes a setting never read since loading as empty, so each is
+        ' read once before saving and keeps its default (the member view's "A", the home's "A", ...).
+        Public Overrides Sub Save()
+            For Each prop As Global.System.Configuration.SettingsProperty In Properties
+                Dim objValue As Object = Me(prop.Name)
+            Next
+            MyBase.Save()
+        End Sub
         
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
