@@ -325,4 +325,121 @@ Public Class MemberTests
         VARS.VARS_PATH = strOldPath
         IO.Directory.Delete(strFolder, True)
     End Sub
+    ' Points through the point window, as a user adds them.
+    Private Shared Sub sbAddPoints(intKey As Integer, strPoints As String)
+        Dim point As New frmMemberPointAdd(intKey, 0)
+        point.Show()
+        Dialogs.Pump(300)
+        point.txtRegPoint.SetMoneyValue = strPoints
+        Dialogs.Click(point.btnOk)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(100)
+        Loop While point.DialogResult <> DialogResult.OK AndAlso sw.ElapsedMilliseconds < 10000
+        point.Dispose()
+    End Sub
+
+    ' Issue 31: an edit of a member with point history keeps the balance (the window shows it
+    ' read-only and sends it back with the rest).
+    <Fact>
+    Public Sub EditOfAMemberWithPointsKeepsTheBalance()
+        Session.SignIn()
+        Dim strTag As String = "ME" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd(strTag, "01055507007")
+            sbAddPoints(intKey, "1500")
+            For i As Integer = 1 To 2
+                Dim frm As New frmMemberAddNew(intKey, "")
+                frm.Show()
+                Dialogs.Pump(1000)
+                Assert.Equal(1500, CInt(frm.txtMemberPoint.GetMoneyValue))
+                frm.txtNickName.Text = strTag & " 별명" & i
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(200)
+                frm.Dispose()
+            Next
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            Dialogs.Pump(500)
+            Assert.Equal("1,500", fnCell(list.lvMemberListAll, fnFind(list, strTag).Single(), "포인트"))
+            host.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 31: a bulk edit of two members with the company name and 기타1 ticked changes those
+    ' (the company name where the company tab reads it) and keeps the rest: gender, group, 기타2,
+    ' points. The edit tab shows the group and the points with their history.
+    <Fact>
+    Public Sub BulkEditChangesOnlyTheTickedFields()
+        Session.SignIn()
+        Dim strTag As String = "MB" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New ReserveTests.Answers()
+            Dim group As New frmConfigGroupAdd()
+            group.Show()
+            Dialogs.Pump(200)
+            group.txtGroupName.Text = strTag & " 그룹"
+            Dialogs.Click(group.btnOk)
+            Dialogs.Pump(200)
+            group.Dispose()
+            ' The combos' lists, as sign-in (or the settings' group list) loads them again.
+            VARS_COMBO.fnInitDataSet()
+            Dim keys As New List(Of Integer)
+            For i As Integer = 1 To 2
+                Dim frm As New frmMemberAddNew()
+                frm.Show()
+                Dialogs.Pump(300)
+                frm.txtMemberName.Text = strTag & " " & i
+                frm.txtMobile1.Text = "0105550800" & i
+                ReserveTests.SelectText(frm.cboMemberGroup, strTag & " 그룹")
+                Assert.Equal(strTag & " 그룹", frm.cboMemberGroup.Text)
+                frm.rsGender.fnSetValue = 1
+                frm.txtEtcInfo2.Text = strTag & " 기타2"
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(200)
+                keys.Add(frm.fnGetMemberKey())
+                frm.Dispose()
+            Next
+            sbAddPoints(keys(0), "1200")
+
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            Dialogs.Pump(500)
+            list.txtMemberSearchModify.Text = strTag
+            Dim rows As List(Of ListViewItem) = fnTab(list, list.tabMemberListModify, list.lvMemberListModify)
+            Assert.Equal(2, rows.Count)
+            Assert.All(rows, Sub(r) Assert.Equal(strTag & " 그룹", r.SubItems(list.chMemberGroupModify.Index).Text))
+            ans.Fill(GetType(frmMemberModifyAll)) = Sub(f)
+                                                        Dim dlg = DirectCast(f, frmMemberModifyAll)
+                                                        dlg.chkCompanyTitleTF.Checked = True
+                                                        dlg.txtCompanyTitle.Text = "Acme Corp"
+                                                        dlg.chkEtcInfo1TF.Checked = True
+                                                        dlg.txtEtcInfo1.Text = strTag & " 기타1"
+                                                        Dialogs.Click(dlg.btnOk)
+                                                    End Sub
+            rows.ForEach(Sub(r) r.Checked = True)
+            Dialogs.Click(list.btnModifyMemberModifyAll)
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While (list.BackgroundWorker2.IsBusy OrElse list.pnlProgress.Visible) AndAlso sw.ElapsedMilliseconds < 10000
+            rows = fnTab(list, list.tabMemberListModify, list.lvMemberListModify)
+            Dim lv As ListView = list.lvMemberListModify
+            For Each r As ListViewItem In rows
+                Assert.Equal(strTag & " 그룹", r.SubItems(list.chMemberGroupModify.Index).Text)
+                Assert.Equal("남", r.SubItems(list.chGenderModify.Index).Text)
+                Assert.Equal(strTag & " 기타1", r.SubItems(list.chEtc1Modify.Index).Text)
+                Assert.Equal(strTag & " 기타2", r.SubItems(list.chEtc2Modify.Index).Text)
+            Next
+            Assert.Equal({"0", "1,200"}, rows.Select(Function(r) r.SubItems(list.chMemberPointModify.Index).Text).OrderBy(Function(t) t.Length).ToArray())
+            list.txtSearchKeywordCompany.Text = strTag
+            Dim company As List(Of ListViewItem) = fnTab(list, list.tabCompanyList, list.lvMemberListCompany)
+            Assert.Equal(2, company.Count)
+            Assert.All(company, Sub(c) Assert.Contains(c.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(x) x.Text = "Acme Corp"))
+            host.Dispose()
+        End Using
+    End Sub
 End Class
