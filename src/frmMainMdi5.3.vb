@@ -281,6 +281,7 @@ Partial Public Class frmMainMdi5
                         Case "ucCounselList" : If Not counsel Is Nothing Then counsel.fnCallRefresh()
                         Case "ucAttendList" : If Not attend Is Nothing Then attend.fnCallRefresh()
                         Case "ucPaymentList" : If Not payment Is Nothing Then payment.fnCallRefresh()
+                        Case "ucMemberList" : If Not memberList Is Nothing Then memberList.fnCallRefresh()
                     End Select
 
                     For Each ctl As Control In pnlMainContainer.Controls
