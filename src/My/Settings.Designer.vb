@@ -14,11 +14,11 @@ Namespace My
             End Get
         End Property
 
-        ' Mono's settings provider writes a setting never read since loading as empty, so each is
-        ' read once before saving and keeps its default (the member view's "A", the home's "A", ...).
+        ' Mono's settings provider writes a setting that wasn't set since loading as empty, so each
+        ' is set to its own value before saving and keeps its default (the member view's "A", ...).
         Public Overrides Sub Save()
             For Each prop As Global.System.Configuration.SettingsProperty In Properties
-                Dim objValue As Object = Me(prop.Name)
+                Me(prop.Name) = Me(prop.Name)
             Next
             MyBase.Save()
         End Sub
