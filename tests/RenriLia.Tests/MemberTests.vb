@@ -442,4 +442,34 @@ Public Class MemberTests
             host.Dispose()
         End Using
     End Sub
+    ' Issue 37: the member list's memo tab lists the memos of its dates (this month at first), by
+    ' the date the memo window gives them; a memo dated last month is left out.
+    <Fact>
+    Public Sub MemoTabListsTheMemosOfItsDates()
+        Session.SignIn()
+        Dim strTag As String = "MM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd(strTag, "01055509009")
+            For Each dtm As Date In {Today, Today.AddMonths(-1)}
+                Dim memo As New frmMemberMemoAdd(intKey)
+                memo.Show()
+                Dialogs.Pump(300)
+                memo.txtMemberMemo.Text = strTag & " " & dtm.ToString("yyyy-MM-dd")
+                memo.dtpMemoDate.Value = dtm
+                Dialogs.Click(memo.btnOk)
+                Dialogs.Pump(200)
+                memo.Dispose()
+            Next
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            Dialogs.Pump(500)
+            list.txtMemoKeyword.Text = strTag
+            Dim rows As List(Of ListViewItem) = fnTab(list, list.tabMemberMemo, list.lvMemberListMemo)
+            Dim row As ListViewItem = rows.Single()
+            Assert.Contains(row.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = strTag & " " & Today.ToString("yyyy-MM-dd"))
+            host.Dispose()
+        End Using
+    End Sub
 End Class
