@@ -472,4 +472,28 @@ Public Class MemberTests
             host.Dispose()
         End Using
     End Sub
+    ' Issue 31: after sign-in has saved the settings (as start and sign-in do), the member popup
+    ' still lays its detail tabs under the member's details (the default 세로 배치), within the
+    ' window, instead of beside the 1016-px panel.
+    <Fact>
+    Public Sub MemberPopupKeepsItsTabsUnderTheDetailsAfterSettingsAreSaved()
+        Session.SignIn()
+        ' The program's folder with the Xml folder Main makes (the popup keeps its size there).
+        Dim strOldPath As String = VARS.VARS_PATH
+        Dim strFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "renrilia-view-" & Guid.NewGuid().ToString("N"))
+        VARS.VARS_PATH = IO.Path.Combine(strFolder, "RenriLia")
+        IO.Directory.CreateDirectory(IO.Path.Combine(VARS.VARS_PATH, "Xml"))
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd("MV" & Guid.NewGuid().ToString("N").Substring(0, 6), "01055510010")
+            Dim frm As New frmMemberInfo(intKey)
+            frm.Show()
+            Dialogs.Pump(1000)
+            Dim detail As ucMemberInfoDetail = frm.UcMemberInfoDetail1
+            Assert.Equal(DockStyle.Top, detail.pnlBase.Dock)
+            Assert.True(detail.TabControl1.Left < frm.ClientSize.Width)
+            frm.Dispose()
+        End Using
+        VARS.VARS_PATH = strOldPath
+        IO.Directory.Delete(strFolder, True)
+    End Sub
 End Class
