@@ -272,4 +272,228 @@ Public Class MemberTests
             host.Dispose()
         End Using
     End Sub
+    ' Issue 31: a new photo through the photo window's own button and its file picker: resized,
+    ' uploaded over FTP as the member's picture and as the photo's own copy, and listed.
+    <Fact>
+    Public Sub NewPhotoUploadsAndIsListed()
+        Session.SignIn()
+        Dim strTag As String = "MP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intKey As Integer
+        Using New Dialogs()
+            intKey = fnAdd(strTag, "01055506006")
+        End Using
+        Dim strFolder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "renrilia-photo-" & Guid.NewGuid().ToString("N"))).FullName
+        Using bmp As New Drawing.Bitmap(1200, 800)
+            bmp.Save(IO.Path.Combine(strFolder, "사진.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        ' The program's folder and its Temp folder, as Main makes them (the window names its temp
+        ' file with backslashes, which MONO_IOMAP=all maps to folders, as start.sh runs it).
+        Dim strOldPath As String = VARS.VARS_PATH
+        VARS.VARS_PATH = IO.Path.Combine(strFolder, "RenriLia")
+        IO.Directory.CreateDirectory(IO.Path.Combine(VARS.VARS_PATH, "Temp"))
+        Using ftp As New OnlineCommunityTests.LocalFtp(), ans As New ReserveTests.Answers()
+            Dim frm As New frmMemberPhotoList(intKey)
+            ans.Fill(GetType(CommonDialog).GetNestedType("DialogForm", flags)) =
+                Sub(f)
+                    ' The folder typed in the picker's name box and opened, then the file's name.
+                    Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(frm.OpenFileDialog1), ComboBox)
+                    Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(frm.OpenFileDialog1), Button)
+                    cboName.Text = strFolder
+                    Dialogs.Click(btnOpen)
+                    Dim sw As Stopwatch = Stopwatch.StartNew()
+                    Do
+                        Dialogs.Pump(200)
+                        cboName.Text = "사진.jpg"
+                        Dialogs.Click(btnOpen)
+                    Loop Until f.DialogResult = DialogResult.OK OrElse sw.ElapsedMilliseconds > 10000
+                End Sub
+            frm.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnPhotoAdd)
+            Dialogs.Pump(500)
+            Assert.Contains(ans.Seen, Function(s) s.Contains("이미지 업로드가 완료되었습니다"))
+            Dim strDir As String = IO.Path.Combine(ftp.Root, "ftp", "member", CStr(VARS.VARS_LOGIN_USER_KEY))
+            Using img As Drawing.Image = Drawing.Image.FromFile(IO.Path.Combine(strDir, "m_" & intKey & ".jpg"))
+                Assert.Equal(New Drawing.Size(900, 600), img.Size)
+            End Using
+            Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(strDir, "History"), "p_*.jpg"))
+            Assert.Equal(1, frm.pnlPhotoList.Controls.Count)
+            Assert.Equal("1건의 사진이 등록됨", frm.txtPhotoCount.Text)
+            frm.Dispose()
+        End Using
+        VARS.VARS_PATH = strOldPath
+        IO.Directory.Delete(strFolder, True)
+    End Sub
+    ' Points through the point window, as a user adds them.
+    Private Shared Sub sbAddPoints(intKey As Integer, strPoints As String)
+        Dim point As New frmMemberPointAdd(intKey, 0)
+        point.Show()
+        Dialogs.Pump(300)
+        point.txtRegPoint.SetMoneyValue = strPoints
+        Dialogs.Click(point.btnOk)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(100)
+        Loop While point.DialogResult <> DialogResult.OK AndAlso sw.ElapsedMilliseconds < 10000
+        point.Dispose()
+    End Sub
+
+    ' Issue 31: an edit of a member with point history keeps the balance (the window shows it
+    ' read-only and sends it back with the rest).
+    <Fact>
+    Public Sub EditOfAMemberWithPointsKeepsTheBalance()
+        Session.SignIn()
+        Dim strTag As String = "ME" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd(strTag, "01055507007")
+            sbAddPoints(intKey, "1500")
+            For i As Integer = 1 To 2
+                Dim frm As New frmMemberAddNew(intKey, "")
+                frm.Show()
+                Dialogs.Pump(1000)
+                Assert.Equal(1500, CInt(frm.txtMemberPoint.GetMoneyValue))
+                frm.txtNickName.Text = strTag & " 별명" & i
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(200)
+                frm.Dispose()
+            Next
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            Dialogs.Pump(500)
+            Assert.Equal("1,500", fnCell(list.lvMemberListAll, fnFind(list, strTag).Single(), "포인트"))
+            host.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 31: a bulk edit of two members with the company name and 기타1 ticked changes those
+    ' (the company name where the company tab reads it) and keeps the rest: gender, group, 기타2,
+    ' points. The edit tab shows the group and the points with their history.
+    <Fact>
+    Public Sub BulkEditChangesOnlyTheTickedFields()
+        Session.SignIn()
+        Dim strTag As String = "MB" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New ReserveTests.Answers()
+            Dim group As New frmConfigGroupAdd()
+            group.Show()
+            Dialogs.Pump(200)
+            group.txtGroupName.Text = strTag & " 그룹"
+            Dialogs.Click(group.btnOk)
+            Dialogs.Pump(200)
+            group.Dispose()
+            ' The combos' lists, as sign-in (or the settings' group list) loads them again.
+            VARS_COMBO.fnInitDataSet()
+            Dim keys As New List(Of Integer)
+            For i As Integer = 1 To 2
+                Dim frm As New frmMemberAddNew()
+                frm.Show()
+                Dialogs.Pump(300)
+                frm.txtMemberName.Text = strTag & " " & i
+                frm.txtMobile1.Text = "0105550800" & i
+                ReserveTests.SelectText(frm.cboMemberGroup, strTag & " 그룹")
+                Assert.Equal(strTag & " 그룹", frm.cboMemberGroup.Text)
+                frm.rsGender.fnSetValue = 1
+                frm.txtEtcInfo2.Text = strTag & " 기타2"
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(200)
+                keys.Add(frm.fnGetMemberKey())
+                frm.Dispose()
+            Next
+            sbAddPoints(keys(0), "1200")
+
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            Dialogs.Pump(500)
+            list.txtMemberSearchModify.Text = strTag
+            Dim rows As List(Of ListViewItem) = fnTab(list, list.tabMemberListModify, list.lvMemberListModify)
+            Assert.Equal(2, rows.Count)
+            Assert.All(rows, Sub(r) Assert.Equal(strTag & " 그룹", r.SubItems(list.chMemberGroupModify.Index).Text))
+            ans.Fill(GetType(frmMemberModifyAll)) = Sub(f)
+                                                        Dim dlg = DirectCast(f, frmMemberModifyAll)
+                                                        dlg.chkCompanyTitleTF.Checked = True
+                                                        dlg.txtCompanyTitle.Text = "Acme Corp"
+                                                        dlg.chkEtcInfo1TF.Checked = True
+                                                        dlg.txtEtcInfo1.Text = strTag & " 기타1"
+                                                        Dialogs.Click(dlg.btnOk)
+                                                    End Sub
+            rows.ForEach(Sub(r) r.Checked = True)
+            Dialogs.Click(list.btnModifyMemberModifyAll)
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While (list.BackgroundWorker2.IsBusy OrElse list.pnlProgress.Visible) AndAlso sw.ElapsedMilliseconds < 10000
+            rows = fnTab(list, list.tabMemberListModify, list.lvMemberListModify)
+            Dim lv As ListView = list.lvMemberListModify
+            For Each r As ListViewItem In rows
+                Assert.Equal(strTag & " 그룹", r.SubItems(list.chMemberGroupModify.Index).Text)
+                Assert.Equal("남", r.SubItems(list.chGenderModify.Index).Text)
+                Assert.Equal(strTag & " 기타1", r.SubItems(list.chEtc1Modify.Index).Text)
+                Assert.Equal(strTag & " 기타2", r.SubItems(list.chEtc2Modify.Index).Text)
+            Next
+            Assert.Equal({"0", "1,200"}, rows.Select(Function(r) r.SubItems(list.chMemberPointModify.Index).Text).OrderBy(Function(t) t.Length).ToArray())
+            list.txtSearchKeywordCompany.Text = strTag
+            Dim company As List(Of ListViewItem) = fnTab(list, list.tabCompanyList, list.lvMemberListCompany)
+            Assert.Equal(2, company.Count)
+            Assert.All(company, Sub(c) Assert.Contains(c.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(x) x.Text = "Acme Corp"))
+            host.Dispose()
+        End Using
+    End Sub
+    ' Issue 37: the member list's memo tab lists the memos of its dates (this month at first), by
+    ' the date the memo window gives them; a memo dated last month is left out.
+    <Fact>
+    Public Sub MemoTabListsTheMemosOfItsDates()
+        Session.SignIn()
+        Dim strTag As String = "MM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd(strTag, "01055509009")
+            For Each dtm As Date In {Today, Today.AddMonths(-1)}
+                Dim memo As New frmMemberMemoAdd(intKey)
+                memo.Show()
+                Dialogs.Pump(300)
+                memo.txtMemberMemo.Text = strTag & " " & dtm.ToString("yyyy-MM-dd")
+                memo.dtpMemoDate.Value = dtm
+                Dialogs.Click(memo.btnOk)
+                Dialogs.Pump(200)
+                memo.Dispose()
+            Next
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            Dialogs.Pump(500)
+            list.txtMemoKeyword.Text = strTag
+            Dim rows As List(Of ListViewItem) = fnTab(list, list.tabMemberMemo, list.lvMemberListMemo)
+            Dim row As ListViewItem = rows.Single()
+            Assert.Contains(row.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = strTag & " " & Today.ToString("yyyy-MM-dd"))
+            host.Dispose()
+        End Using
+    End Sub
+    ' Issue 31: after sign-in has saved the settings (as start and sign-in do), the member popup
+    ' still lays its detail tabs under the member's details (the default 세로 배치), within the
+    ' window, instead of beside the 1016-px panel.
+    <Fact>
+    Public Sub MemberPopupKeepsItsTabsUnderTheDetailsAfterSettingsAreSaved()
+        Session.SignIn()
+        ' The program's folder with the Xml folder Main makes (the popup keeps its size there).
+        Dim strOldPath As String = VARS.VARS_PATH
+        Dim strFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), "renrilia-view-" & Guid.NewGuid().ToString("N"))
+        VARS.VARS_PATH = IO.Path.Combine(strFolder, "RenriLia")
+        IO.Directory.CreateDirectory(IO.Path.Combine(VARS.VARS_PATH, "Xml"))
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd("MV" & Guid.NewGuid().ToString("N").Substring(0, 6), "01055510010")
+            Dim frm As New frmMemberInfo(intKey)
+            frm.Show()
+            Dialogs.Pump(1000)
+            Dim detail As ucMemberInfoDetail = frm.UcMemberInfoDetail1
+            Assert.Equal(DockStyle.Top, detail.pnlBase.Dock)
+            Assert.True(detail.TabControl1.Left < frm.ClientSize.Width)
+            frm.Dispose()
+        End Using
+        VARS.VARS_PATH = strOldPath
+        IO.Directory.Delete(strFolder, True)
+    End Sub
 End Class
