@@ -12,6 +12,9 @@ Module Main
 		Application.EnableVisualStyles()
 		Application.DoEvents()
 		Control.CheckForIllegalCrossThreadCalls = False
+		' An exception an event leaves unhandled is reported as the program's other errors are, and the
+		' window stays (Mono, given no handler, prints it and ends the window's message loop).
+		AddHandler Application.ThreadException, Sub(sender, e) fnErrorReport("MAIN:ThreadException", e.Exception)
 
 		' DOMAIN URL 처리 부분
 		Try

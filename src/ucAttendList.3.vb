@@ -199,6 +199,8 @@ Partial Public Class ucAttendList
     ''' loaded.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The lists are filled on the UI thread: Mono does not survive controls filled from the worker's own.
+        Invoke(New MethodInvoker(Sub()
         Try
             If Me.TabControl1.SelectedTab.Name = Me.tabDailyAttend.Name Then
                 UpdateList_AttendDay()
@@ -222,6 +224,7 @@ Partial Public Class ucAttendList
             ' and still hides the panel.
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
+                                 End Sub))
     End Sub
     ''' <summary>
     ''' ProgressBar.Value throws when the value is outside Minimum..Maximum, so reported percentages

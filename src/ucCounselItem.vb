@@ -103,7 +103,7 @@ Public Class ucCounselItem
             ' A failed or empty load keeps whatever image was already shown. The double-click
             ' check relies on BackgroundImage staying Nothing until a load succeeds.
             If Bmp IsNot Nothing Then
-                pnlAttachImage.BackgroundImage = Bmp
+                Invoke(New MethodInvoker(Sub() pnlAttachImage.BackgroundImage = Bmp))
             End If
 
         Catch ex As Exception

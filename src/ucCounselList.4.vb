@@ -167,6 +167,8 @@ Partial Public Class ucCounselList
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The lists are filled on the UI thread: Mono does not survive controls filled from the worker's own.
+        Invoke(New MethodInvoker(Sub()
         Try
 
             ' New-request flags are refreshed before every worker load, subject to the five-minute
@@ -197,6 +199,7 @@ Partial Public Class ucCounselList
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
 
+                                 End Sub))
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged

@@ -325,6 +325,8 @@ Partial Public Class ucReserveList
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The lists are filled on the UI thread: Mono does not survive controls filled from the worker's own.
+        Invoke(New MethodInvoker(Sub()
         ' Errors are reported here rather than rethrown, so RunWorkerCompleted never receives them
         ' and only hides the panel.
         Try
@@ -353,6 +355,7 @@ Partial Public Class ucReserveList
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
+                                 End Sub))
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
