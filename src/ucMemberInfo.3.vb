@@ -87,6 +87,8 @@ Partial Public Class ucMemberInfo
     End Sub
 
     Private Sub BackgroundWorkerList_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerList.DoWork
+        ' The list is filled on the UI thread: Mono does not survive controls filled from the worker's own.
+        Invoke(New MethodInvoker(Sub()
 
         Try
             Me.Cursor = Cursors.WaitCursor
@@ -177,6 +179,7 @@ Partial Public Class ucMemberInfo
         Finally
             Me.Cursor = Cursors.Default
         End Try
+                                 End Sub))
     End Sub
 
     ''' <summary>
