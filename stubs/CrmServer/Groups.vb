@@ -4,6 +4,8 @@
 '   count                 the rows of the group
 '   sum(Col), sum(Col)/N  the total of Col over the group (divided by N and rounded, e.g. thousands);
 '                         ...@Source=value: over the group's rows whose Source is that value
+'                         (...@Source!=value: whose Source isn't)
+'   count@Source=value    the group's rows whose Source is (or, with !=, isn't) that value
 '   #value                that value
 '   anything else         a key: a stored or joined column, or a part of a date (day(Col),
 '                         month(Col), year(Col), hour(Col), weekday(Col))
@@ -79,7 +81,7 @@ Public Module Groups
     End Function
 
     Private Function IsKey(strSource As String) As Boolean
-        Return Not (strSource = "count" OrElse strSource.StartsWith("sum(") OrElse strSource.StartsWith("#"))
+        Return Not (strSource = "count" OrElse strSource.StartsWith("count@") OrElse strSource.StartsWith("sum(") OrElse strSource.StartsWith("#"))
     End Function
 
     ' The value of a column's source over a group's rows (a key reads the first row).
@@ -87,10 +89,10 @@ Public Module Groups
         If strSource Is Nothing Then Return ""
         If strSource = "count" Then Return rows.Count.ToString(CultureInfo.InvariantCulture)
         If strSource.StartsWith("#") Then Return strSource.Substring(1)
-        Dim fn As Match = Regex.Match(strSource, "^sum\((\w+)\)(?:/(\d+))?(?:@(.+)=(\w+))?$")
+        Dim fn As Match = Regex.Match(strSource, "^(?:sum\((\w+)\)|count)(?:/(\d+))?(?:@(.+?)(!?)=(\w+))?$")
         If Not fn.Success Then Return Verbs.Value(rows(0), strSource)
-        If fn.Groups(3).Success Then rows = rows.Where(Function(r) Verbs.Value(r, fn.Groups(3).Value) = fn.Groups(4).Value).ToList()
-        Dim decSum As Decimal = rows.Sum(Function(r) Verbs.ToNumber(Verbs.Value(r, fn.Groups(1).Value)))
+        If fn.Groups(3).Success Then rows = rows.Where(Function(r) (Verbs.Value(r, fn.Groups(3).Value) = fn.Groups(5).Value) <> (fn.Groups(4).Value = "!")).ToList()
+        Dim decSum As Decimal = If(fn.Groups(1).Success, rows.Sum(Function(r) Verbs.ToNumber(Verbs.Value(r, fn.Groups(1).Value))), rows.Count)
         If fn.Groups(2).Success Then decSum = Math.Round(decSum / CDec(fn.Groups(2).Value))
         Return decSum.ToString(CultureInfo.InvariantCulture)
     End Function

@@ -201,6 +201,14 @@ Public Module Verbs
     ' with parameter Param, Col=#value with that value). With blnNeedOne (update, delete), a call
     ' that gives none of the filters names no row.
     Friend Function Matching(dt As DataTable, filters As List(Of String), params As Dictionary(Of String, String), blnNeedOne As Boolean) As List(Of DataRow)
+        ' last(Key): of the rows the filters before it leave, only the last (the latest written) of
+        ' each Key goes on to the filters after it (a member's latest check-in, then whether it's in).
+        Dim intLast As Integer = filters.FindIndex(Function(f) f.StartsWith("last("))
+        If intLast >= 0 Then
+            Dim strKey As String = filters(intLast).Substring(5).TrimEnd(")"c)
+            Dim lasts As List(Of DataRow) = Matching(dt, filters.Take(intLast).ToList(), params, blnNeedOne).GroupBy(Function(r) Canon(Value(r, strKey))).Select(Function(g) g.Last()).ToList()
+            Return Matching(dt, filters.Skip(intLast + 1).ToList(), params, False).Where(Function(r) lasts.Contains(r)).ToList()
+        End If
         Dim given As New List(Of String())
         Dim searches As New List(Of String())
         Dim ranges As New List(Of String())
@@ -208,12 +216,12 @@ Public Module Verbs
             ' Col1+Col2~Param: a keyword search; the row has the parameter's text in one of the
             ' columns (an empty keyword doesn't narrow).
             ' Col>=Param, Col<=Param: a range (dates or numbers); a date bound with no time of day
-            ' takes in that whole day. Col>=now-Param: within the last Param days. Col<Param,
+            ' takes in that whole day. Col>=now-Param: within the last Param days (now-#0: today). Col<Param,
             ' Col>Param: the bound itself left out (times that meet but don't overlap).
             If f.Contains(">") OrElse f.Contains("<") Then
-                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>]=?)\s*(now-)?(\w+)$")
-                Dim strBound As String = Nothing
-                If range.Success AndAlso params.TryGetValue(range.Groups(4).Value, strBound) AndAlso strBound.Trim().Length > 0 Then
+                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>]=?)\s*(now-)?(#?\w+)$")
+                Dim strBound As String = If(range.Groups(4).Value.StartsWith("#"), range.Groups(4).Value.Substring(1), Nothing)
+                If range.Success AndAlso (strBound IsNot Nothing OrElse params.TryGetValue(range.Groups(4).Value, strBound)) AndAlso strBound.Trim().Length > 0 Then
                     If range.Groups(3).Success Then strBound = Today.AddDays(-ToNumber(strBound)).ToString("s", CultureInfo.InvariantCulture)
                     ranges.Add({range.Groups(1).Value, range.Groups(2).Value, strBound})
                 End If
@@ -286,6 +294,9 @@ Public Module Verbs
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
         ' this row's (the stored procedures' join); "" where there is none. A number column other
         ' than a key adds up over all the rows that match (a total, such as a member's points). A+B adds two sources.
+        ' Col=#value?A:B: source A where the row's Col is value, else source B (a CASE WHEN).
+        Dim choice As Match = Regex.Match(strCol, "^(\w+)=#([^?]*)\?([^:]+):(.+)$")
+        If choice.Success Then Return Value(row, If(Canon(Value(row, choice.Groups(1).Value)) = Canon(choice.Groups(2).Value), choice.Groups(3).Value, choice.Groups(4).Value))
         If strCol.Contains("+") Then Return strCol.Split("+"c).Sum(Function(s) ToNumber(Value(row, s.Trim()))).ToString(CultureInfo.InvariantCulture)
         ' Keys A/B/...: the first whose value here isn't empty names the row; KeyThere$=KeyHere: the
         ' key there ends with the value here (a number given in part, such as a phone's last digits).
