@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Adds a counsel for a member, or edits the counsel whose key is given. A member key of 0 with
-''' a counsel key of 0 asks for the member first. OK means the counsel was saved.
+''' a counsel key of 0 asks for the member first; -1 is a non-member. OK means the counsel was saved.
 ''' </summary>
 Public Class frmMemberCounselAdd
     Private intMemberKey As Integer = 0
@@ -28,7 +28,7 @@ Public Class frmMemberCounselAdd
     End Sub
 
     Private Sub UpdateInfo_Member()
-        txtMemberName.Text = ""
+        txtMemberName.Text = If(intMemberKey = -1, VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, "")
         If intMemberKey <= 0 Then Return
         Try
             dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
@@ -79,7 +79,7 @@ Public Class frmMemberCounselAdd
     End Sub
 
     Private Sub btnOk_Click(sender As Object, e As EventArgs) Handles btnOk.Click
-        If intMemberKey <= 0 Then
+        If intMemberKey = 0 OrElse intMemberKey < -1 Then
             FUNC_MSGBOX.ShowMsg("회원을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If

@@ -25,13 +25,14 @@ Public Class frmPlanAdd
 
     ''' <summary>
     ''' Edit entry point. A SeedDate that parses as a date replaces the stored date and time after
-    ''' loading.
+    ''' loading; for a new plan (PlanKey 0) it is the plan's day.
     ''' </summary>
     Public Sub New(PlanKey As Integer, Optional SeedDate As String = "")
         InitializeComponent()
 
         intPlanKey = PlanKey
         strSeedDate = SeedDate
+        If IsDate(SeedDate) Then dtpSeedDate = CDate(SeedDate)
     End Sub
 
     Private Sub frmPrivateMemoAdd_Load(sender As Object, e As EventArgs) Handles Me.Load

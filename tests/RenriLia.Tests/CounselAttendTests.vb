@@ -169,4 +169,30 @@ Public Class CounselAttendTests
             reply.Dispose()
         End Using
     End Sub
+    ' Issue 34: card check-in from the main window's tools menu (its own window, the handlers the
+    ' main window joins): a member's card checks in and the main window opens the member; an unknown
+    ' card is refused. Neither ends the program.
+    <Fact>
+    Public Sub CardCheckInFromToolsMenu()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim strCard As String = New Random().Next(100000, 999999).ToString()
+            Dim intKey As Integer = fnAddMember("카드회원 라온", strCard)
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            main.mnuCardAttend.PerformClick()
+            Dialogs.Pump(500)
+            Dim auto As frmAutoAttendCheck = Application.OpenForms.OfType(Of frmAutoAttendCheck)().Single()
+            sbType(auto, strCard)
+            Dialogs.Pump(1500)
+            Assert.Equal("카드회원 라온님께서 " & VARS_ATTEND.VARS_ATTEND_IN_NAME & "하였습니다.", auto.txtCardNumber.Text)
+            Assert.Contains(fnRows(auto.lvAttendList), Function(r) CInt(r("MemberKey")) = intKey)
+            sbType(auto, "000999111")
+            Assert.Equal("일치하는 정보가 없습니다.", auto.txtCardNumber.Text)
+            Assert.True(main.Visible)
+            auto.Close()
+            main.Dispose()
+        End Using
+    End Sub
 End Class

@@ -142,11 +142,16 @@ Namespace RiverControl
             End Get
         End Property
 
-        ''' <summary>Shows a number (a value or its text); with SetInputAutoComma it gets separators.</summary>
+        ''' <summary>Shows a number (a value or its text); with SetInputAutoComma it gets separators. A text
+        ''' that isn't a number (a request, a memo) is shown as it is.</summary>
         Public WriteOnly Property SetMoneyValue As Object
             Set(value As Object)
                 Dim strValue As String = If(value Is Nothing OrElse IsDBNull(value), "", value.ToString)
-                Dim decValue As Decimal = ParseMoney(strValue)
+                Dim decValue As Decimal
+                If Not Decimal.TryParse(strValue.Replace(",", "").Trim(), NumberStyles.Number Or NumberStyles.AllowLeadingSign, CultureInfo.InvariantCulture, decValue) Then
+                    Text = strValue
+                    Return
+                End If
                 Text = If(mInputAutoComma, FormatMoney(decValue), decValue.ToString(CultureInfo.InvariantCulture))
             End Set
         End Property

@@ -98,13 +98,13 @@ Namespace RiverControl
             Set(value As ViewMode)
                 mViewMode = value
                 ' A one-period view starts on this year, month, week (Sunday to Saturday) or day,
-                ' as fnSetDateThisMonth does.
+                ' as fnSetDateThisMonth does (One_Input: the month the reservation calendar shows).
                 Dim dteStart As Date = Date.Today
                 Select Case value
                     Case ViewMode.Years
                         dteStart = New Date(dteStart.Year, 1, 1)
                         SetTerm(dteStart, dteStart.AddYears(1).AddDays(-1))
-                    Case ViewMode.View_MonthOnly, ViewMode.Months
+                    Case ViewMode.View_MonthOnly, ViewMode.Months, ViewMode.One_Input
                         dteStart = dteStart.AddDays(1 - dteStart.Day)
                         SetTerm(dteStart, dteStart.AddMonths(1).AddDays(-1))
                     Case ViewMode.View_WeekOnly
