@@ -502,4 +502,114 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
+    ' Issue 34: the reservation screen's day list and hourly table, with bookings on the day and the
+    ' days around it: the list holds the day's bookings only, the table a row per booked hour with
+    ' its booked and cancelled counts (the one cancelled at 10:30 counts in the 10 o'clock row).
+    <Fact>
+    Public Sub ReserveScreenListsTheDayAndItsHours()
+        Session.SignIn()
+        Dim strTag As String = "RH" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(3)
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember(strTag & " 아", "01066609009")
+            For Each slot As Integer() In {New Integer() {0, 10, 0}, New Integer() {0, 10, 30}, New Integer() {0, 14, 0}, New Integer() {1, 10, 0}, New Integer() {-1, 11, 0}}
+                Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpDay.AddDays(slot(0)), slot(1), slot(2), slot(1), slot(2))
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(300)
+                frm.Dispose()
+            Next
+            Dim dtAll As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey))
+            Dim intCancel As Integer = CInt(dtAll.Rows.Cast(Of DataRow)().Single(Function(r) CDate(r("ReserveDate")) = dtpDay.AddHours(10.5))("ReserveKey"))
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_UPDATE_CANCEL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ReserveKey", intCancel))
+
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            WaitList(list)
+            list.TabControl1.SelectedTab = list.tabToday
+            WaitList(list)
+            list.chkViewReserveCountTF.Checked = False
+            list.dtpReserveDateToday.fnSetStartDate = dtpDay
+            list.dtpReserveDateToday.fnSetEndDate = dtpDay
+            WaitList(list)
+            Dialogs.Click(list.btnReserveRefreshToday)
+            WaitList(list)
+            TryShot("today")
+            Dim days As List(Of Date) = list.lvReserveToday.Items.Cast(Of ListViewItem)().Select(Function(i) CDate(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("ReserveDate"))).OrderBy(Function(d) d).ToList()
+            Assert.Equal({10.0, 10.5, 14.0}.Select(Function(h) dtpDay.AddHours(h)).ToList(), days)
+            Dim hours As List(Of String) = list.lvReserveTodaySum.Items.Cast(Of ListViewItem)().Where(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow() IsNot Nothing).Select(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow()("ReserveTime").ToString() & ": " & i.SubItems(1).Text & " " & i.SubItems(2).Text).ToList()
+            Assert.Equal({"10: 1건 1건", "14: 1건 -"}, hours)
+            host.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 34: a booking's request, memo and product text come back into the booking window when it
+    ' is opened to edit (they came back as "0").
+    <Fact>
+    Public Sub EditedBookingKeepsItsTexts()
+        Session.SignIn()
+        Dim strTag As String = "RE" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember(strTag & " 자", "01066610010")
+            Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(2), 11, 0, 12, 0)
+            frm.txtRequestMent.Text = "창가 자리 부탁드려요"
+            frm.txtEtcMemo.Text = "첫 방문"
+            frm.txtReserveProduct.Text = "커트 2만원"
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Dim intReserveKey As Integer = CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey)).Rows(0)("ReserveKey"))
+            Dim edit As New frmMemberReserveAdd(intKey, intReserveKey, "", "", "", "")
+            edit.Show()
+            Dialogs.Pump(500)
+            Assert.Equal({"창가 자리 부탁드려요", "첫 방문", "커트 2만원"}, {edit.txtRequestMent.Text, edit.txtEtcMemo.Text, edit.txtReserveProduct.Text})
+            edit.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 34: a plan added by double-clicking a day of the home calendar (its default add, a plan)
+    ' is that day's plan, and the month's plans are that month's alone (a plan of the next month
+    ' left out).
+    <Fact>
+    Public Sub PlanAddedOnHomeCalendarDayLandsThere()
+        Session.SignIn()
+        Dim strTag As String = "RC" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim cfg = Global.RenriLia.My.MySettings.Default
+        Dim strDefaultWas As String = cfg.CONFIG_HOME_DEFAULT
+        cfg.CONFIG_HOME_DEFAULT = "D"
+        Try
+            Using ans As New Answers()
+                Dim dtpDay As Date = New Date(Today.Year, Today.Month, If(Today.Day = 20, 21, 20))
+                Dim next1 As New frmPlanAdd(dtpDay.AddMonths(1))
+                ans.Fill(GetType(frmPlanAdd)) = Sub(f)
+                                                    CType(f, frmPlanAdd).txtPlanTitle.Text = strTag & If(f Is next1, " 다음 달", " 재료 입고")
+                                                    Dialogs.Click(CType(f, frmPlanAdd).btnOk)
+                                                End Sub
+                next1.ShowDialog()
+                next1.Dispose()
+                Dim host As New Form With {.Width = 1300, .Height = 850}
+                Dim home As New ucHome With {.Dock = DockStyle.Fill}
+                host.Controls.Add(home)
+                host.Show()
+                Dialogs.Pump(2000)
+                Dim cal As RiverSchedule.ScheduleControlBase = home.UcCalendar1.getCalendar
+                Dim slotAt As Reflection.MethodInfo = cal.GetType().GetMethod("SlotAt", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim pt As Drawing.Point = (From x In Enumerable.Range(1, cal.Width \ 10) From y In Enumerable.Range(1, cal.Height \ 10)
+                                           Let p = New Drawing.Point(x * 10, y * 10), a = New Object() {p, ""}, d = slotAt.Invoke(cal, a)
+                                           Where d IsNot Nothing AndAlso CDate(d).Date = dtpDay Select p).First()
+                Mouse(cal, "OnMouseDoubleClick", pt.X, pt.Y)
+                Dialogs.Pump(2000)
+                Dim dtPlans As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@Keyword", strTag))
+                Assert.Equal(dtpDay, CDate(dtPlans.Rows.Cast(Of DataRow)().Single(Function(r) r("PlanTitle").ToString() = strTag & " 재료 입고")("PlanDate")).Date)
+                TryShot("homeplan")
+                Dim month As List(Of String) = fnSubjects(home.UcCalendar1.getCalendar.Appointments)
+                Assert.Contains(month, Function(a) a.Contains(strTag & " 재료 입고"))
+                Assert.DoesNotContain(month, Function(a) a.Contains(strTag & " 다음 달"))
+                host.Dispose()
+            End Using
+        Finally
+            cfg.CONFIG_HOME_DEFAULT = strDefaultWas
+        End Try
+    End Sub
 End Class
