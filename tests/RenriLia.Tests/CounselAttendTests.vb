@@ -195,4 +195,143 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' Issue 34: the counsel list reads its dates and status (a counsel of today in another status,
+    ' and a range of yesterday, are left out), and a row of 상담중 현황 is picked with its member.
+    <Fact>
+    Public Sub CounselListFiltersAndInProgressRowClick()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim strTag As String = "CL" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intKey As Integer = fnAddMember(strTag & " 상담", "")
+            For Each strStatus As String In {"처리중", "처리완료"}
+                Dim add As New frmMemberCounselAdd(intKey, 0)
+                add.Show()
+                Dialogs.Pump(300)
+                ReserveTests.SelectText(add.cboCounselStatus, strStatus)
+                add.txtCounselContents.Text = strTag & " " & strStatus
+                Dialogs.Click(add.btnOk)
+                add.Dispose()
+            Next
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim counsel As ucCounselList = fnOpenMenu(Of ucCounselList)(main, main.btnCounsel)
+            counsel.TabControl1.SelectedTab = counsel.tabTable
+            Dialogs.Pump(1500)
+            Dim fnMine = Function() fnRows(counsel.lvCounselMember).Where(Function(r) r("CounselContents").ToString().StartsWith(strTag)).Select(Function(r) r("CounselContents").ToString()).ToList()
+            ReserveTests.SelectText(counsel.cboCounselStatus, "처리중")
+            Dialogs.Click(counsel.btnCounselRefresh)
+            Dialogs.Pump(1500)
+            Assert.Equal({strTag & " 처리중"}, fnMine())
+            counsel.dtpCounselDate.fnSetStartDate = Today.AddDays(-1)
+            counsel.dtpCounselDate.fnSetEndDate = Today.AddDays(-1)
+            Dialogs.Click(counsel.btnCounselRefresh)
+            Dialogs.Pump(1500)
+            Assert.Empty(fnMine())
+
+            counsel.TabControl1.SelectedTab = counsel.tabCounseling
+            Dialogs.Pump(1500)
+            Dim item As ListViewItem = counsel.lvCounselCounseling.Items.Cast(Of ListViewItem)().First(Function(i) CInt(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("MemberKey")) = intKey)
+            item.Selected = True
+            Dialogs.Pump(300)
+            Assert.Equal(intKey, CInt(GetType(ucCounselList).GetField("intMemberKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(counsel)))
+            main.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 36: a non-member's counsel, from the main window's non-member menu, is saved, and it
+    ' and a non-member's booking show the display name set in 비회원 표시명 변경.
+    <Fact>
+    Public Sub NonMemberCounselAndBookingShowTheDisplayName()
+        Session.SignIn()
+        Using ans As New ReserveTests.Answers()
+            Dim strTag As String = "NM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim rename As New frmNonMemberModify()
+            rename.Show()
+            Dialogs.Pump(300)
+            rename.txtNewName.Text = strTag & " 손님"
+            Dialogs.Click(rename.btnOk)
+            rename.Dispose()
+            Dim main As New frmMainMdi5() With {.Width = 1600, .Height = 1000}
+            main.Show()
+            Dialogs.Pump(1500)
+            ans.Fill(GetType(frmMemberCounselAdd)) = Sub(f)
+                                                            CType(f, frmMemberCounselAdd).txtCounselContents.Text = strTag & " 전화 문의"
+                                                            Dialogs.Click(CType(f, frmMemberCounselAdd).btnOk)
+                                                            If f.Visible Then f.DialogResult = DialogResult.Cancel
+                                                        End Sub
+            ans.Fill(GetType(frmMemberReserveAdd)) = Sub(f)
+                                                            Dim frm As frmMemberReserveAdd = CType(f, frmMemberReserveAdd)
+                                                            frm.dtpReserveDate.Value = Today.AddDays(1)
+                                                            SelectCode(frm.lbReserveTimeHour, 10)
+                                                            SelectCode(frm.lbReserveTimeMinute, 0)
+                                                            Dialogs.Click(frm.btnOk)
+                                                            If f.Visible Then f.DialogResult = DialogResult.Cancel
+                                                        End Sub
+            main.mnuNonCounselAdd.PerformClick()
+            Dialogs.Pump(500)
+            main.mnuNonReserveAdd.PerformClick()
+            Dialogs.Pump(500)
+            Assert.DoesNotContain(ans.Seen, Function(s) s.Contains("회원을 먼저 선택하여 주세요"))
+
+            Dim counsel As ucCounselList = fnOpenMenu(Of ucCounselList)(main, main.btnCounsel)
+            counsel.TabControl1.SelectedTab = counsel.tabTable
+            Dialogs.Pump(1500)
+            Dim item As ListViewItem = counsel.lvCounselMember.Items.Cast(Of ListViewItem)().Single(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow()("CounselContents").ToString() = strTag & " 전화 문의")
+            Assert.Equal(strTag & " 손님", item.SubItems(1).Text)
+
+            Dim reserve As ucReserveList = fnOpenMenu(Of ucReserveList)(main, main.btnReserve)
+            reserve.TabControl1.SelectedTab = reserve.tabToday
+            ReserveTests.WaitList(reserve)
+            reserve.dtpReserveDateToday.fnSetStartDate = Today.AddDays(1)
+            reserve.dtpReserveDateToday.fnSetEndDate = Today.AddDays(1)
+            ReserveTests.WaitList(reserve)
+            Dim row As DataRow = reserve.lvReserveToday.Items.Cast(Of ListViewItem)().Select(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow()).Single(Function(r) CInt(r("MemberKey")) = -1)
+            Assert.Equal(strTag & " 손님", row("MemberName").ToString())
+            main.Dispose()
+        End Using
+    End Sub
+
+    ' Picks the list's item whose code is the value given (an hour or a minute of the booking form).
+    Private Shared Sub SelectCode(lb As ListBox, intValue As Integer)
+        lb.SelectedIndex = Enumerable.Range(0, lb.Items.Count).First(Function(i) CInt(RiverControl.RcCode.fnCtype(lb.Items(i)).fnCode(0)) = intValue)
+    End Sub
+
+    ' Issue 34: the side panel's 출석 lists today's members who are in, once each (one checked in
+    ' twice), and 다녀감 those who left (one let out from the panel's own menu); a member checked in
+    ' yesterday is in neither.
+    <Fact>
+    Public Sub SidePanelListsTodaysMembersInAndLeftOnceEach()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim strTag As String = "SP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intA As Integer = fnAddMember(strTag & " 가", "")
+            Dim intB As Integer = fnAddMember(strTag & " 나", "")
+            Dim intC As Integer = fnAddMember(strTag & " 다", "")
+            For Each pair As Object() In {New Object() {intA, Now}, New Object() {intA, Now}, New Object() {intB, Now}, New Object() {intC, Now.AddDays(-1)}}
+                Dim add As New frmMemberAttendAdd(CInt(pair(0)), 0, CDate(pair(1)))
+                add.Show()
+                Dialogs.Pump(300)
+                Dialogs.Click(add.btnOk)
+                add.Dispose()
+            Next
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim panel As ucAttendMember = main.UcAttendMember1
+            Dim fnNames = Function(flow As FlowLayoutPanel) flow.Controls.OfType(Of ucMemberItem)().Select(Function(m) CType(m.Tag, RiverControl.RcCode).fnCodeRow()("MemberName").ToString()).Where(Function(n) n.StartsWith(strTag)).OrderBy(Function(n) n).ToList()
+            panel.UpdateListMember()
+            Dialogs.Pump(300)
+            Assert.Equal({strTag & " 가", strTag & " 나"}, fnNames(panel.FlowLayoutPanel1))
+            Assert.Empty(fnNames(panel.FlowLayoutPanel2))
+
+            Dim itemB As ucMemberItem = panel.FlowLayoutPanel1.Controls.OfType(Of ucMemberItem)().Single(Function(m) CInt(CType(m.Tag, RiverControl.RcCode).fnCodeRow()("MemberKey")) = intB)
+            GetType(Control).GetMethod("OnMouseEnter", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(itemB.lblMemberName, {EventArgs.Empty})
+            panel.mnuAttendDirect.PerformClick()
+            Dialogs.Pump(300)
+            Assert.Equal({strTag & " 가"}, fnNames(panel.FlowLayoutPanel1))
+            Assert.Equal({strTag & " 나"}, fnNames(panel.FlowLayoutPanel2))
+            main.Dispose()
+        End Using
+    End Sub
 End Class
