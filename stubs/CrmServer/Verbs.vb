@@ -240,9 +240,9 @@ Public Module Verbs
                 Continue For
             End If
             If Not params.ContainsKey(strParam) Then Continue For
-            ' A key filter (...Key, ...Idx) given as 0, -1 or "" (the program's "all") doesn't
-            ' narrow a select.
-            If Not blnNeedOne AndAlso (parts(0).Trim().EndsWith("Key") OrElse parts(0).Trim().EndsWith("Idx")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) Then Continue For
+            ' A key filter (...Key, ...Idx), or one on a part of a date (year(Col)...), given as 0, -1
+            ' or "" (the program's "all") doesn't narrow a select.
+            If Not blnNeedOne AndAlso (parts(0).Trim().EndsWith("Key") OrElse parts(0).Trim().EndsWith("Idx") OrElse parts(0).Trim().EndsWith(")")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) Then Continue For
             given.Add({parts(0).Trim(), params(strParam)})
         Next
         Dim rows As New List(Of DataRow)
