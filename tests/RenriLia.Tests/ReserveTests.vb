@@ -504,7 +504,8 @@ Public Class ReserveTests
     End Sub
     ' Issue 34: the reservation screen's day list and hourly table, with bookings on the day and the
     ' days around it: the list holds the day's bookings only, the table a row per booked hour with
-    ' its booked and cancelled counts (the one cancelled at 10:30 counts in the 10 o'clock row).
+    ' its booked and cancelled counts (the one cancelled at 10:30 counts in the 10 o'clock row); a
+    ' row is picked.
     <Fact>
     Public Sub ReserveScreenListsTheDayAndItsHours()
         Session.SignIn()
@@ -540,6 +541,10 @@ Public Class ReserveTests
             Assert.Equal({10.0, 10.5, 14.0}.Select(Function(h) dtpDay.AddHours(h)).ToList(), days)
             Dim hours As List(Of String) = list.lvReserveTodaySum.Items.Cast(Of ListViewItem)().Where(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow() IsNot Nothing).Select(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow()("ReserveTime").ToString() & ": " & i.SubItems(1).Text & " " & i.SubItems(2).Text).ToList()
             Assert.Equal({"10: 1건 1건", "14: 1건 -"}, hours)
+            ' A row picked names its booking (the pick read a column the list didn't answer).
+            list.lvReserveToday.Items(0).Selected = True
+            Dialogs.Pump(300)
+            Assert.Equal(CInt(CType(list.lvReserveToday.Items(0).Tag, RiverControl.RcCode).fnCodeRow()("ReserveKey")), CInt(GetType(ucReserveList).GetField("intReserveKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(list)))
             host.Dispose()
         End Using
     End Sub
