@@ -5,7 +5,8 @@ Namespace RiverControl
     Public Class rcColorPicker
         Inherits Button
 
-        Private mColor As Color = Color.White
+        ' Until a caller sets one, the colour is the text's (the text-colour pickers set none).
+        Private mColor As Color = Color.Black
 
         ''' <summary>The button's text, beside the swatch.</summary>
         Public Property fnSetText As String

@@ -10,7 +10,7 @@ Namespace RiverControl
 
         Private ReadOnly _blnSoundTF As Boolean
         Private ReadOnly picIcon As New PictureBox With {.Size = New Size(32, 32), .Location = New Point(16, 18), .SizeMode = PictureBoxSizeMode.CenterImage}
-        Private ReadOnly lblMessage As New Label With {.Location = New Point(60, 18), .AutoSize = True, .MaximumSize = New Size(420, 0)}
+        Private ReadOnly lblMessage As New Label With {.Location = New Point(60, 18)}
         Private ReadOnly pnlButtons As New FlowLayoutPanel With {.Dock = DockStyle.Bottom, .FlowDirection = FlowDirection.RightToLeft, .Height = 44, .Padding = New Padding(8)}
         Private _sound As SystemSound
 
@@ -28,6 +28,8 @@ Namespace RiverControl
             lblMessage.Text = If(strMessage, "")
 
             Dim intButtons As Integer = CInt(style) And &H7
+            ' A question given no buttons is answered 예 or 아니요: its caller reads Yes.
+            If intButtons = MsgBoxStyle.OkOnly AndAlso (CInt(style) And &H70) = MsgBoxStyle.Question Then intButtons = MsgBoxStyle.YesNo
             Dim buttons As New List(Of Button)
             Select Case intButtons
                 Case MsgBoxStyle.OkCancel : buttons.AddRange({fnButton("확인", DialogResult.OK), fnButton("취소", DialogResult.Cancel)})
@@ -61,7 +63,12 @@ Namespace RiverControl
             End Select
             lblMessage.Left = If(picIcon.Image Is Nothing, 16, 60)
 
-            Dim szText As Size = lblMessage.GetPreferredSize(New Size(420, 0))
+            ' Measured with its line breaks and wrapped at 420 (Mono's preferred size of a label
+            ' counts one line only); the label then takes that size.
+            Dim szText As Size = TextRenderer.MeasureText(lblMessage.Text, lblMessage.Font, New Size(420, 0), TextFormatFlags.WordBreak)
+            szText.Width = Math.Min(420, szText.Width + 8)
+            szText.Height = TextRenderer.MeasureText(lblMessage.Text, lblMessage.Font, New Size(szText.Width, 0), TextFormatFlags.WordBreak).Height + 4
+            lblMessage.Size = szText
             Dim intButtonsWidth As Integer = buttons.Count * 96 + 24
             ClientSize = New Size(Math.Max(intButtonsWidth, Math.Min(520, lblMessage.Left + szText.Width + 24)),
                                   Math.Max(picIcon.Bottom, lblMessage.Top + szText.Height) + 18 + pnlButtons.Height)
