@@ -1,4 +1,4 @@
-Imports RiverControl
+﻿Imports RiverControl
 
 ''' <summary>
 ''' Fills ComboBoxes with RcCode items, either from a stored procedure, from a cached DataTable or
@@ -606,8 +606,13 @@ Module FUNC_COMBO
             selectcommand.SelectCommand.Parameters.AddWithValue("@ProjectCode", "RenriLia")
             selectcommand.SelectCommand.Parameters.AddWithValue("@UseTF", 1)
 
-            ' Fill opens the closed connection and closes it again afterwards.
-            selectcommand.Fill(dt)
+            If DBCONN.ConnectionStringCsid.Length = 0 Then
+                ' No SQL Server named (the service answered no server list): the service takes the call, as DBCONN's do.
+                dt = DBREQ.fnGetServerReqSelect(selectcommand.SelectCommand.CommandText, selectcommand.SelectCommand.Parameters.Cast(Of SqlClient.SqlParameter)().ToArray())
+            Else
+                ' Fill opens the closed connection and closes it again afterwards.
+                selectcommand.Fill(dt)
+            End If
 
             cboTarget.BeginUpdate()
 

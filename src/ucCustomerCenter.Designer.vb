@@ -30,6 +30,10 @@ Partial Class ucCustomerCenter
         Me.chUserNickName = New System.Windows.Forms.ColumnHeader()
         Me.chRegDate = New System.Windows.Forms.ColumnHeader()
         Me.chCommentTF = New System.Windows.Forms.ColumnHeader()
+        Me.lblArticleTitle = New System.Windows.Forms.Label()
+        Me.txtArticleTitle = New RiverControl.RiverTextBox()
+        Me.txtArticleContents = New RiverControl.RiverTextBox()
+        Me.btnArticleAdd = New RiverControl.RiverButton()
         Me.SuspendLayout()
         '
         'lblTitle
@@ -88,7 +92,7 @@ Partial Class ucCustomerCenter
         '
         Me.lvArticle.Columns.AddRange(New System.Windows.Forms.ColumnHeader() {Me.chArticleKey, Me.chArticleTitle, Me.chUserNickName, Me.chRegDate, Me.chCommentTF})
         Me.lvArticle.Location = New System.Drawing.Point(8, 80)
-        Me.lvArticle.Size = New System.Drawing.Size(984, 552)
+        Me.lvArticle.Size = New System.Drawing.Size(984, 400)
         Me.lvArticle.MultiSelect = False
         Me.lvArticle.Anchor = CType(15, System.Windows.Forms.AnchorStyles)
         Me.lvArticle.Name = "lvArticle"
@@ -108,8 +112,40 @@ Partial Class ucCustomerCenter
         Me.chCommentTF.Text = "답변"
         Me.chCommentTF.Width = 80
         '
+        'lblArticleTitle, txtArticleTitle, txtArticleContents, btnArticleAdd: a new question
+        '
+        Me.lblArticleTitle.BackColor = System.Drawing.Color.WhiteSmoke
+        Me.lblArticleTitle.ForeColor = System.Drawing.Color.DimGray
+        Me.lblArticleTitle.Location = New System.Drawing.Point(8, 488)
+        Me.lblArticleTitle.Size = New System.Drawing.Size(80, 24)
+        Me.lblArticleTitle.Text = "문의"
+        Me.lblArticleTitle.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.lblArticleTitle.Anchor = CType(6, System.Windows.Forms.AnchorStyles)
+        Me.lblArticleTitle.Name = "lblArticleTitle"
+        Me.txtArticleTitle.Location = New System.Drawing.Point(96, 488)
+        Me.txtArticleTitle.Size = New System.Drawing.Size(784, 24)
+        Me.txtArticleTitle.Anchor = CType(14, System.Windows.Forms.AnchorStyles)
+        Me.txtArticleTitle.Name = "txtArticleTitle"
+        Me.txtArticleTitle.TabIndex = 4
+        Me.txtArticleContents.Location = New System.Drawing.Point(96, 520)
+        Me.txtArticleContents.Size = New System.Drawing.Size(784, 112)
+        Me.txtArticleContents.Multiline = True
+        Me.txtArticleContents.Anchor = CType(14, System.Windows.Forms.AnchorStyles)
+        Me.txtArticleContents.Name = "txtArticleContents"
+        Me.txtArticleContents.TabIndex = 5
+        Me.btnArticleAdd.Location = New System.Drawing.Point(888, 484)
+        Me.btnArticleAdd.Size = New System.Drawing.Size(104, 32)
+        Me.btnArticleAdd.Text = "문의하기"
+        Me.btnArticleAdd.Anchor = CType(10, System.Windows.Forms.AnchorStyles)
+        Me.btnArticleAdd.Name = "btnArticleAdd"
+        Me.btnArticleAdd.TabIndex = 6
+        '
         'ucCustomerCenter
         '
+        Me.Controls.Add(Me.btnArticleAdd)
+        Me.Controls.Add(Me.txtArticleContents)
+        Me.Controls.Add(Me.txtArticleTitle)
+        Me.Controls.Add(Me.lblArticleTitle)
         Me.Controls.Add(Me.lvArticle)
         Me.Controls.Add(Me.btnSearch)
         Me.Controls.Add(Me.txtKeyword)
@@ -136,4 +172,8 @@ Partial Class ucCustomerCenter
     Friend WithEvents chUserNickName As System.Windows.Forms.ColumnHeader
     Friend WithEvents chRegDate As System.Windows.Forms.ColumnHeader
     Friend WithEvents chCommentTF As System.Windows.Forms.ColumnHeader
+    Friend WithEvents lblArticleTitle As System.Windows.Forms.Label
+    Friend WithEvents txtArticleTitle As RiverControl.RiverTextBox
+    Friend WithEvents txtArticleContents As RiverControl.RiverTextBox
+    Friend WithEvents btnArticleAdd As RiverControl.RiverButton
 End Class

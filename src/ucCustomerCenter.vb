@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' The customer-centre screen of the main window: the articles of the customer boards, opened
-''' in frmCustomerBoardDetail.
+''' in frmCustomerBoardDetail, and a new question written to the chosen board.
 ''' </summary>
 Public Class ucCustomerCenter
 
@@ -44,6 +44,28 @@ Public Class ucCustomerCenter
 
     Private Sub cboBoardDiv_SelectionChangeCommitted(sender As Object, e As EventArgs) Handles cboBoardDiv.SelectionChangeCommitted
         UpdateList_Article()
+    End Sub
+
+    Private Sub btnArticleAdd_Click(sender As Object, e As EventArgs) Handles btnArticleAdd.Click
+        If txtArticleTitle.Text.Trim.Length = 0 OrElse txtArticleContents.Text.Trim.Length = 0 Then
+            ShowMsg("문의 제목과 내용을 입력하여 주세요.", MsgBoxStyle.Exclamation)
+            Return
+        End If
+        Try
+            If CInt(DBCONN.fnGetExecProcScalar(1, "CO_CALROFEN..CS_BOARD_ARTICLE_INSERT",
+                                               New SqlParameter("@BoardDivKey", CInt(Val(RiverControl.RcCode.fnGetComboValue(cboBoardDiv, "0")))),
+                                               New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                               New SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY),
+                                               New SqlParameter("@UserNickName", VARS.VARS_LOGIN_USER_NAME),
+                                               New SqlParameter("@ArticleTitle", txtArticleTitle.Text),
+                                               New SqlParameter("@ArticleContents", txtArticleContents.Text))) > 0 Then
+                txtArticleTitle.Text = ""
+                txtArticleContents.Text = ""
+                UpdateList_Article()
+            End If
+        Catch ex As Exception
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
+        End Try
     End Sub
 
     Private Sub lvArticle_DoubleClick(sender As Object, e As EventArgs) Handles lvArticle.DoubleClick
