@@ -25,12 +25,14 @@ Partial Class ucMainTopNew
         Me.lblLogout = New System.Windows.Forms.Label()
         Me.lblMyPage = New System.Windows.Forms.Label()
         Me.lblHeadUser = New System.Windows.Forms.Label()
+        Me.lblConfig = New System.Windows.Forms.Label()
         Me.lblTutorial = New System.Windows.Forms.Label()
         Me.lblCustomerBoard = New System.Windows.Forms.Label()
         Me.lblInstallSale = New System.Windows.Forms.Label()
         Me.lblSearch = New System.Windows.Forms.Label()
         Me.lblAdd = New System.Windows.Forms.Label()
         Me.cmsHeadUser = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.cmsConfig = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.SuspendLayout()
         '
         'lblMenu
@@ -48,7 +50,7 @@ Partial Class ucMainTopNew
         Me.lblCompanyTitle.Font = New System.Drawing.Font("맑은 고딕", 14.25!, System.Drawing.FontStyle.Bold)
         Me.lblCompanyTitle.Cursor = System.Windows.Forms.Cursors.Default
         '
-        'lblLogout, lblMyPage, lblHeadUser, lblTutorial, lblCustomerBoard, lblInstallSale, lblSearch, lblAdd
+        'lblLogout, lblMyPage, lblConfig, lblHeadUser, lblTutorial, lblCustomerBoard, lblInstallSale, lblSearch, lblAdd
         '
         Me.lblLogout.Name = "lblLogout"
         Me.lblLogout.Text = "로그아웃"
@@ -57,6 +59,8 @@ Partial Class ucMainTopNew
         Me.lblHeadUser.Name = "lblHeadUser"
         Me.lblHeadUser.Text = "매장변경"
         Me.lblHeadUser.Visible = False
+        Me.lblConfig.Name = "lblConfig"
+        Me.lblConfig.Text = "설정"
         Me.lblTutorial.Name = "lblTutorial"
         Me.lblTutorial.Text = "사용법"
         Me.lblCustomerBoard.Name = "lblCustomerBoard"
@@ -67,11 +71,11 @@ Partial Class ucMainTopNew
         Me.lblSearch.Text = "회원검색"
         Me.lblAdd.Name = "lblAdd"
         Me.lblAdd.Text = "회원등록"
-        For Each lblButton As System.Windows.Forms.Label In New System.Windows.Forms.Label() {Me.lblLogout, Me.lblMyPage, Me.lblHeadUser, Me.lblTutorial, Me.lblCustomerBoard, Me.lblInstallSale, Me.lblSearch, Me.lblAdd}
+        For Each lblButton As System.Windows.Forms.Label In New System.Windows.Forms.Label() {Me.lblLogout, Me.lblMyPage, Me.lblConfig, Me.lblHeadUser, Me.lblTutorial, Me.lblCustomerBoard, Me.lblInstallSale, Me.lblSearch, Me.lblAdd}
             lblButton.Dock = System.Windows.Forms.DockStyle.Right
             lblButton.Size = New System.Drawing.Size(80, 72)
         Next
-        For Each lblItem As System.Windows.Forms.Label In New System.Windows.Forms.Label() {Me.lblMenu, Me.lblCompanyTitle, Me.lblLogout, Me.lblMyPage, Me.lblHeadUser, Me.lblTutorial, Me.lblCustomerBoard, Me.lblInstallSale, Me.lblSearch, Me.lblAdd}
+        For Each lblItem As System.Windows.Forms.Label In New System.Windows.Forms.Label() {Me.lblMenu, Me.lblCompanyTitle, Me.lblLogout, Me.lblMyPage, Me.lblConfig, Me.lblHeadUser, Me.lblTutorial, Me.lblCustomerBoard, Me.lblInstallSale, Me.lblSearch, Me.lblAdd}
             lblItem.Cursor = If(lblItem Is Me.lblCompanyTitle, System.Windows.Forms.Cursors.Default, System.Windows.Forms.Cursors.Hand)
             lblItem.ForeColor = System.Drawing.Color.White
             lblItem.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
@@ -81,6 +85,13 @@ Partial Class ucMainTopNew
         'cmsHeadUser
         '
         Me.cmsHeadUser.Name = "cmsHeadUser"
+        '
+        'cmsConfig: the settings windows, by their titles
+        '
+        Me.cmsConfig.Name = "cmsConfig"
+        For Each kvWindow As KeyValuePair(Of String, Func(Of Form)) In configWindows
+            Me.cmsConfig.Items.Add(kvWindow.Key).Tag = kvWindow.Value
+        Next
         '
         'ucMainTopNew
         '
@@ -94,6 +105,7 @@ Partial Class ucMainTopNew
         Me.Controls.Add(Me.lblCustomerBoard)
         Me.Controls.Add(Me.lblTutorial)
         Me.Controls.Add(Me.lblHeadUser)
+        Me.Controls.Add(Me.lblConfig)
         Me.Controls.Add(Me.lblMyPage)
         Me.Controls.Add(Me.lblLogout)
         Me.Name = "ucMainTopNew"
@@ -107,11 +119,13 @@ Partial Class ucMainTopNew
     Friend WithEvents lblLogout As System.Windows.Forms.Label
     Friend WithEvents lblMyPage As System.Windows.Forms.Label
     Friend WithEvents lblHeadUser As System.Windows.Forms.Label
+    Friend WithEvents lblConfig As System.Windows.Forms.Label
     Friend WithEvents lblTutorial As System.Windows.Forms.Label
     Friend WithEvents lblCustomerBoard As System.Windows.Forms.Label
     Friend WithEvents lblInstallSale As System.Windows.Forms.Label
     Friend WithEvents lblSearch As System.Windows.Forms.Label
     Friend WithEvents lblAdd As System.Windows.Forms.Label
     Friend WithEvents cmsHeadUser As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmsConfig As System.Windows.Forms.ContextMenuStrip
 
 End Class

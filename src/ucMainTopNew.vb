@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' The top bar of frmMainMdi5: the shop's name and the buttons whose events the main window
-''' handles. The shop switch lists the head company's shops and makes the chosen one current.
+''' handles, and the 설정 menu that opens the settings windows. The shop switch lists the head company's shops and makes the chosen one current.
 ''' </summary>
 Public Class ucMainTopNew
     Public Event MyPage()
@@ -14,6 +14,24 @@ Public Class ucMainTopNew
     Public Event MenuVisibleChange()
     Public Event HeadUserChange()
     Public Event Logout()
+
+    ''' <summary>The 설정 menu: each settings window by its title.</summary>
+    Private ReadOnly configWindows As New Dictionary(Of String, Func(Of Form)) From {
+        {"매장 정보 변경", Function() New frmConfigShopInfo(0)},
+        {"사업자 정보", Function() New frmConfigCompanyInfo(0)},
+        {"기초 자료 설정", Function() New frmConfigBasic},
+        {"시스템 설정", Function() New frmConfigSystem("")},
+        {"메시지 설정", Function() New frmConfigMessage("")},
+        {"서비스 연동", Function() New frmConfigService("")},
+        {"예약 설정", Function() New frmConfigReserve("")},
+        {"출입 설정", Function() New frmConfigAttend("")},
+        {"상담 설정", Function() New frmConfigCounsel},
+        {"출력물 설정", Function() New frmConfigReceipt("")},
+        {"직원 기초 자료", Function() New frmConfigStaff},
+        {"이용약관 설정", Function() New frmConfigAgreement("")},
+        {"입출금 문자 설정", Function() New frmBankingConfig},
+        {"달력 설정", Function() New frmConfigPlanCalendar},
+        {"입력 양식 설정", Function() New frmConfigBizTemplate}}
 
     Public Sub initMainTop()
         lblCompanyTitle.Text = VARS_LOGIN_COMPANY_TITLE
@@ -80,6 +98,14 @@ Public Class ucMainTopNew
     End Sub
     Private Sub lblHeadUser_Click(sender As Object, e As EventArgs) Handles lblHeadUser.Click
         CallHeadList()
+    End Sub
+    Private Sub lblConfig_Click(sender As Object, e As EventArgs) Handles lblConfig.Click
+        cmsConfig.Show(lblConfig, 0, lblConfig.Height)
+    End Sub
+    Private Sub cmsConfig_ItemClicked(sender As Object, e As ToolStripItemClickedEventArgs) Handles cmsConfig.ItemClicked
+        cmsConfig.Close()
+        Dim aform As Form = CType(e.ClickedItem.Tag, Func(Of Form))()
+        aform.ShowDialog()
     End Sub
     Private Sub lblLogout_Click(sender As Object, e As EventArgs) Handles lblLogout.Click
         RaiseEvent Logout()
