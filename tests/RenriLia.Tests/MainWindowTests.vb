@@ -164,4 +164,120 @@ Public Class MainWindowTests
         End Using
         login.Dispose()
     End Sub
+
+    ' Runs act while the modal windows it opens are answered: answer gives a window its step (it
+    ' reads the window and closes it), or Nothing; a window given none is noted in seen and closed
+    ' with OK (each time it shows: the tutorial shows one window again and again).
+    Private Shared Sub sbAnswering(seen As List(Of String), answer As Func(Of Form, Action), act As Action)
+        Dim handled As New HashSet(Of Form)
+        Using timer As New Timer With {.Interval = 50}
+            AddHandler timer.Tick, Sub()
+                                       handled.RemoveWhere(Function(f) Not f.Visible)
+                                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                           If Not (f.Modal AndAlso f.Visible) OrElse handled.Contains(f) Then Continue For
+                                           seen.Add(f.GetType().Name & ": " & String.Join(" ", f.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                                           Dim answering As Action = answer(f)
+                                           If answering Is Nothing Then f.DialogResult = DialogResult.OK : Continue For
+                                           handled.Add(f)
+                                           f.BeginInvoke(answering)
+                                       Next
+                                   End Sub
+            timer.Start()
+            act()
+            Dialogs.Pump(300)
+        End Using
+    End Sub
+
+    ' Issue 33: the customer centre from the top bar lists the service's boards, takes a question
+    ' on the chosen one, lists it there (not on another board, nor for another keyword) and reads
+    ' it back.
+    <Fact>
+    Public Sub CustomerCentreListsItsBoardsAndTakesAQuestion()
+        Dim lngReports As Long = fnReportLength()
+        Session.SignIn()
+        Dim strTitle As String = "Q" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 예약 문의"
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1500)
+        End Using
+        Dialogs.Click(main.UcMainTopNew1.lblCustomerBoard)
+        Dialogs.Pump(300)
+        Dim centre As ucCustomerCenter = main.pnlMainContainer.Controls.OfType(Of ucCustomerCenter)().Single()
+        Assert.True(centre.Visible)
+        Assert.Equal({"게시판 1", "게시판 2", "게시판 3"}, centre.cboBoardDiv.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray())
+
+        centre.cboBoardDiv.SelectedIndex = 1
+        centre.txtArticleTitle.Text = strTitle
+        centre.txtArticleContents.Text = "첫 줄" & vbCrLf & "둘째 줄"
+        sbAnswering(seen, Function(f) Nothing, Sub() Dialogs.Click(centre.btnArticleAdd))
+        Dim fnTitles = Function() centre.lvArticle.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToList()
+        Assert.Contains(strTitle, fnTitles())
+
+        centre.txtKeyword.Text = "환불"
+        Dialogs.Click(centre.btnSearch)
+        Assert.DoesNotContain(strTitle, fnTitles())
+        centre.txtKeyword.Text = "예약"
+        centre.cboBoardDiv.SelectedIndex = 0
+        Dialogs.Click(centre.btnSearch)
+        Assert.DoesNotContain(strTitle, fnTitles())
+        centre.cboBoardDiv.SelectedIndex = 1
+        Dialogs.Click(centre.btnSearch)
+        Assert.Equal({strTitle}, fnTitles().ToArray())
+
+        ' Read back in the detail window.
+        Dim strRead As String = ""
+        centre.lvArticle.Items(0).Selected = True
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmCustomerBoardDetail, Sub()
+                                                                                Dim detail As frmCustomerBoardDetail = f
+                                                                                strRead = detail.txtArticleTitle.Text & "|" & detail.txtArticleContents.Text & "|" & detail.pnlComment.Visible
+                                                                                f.DialogResult = DialogResult.Cancel
+                                                                            End Sub, Nothing),
+                    Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(centre.lvArticle, {EventArgs.Empty}))
+        Assert.Equal(strTitle & "|첫 줄" & vbCrLf & "둘째 줄|True", strRead)
+        Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmMessageBox"))
+        Assert.Equal("", fnReportsSince(lngReports))
+        main.Dispose()
+    End Sub
+
+    ' Issue 33: a new user's question whether to take the tutorial offers 예, and 예 starts it.
+    <Fact>
+    Public Sub TutorialQuestionAnsweredYesStartsTheTutorial()
+        Session.SignIn()
+        Global.RenriLia.My.MySettings.Default.CONFIG_NEW_USER_GREETING_TF = False
+        Assert.True(VARS.VARS_LOGIN_COUNT < 4 Or Not VARS.VARS_LOGIN_NAME_AUTH_TF)
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        sbAnswering(seen, Function(f) If(TypeOf f Is RiverControl.frmMessageBox AndAlso f.Controls.OfType(Of Label)().Any(Function(l) l.Text.Contains("튜토리얼")),
+                                         Sub() f.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().Single(Function(b) b.Text = "예").PerformClick(),
+                                         Nothing),
+                    Sub()
+                        main.Show()
+                        Dialogs.Pump(3000)
+                    End Sub)
+        Assert.Contains(seen, Function(s) s.StartsWith("frmNewUserGreeting"))
+        Assert.Contains(seen, Function(s) s.StartsWith("frmTutorialMessage"))
+        main.Dispose()
+    End Sub
+
+    ' Issue 33: a message of a long line and a line break (the demo question) shows every line in
+    ' its box, wrapped within the box's width.
+    <Fact>
+    Public Sub MessageBoxShowsEveryLineOfItsText()
+        Dim seen As New List(Of String)
+        Dim strFit As String = ""
+        Dim login As New frmLogin()
+        login.Show()
+        Dialogs.Pump(200)
+        sbAnswering(seen, Function(f) If(TypeOf f Is RiverControl.frmMessageBox, Sub()
+                                                                                    Dim lbl As Label = f.Controls.OfType(Of Label)().Single()
+                                                                                    Dim pnl As Control = f.Controls.OfType(Of FlowLayoutPanel)().Single()
+                                                                                    strFit = (lbl.Height >= 3 * lbl.Font.Height) & " " & (lbl.Bottom <= pnl.Top) & " " & (lbl.Right <= f.ClientSize.Width)
+                                                                                    f.DialogResult = DialogResult.No
+                                                                                End Sub, Nothing), Sub() Dialogs.Click(login.btnGuestLogin))
+        Assert.Contains(seen, Function(s) s.Contains("또한, 일부 기능의 사용 제한이 있습니다."))
+        Assert.Equal("True True True", strFit)
+        login.Dispose()
+    End Sub
 End Class

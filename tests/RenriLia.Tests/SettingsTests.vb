@@ -327,4 +327,35 @@ Public Class SettingsTests
         Assert.Equal({strTag & " 새 약관", strTag & " 새 약관 동의"}, {again.txtAgreement.Text, again.txtExtraAgreeTitle.Text})
         again.Dispose()
     End Sub
+
+    ' Issue 38: the top bar's 설정 menu opens each settings window, those that no other line opens
+    ' among them, without an error.
+    <Fact>
+    Public Sub TopBarSettingsMenuOpensEachSettingsWindow()
+        Session.SignIn()
+        Dim strLog As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
+        Dim lngReports As Long = If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0)
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1500)
+        End Using
+        For Each item As ToolStripItem In main.UcMainTopNew1.cmsConfig.Items.Cast(Of ToolStripItem)().ToList()
+            Dialogs.Click(main.UcMainTopNew1.lblConfig)
+            Dialogs.Pump(100)
+            Assert.True(main.UcMainTopNew1.cmsConfig.Visible)
+            ' A click on an entry reaches the menu as its ItemClicked (PerformClick raises only the entry's Click).
+            sbAnswering(seen, Function(f) Nothing, Sub() GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.UcMainTopNew1.cmsConfig, {New ToolStripItemClickedEventArgs(item)}))
+        Next
+        For Each t As Type In {GetType(frmConfigShopInfo), GetType(frmConfigCompanyInfo), GetType(frmConfigBasic), GetType(frmConfigSystem),
+                               GetType(frmConfigMessage), GetType(frmConfigService), GetType(frmConfigReserve), GetType(frmConfigAttend),
+                               GetType(frmConfigCounsel), GetType(frmConfigReceipt), GetType(frmConfigStaff), GetType(frmConfigAgreement),
+                               GetType(frmBankingConfig), GetType(frmConfigPlanCalendar), GetType(frmConfigBizTemplate)}
+            Assert.Contains(seen, Function(s) s.StartsWith(t.Name & ":"))
+        Next
+        Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmMessageBox"))
+        Assert.Equal(0, If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0) - lngReports)
+        main.Dispose()
+    End Sub
 End Class
