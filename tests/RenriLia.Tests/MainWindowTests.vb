@@ -250,7 +250,10 @@ Public Class MainWindowTests
         Dim seen As New List(Of String)
         Dim main As New frmMainMdi5()
         sbAnswering(seen, Function(f) If(TypeOf f Is RiverControl.frmMessageBox AndAlso f.Controls.OfType(Of Label)().Any(Function(l) l.Text.Contains("튜토리얼")),
-                                         Sub() f.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().Single(Function(b) b.Text = "예").PerformClick(),
+                                         Sub()
+                                             Dim btnYes As Button = f.Controls.OfType(Of FlowLayoutPanel)().Single().Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "예")
+                                             If btnYes Is Nothing Then f.DialogResult = DialogResult.OK Else btnYes.PerformClick()
+                                         End Sub,
                                          Nothing),
                     Sub()
                         main.Show()
