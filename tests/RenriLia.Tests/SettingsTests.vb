@@ -358,4 +358,34 @@ Public Class SettingsTests
         Assert.Equal(0, If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0) - lngReports)
         main.Dispose()
     End Sub
+
+    ' Issue 37: the shop's closures list those that meet the year asked (one running over the new
+    ' year included), not a closure of another year.
+    <Fact>
+    Public Sub ClosuresListedForTheYearAsked()
+        Session.SignIn()
+        Dim strTag As String = "HL" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim seen As New List(Of String)
+        Dim list As New frmHolidayList()
+        list.Show()
+        Dialogs.Pump(300)
+        For Each closure In {(" 올해", Today, Today), (" 작년", Today.AddYears(-1), Today.AddYears(-1)),
+                             (" 연말연시", New Date(Today.Year - 1, 12, 30), New Date(Today.Year, 1, 2))}
+            sbAnswering(seen, Function(f) If(TypeOf f Is frmHolidayAdd, Sub()
+                                                                           Dim add = DirectCast(f, frmHolidayAdd)
+                                                                           add.txtHoliName.Text = strTag & closure.Item1
+                                                                           add.rsHoliDiv.Checked = False
+                                                                           add.dtpHoliDate.Value = closure.Item2
+                                                                           add.dtpHoliEndDate.Value = closure.Item3
+                                                                           Dialogs.Click(add.btnOk)
+                                                                       End Sub, Nothing), Sub() Dialogs.Click(list.btnHoliAdd))
+        Next
+        Assert.Equal(3, seen.Where(Function(s) s.Contains("휴무일이 등록되었습니다")).Count())
+        list.Dispose()
+        list = New frmHolidayList()
+        list.Show()
+        Dialogs.Pump(300)
+        Assert.Equal({strTag & " 올해", strTag & " 연말연시"}, fnTexts(list.lvHoliday).Where(Function(t) t.StartsWith(strTag)).OrderBy(Function(t) t.Length).ToArray())
+        list.Dispose()
+    End Sub
 End Class
