@@ -388,4 +388,52 @@ Public Class SettingsTests
         Assert.Equal({strTag & " 올해", strTag & " 연말연시"}, fnTexts(list.lvHoliday).Where(Function(t) t.StartsWith(strTag)).OrderBy(Function(t) t.Length).ToArray())
         list.Dispose()
     End Sub
+
+    ' Issue 38: a product label's layout, made from the settings, takes a field from the service's
+    ' list of product fields, lists it, and closes without an error.
+    <Fact>
+    Public Sub ProductLabelLayoutTakesAProductField()
+        Session.SignIn()
+        Dim strLog As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
+        Dim lngReports As Long = If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0)
+        Dim strTag As String = "PL" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim seen As New List(Of String)
+        Dim receipt As New frmConfigReceipt()
+        receipt.Show()
+        Dialogs.Pump(500)
+        sbSelect(receipt.lvConfig, "G")
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormAdd, Sub()
+                                                                          Dim label = DirectCast(f, frmConfigFormAdd)
+                                                                          label.txtFormName.Text = strTag & " 가격표"
+                                                                          label.txtFormWidth.Text = "50"
+                                                                          label.txtFormHeight.Text = "30"
+                                                                          Dialogs.Click(label.btnOk)
+                                                                      End Sub, Nothing), Sub() Dialogs.Click(receipt.btnLabelAdd))
+        receipt.lvLabel.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = strTag & " 가격표").Selected = True
+        Dialogs.Pump(200)
+        Dim strItems As String = ""
+        ' The layout window is modal; its item window (shown beside it) is filled from there.
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormReceipt, Sub()
+                                                                              Dim layout = DirectCast(f, frmConfigFormReceipt)
+                                                                              Try
+                                                                                  Dialogs.Click(layout.btnFormItemAdd)
+                                                                                  Dialogs.Pump(300)
+                                                                                  Dim item = Application.OpenForms.OfType(Of frmConfigFormReceiptItemAdd)().Single()
+                                                                                  item.cboItemType.fnSetKey("") = 5
+                                                                                  strItems = String.Join(",", fnTexts(item.cboProductItemKey))
+                                                                                  item.cboProductItemKey.SelectedIndex = 0
+                                                                                  Dialogs.Click(item.btnOk)
+                                                                                  Dialogs.Pump(300)
+                                                                                  strItems &= "|" & String.Join(",", layout.lvFormItem.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
+                                                                              Finally
+                                                                                  Dialogs.Click(layout.btnCancel)
+                                                                              End Try
+                                                                          End Sub, Nothing),
+                    Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(receipt.lvLabel, {EventArgs.Empty}))
+        receipt.Dispose()
+        Assert.StartsWith("상품명,", strItems)
+        Assert.Contains("바코드", strItems)
+        Assert.EndsWith("|상품명", strItems)
+        Assert.Equal(0, If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0) - lngReports)
+    End Sub
 End Class
