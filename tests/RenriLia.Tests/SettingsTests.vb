@@ -327,4 +327,113 @@ Public Class SettingsTests
         Assert.Equal({strTag & " 새 약관", strTag & " 새 약관 동의"}, {again.txtAgreement.Text, again.txtExtraAgreeTitle.Text})
         again.Dispose()
     End Sub
+
+    ' Issue 38: the top bar's 설정 menu opens each settings window, those that no other line opens
+    ' among them, without an error.
+    <Fact>
+    Public Sub TopBarSettingsMenuOpensEachSettingsWindow()
+        Session.SignIn()
+        Dim strLog As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
+        Dim lngReports As Long = If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0)
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1500)
+        End Using
+        For Each item As ToolStripItem In main.UcMainTopNew1.cmsConfig.Items.Cast(Of ToolStripItem)().ToList()
+            Dialogs.Click(main.UcMainTopNew1.lblConfig)
+            Dialogs.Pump(100)
+            Assert.True(main.UcMainTopNew1.cmsConfig.Visible)
+            ' A click on an entry reaches the menu as its ItemClicked (PerformClick raises only the entry's Click).
+            sbAnswering(seen, Function(f) Nothing, Sub() GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.UcMainTopNew1.cmsConfig, {New ToolStripItemClickedEventArgs(item)}))
+        Next
+        For Each t As Type In {GetType(frmConfigShopInfo), GetType(frmConfigCompanyInfo), GetType(frmConfigBasic), GetType(frmConfigSystem),
+                               GetType(frmConfigMessage), GetType(frmConfigService), GetType(frmConfigReserve), GetType(frmConfigAttend),
+                               GetType(frmConfigCounsel), GetType(frmConfigReceipt), GetType(frmConfigStaff), GetType(frmConfigAgreement),
+                               GetType(frmBankingConfig), GetType(frmConfigPlanCalendar), GetType(frmConfigBizTemplate)}
+            Assert.Contains(seen, Function(s) s.StartsWith(t.Name & ":"))
+        Next
+        Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmMessageBox"))
+        Assert.Equal(0, If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0) - lngReports)
+        main.Dispose()
+    End Sub
+
+    ' Issue 37: the shop's closures list those that meet the year asked (one running over the new
+    ' year included), not a closure of another year.
+    <Fact>
+    Public Sub ClosuresListedForTheYearAsked()
+        Session.SignIn()
+        Dim strTag As String = "HL" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim seen As New List(Of String)
+        Dim list As New frmHolidayList()
+        list.Show()
+        Dialogs.Pump(300)
+        For Each closure In {(" 올해", Today, Today), (" 작년", Today.AddYears(-1), Today.AddYears(-1)),
+                             (" 연말연시", New Date(Today.Year - 1, 12, 30), New Date(Today.Year, 1, 2))}
+            sbAnswering(seen, Function(f) If(TypeOf f Is frmHolidayAdd, Sub()
+                                                                           Dim add = DirectCast(f, frmHolidayAdd)
+                                                                           add.txtHoliName.Text = strTag & closure.Item1
+                                                                           add.rsHoliDiv.Checked = False
+                                                                           add.dtpHoliDate.Value = closure.Item2
+                                                                           add.dtpHoliEndDate.Value = closure.Item3
+                                                                           Dialogs.Click(add.btnOk)
+                                                                       End Sub, Nothing), Sub() Dialogs.Click(list.btnHoliAdd))
+        Next
+        Assert.Equal(3, seen.Where(Function(s) s.Contains("휴무일이 등록되었습니다")).Count())
+        list.Dispose()
+        list = New frmHolidayList()
+        list.Show()
+        Dialogs.Pump(300)
+        Assert.Equal({strTag & " 올해", strTag & " 연말연시"}, fnTexts(list.lvHoliday).Where(Function(t) t.StartsWith(strTag)).OrderBy(Function(t) t.Length).ToArray())
+        list.Dispose()
+    End Sub
+
+    ' Issue 38: a product label's layout, made from the settings, takes a field from the service's
+    ' list of product fields, lists it, and closes without an error.
+    <Fact>
+    Public Sub ProductLabelLayoutTakesAProductField()
+        Session.SignIn()
+        Dim strLog As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
+        Dim lngReports As Long = If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0)
+        Dim strTag As String = "PL" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim seen As New List(Of String)
+        Dim receipt As New frmConfigReceipt()
+        receipt.Show()
+        Dialogs.Pump(500)
+        sbSelect(receipt.lvConfig, "G")
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormAdd, Sub()
+                                                                          Dim label = DirectCast(f, frmConfigFormAdd)
+                                                                          label.txtFormName.Text = strTag & " 가격표"
+                                                                          label.txtFormWidth.Text = "50"
+                                                                          label.txtFormHeight.Text = "30"
+                                                                          Dialogs.Click(label.btnOk)
+                                                                      End Sub, Nothing), Sub() Dialogs.Click(receipt.btnLabelAdd))
+        receipt.lvLabel.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = strTag & " 가격표").Selected = True
+        Dialogs.Pump(200)
+        Dim strItems As String = ""
+        ' The layout window is modal; its item window (shown beside it) is filled from there.
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormReceipt, Sub()
+                                                                              Dim layout = DirectCast(f, frmConfigFormReceipt)
+                                                                              Try
+                                                                                  Dialogs.Click(layout.btnFormItemAdd)
+                                                                                  Dialogs.Pump(300)
+                                                                                  Dim item = Application.OpenForms.OfType(Of frmConfigFormReceiptItemAdd)().Single()
+                                                                                  item.cboItemType.fnSetKey("") = 5
+                                                                                  strItems = String.Join(",", fnTexts(item.cboProductItemKey))
+                                                                                  item.cboProductItemKey.SelectedIndex = 0
+                                                                                  Dialogs.Click(item.btnOk)
+                                                                                  Dialogs.Pump(300)
+                                                                                  strItems &= "|" & String.Join(",", layout.lvFormItem.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
+                                                                              Finally
+                                                                                  Dialogs.Click(layout.btnCancel)
+                                                                              End Try
+                                                                          End Sub, Nothing),
+                    Sub() GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(receipt.lvLabel, {EventArgs.Empty}))
+        receipt.Dispose()
+        Assert.StartsWith("상품명,", strItems)
+        Assert.Contains("바코드", strItems)
+        Assert.EndsWith("|상품명", strItems)
+        Assert.Equal(0, If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0) - lngReports)
+    End Sub
 End Class
