@@ -2,14 +2,18 @@
 ' GROUP BY). The rows that match the filters are grouped by the columns that name a key; each group
 ' answers one row. A column's source:
 '   count                 the rows of the group
+'   exists                1 where the group has rows, else 0 (a day marked or not)
 '   sum(Col), sum(Col)/N  the total of Col over the group (divided by N and rounded, e.g. thousands);
-'                         ...@Source=value: over the group's rows whose Source is that value
+'                         ...@Source=value (count, exists and sum): over the group's rows whose
+'                         Source is that value; ... ending .. (count.., with a key Source@lo..hi):
+'                         over the rows whose value is at most this row's (a running total)
 '   #value                that value
 '   anything else         a key: a stored or joined column, or a part of a date (day(Col),
 '                         month(Col), year(Col), hour(Col), weekday(Col))
 ' Several lines of one procedure answer their rows one after another (a UNION), each with its own
 ' table and filters; a row whose keys and fixed values equal an earlier line's row adds its counts
-' and sums to it. A key Source@lo..hi answers a row for every value lo to hi (0 where none).
+' and sums to it. A key Source@lo..hi answers a row for every value lo to hi (0 where none); a
+' fixed #v@lo..hi puts all the line's rows at v (below lo: in every running total).
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 
@@ -35,9 +39,10 @@ Public Module Groups
                 If spread IsNot Nothing Then values = Enumerable.Range(CInt(spreadBy.Groups(2).Value), CInt(spreadBy.Groups(3).Value) - CInt(spreadBy.Groups(2).Value) + 1).Select(Function(i) i.ToString(CultureInfo.InvariantCulture))
                 For Each strValue As String In values
                     Dim some As List(Of DataRow) = If(spread Is Nothing, grp.ToList(), grp.Where(Function(r) Measure(spreadBy.Groups(1).Value, {r}.ToList()) = strValue).ToList())
+                    Dim upTo As List(Of DataRow) = If(spread Is Nothing, grp.ToList(), grp.Where(Function(r) Verbs.ToNumber(Measure(spreadBy.Groups(1).Value, {r}.ToList())) <= Verbs.ToNumber(strValue)).ToList())
                     Dim drGroup As DataRow = dtGroups.NewRow()
                     For Each col As ColumnSpec In part.Columns
-                        drGroup(col.Name) = If(col Is spread, strValue, Measure(col.Source, If(IsKey(col.Source), grp.ToList(), some)))
+                        drGroup(col.Name) = If(col Is spread, strValue, If(col.Source.EndsWith(".."), Measure(col.Source.Substring(0, col.Source.Length - 2), upTo), Measure(col.Source, If(IsKey(col.Source), grp.ToList(), some))))
                     Next
                     dtGroups.Rows.Add(drGroup)
                 Next
@@ -51,7 +56,7 @@ Public Module Groups
                 For Each drNew As DataRow In dtPart.Rows.Cast(Of DataRow)().ToList()
                     Dim drSame As DataRow = dtAnswer.Rows.Cast(Of DataRow)().FirstOrDefault(Function(r) Same(lineOf(r), part, r, drNew))
                     If drSame Is Nothing Then Continue For
-                    For Each col As ColumnSpec In part.Columns.Where(Function(c) Not IsKey(c.Source) AndAlso Not IsKey(lineOf(drSame).Columns.First(Function(o) o.Name = c.Name).Source))
+                    For Each col As ColumnSpec In part.Columns.Where(Function(c) Not IsKey(c.Source) AndAlso Not IsKey(lineOf(drSame).Columns.First(Function(o) o.Name = c.Name).Source) AndAlso Not (c.Source.StartsWith("#") AndAlso lineOf(drSame).Columns.First(Function(o) o.Name = c.Name).Source.StartsWith("#")))
                         drSame(col.Name) = Verbs.ToNumber(drSame(col.Name).ToString()) + Verbs.ToNumber(drNew(col.Name).ToString())
                     Next
                     dtPart.Rows.Remove(drNew)
@@ -79,17 +84,19 @@ Public Module Groups
     End Function
 
     Private Function IsKey(strSource As String) As Boolean
-        Return Not (strSource = "count" OrElse strSource.StartsWith("sum(") OrElse strSource.StartsWith("#"))
+        If Regex.IsMatch(strSource, "@\d+\.\.\d+$") Then Return True
+        Return Not (strSource.StartsWith("count") OrElse strSource.StartsWith("exists") OrElse strSource.StartsWith("sum(") OrElse strSource.StartsWith("#"))
     End Function
 
     ' The value of a column's source over a group's rows (a key reads the first row).
     Private Function Measure(strSource As String, rows As List(Of DataRow)) As String
         If strSource Is Nothing Then Return ""
-        If strSource = "count" Then Return rows.Count.ToString(CultureInfo.InvariantCulture)
         If strSource.StartsWith("#") Then Return strSource.Substring(1)
-        Dim fn As Match = Regex.Match(strSource, "^sum\((\w+)\)(?:/(\d+))?(?:@(.+)=(\w+))?$")
+        Dim fn As Match = Regex.Match(strSource, "^(?:sum\((\w+)\)(?:/(\d+))?|count|exists)(?:@(.+)=(\w+))?$")
         If Not fn.Success Then Return Verbs.Value(rows(0), strSource)
         If fn.Groups(3).Success Then rows = rows.Where(Function(r) Verbs.Value(r, fn.Groups(3).Value) = fn.Groups(4).Value).ToList()
+        If strSource.StartsWith("count") Then Return rows.Count.ToString(CultureInfo.InvariantCulture)
+        If strSource.StartsWith("exists") Then Return If(rows.Count > 0, "1", "0")
         Dim decSum As Decimal = rows.Sum(Function(r) Verbs.ToNumber(Verbs.Value(r, fn.Groups(1).Value)))
         If fn.Groups(2).Success Then decSum = Math.Round(decSum / CDec(fn.Groups(2).Value))
         Return decSum.ToString(CultureInfo.InvariantCulture)
