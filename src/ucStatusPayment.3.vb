@@ -77,11 +77,10 @@ Partial Public Class ucStatusPayment
                         .Text = dw("AccountDay").ToString
                         .SubItems.Add(RcUserLib.fnFormatComma(dw("PriceInSum").ToString)).ForeColor = Color.OrangeRed
                         .SubItems.Add(RcUserLib.fnFormatComma(dw("PriceOutSum").ToString)).ForeColor = Color.DodgerBlue
-                        .SubItems.Add(RcUserLib.fnFormatComma(MonthSubtotal.ToString))
-
                         ' MonthSubtotal is one day's in minus out, not a running sum, and
                         ' TotalSubtotal carries the sum: in 500 and out 200 give 300 for that day.
                         MonthSubtotal = dw("PriceInSum") - dw("PriceOutSum")
+                        .SubItems.Add(RcUserLib.fnFormatComma(MonthSubtotal.ToString))
                         MonthSubtotalPriceIn += dw("PriceInSum")
                         MonthSubtotalPriceOut += dw("PriceOutSum")
                         TotalSubtotal = TotalSubtotal + MonthSubtotal
