@@ -318,4 +318,89 @@ Public Class HomeStatusTests
             frm.Dispose()
         End Using
     End Sub
+    ' A member as the simple member window adds them, with gender 1 (남) or 0 (여).
+    Private Shared Function AddMember(strName As String, blnMale As Boolean) As Integer
+        Dim frm As New frmMemberAddSimple(0)
+        frm.Show()
+        Dialogs.Pump(200)
+        frm.txtMemberName.Text = strName
+        frm.rsGender.fnSelected = If(blnMale, RiverControl.rcSwitch.OnOff.Third, RiverControl.rcSwitch.OnOff.Off)
+        Dialogs.Click(frm.btnOk)
+        Dialogs.Pump(200)
+        Dim intKey As Integer = CInt(frm.fnGetMemberKey())
+        frm.Dispose()
+        Assert.True(intKey > 0, "member not added")
+        Return intKey
+    End Function
+
+    Private Shared Function Proc(strProc As String, ParamArray values As Object()) As Object
+        Dim params As New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
+        For i As Integer = 0 To values.Length - 1 Step 2
+            params.Add(New SqlClient.SqlParameter("@" & values(i).ToString(), values(i + 1)))
+        Next
+        Return DBCONN.fnGetExecProcScalar(0, strProc, params.ToArray())
+    End Function
+
+    Private Shared Function Labels(se As Series) As String
+        Return String.Join(" ", se.Points.Select(Function(p As DataPoint) p.AxisLabel & "=" & p.YValues(0)).OrderBy(Function(t) t))
+    End Function
+
+    <Fact>
+    Public Sub StatisticsTabsReadTheSalesAndMembersOfTheirPeriod()
+        Session.SignIn()
+        Dim strA As String = "통계권A-" & strTag
+        Dim strB As String = "통계권B-" & strTag
+        Dim intKim, intLee As Integer
+        Using New Dialogs()
+            AddProduct(strA, 50000)
+            AddProduct(strB, 70000)
+            intKim = AddMember("김남-" & strTag, True)
+            intLee = AddMember("이여-" & strTag, False)
+            ' Rows the periods leave out: a member of last year, a sale of two months ago, a pass
+            ' that runs out next month; and a day's expense.
+            Proc("CS_MEMBER_INSERT", "MemberKey", 0, "MemberName", "작년회원-" & strTag, "Gender", 1, "RegDate", Now.AddYears(-1))
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "지난권-" & strTag, "ProductType", 0, "PayPrice", 9000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Now.AddMonths(-2))
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "만기권-" & strTag, "ProductType", 1, "PayPrice", 30000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Today)
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "다음권-" & strTag, "ProductType", 1, "PayPrice", 40000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Today.AddMonths(1).AddDays(1 - Today.Day))
+            Proc("CS_ACCOUNT_INSERT", "AccountKey", 0, "AccountDiv", False, "AccountDetail", "재료비-" & strTag, "Price", 3000, "AccountDate", Now, "PayDate", Now, "PayTF", True)
+        End Using
+        Sell(intKim, strA)
+        Sell(intLee, strB)
+
+        Using dialogs As New Dialogs()
+            ' Sales: the day's balance is its own income less its spending; the pies sum the
+            ' period's sales by the buyer's gender.
+            Dim pay As New ucStatusPayment()
+            Dim frm As Form = Host(pay)
+            WaitFor(pay.BackgroundWorker1)
+            Dim dayRow As ListViewItem = pay.lvStatusPayment.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = Today.Day.ToString())
+            Assert.Equal({"120,000", "3,000", "117,000"}, {dayRow.SubItems(1).Text, dayRow.SubItems(2).Text, dayRow.SubItems(3).Text})
+            pay.TabControl1.SelectedTab = pay.tabPayGraph
+            WaitFor(pay.BackgroundWorker1)
+            Assert.Equal("남=50000 여=70000", Labels(pay.chartGender.Series("Series1")))
+            frm.Dispose()
+
+            ' Members: two this month and one of last year, by gender and month; the passes that
+            ' run out this month.
+            Dim mem As New ucStatusMember()
+            frm = Host(mem)
+            WaitFor(mem.BackgroundWorker1)
+            mem.TabControl1.SelectedTab = mem.TabPage3
+            WaitFor(mem.BackgroundWorker1)
+            Assert.Equal("남자=2 여자=1", Labels(mem.Chart1.Series("Series1")))
+            mem.TabControl1.SelectedTab = mem.tabMonthMember
+            WaitFor(mem.BackgroundWorker1)
+            Dim monthRow As ListViewItem = mem.lvStatusMemberMonthly.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = Today.Month & "월")
+            Assert.Equal({"3", "2"}, {monthRow.SubItems(1).Text, monthRow.SubItems(3).Text})
+            mem.TabControl1.SelectedTab = mem.tabPaymentSecede
+            WaitFor(mem.BackgroundWorker1)
+            Dim passes As List(Of ListViewItem) = mem.lvStatusPaymentSecede.Items.Cast(Of ListViewItem)().ToList()
+            Dim pass As ListViewItem = Assert.Single(passes)
+            Assert.Equal("이여-" & strTag, pass.SubItems(1).Text)
+            Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text.EndsWith("만기권-" & strTag))
+            Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "30,000")
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            frm.Dispose()
+        End Using
+    End Sub
 End Class
