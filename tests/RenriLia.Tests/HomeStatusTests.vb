@@ -403,4 +403,64 @@ Public Class HomeStatusTests
             frm.Dispose()
         End Using
     End Sub
+    Private Shared Sub Choose(cbo As ComboBox, strText As String)
+        cbo.SelectedIndex = cbo.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = strText)
+        Assert.True(cbo.SelectedIndex >= 0, strText & " not offered: " & String.Join("/", cbo.Items.Cast(Of Object)()))
+    End Sub
+
+    <Fact>
+    Public Sub CounselAndBookingStatisticsCountEachKindByMonthOfTheYear()
+        Session.SignIn()
+        Dim strDiv As String = "상담A-" & strTag
+        Dim strType As String = "유형A-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            intMemberKey = AddMember("통계상담-" & strTag)
+            Proc("CS_USER_COUNSELDIV_INSERT", "CounselDivKey", 0, "CounselDivName", strDiv)
+            Proc("CS_USER_COUNSELDIV_INSERT", "CounselDivKey", 0, "CounselDivName", "상담B-" & strTag)
+            Dim intTypeKey As Integer = CInt(Proc("CS_USER_RESERVETYPE_INSERT", "ReserveTypeKey", 0, "ReserveTypeName", strType))
+            VARS_COMBO.dtReserveType = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVETYPE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            ' Two of the kind this month; one of last year and one of another kind are left out.
+            For Each pair In {Tuple.Create(strDiv, Now), Tuple.Create(strDiv, Now), Tuple.Create(strDiv, Now.AddYears(-1)), Tuple.Create("상담B-" & strTag, Now)}
+                Proc("CS_MEMBER_COUNSEL_INSERT", "CounselKey", 0, "MemberKey", intMemberKey, "CounselDivName", pair.Item1, "RegDate", pair.Item2)
+            Next
+            Dim intKeys As New List(Of Integer)
+            For Each dtm As Date In {Now, Now, Now.AddYears(-1), Now.AddMonths(-1)}
+                intKeys.Add(CInt(Proc("CS_MEMBER_RESERVE_INSERT", "ReserveKey", 0, "MemberKey", intMemberKey, "ReserveTypeKey", intTypeKey, "ReserveStatus", "예약중", "ReserveDate", dtm)))
+            Next
+            ' The cancel reasons of this month: one booking cancelled now; the one of last month and
+            ' the bookings still held are left out.
+            Assert.True(FUNC_RESERVE.fnMemberReserveCancel(intKeys(0), "사정-" & strTag))
+            Assert.True(FUNC_RESERVE.fnMemberReserveCancel(intKeys(3), "변경-" & strTag))
+        End Using
+
+        Using dialogs As New Dialogs()
+            Dim counsel As New ucStatusCounsel()
+            Dim frm As Form = Host(counsel)
+            WaitFor(counsel.BackgroundWorker1)
+            Choose(counsel.cboCounselStatusDiv1, strDiv)
+            counsel.TabControl1.SelectedTab = counsel.tabStatusDiv
+            WaitFor(counsel.BackgroundWorker1)
+            Dim months As List(Of Double) = counsel.chartStatusDiv.Series("Series1").Points.Select(Function(p As DataPoint) p.YValues(0)).ToList()
+            Assert.Equal(12, months.Count)
+            Assert.Equal(2.0, months(Today.Month - 1))
+            Assert.Equal(2.0, months.Sum())
+            frm.Dispose()
+
+            Dim reserve As New ucStatusReserve()
+            frm = Host(reserve)
+            WaitFor(reserve.BackgroundWorker1)
+            Choose(reserve.cboReserveType1, strType)
+            reserve.TabControl1.SelectedTab = reserve.tabStatusType
+            WaitFor(reserve.BackgroundWorker1)
+            months = reserve.chartStatusType.Series("Series1").Points.Select(Function(p As DataPoint) p.YValues(0)).ToList()
+            Assert.Equal(2.0, months(Today.Month - 1))
+            Assert.Equal(If(Today.Month = 1, 2.0, 3.0), months.Sum())
+            reserve.TabControl1.SelectedTab = reserve.tabStatusCancel
+            WaitFor(reserve.BackgroundWorker1)
+            Assert.Equal("사정-" & strTag & "=1", Labels(reserve.chartStatusCancel.Series("Series1")))
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            frm.Dispose()
+        End Using
+    End Sub
 End Class
