@@ -463,4 +463,70 @@ Public Class HomeStatusTests
             frm.Dispose()
         End Using
     End Sub
+    <Fact>
+    Public Sub AttendanceRegisterAndStaffBoardCountEachMemberAndRead()
+        Session.SignIn()
+        Dim strKim As String = "출석김-" & strTag
+        Dim strLee As String = "출석이-" & strTag
+        Dim intKim, intLee As Integer
+        Using New Dialogs()
+            intKim = AddMember(strKim)
+            intLee = AddMember(strLee)
+            ' Kim checks in twice today; Lee only last month, which the register of this month
+            ' leaves out.
+            For Each pair In {Tuple.Create(intKim, Now), Tuple.Create(intKim, Now), Tuple.Create(intLee, Now.AddMonths(-1))}
+                Proc("CS_MEMBER_ATTEND_INSERT", "AttendKey", 0, "MemberKey", pair.Item1, "AttendType", 0, "AttendDate", pair.Item2)
+            Next
+            ' Another staff member's work log of last month, left out of this month's list.
+            Proc("CS_BIZLOG_INSERT", "BizLogKey", 0, "LoginKey", 99, "LoginUserName", "다른직원-" & strTag, "BizLogDate", Now.AddMonths(-1), "BizLogDesc", "지난달 업무")
+        End Using
+
+        Using dialogs As New Dialogs()
+            ' The register: one row a member, today's column marked, the month's total.
+            Dim attend As New ucAttendList()
+            Dim frm As Form = Host(attend)
+            WaitFor(attend.BackgroundWorker1)
+            attend.TabControl1.SelectedTab = attend.tabAttendBoard
+            WaitFor(attend.BackgroundWorker1)
+            Dim rows As List(Of ListViewItem) = attend.lvAttendBoard.Items.Cast(Of ListViewItem)().ToList()
+            Dim kim As ListViewItem = Assert.Single(rows, Function(i) i.SubItems(1).Text = strKim)
+            Assert.Equal("○", kim.SubItems(Today.Day + 7).Text)
+            Assert.Equal("1", kim.SubItems(39).Text)
+            Dim lee As ListViewItem = Assert.Single(rows, Function(i) i.SubItems(1).Text = strLee)
+            Assert.Equal("0", lee.SubItems(39).Text)
+            Assert.DoesNotContain(lee.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "○")
+            frm.Dispose()
+
+            ' A work log written here lists its writer.
+            Dim bizlog As New frmBizLogAdd()
+            bizlog.Show()
+            Dialogs.Pump(300)
+            bizlog.txtBizLogDesc.Text = "오늘 업무-" & strTag
+            Dialogs.Click(bizlog.btnOk)
+            Dialogs.Pump(300)
+            bizlog.Dispose()
+            Dim community As New ucCommunityList("")
+            frm = Host(community)
+            WaitFor(community.BackgroundWorker1)
+            community.TabControl1.SelectedTab = community.tabBizLog
+            WaitFor(community.BackgroundWorker1)
+            Dim log As ListViewItem = Assert.Single(community.lvBizLog.Items.Cast(Of ListViewItem)())
+            Assert.Equal({VARS.VARS_LOGIN_USER_NAME, "오늘 업무-" & strTag}, {log.SubItems(1).Text, log.SubItems(2).Text})
+            frm.Dispose()
+
+            ' Reading a staff board post counts the read in the board's list.
+            Dim intCategoryKey As Integer = CInt(Proc("CS_BOARD_CATEGORY_INSERT", "CategoryKey", 0, "CategoryName", "공지-" & strTag))
+            Dim intArticleKey As Integer = CInt(Proc("CS_BOARD_ARTICLE_INSERT", "ArticleKey", 0, "CategoryKey", intCategoryKey, "ArticleTitle", "글-" & strTag, "ArticleContents", "내용", "UserName", "김대표"))
+            For intRead As Integer = 1 To 2
+                Dim detail As New frmBoardArticleDetail(intCategoryKey, intArticleKey)
+                detail.Show()
+                Dialogs.Pump(300)
+                Assert.Equal("글-" & strTag, detail.txtArticleTitle.Text)
+                detail.Dispose()
+            Next
+            Dim dtList As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_BOARD_ARTICLE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@CategoryKey", intCategoryKey))
+            Assert.Equal(2, CInt(Assert.Single(dtList.Rows.Cast(Of DataRow)())("ReadCount")))
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+        End Using
+    End Sub
 End Class
