@@ -362,6 +362,7 @@ Public Class HomeStatusTests
             Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "지난권-" & strTag, "ProductType", 0, "PayPrice", 9000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Now.AddMonths(-2))
             Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "만기권-" & strTag, "ProductType", 1, "PayPrice", 30000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Today)
             Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "다음권-" & strTag, "ProductType", 1, "PayPrice", 40000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Today.AddMonths(1).AddDays(1 - Today.Day))
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intKim, "ProductName", "재등록권-" & strTag, "ProductType", 1, "PayPrice", 20000, "SellDate", Now, "PayDate", Now, "LimitDate", Today.AddMonths(2))
             Proc("CS_ACCOUNT_INSERT", "AccountKey", 0, "AccountDiv", False, "AccountDetail", "재료비-" & strTag, "Price", 3000, "AccountDate", Now, "PayDate", Now, "PayTF", True)
         End Using
         Sell(intKim, strA)
@@ -374,10 +375,10 @@ Public Class HomeStatusTests
             Dim frm As Form = Host(pay)
             WaitFor(pay.BackgroundWorker1)
             Dim dayRow As ListViewItem = pay.lvStatusPayment.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = Today.Day.ToString())
-            Assert.Equal({"120,000", "3,000", "117,000"}, {dayRow.SubItems(1).Text, dayRow.SubItems(2).Text, dayRow.SubItems(3).Text})
+            Assert.Equal({"140,000", "3,000", "137,000"}, {dayRow.SubItems(1).Text, dayRow.SubItems(2).Text, dayRow.SubItems(3).Text})
             pay.TabControl1.SelectedTab = pay.tabPayGraph
             WaitFor(pay.BackgroundWorker1)
-            Assert.Equal("남=50000 여=70000", Labels(pay.chartGender.Series("Series1")))
+            Assert.Equal("남=70000 여=70000", Labels(pay.chartGender.Series("Series1")))
             frm.Dispose()
 
             ' Members: two this month and one of last year, by gender and month; the passes that
@@ -399,6 +400,12 @@ Public Class HomeStatusTests
             Assert.Equal("이여-" & strTag, pass.SubItems(1).Text)
             Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text.EndsWith("만기권-" & strTag))
             Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "30,000")
+            ' The passes bought this month (not the plain sales, nor the passes of before).
+            mem.TabControl1.SelectedTab = mem.tabPaymentRe
+            WaitFor(mem.BackgroundWorker1)
+            pass = Assert.Single(mem.lvStatusPaymentRe.Items.Cast(Of ListViewItem)())
+            Assert.Equal("김남-" & strTag, pass.SubItems(1).Text)
+            Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text.EndsWith("재등록권-" & strTag))
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
             frm.Dispose()
         End Using
