@@ -406,6 +406,12 @@ Public Class HomeStatusTests
             pass = Assert.Single(mem.lvStatusPaymentRe.Items.Cast(Of ListViewItem)())
             Assert.Equal("김남-" & strTag, pass.SubItems(1).Text)
             Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text.EndsWith("재등록권-" & strTag))
+            ' The members whose membership ended this month (not the one that ended last year).
+            Proc("CS_MEMBER_INSERT", "MemberKey", 0, "MemberName", "만기회원-" & strTag, "EndTF", True, "EndDate", Now, "RegDate", Now.AddYears(-1))
+            Proc("CS_MEMBER_INSERT", "MemberKey", 0, "MemberName", "지난만기-" & strTag, "EndTF", True, "EndDate", Now.AddYears(-1), "RegDate", Now.AddYears(-2))
+            mem.TabControl1.SelectedTab = mem.tabMemberSecede
+            WaitFor(mem.BackgroundWorker1)
+            Assert.Equal("만기회원-" & strTag, Assert.Single(mem.lvStatusMemberSecede.Items.Cast(Of ListViewItem)()).SubItems(1).Text)
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
             frm.Dispose()
         End Using
