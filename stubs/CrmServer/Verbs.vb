@@ -233,9 +233,10 @@ Public Module Verbs
                 Continue For
             End If
             If Not params.ContainsKey(strParam) Then Continue For
-            ' A key filter (...Key, ...Idx) given as 0, -1 or "" (the program's "all") doesn't
-            ' narrow a select.
-            If Not blnNeedOne AndAlso (parts(0).Trim().EndsWith("Key") OrElse parts(0).Trim().EndsWith("Idx")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) Then Continue For
+            ' A key filter (...Key, ...Idx, or a join TABLE.Key[...]) given as 0, -1 or "" (the
+            ' program's "all") doesn't narrow a select.
+            Dim strCol As String = Regex.Replace(parts(0).Trim(), "\[.*\]$", "")
+            If Not blnNeedOne AndAlso (strCol.EndsWith("Key") OrElse strCol.EndsWith("Idx")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) Then Continue For
             given.Add({parts(0).Trim(), params(strParam)})
         Next
         Dim rows As New List(Of DataRow)
