@@ -547,4 +547,33 @@ Public Class HomeStatusTests
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
         End Using
     End Sub
+    <Fact>
+    Public Sub SalesStatisticsKeepToTheMemberGroupChosen()
+        Session.SignIn()
+        Dim strGroup As String = "일별그룹-" & strTag
+        Dim strProduct As String = "일별상품-" & strTag
+        Dim intInGroup, intOther As Integer
+        Using New Dialogs()
+            Proc("CS_USER_GROUP_INSERT", "GroupKey", 0, "GroupName", strGroup)
+            VARS_COMBO.dtMemberGroup = DBCONN.fnGetExecProcSelect(0, "CS_USER_GROUP_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            AddProduct(strProduct, 4000)
+            intInGroup = AddMember("그룹안-" & strTag)
+            intOther = AddMember("그룹밖-" & strTag)
+            Dim intGroupKey As Integer = CInt(VARS_COMBO.dtMemberGroup.Select("GroupName = '" & strGroup & "'")(0)("GroupKey"))
+            Proc("CS_MEMBER_INSERT", "MemberKey", intInGroup, "MemberName", "그룹안-" & strTag, "MemberGroupKey", intGroupKey)
+        End Using
+        Sell(intInGroup, strProduct)
+        Sell(intOther, strProduct)
+
+        Dim status As New ucStatusPayment()
+        Using New Dialogs()
+            Dim frm As Form = Host(status)
+            status.TabControl1.SelectedTab = status.tabPayDaily
+            WaitFor(status.BackgroundWorker1)
+            ' The member group chosen keeps the day to its member's sale (the other member's is left out).
+            Choose(status.cboMemberGroupDaily, strGroup)
+            Assert.Equal(Today.Day & "일=1", Points(status, strProduct, 0)("Series3"))
+            frm.Dispose()
+        End Using
+    End Sub
 End Class
