@@ -1,6 +1,7 @@
 ' Home screen and statistics (issue 19): the home screen lists the members registered today and
 ' leaves today's sales out of yesterday's income; the sales statistics count and sum a product's
-' sales over the period chosen, and chart them.
+' sales over the period chosen, and chart them. Issue 32: the statistics tabs, the attendance
+' register and the staff board read the rows of their period and kind only.
 Imports System.Windows.Forms.DataVisualization.Charting
 
 <Collection("Program")>
