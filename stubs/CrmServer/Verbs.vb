@@ -263,7 +263,8 @@ Public Module Verbs
             ' takes in that whole day. Col>=now-Param: within the last Param days (now-#0: today). Col<Param,
             ' Col>Param: the bound itself left out (times that meet but don't overlap).
             If f.Contains(">") OrElse f.Contains("<") Then
-                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>]=?)\s*(now-)?(#?\w+)$")
+                ' The column may be a part of a date (year(Col) < RegYear), the bound a fixed #value.
+                Dim range As Match = Regex.Match(f, "^([\w()]+)\s*([<>]=?)\s*(now-)?(#?\w+)$")
                 Dim strBound As String = If(range.Groups(4).Value.StartsWith("#"), range.Groups(4).Value.Substring(1), Nothing)
                 If range.Success AndAlso (strBound IsNot Nothing OrElse params.TryGetValue(range.Groups(4).Value, strBound)) AndAlso strBound.Trim().Length > 0 Then
                     If range.Groups(3).Success Then strBound = Today.AddDays(-ToNumber(strBound)).ToString("s", CultureInfo.InvariantCulture)
@@ -285,9 +286,10 @@ Public Module Verbs
                 Continue For
             End If
             If Not params.ContainsKey(strParam) Then Continue For
-            ' A key filter (...Key, ...Idx), or one on a part of a date (year(Col)...), given as 0, -1
-            ' or "" (the program's "all") doesn't narrow a select.
-            If Not blnNeedOne AndAlso (parts(0).Trim().EndsWith("Key") OrElse parts(0).Trim().EndsWith("Idx") OrElse parts(0).Trim().EndsWith(")")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) Then Continue For
+            ' A key filter (...Key, ...Idx, or a join TABLE.Key[...]), or one on a part of a date
+            ' (year(Col)...), given as 0, -1 or "" (the program's "all") doesn't narrow a select.
+            Dim strCol As String = Regex.Replace(parts(0).Trim(), "\[.*\]$", "")
+            If Not blnNeedOne AndAlso (strCol.EndsWith("Key") OrElse strCol.EndsWith("Idx") OrElse strCol.EndsWith(")")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) Then Continue For
             given.Add({parts(0).Trim(), params(strParam)})
         Next
         Dim rows As New List(Of DataRow)

@@ -1,6 +1,7 @@
 ' Home screen and statistics (issue 19): the home screen lists the members registered today and
 ' leaves today's sales out of yesterday's income; the sales statistics count and sum a product's
-' sales over the period chosen, and chart them.
+' sales over the period chosen, and chart them. Issue 32: the statistics tabs, the attendance
+' register and the staff board read the rows of their period and kind only.
 Imports System.Windows.Forms.DataVisualization.Charting
 
 <Collection("Program")>
@@ -315,6 +316,264 @@ Public Class HomeStatusTests
             Assert.Equal(strShopA, status.chartPaymentMonth.Series("Series1").LegendText)
             Assert.Equal(10.0, status.chartPaymentMonth.Series("Series1").Points(Today.Month - 1).YValues(0))
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            frm.Dispose()
+        End Using
+    End Sub
+    ' A member as the simple member window adds them, with gender 1 (남) or 0 (여).
+    Private Shared Function AddMember(strName As String, blnMale As Boolean) As Integer
+        Dim frm As New frmMemberAddSimple(0)
+        frm.Show()
+        Dialogs.Pump(200)
+        frm.txtMemberName.Text = strName
+        frm.rsGender.fnSelected = If(blnMale, RiverControl.rcSwitch.OnOff.Third, RiverControl.rcSwitch.OnOff.Off)
+        Dialogs.Click(frm.btnOk)
+        Dialogs.Pump(200)
+        Dim intKey As Integer = CInt(frm.fnGetMemberKey())
+        frm.Dispose()
+        Assert.True(intKey > 0, "member not added")
+        Return intKey
+    End Function
+
+    Private Shared Function Proc(strProc As String, ParamArray values As Object()) As Object
+        Dim params As New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
+        For i As Integer = 0 To values.Length - 1 Step 2
+            params.Add(New SqlClient.SqlParameter("@" & values(i).ToString(), values(i + 1)))
+        Next
+        Return DBCONN.fnGetExecProcScalar(0, strProc, params.ToArray())
+    End Function
+
+    Private Shared Function Labels(se As Series) As String
+        Return String.Join(" ", se.Points.Select(Function(p As DataPoint) p.AxisLabel & "=" & p.YValues(0)).OrderBy(Function(t) t))
+    End Function
+
+    <Fact>
+    Public Sub StatisticsTabsReadTheSalesAndMembersOfTheirPeriod()
+        Session.SignIn()
+        Dim strA As String = "통계권A-" & strTag
+        Dim strB As String = "통계권B-" & strTag
+        Dim intKim, intLee As Integer
+        Using New Dialogs()
+            AddProduct(strA, 50000)
+            AddProduct(strB, 70000)
+            intKim = AddMember("김남-" & strTag, True)
+            intLee = AddMember("이여-" & strTag, False)
+            ' Rows the periods leave out: a member of last year, a sale of two months ago, a pass
+            ' that runs out next month; and a day's expense.
+            Proc("CS_MEMBER_INSERT", "MemberKey", 0, "MemberName", "작년회원-" & strTag, "Gender", 1, "RegDate", Now.AddYears(-1))
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "지난권-" & strTag, "ProductType", 0, "PayPrice", 9000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Now.AddMonths(-2))
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "만기권-" & strTag, "ProductType", 1, "PayPrice", 30000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Today)
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "다음권-" & strTag, "ProductType", 1, "PayPrice", 40000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Today.AddMonths(1).AddDays(1 - Today.Day))
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intKim, "ProductName", "재등록권-" & strTag, "ProductType", 1, "PayPrice", 20000, "SellDate", Now, "PayDate", Now, "LimitDate", Today.AddMonths(2))
+            Proc("CS_ACCOUNT_INSERT", "AccountKey", 0, "AccountDiv", False, "AccountDetail", "재료비-" & strTag, "Price", 3000, "AccountDate", Now, "PayDate", Now, "PayTF", True)
+        End Using
+        Sell(intKim, strA)
+        Sell(intLee, strB)
+
+        Using dialogs As New Dialogs()
+            ' Sales: the day's balance is its own income less its spending; the pies sum the
+            ' period's sales by the buyer's gender.
+            Dim pay As New ucStatusPayment()
+            Dim frm As Form = Host(pay)
+            WaitFor(pay.BackgroundWorker1)
+            Dim dayRow As ListViewItem = pay.lvStatusPayment.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = Today.Day.ToString())
+            Assert.Equal({"140,000", "3,000", "137,000"}, {dayRow.SubItems(1).Text, dayRow.SubItems(2).Text, dayRow.SubItems(3).Text})
+            pay.TabControl1.SelectedTab = pay.tabPayGraph
+            WaitFor(pay.BackgroundWorker1)
+            Assert.Equal("남=70000 여=70000", Labels(pay.chartGender.Series("Series1")))
+            frm.Dispose()
+
+            ' Members: two this month and one of last year, by gender and month; the passes that
+            ' run out this month.
+            Dim mem As New ucStatusMember()
+            frm = Host(mem)
+            WaitFor(mem.BackgroundWorker1)
+            mem.TabControl1.SelectedTab = mem.TabPage3
+            WaitFor(mem.BackgroundWorker1)
+            Assert.Equal("남자=2 여자=1", Labels(mem.Chart1.Series("Series1")))
+            mem.TabControl1.SelectedTab = mem.tabMonthMember
+            WaitFor(mem.BackgroundWorker1)
+            Dim monthRow As ListViewItem = mem.lvStatusMemberMonthly.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = Today.Month & "월")
+            Assert.Equal({"3", "2"}, {monthRow.SubItems(1).Text, monthRow.SubItems(3).Text})
+            mem.TabControl1.SelectedTab = mem.tabPaymentSecede
+            WaitFor(mem.BackgroundWorker1)
+            Dim passes As List(Of ListViewItem) = mem.lvStatusPaymentSecede.Items.Cast(Of ListViewItem)().ToList()
+            Dim pass As ListViewItem = Assert.Single(passes)
+            Assert.Equal("이여-" & strTag, pass.SubItems(1).Text)
+            Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text.EndsWith("만기권-" & strTag))
+            Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "30,000")
+            ' The passes bought this month (not the plain sales, nor the passes of before).
+            mem.TabControl1.SelectedTab = mem.tabPaymentRe
+            WaitFor(mem.BackgroundWorker1)
+            pass = Assert.Single(mem.lvStatusPaymentRe.Items.Cast(Of ListViewItem)())
+            Assert.Equal("김남-" & strTag, pass.SubItems(1).Text)
+            Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text.EndsWith("재등록권-" & strTag))
+            ' The members whose membership ended this month (not the one that ended last year).
+            Proc("CS_MEMBER_INSERT", "MemberKey", 0, "MemberName", "만기회원-" & strTag, "EndTF", True, "EndDate", Now, "RegDate", Now.AddYears(-1))
+            Proc("CS_MEMBER_INSERT", "MemberKey", 0, "MemberName", "지난만기-" & strTag, "EndTF", True, "EndDate", Now.AddYears(-1), "RegDate", Now.AddYears(-2))
+            mem.TabControl1.SelectedTab = mem.tabMemberSecede
+            WaitFor(mem.BackgroundWorker1)
+            Assert.Equal("만기회원-" & strTag, Assert.Single(mem.lvStatusMemberSecede.Items.Cast(Of ListViewItem)()).SubItems(1).Text)
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            frm.Dispose()
+        End Using
+    End Sub
+    Private Shared Sub Choose(cbo As ComboBox, strText As String)
+        cbo.SelectedIndex = cbo.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = strText)
+        Assert.True(cbo.SelectedIndex >= 0, strText & " not offered: " & String.Join("/", cbo.Items.Cast(Of Object)()))
+    End Sub
+
+    <Fact>
+    Public Sub CounselAndBookingStatisticsCountEachKindByMonthOfTheYear()
+        Session.SignIn()
+        Dim strDiv As String = "상담A-" & strTag
+        Dim strType As String = "유형A-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            intMemberKey = AddMember("통계상담-" & strTag)
+            Proc("CS_USER_COUNSELDIV_INSERT", "CounselDivKey", 0, "CounselDivName", strDiv)
+            Proc("CS_USER_COUNSELDIV_INSERT", "CounselDivKey", 0, "CounselDivName", "상담B-" & strTag)
+            Dim intTypeKey As Integer = CInt(Proc("CS_USER_RESERVETYPE_INSERT", "ReserveTypeKey", 0, "ReserveTypeName", strType))
+            VARS_COMBO.dtReserveType = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVETYPE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            ' Two of the kind this month; one of last year and one of another kind are left out.
+            For Each pair In {Tuple.Create(strDiv, Now), Tuple.Create(strDiv, Now), Tuple.Create(strDiv, Now.AddYears(-1)), Tuple.Create("상담B-" & strTag, Now)}
+                Proc("CS_MEMBER_COUNSEL_INSERT", "CounselKey", 0, "MemberKey", intMemberKey, "CounselDivName", pair.Item1, "RegDate", pair.Item2)
+            Next
+            Dim intKeys As New List(Of Integer)
+            For Each dtm As Date In {Now, Now, Now.AddYears(-1), Now.AddMonths(-1)}
+                intKeys.Add(CInt(Proc("CS_MEMBER_RESERVE_INSERT", "ReserveKey", 0, "MemberKey", intMemberKey, "ReserveTypeKey", intTypeKey, "ReserveStatus", "예약중", "ReserveDate", dtm)))
+            Next
+            ' The cancel reasons of this month: one booking cancelled now; the one of last month and
+            ' the bookings still held are left out.
+            Assert.True(FUNC_RESERVE.fnMemberReserveCancel(intKeys(0), "사정-" & strTag))
+            Assert.True(FUNC_RESERVE.fnMemberReserveCancel(intKeys(3), "변경-" & strTag))
+        End Using
+
+        Using dialogs As New Dialogs()
+            Dim counsel As New ucStatusCounsel()
+            Dim frm As Form = Host(counsel)
+            WaitFor(counsel.BackgroundWorker1)
+            Choose(counsel.cboCounselStatusDiv1, strDiv)
+            counsel.TabControl1.SelectedTab = counsel.tabStatusDiv
+            WaitFor(counsel.BackgroundWorker1)
+            Dim months As List(Of Double) = counsel.chartStatusDiv.Series("Series1").Points.Select(Function(p As DataPoint) p.YValues(0)).ToList()
+            Assert.Equal(12, months.Count)
+            Assert.Equal(2.0, months(Today.Month - 1))
+            Assert.Equal(2.0, months.Sum())
+            frm.Dispose()
+
+            Dim reserve As New ucStatusReserve()
+            frm = Host(reserve)
+            WaitFor(reserve.BackgroundWorker1)
+            Choose(reserve.cboReserveType1, strType)
+            reserve.TabControl1.SelectedTab = reserve.tabStatusType
+            WaitFor(reserve.BackgroundWorker1)
+            months = reserve.chartStatusType.Series("Series1").Points.Select(Function(p As DataPoint) p.YValues(0)).ToList()
+            Assert.Equal(2.0, months(Today.Month - 1))
+            Assert.Equal(If(Today.Month = 1, 2.0, 3.0), months.Sum())
+            reserve.TabControl1.SelectedTab = reserve.tabStatusCancel
+            WaitFor(reserve.BackgroundWorker1)
+            Assert.Equal("사정-" & strTag & "=1", Labels(reserve.chartStatusCancel.Series("Series1")))
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+            frm.Dispose()
+        End Using
+    End Sub
+    <Fact>
+    Public Sub AttendanceRegisterAndStaffBoardCountEachMemberAndRead()
+        Session.SignIn()
+        Dim strKim As String = "출석김-" & strTag
+        Dim strLee As String = "출석이-" & strTag
+        Dim intKim, intLee As Integer
+        Using New Dialogs()
+            intKim = AddMember(strKim)
+            intLee = AddMember(strLee)
+            ' Kim checks in twice today; Lee only last month, which the register of this month
+            ' leaves out.
+            For Each pair In {Tuple.Create(intKim, Now), Tuple.Create(intKim, Now), Tuple.Create(intLee, Now.AddMonths(-1))}
+                Proc("CS_MEMBER_ATTEND_INSERT", "AttendKey", 0, "MemberKey", pair.Item1, "AttendType", 0, "AttendDate", pair.Item2)
+            Next
+            ' Another staff member's work log of last month, left out of this month's list.
+            Proc("CS_BIZLOG_INSERT", "BizLogKey", 0, "LoginKey", 99, "LoginUserName", "다른직원-" & strTag, "BizLogDate", Now.AddMonths(-1), "BizLogDesc", "지난달 업무")
+        End Using
+
+        Using dialogs As New Dialogs()
+            ' The register: one row a member, today's column marked, the month's total.
+            Dim attend As New ucAttendList()
+            Dim frm As Form = Host(attend)
+            WaitFor(attend.BackgroundWorker1)
+            attend.TabControl1.SelectedTab = attend.tabAttendBoard
+            WaitFor(attend.BackgroundWorker1)
+            Dim rows As List(Of ListViewItem) = attend.lvAttendBoard.Items.Cast(Of ListViewItem)().ToList()
+            Dim kim As ListViewItem = Assert.Single(rows, Function(i) i.SubItems(1).Text = strKim)
+            Assert.Equal("○", kim.SubItems(Today.Day + 7).Text)
+            Assert.Equal("1", kim.SubItems(39).Text)
+            Dim lee As ListViewItem = Assert.Single(rows, Function(i) i.SubItems(1).Text = strLee)
+            Assert.Equal("0", lee.SubItems(39).Text)
+            Assert.DoesNotContain(lee.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "○")
+            ' The day's list: today's two check-ins, not last month's.
+            attend.TabControl1.SelectedTab = attend.tabDailyAttend
+            WaitFor(attend.BackgroundWorker1)
+            Dim names As List(Of String) = attend.lvAttendDay.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToList()
+            Assert.Equal({strKim, strKim}, names.Where(Function(n) n.EndsWith(strTag)))
+            frm.Dispose()
+
+            ' A work log written here lists its writer.
+            Dim bizlog As New frmBizLogAdd()
+            bizlog.Show()
+            Dialogs.Pump(300)
+            bizlog.txtBizLogDesc.Text = "오늘 업무-" & strTag
+            Dialogs.Click(bizlog.btnOk)
+            Dialogs.Pump(300)
+            bizlog.Dispose()
+            Dim community As New ucCommunityList("")
+            frm = Host(community)
+            WaitFor(community.BackgroundWorker1)
+            community.TabControl1.SelectedTab = community.tabBizLog
+            WaitFor(community.BackgroundWorker1)
+            Dim log As ListViewItem = Assert.Single(community.lvBizLog.Items.Cast(Of ListViewItem)())
+            Assert.Equal({VARS.VARS_LOGIN_USER_NAME, "오늘 업무-" & strTag}, {log.SubItems(1).Text, log.SubItems(2).Text})
+            frm.Dispose()
+
+            ' Reading a staff board post counts the read in the board's list.
+            Dim intCategoryKey As Integer = CInt(Proc("CS_BOARD_CATEGORY_INSERT", "CategoryKey", 0, "CategoryName", "공지-" & strTag))
+            Dim intArticleKey As Integer = CInt(Proc("CS_BOARD_ARTICLE_INSERT", "ArticleKey", 0, "CategoryKey", intCategoryKey, "ArticleTitle", "글-" & strTag, "ArticleContents", "내용", "UserName", "김대표"))
+            For intRead As Integer = 1 To 2
+                Dim detail As New frmBoardArticleDetail(intCategoryKey, intArticleKey)
+                detail.Show()
+                Dialogs.Pump(300)
+                Assert.Equal("글-" & strTag, detail.txtArticleTitle.Text)
+                detail.Dispose()
+            Next
+            Dim dtList As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_BOARD_ARTICLE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@CategoryKey", intCategoryKey))
+            Assert.Equal(2, CInt(Assert.Single(dtList.Rows.Cast(Of DataRow)())("ReadCount")))
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
+        End Using
+    End Sub
+    <Fact>
+    Public Sub SalesStatisticsKeepToTheMemberGroupChosen()
+        Session.SignIn()
+        Dim strGroup As String = "일별그룹-" & strTag
+        Dim strProduct As String = "일별상품-" & strTag
+        Dim intInGroup, intOther As Integer
+        Using New Dialogs()
+            Proc("CS_USER_GROUP_INSERT", "GroupKey", 0, "GroupName", strGroup)
+            VARS_COMBO.dtMemberGroup = DBCONN.fnGetExecProcSelect(0, "CS_USER_GROUP_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            AddProduct(strProduct, 4000)
+            intInGroup = AddMember("그룹안-" & strTag)
+            intOther = AddMember("그룹밖-" & strTag)
+            Dim intGroupKey As Integer = CInt(VARS_COMBO.dtMemberGroup.Select("GroupName = '" & strGroup & "'")(0)("GroupKey"))
+            Proc("CS_MEMBER_INSERT", "MemberKey", intInGroup, "MemberName", "그룹안-" & strTag, "MemberGroupKey", intGroupKey)
+        End Using
+        Sell(intInGroup, strProduct)
+        Sell(intOther, strProduct)
+
+        Dim status As New ucStatusPayment()
+        Using New Dialogs()
+            Dim frm As Form = Host(status)
+            status.TabControl1.SelectedTab = status.tabPayDaily
+            WaitFor(status.BackgroundWorker1)
+            ' The member group chosen keeps the day to its member's sale (the other member's is left out).
+            Choose(status.cboMemberGroupDaily, strGroup)
+            Assert.Equal(Today.Day & "일=1", Points(status, strProduct, 0)("Series3"))
             frm.Dispose()
         End Using
     End Sub
