@@ -204,16 +204,27 @@ Public Module Verbs
         Dim given As New List(Of String())
         Dim searches As New List(Of String())
         Dim ranges As New List(Of String())
-        For Each f As String In filters
+        For Each strFilter As String In filters
+            ' A filter ending "unless Param=v1/v2" doesn't narrow where the parameter is one of those
+            ' values (a choice that means "all", a flag that lifts the filter).
+            Dim f As String = strFilter
+            Dim unless As Match = Regex.Match(f, "^(.+?)\s+unless\s+(\w+)=(.+)$")
+            If unless.Success Then
+                Dim strGiven As String = Nothing
+                If params.TryGetValue(unless.Groups(2).Value, strGiven) AndAlso unless.Groups(3).Value.Split("/"c).Any(Function(v) Canon(v) = Canon(strGiven)) Then Continue For
+                f = unless.Groups(1).Value
+            End If
             ' Col1+Col2~Param: a keyword search; the row has the parameter's text in one of the
             ' columns (an empty keyword doesn't narrow).
             ' Col>=Param, Col<=Param: a range (dates or numbers); a date bound with no time of day
             ' takes in that whole day. Col>=now-Param: within the last Param days. Col<Param,
             ' Col>Param: the bound itself left out (times that meet but don't overlap).
             If f.Contains(">") OrElse f.Contains("<") Then
-                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>]=?)\s*(now-)?(\w+)$")
+                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>]=?)\s*(now-)?(#?\w+)$")
                 Dim strBound As String = Nothing
-                If range.Success AndAlso params.TryGetValue(range.Groups(4).Value, strBound) AndAlso strBound.Trim().Length > 0 Then
+                ' A bound #value is that value (UnPayPrice>#0, LimitDate>=now-#0: from today).
+                If range.Success AndAlso range.Groups(4).Value.StartsWith("#") Then strBound = range.Groups(4).Value.Substring(1)
+                If range.Success AndAlso (strBound IsNot Nothing OrElse params.TryGetValue(range.Groups(4).Value, strBound)) AndAlso strBound.Trim().Length > 0 Then
                     If range.Groups(3).Success Then strBound = Today.AddDays(-ToNumber(strBound)).ToString("s", CultureInfo.InvariantCulture)
                     ranges.Add({range.Groups(1).Value, range.Groups(2).Value, strBound})
                 End If
