@@ -328,11 +328,13 @@ Partial Public Class ucMemberInfoDetail
         Me.chkMemoOnlyTF.Checked = My.Settings.CONFIG_MEMBER_MEMO_ONLY_TF
 
         ' Shop name columns are kept only when there is more than one shop row. With zero or one
-        ' row, they are disposed.
+        ' row, they are taken out of their lists and disposed.
         If VARS_COMBO.dtShop.Rows.Count > 1 Then
             blnShopShowTF = True
         Else
             blnShopShowTF = False
+            chShopNamePay.ListView.Columns.Remove(chShopNamePay)
+            chShopNameReserve.ListView.Columns.Remove(chShopNameReserve)
             chShopNamePay.Dispose()
             chShopNameReserve.Dispose()
         End If
