@@ -209,6 +209,130 @@ Public Class SalesTests
         host.Dispose()
     End Sub
 
+    ''' <summary>The payment list in a window of its own, on the tab given, loaded.</summary>
+    Private Shared Function OpenList(tab As Func(Of ucPaymentList, TabPage)) As ucPaymentList
+        Dim host As New Form With {.Size = New Drawing.Size(1300, 800)}
+        Dim list As New ucPaymentList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        WaitFor(list.BackgroundWorker1)
+        list.TabControl1.SelectedTab = tab(list)
+        WaitFor(list.BackgroundWorker1)
+        Return list
+    End Function
+
+    ''' <summary>A hand entry in the account book (frmAccountAdd), income or expense, on the day given.</summary>
+    Private Shared Sub AddAccount(blnIncome As Boolean, strDetail As String, intPrice As Integer, dtmDay As Date)
+        Using New Dialogs()
+            Dim frm As New frmAccountAdd(blnIncome)
+            frm.Show()
+            Dialogs.Pump(200)
+            frm.txtAccountDetail.Text = strDetail
+            frm.txtPrice.SetMoneyValue = intPrice
+            frm.dtpAccountDate.Value = dtmDay
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MemberSpendsPointsThenAccountBookUnpaidAndYearTotalShowTheSale()
+        Session.SignIn()
+        Dim strA As String = "포인트A-" & strTag, strB As String = "완납B-" & strTag, strMember As String = "포인트회원-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strA, 20000)
+            AddProduct(strB, 150000)
+            intMemberKey = AddMember(strMember)
+            ' 15,000 points earned through the member's point window.
+            Dim pointAdd As New frmMemberPointAdd(intMemberKey, 0)
+            pointAdd.Show()
+            Dialogs.Pump(300)
+            pointAdd.txtRegPoint.SetMoneyValue = 15000
+            Dialogs.Click(pointAdd.btnOk)
+            Dialogs.Pump(300)
+            pointAdd.Dispose()
+        End Using
+
+        ' A sells with 3,000 left unpaid, B in full; 5,000 points are spent in the method window (none earned).
+        Dim seen As New List(Of String)
+        Dim sale As frmMemberPaymentAddNew = OpenSale(intMemberKey)
+        Dialogs.Click(Tile(sale.pnlMenu, strA).txtProductTitle)
+        Dialogs.Click(Tile(sale.pnlMenu, strB).txtProductTitle)
+        WithDialog(Of frmMemberPaymentProductCountModify)(seen,
+            Sub(f)
+                f.txtUnPayPrice.Text = "3000"
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(Tile(sale.pnlSelected, strA).btnProductCountModify))
+        Dim strHeld As String = "", blnRefused As Boolean = True
+        WithDialog(Of frmMemberPaymentAddMethod)(seen,
+            Sub(f)
+                strHeld = f.txtMemberPoint.Text
+                f.chkPointUseTF.Checked = True
+                f.txtMemberUsePoint.Text = "5000"
+                f.chkPointDepositTF.Checked = False
+                Dialogs.Pump(100)
+                blnRefused = f.rcPriceError.Visible AndAlso Not f.btnOk.Enabled
+                If blnRefused Then f.DialogResult = DialogResult.Cancel Else Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(sale.btnOk))
+        Dialogs.Pump(500)
+        Assert.Equal("15,000", strHeld)
+        Assert.False(blnRefused, "5,000 points refused: " & String.Join(" / ", seen))
+        Assert.Contains(seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+        Dim dtInfo As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO",
+                                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
+        Assert.Equal(10000, CInt(dtInfo.Rows(0)("MemberPoint")))
+
+        ' The account book: an expense today and an income a year ago, both by hand.
+        AddAccount(False, "지출-" & strTag, 7000, Today)
+        AddAccount(True, "지난수입-" & strTag, 9000, Today.AddYears(-1))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
+        list.chkViewPaymentTF.Checked = True
+        list.txtAccountKeyword.Text = strTag
+        Reload(list)
+        Dim book As List(Of String) = Rows(list.lvPaymentAccount)
+        Assert.Contains(book, Function(r) r.Contains("|지출||지출-" & strTag & "||7,000|"))
+        Assert.Contains(book, Function(r) r.Contains("|수입||" & strA & "|") AndAlso r.Contains("|" & strMember & "|"))
+        Assert.Contains(book, Function(r) r.Contains("|수입||" & strB & "|"))
+        Assert.DoesNotContain(book, Function(r) r.Contains("지난수입-"))
+        Assert.Equal(3, book.Count)
+        Assert.Contains("|1|7,000", Rows(list.lvPaymentAccountStatus))
+
+        ' Unpaid: the sale of A only, with its member, and its product's count and sum.
+        list.TabControl1.SelectedTab = list.tabUnPay
+        WaitFor(list.BackgroundWorker1)
+        list.txtSearchKeyword.Text = strTag
+        Reload(list)
+        Dim unpaid As List(Of String) = Rows(list.lvPaymentUnPay)
+        Assert.Equal(1, unpaid.Count)
+        Assert.Contains("|" & strMember & "|", unpaid(0))
+        Assert.Contains("|" & strA & "|", unpaid(0))
+        Assert.Contains("|3,000|", unpaid(0))
+        Assert.Contains(strA & "|1|3,000", Rows(list.lvPaymentUnPayStatus))
+        Assert.DoesNotContain(Rows(list.lvPaymentUnPayStatus), Function(r) r.StartsWith(strB))
+
+        ' The year's total opens with this year: one row for the member (and the footer), this month's sum and count in its month.
+        list.TabControl1.SelectedTab = list.tabPayTotal
+        WaitFor(list.BackgroundWorker1)
+        list.txtTotalMemberSearch.Text = strTag
+        Reload(list)
+        Dim total As List(Of String) = Rows(list.lvPaymentMemberTotal).Where(Function(r) Not r.StartsWith("합계|")).ToList()
+        Assert.Equal(1, total.Count)
+        Dim cells As String() = total(0).Split("|"c)
+        Assert.Equal(strMember, cells(1))
+        Dim intPaid As Integer = CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+                                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                 New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Compute("SUM(PayPrice)", ""))
+        Assert.Equal(RcUserLib.fnFormatComma(intPaid), cells(7 + (Today.Month - 1) * 2))
+        Assert.Equal("2", cells(8 + (Today.Month - 1) * 2))
+        list.ParentForm.Dispose()
+    End Sub
+
     <Fact>
     Public Sub CardSaleIsDeclinedWhenTheTerminalCannotBeReached()
         Session.SignIn()
