@@ -31,10 +31,10 @@ Partial Public Class ucPaymentList
 
 
             ' The bank filter depends on the payment method. For 무통장 it sends field 2 of the
-            ' selected bank item, for 카드 the bank combo's text, and otherwise an empty string. An
-            ' empty bank combo under 무통장 also sends an empty string.
+            ' selected bank item, for 카드 the bank combo's text, and otherwise an empty string.
+            ' A bank combo left at its header (key 0) under 무통장 also sends an empty string.
             If RcCode.fnGetComboValue(cboPayMethod) = "무통장" Then
-                If RcCode.fnGetComboValue(cboPayBank).Length > 0 Then
+                If RcCode.fnGetComboValue(cboPayBank) > 0 Then
                     strPayBank = RcCode.fnCtype(cboPayBank.SelectedItem).fnCode(2)
                 End If
             ElseIf RcCode.fnGetComboValue(cboPayMethod) = "카드" Then

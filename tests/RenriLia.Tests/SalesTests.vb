@@ -334,6 +334,53 @@ Public Class SalesTests
     End Sub
 
     <Fact>
+    Public Sub SaleListKeepsToItsMethodAndTheNonMemberListToNonMembers()
+        Session.SignIn()
+        Dim strC As String = "현금C-" & strTag, strD As String = "무통장D-" & strTag, strE As String = "비회원E-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strC, 4000)
+            AddProduct(strD, 6000)
+            AddProduct(strE, 8000)
+            intMemberKey = AddMember("방법회원-" & strTag)
+        End Using
+        ' The member buys C in cash and D by bank transfer; a non-member (key -1, as the main menu opens the sale) buys E in cash.
+        Dim seen As New List(Of String)
+        For Each sold In {Tuple.Create(intMemberKey, strC, False), Tuple.Create(intMemberKey, strD, True), Tuple.Create(-1, strE, False)}
+            Dim sale As frmMemberPaymentAddNew = OpenSale(sold.Item1)
+            Dialogs.Click(Tile(sale.pnlMenu, sold.Item2).txtProductTitle)
+            Dim blnBank As Boolean = sold.Item3
+            WithDialog(Of frmMemberPaymentAddMethod)(seen,
+                Sub(f)
+                    If blnBank Then Dialogs.Click(f.btnPayMethod3)
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(sale.btnOk))
+            Dialogs.Pump(300)
+        Next
+        Assert.Equal(3, seen.Where(Function(s) s.Contains("상품 판매가 완료되었습니다")).Count())
+
+        ' 판매 현황 asked for 무통장 lists D alone.
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabPayment)
+        list.txtPayKeyword.Text = strTag
+        list.cboPayMethod.SelectedIndex = list.cboPayMethod.Items.Cast(Of Object)().ToList().FindIndex(Function(i) i.ToString() = "무통장")
+        Reload(list)
+        Dim lines As List(Of String) = Rows(list.lvPaymentPaymentList)
+        Assert.Equal(1, lines.Count)
+        Assert.Contains("|" & strD & "|", lines(0))
+        list.ParentForm.Dispose()
+
+        ' 비회원 판매 현황 lists the non-member's sale, not the member's.
+        Dim nonMember As New frmNonMemberPaymentList()
+        nonMember.Show()
+        Dialogs.Pump(500)
+        Dim sales As List(Of String) = Rows(nonMember.lvNonMemberPaymentList)
+        Assert.Contains(sales, Function(r) r.Contains(strE))
+        Assert.DoesNotContain(sales, Function(r) r.Contains(strC) OrElse r.Contains(strD))
+        nonMember.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub CardSaleIsDeclinedWhenTheTerminalCannotBeReached()
         Session.SignIn()
         Dim strC As String = "카드C-" & strTag
