@@ -47,7 +47,7 @@ Public Class SalesTests
         Assert.True(blnDone, GetType(T).Name & " never opened")
     End Sub
 
-    Private Sub AddProduct(strName As String, intPrice As Integer, Optional intRentDays As Integer = 0)
+    Private Sub AddProduct(strName As String, intPrice As Integer, Optional intRentDays As Integer = 0, Optional intPassMonths As Integer = 0)
         Dim frm As New frmProductAdd(0)
         frm.Show()
         Dialogs.Pump(200)
@@ -56,6 +56,10 @@ Public Class SalesTests
         If intRentDays > 0 Then
             frm.rdoProductType5.Checked = True
             frm.nudLimitDay.Value = intRentDays
+        End If
+        If intPassMonths > 0 Then
+            frm.rdoProductType2.Checked = True
+            frm.nudLimitMonth.Value = intPassMonths
         End If
         Dialogs.Click(frm.btnOk)
         Dialogs.Pump(200)
@@ -330,6 +334,13 @@ Public Class SalesTests
                                                                  New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Compute("SUM(PayPrice)", ""))
         Assert.Equal(RcUserLib.fnFormatComma(intPaid), cells(7 + (Today.Month - 1) * 2))
         Assert.Equal("2", cells(8 + (Today.Month - 1) * 2))
+
+        ' 포인트 현황: the deposit and the spend under the member's name.
+        list.TabControl1.SelectedTab = list.tabPoint
+        WaitFor(list.BackgroundWorker1)
+        Dim points As List(Of String) = Rows(list.lvPaymentMemberPoint)
+        Assert.Contains(points, Function(r) r.Contains("|" & strMember & "|") AndAlso r.Contains("|15,000|"))
+        Assert.Contains(points, Function(r) r.Contains("|" & strMember & "|") AndAlso r.Contains("|-5,000|"))
         list.ParentForm.Dispose()
     End Sub
 
@@ -378,6 +389,50 @@ Public Class SalesTests
         Assert.Contains(sales, Function(r) r.Contains(strE))
         Assert.DoesNotContain(sales, Function(r) r.Contains(strC) OrElse r.Contains(strD))
         nonMember.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub MemberWindowListsTheMembersOwnPassesAndItsSalesUnderTheirHeaders()
+        Session.SignIn()
+        Dim strPass As String = "월회원권-" & strTag, strR As String = "소매R-" & strTag
+        Dim intMember As Integer, intOther As Integer
+        Using New Dialogs()
+            AddProduct(strPass, 150000, 0, 1)
+            AddProduct(strR, 20000)
+            intMember = AddMember("회원권회원-" & strTag)
+            intOther = AddMember("다른회원-" & strTag)
+        End Using
+        ' The member buys the month pass and the retail item; another member buys the pass too.
+        For Each sold In {Tuple.Create(intMember, {strPass, strR}), Tuple.Create(intOther, {strPass})}
+            Dim sale As frmMemberPaymentAddNew = OpenSale(sold.Item1)
+            For Each strName As String In sold.Item2
+                Dialogs.Click(Tile(sale.pnlMenu, strName).txtProductTitle)
+            Next
+            Using New Dialogs()
+                Dialogs.Click(sale.btnOk)
+                Dialogs.Pump(500)
+            End Using
+        Next
+
+        Dim infoBefore As List(Of frmMemberInfo) = Application.OpenForms.OfType(Of frmMemberInfo)().ToList()
+        FUNC_MEMBER.fnMemberPopup(Nothing, intMember)
+        Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Except(infoBefore).Single()
+        Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
+        WaitFor(detail.BackgroundWorker1)
+        ' 회원권: the member's own pass, once (not the retail item, not the other member's pass).
+        detail.TabControl1.SelectedTab = detail.tabMemberPayNewService
+        WaitFor(detail.BackgroundWorker1)
+        Dim passes As List(Of String) = Rows(detail.lvPayNewService)
+        Assert.Equal(1, passes.Count)
+        Assert.StartsWith("기간|" & strPass & "|", passes(0))
+        ' 매출: one column per cell, so the retail item stands under 내역 (no shop column with one shop).
+        detail.TabControl1.SelectedTab = detail.tabMemberPayTransaction
+        WaitFor(detail.BackgroundWorker1)
+        Dim headers As List(Of String) = detail.lvPayNew.Columns.Cast(Of ColumnHeader)().Select(Function(c) c.Text).ToList()
+        Assert.DoesNotContain("매장", headers)
+        Dim item As ListViewItem = detail.lvPayNew.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = strR))
+        Assert.Equal(strR, item.SubItems(headers.IndexOf("내역")).Text)
+        info.Dispose()
     End Sub
 
     <Fact>
