@@ -99,6 +99,8 @@ Public Class frmNonMemberPaymentList
     ''' list empty or only partly filled.
     ''' </summary>
     Private Sub update_list()
+        ' The date picker reports its first term while the form is being built, before the combos are filled.
+        If Not FORM_LOAD_COMPLETE_TF Then Exit Sub
         Try
             Me.Cursor = Cursors.WaitCursor
 

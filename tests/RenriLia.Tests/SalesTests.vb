@@ -301,7 +301,7 @@ Public Class SalesTests
         Reload(list)
         Dim book As List(Of String) = Rows(list.lvPaymentAccount)
         Assert.Contains(book, Function(r) r.Contains("|지출||지출-" & strTag & "||7,000|"))
-        Assert.Contains(book, Function(r) r.Contains("|수입||" & strA & "|") AndAlso r.Contains("|" & strMember & "|"))
+        Assert.Contains(book, Function(r) r.Contains("|수입||" & strA & "|") AndAlso r.Contains("|" & strMember & "|○|현금|"))
         Assert.Contains(book, Function(r) r.Contains("|수입||" & strB & "|"))
         Assert.DoesNotContain(book, Function(r) r.Contains("지난수입-"))
         Assert.Equal(3, book.Count)
