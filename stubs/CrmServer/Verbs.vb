@@ -249,7 +249,16 @@ Public Module Verbs
         Dim given As New List(Of String())
         Dim searches As New List(Of String())
         Dim ranges As New List(Of String())
-        For Each f As String In filters
+        For Each strFilter As String In filters
+            ' A filter ending "unless Param=v1/v2" doesn't narrow where the parameter is one of those
+            ' values (a choice that means "all", a flag that lifts the filter).
+            Dim f As String = strFilter
+            Dim unless As Match = Regex.Match(f, "^(.+?)\s+unless\s+(\w+)=(.+)$")
+            If unless.Success Then
+                Dim strGiven As String = Nothing
+                If params.TryGetValue(unless.Groups(2).Value, strGiven) AndAlso unless.Groups(3).Value.Split("/"c).Any(Function(v) Canon(v) = Canon(strGiven)) Then Continue For
+                f = unless.Groups(1).Value
+            End If
             ' Filter?Param=value: the filter holds only where the call gives Param as that value
             ' (one choice of a list, such as 재직 or 퇴사).
             If f.Contains("?") Then
@@ -263,7 +272,8 @@ Public Module Verbs
             ' takes in that whole day. Col>=now-Param: within the last Param days (now-#0: today). Col<Param,
             ' Col>Param: the bound itself left out (times that meet but don't overlap).
             If f.Contains(">") OrElse f.Contains("<") Then
-                ' The column may be a part of a date (year(Col) < RegYear), the bound a fixed #value.
+                ' The column may be a part of a date (year(Col) < RegYear), the bound a fixed #value
+                ' (UnPayPrice>#0, LimitDate>=now-#0: from today).
                 Dim range As Match = Regex.Match(f, "^([\w()]+)\s*([<>]=?)\s*(now-)?(#?\w+)$")
                 Dim strBound As String = If(range.Groups(4).Value.StartsWith("#"), range.Groups(4).Value.Substring(1), Nothing)
                 If range.Success AndAlso (strBound IsNot Nothing OrElse params.TryGetValue(range.Groups(4).Value, strBound)) AndAlso strBound.Trim().Length > 0 Then

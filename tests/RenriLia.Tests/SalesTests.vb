@@ -47,7 +47,7 @@ Public Class SalesTests
         Assert.True(blnDone, GetType(T).Name & " never opened")
     End Sub
 
-    Private Sub AddProduct(strName As String, intPrice As Integer, Optional intRentDays As Integer = 0)
+    Private Sub AddProduct(strName As String, intPrice As Integer, Optional intRentDays As Integer = 0, Optional intPassMonths As Integer = 0)
         Dim frm As New frmProductAdd(0)
         frm.Show()
         Dialogs.Pump(200)
@@ -56,6 +56,10 @@ Public Class SalesTests
         If intRentDays > 0 Then
             frm.rdoProductType5.Checked = True
             frm.nudLimitDay.Value = intRentDays
+        End If
+        If intPassMonths > 0 Then
+            frm.rdoProductType2.Checked = True
+            frm.nudLimitMonth.Value = intPassMonths
         End If
         Dialogs.Click(frm.btnOk)
         Dialogs.Pump(200)
@@ -207,6 +211,228 @@ Public Class SalesTests
         Assert.Contains("매출|3|5,000", status)
         Assert.Contains("현금|3|5,000", status)
         host.Dispose()
+    End Sub
+
+    ''' <summary>The payment list in a window of its own, on the tab given, loaded.</summary>
+    Private Shared Function OpenList(tab As Func(Of ucPaymentList, TabPage)) As ucPaymentList
+        Dim host As New Form With {.Size = New Drawing.Size(1300, 800)}
+        Dim list As New ucPaymentList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        WaitFor(list.BackgroundWorker1)
+        list.TabControl1.SelectedTab = tab(list)
+        WaitFor(list.BackgroundWorker1)
+        Return list
+    End Function
+
+    ''' <summary>A hand entry in the account book (frmAccountAdd), income or expense, on the day given.</summary>
+    Private Shared Sub AddAccount(blnIncome As Boolean, strDetail As String, intPrice As Integer, dtmDay As Date)
+        Using New Dialogs()
+            Dim frm As New frmAccountAdd(blnIncome)
+            frm.Show()
+            Dialogs.Pump(200)
+            frm.txtAccountDetail.Text = strDetail
+            frm.txtPrice.SetMoneyValue = intPrice
+            frm.dtpAccountDate.Value = dtmDay
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MemberSpendsPointsThenAccountBookUnpaidAndYearTotalShowTheSale()
+        Session.SignIn()
+        Dim strA As String = "포인트A-" & strTag, strB As String = "완납B-" & strTag, strMember As String = "포인트회원-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strA, 20000)
+            AddProduct(strB, 150000)
+            intMemberKey = AddMember(strMember)
+            ' 15,000 points earned through the member's point window.
+            Dim pointAdd As New frmMemberPointAdd(intMemberKey, 0)
+            pointAdd.Show()
+            Dialogs.Pump(300)
+            pointAdd.txtRegPoint.SetMoneyValue = 15000
+            Dialogs.Click(pointAdd.btnOk)
+            Dialogs.Pump(300)
+            pointAdd.Dispose()
+        End Using
+
+        ' A sells with 3,000 left unpaid, B in full; 5,000 points are spent in the method window (none earned).
+        Dim seen As New List(Of String)
+        Dim sale As frmMemberPaymentAddNew = OpenSale(intMemberKey)
+        Dialogs.Click(Tile(sale.pnlMenu, strA).txtProductTitle)
+        Dialogs.Click(Tile(sale.pnlMenu, strB).txtProductTitle)
+        WithDialog(Of frmMemberPaymentProductCountModify)(seen,
+            Sub(f)
+                f.txtUnPayPrice.Text = "3000"
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(Tile(sale.pnlSelected, strA).btnProductCountModify))
+        Dim strHeld As String = "", blnRefused As Boolean = True
+        WithDialog(Of frmMemberPaymentAddMethod)(seen,
+            Sub(f)
+                strHeld = f.txtMemberPoint.Text
+                f.chkPointUseTF.Checked = True
+                f.txtMemberUsePoint.Text = "5000"
+                f.chkPointDepositTF.Checked = False
+                Dialogs.Pump(100)
+                blnRefused = f.rcPriceError.Visible AndAlso Not f.btnOk.Enabled
+                If blnRefused Then f.DialogResult = DialogResult.Cancel Else Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(sale.btnOk))
+        Dialogs.Pump(500)
+        Assert.Equal("15,000", strHeld)
+        Assert.False(blnRefused, "5,000 points refused: " & String.Join(" / ", seen))
+        Assert.Contains(seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+        Dim dtInfo As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO",
+                                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
+        Assert.Equal(10000, CInt(dtInfo.Rows(0)("MemberPoint")))
+
+        ' The account book: an expense today and an income a year ago, both by hand.
+        AddAccount(False, "지출-" & strTag, 7000, Today)
+        AddAccount(True, "지난수입-" & strTag, 9000, Today.AddYears(-1))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
+        list.chkViewPaymentTF.Checked = True
+        list.txtAccountKeyword.Text = strTag
+        Reload(list)
+        Dim book As List(Of String) = Rows(list.lvPaymentAccount)
+        Assert.Contains(book, Function(r) r.Contains("|지출||지출-" & strTag & "||7,000|"))
+        Assert.Contains(book, Function(r) r.Contains("|수입||" & strA & "|") AndAlso r.Contains("|" & strMember & "|○|현금|"))
+        Assert.Contains(book, Function(r) r.Contains("|수입||" & strB & "|"))
+        Assert.DoesNotContain(book, Function(r) r.Contains("지난수입-"))
+        Assert.Equal(3, book.Count)
+        Assert.Contains("|1|7,000", Rows(list.lvPaymentAccountStatus))
+
+        ' Unpaid: the sale of A only, with its member, and its product's count and sum.
+        list.TabControl1.SelectedTab = list.tabUnPay
+        WaitFor(list.BackgroundWorker1)
+        list.txtSearchKeyword.Text = strTag
+        Reload(list)
+        Dim unpaid As List(Of String) = Rows(list.lvPaymentUnPay)
+        Assert.Equal(1, unpaid.Count)
+        Assert.Contains("|" & strMember & "|", unpaid(0))
+        Assert.Contains("|" & strA & "|", unpaid(0))
+        Assert.Contains("|3,000|", unpaid(0))
+        Assert.Contains(strA & "|1|3,000", Rows(list.lvPaymentUnPayStatus))
+        Assert.DoesNotContain(Rows(list.lvPaymentUnPayStatus), Function(r) r.StartsWith(strB))
+
+        ' The year's total opens with this year: one row for the member (and the footer), this month's sum and count in its month.
+        list.TabControl1.SelectedTab = list.tabPayTotal
+        WaitFor(list.BackgroundWorker1)
+        list.txtTotalMemberSearch.Text = strTag
+        Reload(list)
+        Dim total As List(Of String) = Rows(list.lvPaymentMemberTotal).Where(Function(r) Not r.StartsWith("합계|")).ToList()
+        Assert.Equal(1, total.Count)
+        Dim cells As String() = total(0).Split("|"c)
+        Assert.Equal(strMember, cells(1))
+        Dim intPaid As Integer = CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+                                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                 New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Compute("SUM(PayPrice)", ""))
+        Assert.Equal(RcUserLib.fnFormatComma(intPaid), cells(7 + (Today.Month - 1) * 2))
+        Assert.Equal("2", cells(8 + (Today.Month - 1) * 2))
+
+        ' 포인트 현황: the deposit and the spend under the member's name.
+        list.TabControl1.SelectedTab = list.tabPoint
+        WaitFor(list.BackgroundWorker1)
+        Dim points As List(Of String) = Rows(list.lvPaymentMemberPoint)
+        Assert.Contains(points, Function(r) r.Contains("|" & strMember & "|") AndAlso r.Contains("|15,000|"))
+        Assert.Contains(points, Function(r) r.Contains("|" & strMember & "|") AndAlso r.Contains("|-5,000|"))
+        list.ParentForm.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub SaleListKeepsToItsMethodAndTheNonMemberListToNonMembers()
+        Session.SignIn()
+        Dim strC As String = "현금C-" & strTag, strD As String = "무통장D-" & strTag, strE As String = "비회원E-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strC, 4000)
+            AddProduct(strD, 6000)
+            AddProduct(strE, 8000)
+            intMemberKey = AddMember("방법회원-" & strTag)
+        End Using
+        ' The member buys C in cash and D by bank transfer; a non-member (key -1, as the main menu opens the sale) buys E in cash.
+        Dim seen As New List(Of String)
+        For Each sold In {Tuple.Create(intMemberKey, strC, False), Tuple.Create(intMemberKey, strD, True), Tuple.Create(-1, strE, False)}
+            Dim sale As frmMemberPaymentAddNew = OpenSale(sold.Item1)
+            Dialogs.Click(Tile(sale.pnlMenu, sold.Item2).txtProductTitle)
+            Dim blnBank As Boolean = sold.Item3
+            WithDialog(Of frmMemberPaymentAddMethod)(seen,
+                Sub(f)
+                    If blnBank Then Dialogs.Click(f.btnPayMethod3)
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(sale.btnOk))
+            Dialogs.Pump(300)
+        Next
+        Assert.Equal(3, seen.Where(Function(s) s.Contains("상품 판매가 완료되었습니다")).Count())
+
+        ' 판매 현황 asked for 무통장 lists D alone.
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabPayment)
+        list.txtPayKeyword.Text = strTag
+        list.cboPayMethod.SelectedIndex = list.cboPayMethod.Items.Cast(Of Object)().ToList().FindIndex(Function(i) i.ToString() = "무통장")
+        Reload(list)
+        Dim lines As List(Of String) = Rows(list.lvPaymentPaymentList)
+        Assert.Equal(1, lines.Count)
+        Assert.Contains("|" & strD & "|", lines(0))
+        list.ParentForm.Dispose()
+
+        ' 비회원 판매 현황 lists the non-member's sale, not the member's.
+        Dim nonMember As New frmNonMemberPaymentList()
+        nonMember.Show()
+        Dialogs.Pump(500)
+        Dim sales As List(Of String) = Rows(nonMember.lvNonMemberPaymentList)
+        Assert.Contains(sales, Function(r) r.Contains(strE))
+        Assert.DoesNotContain(sales, Function(r) r.Contains(strC) OrElse r.Contains(strD))
+        nonMember.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub MemberWindowListsTheMembersOwnPassesAndItsSalesUnderTheirHeaders()
+        Session.SignIn()
+        Dim strPass As String = "월회원권-" & strTag, strR As String = "소매R-" & strTag
+        Dim intMember As Integer, intOther As Integer
+        Using New Dialogs()
+            AddProduct(strPass, 150000, 0, 1)
+            AddProduct(strR, 20000)
+            intMember = AddMember("회원권회원-" & strTag)
+            intOther = AddMember("다른회원-" & strTag)
+        End Using
+        ' The member buys the month pass and the retail item; another member buys the pass too.
+        For Each sold In {Tuple.Create(intMember, {strPass, strR}), Tuple.Create(intOther, {strPass})}
+            Dim sale As frmMemberPaymentAddNew = OpenSale(sold.Item1)
+            For Each strName As String In sold.Item2
+                Dialogs.Click(Tile(sale.pnlMenu, strName).txtProductTitle)
+            Next
+            Using New Dialogs()
+                Dialogs.Click(sale.btnOk)
+                Dialogs.Pump(500)
+            End Using
+        Next
+
+        Dim infoBefore As List(Of frmMemberInfo) = Application.OpenForms.OfType(Of frmMemberInfo)().ToList()
+        FUNC_MEMBER.fnMemberPopup(Nothing, intMember)
+        Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Except(infoBefore).Single()
+        Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
+        WaitFor(detail.BackgroundWorker1)
+        ' 회원권: the member's own pass, once (not the retail item, not the other member's pass).
+        detail.TabControl1.SelectedTab = detail.tabMemberPayNewService
+        WaitFor(detail.BackgroundWorker1)
+        Dim passes As List(Of String) = Rows(detail.lvPayNewService)
+        Assert.Equal(1, passes.Count)
+        Assert.StartsWith("기간|" & strPass & "|", passes(0))
+        ' 매출: one column per cell, so the retail item stands under 내역 (no shop column with one shop).
+        detail.TabControl1.SelectedTab = detail.tabMemberPayTransaction
+        WaitFor(detail.BackgroundWorker1)
+        Dim headers As List(Of String) = detail.lvPayNew.Columns.Cast(Of ColumnHeader)().Select(Function(c) c.Text).ToList()
+        Assert.DoesNotContain("매장", headers)
+        Dim item As ListViewItem = detail.lvPayNew.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = strR))
+        Assert.Equal(strR, item.SubItems(headers.IndexOf("내역")).Text)
+        info.Dispose()
     End Sub
 
     <Fact>
