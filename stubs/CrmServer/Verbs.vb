@@ -117,6 +117,15 @@ Public Module Verbs
                 rows = Matching(dt, spec.Filters, params, True)
                 Dim dtAnswer As DataTable = Total(spec, rows, True)
                 For Each row As DataRow In rows
+                    ' A delete's sixth part is read on the removed row and the call's parameters
+                    ' (a reversal of what the row's insert wrote).
+                    If spec.Effects.Count > 0 Then
+                        Dim rowGiven As DataRow = dt.Clone().Rows.Add(row.ItemArray)
+                        For Each kv In params.Where(Function(p) Store.Stored(rowGiven, p.Key) Is Nothing)
+                            Store.Put(rowGiven, kv.Key, kv.Value)
+                        Next
+                        Effects(spec, rowGiven)
+                    End If
                     dt.Rows.Remove(row)
                 Next
                 Store.Save(dt)
@@ -177,15 +186,20 @@ Public Module Verbs
             Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+(?:#\w+)?)*)\]$")
             Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
             If {"0", "-1", ""}.Contains(strHere) Then Continue For
+            ' A source Src&Col&Col#value writes only where this row (or the call) holds Col True or
+            ' Col as value.
+            Dim conds As String() = eff.Source.Split("&"c)
+            Dim strSource As String = conds(0)
+            If Not conds.Skip(1).All(Function(f) Canon(Value(row, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
             ' A source that reads a join writes nothing where the join finds no row (an UPDATE ... FROM).
-            If eff.Source.Contains("[") AndAlso Value(row, eff.Source) = "" Then Continue For
+            If strSource.Contains("[") AndAlso Value(row, strSource) = "" Then Continue For
             Dim dtThere As DataTable = Store.GetTable(m.Groups(1).Value)
             Dim flags As String() = m.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
-            Dim intSign As Integer = If(eff.Source.StartsWith("-"), -1, If(eff.Source.StartsWith("+"), 1, 0))
+            Dim intSign As Integer = If(strSource.StartsWith("-"), -1, If(strSource.StartsWith("+"), 1, 0))
             For Each r As DataRow In dtThere.Rows
                 If Canon(Value(r, m.Groups(3).Value)) <> strHere OrElse Not flags.All(Function(f) Canon(Value(r, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
-                Store.Put(r, m.Groups(2).Value, If(intSign = 0, Value(row, eff.Source),
-                    (ToNumber(Value(r, m.Groups(2).Value)) + intSign * ToNumber(Value(row, eff.Source.Substring(1)))).ToString(CultureInfo.InvariantCulture)))
+                Store.Put(r, m.Groups(2).Value, If(intSign = 0, Value(row, strSource),
+                    (ToNumber(Value(r, m.Groups(2).Value)) + intSign * ToNumber(Value(row, strSource.Substring(1)))).ToString(CultureInfo.InvariantCulture)))
             Next
             Store.Save(dtThere)
         Next
@@ -232,9 +246,9 @@ Public Module Verbs
                 Continue For
             End If
             If Not params.ContainsKey(strParam) Then Continue For
-            ' A key filter (...Key, ...Idx) given as 0, -1 or "" (the program's "all") doesn't
-            ' narrow a select.
-            If Not blnNeedOne AndAlso (parts(0).Trim().EndsWith("Key") OrElse parts(0).Trim().EndsWith("Idx")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) Then Continue For
+            ' A key filter (...Key, ...Idx) given as 0, -1 or "" (the program's "all"), and any
+            ' filter given as -1 (a list's header), doesn't narrow a select.
+            If Not blnNeedOne AndAlso ((parts(0).Trim().EndsWith("Key") OrElse parts(0).Trim().EndsWith("Idx")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) OrElse Canon(params(strParam)) = "-1") Then Continue For
             given.Add({parts(0).Trim(), params(strParam)})
         Next
         Dim rows As New List(Of DataRow)
