@@ -51,9 +51,9 @@ Partial Public Class frmProductInfo
                         .SubItems.Add(RcUserLib.fnFormatComma(dr("StockCount").ToString))
                         .SubItems.Add(RcUserLib.fnFormatComma(dr("StockResult").ToString))
                         .SubItems.Add(RcUserLib.fnFormatComma(dr("PriceOne").ToString))
-                        ' The displayed total includes VAT. For example, a PriceSum of 10,000 and
-                        ' a PriceVat of 1,000 show as 11,000.
-                        .SubItems.Add(RcUserLib.fnFormatComma(dr("PriceSum") + dr("PriceVat")))
+                        ' The stored PriceSum already includes VAT (frmProductStockAdd sends net
+                        ' plus VAT), so it is shown as it is, as the stock tab shows it.
+                        .SubItems.Add(RcUserLib.fnFormatComma(dr("PriceSum")))
                         .SubItems.Add(RcUserLib.fnFormatComma(dr("PriceVat").ToString))
 
                         If dr("PayTF") Then

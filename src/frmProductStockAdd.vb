@@ -286,9 +286,12 @@ Public Class frmProductStockAdd
             ' Non-card payments always send 1 as @CreditInstall; only "카드" takes the chosen
             ' instalment key.
             Dim intStockToolKey As Integer = 1
-            ' Computed from the stock count read when the form loaded, not re-read at save time.
+            ' A new entry computes it from the stock count read when the form loaded, not re-read
+            ' at save time; an edit keeps the entry's own figure, as update_info shows it.
             Dim intStockResult As Integer = 0 '거래 후 재고
-            If rsStockDiv.Checked Then
+            If intStockKey > 0 Then
+                intStockResult = CInt(txtStockCountAfter.Text)
+            ElseIf rsStockDiv.Checked Then
                 intStockResult = intStockCount + txtProductCount.GetMoneyValue
             Else
                 intStockResult = intStockCount - txtProductCount.GetMoneyValue

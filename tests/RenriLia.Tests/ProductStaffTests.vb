@@ -173,6 +173,165 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
+    ''' <summary>Asks the stock tab (입출고 현황) again, once its loader is idle, and answers its rows.</summary>
+    Private Shared Function StockRows(list As ucProductList) As List(Of ListViewItem)
+        Reload(list.TabControl1, list.tabStock, list.BackgroundWorker1)
+        Dialogs.Click(list.btnStockRefresh)
+        Reload(list.TabControl1, list.tabStock, list.BackgroundWorker1)
+        Return list.lvStock.Items.Cast(Of ListViewItem)().ToList()
+    End Function
+
+    ''' <summary>The stock tab's row of a product with the given count (its cells 3 and 7).</summary>
+    Private Shared Function StockRow(list As ucProductList, strProduct As String, strCount As String) As ListViewItem
+        Return StockRows(list).Single(Function(li) li.SubItems(3).Text = strProduct AndAlso li.SubItems(7).Text = strCount)
+    End Function
+
+    ''' <summary>Stock taken in or out through frmProductStockAdd, opened from the products' stock tab.</summary>
+    Private Shared Sub StockFromList(list As ucProductList, seen As List(Of String), strProduct As String, blnIn As Boolean, intCount As Integer, Optional strAgent As String = Nothing, Optional intDaysAgo As Integer = 0)
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Row(list.lvProductStock, strProduct).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductStockAdd)(seen,
+            Sub(f)
+                If strAgent IsNot Nothing Then f.cboAgentDiv.SelectedItem = f.cboAgentDiv.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = strAgent)
+                f.dtpStockDate.Value = Today.AddDays(-intDaysAgo)
+                f.chkTaxFreeTF.Checked = True
+                f.txtProductCount.Text = intCount.ToString()
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(If(blnIn, list.btnProductStockStockIn, list.btnProductStockStockOut)))
+    End Sub
+
+    ''' <summary>
+    ''' The stock job (issue 30): 20 in at 8,000 and 5 out of one product, 3 in of another, 10 in of
+    ''' the first dated 40 days back. 입출고 현황 lists this week's rows with their supplier, product
+    ''' and current stock, narrowed by type and keyword; a memo changed keeps the entry's stock after;
+    ''' the old entry removed with its stock restored takes its 10 off; the product's own list shows
+    ''' the total with its VAT once (160,000).
+    ''' </summary>
+    <Fact>
+    Public Sub StockInOutEditedRemovedAndListed()
+        Session.SignIn()
+        Dim strA As String = "염색약-" & strTag, strB As String = "헤어핀-" & strTag, strAgent As String = "도매상-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        WithDialog(Of frmProductAdd)(seen,
+            Sub(f)
+                f.txtProductName.Text = strA
+                f.txtProductPrice.SetMoneyValue = 15000
+                f.txtProductPriceIn.SetMoneyValue = 8000
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAdd))
+        AddProductFromList(list, seen, strB, 3000)
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        WithDialog(Of frmAgentAdd)(seen,
+            Sub(f)
+                f.txtAgentTitle.Text = strAgent
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnAgentAdd))
+
+        StockFromList(list, seen, strA, True, 20, strAgent)
+        StockFromList(list, seen, strA, False, 5)
+        StockFromList(list, seen, strB, True, 3)
+        StockFromList(list, seen, strA, True, 10, intDaysAgo:=40)
+
+        ' This week: the entry 40 days back is left out; joined names, current stock and the total.
+        list.dtpStockDate.fnSetStartDate = Today.AddDays(-7)
+        list.dtpStockDate.fnSetEndDate = Today
+        Assert.Equal(3, StockRows(list).Count)
+        Dim rowIn As ListViewItem = StockRow(list, strA, "20")
+        Assert.Equal({strAgent, strA, "20", "25", "8,000", "160,000"}, {2, 3, 8, 9, 10, 11}.Select(Function(i) rowIn.SubItems(i).Text).ToArray())
+        ' Out only; a keyword; a keyword nothing holds.
+        list.cboStockDiv.SelectedIndex = 2
+        Assert.Equal({"5"}, StockRows(list).Select(Function(li) li.SubItems(7).Text).ToArray())
+        list.cboStockDiv.SelectedIndex = 0
+        list.txtStockKeyword.Text = strA
+        Assert.Equal({"20", "5"}, StockRows(list).Select(Function(li) li.SubItems(7).Text).OrderByDescending(Function(t) CInt(t)).ToArray())
+        list.txtStockKeyword.Text = "zzz"
+        Assert.Empty(StockRows(list))
+        list.txtStockKeyword.Text = ""
+
+        ' The out entry's memo changed: its stock after stays 15.
+        StockRow(list, strA, "5").Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductStockAdd)(seen,
+            Sub(f)
+                f.txtEtcMemo.Text = "메모만 수정"
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnStockModify))
+        Assert.Equal({"15", "메모만 수정"}, {8, 19}.Select(Function(i) StockRow(list, strA, "5").SubItems(i).Text).ToArray())
+
+        ' The entry 40 days back removed, stock restored (both questions Yes): 25 falls to 15.
+        list.dtpStockDate.fnSetStartDate = Today.AddDays(-60)
+        StockRow(list, strA, "10").Selected = True
+        Dialogs.Pump(100)
+        Using New Dialogs(DialogResult.Yes)
+            Dialogs.Click(list.btnStockRemove)
+            Dialogs.Pump(500)
+        End Using
+        Assert.Equal(3, StockRows(list).Count)
+        Assert.Equal("15", StockRow(list, strA, "20").SubItems(9).Text)
+
+        ' The product's own stock list: the total of 20 × 8,000 with its VAT once.
+        StockRow(list, strA, "20").Selected = True
+        Dialogs.Pump(100)
+        Dialogs.Click(list.btnStockProductDetail)
+        Dialogs.Pump(500)
+        Dim info As frmProductInfo = Application.OpenForms.OfType(Of frmProductInfo)().Single()
+        Reload(info.TabControl1, info.tabProductStock, info.BackgroundWorker1)
+        Dim infoIn As ListViewItem = info.lvProductStock.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems(4).Text = "20")
+        Assert.Equal({"8,000", "160,000", "14,545"}, {6, 7, 8}.Select(Function(i) infoIn.SubItems(i).Text).ToArray())
+        Assert.Equal(2, info.lvProductStock.Items.Count)
+        info.Dispose()
+        main.Dispose()
+    End Sub
+
+    ''' <summary>The product group list counts each group's products (2 and 1).</summary>
+    <Fact>
+    Public Sub ProductGroupsCountTheirProducts()
+        Session.SignIn()
+        Dim strG1 As String = "염모-" & strTag, strG2 As String = "소품-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        For Each strGroup As String In {strG1, strG2}
+            WithDialog(Of frmProductGroupAdd)(seen,
+                Sub(f)
+                    f.txtGroupName.Text = strGroup
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnProductGroupAdd))
+        Next
+        For Each item In {(strG1, "A"), (strG1, "B"), (strG2, "C")}
+            WithDialog(Of frmProductAdd)(seen,
+                Sub(f)
+                    f.txtProductName.Text = item.Item2 & "-" & strTag
+                    f.cboProductGroup.SelectedItem = f.cboProductGroup.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = item.Item1)
+                    f.txtProductPrice.SetMoneyValue = 1000
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnProductAdd))
+        Next
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        Reload(list.TabControl1, list.tabProduct, list.BackgroundWorker1)
+        Assert.Equal({strG1 & "|2", strG2 & "|1"}, Rows(list.lvProductGroup).Where(Function(r) r.Contains(strTag)).ToArray())
+        main.Dispose()
+    End Sub
+
     Private Shared Sub AddStaffFromList(list As ucStaffList, seen As List(Of String), strName As String)
         WithDialog(Of frmStaffAdd)(seen,
             Sub(f)
