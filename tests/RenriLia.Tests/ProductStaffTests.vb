@@ -189,6 +189,8 @@ Public Class ProductStaffTests
     ''' <summary>Stock taken in or out through frmProductStockAdd, opened from the products' stock tab.</summary>
     Private Shared Sub StockFromList(list As ucProductList, seen As List(Of String), strProduct As String, blnIn As Boolean, intCount As Integer, Optional strAgent As String = Nothing, Optional intDaysAgo As Integer = 0)
         Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Dialogs.Click(list.btnProductStockRefresh)
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
         Row(list.lvProductStock, strProduct).Selected = True
         Dialogs.Pump(100)
         WithDialog(Of frmProductStockAdd)(seen,
