@@ -334,6 +334,35 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' BaroERP (issue 30): signed in with an ID and password, the service isn't reached; the window
+    ''' ends in its own message with no accounts, its processing panel gone, so it can be closed.
+    ''' </summary>
+    <Fact>
+    Public Sub BaroErpUnreachableEndsInTheWindowsMessage()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim frm As New frmBankingAddBaroErp()
+        Using New Dialogs()
+            frm.Show()
+            Dialogs.Pump(300)
+        End Using
+        WithDialog(Of RiverControl.frmBaroErpLogin)(seen,
+            Sub(f)
+                Dim fields As List(Of TextBox) = f.Controls.OfType(Of TextBox)().ToList()
+                fields(0).Text = "baro-id"
+                fields(1).Text = "baro-pw"
+                DirectCast(f.AcceptButton, Button).PerformClick()
+            End Sub,
+            Sub() Dialogs.Click(frm.btnBaroErpLogin))
+        Dialogs.Pump(500)
+        Assert.Contains(seen, Function(s) s.Contains("유효한 계좌 정보가 없습니다"))
+        Assert.False(frm.pnlProcessing.Visible)
+        Assert.True(frm.btnCancel.Visible AndAlso frm.btnCancel.Enabled)
+        Assert.False(frm.btnTranCheck.Enabled)
+        frm.Dispose()
+    End Sub
+
     Private Shared Sub AddStaffFromList(list As ucStaffList, seen As List(Of String), strName As String)
         WithDialog(Of frmStaffAdd)(seen,
             Sub(f)

@@ -1,7 +1,9 @@
 ' Stand-in for BaroErp of the maker's RiverControl library (not served anywhere), written from its
 ' callers in src/: the bank/ERP service that lists accounts and transactions and sends transfers.
-' That service can't be had: sign-in never makes it ready, every request ends in evTranError, no
-' transfer is sent and the result table stays empty. Bank names are looked up for real.
+' That service can't be had: the library is in place once it is given an ID and password, but every
+' request ends in evTranError (the account list then closes with no accounts, as the service gave
+' none), nothing signs in, no transfer is sent and the result table stays empty. Bank names are
+' looked up for real.
 
 Namespace RiverControl
     Public Class BaroErp
@@ -30,12 +32,13 @@ Namespace RiverControl
             _strDatabase = strDatabase
         End Sub
 
-        ''' <summary>True after a sign-in the service accepted; never here.</summary>
+        ''' <summary>True once sbInit was given an ID and password (the library's parts are in place; nothing is signed in).</summary>
         Public ReadOnly Property BaroErpReady As Boolean
             Get
-                Return False
+                Return _blnReady
             End Get
         End Property
+        Private _blnReady As Boolean
 
         Public ReadOnly Property getResultTable As DataTable
             Get
@@ -43,8 +46,9 @@ Namespace RiverControl
             End Get
         End Property
 
-        ''' <summary>Signs in to the service: it can't be reached, so BaroErpReady stays False.</summary>
+        ''' <summary>Readies the library for the account; the sign-in itself goes with each request, which can't reach the service.</summary>
         Public Sub sbInit(strId As String, strPassword As String)
+            _blnReady = Not String.IsNullOrEmpty(strId) AndAlso Not String.IsNullOrEmpty(strPassword)
         End Sub
 
         Public Sub close()
@@ -55,8 +59,11 @@ Namespace RiverControl
             RaiseEvent evTranError("-1", NotAvailable)
         End Sub
 
+        ''' <summary>The account list: the service isn't reached, so the request ends with no accounts (CA0001LSELS28, an empty table).</summary>
         Public Sub fnRunGetAccountList()
             fnFail()
+            _dtResult.Clear()
+            RaiseEvent evTranCompleted("CA0001LSELS28", "")
         End Sub
 
         Public Sub fnRunGetAccountTransactionList(strInOutDiv As String, strSortDiv As String)
