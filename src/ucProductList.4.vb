@@ -86,21 +86,24 @@ Partial Public Class ucProductList
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
-            ' The work done depends on the selected tab. A tab not listed here does nothing.
-            Select Case TabControl1.SelectedTab.Name
-                Case tabProductStock.Name
-                    '상품 재고
-                    update_product_stock()
-                Case tabAgent.Name
-                    '거래처
-                    update_agent()
-                Case tabStock.Name
-                    '거래
-                    update_stock()
-                Case tabProductModifyAll.Name
-                    '일괄변경
-                    update_modify_all()
-            End Select
+            ' The work done depends on the selected tab. A tab not listed here does nothing. The
+            ' lists are filled on the UI thread (Mono's controls fail when filled from the worker's).
+            Invoke(Sub()
+                       Select Case TabControl1.SelectedTab.Name
+                           Case tabProductStock.Name
+                               '상품 재고
+                               update_product_stock()
+                           Case tabAgent.Name
+                               '거래처
+                               update_agent()
+                           Case tabStock.Name
+                               '거래
+                               update_stock()
+                           Case tabProductModifyAll.Name
+                               '일괄변경
+                               update_modify_all()
+                       End Select
+                   End Sub)
         Catch ex As Exception
             ' Errors are reported and not rethrown, so RunWorkerCompleted still runs and hides the
             ' panel.
