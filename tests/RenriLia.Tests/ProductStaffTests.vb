@@ -363,6 +363,67 @@ Public Class ProductStaffTests
         frm.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' 통장 내역 (issue 37 for the banking procedures): three entries, one dated 40 days back. This
+    ''' month's list leaves that one out, shows the bank's name, narrows by keyword, and the bank
+    ''' total counts and sums this month's two (30,000 in and 500,000 out).
+    ''' </summary>
+    <Fact>
+    Public Sub BankingListedByMonthKeywordAndBank()
+        Session.SignIn()
+        Dim strBank As String = "은행-" & strTag
+        Dim seen As New List(Of String)
+        Using New Dialogs()
+            Dim frmBank As New frmConfigBankAdd(0)
+            frmBank.Show()
+            Dialogs.Pump(300)
+            frmBank.cboBankSmsKey.SelectedIndex = 1
+            frmBank.txtBankName.Text = strBank
+            Dialogs.Click(frmBank.btnOk)
+            Dialogs.Pump(300)
+            frmBank.Dispose()
+        End Using
+        Dim main As New frmMainMdi5()
+        Dim list As ucPaymentList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucPaymentList)(main, main.btnPayment)
+        End Using
+        Reload(list.TabControl1, list.tabBanking, list.BackgroundWorker1)
+        For Each entry In {("임대료-" & strTag, False, 500000, 0), ("매출입금-" & strTag, True, 30000, 0), ("지난달-" & strTag, True, 10000, 40)}
+            WithDialog(Of frmBankingAdd)(seen,
+                Sub(f)
+                    f.cboBankingBank.SelectedItem = f.cboBankingBank.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = strBank)
+                    f.rdoAccountType.Checked = entry.Item2
+                    f.dtpBankingDate.Value = Today.AddDays(-entry.Item4)
+                    f.txtBankingUserName.Text = "홍길동"
+                    f.txtBankingDetail.Text = entry.Item1
+                    If entry.Item2 Then f.txtPriceIn.SetMoneyValue = entry.Item3 Else f.txtPriceOut.SetMoneyValue = entry.Item3
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnBankingAdd))
+            Reload(list.TabControl1, list.tabBanking, list.BackgroundWorker1)
+        Next
+
+        list.dtpBankingDate.fnSetStartDate = New Date(Today.Year, Today.Month, 1)
+        list.dtpBankingDate.fnSetEndDate = Today
+        Dim mine As Func(Of List(Of String)) =
+            Function()
+                Reload(list.TabControl1, list.tabBanking, list.BackgroundWorker1)
+                Dialogs.Click(list.btnBankingRefresh)
+                Reload(list.TabControl1, list.tabBanking, list.BackgroundWorker1)
+                Return Rows(list.lvPaymentBanking).Where(Function(r) r.Contains(strTag)).ToList()
+            End Function
+        Dim month As List(Of String) = mine()
+        Assert.Equal(2, month.Count)
+        Assert.All(month, Sub(r) Assert.Equal(strBank, r.Split("|"c)(1)))
+        Assert.Contains(strBank & "|2|530,000", Rows(list.lvPaymentBankingStatus))
+        list.txtBankingKeyword.Text = "임대료-" & strTag
+        Assert.Equal({"500,000"}, mine().Select(Function(r) r.Split("|"c)(5)).ToArray())
+        main.Dispose()
+    End Sub
+
     Private Shared Sub AddStaffFromList(list As ucStaffList, seen As List(Of String), strName As String)
         WithDialog(Of frmStaffAdd)(seen,
             Sub(f)
