@@ -239,6 +239,11 @@ Public Class ProductStaffTests
                 Dialogs.Click(f.btnOk)
             End Sub,
             Sub() Dialogs.Click(list.btnAgentAdd))
+        ' The supplier list's keyword: one nothing holds leaves the supplier out.
+        list.txtAgentKeyword.Text = "zzz"
+        Dialogs.Click(list.btnAgentKeyword)
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        Assert.DoesNotContain(Rows(list.lvAgent), Function(r) r.Contains(strAgent))
 
         StockFromList(list, seen, strA, True, 20, strAgent)
         StockFromList(list, seen, strA, False, 5)
@@ -293,6 +298,31 @@ Public Class ProductStaffTests
         Dim infoIn As ListViewItem = info.lvProductStock.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems(4).Text = "20")
         Assert.Equal({"8,000", "160,000", "14,545"}, {6, 7, 8}.Select(Function(i) infoIn.SubItems(i).Text).ToArray())
         Assert.Equal(2, info.lvProductStock.Items.Count)
+        info.Dispose()
+
+        ' Two stock counts of 15 from the stock tab; the product's count list by a memo's keyword.
+        For Each strMemo As String In {"정기실사", "수시점검"}
+            Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+            Dialogs.Click(list.btnProductStockRefresh)
+            Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+            Row(list.lvProductStock, strA).Selected = True
+            Dialogs.Pump(100)
+            WithDialog(Of frmProductRealStockAdd)(seen,
+                Sub(f)
+                    f.txtRealStockCount.SetMoneyValue = 15
+                    f.txtRealEtcMemo.Text = strMemo
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnProductStockStockCheck))
+        Next
+        StockRow(list, strA, "20").Selected = True
+        Dialogs.Pump(100)
+        Dialogs.Click(list.btnStockProductDetail)
+        Dialogs.Pump(500)
+        info = Application.OpenForms.OfType(Of frmProductInfo)().Single()
+        info.txtStockRealKeyword.Text = "정기"
+        Reload(info.TabControl1, info.tabStockReal, info.BackgroundWorker1)
+        Assert.Equal({"정기실사"}, info.lvStockReal.Items.Cast(Of ListViewItem)().Select(Function(li) li.SubItems(li.SubItems.Count - 1).Text).ToArray())
         info.Dispose()
         main.Dispose()
     End Sub
@@ -422,6 +452,37 @@ Public Class ProductStaffTests
         list.txtBankingKeyword.Text = "임대료-" & strTag
         Assert.Equal({"500,000"}, mine().Select(Function(r) r.Split("|"c)(5)).ToArray())
         main.Dispose()
+    End Sub
+
+    ''' <summary>The standards list's edit window opens on the standard picked, the first of two.</summary>
+    <Fact>
+    Public Sub StandardEditedIsTheOnePicked()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim frmList As New frmProductStdList()
+        Using New Dialogs()
+            frmList.Show()
+            Dialogs.Pump(300)
+        End Using
+        For Each strStd As String In {"500ml-" & strTag, "1L-" & strTag}
+            WithDialog(Of frmProductStdAdd)(seen,
+                Sub(f)
+                    f.txtStdName.Text = strStd
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(frmList.btnStdAdd))
+        Next
+        Row(frmList.lvProductStd, "500ml-" & strTag).Selected = True
+        Dialogs.Pump(100)
+        Dim strShown As String = Nothing
+        WithDialog(Of frmProductStdAdd)(seen,
+            Sub(f)
+                strShown = f.txtStdName.Text
+                f.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub() Dialogs.Click(frmList.btnStdModify))
+        Assert.Equal("500ml-" & strTag, strShown)
+        frmList.Dispose()
     End Sub
 
     Private Shared Sub AddStaffFromList(list As ucStaffList, seen As List(Of String), strName As String)
