@@ -485,6 +485,47 @@ Public Class ProductStaffTests
         frmList.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' A set product made of two products (2 and 1 of them) from the product list: the set's list
+    ''' shows both with their counts.
+    ''' </summary>
+    <Fact>
+    Public Sub SetProductListsItsParts()
+        Session.SignIn()
+        Dim strA As String = "트리트먼트-" & strTag, strB As String = "빗-" & strTag, strSet As String = "선물세트-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strA, 10000)
+        AddProductFromList(list, seen, strB, 5000)
+        WithDialog(Of frmProductAddSet)(seen,
+            Sub(f)
+                f.txtProductName.Text = strSet
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAddSet))
+        For Each item In {(strA, 2), (strB, 1)}
+            Row(list.lvProduct, strSet).Selected = True
+            Dialogs.Pump(300)
+            WithDialog(Of frmProductSetProductAdd)(seen,
+                Sub(f)
+                    f.cboSetProduct.SelectedItem = f.cboSetProduct.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = item.Item1)
+                    f.txtSetProductCount.Text = item.Item2.ToString()
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnOptionAdd))
+        Next
+        Row(list.lvProduct, strSet).Selected = True
+        Dialogs.Pump(300)
+        Assert.Equal({strA & "|2", strB & "|1"}, Rows(list.lvOption).Select(Function(r) String.Join("|", r.Split("|"c).Take(2))).ToArray())
+        main.Dispose()
+    End Sub
+
     Private Shared Sub AddStaffFromList(list As ucStaffList, seen As List(Of String), strName As String)
         WithDialog(Of frmStaffAdd)(seen,
             Sub(f)
