@@ -240,6 +240,7 @@ Public Class ProductStaffTests
             End Sub,
             Sub() Dialogs.Click(list.btnAgentAdd))
         ' The supplier list's keyword: one nothing holds leaves the supplier out.
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
         list.txtAgentKeyword.Text = "zzz"
         Dialogs.Click(list.btnAgentKeyword)
         Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
