@@ -174,6 +174,360 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
+    ''' <summary>Asks the stock tab (입출고 현황) again, once its loader is idle, and answers its rows.</summary>
+    Private Shared Function StockRows(list As ucProductList) As List(Of ListViewItem)
+        Reload(list.TabControl1, list.tabStock, list.BackgroundWorker1)
+        Dialogs.Click(list.btnStockRefresh)
+        Reload(list.TabControl1, list.tabStock, list.BackgroundWorker1)
+        Return list.lvStock.Items.Cast(Of ListViewItem)().ToList()
+    End Function
+
+    ''' <summary>The stock tab's row of a product with the given count (its cells 3 and 7).</summary>
+    Private Shared Function StockRow(list As ucProductList, strProduct As String, strCount As String) As ListViewItem
+        Return StockRows(list).Single(Function(li) li.SubItems(3).Text = strProduct AndAlso li.SubItems(7).Text = strCount)
+    End Function
+
+    ''' <summary>Stock taken in or out through frmProductStockAdd, opened from the products' stock tab.</summary>
+    Private Shared Sub StockFromList(list As ucProductList, seen As List(Of String), strProduct As String, blnIn As Boolean, intCount As Integer, Optional strAgent As String = Nothing, Optional intDaysAgo As Integer = 0)
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Dialogs.Click(list.btnProductStockRefresh)
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Row(list.lvProductStock, strProduct).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductStockAdd)(seen,
+            Sub(f)
+                If strAgent IsNot Nothing Then f.cboAgentDiv.SelectedItem = f.cboAgentDiv.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = strAgent)
+                f.dtpStockDate.Value = Today.AddDays(-intDaysAgo)
+                f.chkTaxFreeTF.Checked = True
+                f.txtProductCount.Text = intCount.ToString()
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(If(blnIn, list.btnProductStockStockIn, list.btnProductStockStockOut)))
+    End Sub
+
+    ''' <summary>
+    ''' The stock job (issue 30): 20 in at 8,000 and 5 out of one product, 3 in of another, 10 in of
+    ''' the first dated 40 days back. 입출고 현황 lists this week's rows with their supplier, product
+    ''' and current stock, narrowed by type and keyword; a memo changed keeps the entry's stock after;
+    ''' the old entry removed with its stock restored takes its 10 off; the product's own list shows
+    ''' the total with its VAT once (160,000).
+    ''' </summary>
+    <Fact>
+    Public Sub StockInOutEditedRemovedAndListed()
+        Session.SignIn()
+        Dim strA As String = "염색약-" & strTag, strB As String = "헤어핀-" & strTag, strAgent As String = "도매상-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        WithDialog(Of frmProductAdd)(seen,
+            Sub(f)
+                f.txtProductName.Text = strA
+                f.txtProductPrice.SetMoneyValue = 15000
+                f.txtProductPriceIn.SetMoneyValue = 8000
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAdd))
+        AddProductFromList(list, seen, strB, 3000)
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        WithDialog(Of frmAgentAdd)(seen,
+            Sub(f)
+                f.txtAgentTitle.Text = strAgent
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnAgentAdd))
+        ' The supplier list's keyword: one nothing holds leaves the supplier out.
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        list.txtAgentKeyword.Text = "zzz"
+        Dialogs.Click(list.btnAgentKeyword)
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        Assert.DoesNotContain(Rows(list.lvAgent), Function(r) r.Contains(strAgent))
+
+        StockFromList(list, seen, strA, True, 20, strAgent)
+        StockFromList(list, seen, strA, False, 5)
+        StockFromList(list, seen, strB, True, 3)
+        StockFromList(list, seen, strA, True, 10, intDaysAgo:=40)
+
+        ' This week: the entry 40 days back is left out; joined names, current stock and the total.
+        list.dtpStockDate.fnSetStartDate = Today.AddDays(-7)
+        list.dtpStockDate.fnSetEndDate = Today
+        Assert.Equal(3, StockRows(list).Count)
+        Dim rowIn As ListViewItem = StockRow(list, strA, "20")
+        Assert.Equal({strAgent, strA, "20", "25", "8,000", "160,000"}, {2, 3, 8, 9, 10, 11}.Select(Function(i) rowIn.SubItems(i).Text).ToArray())
+        ' Out only; a keyword; a keyword nothing holds.
+        list.cboStockDiv.SelectedIndex = 2
+        Assert.Equal({"5"}, StockRows(list).Select(Function(li) li.SubItems(7).Text).ToArray())
+        list.cboStockDiv.SelectedIndex = 0
+        list.txtStockKeyword.Text = strA
+        Assert.Equal({"20", "5"}, StockRows(list).Select(Function(li) li.SubItems(7).Text).OrderByDescending(Function(t) CInt(t)).ToArray())
+        list.txtStockKeyword.Text = "zzz"
+        Assert.Empty(StockRows(list))
+        list.txtStockKeyword.Text = ""
+
+        ' The out entry's memo changed: its stock after stays 15.
+        StockRow(list, strA, "5").Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductStockAdd)(seen,
+            Sub(f)
+                f.txtEtcMemo.Text = "메모만 수정"
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnStockModify))
+        Assert.Equal({"15", "메모만 수정"}, {8, 19}.Select(Function(i) StockRow(list, strA, "5").SubItems(i).Text).ToArray())
+
+        ' The entry 40 days back removed, stock restored (both questions Yes): 25 falls to 15.
+        list.dtpStockDate.fnSetStartDate = Today.AddDays(-60)
+        StockRow(list, strA, "10").Selected = True
+        Dialogs.Pump(100)
+        Using New Dialogs(DialogResult.Yes)
+            Dialogs.Click(list.btnStockRemove)
+            Dialogs.Pump(500)
+        End Using
+        Assert.Equal(3, StockRows(list).Count)
+        Assert.Equal("15", StockRow(list, strA, "20").SubItems(9).Text)
+
+        ' The product's own stock list: the total of 20 × 8,000 with its VAT once.
+        StockRow(list, strA, "20").Selected = True
+        Dialogs.Pump(100)
+        Dialogs.Click(list.btnStockProductDetail)
+        Dialogs.Pump(500)
+        Dim info As frmProductInfo = Application.OpenForms.OfType(Of frmProductInfo)().Single()
+        Reload(info.TabControl1, info.tabProductStock, info.BackgroundWorker1)
+        Dim infoIn As ListViewItem = info.lvProductStock.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems(4).Text = "20")
+        Assert.Equal({"8,000", "160,000", "14,545"}, {6, 7, 8}.Select(Function(i) infoIn.SubItems(i).Text).ToArray())
+        Assert.Equal(2, info.lvProductStock.Items.Count)
+        info.Dispose()
+
+        ' Two stock counts of 15 from the stock tab; the product's count list by a memo's keyword.
+        For Each strMemo As String In {"정기실사", "수시점검"}
+            Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+            Dialogs.Click(list.btnProductStockRefresh)
+            Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+            Row(list.lvProductStock, strA).Selected = True
+            Dialogs.Pump(100)
+            WithDialog(Of frmProductRealStockAdd)(seen,
+                Sub(f)
+                    f.txtRealStockCount.SetMoneyValue = 15
+                    f.txtRealEtcMemo.Text = strMemo
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnProductStockStockCheck))
+        Next
+        StockRow(list, strA, "20").Selected = True
+        Dialogs.Pump(100)
+        Dialogs.Click(list.btnStockProductDetail)
+        Dialogs.Pump(500)
+        info = Application.OpenForms.OfType(Of frmProductInfo)().Single()
+        info.txtStockRealKeyword.Text = "정기"
+        Reload(info.TabControl1, info.tabStockReal, info.BackgroundWorker1)
+        Assert.Equal({"정기실사"}, info.lvStockReal.Items.Cast(Of ListViewItem)().Select(Function(li) li.SubItems(li.SubItems.Count - 1).Text).ToArray())
+        info.Dispose()
+        main.Dispose()
+    End Sub
+
+    ''' <summary>The product group list counts each group's products (2 and 1).</summary>
+    <Fact>
+    Public Sub ProductGroupsCountTheirProducts()
+        Session.SignIn()
+        Dim strG1 As String = "염모-" & strTag, strG2 As String = "소품-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        For Each strGroup As String In {strG1, strG2}
+            WithDialog(Of frmProductGroupAdd)(seen,
+                Sub(f)
+                    f.txtGroupName.Text = strGroup
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnProductGroupAdd))
+        Next
+        For Each item In {(strG1, "A"), (strG1, "B"), (strG2, "C")}
+            WithDialog(Of frmProductAdd)(seen,
+                Sub(f)
+                    f.txtProductName.Text = item.Item2 & "-" & strTag
+                    f.cboProductGroup.SelectedItem = f.cboProductGroup.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = item.Item1)
+                    f.txtProductPrice.SetMoneyValue = 1000
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnProductAdd))
+        Next
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        Reload(list.TabControl1, list.tabProduct, list.BackgroundWorker1)
+        Assert.Equal({strG1 & "|2", strG2 & "|1"}, Rows(list.lvProductGroup).Where(Function(r) r.Contains(strTag)).ToArray())
+        main.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' BaroERP (issue 30): signed in with an ID and password, the service isn't reached; the window
+    ''' ends in its own message with no accounts, its processing panel gone, so it can be closed.
+    ''' </summary>
+    <Fact>
+    Public Sub BaroErpUnreachableEndsInTheWindowsMessage()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim frm As New frmBankingAddBaroErp()
+        Using New Dialogs()
+            frm.Show()
+            Dialogs.Pump(300)
+        End Using
+        WithDialog(Of RiverControl.frmBaroErpLogin)(seen,
+            Sub(f)
+                Dim fields As List(Of TextBox) = f.Controls.OfType(Of TextBox)().ToList()
+                fields(0).Text = "baro-id"
+                fields(1).Text = "baro-pw"
+                DirectCast(f.AcceptButton, Button).PerformClick()
+            End Sub,
+            Sub() Dialogs.Click(frm.btnBaroErpLogin))
+        Dialogs.Pump(500)
+        Assert.Contains(seen, Function(s) s.Contains("유효한 계좌 정보가 없습니다"))
+        Assert.False(frm.pnlProcessing.Visible)
+        Assert.True(frm.btnCancel.Visible AndAlso frm.btnCancel.Enabled)
+        Assert.False(frm.btnTranCheck.Enabled)
+        frm.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' 통장 내역 (issue 37 for the banking procedures): three entries, one dated 40 days back. This
+    ''' month's list leaves that one out, shows the bank's name, narrows by keyword, and the bank
+    ''' total counts and sums this month's two (30,000 in and 500,000 out).
+    ''' </summary>
+    <Fact>
+    Public Sub BankingListedByMonthKeywordAndBank()
+        Session.SignIn()
+        Dim strBank As String = "은행-" & strTag
+        Dim seen As New List(Of String)
+        Using New Dialogs()
+            Dim frmBank As New frmConfigBankAdd(0)
+            frmBank.Show()
+            Dialogs.Pump(300)
+            frmBank.cboBankSmsKey.SelectedIndex = 1
+            frmBank.txtBankName.Text = strBank
+            Dialogs.Click(frmBank.btnOk)
+            Dialogs.Pump(300)
+            frmBank.Dispose()
+        End Using
+        Dim main As New frmMainMdi5()
+        Dim list As ucPaymentList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucPaymentList)(main, main.btnPayment)
+        End Using
+        Reload(list.TabControl1, list.tabBanking, list.BackgroundWorker1)
+        For Each entry In {("임대료-" & strTag, False, 500000, 0), ("매출입금-" & strTag, True, 30000, 0), ("지난달-" & strTag, True, 10000, 40)}
+            WithDialog(Of frmBankingAdd)(seen,
+                Sub(f)
+                    f.cboBankingBank.SelectedItem = f.cboBankingBank.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = strBank)
+                    f.rdoAccountType.Checked = entry.Item2
+                    f.dtpBankingDate.Value = Today.AddDays(-entry.Item4)
+                    f.txtBankingUserName.Text = "홍길동"
+                    f.txtBankingDetail.Text = entry.Item1
+                    If entry.Item2 Then f.txtPriceIn.SetMoneyValue = entry.Item3 Else f.txtPriceOut.SetMoneyValue = entry.Item3
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnBankingAdd))
+            Reload(list.TabControl1, list.tabBanking, list.BackgroundWorker1)
+        Next
+
+        list.dtpBankingDate.fnSetStartDate = New Date(Today.Year, Today.Month, 1)
+        list.dtpBankingDate.fnSetEndDate = Today
+        Dim mine As Func(Of List(Of String)) =
+            Function()
+                Reload(list.TabControl1, list.tabBanking, list.BackgroundWorker1)
+                Dialogs.Click(list.btnBankingRefresh)
+                Reload(list.TabControl1, list.tabBanking, list.BackgroundWorker1)
+                Return Rows(list.lvPaymentBanking).Where(Function(r) r.Contains(strTag)).ToList()
+            End Function
+        Dim month As List(Of String) = mine()
+        Assert.Equal(2, month.Count)
+        Assert.All(month, Sub(r) Assert.Equal(strBank, r.Split("|"c)(1)))
+        Assert.Contains(strBank & "|2|530,000", Rows(list.lvPaymentBankingStatus))
+        list.txtBankingKeyword.Text = "임대료-" & strTag
+        Assert.Equal({"500,000"}, mine().Select(Function(r) r.Split("|"c)(5)).ToArray())
+        main.Dispose()
+    End Sub
+
+    ''' <summary>The standards list's edit window opens on the standard picked, the first of two.</summary>
+    <Fact>
+    Public Sub StandardEditedIsTheOnePicked()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim frmList As New frmProductStdList()
+        Using New Dialogs()
+            frmList.Show()
+            Dialogs.Pump(300)
+        End Using
+        For Each strStd As String In {"500ml-" & strTag, "1L-" & strTag}
+            WithDialog(Of frmProductStdAdd)(seen,
+                Sub(f)
+                    f.txtStdName.Text = strStd
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(frmList.btnStdAdd))
+        Next
+        Row(frmList.lvProductStd, "500ml-" & strTag).Selected = True
+        Dialogs.Pump(100)
+        Dim strShown As String = Nothing
+        WithDialog(Of frmProductStdAdd)(seen,
+            Sub(f)
+                strShown = f.txtStdName.Text
+                f.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub() Dialogs.Click(frmList.btnStdModify))
+        Assert.Equal("500ml-" & strTag, strShown)
+        frmList.Dispose()
+    End Sub
+
+    ''' <summary>
+    ''' A set product made of two products (2 and 1 of them) from the product list: the set's list
+    ''' shows both with their counts.
+    ''' </summary>
+    <Fact>
+    Public Sub SetProductListsItsParts()
+        Session.SignIn()
+        Dim strA As String = "트리트먼트-" & strTag, strB As String = "빗-" & strTag, strSet As String = "선물세트-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strA, 10000)
+        AddProductFromList(list, seen, strB, 5000)
+        WithDialog(Of frmProductAddSet)(seen,
+            Sub(f)
+                f.txtProductName.Text = strSet
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAddSet))
+        For Each item In {(strA, 2), (strB, 1)}
+            Row(list.lvProduct, strSet).Selected = True
+            Dialogs.Pump(300)
+            WithDialog(Of frmProductSetProductAdd)(seen,
+                Sub(f)
+                    f.cboSetProduct.SelectedItem = f.cboSetProduct.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = item.Item1)
+                    f.txtSetProductCount.Text = item.Item2.ToString()
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnOptionAdd))
+        Next
+        Row(list.lvProduct, strSet).Selected = True
+        Dialogs.Pump(300)
+        Assert.Equal({strA & "|2", strB & "|1"}, Rows(list.lvOption).Select(Function(r) String.Join("|", r.Split("|"c).Take(2))).ToArray())
+        main.Dispose()
+    End Sub
+
     Private Shared Sub AddStaffFromList(list As ucStaffList, seen As List(Of String), strName As String)
         WithDialog(Of frmStaffAdd)(seen,
             Sub(f)
