@@ -188,7 +188,10 @@ Partial Public Class ucHome
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The lists are filled on the UI thread: Mono does not survive controls filled from the worker's own.
+        Invoke(New MethodInvoker(Sub()
         Call UpdateList_Month()
+                                 End Sub))
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged

@@ -309,6 +309,8 @@ Partial Public Class ucPaymentList
 	End Sub
 
 	Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+		' The lists are filled on the UI thread: Mono does not survive controls filled from the worker's own.
+		Invoke(New MethodInvoker(Sub()
 		Try
 			' This runs on the worker thread. Only the tab selected when the run starts is loaded.
 			' A name matching no case loads nothing.
@@ -342,6 +344,7 @@ Partial Public Class ucPaymentList
 		Catch ex As Exception
 			FUNC_COMMON.fnErrorReport(Me.Text, ex)
 		End Try
+		                         End Sub))
 	End Sub
 
 	Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged

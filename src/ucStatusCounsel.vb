@@ -125,6 +125,8 @@ Public Class ucStatusCounsel
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The lists are filled on the UI thread: Mono does not survive controls filled from the worker's own.
+        Invoke(New MethodInvoker(Sub()
         Try
             '1. 전체 데이터 읽기
             Select Case Me.TabControl1.SelectedTab.Name
@@ -140,6 +142,7 @@ Public Class ucStatusCounsel
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Text, ex)
         End Try
+                                 End Sub))
     End Sub
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
         Me.ProgressBar1.Value = e.ProgressPercentage

@@ -188,6 +188,8 @@ Partial Public Class ucStatusReserve
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The lists are filled on the UI thread: Mono does not survive controls filled from the worker's own.
+        Invoke(New MethodInvoker(Sub()
         '관리 컴포넌트 출력 
         Try
             ' The selected tab is read when the work starts, so it decides which statistic is
@@ -207,6 +209,7 @@ Partial Public Class ucStatusReserve
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
+                                 End Sub))
     End Sub
 
 

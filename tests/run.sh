@@ -5,8 +5,6 @@
 set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build RenriLia.sln || exit 1
-# The program runs under Mono with backslash paths mapped, as start.sh runs it.
-export MONO_IOMAP=all
 passed=0; failed=0
 # A test that fails is run once more: the windows load their lists in the background, so a few
 # steps wait on timing that a loaded machine can stretch.
