@@ -1,7 +1,7 @@
 ' Stand-in for the maker's data service: the group verb of schema.txt (the stored procedures'
 ' GROUP BY). The rows that match the filters are grouped by the columns that name a key; each group
 ' answers one row. A column's source:
-'   count                 the rows of the group
+'   count                 the rows of the group; count@Source=value: those whose Source is value
 '   sum(Col), sum(Col)/N  the total of Col over the group (divided by N and rounded, e.g. thousands);
 '                         ...@Source=value: over the group's rows whose Source is that value
 '   #value                that value
@@ -9,7 +9,8 @@
 '                         month(Col), year(Col), hour(Col), weekday(Col))
 ' Several lines of one procedure answer their rows one after another (a UNION), each with its own
 ' table and filters; a row whose keys and fixed values equal an earlier line's row adds its counts
-' and sums to it. A key Source@lo..hi answers a row for every value lo to hi (0 where none).
+' and sums to it. A key Source@lo..hi answers a row for every value lo to hi (0 where none). A line
+' with no key (and no lo..hi) answers one row even where no row matches, as an aggregate does.
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 
@@ -28,6 +29,9 @@ Public Module Groups
             For Each col As ColumnSpec In part.Columns
                 If Not dtGroups.Columns.Contains(col.Name) Then dtGroups.Columns.Add(col.Name)
             Next
+            ' A line with no key answers one row even where no row matches (an aggregate without
+            ' GROUP BY: counts and sums of 0).
+            If keys.Count = 0 AndAlso spread Is Nothing AndAlso rows.Count = 0 Then rows.Add(Store.GetTable(part.Table).NewRow())
             For Each grp In rows.GroupBy(Function(r) String.Join(ChrW(1), keys.Select(Function(c) Measure(c.Source, {r}.ToList())))).
                                  OrderBy(Function(g) Measure(keys.FirstOrDefault()?.Source, g.ToList()), New KeyOrder())
                 Dim values As IEnumerable(Of String) = {""}
@@ -79,13 +83,16 @@ Public Module Groups
     End Function
 
     Private Function IsKey(strSource As String) As Boolean
-        Return Not (strSource = "count" OrElse strSource.StartsWith("sum(") OrElse strSource.StartsWith("#"))
+        Return Not (strSource = "count" OrElse strSource.StartsWith("count@") OrElse strSource.StartsWith("sum(") OrElse strSource.StartsWith("#"))
     End Function
 
     ' The value of a column's source over a group's rows (a key reads the first row).
     Private Function Measure(strSource As String, rows As List(Of DataRow)) As String
         If strSource Is Nothing Then Return ""
-        If strSource = "count" Then Return rows.Count.ToString(CultureInfo.InvariantCulture)
+        ' (The placeholder row of a line that matched none, which isn't in its table, counts none.)
+        If strSource = "count" Then Return rows.Where(Function(r) r.RowState <> DataRowState.Detached).Count().ToString(CultureInfo.InvariantCulture)
+        Dim countOf As Match = Regex.Match(strSource, "^count@(.+)=(\w+)$")
+        If countOf.Success Then Return rows.Where(Function(r) r.RowState <> DataRowState.Detached AndAlso Verbs.Value(r, countOf.Groups(1).Value) = countOf.Groups(2).Value).Count().ToString(CultureInfo.InvariantCulture)
         If strSource.StartsWith("#") Then Return strSource.Substring(1)
         Dim fn As Match = Regex.Match(strSource, "^sum\((\w+)\)(?:/(\d+))?(?:@(.+)=(\w+))?$")
         If Not fn.Success Then Return Verbs.Value(rows(0), strSource)

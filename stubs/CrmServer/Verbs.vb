@@ -44,6 +44,8 @@ Public Module Verbs
                 Return Total(spec, Matching(dt, spec.Filters, params, False), False)
             Case "group"
                 Return Groups.Run(spec, params)
+            Case "checkin"
+                Return Checkin.Run(spec, params)
             Case "nextkey"
                 ' One more than the greatest value of the first column's source in the table.
                 Dim decMax As Decimal = 0
@@ -146,7 +148,7 @@ Public Module Verbs
         Return Total(spec, rows, True)
     End Function
 
-    Private Function Insert(dt As DataTable, spec As ProcSpec, params As Dictionary(Of String, String)) As DataRow
+    Friend Function Insert(dt As DataTable, spec As ProcSpec, params As Dictionary(Of String, String)) As DataRow
         Dim row As DataRow = dt.NewRow()
         For Each kv In params
             Store.Put(row, kv.Key, kv.Value)
@@ -172,7 +174,7 @@ Public Module Verbs
     ' UPDATE): TABLE.Col[Key] (and &Flag..., columns that row must hold True, or &Col#value) of the rows whose Key
     ' equals the new row's takes the source read on the new row; a source -Param or +Param changes
     ' it by that much.
-    Private Sub Effects(spec As ProcSpec, row As DataRow)
+    Friend Sub Effects(spec As ProcSpec, row As DataRow)
         For Each eff As ColumnSpec In spec.Effects
             Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+(?:#\w+)?)*)\]$")
             Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
@@ -233,8 +235,8 @@ Public Module Verbs
             End If
             If Not params.ContainsKey(strParam) Then Continue For
             ' A key filter (...Key, ...Idx) given as 0, -1 or "" (the program's "all") doesn't
-            ' narrow a select.
-            If Not blnNeedOne AndAlso (parts(0).Trim().EndsWith("Key") OrElse parts(0).Trim().EndsWith("Idx")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) Then Continue For
+            ' narrow a select, nor does any filter given as -1 (a combo's header item, "all").
+            If Not blnNeedOne AndAlso (((parts(0).Trim().EndsWith("Key") OrElse parts(0).Trim().EndsWith("Idx")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam)))) OrElse Canon(params(strParam)) = "-1") Then Continue For
             given.Add({parts(0).Trim(), params(strParam)})
         Next
         Dim rows As New List(Of DataRow)
@@ -276,12 +278,16 @@ Public Module Verbs
     Friend Function Value(row As DataRow, strCol As String) As String
         If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
         If strCol.StartsWith("#") Then Return strCol.Substring(1)
+        ' 'text {Col} text {Col:format}': a text made of the row's values (a date in the format given).
+        If strCol.StartsWith("'") Then
+            Return Regex.Replace(strCol.Trim("'"c), "\{(\w+)(?::([^}]+))?\}", Function(m) If(m.Groups(2).Success, ToDate(Value(row, m.Groups(1).Value), row).ToString(m.Groups(2).Value, CultureInfo.InvariantCulture), Value(row, m.Groups(1).Value)))
+        End If
         ' day(Col), month(Col), year(Col), hour(Col), weekday(Col): a part of a date (weekday 1 is
-        ' Sunday).
-        Dim part As Match = Regex.Match(strCol, "^(day|month|year|hour|weekday)\((\w+)\)$")
+        ' Sunday); daysago(Col): the whole days from the date to today (0 today).
+        Dim part As Match = Regex.Match(strCol, "^(day|month|year|hour|weekday|daysago)\((\w+)\)$")
         If part.Success Then
             Dim dtm As DateTime = ToDate(Value(row, part.Groups(2).Value), row)
-            Return CStr(Choose(Array.IndexOf({"day", "month", "year", "hour", "weekday"}, part.Groups(1).Value) + 1, dtm.Day, dtm.Month, dtm.Year, dtm.Hour, CInt(dtm.DayOfWeek) + 1))
+            Return CStr(Choose(Array.IndexOf({"day", "month", "year", "hour", "weekday", "daysago"}, part.Groups(1).Value) + 1, dtm.Day, dtm.Month, dtm.Year, dtm.Hour, CInt(dtm.DayOfWeek) + 1, (Today - dtm.Date).Days))
         End If
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
         ' this row's (the stored procedures' join); "" where there is none. A number column other
@@ -332,7 +338,7 @@ Public Module Verbs
         Return dtmValue <= dtmBound
     End Function
 
-    Private Function Canon(strValue As String) As String
+    Friend Function Canon(strValue As String) As String
         Dim blnValue As Boolean
         Dim decValue As Decimal
         If Boolean.TryParse(strValue, blnValue) Then Return If(blnValue, "1", "0")
