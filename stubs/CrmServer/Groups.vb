@@ -77,7 +77,9 @@ Public Module Groups
         For Each colB As ColumnSpec In lineB.Columns
             Dim colA As ColumnSpec = lineA.Columns.FirstOrDefault(Function(c) c.Name = colB.Name)
             If colA Is Nothing OrElse IsKey(colA.Source) <> IsKey(colB.Source) Then Return False
-            If (IsKey(colB.Source) OrElse (colA.Source.StartsWith("#") AndAlso colB.Source.StartsWith("#"))) AndAlso drA(colB.Name).ToString() <> drB(colB.Name).ToString() Then Return False
+            If IsKey(colB.Source) AndAlso drA(colB.Name).ToString() <> drB(colB.Name).ToString() Then Return False
+            ' Fixed values are compared as the lines give them (the row may have added others' counts).
+            If colA.Source.StartsWith("#") AndAlso colB.Source.StartsWith("#") AndAlso colA.Source <> colB.Source Then Return False
         Next
         Return True
     End Function
