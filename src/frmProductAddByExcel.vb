@@ -104,7 +104,7 @@ Public Class frmProductAddByExcel
                                       New SqlParameter("@ProductDescUrl", ""),
                                       New SqlParameter("@ProductPriceIn", CInt(Val(r(3).ToString.Replace(",", "")))),
                                       New SqlParameter("@ProductPrice", CInt(Val(r(2).ToString.Replace(",", "")))),
-                                      New SqlParameter("@TaxFreeTF", False),
+                                      New SqlParameter("@TaxFreeTF", True),
                                       New SqlParameter("@ProductType", 0),
                                       New SqlParameter("@LimitMonth", 0),
                                       New SqlParameter("@LimitDay", 0),

@@ -45,12 +45,60 @@ Public Class KioskToolsTests
     End Sub
 
     <Fact>
-    Public Sub KioskChecksMemberInByPhoneAndAnswersUnknownNumber()
+    Public Sub PassSoldThroughItsButtonIsTakenAVisitAtTheKioskCheckIn()
         Session.SignIn()
-        Using dialogs As New Dialogs()
-            Dim strDigits As String = fnDigits()
-            fnAddMember("키오스크 김하늘", "010" & strDigits)
+        Dim strTag As String = fnDigits()
+        Dim strPass As String = "10회권 " & strTag
+        Using New Dialogs()
+            ' A 10-visit pass (1 month, 100,000원) as the product window adds it.
+            Dim product As New frmProductAdd(0)
+            product.Show()
+            Dialogs.Pump(200)
+            product.txtProductName.Text = strPass
+            product.txtProductPrice.SetMoneyValue = 100000
+            product.rdoProductType3.Checked = True
+            product.nudLimitCount.Value = 10
+            product.nudLimitMonth.Value = 1
+            product.chkAttendPerWeek.Checked = True
+            Dialogs.Click(product.btnOk)
+            Dialogs.Pump(200)
+            Assert.Equal(DialogResult.OK, product.DialogResult)
+            product.Dispose()
+            ' A new login reads the account's products by kind.
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+        End Using
+        Dim strDigits As String = fnDigits()
+        Dim intMemberKey As Integer = fnAddMember("키오스크 김하늘", "010" & strDigits)
+        Dim strNoPass As String = fnDigits()
+        While strNoPass.Substring(4) = strDigits.Substring(4) : strNoPass = fnDigits() : End While
+        fnAddMember("키오스크 이바다", "010" & strNoPass)
 
+        ' 회원권(W) on the member's window sells the pass with its visits.
+        Dim seen As New List(Of String)
+        FUNC_MEMBER.fnMemberPopup(Nothing, intMemberKey)
+        Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Last()
+        Dialogs.Pump(500)
+        Assert.True(info.btnPaymentAddService.Enabled)
+        Dim sell As Action(Of Form) = Sub(f)
+                                          Dim frm As frmMemberPaymentAddServiceNew = DirectCast(f, frmMemberPaymentAddServiceNew)
+                                          Dialogs.Click(frm.btnProductType2)
+                                          Dialogs.Pump(200)
+                                          Dialogs.Click(frm.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strPass).txtProductTitle)
+                                          Dialogs.Pump(200)
+                                          Dialogs.Click(frm.btnOk)
+                                      End Sub
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmMemberPaymentAddServiceNew), sell}},
+                   Sub()
+                       Dialogs.Click(info.btnPaymentAddService)
+                       Dialogs.Pump(300)
+                   End Sub)
+        Assert.Contains("frmMemberPaymentAddServiceNew", seen)
+        Dim pass As DataRow = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SERVICE", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey)).Rows.Cast(Of DataRow)().Single()
+        Assert.Equal(strPass, pass("ProductName").ToString())
+        Assert.Equal(10, CInt(pass("RemainCount")))
+        info.Close()
+
+        Using dialogs As New Dialogs()
             ' As the tools menu opens it (mnuKioskAttend: frmKiosk.Show()).
             Dim kiosk As New frmKiosk()
             kiosk.Show()
@@ -59,13 +107,18 @@ Public Class KioskToolsTests
 
             ' A number that matches no member: the kiosk says so and stays on its keypad.
             Dim strOther As String = fnDigits()
-            While strOther.Substring(4) = strDigits.Substring(4) : strOther = fnDigits() : End While
+            While {strDigits, strNoPass}.Any(Function(d) d.Substring(4) = strOther.Substring(4)) : strOther = fnDigits() : End While
             sbKeyIn(kiosk, strOther)
             Assert.True(kiosk.pnlMessage.Visible)
             Assert.Equal("일치하는 정보가 없습니다.", kiosk.txtMessage.Text)
             Assert.False(kiosk.pnlMemberInfo.Visible)
 
-            ' The member's number: the health questions come first, then the member's check-in.
+            ' A member without a pass is not let in.
+            sbKeyIn(kiosk, strNoPass)
+            Assert.Equal("키오스크 이바다님은 만기회원입니다.", kiosk.txtAttendMessage.Text)
+            Dialogs.Click(kiosk.btnToStart)
+
+            ' The member with the pass: the health questions come first, then the entry, a visit taken off.
             sbKeyIn(kiosk, strDigits)
             Assert.True(kiosk.pnlCovid19Check.Visible)
             Dialogs.Click(kiosk.btnSave)
@@ -76,8 +129,20 @@ Public Class KioskToolsTests
             Dialogs.Click(kiosk.btnSave)
             Dialogs.Pump(300)
             Assert.True(kiosk.pnlMemberInfo.Visible)
-            Assert.StartsWith("키오스크 김하늘님께서 ", kiosk.txtAttendMessage.Text)
-            Assert.StartsWith("키오스크 김하늘", kiosk.txtMemberName.Text)
+            Assert.Equal("키오스크 김하늘님께서 입장하였습니다.", kiosk.txtAttendMessage.Text)
+            Assert.Equal(strPass, kiosk.txtProgramName.Text)
+            Assert.StartsWith("잔여 9회", kiosk.txtProgramInfo.Text)
+            Dim today As Label = {kiosk.imgAttSun, kiosk.imgAttMon, kiosk.imgAttTue, kiosk.imgAttWed, kiosk.imgAttThu, kiosk.imgAttFri, kiosk.imgAttSat}(CInt(Now.DayOfWeek))
+            Assert.Equal(1, today.ImageIndex)
+            Dialogs.Click(kiosk.btnToStart)
+
+            ' The second check-in is the exit (no visit taken), a third is refused.
+            sbKeyIn(kiosk, strDigits)
+            Assert.Equal("키오스크 김하늘님께서 퇴장하였습니다.", kiosk.txtAttendMessage.Text)
+            Assert.StartsWith("잔여 9회", kiosk.txtProgramInfo.Text)
+            Dialogs.Click(kiosk.btnToStart)
+            sbKeyIn(kiosk, strDigits)
+            Assert.Equal("이미 출입 등록을 하였습니다.", kiosk.txtMessage.Text)
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("frmError") OrElse s.Contains("오류"))
 
             ' A mouse-down on its title strip (the window drag) no longer ends the program.

@@ -123,6 +123,9 @@ Public Class SalesTests
         Dim seen As New List(Of String)
         Dim sale As frmMemberPaymentAddNew = OpenSale(intMemberKey)
         Dialogs.Click(Tile(sale.pnlMenu, strA).txtProductTitle)
+        ' The rental is on the window's rental tab (its list asks for that product type).
+        Dialogs.Click(sale.btnProductType4)
+        Dialogs.Pump(200)
         Dialogs.Click(Tile(sale.pnlMenu, strB).txtProductTitle)
         Dialogs.Pump(200)
         Assert.Equal("17,000", sale.txtPayPrice.Text)
