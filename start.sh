@@ -47,6 +47,18 @@ utf8_filesystem=YES
 xferlog_enable=NO
 EOF
 
+# The printer stand-in: Debian's CUPS with its PDF printer (cups, printer-driver-cups-pdf) as the
+# default printer RenriLia, set up where this runs as root; what the program prints (receipts,
+# labels, forms) lands as a PDF in .run/printer. cupsd keeps running as the machine's print service.
+mkdir -p "$RUN/printer"
+if [ "$(id -u)" = 0 ] && [ -x /usr/sbin/cupsd ] && [ -x /usr/lib/cups/backend/cups-pdf ]; then
+    printf 'Out %s\nUserUMask 0000\n' "$RUN/printer" > /etc/cups/cups-pdf-RenriLia.conf
+    lpstat -r | grep -qx "scheduler is running" || /usr/sbin/cupsd
+    for _ in $(seq 50); do lpstat -r | grep -qx "scheduler is running" && break; sleep 0.2; done
+    lpadmin -p RenriLia -v cups-pdf:/RenriLia -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E 2>/dev/null
+    lpadmin -d RenriLia
+fi
+
 PIDS=()
 trap 'kill "${PIDS[@]}" 2>/dev/null || true' EXIT
 
