@@ -153,6 +153,59 @@ Public Class KioskToolsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub MemberPanelSumsTheMembersOwnSalesAndKioskBookingFindsTheMemberByMobile()
+        Session.SignIn()
+        Dim strDigits As String = fnDigits()
+        Dim intMemberKey As Integer = fnAddMember("패널 김하늘", "010" & strDigits)
+        Dim intOtherKey As Integer = fnAddMember("패널 이바다", "010" & fnDigits())
+        Dim fnSell As Action(Of Integer, Integer) =
+            Sub(intKey, intPrice) DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intKey), New SqlParameter("@ProductKey", 0),
+                                New SqlParameter("@ProductName", "패널상품"), New SqlParameter("@ProductType", 0), New SqlParameter("@PayCount", 1),
+                                New SqlParameter("@PayPrice", intPrice), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now))
+        fnSell(intMemberKey, 10000)
+        fnSell(intMemberKey, 5000)
+        fnSell(intOtherKey, 7000)
+
+        ' The side panel of the sale windows: the member's own sales, counted and summed.
+        Using New Dialogs()
+            Dim host As New Form With {.Size = New Drawing.Size(400, 800)}
+            Dim side As New ucSideMemberInfo With {.Dock = DockStyle.Fill}
+            host.Controls.Add(side)
+            host.Show()
+            side.sbSetMemberInfo("A", intMemberKey)
+            Dialogs.Pump(300)
+            Assert.Equal("2건", side.txtPayCnt.Text)
+            Assert.Equal("15,000원", side.txtPaySum.Text)
+            host.Dispose()
+        End Using
+
+        ' The kiosk's booking: the whole mobile number finds the member (and not the other).
+        Dim seen As New List(Of String)
+        Dim booking As New frmKioskReserve()
+        booking.Show()
+        Dialogs.Pump(300)
+        booking.txtMobile.Text = "010-" & strDigits.Substring(0, 4) & "-" & strDigits.Substring(4)
+        Dim listed As New List(Of String)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmKioskMemberSelect),
+                   Sub(f)
+                       Dim pick As frmKioskMemberSelect = DirectCast(f, frmKioskMemberSelect)
+                       listed.AddRange(fnRows(pick.lvMember))
+                       pick.lvMember.Items(0).Selected = True
+                       Dialogs.Pump(100)
+                       Dialogs.Click(pick.btnOk)
+                   End Sub}},
+                   Sub()
+                       Dialogs.Click(booking.btnFind)
+                       Dialogs.Pump(300)
+                   End Sub)
+        Assert.Single(listed)
+        Assert.Contains("|패널 김하늘|", listed(0))
+        Assert.Equal("패널 김하늘", booking.txtMemberName.Text)
+        booking.Dispose()
+    End Sub
+
     ''' <summary>Answers the modal windows that open while it runs with the given handler.</summary>
     Private Shared Sub sbAnswer(answer As Action(Of Form), action As Action)
         Dim answered As New HashSet(Of Form)
