@@ -136,7 +136,7 @@ Partial Class ucProductItem
         Me.txtProductTitle.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.txtProductTitle.Location = New System.Drawing.Point(8, 8)
         Me.txtProductTitle.Name = "txtProductTitle"
-        Me.txtProductTitle.Size = New System.Drawing.Size(144, 16)
+        Me.txtProductTitle.Size = New System.Drawing.Size(144, 18)
         Me.txtProductTitle.TabIndex = 18
         Me.txtProductTitle.Text = "상품명"
         Me.txtProductTitle.TextAlign = System.Drawing.ContentAlignment.MiddleLeft
