@@ -94,7 +94,12 @@ Public Class CounselAttendTests
             Dim strCard As String = New Random().Next(100000, 999999).ToString()
             Dim intKeyA As Integer = fnAddMember("출석회원 가람", "")
             Dim intKeyB As Integer = fnAddMember("출석회원 나래", "")
-            fnAddMember("출석회원 다솜", strCard)
+            Dim intKeyC As Integer = fnAddMember("출석회원 다솜", strCard)
+            ' The card check-in lets in a member with a valid pass (a month's pass, as the pass window records it).
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intKeyC),
+                                       New SqlParameter("@ProductName", "1개월권"), New SqlParameter("@ProductType", 1),
+                                       New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1)))
 
             For Each intKey As Integer In {intKeyA, intKeyB}
                 Dim add As New frmMemberAttendAdd(intKey, 0, Now)
