@@ -102,9 +102,17 @@ Public Module Verbs
                 Return Answer(KeyColumns(spec), New List(Of DataRow) From {row}, Nothing)
             Case "update", "save"
                 rows = Matching(dt, spec.Filters, params, True)
+                ' A later column Name=Param@Flag is written from Param only where the parameter Flag is
+                ' True (an edit of the fields ticked); neither parameter is written as itself.
+                Dim guarded As List(Of ColumnSpec) = spec.Columns.Skip(1).Where(Function(c) Regex.IsMatch(c.Source, "^\w+@\w+$")).ToList()
+                Dim unwritten As New HashSet(Of String)(guarded.SelectMany(Function(c) c.Source.Split("@"c)), StringComparer.OrdinalIgnoreCase)
                 For Each row As DataRow In rows
                     For Each kv In params
-                        If Not spec.Filters.Any(Function(f) f.Split("="c).Last().Trim().Equals(kv.Key, StringComparison.OrdinalIgnoreCase)) Then Store.Put(row, kv.Key, kv.Value)
+                        If Not unwritten.Contains(kv.Key) AndAlso Not spec.Filters.Any(Function(f) f.Split("="c).Last().Trim().Equals(kv.Key, StringComparison.OrdinalIgnoreCase)) Then Store.Put(row, kv.Key, kv.Value)
+                    Next
+                    For Each col As ColumnSpec In guarded
+                        Dim pair As String() = col.Source.Split("@"c)
+                        If params.ContainsKey(pair(0)) AndAlso params.ContainsKey(pair(1)) AndAlso Canon(params(pair(1))) = "1" Then Store.Put(row, col.Name, params(pair(0)))
                     Next
                     ' A later column Name=#value is written as that value (a status the procedure sets).
                     For Each col As ColumnSpec In spec.Columns.Skip(1).Where(Function(c) c.Source.StartsWith("#"))
