@@ -206,6 +206,61 @@ Public Class KioskToolsTests
         booking.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub BulkEditWritesOnlyTheTickedFieldAndProductsStayTaxable()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        ' Two products as the product window adds them (과세, its default).
+        Using New Dialogs()
+            For Each intPrice As Integer In {7000, 9000}
+                Dim product As New frmProductAdd(0)
+                product.Show()
+                Dialogs.Pump(200)
+                product.txtProductName.Text = "일괄 " & strTag & " " & intPrice
+                product.txtProductPrice.SetMoneyValue = intPrice
+                Dialogs.Click(product.btnOk)
+                Dialogs.Pump(200)
+                product.Dispose()
+            Next
+        End Using
+
+        ' 상품 → 상품 일괄 수정: both ticked, only the safety stock edited.
+        Dim host As New Form With {.Size = New Drawing.Size(1300, 800)}
+        Dim list As New ucProductList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        list.TabControl1.SelectedTab = list.tabProductModifyAll
+        sbWait(list.BackgroundWorker1)
+        list.txtModifyAllKeyword.Text = strTag
+        Dialogs.Click(list.btnModifyAllKeyword)
+        sbWait(list.BackgroundWorker1)
+        Assert.Equal(2, list.lvModifyAll.Items.Count)
+        For Each li As ListViewItem In list.lvModifyAll.Items
+            li.Checked = True
+        Next
+        Dim seen As New List(Of String)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmProductModifyAll),
+                   Sub(f)
+                       Dim edit As frmProductModifyAll = DirectCast(f, frmProductModifyAll)
+                       edit.chkStableCount.Checked = True
+                       edit.txtStableCount.Text = "5"
+                       Dialogs.Click(edit.btnOk)
+                   End Sub}},
+                   Sub()
+                       Dialogs.Click(list.btnModifyAllModify)
+                       Dialogs.Pump(500)
+                   End Sub, Function(s) DialogResult.Yes)
+        Assert.Contains("frmProductModifyAll", seen)
+        host.Dispose()
+
+        Dim products As List(Of DataRow) = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                      New SqlParameter("@SearchKeyword", strTag)).Rows.Cast(Of DataRow)().ToList()
+        Assert.Equal({"5", "5"}, products.Select(Function(r) r("StableCount").ToString()))
+        Assert.Equal({7000, 9000}, products.Select(Function(r) CInt(r("ProductPrice"))).OrderBy(Function(i) i))
+        Assert.All(products, Sub(r) Assert.True(CBool(r("TaxFreeTF"))))
+    End Sub
+
     ''' <summary>Answers the modal windows that open while it runs with the given handler.</summary>
     Private Shared Sub sbAnswer(answer As Action(Of Form), action As Action)
         Dim answered As New HashSet(Of Form)
