@@ -1,5 +1,8 @@
-' Kiosk and tools menu (issue 22): the check-in kiosk by phone number (and a number that matches
-' no member) and its membership choice, the kiosk payment screen with a declined card, the deferred
+' Kiosk and tools menu (issues 22, 29): a pass sold through 회원권(W) and the check-in kiosk by phone
+' number taking a visit off it (entry, exit, a third refused; a member without a pass and a number
+' that matches no member refused) and its membership choice, the member panel's sales count and
+' sum, the kiosk booking's member found by mobile, a products' bulk edit of one field, the kiosk
+' payment screen with a declined card, the deferred
 ' sale started and settled (and a room's time membership taken alone, or picked of two, and its time
 ' taken off at settlement; the choice's refusals), a coupon made, given, used and refused once used, a label and a member
 ' form printed to a preview or a file, a product label's barcode, and products and sales imported
