@@ -221,9 +221,10 @@ Public Module Verbs
             ' takes in that whole day. Col>=now-Param: within the last Param days. Col<Param,
             ' Col>Param: the bound itself left out (times that meet but don't overlap).
             If f.Contains(">") OrElse f.Contains("<") Then
-                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>]=?)\s*(now-)?(\w+)$")
-                Dim strBound As String = Nothing
-                If range.Success AndAlso params.TryGetValue(range.Groups(4).Value, strBound) AndAlso strBound.Trim().Length > 0 Then
+                ' Col>=#value: a fixed bound.
+                Dim range As Match = Regex.Match(f, "^(\w+)\s*([<>]=?)\s*(now-)?(#?\w+)$")
+                Dim strBound As String = If(range.Groups(4).Value.StartsWith("#"), range.Groups(4).Value.Substring(1), Nothing)
+                If range.Success AndAlso (strBound IsNot Nothing OrElse params.TryGetValue(range.Groups(4).Value, strBound)) AndAlso strBound.Trim().Length > 0 Then
                     If range.Groups(3).Success Then strBound = Today.AddDays(-ToNumber(strBound)).ToString("s", CultureInfo.InvariantCulture)
                     ranges.Add({range.Groups(1).Value, range.Groups(2).Value, strBound})
                 End If
