@@ -876,6 +876,8 @@ Public Class KioskToolsTests
                                 New SqlParameter("@RemainCount", intCount), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1))))
         fnSell("10회권 " & strTag, 2, 10)
         Dim intMonthKey As Integer = fnSell("1개월권 " & strTag, 1, 0)
+        ' A retail sale of the member's is no membership to offer.
+        fnSell("수건 " & strTag, 0, 0)
 
         ' As the kiosk opens it for a member with more than one membership.
         Using dialogs As New Dialogs()
