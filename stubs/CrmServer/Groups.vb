@@ -14,7 +14,8 @@
 ' Several lines of one procedure answer their rows one after another (a UNION), each with its own
 ' table and filters; a row whose keys and fixed values equal an earlier line's row adds its counts
 ' and sums to it. A key Source@lo..hi answers a row for every value lo to hi (0 where none); a
-' fixed #v@lo..hi puts all the line's rows at v (below lo: in every running total).
+' fixed #v@lo..hi puts all the line's rows at v (below lo: in every running total). A line with no
+' key (and no lo..hi) answers one row even where no row matches, as an aggregate does.
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 
@@ -33,6 +34,9 @@ Public Module Groups
             For Each col As ColumnSpec In part.Columns
                 If Not dtGroups.Columns.Contains(col.Name) Then dtGroups.Columns.Add(col.Name)
             Next
+            ' A line with no key answers one row even where no row matches (an aggregate without
+            ' GROUP BY: counts and sums of 0).
+            If keys.Count = 0 AndAlso spread Is Nothing AndAlso rows.Count = 0 Then rows.Add(Store.GetTable(part.Table).NewRow())
             For Each grp In rows.GroupBy(Function(r) String.Join(ChrW(1), keys.Select(Function(c) Measure(c.Source, {r}.ToList())))).
                                  OrderBy(Function(g) Measure(keys.FirstOrDefault()?.Source, g.ToList()), New KeyOrder())
                 Dim values As IEnumerable(Of String) = {""}
@@ -79,7 +83,9 @@ Public Module Groups
         For Each colB As ColumnSpec In lineB.Columns
             Dim colA As ColumnSpec = lineA.Columns.FirstOrDefault(Function(c) c.Name = colB.Name)
             If colA Is Nothing OrElse IsKey(colA.Source) <> IsKey(colB.Source) Then Return False
-            If (IsKey(colB.Source) OrElse (colA.Source.StartsWith("#") AndAlso colB.Source.StartsWith("#"))) AndAlso drA(colB.Name).ToString() <> drB(colB.Name).ToString() Then Return False
+            If IsKey(colB.Source) AndAlso drA(colB.Name).ToString() <> drB(colB.Name).ToString() Then Return False
+            ' Fixed values are compared as the lines give them (the row may have added others' counts).
+            If colA.Source.StartsWith("#") AndAlso colB.Source.StartsWith("#") AndAlso colA.Source <> colB.Source Then Return False
         Next
         Return True
     End Function
@@ -95,6 +101,8 @@ Public Module Groups
         If strSource.StartsWith("#") Then Return strSource.Substring(1)
         Dim fn As Match = Regex.Match(strSource, "^(?:sum\((\w+)\)(?:/(\d+))?|count|exists)(?:@(.+?)(!?)=(\w+))?$")
         If Not fn.Success Then Return Verbs.Value(rows(0), strSource)
+        ' (The placeholder row of a line that matched none, which isn't in its table, counts none.)
+        rows = rows.Where(Function(r) r.RowState <> DataRowState.Detached).ToList()
         If fn.Groups(3).Success Then rows = rows.Where(Function(r) (Verbs.Value(r, fn.Groups(3).Value) = fn.Groups(5).Value) <> (fn.Groups(4).Value = "!")).ToList()
         If strSource.StartsWith("count") Then Return rows.Count.ToString(CultureInfo.InvariantCulture)
         If strSource.StartsWith("exists") Then Return If(rows.Count > 0, "1", "0")

@@ -48,6 +48,8 @@ Public Module Verbs
                 Return Total(spec, Matching(dt, spec.Filters, params, False), False)
             Case "group"
                 Return Groups.Run(spec, params)
+            Case "checkin"
+                Return Checkin.Run(spec, params)
             Case "nextkey"
                 ' One more than the greatest value of the first column's source in the table.
                 Dim decMax As Decimal = 0
@@ -186,7 +188,7 @@ Public Module Verbs
         Return Total(spec, rows, True)
     End Function
 
-    Private Function Insert(dt As DataTable, spec As ProcSpec, params As Dictionary(Of String, String)) As DataRow
+    Friend Function Insert(dt As DataTable, spec As ProcSpec, params As Dictionary(Of String, String)) As DataRow
         Dim row As DataRow = dt.NewRow()
         For Each kv In params
             Store.Put(row, kv.Key, kv.Value)
@@ -212,7 +214,7 @@ Public Module Verbs
     ' UPDATE): TABLE.Col[Key] (and &Flag..., columns that row must hold True, or &Col#value) of the rows whose Key
     ' equals the new row's takes the source read on the new row; a source -Param or +Param changes
     ' it by that much.
-    Private Sub Effects(spec As ProcSpec, row As DataRow)
+    Friend Sub Effects(spec As ProcSpec, row As DataRow)
         For Each eff As ColumnSpec In spec.Effects
             Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+(?:#\w+)?)*)\]$")
             Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
@@ -357,12 +359,16 @@ Public Module Verbs
         If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
         If strCol.StartsWith("#") Then Return strCol.Substring(1)
         If strCol.StartsWith("@") Then Return If(CallParams.ContainsKey(strCol.Substring(1)), CallParams(strCol.Substring(1)), "")
+        ' 'text {Col} text {Col:format}': a text made of the row's values (a date in the format given).
+        If strCol.StartsWith("'") Then
+            Return Regex.Replace(strCol.Trim("'"c), "\{(\w+)(?::([^}]+))?\}", Function(m) If(m.Groups(2).Success, ToDate(Value(row, m.Groups(1).Value), row).ToString(m.Groups(2).Value, CultureInfo.InvariantCulture), Value(row, m.Groups(1).Value)))
+        End If
         ' day(Col), month(Col), year(Col), hour(Col), weekday(Col): a part of a date (weekday 1 is
-        ' Sunday).
-        Dim part As Match = Regex.Match(strCol, "^(day|month|year|hour|weekday)\((\w+)\)$")
+        ' Sunday); daysago(Col): the whole days from the date to today (0 today).
+        Dim part As Match = Regex.Match(strCol, "^(day|month|year|hour|weekday|daysago)\((\w+)\)$")
         If part.Success Then
             Dim dtm As DateTime = ToDate(Value(row, part.Groups(2).Value), row)
-            Return CStr(Choose(Array.IndexOf({"day", "month", "year", "hour", "weekday"}, part.Groups(1).Value) + 1, dtm.Day, dtm.Month, dtm.Year, dtm.Hour, CInt(dtm.DayOfWeek) + 1))
+            Return CStr(Choose(Array.IndexOf({"day", "month", "year", "hour", "weekday", "daysago"}, part.Groups(1).Value) + 1, dtm.Day, dtm.Month, dtm.Year, dtm.Hour, CInt(dtm.DayOfWeek) + 1, (Today - dtm.Date).Days))
         End If
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
         ' this row's (the stored procedures' join); "" where there is none. A number column other
@@ -421,7 +427,7 @@ Public Module Verbs
         Return dtmValue <= dtmBound
     End Function
 
-    Private Function Canon(strValue As String) As String
+    Friend Function Canon(strValue As String) As String
         Dim blnValue As Boolean
         Dim decValue As Decimal
         If Boolean.TryParse(strValue, blnValue) Then Return If(blnValue, "1", "0")

@@ -1,5 +1,8 @@
-' Kiosk and tools menu (issue 22): the check-in kiosk by phone number (and a number that matches
-' no member) and its membership choice, the kiosk payment screen with a declined card, the deferred
+' Kiosk and tools menu (issues 22, 29): a pass sold through 회원권(W) and the check-in kiosk by phone
+' number taking a visit off it (entry, exit, a third refused; a member without a pass and a number
+' that matches no member refused) and its membership choice, the member panel's sales count and
+' sum, the kiosk booking's member found by mobile, a products' bulk edit of one field, the kiosk
+' payment screen with a declined card, the deferred
 ' sale started and settled (and a room's time membership taken alone, or picked of two, and its time
 ' taken off at settlement; the choice's refusals), a coupon made, given, used and refused once used, a label and a member
 ' form printed to a preview or a file, a product label's barcode, and products and sales imported
@@ -45,12 +48,60 @@ Public Class KioskToolsTests
     End Sub
 
     <Fact>
-    Public Sub KioskChecksMemberInByPhoneAndAnswersUnknownNumber()
+    Public Sub PassSoldThroughItsButtonIsTakenAVisitAtTheKioskCheckIn()
         Session.SignIn()
-        Using dialogs As New Dialogs()
-            Dim strDigits As String = fnDigits()
-            fnAddMember("키오스크 김하늘", "010" & strDigits)
+        Dim strTag As String = fnDigits()
+        Dim strPass As String = "10회권 " & strTag
+        Using New Dialogs()
+            ' A 10-visit pass (1 month, 100,000원) as the product window adds it.
+            Dim product As New frmProductAdd(0)
+            product.Show()
+            Dialogs.Pump(200)
+            product.txtProductName.Text = strPass
+            product.txtProductPrice.SetMoneyValue = 100000
+            product.rdoProductType3.Checked = True
+            product.nudLimitCount.Value = 10
+            product.nudLimitMonth.Value = 1
+            product.chkAttendPerWeek.Checked = True
+            Dialogs.Click(product.btnOk)
+            Dialogs.Pump(200)
+            Assert.Equal(DialogResult.OK, product.DialogResult)
+            product.Dispose()
+            ' A new login reads the account's products by kind.
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+        End Using
+        Dim strDigits As String = fnDigits()
+        Dim intMemberKey As Integer = fnAddMember("키오스크 김하늘", "010" & strDigits)
+        Dim strNoPass As String = fnDigits()
+        While strNoPass.Substring(4) = strDigits.Substring(4) : strNoPass = fnDigits() : End While
+        fnAddMember("키오스크 이바다", "010" & strNoPass)
 
+        ' 회원권(W) on the member's window sells the pass with its visits.
+        Dim seen As New List(Of String)
+        FUNC_MEMBER.fnMemberPopup(Nothing, intMemberKey)
+        Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Last()
+        Dialogs.Pump(500)
+        Assert.True(info.btnPaymentAddService.Enabled)
+        Dim sell As Action(Of Form) = Sub(f)
+                                          Dim frm As frmMemberPaymentAddServiceNew = DirectCast(f, frmMemberPaymentAddServiceNew)
+                                          Dialogs.Click(frm.btnProductType2)
+                                          Dialogs.Pump(200)
+                                          Dialogs.Click(frm.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strPass).txtProductTitle)
+                                          Dialogs.Pump(200)
+                                          Dialogs.Click(frm.btnOk)
+                                      End Sub
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmMemberPaymentAddServiceNew), sell}},
+                   Sub()
+                       Dialogs.Click(info.btnPaymentAddService)
+                       Dialogs.Pump(300)
+                   End Sub)
+        Assert.Contains("frmMemberPaymentAddServiceNew", seen)
+        Dim pass As DataRow = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SERVICE", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey)).Rows.Cast(Of DataRow)().Single()
+        Assert.Equal(strPass, pass("ProductName").ToString())
+        Assert.Equal(10, CInt(pass("RemainCount")))
+        info.Close()
+
+        Using dialogs As New Dialogs()
             ' As the tools menu opens it (mnuKioskAttend: frmKiosk.Show()).
             Dim kiosk As New frmKiosk()
             kiosk.Show()
@@ -59,13 +110,18 @@ Public Class KioskToolsTests
 
             ' A number that matches no member: the kiosk says so and stays on its keypad.
             Dim strOther As String = fnDigits()
-            While strOther.Substring(4) = strDigits.Substring(4) : strOther = fnDigits() : End While
+            While {strDigits, strNoPass}.Any(Function(d) d.Substring(4) = strOther.Substring(4)) : strOther = fnDigits() : End While
             sbKeyIn(kiosk, strOther)
             Assert.True(kiosk.pnlMessage.Visible)
             Assert.Equal("일치하는 정보가 없습니다.", kiosk.txtMessage.Text)
             Assert.False(kiosk.pnlMemberInfo.Visible)
 
-            ' The member's number: the health questions come first, then the member's check-in.
+            ' A member without a pass is not let in.
+            sbKeyIn(kiosk, strNoPass)
+            Assert.Equal("키오스크 이바다님은 만기회원입니다.", kiosk.txtAttendMessage.Text)
+            Dialogs.Click(kiosk.btnToStart)
+
+            ' The member with the pass: the health questions come first, then the entry, a visit taken off.
             sbKeyIn(kiosk, strDigits)
             Assert.True(kiosk.pnlCovid19Check.Visible)
             Dialogs.Click(kiosk.btnSave)
@@ -76,8 +132,20 @@ Public Class KioskToolsTests
             Dialogs.Click(kiosk.btnSave)
             Dialogs.Pump(300)
             Assert.True(kiosk.pnlMemberInfo.Visible)
-            Assert.StartsWith("키오스크 김하늘님께서 ", kiosk.txtAttendMessage.Text)
-            Assert.StartsWith("키오스크 김하늘", kiosk.txtMemberName.Text)
+            Assert.Equal("키오스크 김하늘님께서 입장하였습니다.", kiosk.txtAttendMessage.Text)
+            Assert.Equal(strPass, kiosk.txtProgramName.Text)
+            Assert.StartsWith("잔여 9회", kiosk.txtProgramInfo.Text)
+            Dim today As Label = {kiosk.imgAttSun, kiosk.imgAttMon, kiosk.imgAttTue, kiosk.imgAttWed, kiosk.imgAttThu, kiosk.imgAttFri, kiosk.imgAttSat}(CInt(Now.DayOfWeek))
+            Assert.Equal(1, today.ImageIndex)
+            Dialogs.Click(kiosk.btnToStart)
+
+            ' The second check-in is the exit (no visit taken), a third is refused.
+            sbKeyIn(kiosk, strDigits)
+            Assert.Equal("키오스크 김하늘님께서 퇴장하였습니다.", kiosk.txtAttendMessage.Text)
+            Assert.StartsWith("잔여 9회", kiosk.txtProgramInfo.Text)
+            Dialogs.Click(kiosk.btnToStart)
+            sbKeyIn(kiosk, strDigits)
+            Assert.Equal("이미 출입 등록을 하였습니다.", kiosk.txtMessage.Text)
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("frmError") OrElse s.Contains("오류"))
 
             ' A mouse-down on its title strip (the window drag) no longer ends the program.
@@ -86,6 +154,114 @@ Public Class KioskToolsTests
             Dialogs.Pump(200)
             kiosk.Close()
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub MemberPanelSumsTheMembersOwnSalesAndKioskBookingFindsTheMemberByMobile()
+        Session.SignIn()
+        Dim strDigits As String = fnDigits()
+        Dim intMemberKey As Integer = fnAddMember("패널 김하늘", "010" & strDigits)
+        Dim intOtherKey As Integer = fnAddMember("패널 이바다", "010" & fnDigits())
+        Dim fnSell As Action(Of Integer, Integer) =
+            Sub(intKey, intPrice) DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intKey), New SqlParameter("@ProductKey", 0),
+                                New SqlParameter("@ProductName", "패널상품"), New SqlParameter("@ProductType", 0), New SqlParameter("@PayCount", 1),
+                                New SqlParameter("@PayPrice", intPrice), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now))
+        fnSell(intMemberKey, 10000)
+        fnSell(intMemberKey, 5000)
+        fnSell(intOtherKey, 7000)
+
+        ' The side panel of the sale windows: the member's own sales, counted and summed.
+        Using New Dialogs()
+            Dim host As New Form With {.Size = New Drawing.Size(400, 800)}
+            Dim side As New ucSideMemberInfo With {.Dock = DockStyle.Fill}
+            host.Controls.Add(side)
+            host.Show()
+            side.sbSetMemberInfo("A", intMemberKey)
+            Dialogs.Pump(300)
+            Assert.Equal("2건", side.txtPayCnt.Text)
+            Assert.Equal("15,000원", side.txtPaySum.Text)
+            host.Dispose()
+        End Using
+
+        ' The kiosk's booking: the whole mobile number finds the member (and not the other).
+        Dim seen As New List(Of String)
+        Dim booking As New frmKioskReserve()
+        booking.Show()
+        Dialogs.Pump(300)
+        booking.txtMobile.Text = "010-" & strDigits.Substring(0, 4) & "-" & strDigits.Substring(4)
+        Dim listed As New List(Of String)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmKioskMemberSelect),
+                   Sub(f)
+                       Dim pick As frmKioskMemberSelect = DirectCast(f, frmKioskMemberSelect)
+                       listed.AddRange(fnRows(pick.lvMember))
+                       pick.lvMember.Items(0).Selected = True
+                       Dialogs.Pump(100)
+                       Dialogs.Click(pick.btnOk)
+                   End Sub}},
+                   Sub()
+                       Dialogs.Click(booking.btnFind)
+                       Dialogs.Pump(300)
+                   End Sub)
+        Assert.Single(listed)
+        Assert.Contains("|패널 김하늘|", listed(0))
+        Assert.Equal("패널 김하늘", booking.txtMemberName.Text)
+        booking.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub BulkEditWritesOnlyTheTickedFieldAndProductsStayTaxable()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        ' Two products as the product window adds them (과세, its default).
+        Using New Dialogs()
+            For Each intPrice As Integer In {7000, 9000}
+                Dim product As New frmProductAdd(0)
+                product.Show()
+                Dialogs.Pump(200)
+                product.txtProductName.Text = "일괄 " & strTag & " " & intPrice
+                product.txtProductPrice.SetMoneyValue = intPrice
+                Dialogs.Click(product.btnOk)
+                Dialogs.Pump(200)
+                product.Dispose()
+            Next
+        End Using
+
+        ' 상품 → 상품 일괄 수정: both ticked, only the safety stock edited.
+        Dim host As New Form With {.Size = New Drawing.Size(1300, 800)}
+        Dim list As New ucProductList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        list.TabControl1.SelectedTab = list.tabProductModifyAll
+        sbWait(list.BackgroundWorker1)
+        list.txtModifyAllKeyword.Text = strTag
+        Dialogs.Click(list.btnModifyAllKeyword)
+        sbWait(list.BackgroundWorker1)
+        Assert.Equal(2, list.lvModifyAll.Items.Count)
+        For Each li As ListViewItem In list.lvModifyAll.Items
+            li.Checked = True
+        Next
+        Dim seen As New List(Of String)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmProductModifyAll),
+                   Sub(f)
+                       Dim edit As frmProductModifyAll = DirectCast(f, frmProductModifyAll)
+                       edit.chkStableCount.Checked = True
+                       edit.txtStableCount.Text = "5"
+                       Dialogs.Click(edit.btnOk)
+                   End Sub}},
+                   Sub()
+                       Dialogs.Click(list.btnModifyAllModify)
+                       Dialogs.Pump(500)
+                   End Sub, Function(s) DialogResult.Yes)
+        Assert.Contains("frmProductModifyAll", seen)
+        host.Dispose()
+
+        Dim products As List(Of DataRow) = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                      New SqlParameter("@SearchKeyword", strTag)).Rows.Cast(Of DataRow)().ToList()
+        Assert.Equal({"5", "5"}, products.Select(Function(r) r("StableCount").ToString()))
+        Assert.Equal({7000, 9000}, products.Select(Function(r) CInt(r("ProductPrice"))).OrderBy(Function(i) i))
+        Assert.All(products, Sub(r) Assert.True(CBool(r("TaxFreeTF"))))
     End Sub
 
     ''' <summary>Answers the modal windows that open while it runs with the given handler.</summary>
@@ -700,6 +876,8 @@ Public Class KioskToolsTests
                                 New SqlParameter("@RemainCount", intCount), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1))))
         fnSell("10회권 " & strTag, 2, 10)
         Dim intMonthKey As Integer = fnSell("1개월권 " & strTag, 1, 0)
+        ' A retail sale of the member's is no membership to offer.
+        fnSell("수건 " & strTag, 0, 0)
 
         ' As the kiosk opens it for a member with more than one membership.
         Using dialogs As New Dialogs()
