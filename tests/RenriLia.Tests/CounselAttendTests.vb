@@ -183,6 +183,11 @@ Public Class CounselAttendTests
         Using dialogs As New Dialogs()
             Dim strCard As String = New Random().Next(100000, 999999).ToString()
             Dim intKey As Integer = fnAddMember("카드회원 라온", strCard)
+            ' A valid pass, as the pass window records it: the card check-in lets in only such a member.
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intKey),
+                                       New SqlParameter("@ProductName", "1개월권"), New SqlParameter("@ProductType", 1),
+                                       New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1)))
             Dim main As New frmMainMdi5()
             main.Show()
             Dialogs.Pump(1500)
