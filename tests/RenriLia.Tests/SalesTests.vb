@@ -405,14 +405,25 @@ Public Class SalesTests
             intMember = AddMember("회원권회원-" & strTag)
             intOther = AddMember("다른회원-" & strTag)
         End Using
-        ' The member buys the month pass and the retail item; another member buys the pass too.
-        For Each sold In {Tuple.Create(intMember, {strPass, strR}), Tuple.Create(intOther, {strPass})}
-            Dim sale As frmMemberPaymentAddNew = OpenSale(sold.Item1)
-            For Each strName As String In sold.Item2
-                Dialogs.Click(Tile(sale.pnlMenu, strName).txtProductTitle)
-            Next
+        ' The member buys the retail item (판매) and the month pass (the pass window, as 회원권 sells
+        ' it); another member buys the pass too.
+        Dim sale As frmMemberPaymentAddNew = OpenSale(intMember)
+        Dialogs.Click(Tile(sale.pnlMenu, strR).txtProductTitle)
+        Using New Dialogs()
+            Dialogs.Click(sale.btnOk)
+            Dialogs.Pump(500)
+        End Using
+        For Each intKey As Integer In {intMember, intOther}
+            Dim svc As New frmMemberPaymentAddServiceNew(intKey)
+            svc.Show()
+            Dialogs.Pump(300)
+            svc.txtSearchKeyword.Text = strTag
+            Dialogs.Click(svc.pnlCategory.Controls.OfType(Of RiverButton)().Single(Function(b) CInt(b.Tag) = -1))
+            Dialogs.Click(svc.btnProductType1)
+            Dialogs.Pump(200)
+            Dialogs.Click(Tile(svc.pnlMenu, strPass).txtProductTitle)
             Using New Dialogs()
-                Dialogs.Click(sale.btnOk)
+                Dialogs.Click(svc.btnOk)
                 Dialogs.Pump(500)
             End Using
         Next
