@@ -79,6 +79,15 @@ Public Module Verbs
                         Store.Put(row, kv.Key, kv.Value)
                     Next
                 Else
+                    ' A later filter unique(Col+Col2): where a row already holds the call's values in
+                    ' those columns (a name taken), nothing is stored and the answer is -1.
+                    For Each strUnique As String In spec.Filters.Skip(1).Where(Function(f) f.StartsWith("unique("))
+                        If Matching(dt, strUnique.Substring(7).TrimEnd(")"c).Split("+"c).ToList(), params, True).Count > 0 Then
+                            Dim dtTaken As DataTable = Answer(KeyColumns(spec), New List(Of DataRow) From {dt.NewRow()}, Nothing)
+                            dtTaken.Rows(0)(0) = -1
+                            Return dtTaken
+                        End If
+                    Next
                     ' An insert whose answer reads joins is an INSERT ... SELECT: the joined values
                     ' (read from the row as the call gives it) are stored in the new row, and where
                     ' the first join finds no row nothing is.
