@@ -11,6 +11,7 @@
 '                                    loses one visit (MinusCount 1), as CS_MEMBER_ATTEND_INSERT_COUPON
 ' A valid membership: the member's period, visit or time membership (ProductType 1, 2, 3), not
 ' refunded, started, its LimitDate today or later, with visits (2) or time (3) left.
+' The row written is numbered in the line's first filter (AttendKey) as an insert's row is.
 ' The answer carries the line's columns, read on the row written (or on one that isn't stored).
 Imports System.Globalization
 
@@ -33,10 +34,10 @@ Public Module Checkin
         Dim strMemberKey As String = Verbs.Value(members(0), "MemberKey")
         Store.Put(rowAnswer, "MemberKey", strMemberKey)
 
-        ' Today's entries and exits of the member, the last one last.
+        ' Today's entries and exits of the member, in the order they were made.
         Dim today As List(Of DataRow) = dtAttend.Rows.Cast(Of DataRow)().Where(fnMine).Where(
             Function(r) Verbs.Canon(Verbs.Value(r, "MemberKey")) = Verbs.Canon(strMemberKey) AndAlso Verbs.ToDate(Verbs.Value(r, "AttendDate"), r).Date = Date.Today AndAlso
-                        {"0", "1"}.Contains(Verbs.Canon(Verbs.Value(r, "AttendType")))).OrderBy(Function(r) Verbs.ToNumber(Verbs.Value(r, "AttendKey"))).ToList()
+                        {"0", "1"}.Contains(Verbs.Canon(Verbs.Value(r, "AttendType")))).ToList()
         If today.Count > 0 AndAlso Verbs.Canon(Verbs.Value(today.Last(), "AttendType")) = "1" Then
             Store.Put(rowAnswer, "AttendType", "-3")
             Store.Put(rowAnswer, "MemberKey", "0")

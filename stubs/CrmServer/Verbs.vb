@@ -203,9 +203,9 @@ Public Module Verbs
             Store.Put(row, kv.Key, kv.Value)
         Next
         Store.Put(row, "_Time", Now.ToString("s", CultureInfo.InvariantCulture))
-        If spec.Verb = "insert" AndAlso spec.Filters.Count > 0 Then
-            ' The new key: one more than the greatest the table ever issued, so a removed row's key
-            ' never comes back.
+        If {"insert", "checkin"}.Contains(spec.Verb) AndAlso spec.Filters.Count > 0 Then
+            ' The new key (an insert's, or a check-in's row): one more than the greatest the table
+            ' ever issued, so a removed row's key never comes back.
             Dim strKey As String = spec.Filters(0).Split("="c)(0).Trim()
             Dim decMax As Decimal = 0
             If dt.ExtendedProperties.ContainsKey("LastKey") Then decMax = ToNumber(dt.ExtendedProperties("LastKey").ToString())

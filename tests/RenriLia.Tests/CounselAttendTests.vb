@@ -101,7 +101,8 @@ Public Class CounselAttendTests
                                        New SqlParameter("@ProductName", "1개월권"), New SqlParameter("@ProductType", 1),
                                        New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1)))
 
-            For Each intKey As Integer In {intKeyA, intKeyB}
+            ' Issue 46: 다솜 too is checked in by hand, so her card reads an exit, then "already".
+            For Each intKey As Integer In {intKeyA, intKeyB, intKeyC}
                 Dim add As New frmMemberAttendAdd(intKey, 0, Now)
                 add.Show()
                 Dialogs.Pump(300)
@@ -117,16 +118,20 @@ Public Class CounselAttendTests
             auto.Show()
             Dialogs.Pump(500)
             sbType(auto, strCard)
-            Assert.Equal("출석회원 다솜님께서 " & VARS_ATTEND.VARS_ATTEND_IN_NAME & "하였습니다.", auto.txtCardNumber.Text)
+            Assert.Equal("출석회원 다솜님께서 " & VARS_ATTEND.VARS_ATTEND_OUT_NAME & "하였습니다.", auto.txtCardNumber.Text)
             Assert.Equal("출석회원 다솜", auto.txtMemberName.Text)
+            sbType(auto, strCard)
+            Assert.Equal("이미 출입 등록을 하였습니다.", auto.txtCardNumber.Text)
             auto.Close()
 
             Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
             attend.TabControl1.SelectedTab = attend.tabAttendList
             Dialogs.Click(attend.btnAttendListRefresh)
             Dialogs.Pump(1500)
-            Dim names As List(Of String) = fnRows(attend.lvAttendList).Where(Function(r) CDate(r("AttendDate")).Date = Today).Select(Function(r) r("MemberName").ToString()).ToList()
-            Assert.Equal({"출석회원 가람", "출석회원 나래", "출석회원 다솜"}, names.Where(Function(n) n.StartsWith("출석회원")).OrderBy(Function(n) n))
+            Dim rows As List(Of DataRow) = fnRows(attend.lvAttendList).Where(Function(r) CDate(r("AttendDate")).Date = Today AndAlso r("MemberName").ToString().StartsWith("출석회원")).ToList()
+            Assert.Equal({"출석회원 가람", "출석회원 나래", "출석회원 다솜"}, rows.Select(Function(r) r("MemberName").ToString()).Distinct().OrderBy(Function(n) n))
+            ' Every row, the card's exit too, has its key (수정 reads it).
+            Assert.All(rows, Sub(r) Assert.True(CInt(r("AttendKey")) > 0))
             main.Dispose()
         End Using
     End Sub

@@ -103,21 +103,28 @@ Public Class ReserveTests
         Dim strTag As String = "RT" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Using ans As New Answers()
             ' A room and a type, through the reservation settings' own Add dialogs.
+            ' Each is added twice (issue 46): the second of the same name is refused, its dialog cancelled.
             ans.Fill(GetType(frmConfigReserveTypeAdd)) = Sub(f)
                                                              CType(f, frmConfigReserveTypeAdd).txtReserveTypeName.Text = strTag & " 커트"
                                                              Dialogs.Click(CType(f, frmConfigReserveTypeAdd).btnOk)
+                                                             If f.DialogResult <> DialogResult.OK Then f.DialogResult = DialogResult.Cancel
                                                          End Sub
             ans.Fill(GetType(frmConfigReserveRoomAdd)) = Sub(f)
                                                              CType(f, frmConfigReserveRoomAdd).txtReserveRoomName.Text = strTag & " 1호실"
                                                              Dialogs.Click(CType(f, frmConfigReserveRoomAdd).btnOk)
+                                                             If f.DialogResult <> DialogResult.OK Then f.DialogResult = DialogResult.Cancel
                                                          End Sub
             Dim cfg As New frmConfigReserve("B")
             cfg.Show()
             Dialogs.Pump(500)
-            Dialogs.Click(cfg.btnReserveTypeAdd)
-            Dialogs.Pump(500)
-            Dialogs.Click(cfg.btnReserveRoomAdd)
-            Dialogs.Pump(500)
+            For i As Integer = 1 To 2
+                Dialogs.Click(cfg.btnReserveTypeAdd)
+                Dialogs.Pump(500)
+                Dialogs.Click(cfg.btnReserveRoomAdd)
+                Dialogs.Pump(500)
+            Next
+            Assert.Contains(ans.Seen, Function(s) s.Contains("이미 등록된 예약 유형입니다."))
+            Assert.Contains(ans.Seen, Function(s) s.Contains("이미 등록된 호실명입니다."))
             ans.Fill(GetType(frmConfigReserveCancelReasonAdd)) = Sub(f)
                                                                      CType(f, frmConfigReserveCancelReasonAdd).txtCancelReasonName.Text = strTag & " 고객 사정"
                                                                      Dialogs.Click(CType(f, frmConfigReserveCancelReasonAdd).btnOk)
@@ -125,8 +132,8 @@ Public Class ReserveTests
             Dialogs.Click(cfg.btnCancelReasonAdd)
             Dialogs.Pump(500)
             Assert.Contains(cfg.lvCancelReason.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 고객 사정")
-            Assert.Contains(cfg.lvReserveType.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 커트")
-            Assert.Contains(cfg.lvReserveRoom.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 1호실")
+            Assert.Single(cfg.lvReserveType.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 커트")
+            Assert.Single(cfg.lvReserveRoom.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 1호실")
             cfg.Dispose()
 
             Dim intKeyA As Integer = fnAddMember(strTag & " 가", "01066601001")
