@@ -5,6 +5,7 @@
 ' kind b (True/False), n (number), d (date) or s (text) where the name doesn't tell it, source
 ' another stored column, or "now" for the server's time.
 Imports System.IO
+Imports System.Text.RegularExpressions
 
 Public Class ColumnSpec
     Public Name As String
@@ -12,7 +13,9 @@ Public Class ColumnSpec
     Public Source As String
 
     Public Sub New(strSpec As String)
-        Dim intEq As Integer = strSpec.IndexOf("="c)
+        ' The name ends at the first = outside brackets (a write's TABLE.Col[Key=new&...] holds some).
+        Dim eq As Match = Regex.Match(strSpec, "=(?![^\[]*\])")
+        Dim intEq As Integer = If(eq.Success, eq.Index, -1)
         If intEq >= 0 Then
             Source = strSpec.Substring(intEq + 1).Trim()
             strSpec = strSpec.Substring(0, intEq)

@@ -222,22 +222,36 @@ Public Module Verbs
     ' The writes a new row makes in other tables (a line's sixth part, the stored procedure's
     ' UPDATE): TABLE.Col[Key] (and &Flag..., columns that row must hold True, or &Col#value) of the rows whose Key
     ' equals the new row's takes the source read on the new row; a source -Param or +Param changes
-    ' it by that much.
+    ' it by that much. TABLE.Col[Key=new&C1&C2=Src] makes a new row of TABLE instead (an INSERT): its
+    ' Key numbered as an insert numbers it, holding this row's UserKey, C1 and C2 (read from Src) and
+    ' Col from the source.
     Friend Sub Effects(spec As ProcSpec, row As DataRow)
         For Each eff As ColumnSpec In spec.Effects
             Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+(?:#\w+)?)*)\]$")
+            Dim made As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)=new((?:&\w+(?:=\w+)?)*)\]$")
             Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
-            If {"0", "-1", ""}.Contains(strHere) Then Continue For
+            If {"0", "-1", ""}.Contains(strHere) AndAlso Not made.Success Then Continue For
             ' A source Src&Col&Col#value writes only where this row (or the call) holds Col True or
             ' Col as value.
-            Dim conds As String() = eff.Source.Split("&"c)
+            Dim conds As String() = Regex.Split(eff.Source, "&(?![^\[]*\])")
             Dim strSource As String = conds(0)
             If Not conds.Skip(1).All(Function(f) Canon(Value(row, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
             ' A source that reads a join writes nothing where the join finds no row (an UPDATE ... FROM).
-            If strSource.Contains("[") AndAlso Value(row, strSource) = "" Then Continue For
+            If strSource.Contains("[") AndAlso Value(row, strSource.TrimStart("-"c, "+"c)) = "" Then Continue For
+            Dim intSign As Integer = If(strSource.StartsWith("-"), -1, If(strSource.StartsWith("+"), 1, 0))
+            If made.Success Then
+                Dim dtNew As DataTable = Store.GetTable(made.Groups(1).Value)
+                Dim given As New Dictionary(Of String, String) From {{"UserKey", Value(row, "UserKey")}}
+                For Each strCol As String In made.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
+                    given(strCol.Split("="c)(0)) = Value(row, strCol.Split("="c).Last())
+                Next
+                Dim rowNew As DataRow = Insert(dtNew, New ProcSpec With {.Verb = "insert", .Filters = {made.Groups(3).Value}.ToList()}, given)
+                Store.Put(rowNew, made.Groups(2).Value, If(intSign = 0, Value(row, strSource), (intSign * ToNumber(Value(row, strSource.Substring(1)))).ToString(CultureInfo.InvariantCulture)))
+                Store.Save(dtNew)
+                Continue For
+            End If
             Dim dtThere As DataTable = Store.GetTable(m.Groups(1).Value)
             Dim flags As String() = m.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
-            Dim intSign As Integer = If(strSource.StartsWith("-"), -1, If(strSource.StartsWith("+"), 1, 0))
             For Each r As DataRow In dtThere.Rows
                 If Canon(Value(r, m.Groups(3).Value)) <> strHere OrElse Not flags.All(Function(f) Canon(Value(r, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
                 Store.Put(r, m.Groups(2).Value, If(intSign = 0, Value(row, strSource),
@@ -390,7 +404,8 @@ Public Module Verbs
         ' key there ends with the value here (a number given in part, such as a phone's last digits).
         ' KeyHere may itself be a join (TABLE.Col[KeyThere=T2.Col2[Key]]: a row reached through another).
         ' Key&Key2There=Key2Here: every pair holds; a KeyHere @Param is the call's parameter (a row of
-        ' a service list joined to the account's own row of it).
+        ' a service list joined to the account's own row of it). Key&ColThere>#value: only the rows
+        ' there whose Col is above the value (a sale's earned points, not those spent).
         Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(.+)\]$")
         If join.Success Then
             For Each strKeys As String In join.Groups(3).Value.Split("/"c)
@@ -402,7 +417,7 @@ Public Module Verbs
                 If {"0", "-1", ""}.Contains(strHere) Then Continue For
                 If blnEnds Then strHere = Value(row, fnHere(pairs(0))).Trim()
                 Dim matches As List(Of DataRow) = Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Where(Function(r) If(blnEnds, Value(r, strThere).Trim().EndsWith(strHere), Canon(Value(r, strThere)) = strHere) AndAlso
-                    pairs.Skip(1).All(Function(p) Canon(Value(r, p.Split("="c)(0))) = Canon(Value(row, fnHere(p))))).ToList()
+                    pairs.Skip(1).All(Function(p) If(p.Contains(">"), ToNumber(Value(r, p.Split(">"c)(0))) > ToNumber(Value(row, p.Split(">"c)(1))), Canon(Value(r, p.Split("="c)(0))) = Canon(Value(row, fnHere(p)))))).ToList()
                 If matches.Count = 0 Then Return ""
                 If ColumnSpec.KindOf(join.Groups(2).Value) <> "n" OrElse join.Groups(2).Value.EndsWith("Key") Then Return Value(matches(0), join.Groups(2).Value)
                 Return matches.Sum(Function(r) ToNumber(Value(r, join.Groups(2).Value))).ToString(CultureInfo.InvariantCulture)

@@ -1047,12 +1047,15 @@ Public Class KioskToolsTests
         Assert.EndsWith(" / 90분", room.txtPeriodTime.Text)
         Assert.NotEqual(intHoursKey, room.intPaymentKey)
 
-        ' Settled: the time is taken off the membership picked (its window shows it and its time).
+        ' Settled: the time is taken off the membership picked (its window shows it and its time,
+        ' and offers the room's minutes, or an hour where none has yet passed).
         Dim strDeduct As String = Nothing
+        Dim intTaken As Integer = 0
         sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
                        {GetType(frmMemberCouponUseAdd), Sub(f)
                                                             Dim use As frmMemberCouponUseAdd = DirectCast(f, frmMemberCouponUseAdd)
                                                             strDeduct = use.txtProductName.Text & "|" & use.txtProductUseInfo.Text
+                                                            intTaken = CInt(use.nudMinusTime.Value)
                                                             sbShot("room-membership-deduct")
                                                             Dialogs.Click(use.btnOk)
                                                         End Sub}},
@@ -1063,8 +1066,8 @@ Public Class KioskToolsTests
         Assert.Equal(strMinutes & "|1시간 30분 남음", strDeduct)
         Assert.Contains(seen, Function(s) s.Contains("쿠폰 차감이 완료되었습니다."))
         Assert.False(room.isStart)
-        ' The settled use in the recent list: the membership, the hour its window takes off by
-        ' default, and what is left of it.
+        ' The settled use in the recent list: the membership, what its window took off, and what is
+        ' left of it (whatever the minute: the room may have turned one while the test ran).
         Dim strUse As String = Nothing
         Dim sw As Stopwatch = Stopwatch.StartNew()
         Do
@@ -1072,7 +1075,7 @@ Public Class KioskToolsTests
             If Not sale.BackgroundWorker1.IsBusy Then strUse = fnRows(sale.lvPaymentInstallSale).FirstOrDefault(Function(r) r.Contains("|" & strRoom & "|"))
         Loop While strUse Is Nothing AndAlso sw.ElapsedMilliseconds < 30000
         sbShot("room-settled")
-        Assert.Contains("|" & strMinutes & "|60분|30분|" & strRoom & "|", strUse)
+        Assert.Contains("|" & strMinutes & "|" & intTaken & "분|" & (90 - intTaken) & "분|" & strRoom & "|", strUse)
         Assert.DoesNotContain(seen, Function(s) s.Contains("frmError"))
         frm.Close()
     End Sub

@@ -144,12 +144,21 @@ Public Class SalesTests
         Assert.Equal("15,000", sale.txtPayPrice.Text)
         Assert.Equal("2,000", sale.txtSalePrice.Text)
 
-        ' Pay in cash (the method window's default) and record the sale.
-        Using dialogs As New Dialogs()
-            Dialogs.Click(sale.btnOk)
-            Dialogs.Pump(500)
-            Assert.Contains(dialogs.Seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
-        End Using
+        ' Pay in cash (the method window's default), 1,500 points earned by hand, and record the sale.
+        WithDialog(Of frmMemberPaymentAddMethod)(seen,
+            Sub(f)
+                f.chkPointDepositTF.Checked = True
+                f.chkAutoPointTF.Checked = False
+                f.txtPointDeposit.Text = "1500"
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(sale.btnOk))
+        Dialogs.Pump(500)
+        Assert.Contains(seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+        Dim fnPoints As Func(Of Integer) = Function() CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO",
+                                                                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                                     New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Rows(0)("MemberPoint"))
+        Assert.Equal(1500, fnPoints())
 
         ' The member's history (the member window, sales tab).
         Dim infoBefore As List(Of frmMemberInfo) = Application.OpenForms.OfType(Of frmMemberInfo)().ToList()
@@ -180,7 +189,8 @@ Public Class SalesTests
         Assert.Contains("할인|1|2,000", status)
         Assert.Contains("현금|2|15,000", status)
 
-        ' The rental comes back (its row's return window) and the other is refunded (the list's refund button).
+        ' The rental comes back (its row's return window) and the other is refunded (the list's refund
+        ' button) with 포인트 적립 취소: the sale's points are taken back and A's count returns to 0.
         Dim itemB As ListViewItem = list.lvPaymentPaymentList.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text.Contains(strB)))
         Dim frmBack As New frmMemberPaymentReturn(intMemberKey, CInt(RcCode.fnCtype(itemB.Tag).fnCode("PaymentKey")))
         Using dialogs As New Dialogs()
@@ -200,6 +210,7 @@ Public Class SalesTests
         WithDialog(Of frmMemberRefundAdd)(seen,
             Sub(f)
                 strRefund = f.txtRefundPrice.Text
+                f.chkPointCancelTF.Checked = True
                 Dialogs.Click(f.btnOk)
             End Sub,
             Sub() Dialogs.Click(list.btnPaymentRefund))
@@ -213,6 +224,8 @@ Public Class SalesTests
         status = Rows(list.lvPaymentPaymentStatus)
         Assert.Contains("매출|3|5,000", status)
         Assert.Contains("현금|3|5,000", status)
+        Assert.Contains(strA & "|0|0", status)
+        Assert.Equal(0, fnPoints())
         host.Dispose()
     End Sub
 
@@ -357,6 +370,13 @@ Public Class SalesTests
             AddProduct(strD, 6000)
             AddProduct(strE, 8000)
             intMemberKey = AddMember("방법회원-" & strTag)
+            ' The non-members' display name, as 비회원 표시명 변경 sets it.
+            Dim rename As New frmNonMemberModify()
+            rename.Show()
+            Dialogs.Pump(300)
+            rename.txtNewName.Text = strTag & " 손님"
+            Dialogs.Click(rename.btnOk)
+            rename.Dispose()
         End Using
         ' The member buys C in cash and D by bank transfer; a non-member (key -1, as the main menu opens the sale) buys E in cash.
         Dim seen As New List(Of String)
@@ -382,6 +402,24 @@ Public Class SalesTests
         Dim lines As List(Of String) = Rows(list.lvPaymentPaymentList)
         Assert.Equal(1, lines.Count)
         Assert.Contains("|" & strD & "|", lines(0))
+
+        ' Every method: the non-member's sale stands under the display name; its receipt reprinted
+        ' (영수증 출력) reads E as taxable, as the product is, so the receipt takes its VAT.
+        list.cboPayMethod.SelectedIndex = 0
+        Reload(list)
+        Dim itemE As ListViewItem = list.lvPaymentPaymentList.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(c) c.Text = strE))
+        Assert.Equal(strTag & " 손님", itemE.SubItems(1).Text)
+        itemE.Selected = True
+        Dialogs.Pump(100)
+        Using dialogs As New Dialogs()
+            Dialogs.Click(list.btnPrintPaymentReceipt)
+            Dialogs.Pump(300)
+            Assert.Empty(dialogs.Seen)
+        End Using
+        Dim dtLines As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_TRANSACTION_SELECT",
+                                                              New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                              New SqlClient.SqlParameter("@TransactionKey", CInt(RcCode.fnCtype(itemE.Tag).fnCode("TransactionKey"))))
+        Assert.True(CBool(dtLines.Rows.Cast(Of DataRow)().Single()("TaxFreeTF")), "reprinted as tax-free")
         list.ParentForm.Dispose()
 
         ' 비회원 판매 현황 lists the non-member's sale, not the member's.
