@@ -1047,11 +1047,44 @@ Public Class KioskToolsTests
         Assert.EndsWith(" / 90분", room.txtPeriodTime.Text)
         Assert.NotEqual(intHoursKey, room.intPaymentKey)
 
+        ' Two products for the room (상품 추가: the sale window, products picked and registered).
+        Dim strShampoo As String = "샴푸 " & strTag
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)),
+                   Sub()
+                       For Each p As Object() In {New Object() {strShampoo, 10000}, New Object() {"린스 " & strTag, 5000}}
+                           Dim prod As New frmProductAdd(0)
+                           prod.Show()
+                           Dialogs.Pump(200)
+                           prod.txtProductName.Text = CStr(p(0))
+                           prod.txtProductPrice.SetMoneyValue = CInt(p(1))
+                           Dialogs.Click(prod.btnOk)
+                           Dialogs.Pump(200)
+                           prod.Dispose()
+                       Next
+                   End Sub)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+                       {GetType(frmMemberPaymentAddNew), Sub(f)
+                                                             Dim pick As frmMemberPaymentAddNew = DirectCast(f, frmMemberPaymentAddNew)
+                                                             pick.txtSearchKeyword.Text = strTag
+                                                             Dialogs.Click(pick.pnlCategory.Controls.OfType(Of RiverControl.RiverButton)().Single(Function(b) CInt(b.Tag) = -1))
+                                                             Dialogs.Pump(200)
+                                                             For Each strName As String In {strShampoo, "린스 " & strTag}
+                                                                 Dialogs.Click(pick.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(i) i.txtProductTitle.Text = strName).txtProductTitle)
+                                                             Next
+                                                             Dialogs.Click(pick.btnOk)
+                                                         End Sub}},
+                   Sub()
+                       Dialogs.Click(sale.btnProductAdd)
+                       Dialogs.Pump(500)
+                   End Sub)
+        Assert.True(room.fnGetProduct().Count = 2, String.Join(vbLf, seen))
+
         ' Settled: the time is taken off the membership picked (its window shows it and its time,
-        ' and offers the room's minutes, or an hour where none has yet passed).
+        ' and offers the room's minutes, or an hour where none has yet passed), and the two are sold.
         Dim strDeduct As String = Nothing
         Dim intTaken As Integer = 0
         sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+                       {GetType(frmMemberPaymentAddNew), Sub(f) Dialogs.Click(DirectCast(f, frmMemberPaymentAddNew).btnOk)},
                        {GetType(frmMemberCouponUseAdd), Sub(f)
                                                             Dim use As frmMemberCouponUseAdd = DirectCast(f, frmMemberCouponUseAdd)
                                                             strDeduct = use.txtProductName.Text & "|" & use.txtProductUseInfo.Text
@@ -1066,8 +1099,8 @@ Public Class KioskToolsTests
         Assert.Equal(strMinutes & "|1시간 30분 남음", strDeduct)
         Assert.Contains(seen, Function(s) s.Contains("쿠폰 차감이 완료되었습니다."))
         Assert.False(room.isStart)
-        ' The settled use in the recent list: the membership, what its window took off, and what is
-        ' left of it (whatever the minute: the room may have turned one while the test ran).
+        ' The settled use in the recent list: the sale under its title and sum, the membership, what
+        ' its window took off, and what is left of it (whatever the minute: one may turn meanwhile).
         Dim strUse As String = Nothing
         Dim sw As Stopwatch = Stopwatch.StartNew()
         Do
@@ -1075,7 +1108,7 @@ Public Class KioskToolsTests
             If Not sale.BackgroundWorker1.IsBusy Then strUse = fnRows(sale.lvPaymentInstallSale).FirstOrDefault(Function(r) r.Contains("|" & strRoom & "|"))
         Loop While strUse Is Nothing AndAlso sw.ElapsedMilliseconds < 30000
         sbShot("room-settled")
-        Assert.Contains("|" & strMinutes & "|" & intTaken & "분|" & (90 - intTaken) & "분|" & strRoom & "|", strUse)
+        Assert.Contains("|" & strShampoo & " 외 1건|15,000|" & strMinutes & "|" & intTaken & "분|" & (90 - intTaken) & "분|" & strRoom & "|", strUse)
         Assert.DoesNotContain(seen, Function(s) s.Contains("frmError"))
         frm.Close()
     End Sub
