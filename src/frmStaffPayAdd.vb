@@ -56,6 +56,7 @@ Public Class frmStaffPayAdd
     ''' CellValueChanged fires during that setup.
     ''' </summary>
     Private FORM_LOAD_COMPLETE_TF As Boolean = False
+    Private blnSumming As Boolean = False
 
     Private Sub frmStaffPayAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' These texts become the remark on each queued bank transfer. The combo is only enabled
@@ -746,7 +747,10 @@ Public Class frmStaffPayAdd
     ''' are skipped by btnOk_Click.
     ''' </summary>
     Private Sub sbUpdatePriceSum()
-        If FORM_LOAD_COMPLETE_TF Then
+        ' Under Mono each total written below raises CellValueChanged again, even where the value
+        ' is the same: those writes don't start another recompute.
+        If FORM_LOAD_COMPLETE_TF And Not blnSumming Then
+            blnSumming = True
             Try
                 Dim lngSalaryBase As Long = 0
                 Dim lngSalaryAllowance As Long = 0
@@ -781,6 +785,8 @@ Public Class frmStaffPayAdd
                 Next
             Catch ex As Exception
                 fnErrorReport(Me.Text, ex)
+            Finally
+                blnSumming = False
             End Try
         End If
     End Sub
