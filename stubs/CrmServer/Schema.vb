@@ -33,7 +33,7 @@ Public Class ColumnSpec
         For Each strEnd As String In {"Date", "Time", "DateTime", "Dt"}
             If strName.EndsWith(strEnd) Then Return "d"
         Next
-        For Each strEnd As String In {"Key", "Cnt", "Count", "Price", "Point", "Amount", "Amt", "Qty", "Sum", "Total", "Money", "Rate", "Idx", "Seq", "Color"}
+        For Each strEnd As String In {"Key", "Cnt", "Count", "Price", "Point", "Amount", "Amt", "Qty", "Sum", "Total", "Money", "Rate", "Idx", "Seq", "Color", "Days"}
             If strName.EndsWith(strEnd) Then Return "n"
         Next
         Return "s"
