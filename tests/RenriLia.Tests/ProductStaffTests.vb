@@ -1,7 +1,8 @@
 ' Products, stock and staff (issue 18): two products added from the product list (one refused
-' without a name); stock received from a supplier raises the count and a member sale lowers it;
-' two staff members added, an attendance recorded, a holiday entered and accepted, one removed;
-' a staff member signs in with their own permissions.
+' without a name, one with a name taken); stock received from a supplier raises the count and a
+' member sale lowers it; two staff members added, an attendance recorded, a holiday entered and
+' accepted (and counted as used), their pay window's totals, one removed; a staff member signs in
+' with their own permissions.
 Imports RiverControl
 
 <Collection("Program")>
@@ -106,6 +107,12 @@ Public Class ProductStaffTests
             Dialogs.Click(frmEmpty.btnOk)
             Dialogs.Pump(200)
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("상품명을 입력하여 주세요"))
+            ' The first product's name again: refused as taken (issue 45).
+            frmEmpty.txtProductName.Text = strA
+            frmEmpty.txtProductPrice.SetMoneyValue = 1000
+            Dialogs.Click(frmEmpty.btnOk)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("이미 등록된 상품명입니다"))
         End Using
         Assert.NotEqual(DialogResult.OK, frmEmpty.DialogResult)
         frmEmpty.Dispose()
@@ -237,15 +244,20 @@ Public Class ProductStaffTests
         WithDialog(Of frmAgentAdd)(seen,
             Sub(f)
                 f.txtAgentTitle.Text = strAgent
+                f.rdoAgentType0.Checked = True
                 Dialogs.Click(f.btnOk)
             End Sub,
             Sub() Dialogs.Click(list.btnAgentAdd))
-        ' The supplier list's keyword: one nothing holds leaves the supplier out.
+        ' The supplier list's keyword: one nothing holds leaves the supplier out. Its type (issue
+        ' 45): 매출처 leaves this purchase-only supplier out, 매입처 lists it.
         Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
-        list.txtAgentKeyword.Text = "zzz"
-        Dialogs.Click(list.btnAgentKeyword)
-        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
-        Assert.DoesNotContain(Rows(list.lvAgent), Function(r) r.Contains(strAgent))
+        For Each pick In {("zzz", 0, False), ("", 1, False), ("", 2, True)}
+            list.txtAgentKeyword.Text = pick.Item1
+            list.cboAgentType.SelectedIndex = pick.Item2
+            Dialogs.Click(list.btnAgentKeyword)
+            Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+            Assert.Equal(pick.Item3, Rows(list.lvAgent).Any(Function(r) r.Contains(strAgent)))
+        Next
 
         StockFromList(list, seen, strA, True, 20, strAgent)
         StockFromList(list, seen, strA, False, 5)
@@ -618,6 +630,28 @@ Public Class ProductStaffTests
             Dialogs.Pump(300)
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("신청 상태에서만 승인을 할 수 있습니다"))
         End Using
+
+        ' Issue 45: the holiday window counts the accepted day as used; the pay window (급여 지급)
+        ' opens with both, and a base pay typed into a row gives its totals.
+        Row(list.lvStaff, strA).Selected = True
+        Dialogs.Pump(300)
+        Dim strUsed As String = Nothing, strPay As String = Nothing
+        WithDialog(Of frmStaffHolidayAdd)(seen,
+            Sub(f)
+                strUsed = f.txtHolidayInfo.Text
+                f.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub() Dialogs.Click(list.btnStaffHoliday))
+        Assert.StartsWith("1 / ", strUsed)
+        WithDialog(Of frmStaffPayAdd)(seen,
+            Sub(f)
+                Dim pay As DataGridViewRow = f.DataGrid1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("LoginName").Value.ToString() = strA)
+                pay.Cells("SalaryBase").Value = 2000000
+                strPay = f.DataGrid1.Rows.Count & "|" & pay.Cells("SalaryAllowance").FormattedValue & "|" & pay.Cells("SalaryRealPay").FormattedValue
+                f.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub() Dialogs.Click(list.btnStaffPayAdd))
+        Assert.Equal("2|2,000,000|2,000,000", strPay)
 
         ' The second retired: the list (재직 by default) leaves them out, 퇴사 lists them alone.
         Dim intB As Integer = CInt(RcCode.fnCtype(Row(list.lvStaff, strB).Tag).fnCode("LoginKey"))
