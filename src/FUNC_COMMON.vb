@@ -16,6 +16,38 @@ Module FUNC_COMMON
         End If
     End Sub
     ''' <summary>
+    ''' Lays a print page out in millimetres and answers the rate that a font's point size takes on
+    ''' it (1 on Windows). Under Mono text follows neither PageUnit nor PageScale, only the
+    ''' transform, which scales fonts too: there the page keeps the device's unit (a printer page's
+    ''' points, its clip bounds empty, or an image's pixels) and a transform makes it millimetres.
+    ''' </summary>
+    Function fnPageMillimeter(g As Graphics) As Single
+        If Type.GetType("Mono.Runtime") Is Nothing Then
+            g.PageUnit = GraphicsUnit.Millimeter
+            Return 1
+        End If
+        Dim blnPrinter As Boolean = g.VisibleClipBounds.IsEmpty
+        Dim sngScale As Single = If(blnPrinter, 72, g.DpiX) / 25.4F
+        g.PageUnit = If(blnPrinter, GraphicsUnit.Point, GraphicsUnit.Pixel)
+        g.Transform = New Drawing2D.Matrix(sngScale, 0, 0, sngScale, 0, 0)
+        Return 1 / sngScale
+    End Function
+    ''' <summary>
+    ''' Mono's print preview answers its print button (the first of its tool bar) with a console
+    ''' line only: there it prints the document to its printer, as Windows' preview does.
+    ''' </summary>
+    Sub sbPreviewPrintButton(ppv As PrintPreviewDialog)
+        For Each bar As ToolBar In ppv.Controls.OfType(Of ToolBar)()
+            AddHandler bar.ButtonClick, Sub(sender, e)
+                                            If bar.Buttons.IndexOf(e.Button) <> 0 Then Exit Sub
+                                            Dim pc As Printing.PrintController = ppv.Document.PrintController
+                                            ppv.Document.PrintController = New Printing.StandardPrintController
+                                            ppv.Document.Print()
+                                            ppv.Document.PrintController = pc
+                                        End Sub
+        Next
+    End Sub
+    ''' <summary>
     ''' Asks for consent to marketing messages, but only when the stored flag is off and
     ''' SmsEventDate is more than one month old. OK on the dialog records agreement; any other
     ''' result records refusal.

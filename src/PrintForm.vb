@@ -133,6 +133,7 @@ Public Class PrintForm
             ppv.Document = pd
             ppv.UseAntiAlias = True
             ppv.WindowState = FormWindowState.Maximized
+            sbPreviewPrintButton(ppv)
             ppv.ShowDialog()
 
         Catch ex As Exception
@@ -181,7 +182,7 @@ Public Class PrintForm
         Try
             ' Stored box coordinates are millimetres. Pen widths below are millimetres too, so the
             ' default pen width of 1 means 1 mm.
-            g.PageUnit = GraphicsUnit.Millimeter
+            Dim sngFontRate As Single = fnPageMillimeter(g)
             g.Clear(Color.White)
             ' Rectangle holds integers, so positions and sizes are rounded to whole millimetres
             ' after scaling.
@@ -253,7 +254,7 @@ Public Class PrintForm
 
                         ' Font size is in points, so text size does not depend on the millimetre
                         ' page unit.
-                        ft = New Font(drf("FontName").ToString, CInt(drf("FontSize")), CType(drf("FontStyle"), FontStyle))
+                        ft = New Font(drf("FontName").ToString, CInt(drf("FontSize")) * sngFontRate, CType(drf("FontStyle"), FontStyle))
 
                         Select Case CInt(drf("TextAlign"))
                             Case 1

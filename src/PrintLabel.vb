@@ -124,6 +124,7 @@ Public Class PrintLabel
             PPV.Document = pd
             PPV.UseAntiAlias = True
             PPV.WindowState = FormWindowState.Maximized
+            FUNC_COMMON.sbPreviewPrintButton(PPV)
 
             PPV.ShowDialog()
 
@@ -136,7 +137,7 @@ Public Class PrintLabel
         Try
             ' Label sizes were converted to millimetres in SetLabel, so the page unit must match
             ' or every position is off by the scale factor.
-            ev.Graphics.PageUnit = GraphicsUnit.Millimeter
+            Dim sngFontRate As Single = FUNC_COMMON.fnPageMillimeter(ev.Graphics)
             Dim recArea As RectangleF
             Dim recZip As Rectangle
 
@@ -201,9 +202,9 @@ Public Class PrintLabel
 
                                     Dim itemFont As Font
                                     If CBool(dr("FontBold")) Then
-                                        itemFont = New Font(dr("FontName").ToString(), CInt(dr("FontSize")), FontStyle.Bold)
+                                        itemFont = New Font(dr("FontName").ToString(), CInt(dr("FontSize")) * sngFontRate, FontStyle.Bold)
                                     Else
-                                        itemFont = New Font(dr("FontName").ToString(), CInt(dr("FontSize")), FontStyle.Regular)
+                                        itemFont = New Font(dr("FontName").ToString(), CInt(dr("FontSize")) * sngFontRate, FontStyle.Regular)
                                     End If
 
                                     ' Other ItemAlign values keep the alignment used for the

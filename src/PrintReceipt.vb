@@ -192,19 +192,19 @@ Public Class PrintReceipt
         Call sbUpdateInfo_Member()
     End Sub
 
-    Private Sub initPrint()
+    Private Sub initPrint(Optional sngFontRate As Single = 1)
         Try
             ' If creating the first font family throws, the second is tried. If both fail, the
             ' fonts stay Nothing and the print handler ends in its catch.
             Try
-                fnt_Title = New Font("돋움", 18, FontStyle.Bold, GraphicsUnit.Point)
-                fnt_Header = New Font("돋움", 11, FontStyle.Bold, GraphicsUnit.Point)
-                fnt_Contents = New Font("돋움", 9, FontStyle.Bold, GraphicsUnit.Point)
+                fnt_Title = New Font("돋움", 18 * sngFontRate, FontStyle.Bold, GraphicsUnit.Point)
+                fnt_Header = New Font("돋움", 11 * sngFontRate, FontStyle.Bold, GraphicsUnit.Point)
+                fnt_Contents = New Font("돋움", 9 * sngFontRate, FontStyle.Bold, GraphicsUnit.Point)
             Catch ex As Exception
                 Try
-                    fnt_Title = New Font("돋움체", 18, FontStyle.Bold, GraphicsUnit.Point)
-                    fnt_Header = New Font("돋움체", 11, FontStyle.Bold, GraphicsUnit.Point)
-                    fnt_Contents = New Font("돋움체", 9, FontStyle.Bold, GraphicsUnit.Point)
+                    fnt_Title = New Font("돋움체", 18 * sngFontRate, FontStyle.Bold, GraphicsUnit.Point)
+                    fnt_Header = New Font("돋움체", 11 * sngFontRate, FontStyle.Bold, GraphicsUnit.Point)
+                    fnt_Contents = New Font("돋움체", 9 * sngFontRate, FontStyle.Bold, GraphicsUnit.Point)
                 Catch ex2 As Exception
                     Call FUNC_COMMON.fnErrorReport("PrintReceipt:sbUpdateInfo_Company", ex)
                 End Try
@@ -404,8 +404,8 @@ Public Class PrintReceipt
         Try
 
             ' All coordinates below are millimetres. The receipt is 72 mm wide and each text line
-            ' advances 4 mm.
-            ev.Graphics.PageUnit = GraphicsUnit.Millimeter
+            ' advances 4 mm. The fonts are made again at the page's font rate.
+            Call initPrint(FUNC_COMMON.fnPageMillimeter(ev.Graphics))
 
             Dim intWidth As Integer = 72
             Dim intLeft As Integer = 0

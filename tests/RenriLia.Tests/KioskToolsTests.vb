@@ -1,11 +1,11 @@
-' Kiosk and tools menu (issues 22, 29): a pass sold through 회원권(W) and the check-in kiosk by phone
+' Kiosk and tools menu (issues 22, 29, 41): a pass sold through 회원권(W) (its receipt printed) and the check-in kiosk by phone
 ' number taking a visit off it (entry, exit, a third refused; a member without a pass and a number
 ' that matches no member refused) and its membership choice, the member panel's sales count and
 ' sum, the kiosk booking's member found by mobile, a products' bulk edit of one field, the kiosk
 ' payment screen with a declined card, the deferred
 ' sale started and settled (and a room's time membership taken alone, or picked of two, and its time
 ' taken off at settlement; the choice's refusals), a coupon made, given, used and refused once used, a label and a member
-' form printed to a preview or a file, a product label's barcode, and products and sales imported
+' form printed to a preview (and from its print button) or a file, a product label's barcode, and products and sales imported
 ' from Excel.
 Imports System.Data.SqlClient
 
@@ -76,8 +76,9 @@ Public Class KioskToolsTests
         While strNoPass.Substring(4) = strDigits.Substring(4) : strNoPass = fnDigits() : End While
         fnAddMember("키오스크 이바다", "010" & strNoPass)
 
-        ' 회원권(W) on the member's window sells the pass with its visits.
+        ' 회원권(W) on the member's window sells the pass with its visits, in cash, its receipt ticked.
         Dim seen As New List(Of String)
+        Dim dtmPrint As Date = Now
         FUNC_MEMBER.fnMemberPopup(Nothing, intMemberKey)
         Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Last()
         Dialogs.Pump(500)
@@ -90,7 +91,12 @@ Public Class KioskToolsTests
                                           Dialogs.Pump(200)
                                           Dialogs.Click(frm.btnOk)
                                       End Sub
-        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmMemberPaymentAddServiceNew), sell}},
+        Dim pay As Action(Of Form) = Sub(f)
+                                         Dim frm As frmMemberPaymentAddMethod = DirectCast(f, frmMemberPaymentAddMethod)
+                                         Dialogs.Click(frm.chkPrintTF)
+                                         Dialogs.Click(frm.btnOk)
+                                     End Sub
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {{GetType(frmMemberPaymentAddServiceNew), sell}, {GetType(frmMemberPaymentAddMethod), pay}},
                    Sub()
                        Dialogs.Click(info.btnPaymentAddService)
                        Dialogs.Pump(300)
@@ -100,6 +106,13 @@ Public Class KioskToolsTests
         Assert.Equal(strPass, pass("ProductName").ToString())
         Assert.Equal(10, CInt(pass("RemainCount")))
         info.Close()
+        ' The receipt on the printer: the member's name and mobile lines stand 4 mm (11.3 pt) apart,
+        ' and the name ends at the receipt's right edge (72 mm, 204 pt).
+        Dim words As List(Of KeyValuePair(Of String, Double())) = fnPrintedWords(dtmPrint, strTag)
+        Dim name As Double() = words.Single(Function(w) w.Key = "이름:").Value
+        Assert.InRange(words.Single(Function(w) w.Key = "휴대폰:").Value(1) - name(1), 10.3, 12.3)
+        Assert.InRange(words.Single(Function(w) w.Key = "김하늘").Value(2), 200, 206)
+        Assert.InRange(words.Single(Function(w) w.Key = "김하늘").Value(1) - name(1), -2, 2)
 
         Using dialogs As New Dialogs()
             ' As the tools menu opens it (mnuKioskAttend: frmKiosk.Show()).
@@ -341,6 +354,29 @@ Public Class KioskToolsTests
         End Using
         frm.Close()
     End Sub
+    ''' <summary>
+    ''' The words on the first page of the PDF that the printer stand-in (CUPS's PDF printer, in the
+    ''' folder that the machine's cups-pdf setting names) made of a job printed since dtmFrom that
+    ''' holds strText, read with pdftotext -bbox: each word and its box (x0, y0, x1, y1) in points.
+    ''' </summary>
+    Private Shared Function fnPrintedWords(dtmFrom As Date, strText As String) As List(Of KeyValuePair(Of String, Double()))
+        Dim strOut As String = ""
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            strOut = IO.File.ReadAllLines("/etc/cups/cups-pdf-RenriLia.conf").First(Function(l) l.StartsWith("Out ")).Substring(4).Trim()
+            For Each strPdf As String In IO.Directory.GetFiles(strOut, "*.pdf").Where(Function(f) IO.File.GetLastWriteTime(f) >= dtmFrom.AddSeconds(-1))
+                Dim p As Process = Process.Start(New ProcessStartInfo("pdftotext", "-bbox -l 1 """ & strPdf & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+                Dim strXml As String = p.StandardOutput.ReadToEnd()
+                p.WaitForExit()
+                If strXml.Contains(strText) Then
+                    Return Text.RegularExpressions.Regex.Matches(strXml, "<word xMin=""([\d.]+)"" yMin=""([\d.]+)"" xMax=""([\d.]+)"" yMax=""([\d.]+)"">([^<]*)</word>").Cast(Of Text.RegularExpressions.Match)() _
+                        .Select(Function(m) New KeyValuePair(Of String, Double())(m.Groups(5).Value, Enumerable.Range(1, 4).Select(Function(i) Double.Parse(m.Groups(i).Value, Globalization.CultureInfo.InvariantCulture)).ToArray())).ToList()
+                End If
+            Next
+            Threading.Thread.Sleep(500)
+        Loop While sw.ElapsedMilliseconds < 60000
+        Throw New Xunit.Sdk.XunitException("no printed PDF holds " & strText & " in " & strOut)
+    End Function
     ''' <summary>Saves a screenshot of the screen to /tmp/kiosk-NAME.png when KIOSK_SHOTS is set (a try by hand).</summary>
     Private Shared Sub sbShot(strName As String)
         If String.IsNullOrEmpty(Environment.GetEnvironmentVariable("KIOSK_SHOTS")) Then Return
@@ -586,8 +622,10 @@ Public Class KioskToolsTests
         Assert.DoesNotContain(seen, Function(s) s.Contains("Exception"))
 
         ' Printed: the label picked, to the preview; the member's label is drawn in the first
-        ' place (top left), the rest of the page stays blank.
+        ' place (top left), the rest of the page stays blank. The preview's print button (the first
+        ' of its tool bar) prints it.
         Dim pages As List(Of Drawing.Bitmap) = Nothing
+        Dim dtmPrint As Date = Now
         sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
             {GetType(frmLabelPrint), Sub(f)
                                          Dim p As frmLabelPrint = DirectCast(f, frmLabelPrint)
@@ -595,12 +633,22 @@ Public Class KioskToolsTests
                                          sbShot("label-print")
                                          Dialogs.Click(p.btnOk)
                                      End Sub},
-            {GetType(PrintPreviewDialog), Sub(f) pages = fnPreviewPages(DirectCast(f, PrintPreviewDialog), "label")}},
+            {GetType(PrintPreviewDialog), Sub(f)
+                                              Dim bar As ToolBar = f.Controls.OfType(Of ToolBar)().Single()
+                                              GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
+                                              pages = fnPreviewPages(DirectCast(f, PrintPreviewDialog), "label")
+                                          End Sub}},
                    Sub() Dialogs.Click(list.btnAddrLabelPrint))
         Assert.True(pages IsNot Nothing, String.Join(vbLf, seen))
         Assert.Equal(1, pages.Count)
-        Assert.True(fnInk(pages(0), 0.05, 0.03, 0.45, 0.2) > 100)
+        Assert.True(fnInk(pages(0), 0.05, 0.05, 0.45, 0.16) > 100)
         Assert.Equal(0, fnInk(pages(0), 0.5, 0.03, 0.95, 0.95))
+        ' On the printed page the name stands in the first label (10 to 100 mm across, 10 to 60 mm
+        ' down: 28 to 283 pt, 28 to 170 pt).
+        Dim name As Double() = fnPrintedWords(dtmPrint, strTag).Single(Function(w) w.Key.StartsWith(strTag)).Value
+        Assert.InRange(name(0), 28, 283)
+        Assert.InRange(name(2), 28, 283)
+        Assert.InRange(name(1), 28, 170)
         host.Dispose()
     End Sub
     ''' <summary>An .xlsx sheet (MiniExcel, as the program reads one): the headings, then the rows.</summary>
@@ -854,9 +902,10 @@ Public Class KioskToolsTests
                 If Not String.IsNullOrEmpty(Environment.GetEnvironmentVariable("KIOSK_SHOTS")) Then page.Save("/tmp/kiosk-member-form-page.png", Drawing.Imaging.ImageFormat.Png)
                 Assert.True(fnInk(page, 0.09, 0.06, 0.48, 0.12) > 100)
                 Assert.Equal(0, fnInk(page, 0.55, 0.2, 0.95, 0.95))
+                ' Inside the box's borders: its text.
+                Assert.True(fnInk(page, 0.1, 0.072, 0.47, 0.113) > 100)
             End Using
-            ' (Mono's drawing leaves out text laid out in millimetres, so the name is read as the page
-            ' reads it: the box's member column, looked up in the member's data.)
+            ' That text is the box's member column, looked up in the member's data.
             Dim item As DataRow = DBCONN.fnGetExecProcSelect(0, "CS_FORM_ITEM_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@FormKey", intFormKey)).Rows(0)
             Assert.Equal(strMember, (New PrintForm(intFormKey, intMemberKey)).fnGetMemberInfo(item("MemberColumn").ToString()))
         Finally
