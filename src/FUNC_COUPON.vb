@@ -126,8 +126,8 @@ Module FUNC_COUPON
     End Function
 
     ''' <summary>
-    ''' Issues one coupon number for one member and texts it. Returns the result of the last
-    ''' fnSmsSend call, or 0 when the number row is not created or no send runs.
+    ''' Issues one coupon number for one member and texts it. Returns the count of the sends that
+    ''' went through, or 0 when the number row is not created or no send runs.
     ''' </summary>
     Private Function sbCouponSmsSend(intCouponKey As Integer, intNumberLength As Integer, intMemberKey As Integer, strMemberName As String, strMobile1 As String, strMobile2 As String, intReceiver As Integer, strSender As String, strSmsMessage As String) As Integer
         Dim intResult As Integer = 0
@@ -177,7 +177,7 @@ Module FUNC_COUPON
             FUNC_COMMON.fnErrorReport("FUNC_COUPON:sbCouponSmsSend", ex)
         End Try
 
-        Return intResult
+        Return intCount
     End Function
 
 

@@ -102,10 +102,10 @@ Module FUNC_SMS
         Dim result As Integer = 0
         Dim strSendDiv As String = "S"
 
-        ' Byte count uses the system default code page, not character count. For example, 80
-        ' single-byte characters stay "S" and 81 become "M"; where a character takes two bytes, 41
+        ' Byte count in the Korean code page (949), not character count. For example, 80
+        ' single-byte characters stay "S" and 81 become "M"; a Hangul syllable takes two bytes, so 41
         ' of them already give 82 bytes.
-        If CInt(System.Text.Encoding.Default.GetByteCount(Message).ToString) > 80 Then
+        If CInt(System.Text.Encoding.GetEncoding(949).GetByteCount(Message).ToString) > 80 Then
             strSendDiv = "M"
         End If
         ' Any attachment forces "M" whatever the text length. MmsFile must not be Nothing.

@@ -570,10 +570,9 @@ Public Class frmConfigAutoSmsEdit
 
         Try
 
-            ' Encoding.Default is the system ANSI code page, so the count is in bytes, not
-            ' characters. On a double-byte code page each Hangul character counts 2, so 40 Hangul
-            ' characters reach the 80 shown for short messages.
-            intSmsByteCount = Encoding.Default.GetByteCount(txtSmsMessage.Text)
+            ' Counted in bytes of the Korean code page 949, not characters: each Hangul character
+            ' counts 2, so 40 Hangul characters reach the 80 shown for short messages.
+            intSmsByteCount = Encoding.GetEncoding(949).GetByteCount(txtSmsMessage.Text)
             If txtMmsImage.Text.Length > 0 Then
                 ' Multimedia and long messages are shown against 2,000 bytes, short ones against
                 ' 80.

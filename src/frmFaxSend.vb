@@ -239,11 +239,11 @@ Public Class frmFaxSend
 
                 ftpClient.Connect()
                 Dim FileExt As String = System.IO.Path.GetExtension(strFileName)
-                ' Remote path is the month folder plus vcrm_{user key}_{fax index Mod
-                ' 10}{extension}; a fax index of 1237 with a .jpg file gives vcrm_{key}_7.jpg. It
+                ' Remote path is the work folder, the month folder plus vcrm_{user key}_{fax index
+                ' Mod 10}{extension}; a fax index of 1237 with a .jpg file gives vcrm_{key}_7.jpg. It
                 ' must stay in step with @FileName in sbUpdateFax, which builds the same name
-                ' without the work folder.
-                Dim ftpStatus = ftpClient.UploadFile(strFileName, String.Format("{0}/{1}/vcrm_{2}_{3}{4}", VARS_FTP.FtpWorkDirFax, Now.ToString("yyyyMM"), VARS.VARS_LOGIN_USER_KEY, intFaxIdx Mod 10, FileExt), FluentFTP.FtpRemoteExists.Overwrite, True, FluentFTP.FtpVerify.None, progress)
+                ' without the work folder (the list's viewer reads the work folder and that name).
+                Dim ftpStatus = ftpClient.UploadFile(strFileName, String.Format("{0}{1}/vcrm_{2}_{3}{4}", VARS_FTP.FtpWorkDirFax, Now.ToString("yyyyMM"), VARS.VARS_LOGIN_USER_KEY, intFaxIdx Mod 10, FileExt), FluentFTP.FtpRemoteExists.Overwrite, True, FluentFTP.FtpVerify.None, progress)
                 ' Only Success goes on to record the send. A Failed status shows a message, and
                 ' any other status ends without one.
                 If ftpStatus = FluentFTP.FtpStatus.Success Then

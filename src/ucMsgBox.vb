@@ -502,10 +502,9 @@ Public Class ucMsgBox
     End Sub
     Private Sub sbContentsLengthCal()
         Try
-            ' Encoding.Default is the machine's ANSI code page, so the count depends on the PC's
-            ' locale. Under code page 949 a Hangul syllable counts 2 bytes and an ASCII letter 1,
-            ' so "안녕abc" is 7 bytes.
-            intSmsByteCount = System.Text.Encoding.Default.GetByteCount(txtContents.Text)
+            ' Counted in the Korean code page 949: a Hangul syllable counts 2 bytes and an ASCII
+            ' letter 1, so "안녕abc" is 7 bytes.
+            intSmsByteCount = System.Text.Encoding.GetEncoding(949).GetByteCount(txtContents.Text)
             If blnAdverTF = True Then
                 lblAdverHeader.Visible = True
                 lblAdverFooter.Visible = True

@@ -80,11 +80,12 @@ Public Module Verbs
                     Next
                 Else
                     ' A later filter unique(Col+Col2): where a row already holds the call's values in
-                    ' those columns (a name taken), nothing is stored and the answer is -1.
+                    ' those columns (a name taken), nothing is stored and the answer is -1
+                    ' (unique(Col+Col2)#value: that value).
                     For Each strUnique As String In spec.Filters.Skip(1).Where(Function(f) f.StartsWith("unique("))
-                        If Matching(dt, strUnique.Substring(7).TrimEnd(")"c).Split("+"c).ToList(), params, True).Count > 0 Then
+                        If Matching(dt, strUnique.Substring(7, strUnique.IndexOf(")"c) - 7).Split("+"c).ToList(), params, True).Count > 0 Then
                             Dim dtTaken As DataTable = Answer(KeyColumns(spec), New List(Of DataRow) From {dt.NewRow()}, Nothing)
-                            dtTaken.Rows(0)(0) = -1
+                            dtTaken.Rows(0)(0) = If(strUnique.Contains(")#"), ToNumber(strUnique.Substring(strUnique.IndexOf(")#") + 2)), -1D)
                             Return dtTaken
                         End If
                     Next
@@ -104,9 +105,11 @@ Public Module Verbs
                         Store.Put(row, col.Name, Value(rowGiven, col.Source))
                     Next
                     ' A later column Name=#value is written as that value, Name=-Param as the
-                    ' parameter negated (a procedure that stores a reversal).
+                    ' parameter negated (a procedure that stores a reversal), Name=Col with {macro}=Src
+                    ' as that text filled in (a message's name macro).
                     For Each col As ColumnSpec In spec.Columns.Skip(1)
                         If col.Source.StartsWith("#") Then Store.Put(row, col.Name, col.Source.Substring(1))
+                        If col.Source.Contains(" with {") Then Store.Put(row, col.Name, Value(row, col.Source))
                         If col.Source.StartsWith("-") AndAlso params.ContainsKey(col.Source.Substring(1)) Then
                             Store.Put(row, col.Name, (-ToNumber(params(col.Source.Substring(1)))).ToString(CultureInfo.InvariantCulture))
                         End If
@@ -368,6 +371,10 @@ Public Module Verbs
         If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
         If strCol.StartsWith("#") Then Return strCol.Substring(1)
         If strCol.StartsWith("@") Then Return If(CallParams.ContainsKey(strCol.Substring(1)), CallParams(strCol.Substring(1)), "")
+        ' Col with {macro}=Src: Col's text with each {macro} in it replaced by Src's value (the
+        ' service filling a message's {이름} with its recipient's name).
+        Dim fill As Match = Regex.Match(strCol, "^(\w+) with (\{[^}]+\})=(.+)$")
+        If fill.Success Then Return Value(row, fill.Groups(1).Value).Replace(fill.Groups(2).Value, Value(row, fill.Groups(3).Value))
         ' 'text {Col} text {Col:format}': a text made of the row's values (a date in the format given).
         If strCol.StartsWith("'") Then
             Return Regex.Replace(strCol.Trim("'"c), "\{(\w+)(?::([^}]+))?\}", Function(m) If(m.Groups(2).Success, ToDate(Value(row, m.Groups(1).Value), row).ToString(m.Groups(2).Value, CultureInfo.InvariantCulture), Value(row, m.Groups(1).Value)))
@@ -382,9 +389,10 @@ Public Module Verbs
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
         ' this row's (the stored procedures' join); "" where there is none. A number column other
         ' than a key adds up over all the rows that match (a total, such as a member's points). A+B adds two sources.
-        ' Col=#value?A:B: source A where the row's Col is value, else source B (a CASE WHEN).
-        Dim choice As Match = Regex.Match(strCol, "^(\w+)=#([^?]*)\?([^:]+):(.+)$")
-        If choice.Success Then Return Value(row, If(Canon(Value(row, choice.Groups(1).Value)) = Canon(choice.Groups(2).Value), choice.Groups(3).Value, choice.Groups(4).Value))
+        ' Col=#value?A:B: source A where the row's Col is value, else source B (a CASE WHEN); the value
+        ' may be another source (Col=TABLE.Col[Key]?A:B: where the row is the first that join finds).
+        Dim choice As Match = Regex.Match(strCol, "^(\w+)=([^?]+)\?([^:]+):(.+)$")
+        If choice.Success Then Return Value(row, If(Canon(Value(row, choice.Groups(1).Value)) = Canon(Value(row, choice.Groups(2).Value)), choice.Groups(3).Value, choice.Groups(4).Value))
         If strCol.Contains("+") Then Return strCol.Split("+"c).Sum(Function(s) ToNumber(Value(row, s.Trim()))).ToString(CultureInfo.InvariantCulture)
         ' Keys A/B/...: the first whose value here isn't empty names the row; KeyThere$=KeyHere: the
         ' key there ends with the value here (a number given in part, such as a phone's last digits).

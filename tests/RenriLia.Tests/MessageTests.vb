@@ -221,11 +221,14 @@ Public Class MessageTests
             Assert.Contains(answers.Seen, Function(s) s.Contains("전송할 메시지 내용을 먼저 작성하여 주세요"))
 
             ' Not an advertisement: the notice is answered so; no recharge first (the balance is 0);
-            ' the count question Yes.
+            ' the count question Yes. The text names each member ({이름}, the service's to fill) and
+            ' is short (62 bytes as the program counts them, 2 a Hangul syllable; 85 in UTF-8).
             answers.Reply("충전하시겠습니까", DialogResult.No)
             answers.When(Of RiverControl.frmSmsNotice)(Sub(f) f.DialogResult = DialogResult.OK)
             sms.chkAdverTF.Checked = False
-            sms.UcMsgBox1.txtContents.Text = strTag & " 내일 휴무입니다"
+            Const strText As String = "님 내일은 정기 휴무입니다. 모레 다시 뵙겠습니다"
+            sms.UcMsgBox1.txtContents.Text = strTag & " {이름}" & strText
+            Assert.Equal("단문 (62/80)", sms.UcMsgBox1.txtSmsDiv.Text)
             Dialogs.Click(sms.btnSmsSend)
             Dialogs.Pump(500)
             Assert.Contains(answers.Seen, Function(s) s.Contains("2명의 회원에게 메시지를 전송합니다"))
@@ -239,10 +242,12 @@ Public Class MessageTests
             Dim swList As Stopwatch = Stopwatch.StartNew()
             Do
                 WaitList(sms)
-                rows = sms.lvSmsSmsList.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(5).Text = strTag & " 내일 휴무입니다").ToList()
+                rows = sms.lvSmsSmsList.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(5).Text.EndsWith(strText)).ToList()
             Loop While rows.Count < 2 AndAlso swList.ElapsedMilliseconds < 15000
             Assert.Equal({strTag & " 가", strTag & " 나"}, rows.Select(Function(i) i.SubItems(1).Text).OrderBy(Function(s) s).ToArray())
-            Assert.Equal({"전송중", "전송중"}, rows.Select(Function(i) i.SubItems(4).Text).ToArray())
+            ' Each holds the text with its member's name, sent as the short message the box showed.
+            Assert.All(rows, Sub(i) Assert.Equal(strTag & " " & i.SubItems(1).Text & strText, i.SubItems(5).Text))
+            Assert.Equal({"SMS|전송중", "SMS|전송중"}, rows.Select(Function(i) i.SubItems(3).Text & "|" & i.SubItems(4).Text).ToArray())
 
             ' The detail window, opened on one of them, shows that one.
             Dim strDetail As String = Nothing
@@ -252,24 +257,32 @@ Public Class MessageTests
                                           End Sub)
             rows.Single(Function(i) i.SubItems(1).Text = strTag & " 나").Selected = True
             Dialogs.Click(sms.btnSmsDetail)
-            Assert.Equal(strTag & " 나|" & strTag & " 내일 휴무입니다", strDetail)
+            Assert.Equal(strTag & " 나|" & strTag & " " & strTag & " 나" & strText, strDetail)
 
-            ' The message statistics of this month count the two by day and kind, not an SMS of a
-            ' month ago (stored by the test's own call, as the send stores one).
+            ' The message statistics of this month count the two by day and kind, and a long text of
+            ' today as the LMS the sent list calls it, not an SMS of a month ago (both stored by the
+            ' test's own call, as the send stores one).
             DBCONN.fnGetExecProcScalar(0, "CS_SMS_SEND",
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@Phone", "01066601001"),
                                        New SqlClient.SqlParameter("@Message", "지난달"),
                                        New SqlClient.SqlParameter("@SendDiv", "S"),
                                        New SqlClient.SqlParameter("@SendDate", Now.AddMonths(-1)))
+            DBCONN.fnGetExecProcScalar(0, "CS_SMS_SEND",
+                                       New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@Phone", "01066601001"),
+                                       New SqlClient.SqlParameter("@Message", strText & strText),
+                                       New SqlClient.SqlParameter("@SendDiv", "M"),
+                                       New SqlClient.SqlParameter("@MmsFile", ""),
+                                       New SqlClient.SqlParameter("@SendDate", Now))
             sms.TabControl1.SelectedTab = sms.tabMsgStatus
             Dim stats As List(Of String)
             swList.Restart()
             Do
                 WaitList(sms)
-                stats = sms.lvSmsMsgStatus.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text & "|" & i.SubItems(1).Text & "|" & i.SubItems(7).Text).ToList()
+                stats = sms.lvSmsMsgStatus.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", {0, 1, 2, 3, 7}.Select(Function(n) i.SubItems(n).Text))).ToList()
             Loop While stats.Count = 0 AndAlso swList.ElapsedMilliseconds < 15000
-            Assert.Equal({Now.Day & "일|2|2"}, stats)
+            Assert.Equal({Now.Day & "일|2|1|0|3"}, stats)
             sms.ParentForm.Dispose()
         End Using
     End Sub
@@ -305,6 +318,7 @@ Public Class MessageTests
                                                       f.chkUseTF.Checked = True
                                                       RiverControl.RcCode.fnSetComboValue(f.cboSender, "0412345678", "SenderNumber")
                                                       f.txtSmsMessage.Text = strText
+                                                      RiverControl.RcCode.fnSetComboValue(f.cboSendTime, "11", "")
                                                       f.BeginInvoke(Sub() Dialogs.Click(f.btnOk))
                                                   End Sub)
             frm.lvAutoSms.Items(0).Selected = True
@@ -315,15 +329,15 @@ Public Class MessageTests
             Assert.Equal({"문자 알림 4|발신번호오류", "문자 알림 5|미사용", "문자 알림 6|미사용"}, fnRows())
             Assert.Equal("041-234-5678", frm.lvAutoSms.Items(0).SubItems(2).Text)
 
-            ' Opened again, the kind shows what was kept.
+            ' Opened again, the kind shows what was kept, its send time too.
             Dim strKept As String = Nothing
             answers.When(Of frmConfigAutoSmsEdit)(Sub(f)
-                                                      strKept = f.chkUseTF.Checked & "|" & f.txtSmsMessage.Text
+                                                      strKept = f.chkUseTF.Checked & "|" & f.txtSmsMessage.Text & "|" & f.cboSendTime.Text
                                                       f.DialogResult = DialogResult.Cancel
                                                   End Sub)
             frm.lvAutoSms.Items(0).Selected = True
             Dialogs.Click(frm.btnAutoSmsModify)
-            Assert.Equal("True|" & strText, strKept)
+            Assert.Equal("True|" & strText & "|오전 11시", strKept)
 
             ' The notification talks' kinds (data/VITAMIN_AUTOTALK) by group the same way.
             frm.lvConfig.Items.Cast(Of ListViewItem)().Single(Function(i) CStr(i.Tag) = "H").Selected = True
@@ -575,5 +589,82 @@ Public Class MessageTests
             Assert.Equal("", box.fnGetKakaoButtonName())
             sms.ParentForm.Dispose()
         End Using
+    End Sub
+
+    ' Issue 44: a coupon from the message screen's coupon tab to two members: its message counts
+    ' the two sends, and the coupon list the numbers given (인원) and used (사용).
+    <Fact>
+    Public Sub CouponToTwoMembersIsCountedInItsMessageAndTheList()
+        Session.SignIn()
+        Using answers As New Answers()
+            Dim intKeys As Integer() = {AddMember(strTag & " 가", "01066605005"), AddMember(strTag & " 나", "01066606006")}
+            Dim sms As ucSms = OpenMessages(answers, "0612345678")
+            answers.When(Of frmCouponAdd)(Sub(f) f.BeginInvoke(Sub()
+                                                                   f.txtCouponTitle.Text = strTag & " 쿠폰"
+                                                                   f.rdoSaleType.Checked = False
+                                                                   f.txtSalePrice.SetMoneyValue = 2000
+                                                                   Dialogs.Click(f.btnOk)
+                                                               End Sub))
+            answers.When(Of frmCouponMemberAdd)(Sub(f) f.BeginInvoke(Sub()
+                                                                         For Each i As ListViewItem In f.lvMember.Items
+                                                                             i.Checked = intKeys.Contains(CInt(RiverControl.RcCode.fnCtype(i.Tag).fnCodeRow("MemberKey")))
+                                                                         Next
+                                                                         Dialogs.Click(f.btnOk)
+                                                                     End Sub))
+            answers.When(Of frmCouponSmsSend)(Sub(f) f.BeginInvoke(Sub() Dialogs.Click(f.btnOk)))
+            sms.TabControl1.SelectedTab = sms.tabCoupon
+            WaitList(sms)
+            Dialogs.Click(sms.btnCouponAdd)
+            Dialogs.Pump(300)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("2건의 할인쿠폰 전송이 완료되었습니다"))
+            Dim row As ListViewItem = Nothing
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitList(sms)
+                row = sms.lvSmsCoupon.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems(1).Text = strTag & " 쿠폰")
+            Loop While row Is Nothing AndAlso sw.ElapsedMilliseconds < 15000
+            Assert.Equal({"2", "0"}, {row.SubItems(2).Text, row.SubItems(3).Text})
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 44: the blacklist takes a number once; the same number again is refused with the add
+    ' window's own words and listed once.
+    <Fact>
+    Public Sub BlacklistRefusesANumberListedAlready()
+        Session.SignIn()
+        Using answers As New Answers()
+            answers.When(Of frmBlackAdd)(Sub(f) f.BeginInvoke(Sub()
+                                                                  f.txtBlackNumber.Text = "01066607007"
+                                                                  f.txtRegReason.Text = strTag
+                                                                  Dialogs.Click(f.btnOk)
+                                                                  If f.DialogResult <> DialogResult.OK Then f.DialogResult = DialogResult.Cancel
+                                                              End Sub))
+            Dim frm As New frmBlackList()
+            frm.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnBlackAdd)
+            Dialogs.Click(frm.btnBlackAdd)
+            Dialogs.Pump(300)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("블랙리스트가 등록되었습니다"))
+            Assert.Contains(answers.Seen, Function(s) s.Contains("이미 블랙리스트로 등록된 번호입니다"))
+            Assert.Single(frm.lvBlacklist.Items.Cast(Of ListViewItem)(), Function(i) i.SubItems(1).Text = strTag)
+            frm.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 44: the first-call message (첫통화 문자, on in the service settings as sign-in reads
+    ' them: the test's own values) goes to a number on its first call, not on its next.
+    <Fact>
+    Public Sub FirstCallMessageGoesOutOnTheNumbersFirstCallAlone()
+        Session.SignIn()
+        VARS_CID.VAR_CID_UNREG_SMS_SEND_TF = True
+        VARS_CID.VAR_CID_UNREG_SMS_NUMBER = "0212345678"
+        VARS_CID.VAR_CID_UNREG_SMS_MESSAGE = strTag & " 첫 통화 감사합니다"
+        ' Two calls of one number, as the caller-ID events record them.
+        FUNC_CID.fnPhoneInsert("01066608008", "0212345678", True)
+        FUNC_CID.fnPhoneInsert("01066608008", "0212345678", True)
+        Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CO_SMS..SP_TRAN_SEL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+        Assert.Single(dt.Rows.Cast(Of DataRow)(), Function(r) r("Message").ToString() = strTag & " 첫 통화 감사합니다" AndAlso r("Phone").ToString() = "01066608008")
     End Sub
 End Class
