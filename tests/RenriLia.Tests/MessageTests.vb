@@ -5,7 +5,9 @@
 ' asked for from the message settings (its checks; the gateway, which can't be had, refuses it and
 ' nothing is stored); a link button set on the message box and sent with a friend talk. Issue 28:
 ' the automatic message kinds listed by group, one changed and kept for this account alone; the
-' notification talks' kinds by group.
+' notification talks' kinds by group. Issue 44: {이름} filled per recipient, short by the program's
+' byte count; an auto message's send time kept; a coupon's counts; a fax page in the FTP folder and
+' its list; the blacklist's duplicate; the first-call message.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -624,6 +626,51 @@ Public Class MessageTests
                 row = sms.lvSmsCoupon.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems(1).Text = strTag & " 쿠폰")
             Loop While row Is Nothing AndAlso sw.ElapsedMilliseconds < 15000
             Assert.Equal({"2", "0"}, {row.SubItems(2).Text, row.SubItems(3).Text})
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 44: a printed page faxed (the fax window as a member's printout opens it, with the file):
+    ' the page lands inside the FTP folder, where the fax list's attachment (TR_DOCNAME, under the
+    ' fax set's base) names it; the list shows it in progress, and cancelled once cancelled.
+    <Fact>
+    Public Sub FaxPageLandsInTheFtpFolderAndTheListShowsAndCancelsIt()
+        Session.SignIn()
+        Using ftp As New OnlineCommunityTests.LocalFtp(), answers As New Answers()
+            ' The fax set is the same server (as start.sh's two sets are).
+            VARS_FTP.FtpHostnameFax = VARS_FTP.FtpHostname
+            VARS_FTP.FtpPortFax = VARS_FTP.FtpPort
+            Dim strPage As String = Path.Combine(ftp.Root, "page.png")
+            Using bmp As New Drawing.Bitmap(40, 20)
+                bmp.Save(strPage)
+            End Using
+            Dim sms As ucSms = OpenMessages(answers, "0712345678")
+            Dim frm As New frmFaxSend(0, strTag & " 팩스", "", "0212349999", strTag & " 견적서", strPage)
+            frm.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("팩스 전송이 완료되었습니다"))
+            frm.Dispose()
+
+            sms.TabControl1.SelectedTab = sms.tabFaxList
+            Dim fnRow = Function() sms.lvSmsFaxList.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems(4).Text = strTag & " 견적서")
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitList(sms)
+            Loop While fnRow() Is Nothing AndAlso sw.ElapsedMilliseconds < 15000
+            Dim strDoc As String = RiverControl.RcCode.fnCtype(fnRow().Tag).fnCode("TR_DOCNAME").ToString()
+            Assert.True(File.Exists(Path.Combine(ftp.Root, "ftp", VARS_FTP.FtpWorkDirFax & strDoc)), strDoc)
+            Assert.Equal("전송중", fnRow().SubItems(5).Text)
+
+            fnRow().Selected = True
+            Dialogs.Click(sms.btnFaxCancel)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("1건의 예약 팩스가 취소되었습니다"))
+            sw.Restart()
+            Do
+                WaitList(sms)
+            Loop While fnRow()?.SubItems(5).Text <> "취소" AndAlso sw.ElapsedMilliseconds < 15000
+            Assert.Equal("취소", fnRow().SubItems(5).Text)
             sms.ParentForm.Dispose()
         End Using
     End Sub
