@@ -4,7 +4,9 @@
 # program ends. Build first: dotnet build RenriLia.sln -c Release
 # Data stays between runs in .run/data (the stand-in's tables) and .run/ftp (the FTP folder).
 # RENRILIA_SERVER_PORT picks the stand-in's port (default 18080); the FTP port is FtpPort in
-# stubs/CrmServer/CrmServer.conf, which the stand-in hands to the program.
+# stubs/CrmServer/CrmServer.conf, which the stand-in hands to the program. The stand-in also serves
+# .run/ftp's files over HTTP (the maker's file web server), where RENRILIA_FILES_URL points the
+# program's file addresses (photos, logos, images read back after their FTP upload).
 set -e
 cd "$(dirname "$0")"
 ROOT=$(pwd)
@@ -77,12 +79,13 @@ wait_port "$FTP_PORT" "vsftpd, see $RUN/vsftpd.log"
 
 # The stand-in's console (calls to procedures missing from its schema) goes to this terminal and
 # to .run/crmserver.log.
-mono "$SERVER" "$SERVER_PORT" "$RUN/data" > >(tee -a "$RUN/crmserver.log") 2>&1 &
+mono "$SERVER" "$SERVER_PORT" "$RUN/data" "$RUN/ftp" > >(tee -a "$RUN/crmserver.log") 2>&1 &
 PIDS+=($!)
 wait_port "$SERVER_PORT" "CrmServer, see $RUN/crmserver.log"
 
 export MONO_IOMAP=all
 export RENRILIA_SERVER_URL="http://127.0.0.1:$SERVER_PORT/Service/App/V3_SelectData.aspx"
+export RENRILIA_FILES_URL="http://127.0.0.1:$SERVER_PORT/"
 if [ -n "$DISPLAY" ]; then
     mono "$APP" "$@"
 else

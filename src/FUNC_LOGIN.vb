@@ -201,7 +201,7 @@ Module FUNC_LOGIN
                         ' The path is bucketed by key Mod 10. For example, key 12345 gives
                         ' ".../logo/5/12345.jpg". The value is written to user settings and saved,
                         ' so it is still there on the next start, before anyone logs in.
-                        My.Settings.CONFIG_LOGIN_LOGO_IMAGE = "http://crm-files.example/Service/RenriLia/logo/" & (VARS_LOGIN_HEADUSER_KEY Mod 10) & "/" & VARS_LOGIN_HEADUSER_KEY & ".jpg"
+                        My.Settings.CONFIG_LOGIN_LOGO_IMAGE = fnFilesUrl("http://crm-files.example/Service/RenriLia/") & "logo/" & (VARS_LOGIN_HEADUSER_KEY Mod 10) & "/" & VARS_LOGIN_HEADUSER_KEY & ".jpg"
                         My.Settings.Save()
                     Else
                         ' Clearing and saving when no logo is stored stops a previous account's
@@ -213,7 +213,7 @@ Module FUNC_LOGIN
                     If r("MainLogoImage").ToString.Length > 0 Then
                         ' Unlike the login logo, the main logo is held only in memory for this
                         ' session.
-                        VARS.VARS_PROGRAM_MAIN_LOGO = "http://crm-files.example/Service/RenriLia/logo/" & (VARS_LOGIN_HEADUSER_KEY Mod 10) & "/" & VARS_LOGIN_HEADUSER_KEY & "_main.png"
+                        VARS.VARS_PROGRAM_MAIN_LOGO = fnFilesUrl("http://crm-files.example/Service/RenriLia/") & "logo/" & (VARS_LOGIN_HEADUSER_KEY Mod 10) & "/" & VARS_LOGIN_HEADUSER_KEY & "_main.png"
                     Else
                         VARS.VARS_PROGRAM_MAIN_LOGO = ""
                     End If

@@ -926,7 +926,7 @@ Module FUNC_MEMBER
         Dim imgRtn As Image = Nothing
 
         Try
-            Dim path = Trim("http://photos.example/Service/RenriLia/member/" & VARS.VARS_LOGIN_USER_KEY & "/m_" & MemberKey & ".jpg")
+            Dim path = Trim(fnFilesUrl("http://photos.example/Service/RenriLia/") & "member/" & VARS.VARS_LOGIN_USER_KEY & "/m_" & MemberKey & ".jpg")
 
             Dim blnGetServerTF As Boolean = False
             Dim strFileName As String = VARS.VARS_PATH & "\Photo\m_" & MemberKey & ".jpg"
@@ -957,7 +957,11 @@ Module FUNC_MEMBER
                 If blnGetServerTF Then
                     imgRtn = RcUserLib.fnGetUrlImage(path)
                     If imgRtn IsNot Nothing Then
-                        imgRtn.Save(strFileName, Drawing.Imaging.ImageFormat.Jpeg)
+                        ' Written and read through streams: Mono's image saver and loader take the
+                        ' path's backslashes as part of the name, where MONO_IOMAP maps them to folders.
+                        Using fs As New FileStream(strFileName, FileMode.Create)
+                            imgRtn.Save(fs, Drawing.Imaging.ImageFormat.Jpeg)
+                        End Using
                     Else
                         ' A failed download clears the member's photo flag in the database, so
                         ' later calls skip the server and remove any local copy.
@@ -965,10 +969,7 @@ Module FUNC_MEMBER
                     End If
                 Else
                     If File.Exists(strFileName) Then
-                        ' Image.FromFile keeps the file open until the returned image is disposed.
-                        ' While it is in use, a later delete of this path can fail, and those
-                        ' failures are ignored.
-                        imgRtn = Image.FromFile(strFileName)
+                        imgRtn = Image.FromStream(New MemoryStream(File.ReadAllBytes(strFileName)))
                     Else
                         imgRtn = Nothing
                     End If

@@ -310,14 +310,14 @@ Public Class PrintForm
                                 Case 2
                                     If CInt(drf("MemberItemKey")) = 85 Then  '이미지 (획득 사진)
                                         Dim img As Image =
-                                            RcUserLib.fnGetUrlImage("http://www.crm-files.example/Service/RenriLia/member/" & VARS.VARS_LOGIN_USER_KEY & "/m_" & intMemberKey & ".jpg")
+                                            RcUserLib.fnGetUrlImage(fnFilesUrl("http://www.crm-files.example/Service/RenriLia/") & "member/" & VARS.VARS_LOGIN_USER_KEY & "/m_" & intMemberKey & ".jpg")
                                         If img IsNot Nothing Then
                                             g.DrawImage(img, r)
                                         End If
                                     ElseIf CInt(drf("MemberItemKey")) = 86 Then  '이미지 (서명 사진)
                                         ' The signature folder is grouped by the user key mod 10.
                                         ' For example, user 1234 looks under folder 4.
-                                        Dim img As Image = RcUserLib.fnGetUrlImage("http://www.crm-files.example/Service/RenriLia/sign/" & (VARS.VARS_LOGIN_USER_KEY Mod 10) & "/" & VARS.VARS_LOGIN_USER_KEY & "/sign_" & intMemberKey & ".jpg")
+                                        Dim img As Image = RcUserLib.fnGetUrlImage(fnFilesUrl("http://www.crm-files.example/Service/RenriLia/") & "sign/" & (VARS.VARS_LOGIN_USER_KEY Mod 10) & "/" & VARS.VARS_LOGIN_USER_KEY & "/sign_" & intMemberKey & ".jpg")
                                         If img IsNot Nothing Then
                                             g.DrawImage(img, r)
                                         End If

@@ -14,6 +14,15 @@ Module VARS_FTP
     Public FtpWorkDirFax As String = ""
 
     ''' <summary>
+    ''' The web address under which the file web server serves what was uploaded by FTP: strUrl
+    ''' (the address the program names, up to where the FTP folder's paths begin), or the one the
+    ''' setting RENRILIA_FILES_URL gives.
+    ''' </summary>
+    Public Function fnFilesUrl(strUrl As String) As String
+        Return If(Environment.GetEnvironmentVariable("RENRILIA_FILES_URL"), strUrl)
+    End Function
+
+    ''' <summary>
     ''' The query runs only while FtpHostname is empty, so if only a fax row comes back, every call
     ''' queries again.
     ''' </summary>

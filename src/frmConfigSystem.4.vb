@@ -31,7 +31,7 @@ Partial Public Class frmConfigSystem
                         ' Mod binds tighter than &, so the folder is the head user key's last
                         ' digit: key 1234 gives ".../logo/4/1234_main.png". The head user key is
                         ' used here, not the login user key.
-                        pnlMainLogoPreview.BackgroundImage = fnGetUrlImage("http://image-server.example/Service/RenriLia/logo/" & VARS.VARS_LOGIN_HEADUSER_KEY Mod 10 & "/" & VARS.VARS_LOGIN_HEADUSER_KEY & "_main.png")
+                        pnlMainLogoPreview.BackgroundImage = fnGetUrlImage(fnFilesUrl("http://image-server.example/Service/RenriLia/") & "logo/" & VARS.VARS_LOGIN_HEADUSER_KEY Mod 10 & "/" & VARS.VARS_LOGIN_HEADUSER_KEY & "_main.png")
                     Else
                         pnlMainLogoPreview.BackgroundImage = My.Resources.main_top_logo
                     End If

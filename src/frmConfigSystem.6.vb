@@ -251,7 +251,7 @@ Partial Public Class frmConfigSystem
                 ' Only Success and Failed are handled. Any other status leaves the settings and
                 ' preview unchanged and shows no message.
                 If result = FtpStatus.Success Then
-                    My.Settings.CONFIG_LOGIN_LOGO_IMAGE = "http://files.example/Service/RenriLia/logo/" & (VARS.VARS_LOGIN_HEADUSER_KEY Mod 10) & "/" & VARS.VARS_LOGIN_HEADUSER_KEY & ".jpg"
+                    My.Settings.CONFIG_LOGIN_LOGO_IMAGE = fnFilesUrl("http://files.example/Service/RenriLia/") & "logo/" & (VARS.VARS_LOGIN_HEADUSER_KEY Mod 10) & "/" & VARS.VARS_LOGIN_HEADUSER_KEY & ".jpg"
                     My.Settings.Save()
                     pnlLoginLogoPreview.BackgroundImage = RiverControl.RcUserLib.fnGetUrlImage(My.Settings.CONFIG_LOGIN_LOGO_IMAGE)
                     picVitaminLogo.Visible = True
@@ -382,7 +382,7 @@ Partial Public Class frmConfigSystem
                 If result = FtpStatus.Success Then
                     ' Unlike the login logo, a successful main logo upload stores no setting. Only
                     ' the preview is refreshed from the server URL.
-                    pnlMainLogoPreview.BackgroundImage = RiverControl.RcUserLib.fnGetUrlImage("http://files.example/Service/RenriLia/logo/" & (VARS.VARS_LOGIN_HEADUSER_KEY Mod 10) & "/" & VARS.VARS_LOGIN_HEADUSER_KEY & "_main.png")
+                    pnlMainLogoPreview.BackgroundImage = RiverControl.RcUserLib.fnGetUrlImage(fnFilesUrl("http://files.example/Service/RenriLia/") & "logo/" & (VARS.VARS_LOGIN_HEADUSER_KEY Mod 10) & "/" & VARS.VARS_LOGIN_HEADUSER_KEY & "_main.png")
                     FUNC_MSGBOX.ShowMsg("메인 로고가 등록되었습니다.", MsgBoxStyle.Information)
                 ElseIf result = FtpStatus.Failed Then
                     sbMainLogoImageUpdate("")

@@ -333,6 +333,8 @@ Partial Public Class frmMainMdi5
 
                     If memberInfo.Dock <> DockStyle.Fill Then memberInfo.Dock = DockStyle.Fill
                     If memberInfo.Visible = False Then memberInfo.Show()
+                    ' Shown again (or first shown after the timer preloaded it): its list is loaded anew.
+                    memberInfo.fnCallRefresh()
 
                     For Each ctl As Control In pnlMainContainer.Controls
                         If ctl.Name <> "ucMemberInfo" AndAlso ctl.Visible Then

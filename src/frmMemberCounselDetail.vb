@@ -458,7 +458,7 @@ Public Class frmMemberCounselDetail
             ' c_<counsel key>.jpg. For user 1234 and counsel 56 this gives
             ' counsel/4/1234/c_56.jpg. The file is found by counsel key, not by the AttachImage
             ' value.
-            img = RcUserLib.fnGetUrlImage(Trim("http://files.example" & FtpWorkDir & "counsel/" & CStr(VARS_LOGIN_USER_KEY Mod 10) & "/" & CStr(VARS_LOGIN_USER_KEY) & "/c_" & CStr(intCounselKey) & ".jpg"))
+            img = RcUserLib.fnGetUrlImage(Trim(fnFilesUrl("http://files.example") & FtpWorkDir & "counsel/" & CStr(VARS_LOGIN_USER_KEY Mod 10) & "/" & CStr(VARS_LOGIN_USER_KEY) & "/c_" & CStr(intCounselKey) & ".jpg"))
             If img Is Nothing Then
                 picMemberPhoto.Image = Nothing
                 Exit Sub

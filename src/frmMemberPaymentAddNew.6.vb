@@ -31,7 +31,7 @@ Partial Public Class frmMemberPaymentAddNew
                             ' The file is found by convention, not by the stored value. The folder
                             ' is the user key mod 10, so user 1234 reads folder 4, file
                             ' wmt_1234.jpg.
-                            frmPrint.strTranWatermarkImage = "http://files.example/Service/RenriLia/image/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/wmt_" & VARS.VARS_LOGIN_USER_KEY & ".jpg"
+                            frmPrint.strTranWatermarkImage = fnFilesUrl("http://files.example/Service/RenriLia/") & "image/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/wmt_" & VARS.VARS_LOGIN_USER_KEY & ".jpg"
                         End If
                     Next
                 Else
@@ -69,7 +69,7 @@ Partial Public Class frmMemberPaymentAddNew
                         If dr("DojangImage").ToString.Length > 0 Then
                             ' Unlike the watermark, which is passed as a URL, the stamp image is
                             ' downloaded here while the statement is being built.
-                            frmPrint.SellerDojang = RcUserLib.fnGetUrlImage("http://files.example/Service/RenriLia/image/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/dojang_" & VARS.VARS_LOGIN_USER_KEY & ".jpg")
+                            frmPrint.SellerDojang = RcUserLib.fnGetUrlImage(fnFilesUrl("http://files.example/Service/RenriLia/") & "image/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/dojang_" & VARS.VARS_LOGIN_USER_KEY & ".jpg")
                         End If
                         frmPrint.SellerAddress = dr("CompanyAddress").ToString
                         frmPrint.SellerType = dr("BusinessType").ToString

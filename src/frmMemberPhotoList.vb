@@ -548,7 +548,7 @@ Public Class frmMemberPhotoList
 
             ' This reads over HTTP the same History/p_<PhotoKey>.jpg file that btnPhotoAdd_Click
             ' uploads by FTP. A photo is only visible here once that upload has succeeded.
-            Dim photoImage As Image = RiverControl.RcUserLib.fnGetUrlImage(Trim("http://photos.example/Service/RenriLia/member/" & VARS.VARS_LOGIN_USER_KEY & "/History/p_" & intPhotoKey & ".jpg"))
+            Dim photoImage As Image = RiverControl.RcUserLib.fnGetUrlImage(Trim(fnFilesUrl("http://photos.example/Service/RenriLia/") & "member/" & VARS.VARS_LOGIN_USER_KEY & "/History/p_" & intPhotoKey & ".jpg"))
 
             If Not photoImage Is Nothing Then
 

@@ -334,7 +334,12 @@ Public Class frmOnlineAlbumAdd
                             ' The temp file has the same name as the remote file. It is written
                             ' under the app path's Temp folder.
                             strFilename = VARS.VARS_PATH & "\Temp\" & intFileKey & "_" & intInsertID & ".jpg"
-                            ResizeImage.Save(strFilename, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            ' Written through a stream: Mono's image saver takes the path's
+                            ' backslashes as part of the name, where the upload that reads it back
+                            ' maps them to folders.
+                            Using fs As New IO.FileStream(strFilename, IO.FileMode.Create)
+                                ResizeImage.Save(fs, System.Drawing.Imaging.ImageFormat.Jpeg)
+                            End Using
                             ResizeImage.Dispose()
 
                             strSaveFilename = intFileKey.ToString & "_" & intInsertID & ".jpg"

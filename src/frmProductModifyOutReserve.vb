@@ -180,7 +180,11 @@ Public Class frmProductModifyOutReserve
                 chgImage.Dispose()
 
                 '임시 파일로 만들기
-                chgBmp.Save(chgFiles, System.Drawing.Imaging.ImageFormat.Jpeg)
+                ' Written through a stream: Mono's image saver takes the path's backslashes as part
+                ' of the name, where the upload that reads it back maps them to folders.
+                Using fs As New FileStream(chgFiles, FileMode.Create)
+                    chgBmp.Save(fs, System.Drawing.Imaging.ImageFormat.Jpeg)
+                End Using
                 chgBmp.Dispose()
                 ' The stream stays open until the bitmap copy is drawn and saved, because an image
                 ' from Image.FromStream needs its stream while it is in use.

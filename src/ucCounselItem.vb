@@ -91,14 +91,14 @@ Public Class ucCounselItem
             Dim Bmp As Image = Nothing
             Select Case intPhotoType
                 Case 1
-                    Bmp = RiverControl.RcUserLib.fnGetUrlImage("http://crm-files.example/" & VARS_FTP.FtpWorkDir & "member/" & VARS.VARS_LOGIN_USER_KEY & "/" & "History/" & "p_" & intPhotoKey & ".jpg")
+                    Bmp = RiverControl.RcUserLib.fnGetUrlImage(fnFilesUrl("http://crm-files.example/") & VARS_FTP.FtpWorkDir & "member/" & VARS.VARS_LOGIN_USER_KEY & "/" & "History/" & "p_" & intPhotoKey & ".jpg")
                 Case 2
                     Bmp = FUNC_MEMBER.fnGetMemberPhoto(intMemberKey, blnPhotoTF, dtpPhotoRegDate)
                 Case 3
                     ' The counsel folder is the logged-in user key Mod 10, then the full key. Mod
                     ' binds tighter than &, so key 1234 gives "counsel/4/1234/c_" plus the counsel
                     ' key.
-                    Bmp = RiverControl.RcUserLib.fnGetUrlImage("http://crm-files.example" & VARS_FTP.FtpWorkDir & "counsel/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/" & VARS.VARS_LOGIN_USER_KEY & "/c_" & intCounselKey & ".jpg")
+                    Bmp = RiverControl.RcUserLib.fnGetUrlImage(fnFilesUrl("http://crm-files.example") & VARS_FTP.FtpWorkDir & "counsel/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/" & VARS.VARS_LOGIN_USER_KEY & "/c_" & intCounselKey & ".jpg")
             End Select
             ' A failed or empty load keeps whatever image was already shown. The double-click
             ' check relies on BackgroundImage staying Nothing until a load succeeds.

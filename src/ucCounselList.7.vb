@@ -368,7 +368,7 @@ Partial Public Class ucCounselList
             ' The folder is the login user key mod 10, then the full user key, and the file is
             ' named by the counsel key. For example, user 1234 and counsel 57 give
             ' counsel/4/1234/c_57.jpg.
-            Dim bmp As Image = RcUserLib.fnGetUrlImage("http://attach.example" & VARS_FTP.FtpWorkDir & "counsel/" & CStr(VARS_LOGIN_USER_KEY Mod 10) & "/" & VARS_LOGIN_USER_KEY & "/c_" & intCounselKey & ".jpg")
+            Dim bmp As Image = RcUserLib.fnGetUrlImage(fnFilesUrl("http://attach.example") & VARS_FTP.FtpWorkDir & "counsel/" & CStr(VARS_LOGIN_USER_KEY Mod 10) & "/" & VARS_LOGIN_USER_KEY & "/c_" & intCounselKey & ".jpg")
             ' An image that cannot be loaded is reported the same way as a counsel with no
             ' attachment name.
             If bmp Is Nothing Then

@@ -28,7 +28,7 @@ Public Class ucFriendItem
             Try
 
                 Dim strURL As String
-                strURL = "http://photos.example/Service/RenriLia/member/" + CStr(VARS_LOGIN_USER_KEY) + "/m_" + CStr(intMemberKey) + ".jpg" 'RAW 소스
+                strURL = fnFilesUrl("http://photos.example/Service/RenriLia/") & "member/" + CStr(VARS_LOGIN_USER_KEY) + "/m_" + CStr(intMemberKey) + ".jpg" 'RAW 소스
 
                 Trim(strURL)
 

@@ -46,7 +46,7 @@ Partial Public Class ucMemberInfoDetail
                             ' Only the presence of WatermarkImage is checked. The URL is built
                             ' from the user key, with folder key Mod 10, so key 1234 maps to
                             ' folder 4 and file wmt_1234.jpg.
-                            frmTran.strTranWatermarkImage = "http://images.example/Service/RenriLia/image/" & (VARS_LOGIN_USER_KEY Mod 10) & "/wmt_" & VARS_LOGIN_USER_KEY & ".jpg"
+                            frmTran.strTranWatermarkImage = fnFilesUrl("http://images.example/Service/RenriLia/") & "image/" & (VARS_LOGIN_USER_KEY Mod 10) & "/wmt_" & VARS_LOGIN_USER_KEY & ".jpg"
                         End If
                     Next
                 Else
@@ -82,7 +82,7 @@ Partial Public Class ucMemberInfoDetail
                         frmTran.SellerOwner = dr("OwnerName").ToString
 
                         If dr("DojangImage").ToString.Length > 0 Then
-                            frmTran.SellerDojang = RcUserLib.fnGetUrlImage("http://images.example/Service/RenriLia/image/" & (VARS_LOGIN_USER_KEY Mod 10) & "/dojang_" & VARS_LOGIN_USER_KEY & ".jpg")
+                            frmTran.SellerDojang = RcUserLib.fnGetUrlImage(fnFilesUrl("http://images.example/Service/RenriLia/") & "image/" & (VARS_LOGIN_USER_KEY Mod 10) & "/dojang_" & VARS_LOGIN_USER_KEY & ".jpg")
                         End If
 
                         frmTran.SellerAddress = dr("CompanyAddress").ToString

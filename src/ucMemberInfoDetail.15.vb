@@ -437,7 +437,7 @@ Partial Public Class ucMemberInfoDetail
             ' example, login user key 1234 and counsel key 56 give ".../counsel/4/1234/c_56.jpg".
             ' The stored attachment name is not part of the path; it is only the suggested file
             ' name.
-            Dim objImage As Image = RcUserLib.fnGetUrlImage("http://files.example" & VARS_FTP.FtpWorkDir & "counsel/" & VARS_LOGIN_USER_KEY Mod 10 & "/" & VARS_LOGIN_USER_KEY & "/c_" & intMemberDataKey & ".jpg")
+            Dim objImage As Image = RcUserLib.fnGetUrlImage(fnFilesUrl("http://files.example") & VARS_FTP.FtpWorkDir & "counsel/" & VARS_LOGIN_USER_KEY Mod 10 & "/" & VARS_LOGIN_USER_KEY & "/c_" & intMemberDataKey & ".jpg")
 
             ' A Nothing result is treated as no attachment and gets the same message as an empty
             ' name.

@@ -16,15 +16,15 @@ Public Class ucMemberItem
     End Sub
     Private Sub ucMemberItem_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim strThumb As String = Trim("http://photos.example/Service/RenriLia/member/" & VARS_LOGIN_USER_KEY & "/m_" & intMemberKey & ".jpg")
+            Dim strThumb As String = Trim(fnFilesUrl("http://photos.example/Service/RenriLia/") & "member/" & VARS_LOGIN_USER_KEY & "/m_" & intMemberKey & ".jpg")
             Try
                 Dim strFile As String = VARS_PATH + "\Photo\" + "m_" & intMemberKey & ".jpg"
                 If blnPhotoTF = True Then
                     '삭제되어있거나 동기화 대상이 아닐경우 로컬 이미지 있어도 보여주지않음
                     If System.IO.File.Exists(strFile) = True Then
-                        ' Bitmap.FromFile keeps the file locked while the image is in use, so the
-                        ' photo file cannot be replaced meanwhile.
-                        picMemberPhoto.Image = System.Drawing.Bitmap.FromFile(strFile)
+                        ' Read through a stream: Mono's image loader takes the path's backslashes
+                        ' as part of the name, where MONO_IOMAP maps them to folders.
+                        picMemberPhoto.Image = System.Drawing.Bitmap.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(strFile)))
                     End If
                 End If
             Catch ex As Exception

@@ -125,7 +125,7 @@ Public Class ucMsgBox
         pnlMmsImage.Visible = True
         ' The folder is the user key Mod 10. For user 1234 and message 7, that is folder 4 and
         ' file saved_1234_7.jpg.
-        picMmsImage.Image = RiverControl.RcUserLib.fnGetUrlImage(String.Format("http://files.example/Service/RenriLia/mms/{0}/saved_{1}_{2}.jpg", VARS_LOGIN_USER_KEY Mod 10, VARS_LOGIN_USER_KEY, intMessageKey))
+        picMmsImage.Image = RiverControl.RcUserLib.fnGetUrlImage(String.Format(fnFilesUrl("http://files.example/Service/RenriLia/") & "mms/{0}/saved_{1}_{2}.jpg", VARS_LOGIN_USER_KEY Mod 10, VARS_LOGIN_USER_KEY, intMessageKey))
         ' A server image counts as an attachment even though strMmsFileName stays empty. The MMS
         ' check tests both.
         blnSavedImageTF = True

@@ -24,7 +24,7 @@ Partial Public Class ucOnlineList
                         ' The image path is bucketed by the last digit of the user key, then by
                         ' the full key. For example, user 1234 with notice 56 and a stored file
                         ' "a.jpg" gives 4/1234/on_56.jpg.crm.
-                        Dim img As Image = RcUserLib.fnGetUrlImage("http://notice-host.example/Service/RenriLia/notice/" & (VARS_LOGIN_USER_KEY Mod 10) & "/" & VARS_LOGIN_USER_KEY & "/on_" & intDataKey & extension & ".crm")
+                        Dim img As Image = RcUserLib.fnGetUrlImage(fnFilesUrl("http://notice-host.example/Service/RenriLia/") & "notice/" & (VARS_LOGIN_USER_KEY Mod 10) & "/" & VARS_LOGIN_USER_KEY & "/on_" & intDataKey & extension & ".crm")
                         If Not img Is Nothing Then
                             Dim intWidth As Integer = img.Size.Width
                             Dim intHeight As Integer = img.Size.Height

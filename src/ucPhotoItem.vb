@@ -45,7 +45,7 @@ Public Class ucPhotoItem
         Try
 
             '### 이미지를 설정한다.
-            Dim bImage As Image = RiverControl.RcUserLib.fnGetUrlImage(Trim("http://photos.example/Service/RenriLia/member/" + CStr(VARS.VARS_LOGIN_USER_KEY) + "/History/p_" + CStr(intPhotoKey) + ".jpg"))
+            Dim bImage As Image = RiverControl.RcUserLib.fnGetUrlImage(Trim(fnFilesUrl("http://photos.example/Service/RenriLia/") & "member/" + CStr(VARS.VARS_LOGIN_USER_KEY) + "/History/p_" + CStr(intPhotoKey) + ".jpg"))
 
             If bImage IsNot Nothing Then
 

@@ -33,7 +33,7 @@ Partial Public Class ucProductList
                         ' A watermark is used only when the setting has a value. Key mod 10 picks
                         ' the folder, so user 1234 gives folder 4 and file wmt_1234.jpg.
                         If dr("WatermarkImage").ToString.Length > 0 Then
-                            tranPrint.strTranWatermarkImage = "http://files.example/Service/RenriLia/image/" & VARS_LOGIN_USER_KEY Mod 10 & "/wmt_" & VARS_LOGIN_USER_KEY & ".jpg"
+                            tranPrint.strTranWatermarkImage = fnFilesUrl("http://files.example/Service/RenriLia/") & "image/" & VARS_LOGIN_USER_KEY Mod 10 & "/wmt_" & VARS_LOGIN_USER_KEY & ".jpg"
                         End If
                     Next
                 Catch ex As Exception
@@ -83,7 +83,7 @@ Partial Public Class ucProductList
                         If dr("DojangImage").ToString.Length > 0 Then
                             ' The stamp image uses the same folder scheme as the watermark, here
                             ' with the dojang_ prefix.
-                            tranPrint.SellerDojang = RiverControl.RcUserLib.fnGetUrlImage("http://files.example/Service/RenriLia/image/" & VARS_LOGIN_USER_KEY Mod 10 & "/dojang_" & VARS_LOGIN_USER_KEY & ".jpg")
+                            tranPrint.SellerDojang = RiverControl.RcUserLib.fnGetUrlImage(fnFilesUrl("http://files.example/Service/RenriLia/") & "image/" & VARS_LOGIN_USER_KEY Mod 10 & "/dojang_" & VARS_LOGIN_USER_KEY & ".jpg")
                         End If
                         tranPrint.SellerAddress = dr("CompanyAddress").ToString
                         tranPrint.SellerType = dr("BusinessType").ToString

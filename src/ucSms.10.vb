@@ -450,7 +450,7 @@ sbFinal:
             ' Relative names are placed under the MMS service path, and values already starting
             ' with "http" are used as they are. An empty value stays empty and is rejected below.
             If strImageFile.Length > 0 AndAlso Not strImageFile.StartsWith("http") Then
-                strImageFile = String.Format("http://mms.example/Service/{0}/mms/{1}", "RenriLia", strImageFile)
+                strImageFile = String.Format(fnFilesUrl("http://mms.example/Service/{0}/") & "mms/{1}", "RenriLia", strImageFile)
             End If
 
             If strImageFile.Length = 0 Then

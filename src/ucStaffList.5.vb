@@ -466,7 +466,7 @@ Partial Public Class ucStaffList
                             frmPrint.fnSetCompanyTitle = VARS.VARS_LOGIN_COMPANY_TITLE
                             ' The seal image path is bucketed by the login user key modulo 10. For
                             ' example, key 1234 reads folder 4 and file dojang_1234.jpg.
-                            frmPrint.fnSetCompanyDojang = RiverControl.RcUserLib.fnGetUrlImage("http://service.example/Service/RenriLia/image/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/dojang_" & VARS.VARS_LOGIN_USER_KEY & ".jpg")
+                            frmPrint.fnSetCompanyDojang = RiverControl.RcUserLib.fnGetUrlImage(fnFilesUrl("http://service.example/Service/RenriLia/") & "image/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/dojang_" & VARS.VARS_LOGIN_USER_KEY & ".jpg")
 
                             frmPrint.ShowDialog()
 

@@ -1,6 +1,8 @@
 ' Stand-in for the maker's data service (V3_SelectData.aspx), which can't be had here: a console
 ' program that answers DBREQ's requests on 127.0.0.1 from a plain data folder, as schema.txt says.
-' Usage: CrmServer.exe <port> <data folder>   (schema.txt and CrmServer.conf beside the exe)
+' Given an FTP folder, it also stands in for the maker's file web server: a GET answers the file of
+' that folder at the request's path (what the program uploaded by FTP and reads back by HTTP).
+' Usage: CrmServer.exe <port> <data folder> [<FTP folder>]   (schema.txt and CrmServer.conf beside the exe)
 Imports System.IO
 Imports System.Net
 Imports System.Text
@@ -11,7 +13,7 @@ Module Program
 
     Function Main(args As String()) As Integer
         If args.Length < 2 Then
-            Console.Error.WriteLine("usage: CrmServer.exe <port> <data folder>")
+            Console.Error.WriteLine("usage: CrmServer.exe <port> <data folder> [<FTP folder>]")
             Return 2
         End If
         Dim strBase As String = AppDomain.CurrentDomain.BaseDirectory
@@ -32,6 +34,10 @@ Module Program
         ' One request at a time: the data files are never written by two requests at once.
         Do
             Dim ctx As HttpListenerContext = listener.GetContext()
+            If ctx.Request.HttpMethod = "GET" AndAlso args.Length > 2 Then
+                SendFile(ctx, args(2))
+                Continue Do
+            End If
             Dim strXml As String
             Try
                 strXml = Answer(ctx.Request)
@@ -50,6 +56,21 @@ Module Program
             ctx.Response.Close()
         Loop
     End Function
+
+    ' The file of the FTP folder at the request's path (slashes that meet taken as one), or 404.
+    Private Sub SendFile(ctx As HttpListenerContext, strFolder As String)
+        Dim strRoot As String = Path.GetFullPath(strFolder).TrimEnd("/"c) & "/"
+        Dim strFile As String = Path.GetFullPath(Path.Combine(strRoot, Uri.UnescapeDataString(ctx.Request.Url.AbsolutePath).TrimStart("/"c)))
+        ctx.Response.KeepAlive = False
+        If strFile.StartsWith(strRoot) AndAlso File.Exists(strFile) Then
+            Dim bytes As Byte() = File.ReadAllBytes(strFile)
+            ctx.Response.ContentLength64 = bytes.Length
+            ctx.Response.OutputStream.Write(bytes, 0, bytes.Length)
+        Else
+            ctx.Response.StatusCode = 404
+        End If
+        ctx.Response.Close()
+    End Sub
 
     ' Body: p=URL-encoded AES(qry=PROC&auth=..&time=..&p=..&Name=value...), each value URL-encoded.
     Private Function Answer(rq As HttpListenerRequest) As String

@@ -276,12 +276,12 @@ Public Module Verbs
         Dim ranges As New List(Of String())
         For Each strFilter As String In filters
             ' A filter ending "unless Param=v1/v2" doesn't narrow where the parameter is one of those
-            ' values (a choice that means "all", a flag that lifts the filter).
+            ' values (a choice that means "all", a flag that lifts the filter) or isn't given.
             Dim f As String = strFilter
             Dim unless As Match = Regex.Match(f, "^(.+?)\s+unless\s+(\w+)=(.+)$")
             If unless.Success Then
                 Dim strGiven As String = Nothing
-                If params.TryGetValue(unless.Groups(2).Value, strGiven) AndAlso unless.Groups(3).Value.Split("/"c).Any(Function(v) Canon(v) = Canon(strGiven)) Then Continue For
+                If Not params.TryGetValue(unless.Groups(2).Value, strGiven) OrElse unless.Groups(3).Value.Split("/"c).Any(Function(v) Canon(v) = Canon(strGiven)) Then Continue For
                 f = unless.Groups(1).Value
             End If
             ' Filter?Param=value: the filter holds only where the call gives Param as that value

@@ -320,23 +320,65 @@ Public Class MemberTests
             Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(strDir, "History"), "p_*.jpg"))
             Assert.Equal(1, frm.pnlPhotoList.Controls.Count)
             Assert.Equal("1건의 사진이 등록됨", frm.txtPhotoCount.Text)
+            ' Issue 42: read back over HTTP, it shows in its history tile and in the member screen's
+            ' photo box.
+            Dim swTile As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While frm.pnlPhotoList.Controls.OfType(Of ucPhotoItem)().Single().picMemberPhoto.Image Is Nothing AndAlso swTile.ElapsedMilliseconds < 10000
+            Assert.NotNull(frm.pnlPhotoList.Controls.OfType(Of ucPhotoItem)().Single().picMemberPhoto.Image)
             frm.Dispose()
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim info As New ucMemberInfo With {.Dock = DockStyle.Fill}
+            host.Controls.Add(info)
+            host.Show()
+            Dialogs.Pump(500)
+            info.fnSetMemberKey = intKey
+            Dialogs.Pump(500)
+            Assert.Equal(New Drawing.Size(900, 600), info.UcMemberInfoDetail1.UcMemberPhoto1.fnGetImage().Size)
+            host.Dispose()
         End Using
         VARS.VARS_PATH = strOldPath
         IO.Directory.Delete(strFolder, True)
     End Sub
-    ' Points through the point window, as a user adds them.
-    Private Shared Sub sbAddPoints(intKey As Integer, strPoints As String)
+    ' Points through the point window, as a user adds them (or uses them, or sets their expiry, in fill).
+    Private Shared Sub sbAddPoints(intKey As Integer, strPoints As String, Optional fill As Action(Of frmMemberPointAdd) = Nothing)
         Dim point As New frmMemberPointAdd(intKey, 0)
         point.Show()
         Dialogs.Pump(300)
         point.txtRegPoint.SetMoneyValue = strPoints
+        If fill IsNot Nothing Then fill(point)
         Dialogs.Click(point.btnOk)
         Dim sw As Stopwatch = Stopwatch.StartNew()
         Do
             Dialogs.Pump(100)
         Loop While point.DialogResult <> DialogResult.OK AndAlso sw.ElapsedMilliseconds < 10000
         point.Dispose()
+    End Sub
+
+    ' Issue 42: the member screen's 포인트 tab lists the member's history: 1,500 earned (expiring in a
+    ' year, with the balance after it) and 300 used.
+    <Fact>
+    Public Sub PointTabListsEarnedAndUsedPoints()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd("MH" & Guid.NewGuid().ToString("N").Substring(0, 6), "01055511011")
+            sbAddPoints(intKey, "1500", Sub(p) p.cboExpireDate.SelectedIndex = 3)
+            sbAddPoints(intKey, "300", Sub(p) p.rsPointDiv.Checked = False)
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim info As New ucMemberInfo With {.Dock = DockStyle.Fill}
+            host.Controls.Add(info)
+            host.Show()
+            Dialogs.Pump(500)
+            info.fnSetMemberKey = intKey
+            Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
+            detail.TabControl1.SelectedTab = detail.tabMemberPoint
+            Dialogs.Pump(500)
+            Dim lv As ListView = detail.lvMemberInfoPoint
+            Assert.Equal({"적립 1,500 1,500", "사용 -300 "}, lv.Items.Cast(Of ListViewItem)().OrderByDescending(Function(i) fnCell(lv, i, "구분")).
+                         Select(Function(i) fnCell(lv, i, "구분") & " " & fnCell(lv, i, "포인트") & " " & fnCell(lv, i, "잔액")).ToArray())
+            host.Dispose()
+        End Using
     End Sub
 
     ' Issue 31: an edit of a member with point history keeps the balance (the window shows it

@@ -32,10 +32,11 @@ Public Class OnlineCommunityTests
     End Sub
 
     ' Runs vsftpd on a free port with anonymous uploads into a temp folder, as start.sh does, and
-    ' points the program's FTP settings at it (the stand-in hands out start.sh's port).
+    ' points the program's FTP settings at it (the stand-in hands out start.sh's port); its folder
+    ' is the one whose files the server stand-in serves to the program's file addresses.
     Friend Class LocalFtp
         Implements IDisposable
-        Public ReadOnly Root As String = Path.Combine(Path.GetTempPath(), "renrilia-ftp-" & Guid.NewGuid().ToString("N"))
+        Public ReadOnly Root As String = ServerFixture.FtpRoot
         Private ReadOnly ftpd As Process
         Private ReadOnly strOld() As String
 

@@ -1,7 +1,9 @@
 ' Runs the server stand-in (stubs/CrmServer) on 127.0.0.1 for the tests, in a fresh data folder,
-' and points the program's DBREQ at it. The account the tests sign in with is the tests' own data:
-' its identity check is marked done and its usage period runs a month past today; its plan is
-' the one the sign-up gives a new account (PriceKey 1 of the service's plans, data/VITAMIN_PRICETABLE).
+' and points the program's DBREQ at it, and its file addresses at the tests' FTP folder
+' (OnlineCommunityTests.LocalFtp's), whose files it serves too. The account the tests sign in with
+' is the tests' own data: its identity check is marked done and its usage period runs a month past
+' today; its plan is the one the sign-up gives a new account (PriceKey 1 of the service's plans,
+' data/VITAMIN_PRICETABLE).
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -13,6 +15,7 @@ Public Class ServerFixture
     Public Const UserPwd As String = "pw1234"
     Public Const UserKey As Integer = 7
     Public ReadOnly DataFolder As String = Path.Combine(Path.GetTempPath(), "renrilia-test-" & Guid.NewGuid().ToString("N"))
+    Public Shared ReadOnly FtpRoot As String = Path.Combine(Path.GetTempPath(), "renrilia-ftp-" & Guid.NewGuid().ToString("N"))
     Private ReadOnly server As Process
 
     Public Sub New()
@@ -30,7 +33,7 @@ Public Class ServerFixture
         Dim intPort As Integer = CType(tcp.LocalEndpoint, IPEndPoint).Port
         tcp.Stop()
         Dim strExe As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "CrmServer.exe")
-        server = Process.Start(New ProcessStartInfo("mono", $"""{strExe}"" {intPort} ""{DataFolder}""") With {.UseShellExecute = False})
+        server = Process.Start(New ProcessStartInfo("mono", $"""{strExe}"" {intPort} ""{DataFolder}"" ""{Path.Combine(FtpRoot, "ftp")}""") With {.UseShellExecute = False})
         For i As Integer = 1 To 100
             Try
                 Using New TcpClient("127.0.0.1", intPort)
@@ -41,6 +44,7 @@ Public Class ServerFixture
             End Try
         Next
         Environment.SetEnvironmentVariable("RENRILIA_SERVER_URL", $"http://127.0.0.1:{intPort}/Service/App/V3_SelectData.aspx")
+        Environment.SetEnvironmentVariable("RENRILIA_FILES_URL", $"http://127.0.0.1:{intPort}/")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
