@@ -175,7 +175,8 @@ Partial Public Class frmConfigReceipt
             '----- </커서변경> -----
 
             dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_SELECT",
-                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                                            New SqlParameter("@FormDiv", 1))
 
             ' EndUpdate sits in Finally so the list repaints even when loading fails partway.
             lvForm.BeginUpdate()

@@ -54,9 +54,9 @@ Public Class frmUserRegisterStep3
     End Sub
 
     Private Function fnFormValidCheck() As Boolean
+        If txtUserId.Enabled = True Then FUNC_MSGBOX.ShowMsg("아이디 중복 여부를 확인하여 주세요.", MsgBoxStyle.Exclamation) : Return False
         pnlMain.Enabled = False : btnOk.Enabled = False : btnCancel.Enabled = False
 
-        If txtUserId.Enabled = True Then FUNC_MSGBOX.ShowMsg("아이디 중복 여부를 확인하여 주세요.", MsgBoxStyle.Exclamation) : Return False
         If txtUserPwd.Text.Length = 0 Then FUNC_MSGBOX.ShowMsg("비밀번호를 입력하여 주세요.", MsgBoxStyle.Exclamation) : Return False
         If txtUserPwd.Text.Length < 6 Then FUNC_MSGBOX.ShowMsg("비밀번호가 너무 짧습니다.", MsgBoxStyle.Exclamation) : Return False
         If txtUserPwd.Text <> txtUserPwd2.Text Then FUNC_MSGBOX.ShowMsg("두개의 비밀번호가 일치하지 않습니다.", MsgBoxStyle.Exclamation) : Return False

@@ -17,7 +17,7 @@ Public Class ucMainTopNew
 
     ''' <summary>The 설정 menu: each settings window by its title.</summary>
     Private ReadOnly configWindows As New Dictionary(Of String, Func(Of Form)) From {
-        {"매장 정보 변경", Function() New frmConfigShopInfo(0)},
+        {"매장 정보 변경", Function() New frmConfigShopInfo(0) With {.intShopKey = 1}},
         {"사업자 정보", Function() New frmConfigCompanyInfo(0)},
         {"기초 자료 설정", Function() New frmConfigBasic},
         {"시스템 설정", Function() New frmConfigSystem("")},
@@ -29,8 +29,6 @@ Public Class ucMainTopNew
         {"출력물 설정", Function() New frmConfigReceipt("")},
         {"직원 기초 자료", Function() New frmConfigStaff},
         {"이용약관 설정", Function() New frmConfigAgreement("")},
-        {"입출금 문자 설정", Function() New frmBankingConfig},
-        {"달력 설정", Function() New frmConfigPlanCalendar},
         {"입력 양식 설정", Function() New frmConfigBizTemplate}}
 
     Public Sub initMainTop()

@@ -296,7 +296,7 @@ Public Module Verbs
             ' Col>=Param, Col<=Param: a range (dates or numbers); a date bound with no time of day
             ' takes in that whole day. Col>=now-Param: within the last Param days (now-#0: today). Col<Param,
             ' Col>Param: the bound itself left out (times that meet but don't overlap).
-            If f.Contains(">") OrElse f.Contains("<") Then
+            If (f.Contains(">") OrElse f.Contains("<")) AndAlso Not f.Contains("[") Then
                 ' The column may be a part of a date (year(Col) < RegYear), the bound a fixed #value
                 ' (UnPayPrice>#0, LimitDate>=now-#0: from today).
                 Dim range As Match = Regex.Match(f, "^([\w()]+)\s*([<>]=?)\s*(now-)?(#?\w+)$")
@@ -339,12 +339,15 @@ Public Module Verbs
     End Function
 
     ' A filter on a join TABLE.Col[Key] holds where any row of TABLE joined to this one has the
-    ' value (one of a plan's members); other filters compare the column's own value.
+    ' value (one of a plan's members); other filters compare the column's own value. The key may
+    ' add conditions on that row, &Col=#v, &Col>=#v, &Col<=#v (a member holding a pass).
     Private Function Holds(row As DataRow, strCol As String, strValue As String) As Boolean
-        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(\w+)\]$")
+        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(\w+)((?:&\w+[<>]?=#\w+)*)\]$")
         If Not join.Success Then Return Canon(Value(row, strCol)) = Canon(strValue)
         Dim strHere As String = Canon(Value(row, join.Groups(3).Value))
-        Return Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Any(Function(r) Canon(Value(r, join.Groups(3).Value)) = strHere AndAlso Canon(Value(r, join.Groups(2).Value)) = Canon(strValue))
+        Dim conds As List(Of Match) = join.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(c) Regex.Match(c, "^(\w+)([<>]?)=#(\w+)$")).ToList()
+        Return Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Any(Function(r) Canon(Value(r, join.Groups(3).Value)) = strHere AndAlso Canon(Value(r, join.Groups(2).Value)) = Canon(strValue) AndAlso
+            conds.All(Function(c) If(c.Groups(2).Value = "", Canon(Value(r, c.Groups(1).Value)) = Canon(c.Groups(3).Value), (ToNumber(Value(r, c.Groups(1).Value)) - ToNumber(c.Groups(3).Value)) * If(c.Groups(2).Value = ">", 1, -1) >= 0)))
     End Function
 
     ' One row: the count of the rows (or, for sum, the total of the first column's source) in the

@@ -70,7 +70,8 @@ Public Class HomeStatusTests
         Dialogs.Pump(200)
     End Sub
 
-    ' The sales statistics, on the daily tab, for the product strProduct and period choice intDiv.
+    ' The sales statistics, on the daily tab, for the product strProduct and period choice intDiv:
+    ' each series' points that aren't 0, with their places (a point a period, from the first).
     Private Shared Function Points(status As ucStatusPayment, strProduct As String, intDiv As Integer) As Dictionary(Of String, String)
         status.cboStatusDiv.SelectedIndex = intDiv
         WaitFor(status.BackgroundWorker1)
@@ -82,7 +83,7 @@ Public Class HomeStatusTests
         WaitFor(status.BackgroundWorker1)
         Dim result As New Dictionary(Of String, String)
         For Each strSeries As String In {"Series3", "Series4"}
-            result(strSeries) = String.Join(" ", status.chartPaymentDaily.Series(strSeries).Points.Select(Function(p As DataPoint) p.AxisLabel & "=" & p.YValues(0)))
+            result(strSeries) = String.Join(" ", status.chartPaymentDaily.Series(strSeries).Points.Select(Function(p As DataPoint, i As Integer) i & ":" & p.AxisLabel & "=" & p.YValues(0)).Where(Function(t) Not t.EndsWith("=0")))
         Next
         Return result
     End Function
@@ -145,8 +146,8 @@ Public Class HomeStatusTests
             ' Daily, this month: today's point holds the two sales and their 24 thousand won.
             Dim daily As Dictionary(Of String, String) = Points(status, strProduct, 0)
             Assert.Equal(New Date(Today.Year, Today.Month, 1).ToString("yyyy-MM-dd"), status.dtpPayDaily.fnGetStartDate())
-            Assert.Equal(Today.Day & "일=2", daily("Series3"))
-            Assert.Equal(Today.Day & "일=24", daily("Series4"))
+            Assert.Equal(Today.Day - 1 & ":" & Today.Day & "일=2", daily("Series3"))
+            Assert.Equal(Today.Day - 1 & ":" & Today.Day & "일=24", daily("Series4"))
             Assert.NotEqual("0건", status.txtStatusDailyA.Text)
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
             frm.Dispose()
@@ -171,9 +172,9 @@ Public Class HomeStatusTests
             status.TabControl1.SelectedTab = status.tabPayDaily
             WaitFor(status.BackgroundWorker1)
             ' Monthly, hourly and by weekday: the sale lands on this month, its hour and today.
-            Assert.Equal(Today.Month & "월=1", Points(status, strProduct, 1)("Series3"))
-            Assert.Contains(Points(status, strProduct, 2)("Series4"), {intHour & "시=3", Now.Hour & "시=3"})
-            Assert.Equal("일월화수목금토".Substring(CInt(Today.DayOfWeek), 1) & "=1", Points(status, strProduct, 3)("Series3"))
+            Assert.Equal(Today.Month - 1 & ":" & Today.Month & "월=1", Points(status, strProduct, 1)("Series3"))
+            Assert.Contains(Points(status, strProduct, 2)("Series4"), {intHour & ":" & intHour & "시=3", Now.Hour & ":" & Now.Hour & "시=3"})
+            Assert.Equal(CInt(Today.DayOfWeek) & ":" & "일월화수목금토".Substring(CInt(Today.DayOfWeek), 1) & "=1", Points(status, strProduct, 3)("Series3"))
             frm.Dispose()
         End Using
     End Sub
@@ -365,6 +366,8 @@ Public Class HomeStatusTests
             Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "다음권-" & strTag, "ProductType", 1, "PayPrice", 40000, "SellDate", Now.AddMonths(-2), "PayDate", Now.AddMonths(-2), "LimitDate", Today.AddMonths(1).AddDays(1 - Today.Day))
             Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intKim, "ProductName", "재등록권-" & strTag, "ProductType", 1, "PayPrice", 20000, "SellDate", Now, "PayDate", Now, "LimitDate", Today.AddMonths(2))
             Proc("CS_ACCOUNT_INSERT", "AccountKey", 0, "AccountDiv", False, "AccountDetail", "재료비-" & strTag, "Price", 3000, "AccountDate", Now, "PayDate", Now, "PayTF", True)
+            ' Kim's age range, which the new members' list names.
+            Proc("CS_MEMBER_UPDATE_ALL", "MemberKey", intKim, "AgeRange", Proc("CS_CFG_AGERANGE_INSERT", "AgeRangeKey", 0, "AgeRangeName", "20대-" & strTag), "AgeRangeTF", True)
         End Using
         Sell(intKim, strA)
         Sell(intLee, strB)
@@ -413,6 +416,11 @@ Public Class HomeStatusTests
             mem.TabControl1.SelectedTab = mem.tabMemberSecede
             WaitFor(mem.BackgroundWorker1)
             Assert.Equal("만기회원-" & strTag, Assert.Single(mem.lvStatusMemberSecede.Items.Cast(Of ListViewItem)()).SubItems(1).Text)
+            ' The month's new members, with their age range's name.
+            mem.TabControl1.SelectedTab = mem.tabMemberNew
+            WaitFor(mem.BackgroundWorker1)
+            Dim kim As ListViewItem = mem.lvStatusMemberNew.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = "김남-" & strTag)
+            Assert.Equal("20대-" & strTag, kim.SubItems(6).Text)
             Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("오류"))
             frm.Dispose()
         End Using
@@ -491,12 +499,16 @@ Public Class HomeStatusTests
             For Each pair In {Tuple.Create(intKim, Now), Tuple.Create(intKim, Now), Tuple.Create(intLee, Now.AddMonths(-1))}
                 Proc("CS_MEMBER_ATTEND_INSERT", "AttendKey", 0, "MemberKey", pair.Item1, "AttendType", 0, "AttendDate", pair.Item2)
             Next
+            ' Kim holds a pass; Lee has bought a plain item only.
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intKim, "ProductName", "출석권-" & strTag, "ProductType", 1, "SellDate", Now, "LimitDate", Today.AddMonths(1))
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intLee, "ProductName", "소품-" & strTag, "ProductType", 0, "SellDate", Now, "LimitDate", Today.AddMonths(1))
             ' Another staff member's work log of last month, left out of this month's list.
             Proc("CS_BIZLOG_INSERT", "BizLogKey", 0, "LoginKey", 99, "LoginUserName", "다른직원-" & strTag, "BizLogDate", Now.AddMonths(-1), "BizLogDesc", "지난달 업무")
         End Using
 
         Using dialogs As New Dialogs()
-            ' The register: one row a member, today's column marked, the month's total.
+            ' The register: one row a member, today's column marked, the month's total; its first
+            ' choice, 회원권 회원, leaves out the member without a pass, whom 전체 회원 lists.
             Dim attend As New ucAttendList()
             Dim frm As Form = Host(attend)
             WaitFor(attend.BackgroundWorker1)
@@ -506,6 +518,11 @@ Public Class HomeStatusTests
             Dim kim As ListViewItem = Assert.Single(rows, Function(i) i.SubItems(1).Text = strKim)
             Assert.Equal("○", kim.SubItems(Today.Day + 7).Text)
             Assert.Equal("1", kim.SubItems(39).Text)
+            Assert.DoesNotContain(rows, Function(i) i.SubItems(1).Text = strLee)
+            Choose(attend.cboMemberStatusBoard, "전체 회원")
+            Dialogs.Click(attend.btnMemberSearchBoard)
+            WaitFor(attend.BackgroundWorker1)
+            rows = attend.lvAttendBoard.Items.Cast(Of ListViewItem)().ToList()
             Dim lee As ListViewItem = Assert.Single(rows, Function(i) i.SubItems(1).Text = strLee)
             Assert.Equal("0", lee.SubItems(39).Text)
             Assert.DoesNotContain(lee.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "○")
@@ -573,7 +590,7 @@ Public Class HomeStatusTests
             WaitFor(status.BackgroundWorker1)
             ' The member group chosen keeps the day to its member's sale (the other member's is left out).
             Choose(status.cboMemberGroupDaily, strGroup)
-            Assert.Equal(Today.Day & "일=1", Points(status, strProduct, 0)("Series3"))
+            Assert.Equal(Today.Day - 1 & ":" & Today.Day & "일=1", Points(status, strProduct, 0)("Series3"))
             frm.Dispose()
         End Using
     End Sub

@@ -147,12 +147,17 @@ Public Class MainWindowTests
         Assert.Contains(seen, Function(s) s.StartsWith("frmNameAuthWaiting"))
         Assert.Equal(strId, login.txtUserId.Text)
 
-        ' The id is taken now, and the new account signs in only once its identity check is done,
-        ' which the stand-in never completes.
+        ' The id is taken now: 가입하기 without 중복 확인 is refused, and the check says so. The new
+        ' account signs in only once its identity check is done, which the stand-in never completes.
         Using dialogs As New Dialogs()
             Dim step3 As New frmUserRegisterStep3()
             step3.Show()
             step3.txtUserId.Text = strId
+            step3.txtUserPwd.Text = "pw5678"
+            step3.txtUserPwd2.Text = "pw5678"
+            Dialogs.Click(step3.btnOk)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("아이디 중복 여부를 확인하여 주세요"))
+            Assert.Equal(DialogResult.None, step3.DialogResult)
             Dialogs.Click(step3.btnDupliCheck)
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("누군가 사용중인 아이디입니다"))
             step3.Dispose()

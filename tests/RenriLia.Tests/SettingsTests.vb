@@ -329,13 +329,25 @@ Public Class SettingsTests
     End Sub
 
     ' Issue 38: the top bar's 설정 menu opens each settings window, those that no other line opens
-    ' among them, without an error.
+    ' among them, without an error. Issue 47: 매장 정보 변경 opens on the shop that the first-run
+    ' wizard named; the two windows with no code of their own are off the menu.
     <Fact>
     Public Sub TopBarSettingsMenuOpensEachSettingsWindow()
         Session.SignIn()
         Dim strLog As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
         Dim lngReports As Long = If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0)
+        Dim strShop As String = "SH" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 공방"
+        Dim strRead As String = Nothing
         Dim seen As New List(Of String)
+        Dim greeting As New frmNewUserGreeting()
+        greeting.Show()
+        Dim saved As New List(Of String)
+        sbAnswering(saved, Function(f) If(TypeOf f Is frmConfigShopInfo, Sub()
+                                                                            DirectCast(f, frmConfigShopInfo).txtShopName.Text = strShop
+                                                                            Dialogs.Click(DirectCast(f, frmConfigShopInfo).btnOk)
+                                                                        End Sub, Nothing), Sub() Dialogs.Click(greeting.btnStep1))
+        greeting.Dispose()
+        Assert.Contains(saved, Function(s) s.Contains("매장 정보가 변경되었습니다"))
         Dim main As New frmMainMdi5()
         Using New Dialogs()
             main.Show()
@@ -346,14 +358,20 @@ Public Class SettingsTests
             Dialogs.Pump(100)
             Assert.True(main.UcMainTopNew1.cmsConfig.Visible)
             ' A click on an entry reaches the menu as its ItemClicked (PerformClick raises only the entry's Click).
-            sbAnswering(seen, Function(f) Nothing, Sub() GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.UcMainTopNew1.cmsConfig, {New ToolStripItemClickedEventArgs(item)}))
+            sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigShopInfo, Sub()
+                                                                                strRead = DirectCast(f, frmConfigShopInfo).txtShopName.Text
+                                                                                f.DialogResult = DialogResult.Cancel
+                                                                            End Sub, Nothing),
+                        Sub() GetType(ToolStrip).GetMethod("OnItemClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.UcMainTopNew1.cmsConfig, {New ToolStripItemClickedEventArgs(item)}))
         Next
-        For Each t As Type In {GetType(frmConfigShopInfo), GetType(frmConfigCompanyInfo), GetType(frmConfigBasic), GetType(frmConfigSystem),
+        Assert.Equal(strShop, strRead)
+        For Each t As Type In {GetType(frmConfigCompanyInfo), GetType(frmConfigBasic), GetType(frmConfigSystem),
                                GetType(frmConfigMessage), GetType(frmConfigService), GetType(frmConfigReserve), GetType(frmConfigAttend),
                                GetType(frmConfigCounsel), GetType(frmConfigReceipt), GetType(frmConfigStaff), GetType(frmConfigAgreement),
-                               GetType(frmBankingConfig), GetType(frmConfigPlanCalendar), GetType(frmConfigBizTemplate)}
+                               GetType(frmConfigBizTemplate)}
             Assert.Contains(seen, Function(s) s.StartsWith(t.Name & ":"))
         Next
+        Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmBankingConfig:") OrElse s.StartsWith("frmConfigPlanCalendar:"))
         Assert.DoesNotContain(seen, Function(s) s.StartsWith("frmMessageBox"))
         Assert.Equal(0, If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0) - lngReports)
         main.Dispose()
@@ -401,6 +419,12 @@ Public Class SettingsTests
         Dim receipt As New frmConfigReceipt()
         receipt.Show()
         Dialogs.Pump(500)
+        ' A print form and a label, each listed with its own kind only (issue 47).
+        sbSelect(receipt.lvConfig, "B")
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormAdd, Sub()
+                                                                          DirectCast(f, frmConfigFormAdd).txtFormName.Text = strTag & " 회원카드"
+                                                                          Dialogs.Click(DirectCast(f, frmConfigFormAdd).btnOk)
+                                                                      End Sub, Nothing), Sub() Dialogs.Click(receipt.btnFormAdd))
         sbSelect(receipt.lvConfig, "G")
         sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormAdd, Sub()
                                                                           Dim label = DirectCast(f, frmConfigFormAdd)
@@ -409,6 +433,10 @@ Public Class SettingsTests
                                                                           label.txtFormHeight.Text = "30"
                                                                           Dialogs.Click(label.btnOk)
                                                                       End Sub, Nothing), Sub() Dialogs.Click(receipt.btnLabelAdd))
+        Assert.Equal({strTag & " 가격표"}, fnTexts(receipt.lvLabel).Where(Function(t) t.StartsWith(strTag)))
+        sbSelect(receipt.lvConfig, "B")
+        Assert.Equal({strTag & " 회원카드"}, fnTexts(receipt.lvForm).Where(Function(t) t.StartsWith(strTag)))
+        sbSelect(receipt.lvConfig, "G")
         receipt.lvLabel.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = strTag & " 가격표").Selected = True
         Dialogs.Pump(200)
         Dim strItems As String = ""
