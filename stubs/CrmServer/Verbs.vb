@@ -70,6 +70,16 @@ Public Module Verbs
                 If spec.Filters.Count > 0 AndAlso params.ContainsKey(strKeyParam) AndAlso Not {"0", "-1", ""}.Contains(Canon(params(strKeyParam))) Then
                     rows = Matching(dt, {spec.Filters(0), "UserKey"}.ToList(), params, True)
                 End If
+                ' A later filter unique(Col+Col2): where another row already holds the call's values
+                ' in those columns (a name taken), nothing is stored and the answer is -1
+                ' (unique(Col+Col2)#value: that value).
+                For Each strUnique As String In spec.Filters.Skip(1).Where(Function(f) f.StartsWith("unique("))
+                    If Matching(dt, strUnique.Substring(7, strUnique.IndexOf(")"c) - 7).Split("+"c).ToList(), params, True).Except(rows).Any() Then
+                        Dim dtTaken As DataTable = Answer(KeyColumns(spec), New List(Of DataRow) From {dt.NewRow()}, Nothing)
+                        dtTaken.Rows(0)(0) = If(strUnique.Contains(")#"), ToNumber(strUnique.Substring(strUnique.IndexOf(")#") + 2)), -1D)
+                        Return dtTaken
+                    End If
+                Next
                 Dim row As DataRow
                 If rows.Count > 0 Then
                     row = rows(0)
@@ -79,16 +89,6 @@ Public Module Verbs
                         Store.Put(row, kv.Key, kv.Value)
                     Next
                 Else
-                    ' A later filter unique(Col+Col2): where a row already holds the call's values in
-                    ' those columns (a name taken), nothing is stored and the answer is -1
-                    ' (unique(Col+Col2)#value: that value).
-                    For Each strUnique As String In spec.Filters.Skip(1).Where(Function(f) f.StartsWith("unique("))
-                        If Matching(dt, strUnique.Substring(7, strUnique.IndexOf(")"c) - 7).Split("+"c).ToList(), params, True).Count > 0 Then
-                            Dim dtTaken As DataTable = Answer(KeyColumns(spec), New List(Of DataRow) From {dt.NewRow()}, Nothing)
-                            dtTaken.Rows(0)(0) = If(strUnique.Contains(")#"), ToNumber(strUnique.Substring(strUnique.IndexOf(")#") + 2)), -1D)
-                            Return dtTaken
-                        End If
-                    Next
                     ' An insert whose answer reads joins is an INSERT ... SELECT: the joined values
                     ' (read from the row as the call gives it) are stored in the new row, and where
                     ' the first join finds no row nothing is.

@@ -125,6 +125,20 @@ Public Class ReserveTests
             Next
             Assert.Contains(ans.Seen, Function(s) s.Contains("이미 등록된 예약 유형입니다."))
             Assert.Contains(ans.Seen, Function(s) s.Contains("이미 등록된 호실명입니다."))
+            ' A second type renamed to the first one's name is refused the same way; it keeps its own.
+            ans.Fill(GetType(frmConfigReserveTypeAdd)) = Sub(f)
+                                                             Dim frmType As frmConfigReserveTypeAdd = CType(f, frmConfigReserveTypeAdd)
+                                                             frmType.txtReserveTypeName.Text = strTag & If(frmType.txtReserveTypeName.Text = "", " 펌", " 커트")
+                                                             Dialogs.Click(frmType.btnOk)
+                                                             If f.DialogResult <> DialogResult.OK Then f.DialogResult = DialogResult.Cancel
+                                                         End Sub
+            Dialogs.Click(cfg.btnReserveTypeAdd)
+            Dialogs.Pump(500)
+            cfg.lvReserveType.Items.Cast(Of ListViewItem)().First(Function(i) i.Text = strTag & " 펌").Selected = True
+            Dialogs.Click(cfg.btnReserveTypeMofidy)
+            Dialogs.Pump(500)
+            Assert.Equal(2, ans.Seen.Where(Function(s) s.Contains("이미 등록된 예약 유형입니다.")).Count())
+            Assert.Single(cfg.lvReserveType.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strTag & " 펌")
             ans.Fill(GetType(frmConfigReserveCancelReasonAdd)) = Sub(f)
                                                                      CType(f, frmConfigReserveCancelReasonAdd).txtCancelReasonName.Text = strTag & " 고객 사정"
                                                                      Dialogs.Click(CType(f, frmConfigReserveCancelReasonAdd).btnOk)
