@@ -420,6 +420,16 @@ Public Class SalesTests
                                                               New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                               New SqlClient.SqlParameter("@TransactionKey", CInt(RcCode.fnCtype(itemE.Tag).fnCode("TransactionKey"))))
         Assert.True(CBool(dtLines.Rows.Cast(Of DataRow)().Single()("TaxFreeTF")), "reprinted as tax-free")
+        ' 발송 on the member's sale C opens its delivery window; the delivery then stands on the sale's line.
+        Dim itemC As ListViewItem = list.lvPaymentPaymentList.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(c) c.Text = strC))
+        itemC.Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmMemberLogisAdd)(seen, Sub(f)
+                                                   f.txtLogisNumber.Text = "600" & strTag
+                                                   Dialogs.Click(f.btnOk)
+                                               End Sub, Sub() Dialogs.Click(list.btnLogisAdd))
+        Reload(list)
+        Assert.Contains(Rows(list.lvPaymentPaymentList), Function(r) r.Contains("|" & strC & "|") AndAlso r.Contains("|600" & strTag & "|"))
         list.ParentForm.Dispose()
 
         ' 비회원 판매 현황 lists the non-member's sale, not the member's.
