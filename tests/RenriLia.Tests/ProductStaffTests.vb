@@ -1,5 +1,6 @@
 ' Products, stock and staff (issue 18): two products added from the product list (one refused
-' without a name, one with a name taken); stock received from a supplier raises the count and a
+' without a name, one with a name taken), the first's reservation window (예약 설정) on its own name
+' and price and reopened with what it saved; stock received from a supplier raises the count and a
 ' member sale lowers it; two staff members added, an attendance recorded, a holiday entered and
 ' accepted (and counted as used), their pay window's totals, one removed; a staff member signs in
 ' with their own permissions.
@@ -99,6 +100,23 @@ Public Class ProductStaffTests
         Dim names As List(Of String) = Rows(list.lvProduct)
         Assert.Contains(names, Function(r) r.Contains(strA))
         Assert.Contains(names, Function(r) r.Contains(strB))
+
+        ' 예약 설정 on the first product: its own name and price, then what it saves read back.
+        Dim opened As New List(Of String)
+        For Each intPass As Integer In {1, 2}
+            Row(list.lvProduct, strA).Selected = True
+            Dialogs.Pump(100)
+            WithDialog(Of frmProductModifyOutReserve)(seen,
+                Sub(f)
+                    opened.Add(String.Join("|", f.txtProductName.Text, f.txtProductPrice.Text, f.txtOutProductName.Text, f.txtProductPriceSale.GetMoneyValue, f.cboRunTimeMinute.Text))
+                    f.txtOutProductName.Text = "예약샴푸-" & strTag
+                    f.txtProductPriceSale.SetMoneyValue = 12000
+                    f.cboRunTimeMinute.SelectedIndex = 3
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnProductModifyReserve))
+        Next
+        Assert.Equal({strA & "|15,000원|" & strA & "|0|없음", strA & "|15,000원|예약샴푸-" & strTag & "|12000|30분"}, opened)
 
         Dim frmEmpty As New frmProductAdd(0)
         Using dialogs As New Dialogs()
