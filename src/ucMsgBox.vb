@@ -33,7 +33,8 @@ Public Class ucMsgBox
 
     ''' <summary>
     ''' The sender-number check comes before the identity check, so the first missing requirement is
-    ''' the one reported. In both failure cases editing is locked and advertising is off.
+    ''' the one reported. In both failure cases editing is locked. The ad flag stays the host's
+    ''' (fnSetAdverTF, from its 광고 checkbox).
     ''' </summary>
     Public Sub sbInitSmsStatus()
         '폼디자인 모드에서는 실행 안함
@@ -44,21 +45,18 @@ Public Class ucMsgBox
 
             btnSpCharAdd.Enabled = False
             btnAttachImage.Enabled = False
-            blnAdverTF = False
         ElseIf VARS_LOGIN_NAME_AUTH_TF = False Then
             txtContents.Text = "정보통신망법에 따라서 메시지를 보내기 위해서는 반드시 본인 확인을 거쳐야 합니다. [본인 인증] 버튼을 클릭하면 본인 인증이 가능합니다."
             txtContents.Enabled = False
 
             btnSpCharAdd.Enabled = False
             btnAttachImage.Enabled = False
-            blnAdverTF = False
         Else
             txtContents.Text = ""
             txtContents.Enabled = True
 
             btnSpCharAdd.Enabled = True
             btnAttachImage.Enabled = True
-            blnAdverTF = True
         End If
     End Sub
 

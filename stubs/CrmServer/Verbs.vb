@@ -149,9 +149,10 @@ Public Module Verbs
                     For Each kv In params
                         If flagged.Count = 0 AndAlso Not spec.Filters.Any(Function(f) f.Split("="c).Last().Trim().Equals(kv.Key, StringComparison.OrdinalIgnoreCase)) AndAlso Not Keeps(spec, kv) Then Store.Put(row, kv.Key, kv.Value)
                     Next
-                    ' A later column Name=#value is written as that value (a status the procedure sets).
-                    For Each col As ColumnSpec In spec.Columns.Skip(1).Where(Function(c) c.Source.StartsWith("#"))
-                        Store.Put(row, col.Name, col.Source.Substring(1))
+                    ' A later column Name=#value is written as that value (a status the procedure sets),
+                    ' Name=now as the server's time.
+                    For Each col As ColumnSpec In spec.Columns.Skip(1).Where(Function(c) c.Source.StartsWith("#") OrElse c.Source = "now")
+                        Store.Put(row, col.Name, Value(row, col.Source))
                     Next
                 Next
                 If rows.Count = 0 AndAlso spec.Verb = "save" Then
@@ -317,7 +318,8 @@ Public Module Verbs
                 ' The column may be a part of a date (year(Col) < RegYear), the bound a fixed #value
                 ' (UnPayPrice>#0, LimitDate>=now-#0: from today).
                 Dim range As Match = Regex.Match(f, "^([\w()]+)\s*([<>]=?)\s*(now-)?(#?\w+)$")
-                Dim strBound As String = If(range.Groups(4).Value.StartsWith("#"), range.Groups(4).Value.Substring(1), Nothing)
+                ' Col>now: the bound is the server's time (a reservation still to come).
+                Dim strBound As String = If(range.Groups(4).Value.StartsWith("#"), range.Groups(4).Value.Substring(1), If(range.Groups(4).Value = "now", Now.ToString("s", CultureInfo.InvariantCulture), Nothing))
                 If range.Success AndAlso (strBound IsNot Nothing OrElse params.TryGetValue(range.Groups(4).Value, strBound)) AndAlso strBound.Trim().Length > 0 Then
                     If range.Groups(3).Success Then strBound = Today.AddDays(-ToNumber(strBound)).ToString("s", CultureInfo.InvariantCulture)
                     ranges.Add({range.Groups(1).Value, range.Groups(2).Value, strBound})

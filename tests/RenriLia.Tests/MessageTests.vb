@@ -7,7 +7,9 @@
 ' the automatic message kinds listed by group, one changed and kept for this account alone; the
 ' notification talks' kinds by group. Issue 44: {이름} filled per recipient, short by the program's
 ' byte count; an auto message's send time kept; a coupon's counts; a fax page in the FTP folder and
-' its list; the blacklist's duplicate; the first-call message.
+' its list; the blacklist's duplicate; the first-call message. A reserved SMS cancelled from the
+' sent list (a sent one refused); the box's ad flag left off by a sender registered after 광고 was
+' unticked.
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
@@ -228,6 +230,14 @@ Public Class MessageTests
             answers.Reply("충전하시겠습니까", DialogResult.No)
             answers.When(Of RiverControl.frmSmsNotice)(Sub(f) f.DialogResult = DialogResult.OK)
             sms.chkAdverTF.Checked = False
+            ' A second sender registered from the screen's button after 광고 was unticked: the box
+            ' keeps the ad flag off, so its count and class are those of the text as it goes out.
+            answers.When(Of frmConfigMessage)(Sub(f) f.BeginInvoke(Sub()
+                                                                       RegisterSender(answers, "0212345679", f)
+                                                                       f.Close()
+                                                                   End Sub))
+            Dialogs.Click(sms.btnSenderList)
+            Dialogs.Pump(300)
             Const strText As String = "님 내일은 정기 휴무입니다. 모레 다시 뵙겠습니다"
             sms.UcMsgBox1.txtContents.Text = strTag & " {이름}" & strText
             Assert.Equal("단문 (62/80)", sms.UcMsgBox1.txtSmsDiv.Text)
@@ -288,6 +298,61 @@ Public Class MessageTests
             sms.ParentForm.Dispose()
         End Using
     End Sub
+    ' A reserved SMS (예약 전송 ticked: the send time the pickers hold, tomorrow) is cancelled from
+    ' the sent list, which then reads it as settled (실패, no longer 예약); one already sent, and the
+    ' cancelled one again, are refused.
+    <Fact>
+    Public Sub ReservedSmsIsCancelledFromTheSentListAndASentOneIsNot()
+        Session.SignIn()
+        Using answers As New Answers()
+            AddMember(strTag & " 예약", "01066609009")
+            Dim sms As ucSms = OpenMessages(answers, "0812345678")
+            FindMembers(sms)
+            sms.lvSmsMember.Items(0).Checked = True
+            answers.Reply("충전하시겠습니까", DialogResult.No)
+            sms.chkAdverTF.Checked = False
+            sms.chkReserveTF.Checked = True
+            sms.UcMsgBox1.txtContents.Text = strTag & " 예약 문자"
+            Dialogs.Click(sms.btnSmsSend)
+            Dialogs.Pump(500)
+            Assert.Contains(answers.Seen, Function(s) s.StartsWith("frmSmsSendResult") AndAlso s.Contains("전송 성공 1"))
+            ' One sent a minute ago, stored by the test's own call as the send stores one.
+            DBCONN.fnGetExecProcScalar(0, "CS_SMS_SEND",
+                                       New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@Phone", "01066609009"),
+                                       New SqlClient.SqlParameter("@Message", strTag & " 보낸 문자"),
+                                       New SqlClient.SqlParameter("@SendDiv", "S"),
+                                       New SqlClient.SqlParameter("@SendDate", Now.AddMinutes(-1)))
+
+            sms.TabControl1.SelectedTab = sms.tabSmsList
+            Dim fnRow = Function(strText As String) sms.lvSmsSmsList.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems(5).Text = strTag & strText)
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitList(sms)
+            Loop While (fnRow(" 예약 문자") Is Nothing OrElse fnRow(" 보낸 문자") Is Nothing) AndAlso sw.ElapsedMilliseconds < 15000
+            Assert.Equal("예약", fnRow(" 예약 문자").Text)
+
+            ' Both selected: the reserved one alone is cancelled.
+            fnRow(" 예약 문자").Selected = True
+            fnRow(" 보낸 문자").Selected = True
+            Dialogs.Click(sms.btnSmsCancel)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("1건의 예약 문자가 취소되었습니다"))
+            sw.Restart()
+            Do
+                WaitList(sms)
+            Loop While fnRow(" 예약 문자")?.SubItems(4).Text <> "실패" AndAlso sw.ElapsedMilliseconds < 15000
+            Assert.Equal("실패", fnRow(" 예약 문자").SubItems(4).Text)
+            Assert.NotEqual("예약", fnRow(" 예약 문자").Text)
+
+            ' Again: neither can be cancelled.
+            fnRow(" 예약 문자").Selected = True
+            fnRow(" 보낸 문자").Selected = True
+            Dialogs.Click(sms.btnSmsCancel)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("취소할 수 있는 문자가 없습니다"))
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
+
     ' Issue 28: the automatic messages' kinds are the service's list (data/VITAMIN_AUTOSMS), each
     ' shown with the account's own setting of it.
     <Fact>
