@@ -622,8 +622,10 @@ Public Class MessageTests
             Assert.Equal("예약하기", box.txtKaKaoButton.Text)
             Assert.Equal("해제", box.btnAttachLinkButton.Text)
 
-            ' Sent as a friend talk (the Kakao notice answered Yes; no recharge first).
+            ' Sent as a friend talk (the Kakao notice answered Yes; no recharge first), not as an
+            ' advertisement, which the screen refuses from 21:00 to 08:00.
             answers.Reply("충전하시겠습니까", DialogResult.No)
+            sms.chkAdverTF.Checked = False
             box.txtContents.Text = strTag & " 예약 링크입니다"
             Dialogs.Click(sms.btnSmsSend)
             Dialogs.Pump(500)
