@@ -873,13 +873,14 @@ Public Class CallerIdPlanTests
                 Dialogs.Pump(500)
                 sms.TabControl1.SelectedTab = sms.tabCallList
                 sms.txtCallKeyword.Text = strPhone
-                ' A search asked for while the list still loads is dropped by the list: asked again until shown.
+                ' A search asked for while the list still loads is dropped by the list (which then
+                ' shows the unfiltered load): asked again until the search's answer is shown.
                 Dim fnRows = Function() sms.lvSmsCallList.Items.Cast(Of ListViewItem)().Select(Function(i) RiverControl.RcCode.fnCtype(i.Tag).fnCodeRow("PhoneNumber").ToString()).ToList()
                 Dim sw As Stopwatch = Stopwatch.StartNew()
                 Do
                     Dialogs.Pump(200)
-                    If Not sms.BackgroundWorker1.IsBusy AndAlso Not fnRows().Contains(strPhone) Then Dialogs.Click(sms.btnCallRefresh)
-                Loop Until (fnRows().Contains(strPhone) AndAlso Not sms.BackgroundWorker1.IsBusy) OrElse sw.ElapsedMilliseconds > 10000
+                    If Not sms.BackgroundWorker1.IsBusy AndAlso Not fnRows().SequenceEqual({strPhone}) Then Dialogs.Click(sms.btnCallRefresh)
+                Loop Until (fnRows().SequenceEqual({strPhone}) AndAlso Not sms.BackgroundWorker1.IsBusy) OrElse sw.ElapsedMilliseconds > 10000
                 Assert.Equal({strPhone}, fnRows())
 
                 ' The call statistics of the period shown count today's two received calls, not
