@@ -328,19 +328,24 @@ Public Class MemberTests
             Loop While frm.pnlPhotoList.Controls.OfType(Of ucPhotoItem)().Single().picMemberPhoto.Image Is Nothing AndAlso swTile.ElapsedMilliseconds < 10000
             Assert.NotNull(frm.pnlPhotoList.Controls.OfType(Of ucPhotoItem)().Single().picMemberPhoto.Image)
             frm.Dispose()
-            Dim host As New Form With {.Width = 1300, .Height = 800}
-            Dim info As New ucMemberInfo With {.Dock = DockStyle.Fill}
-            host.Controls.Add(info)
-            host.Show()
-            Dialogs.Pump(500)
-            info.fnSetMemberKey = intKey
+            Dim info As ucMemberInfo = fnShowMemberInfo(intKey)
             Dialogs.Pump(500)
             Assert.Equal(New Drawing.Size(900, 600), info.UcMemberInfoDetail1.UcMemberPhoto1.fnGetImage().Size)
-            host.Dispose()
+            info.ParentForm.Dispose()
         End Using
         VARS.VARS_PATH = strOldPath
         IO.Directory.Delete(strFolder, True)
     End Sub
+    ' The member screen (회원 정보) in a window of its own, on the member given.
+    Private Shared Function fnShowMemberInfo(intKey As Integer) As ucMemberInfo
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim info As New ucMemberInfo With {.Dock = DockStyle.Fill}
+        host.Controls.Add(info)
+        host.Show()
+        Dialogs.Pump(500)
+        info.fnSetMemberKey = intKey
+        Return info
+    End Function
     ' Points through the point window, as a user adds them (or uses them, or sets their expiry, in fill).
     Private Shared Sub sbAddPoints(intKey As Integer, strPoints As String, Optional fill As Action(Of frmMemberPointAdd) = Nothing)
         Dim point As New frmMemberPointAdd(intKey, 0)
@@ -365,19 +370,14 @@ Public Class MemberTests
             Dim intKey As Integer = fnAdd("MH" & Guid.NewGuid().ToString("N").Substring(0, 6), "01055511011")
             sbAddPoints(intKey, "1500", Sub(p) p.cboExpireDate.SelectedIndex = 3)
             sbAddPoints(intKey, "300", Sub(p) p.rsPointDiv.Checked = False)
-            Dim host As New Form With {.Width = 1300, .Height = 800}
-            Dim info As New ucMemberInfo With {.Dock = DockStyle.Fill}
-            host.Controls.Add(info)
-            host.Show()
-            Dialogs.Pump(500)
-            info.fnSetMemberKey = intKey
+            Dim info As ucMemberInfo = fnShowMemberInfo(intKey)
             Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
             detail.TabControl1.SelectedTab = detail.tabMemberPoint
             Dialogs.Pump(500)
             Dim lv As ListView = detail.lvMemberInfoPoint
             Assert.Equal({"적립 1,500 1,500", "사용 -300 "}, lv.Items.Cast(Of ListViewItem)().OrderByDescending(Function(i) fnCell(lv, i, "구분")).
                          Select(Function(i) fnCell(lv, i, "구분") & " " & fnCell(lv, i, "포인트") & " " & fnCell(lv, i, "잔액")).ToArray())
-            host.Dispose()
+            info.ParentForm.Dispose()
         End Using
     End Sub
 
