@@ -353,6 +353,38 @@ Public Class MessageTests
         End Using
     End Sub
 
+    ' The talk list's cancel: of a talk reserved for ten minutes on and one sent a minute ago (both
+    ' stored by the test's own calls as the send stores them), the reserved one alone is cancelled.
+    <Fact>
+    Public Sub ReservedTalkIsCancelledFromTheTalkList()
+        Session.SignIn()
+        Using answers As New Answers()
+            StoreChannel()
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            For Each dtmSend As Date In {Now.AddMinutes(10), Now.AddMinutes(-1)}
+                DBCONN.fnGetExecProcScalar(0, "CS_TALK_SEND",
+                                           New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                           New SqlClient.SqlParameter("@Phone", "01066609010"),
+                                           New SqlClient.SqlParameter("@Message", strTag & " 톡"),
+                                           New SqlClient.SqlParameter("@SendDate", dtmSend))
+            Next
+            Dim host As New Form With {.Width = 1400, .Height = 900}
+            Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+            host.Controls.Add(sms)
+            host.Show()
+            Dialogs.Pump(500)
+            sms.TabControl1.SelectedTab = sms.tabTalk
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitList(sms)
+            Loop While sms.lvSmsTalkList.Items.Count < 2 AndAlso sw.ElapsedMilliseconds < 15000
+            sms.lvSmsTalkList.Items.Cast(Of ListViewItem)().ToList().ForEach(Sub(i) i.Selected = True)
+            Dialogs.Click(sms.btnTalkCancel)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("1건의 예약 건이 취소되었습니다"))
+            host.Dispose()
+        End Using
+    End Sub
+
     ' Issue 28: the automatic messages' kinds are the service's list (data/VITAMIN_AUTOSMS), each
     ' shown with the account's own setting of it.
     <Fact>
