@@ -146,6 +146,8 @@ Partial Public Class ucStatusPayment
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The lists and charts are filled on the UI thread: Mono does not survive controls filled from the worker's own.
+        Invoke(New MethodInvoker(Sub()
         Try
             ' This chooses the loader by the selected tab's Name. A tab not listed here loads
             ' nothing, and the progress panel is simply hidden again when the work ends.
@@ -169,6 +171,7 @@ Partial Public Class ucStatusPayment
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Text, ex)
         End Try
+                                 End Sub))
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
