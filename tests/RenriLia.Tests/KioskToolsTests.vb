@@ -1202,4 +1202,41 @@ Public Class KioskToolsTests
             pick.Dispose()
         End Using
     End Sub
+    ''' <summary>
+    ''' Issue 52: 상품 → 재고 관리 → 출력 shows the stock list in a print preview whose print button
+    ''' (the first of its tool bar) prints it: the printed page holds the product's name.
+    ''' </summary>
+    <Fact>
+    Public Sub StockListPrintsFromItsPreview()
+        Session.SignIn()
+        Dim strProduct As String = "재고" & fnDigits()
+        Using New Dialogs()
+            Dim product As New frmProductAdd(0)
+            product.Show()
+            Dialogs.Pump(200)
+            product.txtProductName.Text = strProduct
+            Dialogs.Click(product.btnOk)
+            Dialogs.Pump(200)
+            product.Dispose()
+        End Using
+        Dim host As New Form With {.Size = New Drawing.Size(1300, 800)}
+        Dim list As New ucProductList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        list.TabControl1.SelectedTab = list.tabProductStock
+        sbWait(list.BackgroundWorker1)
+        Dim seen As New List(Of String)
+        Dim dtmPrint As Date = Now
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(PrintPreviewDialog), Sub(f)
+                                              Dim bar As ToolBar = f.Controls.OfType(Of ToolBar)().Single()
+                                              GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
+                                              f.DialogResult = DialogResult.Cancel
+                                          End Sub}},
+                   Sub() Dialogs.Click(list.btnProductStockPrint))
+        Assert.Equal({"PrintPreviewDialog"}, seen)
+        Assert.Contains(fnPrintedWords(dtmPrint, strProduct), Function(w) w.Key = strProduct)
+        host.Dispose()
+    End Sub
 End Class

@@ -128,6 +128,13 @@ Namespace RiverControl
 
         Public Landscape As Boolean
 
+        ' Mono's printer page is in points and draws text only where the transform puts it: the
+        ' page's hundredths of an inch made points.
+        Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
+            If e.Graphics.VisibleClipBounds.IsEmpty Then e.Graphics.PageUnit = GraphicsUnit.Point : e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
+            MyBase.OnPrintPage(e)
+        End Sub
+
         ''' <summary>Every page as an A4 image at 100 dots per inch (one dot = one print unit), with one-inch margins.</summary>
         Public Function fnRenderPages() As List(Of Bitmap)
             Dim w As Integer = 827, h As Integer = 1169
@@ -162,6 +169,14 @@ Namespace RiverControl
                     doc.DefaultPageSettings.Landscape = doc.Landscape
                     Using dlg As New PrintPreviewDialog
                         dlg.Document = doc
+                        ' Mono's preview answers its print button (the first of its tool bar) with a console line only.
+                        For Each bar As ToolBar In dlg.Controls.OfType(Of ToolBar)()
+                            AddHandler bar.ButtonClick, Sub(s, e)
+                                                            If bar.Buttons.IndexOf(e.Button) <> 0 Then Exit Sub
+                                                            doc.PrintController = New StandardPrintController
+                                                            doc.Print()
+                                                        End Sub
+                        Next
                         dlg.Text = strTitle
                         dlg.Width = 900
                         dlg.Height = 700
