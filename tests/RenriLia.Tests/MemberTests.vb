@@ -538,4 +538,41 @@ Public Class MemberTests
         VARS.VARS_PATH = strOldPath
         IO.Directory.Delete(strFolder, True)
     End Sub
+    ' Issue 52: 회원 조회 → 회원 앨범 shows a member's registered photo in its tile: the frame art
+    ' laid over the photo lets its pixels through.
+    <Fact>
+    Public Sub AlbumTileShowsItsPhoto()
+        Session.SignIn()
+        Dim strTag As String = "AL" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intKey As Integer
+        Using New Dialogs()
+            intKey = fnAdd(strTag, "01055507007")
+        End Using
+        ' A red photo registered for the member, in the file server's folder as the photo window uploads it.
+        Dim intPhotoKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PHOTO_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey)))
+        Dim strDir As String = IO.Directory.CreateDirectory(IO.Path.Combine(ServerFixture.FtpRoot, "ftp", "member", CStr(VARS.VARS_LOGIN_USER_KEY), "History")).FullName
+        Using bmp As New Drawing.Bitmap(320, 180), g As Drawing.Graphics = Drawing.Graphics.FromImage(bmp)
+            g.Clear(Drawing.Color.Red)
+            bmp.Save(IO.Path.Combine(strDir, "p_" & intPhotoKey & ".jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        fnTab(list, list.tabAlbumList, list.lvMemberListAll)
+        list.txtMemberSearchPhoto.Text = strTag
+        Dialogs.Click(list.btnMemberSearchPhoto)
+        Dim tile As ucCounselItem = list.pnlGallery.Controls.OfType(Of ucCounselItem)().Single()
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(200)
+        Loop While tile.pnlAttachImage.BackgroundImage Is Nothing AndAlso sw.ElapsedMilliseconds < 10000
+        ' The tile as drawn: the frame over the photo, its middle the photo's red.
+        Using shot As New Drawing.Bitmap(320, 180)
+            tile.btnImage.DrawToBitmap(shot, New Drawing.Rectangle(0, 0, 320, 180))
+            Dim px As Drawing.Color = shot.GetPixel(160, 90)
+            Assert.True(px.R > 200 AndAlso px.G < 60 AndAlso px.B < 60, px.ToString())
+        End Using
+        host.Dispose()
+    End Sub
 End Class
