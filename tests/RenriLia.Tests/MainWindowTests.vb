@@ -12,14 +12,14 @@ Public Class MainWindowTests
 
     ' The error reports (FUNC_COMMON.fnErrorReport) that the RiverControl stand-in logged since lngFrom.
     Private Shared ReadOnly strReportLog As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
-    Private Shared Function fnReportsSince(lngFrom As Long) As String
+    Friend Shared Function fnReportsSince(lngFrom As Long) As String
         If Not File.Exists(strReportLog) Then Return ""
         Using fs As New FileStream(strReportLog, FileMode.Open, FileAccess.Read, FileShare.ReadWrite)
             fs.Seek(lngFrom, SeekOrigin.Begin)
             Return New StreamReader(fs).ReadToEnd()
         End Using
     End Function
-    Private Shared Function fnReportLength() As Long
+    Friend Shared Function fnReportLength() As Long
         Return If(File.Exists(strReportLog), New FileInfo(strReportLog).Length, 0)
     End Function
 

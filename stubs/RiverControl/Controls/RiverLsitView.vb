@@ -89,6 +89,19 @@ Namespace RiverControl
             If Not mBulk Then RaiseEvent CheckedCountChange(CheckedItems.Count)
         End Sub
 
+        ' Mono's Items.Clear raises no SelectedIndexChanged, as Windows' does: raised here when the
+        ' list is redrawn with the selection gone.
+        Private mSelectedTF As Boolean
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            mSelectedTF = SelectedIndices.Count > 0
+            MyBase.OnSelectedIndexChanged(e)
+        End Sub
+
+        Protected Overrides Sub OnInvalidated(e As InvalidateEventArgs)
+            MyBase.OnInvalidated(e)
+            If mSelectedTF AndAlso SelectedIndices.Count = 0 Then OnSelectedIndexChanged(EventArgs.Empty)
+        End Sub
+
         Protected Overrides Sub OnColumnClick(e As ColumnClickEventArgs)
             MyBase.OnColumnClick(e)
             If Not AutoSort Then Return
