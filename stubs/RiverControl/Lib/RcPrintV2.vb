@@ -128,8 +128,8 @@ Namespace RiverControl
 
         Public Landscape As Boolean
 
-        ' Mono's printer page is in points and draws text only where the transform puts it: the
-        ' page's hundredths of an inch made points.
+        ' Mono's printer page (its clip bounds empty) measures in points and draws text laid in a
+        ' rectangle only through a transform: the page's hundredths of an inch are made points.
         Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
             If e.Graphics.VisibleClipBounds.IsEmpty Then e.Graphics.PageUnit = GraphicsUnit.Point : e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
             MyBase.OnPrintPage(e)
