@@ -70,16 +70,8 @@ Public Module Verbs
                 If spec.Filters.Count > 0 AndAlso params.ContainsKey(strKeyParam) AndAlso Not {"0", "-1", ""}.Contains(Canon(params(strKeyParam))) Then
                     rows = Matching(dt, {spec.Filters(0), "UserKey"}.ToList(), params, True)
                 End If
-                ' A later filter unique(Col+Col2): where another row already holds the call's values
-                ' in those columns (a name taken), nothing is stored and the answer is -1
-                ' (unique(Col+Col2)#value: that value).
-                For Each strUnique As String In spec.Filters.Skip(1).Where(Function(f) f.StartsWith("unique("))
-                    If Matching(dt, strUnique.Substring(7, strUnique.IndexOf(")"c) - 7).Split("+"c).ToList(), params, True).Except(rows).Any() Then
-                        Dim dtTaken As DataTable = Answer(KeyColumns(spec), New List(Of DataRow) From {dt.NewRow()}, Nothing)
-                        dtTaken.Rows(0)(0) = If(strUnique.Contains(")#"), ToNumber(strUnique.Substring(strUnique.IndexOf(")#") + 2)), -1D)
-                        Return dtTaken
-                    End If
-                Next
+                Dim dtTaken As DataTable = Taken(spec, dt, params, rows)
+                If dtTaken IsNot Nothing Then Return dtTaken
                 Dim row As DataRow
                 If rows.Count > 0 Then
                     row = rows(0)
@@ -119,7 +111,8 @@ Public Module Verbs
                 Store.Save(dt)
                 Return Answer(KeyColumns(spec), New List(Of DataRow) From {row}, Nothing)
             Case "update", "save"
-                rows = Matching(dt, spec.Filters, params, True)
+                rows = Matching(dt, spec.Filters.Where(Function(f) Not f.StartsWith("unique(")).ToList(), params, True)
+                If spec.Verb = "save" AndAlso Taken(spec, dt, params, rows) IsNot Nothing Then Return Taken(spec, dt, params, rows)
                 ' Later columns Col=Param?Flag: only these are written, each where the parameter Flag
                 ' is true; Col may be TABLE.Col[Key], the joined row (made where there is none).
                 Dim flagged As List(Of ColumnSpec) = spec.Columns.Skip(1).Where(Function(c) c.Source.Contains("?")).ToList()
@@ -231,7 +224,7 @@ Public Module Verbs
     ' Col from the source.
     Friend Sub Effects(spec As ProcSpec, row As DataRow)
         For Each eff As ColumnSpec In spec.Effects
-            Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+(?:#\w+)?)*)\]$")
+            Dim m As Match = Regex.Match(eff.Name, "^(\w+)(?:\.(\w+))?\[(\w+)((?:&\w+(?:#\w+)?)*)\]$")
             Dim made As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)=new((?:&\w+(?:=\w+)?)*)\]$")
             Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
             If {"0", "-1", ""}.Contains(strHere) AndAlso Not made.Success Then Continue For
@@ -240,6 +233,15 @@ Public Module Verbs
             Dim conds As String() = Regex.Split(eff.Source, "&(?![^\[]*\])")
             Dim strSource As String = conds(0)
             If Not conds.Skip(1).All(Function(f) Canon(Value(row, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
+            ' TABLE[Key]=delete: the rows of TABLE whose Key equals this row's are removed (a DELETE).
+            If m.Success AndAlso Not m.Groups(2).Success Then
+                Dim dtGone As DataTable = Store.GetTable(m.Groups(1).Value)
+                For Each r As DataRow In dtGone.Rows.Cast(Of DataRow)().Where(Function(x) Canon(Value(x, m.Groups(3).Value)) = strHere).ToList()
+                    dtGone.Rows.Remove(r)
+                Next
+                Store.Save(dtGone)
+                Continue For
+            End If
             ' A source that reads a join writes nothing where the join finds no row (an UPDATE ... FROM).
             If strSource.Contains("[") AndAlso Value(row, strSource.TrimStart("-"c, "+"c)) = "" Then Continue For
             Dim intSign As Integer = If(strSource.StartsWith("-"), -1, If(strSource.StartsWith("+"), 1, 0))
@@ -264,6 +266,20 @@ Public Module Verbs
             Store.Save(dtThere)
         Next
     End Sub
+
+    ' A later filter unique(Col+Col2) of an insert or a save: where a row other than those the call
+    ' names already holds the call's values in those columns (a name taken, a locker in use), nothing
+    ' is stored and the answer is -1 (unique(Col+Col2)#value: that value); else Nothing.
+    Private Function Taken(spec As ProcSpec, dt As DataTable, params As Dictionary(Of String, String), rows As List(Of DataRow)) As DataTable
+        For Each strUnique As String In spec.Filters.Skip(1).Where(Function(f) f.StartsWith("unique("))
+            If Matching(dt, strUnique.Substring(7, strUnique.IndexOf(")"c) - 7).Split("+"c).ToList(), params, True).Except(rows).Any() Then
+                Dim dtTaken As DataTable = Answer(KeyColumns(spec), New List(Of DataRow) From {dt.NewRow()}, Nothing)
+                dtTaken.Rows(0)(0) = If(strUnique.Contains(")#"), ToNumber(strUnique.Substring(strUnique.IndexOf(")#") + 2)), -1D)
+                Return dtTaken
+            End If
+        Next
+        Return Nothing
+    End Function
 
     ' Whether an edit leaves a stored column as it is: a later column Name=once, or Name=ifgiven
     ' where the call gives it empty (a password left blank on an edit).
@@ -304,7 +320,9 @@ Public Module Verbs
             End If
             ' Filter?Param=value: the filter holds only where the call gives Param as that value
             ' (one choice of a list, such as 재직 or 퇴사).
-            If f.Contains("?") Then
+            ' Such a filter narrows even where its parameter is 0 (the owner's own LoginKey).
+            Dim blnChosen As Boolean = f.Contains("?")
+            If blnChosen Then
                 Dim strWhen As String() = f.Substring(f.IndexOf("?"c) + 1).Split("="c)
                 If Not params.ContainsKey(strWhen(0).Trim()) OrElse Canon(params(strWhen(0).Trim())) <> Canon(strWhen(1)) Then Continue For
                 f = f.Substring(0, f.IndexOf("?"c)).Trim()
@@ -344,7 +362,7 @@ Public Module Verbs
             ' (year(Col)...), given as 0, -1 or "" (the program's "all"), and any filter given as -1
             ' (a list's header), doesn't narrow a select.
             Dim strCol As String = Regex.Replace(parts(0).Trim(), "\[.*\]$", "")
-            If Not blnNeedOne AndAlso ((strCol.EndsWith("Key") OrElse strCol.EndsWith("Idx") OrElse strCol.EndsWith(")")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) OrElse Canon(params(strParam)) = "-1") Then Continue For
+            If Not blnNeedOne AndAlso Not blnChosen AndAlso ((strCol.EndsWith("Key") OrElse strCol.EndsWith("Idx") OrElse strCol.EndsWith(")")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) OrElse Canon(params(strParam)) = "-1") Then Continue For
             given.Add({parts(0).Trim(), params(strParam)})
         Next
         Dim rows As New List(Of DataRow)
@@ -419,6 +437,9 @@ Public Module Verbs
         ' Key&Key2There=Key2Here: every pair holds; a KeyHere @Param is the call's parameter (a row of
         ' a service list joined to the account's own row of it). Key&ColThere>#value: only the rows
         ' there whose Col is above the value (a sale's earned points, not those spent).
+        ' last(TABLE.Col[...]): Col of the last written of the rows the join finds (a member's latest sale).
+        Dim blnLast As Boolean = Regex.IsMatch(strCol, "^last\(\w+\.\w+\[.+\]\)$")
+        If blnLast Then strCol = strCol.Substring(5, strCol.Length - 6)
         Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(.+)\]$")
         If join.Success Then
             For Each strKeys As String In join.Groups(3).Value.Split("/"c)
@@ -432,6 +453,7 @@ Public Module Verbs
                 Dim matches As List(Of DataRow) = Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Where(Function(r) If(blnEnds, Value(r, strThere).Trim().EndsWith(strHere), Canon(Value(r, strThere)) = strHere) AndAlso
                     pairs.Skip(1).All(Function(p) If(p.Contains(">"), ToNumber(Value(r, p.Split(">"c)(0))) > ToNumber(Value(row, p.Split(">"c)(1))), Canon(Value(r, p.Split("="c)(0))) = Canon(Value(row, fnHere(p)))))).ToList()
                 If matches.Count = 0 Then Return ""
+                If blnLast Then Return Value(matches.Last(), join.Groups(2).Value)
                 If ColumnSpec.KindOf(join.Groups(2).Value) <> "n" OrElse join.Groups(2).Value.EndsWith("Key") Then Return Value(matches(0), join.Groups(2).Value)
                 Return matches.Sum(Function(r) ToNumber(Value(r, join.Groups(2).Value))).ToString(CultureInfo.InvariantCulture)
             Next

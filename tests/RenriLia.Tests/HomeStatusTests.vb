@@ -25,7 +25,7 @@ Public Class HomeStatusTests
     End Function
 
     ' A product of this test's own, and sales of it, as the product and sale windows make them.
-    Private Shared Sub AddProduct(strName As String, intPrice As Integer)
+    Friend Shared Sub AddProduct(strName As String, intPrice As Integer)
         Dim frm As New frmProductAdd(0)
         frm.Show()
         Dialogs.Pump(200)
@@ -37,7 +37,7 @@ Public Class HomeStatusTests
         frm.Dispose()
     End Sub
 
-    Private Shared Sub Sell(intMemberKey As Integer, strProduct As String, Optional strShop As String = "")
+    Friend Shared Sub Sell(intMemberKey As Integer, strProduct As String, Optional strShop As String = "")
         Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
         Using dialogs As New Dialogs()
             sale.Show()

@@ -538,4 +538,107 @@ Public Class MemberTests
         VARS.VARS_PATH = strOldPath
         IO.Directory.Delete(strFolder, True)
     End Sub
+    ' Issue 53: the All tab reads the member's latest sale (마지막 판매, 판매금액, 판매일자) and latest
+    ' check-in (오늘출입, 마지막출입).
+    <Fact>
+    Public Sub MemberListReadsTheLastSaleAndCheckIn()
+        Session.SignIn()
+        Dim strTag As String = "MS" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intKey As Integer
+        Using New Dialogs()
+            HomeStatusTests.AddProduct(strTag & " 상품", 7000)
+            intKey = fnAdd(strTag, "01055512012")
+        End Using
+        HomeStatusTests.Sell(intKey, strTag & " 상품")
+        Using New Dialogs()
+            Dim attend As New frmMemberAttendAdd(intKey, 0, Now)
+            attend.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(attend.btnOk)
+            attend.Dispose()
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        Dim row As ListViewItem = fnFind(list, strTag).Single()
+        Assert.Equal({strTag & " 상품", "7,000", Today.ToString("yyyy-MM-dd"), Today.ToString("yyyy-MM-dd")},
+                     {list.chLastPayment, list.chLastPayPrice, list.chLastPayDate, list.chAttendLast}.Select(Function(c) row.SubItems(c.Index).Text).ToArray())
+        Assert.NotEqual("", row.SubItems(list.chAttendToday.Index).Text)
+        host.Dispose()
+    End Sub
+
+    ' Issue 53: a locker is saved as the member's own (saved again, still one), and one that another
+    ' member holds is refused with the window's message; 사물함 현황 lists it once.
+    <Fact>
+    Public Sub TakenLockerIsRefused()
+        Session.SignIn()
+        Dim strTag As String = "MK" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intNumber As Integer = New Random().Next(1000, 3000)
+        Using dialogs As New Dialogs()
+            Dim keys As Integer() = {fnAdd(strTag & " 가", "01055513013"), fnAdd(strTag & " 나", "01055513014")}
+            For Each intKey As Integer In {keys(0), keys(0), keys(1)}
+                Dim frm As New frmMemberLockerModify(intKey)
+                frm.Show()
+                Dialogs.Pump(300)
+                frm.chkLockerTF.Checked = True
+                frm.nudLockerNumber.Value = intNumber
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(300)
+                Assert.Equal(intKey = keys(0), frm.DialogResult = DialogResult.OK)
+                frm.Dispose()
+            Next
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("사용중인 사물함입니다."))
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        list.txtLockerSearch.Text = strTag
+        Dim rows As List(Of ListViewItem) = fnTab(list, list.tabLockerList, list.lvMemberListLocker)
+        Assert.Equal({strTag & " 가"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
+        host.Dispose()
+    End Sub
+
+    ' Issue 53: a member removed with 판매 ticked takes the sale along: the sales list no longer
+    ' lists it.
+    <Fact>
+    Public Sub MemberRemovedWithSalesTicksRemovesTheSale()
+        Session.SignIn()
+        Dim strTag As String = "MD" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intKey As Integer
+        Using New Dialogs()
+            HomeStatusTests.AddProduct(strTag & " 상품", 4000)
+            intKey = fnAdd(strTag, "01055515015")
+        End Using
+        HomeStatusTests.Sell(intKey, strTag & " 상품")
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucPaymentList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        list.TabControl1.SelectedTab = list.tabPayment
+        list.txtPayKeyword.Text = strTag
+        Dim fnRows As Func(Of Integer) = Function()
+                                             Dialogs.Click(list.btnPaymentRefresh)
+                                             Do
+                                                 Dialogs.Pump(300)
+                                             Loop While list.BackgroundWorker1.IsBusy
+                                             Return list.lvPaymentPaymentList.Items.Count
+                                         End Function
+        Assert.Equal(1, fnRows())
+        Using New Dialogs()
+            Dim frm As New frmMemberRemove(intKey)
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.chkPayRemoveTF.Checked = True
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+        End Using
+        Assert.Equal(0, fnRows())
+        host.Dispose()
+    End Sub
 End Class

@@ -393,4 +393,59 @@ Public Class OnlineCommunityTests
                          dialogs.Seen.Skip(1).Select(Function(s) s.Substring(s.IndexOf(":"c) + 2).Trim()))
         End Using
     End Sub
+    ' Issue 53: 내 글만 보기 leaves a staff member's post out of the owner's board list; unticked, the
+    ' list shows it under the staff member's own name.
+    <Fact>
+    Public Sub MyArticlesOnlyLeavesOutAnothersPost()
+        Session.SignIn()
+        Dim strTag As String = "OM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim strId As String = strTag.ToLowerInvariant()
+        Using New Dialogs()
+            Dim cat As New frmBoardCategoryAdd()
+            cat.Show()
+            Dialogs.Pump(200)
+            cat.txtCategoryName.Text = strTag & " 게시판"
+            Dialogs.Click(cat.btnOk)
+            Dialogs.Pump(200)
+            cat.Dispose()
+            Dim staff As New frmStaffAdd()
+            staff.Show()
+            Dialogs.Pump(300)
+            staff.txtLoginName.Text = strTag & " 직원"
+            staff.chkUseTF.Checked = True
+            staff.txtLoginId.Text = strId
+            Dialogs.Click(staff.btnDupliCheck)
+            staff.txtLoginPwd.Text = "pw" & strId
+            staff.txtLoginPwd2.Text = "pw" & strId
+            Dialogs.Click(staff.btnOk)
+            Dialogs.Pump(300)
+            staff.Dispose()
+            ' A post by the staff member, signed in, then one by the owner.
+            For Each login As String() In {({strId, "pw" & strId}), ({ServerFixture.UserId, ServerFixture.UserPwd})}
+                Session.fnLogin(login(0), login(1)).Dispose()
+                Dim add As New frmBoardArticleAdd(0, Nothing)
+                add.Show()
+                Dialogs.Pump(300)
+                ReserveTests.SelectText(add.cboBoardCategory, strTag & " 게시판")
+                add.txtBoardTitle.Text = strTag & " " & login(0)
+                add.txtBoardContents.Text = "내용"
+                Dialogs.Click(add.btnOk)
+                Dialogs.Pump(500)
+                add.Dispose()
+            Next
+        End Using
+        Dim list As New ucCommunityList("tabBoard")
+        Dim host As Form = fnHost(list)
+        list.txtBoardKeyword.Text = strTag
+        Dim fnRows As Func(Of List(Of String)) = Function()
+                                                     WaitWorker(list.BackgroundWorker1)
+                                                     Dialogs.Click(list.btnBoardSearch)
+                                                     WaitWorker(list.BackgroundWorker1)
+                                                     Return list.lvBoard.Items.Cast(Of ListViewItem)().Select(Function(it) it.SubItems(1).Text & "|" & it.SubItems(3).Text).OrderBy(Function(t) t).ToList()
+                                                 End Function
+        Assert.Equal({strTag & " " & strId & "|" & strTag & " 직원", strTag & " " & ServerFixture.UserId & "|김대표"}, fnRows().ToArray())
+        list.chkMyArticleTF.Checked = True
+        Assert.Equal({strTag & " " & ServerFixture.UserId & "|김대표"}, fnRows().ToArray())
+        host.Dispose()
+    End Sub
 End Class

@@ -757,6 +757,8 @@ Public Class ProductStaffTests
         End Using
         Assert.Equal(ServerFixture.UserKey, VARS.VARS_LOGIN_USER_KEY)
         Assert.Equal(intP, VARS.VARS_LOGIN_LOGINUSER_KEY)
+        ' Issue 53: shown and stored under the staff member's own name, not the owner's.
+        Assert.Equal(strIdP, VARS.VARS_LOGIN_USER_NAME)
         Assert.False(VARS_MENUUSE.VARS_ADMIN_PERMIT_TF)
         Assert.True(VARS_MENUUSE.VARS_MENU_PRODUCT_TF)
         Assert.False(VARS_MENUUSE.VARS_MENU_STATUS_TF)
@@ -855,5 +857,46 @@ Public Class ProductStaffTests
                 Assert.Equal("10:30", CDate(dtRule.Rows.Cast(Of DataRow)().Single()("MonStart")).ToString("HH:mm"))
             Next
         End Using
+    End Sub
+    ''' <summary>Issue 53: 직원 → 회원 관리's 판매 chart counts this month's sale by the staff member picked in the sale's method window, with its sum.</summary>
+    <Fact>
+    Public Sub StaffChartCountsTheirSale()
+        Session.SignIn()
+        Dim strName As String = "판매직원-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucStaffList
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucStaffList)(main, main.btnStaff)
+            HomeStatusTests.AddProduct("차트상품-" & strTag, 6000)
+            intMemberKey = ReserveTests.fnAddMember("차트회원-" & strTag, "")
+        End Using
+        WaitList(list)
+        AddStaffFromList(list, seen, strName)
+        VARS_COMBO.fnInitDataSet()
+        Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
+        sale.Show()
+        Dialogs.Pump(500)
+        Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = "차트상품-" & strTag).txtProductTitle)
+        WithDialog(Of frmMemberPaymentAddMethod)(seen,
+            Sub(f)
+                ReserveTests.SelectText(f.cboPaymentUserName, strName)
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(sale.btnOk))
+        Dialogs.Pump(500)
+        Assert.Contains(seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+        sale.Dispose()
+        WaitList(list)
+        Row(list.lvStaff, strName).Selected = True
+        list.TabControl1.SelectedTab = list.tabMember
+        Dialogs.Pump(500)
+        Dim fnPoints As Func(Of String, String) = Function(strSeries) String.Join(",", list.chartMemberData.Series(strSeries).Points.Select(Function(p) p.AxisLabel & "=" & p.YValues(0)))
+        Assert.Equal(Today.Month & "월=1", fnPoints("Series1"))
+        Assert.Equal(Today.Month & "월=6000", fnPoints("Series2"))
+        main.Dispose()
     End Sub
 End Class
