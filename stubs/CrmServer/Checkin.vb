@@ -1,12 +1,16 @@
 ' Stand-in for the maker's data service: the checkin verb of schema.txt, the kiosk's check-in
 ' (a stored procedure with branches that the other verbs can't say). From the parameters
 ' MemberInfoKey, CardNumber or PhoneNumber (the member's key, card number, or the last digits of
-' the mobile number) and PaymentInfoKey (a membership picked on the kiosk):
+' the mobile number), KioskPwd (the kiosk's PIN, where its keypad asks one: only a member whose
+' KioskPwd it is is found) and PaymentInfoKey (a membership picked on the kiosk):
 '   no member, or several            no row written; MemberKey 0, MemberCnt the members found
 '   an entry today not yet left      an exit (AttendType 1) on that entry's membership
 '   entered and left today           no row written; AttendType -3 (already checked in), MemberKey 0
 '   no valid membership              no row written; AttendType -1 (expired)
-'   several valid, none picked       no row written; PaymentCnt the valid ones
+'   several valid, none picked       no row written; PaymentCnt the valid ones (the kiosk asks
+'                                    which); a call without PaymentInfoKey (the card reader, which
+'                                    can't ask) takes the one that ends first (earliest LimitDate,
+'                                    then the earliest sold)
 '   one valid (or the one picked)    an entry (AttendType 0); a visit membership (ProductType 2)
 '                                    loses one visit (MinusCount 1), as CS_MEMBER_ATTEND_INSERT_COUPON
 ' A valid membership: the member's period, visit or time membership (ProductType 1, 2, 3), not
@@ -27,7 +31,8 @@ Public Module Checkin
         Dim members As List(Of DataRow) = Store.GetTable("MEMBER").Rows.Cast(Of DataRow)().Where(fnMine).Where(
             Function(r) If(Verbs.ToNumber(fnParam("MemberInfoKey")) > 0, Verbs.Canon(Verbs.Value(r, "MemberKey")) = Verbs.Canon(fnParam("MemberInfoKey")),
                         If(fnParam("CardNumber").Length > 0, Verbs.Value(r, "CardNumber").Trim() = fnParam("CardNumber"),
-                           fnDigits(fnParam("PhoneNumber")).Length > 0 AndAlso fnDigits(Verbs.Value(r, "Mobile1")).EndsWith(fnDigits(fnParam("PhoneNumber")))))).ToList()
+                           fnDigits(fnParam("PhoneNumber")).Length > 0 AndAlso fnDigits(Verbs.Value(r, "Mobile1")).EndsWith(fnDigits(fnParam("PhoneNumber")))))).Where(
+            Function(r) fnParam("KioskPwd").Length = 0 OrElse Verbs.Value(r, "KioskPwd").Trim() = fnParam("KioskPwd")).ToList()
         Store.Put(rowAnswer, "MemberCnt", members.Count.ToString(CultureInfo.InvariantCulture))
         Store.Put(rowAnswer, "MemberKey", "0")
         If members.Count <> 1 Then Return Verbs.Answer(spec.Columns, {rowAnswer}.ToList(), Nothing)
@@ -57,6 +62,9 @@ Public Module Checkin
                             (Verbs.Canon(Verbs.Value(r, "ProductType")) <> "2" OrElse Verbs.ToNumber(Verbs.Value(r, "RemainCount")) > 0) AndAlso
                             (Verbs.Canon(Verbs.Value(r, "ProductType")) <> "3" OrElse Verbs.ToNumber(Verbs.Value(r, "RemainTime")) > 0) AndAlso
                             (Verbs.ToNumber(fnParam("PaymentInfoKey")) <= 0 OrElse Verbs.Canon(Verbs.Value(r, "PaymentKey")) = Verbs.Canon(fnParam("PaymentInfoKey")))).ToList()
+            If passes.Count > 1 AndAlso Not params.ContainsKey("PaymentInfoKey") Then
+                passes = passes.OrderBy(Function(r) Verbs.ToDate(Verbs.Value(r, "LimitDate"), r)).ThenBy(Function(r) Verbs.ToDate(Verbs.Value(r, "SellDate"), r)).Take(1).ToList()
+            End If
             Store.Put(rowAnswer, "PaymentCnt", passes.Count.ToString(CultureInfo.InvariantCulture))
             If passes.Count = 0 Then Store.Put(rowAnswer, "AttendType", "-1")
             If passes.Count <> 1 Then Return Verbs.Answer(spec.Columns, {rowAnswer}.ToList(), Nothing)

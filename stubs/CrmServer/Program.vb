@@ -90,7 +90,8 @@ Module Program
         For i As Integer = 0 To fields.Length - 1
             Dim intEq As Integer = fields(i).IndexOf("="c)
             If intEq < 0 Then Continue For
-            Dim strName As String = fields(i).Substring(0, intEq)
+            ' A name is taken without the spaces around it, as a database takes "@PaymentKey ".
+            Dim strName As String = fields(i).Substring(0, intEq).Trim()
             Dim strValue As String = Uri.UnescapeDataString(fields(i).Substring(intEq + 1))
             If i = 0 Then
                 strProc = strValue

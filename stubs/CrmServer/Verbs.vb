@@ -51,9 +51,10 @@ Public Module Verbs
             Case "checkin"
                 Return Checkin.Run(spec, params)
             Case "nextkey"
-                ' One more than the greatest value of the first column's source in the table.
+                ' One more than the greatest value of the first column's source in the rows the
+                ' filters leave.
                 Dim decMax As Decimal = 0
-                For Each row As DataRow In dt.Rows
+                For Each row As DataRow In Matching(dt, spec.Filters, params, False)
                     decMax = Math.Max(decMax, ToNumber(Value(row, spec.Columns(0).Source)))
                 Next
                 Dim dtNext As New DataTable("item")
@@ -83,6 +84,15 @@ Public Module Verbs
                 Dim row As DataRow
                 If rows.Count > 0 Then
                     row = rows(0)
+                    ' The rows of its group that a later filter group(...) takes in (see InGroup) are
+                    ' written too, each keeping its key and moving each date as far as this row's moves.
+                    For Each other As DataRow In InGroup(dt, spec, params, row).Skip(1)
+                        For Each kv In params.Where(Function(p) Not Keeps(spec, p) AndAlso Not p.Key.Equals(strKeyParam, StringComparison.OrdinalIgnoreCase))
+                            Dim dtmNew, dtmWas, dtmOther As DateTime
+                            Dim blnDate As Boolean = ColumnSpec.KindOf(kv.Key) = "d" AndAlso DateTime.TryParse(kv.Value, dtmNew) AndAlso DateTime.TryParse(Value(row, kv.Key), dtmWas) AndAlso DateTime.TryParse(Value(other, kv.Key), dtmOther)
+                            Store.Put(other, kv.Key, If(blnDate, (dtmOther + (dtmNew - dtmWas)).ToString("s", CultureInfo.InvariantCulture), kv.Value))
+                        Next
+                    Next
                     ' A later column Name=once is written only when the row is made (opening points),
                     ' Name=ifgiven only where the call gives it a value (a password left blank).
                     For Each kv In params.Where(Function(p) Not Keeps(spec, p))
@@ -161,6 +171,7 @@ Public Module Verbs
                 Store.Save(dt)
             Case "delete"
                 rows = Matching(dt, spec.Filters, params, True)
+                If rows.Count = 1 Then rows = InGroup(dt, spec, params, rows(0))
                 Dim dtAnswer As DataTable = Total(spec, rows, True)
                 For Each row As DataRow In rows
                     ' A delete's sixth part is read on the removed row and the call's parameters
@@ -264,6 +275,23 @@ Public Module Verbs
             Store.Save(dtThere)
         Next
     End Sub
+
+    ' A later filter group(GroupCol+DateCol) widens an edit or a delete of one row (a repeated plan
+    ' or booking) by the call's GroupModifyType: 2 to the rows of its group (the same GroupCol, not
+    ' 0) dated at or after it, 3 to all of its group; else (1, 0 or none) the row alone. The row
+    ' comes first.
+    Private Function InGroup(dt As DataTable, spec As ProcSpec, params As Dictionary(Of String, String), row As DataRow) As List(Of DataRow)
+        Dim rows As New List(Of DataRow) From {row}
+        Dim strGroup As String = spec.Filters.FirstOrDefault(Function(f) f.StartsWith("group("))
+        Dim strType As String = Nothing
+        If strGroup Is Nothing OrElse Not params.TryGetValue("GroupModifyType", strType) OrElse ToNumber(strType) < 2 Then Return rows
+        Dim cols As String() = strGroup.Substring(6).TrimEnd(")"c).Split("+"c)
+        Dim strKey As String = Canon(Value(row, cols(0)))
+        If {"0", "-1", ""}.Contains(strKey) Then Return rows
+        rows.AddRange(dt.Rows.Cast(Of DataRow)().Where(Function(r) r IsNot row AndAlso Canon(Value(r, "UserKey")) = Canon(Value(row, "UserKey")) AndAlso Canon(Value(r, cols(0))) = strKey AndAlso
+                          (ToNumber(strType) >= 3 OrElse ToDate(Value(r, cols(1)), r) >= ToDate(Value(row, cols(1)), row))))
+        Return rows
+    End Function
 
     ' Whether an edit leaves a stored column as it is: a later column Name=once, or Name=ifgiven
     ' where the call gives it empty (a password left blank on an edit).

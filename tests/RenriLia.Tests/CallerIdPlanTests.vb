@@ -1037,4 +1037,56 @@ Public Class CallerIdPlanTests
             driver.Dispose()
         End Try
     End Sub
+    ' Issue 53: a weekly plan of four (its repeat window), the second edited with 향후 일정 (it and
+    ' the later ones take the new title, each on its own day; the first keeps its own), then the
+    ' third deleted from the plan list with 향후 일정 (the third and fourth go).
+    <Fact>
+    Public Sub RepeatedPlanEditAndDeleteReachTheLaterOnes()
+        Session.SignIn()
+        Dim strTag As String = "RP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(100 + New Random().Next(0, 3000))
+        Dim fnPlans As Func(Of List(Of DataRow)) = Function() DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@Keyword", strTag)).Rows.Cast(Of DataRow)().OrderBy(Function(r) CDate(r("PlanDate"))).ToList()
+        Using ans As New ReserveTests.Answers()
+            ans.Fill(GetType(frmPlanLoopSet)) = Sub(f)
+                                                    CType(f, frmPlanLoopSet).dtpEndDate.Value = dtpDay.AddDays(21)
+                                                    Dialogs.Click(CType(f, frmPlanLoopSet).btnOk)
+                                                End Sub
+            ans.Fill(GetType(frmPlanLoopModifyOption)) = Sub(f) Dialogs.Click(CType(f, frmPlanLoopModifyOption).btnSelectAfter)
+            Dim add As New frmPlanAdd(dtpDay)
+            add.Show()
+            Dialogs.Pump(300)
+            add.txtPlanTitle.Text = strTag & " 회의"
+            Dialogs.Click(add.btnSaveLoop)
+            Dialogs.Pump(300)
+            add.Dispose()
+            Dim edit As New frmPlanAdd(CInt(fnPlans()(1)("PlanKey")))
+            edit.Show()
+            Dialogs.Pump(300)
+            edit.txtPlanTitle.Text = strTag & " 회의 B"
+            Dialogs.Click(edit.btnOk)
+            Dialogs.Pump(300)
+            edit.Dispose()
+            Assert.Equal({0, 7, 14, 21}.Select(Function(d) dtpDay.AddDays(d).ToString("MM-dd") & If(d = 0, " 회의", " 회의 B")).ToArray(),
+                         fnPlans().Select(Function(r) CDate(r("PlanDate")).ToString("MM-dd") & r("PlanTitle").ToString().Substring(strTag.Length)).ToArray())
+
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim community As New ucCommunityList("tabBizPlan") With {.Dock = DockStyle.Fill}
+            host.Controls.Add(community)
+            host.Show()
+            Dialogs.Pump(1000)
+            ' 목록보기: the plan list in place of the calendar.
+            community.rsPlanViewDiv.Checked = False
+            community.dtpPlanDate.fnSetStartDate = dtpDay
+            community.dtpPlanDate.fnSetEndDate = dtpDay.AddDays(30)
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While (community.BackgroundWorker1.IsBusy OrElse community.lvPlan.Items.Count < 4) AndAlso sw.ElapsedMilliseconds < 10000
+            community.lvPlan.Items.Cast(Of ListViewItem)().Single(Function(i) CInt(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("PlanKey")) = CInt(fnPlans()(2)("PlanKey"))).Selected = True
+            Dialogs.Click(community.btnPlanRemove)
+            Dialogs.Pump(500)
+            Assert.Equal({0, 7}.Select(Function(d) dtpDay.AddDays(d)).ToArray(), fnPlans().Select(Function(r) CDate(r("PlanDate")).Date).ToArray())
+            host.Dispose()
+        End Using
+    End Sub
 End Class
