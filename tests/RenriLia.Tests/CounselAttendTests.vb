@@ -349,4 +349,33 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' Issue 53: the card check-in of a member holding two visit passes records the entry on the one
+    ' that ends first (Checkin.vb), takes a visit off it and shows it; the second scan is the exit.
+    <Fact>
+    Public Sub CardCheckInWithTwoPassesTakesTheOneEndingFirst()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim strCard As String = New Random().Next(100000, 999999).ToString()
+            Dim intKey As Integer = fnAddMember("두회원권 " & strCard, strCard)
+            For Each pass In {New With {.Name = "10회권", .Months = 2}, New With {.Name = "5회권", .Months = 1}}
+                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PaymentKey", 0),
+                                           New SqlParameter("@MemberKey", intKey), New SqlParameter("@ProductName", pass.Name), New SqlParameter("@ProductType", 2),
+                                           New SqlParameter("@RemainCount", 5), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(pass.Months)))
+            Next
+            Dim auto As New frmAutoAttendCheck()
+            auto.Show()
+            Dialogs.Pump(500)
+            sbType(auto, strCard)
+            Dialogs.Pump(1000)
+            Assert.Equal("두회원권 " & strCard & "님께서 " & VARS_ATTEND.VARS_ATTEND_IN_NAME & "하였습니다.", auto.txtCardNumber.Text)
+            Assert.Equal("5회권", auto.txtProgramName.Text)
+            Assert.StartsWith("잔여 4회", auto.txtProgramInfo.Text)
+            Dim attends As List(Of DataRow) = fnRows(auto.lvAttendList).Where(Function(r) CInt(r("MemberKey")) = intKey).ToList()
+            Assert.Single(attends)
+            sbType(auto, strCard)
+            Dialogs.Pump(1000)
+            Assert.Equal("두회원권 " & strCard & "님께서 " & VARS_ATTEND.VARS_ATTEND_OUT_NAME & "하였습니다.", auto.txtCardNumber.Text)
+            auto.Close()
+        End Using
+    End Sub
 End Class

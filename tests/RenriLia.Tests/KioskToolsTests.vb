@@ -18,8 +18,9 @@ Public Class KioskToolsTests
     End Sub
 
     ''' <summary>A member added as the member forms add one (CS_MEMBER_INSERT with member key 0).</summary>
-    Private Shared Function fnAddMember(strName As String, strMobile As String) As Integer
+    Private Shared Function fnAddMember(strName As String, strMobile As String, Optional strKioskPwd As String = "") As Integer
         Return CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_INSERT",
+                        New SqlParameter("@KioskPwd", strKioskPwd),
                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlParameter("@MemberKey", 0),
                         New SqlParameter("@MemberGroupKey", 0),
@@ -1200,6 +1201,56 @@ Public Class KioskToolsTests
             Assert.Equal(intKey, pick.intPaymentKey)
             Assert.Equal(5, pick.intRemainTime)
             pick.Dispose()
+        End Using
+    End Sub
+    ' Issue 53: with the kiosk's PIN on (출입 설정), a member's number with a wrong PIN is refused as
+    ' a number that matches no member; with the right one the kiosk asks which of the two visit
+    ' passes, and shows the one chosen with a visit taken off (not the other).
+    <Fact>
+    Public Sub KioskRefusesAWrongPinAndShowsThePassChosen()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strDigits As String = fnDigits()
+        Dim intMemberKey As Integer = fnAddMember("비번고객 " & strTag, "010" & strDigits, "1234")
+        For Each pass In {New With {.Name = "10회권 " & strTag, .Count = 10}, New With {.Name = "5회권 " & strTag, .Count = 5}}
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PaymentKey", 0),
+                                       New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@ProductName", pass.Name), New SqlParameter("@ProductType", 2),
+                                       New SqlParameter("@RemainCount", pass.Count), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1)))
+        Next
+        Dim fnSetPin As Action(Of Boolean) = Sub(blnOn)
+                                                 Dim cfg As New frmConfigAttend()
+                                                 cfg.Show()
+                                                 Dialogs.Pump(500)
+                                                 cfg.chkKeypadPwdTF.Checked = blnOn
+                                                 cfg.chkCheckCovid19.Checked = False
+                                                 cfg.chkCheckBodyTemp.Checked = False
+                                                 Dialogs.Click(cfg.btnOk)
+                                                 Dialogs.Pump(300)
+                                                 cfg.Dispose()
+                                             End Sub
+        Using ans As New ReserveTests.Answers()
+            fnSetPin(True)
+            Try
+                ans.Fill(GetType(frmKioskProductSelect)) = Sub(f)
+                                                               Dim pick As frmKioskProductSelect = CType(f, frmKioskProductSelect)
+                                                               pick.lvMember.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "10회권 " & strTag).Selected = True
+                                                               Dialogs.Click(pick.btnOk)
+                                                           End Sub
+                Dim kiosk As New frmKiosk()
+                kiosk.Show()
+                Dialogs.Pump(800)
+                sbKeyIn(kiosk, strDigits & "1111")
+                Assert.Equal("일치하는 정보가 없습니다.", kiosk.txtMessage.Text)
+                Assert.False(kiosk.pnlMemberInfo.Visible)
+                sbKeyIn(kiosk, strDigits & "1234")
+                Dialogs.Pump(500)
+                Assert.True(kiosk.pnlMemberInfo.Visible)
+                Assert.Equal("10회권 " & strTag, kiosk.txtProgramName.Text)
+                Assert.StartsWith("잔여 9회", kiosk.txtProgramInfo.Text)
+                kiosk.Close()
+            Finally
+                fnSetPin(False)
+            End Try
         End Using
     End Sub
 End Class

@@ -638,4 +638,38 @@ Public Class ReserveTests
             cfg.CONFIG_HOME_DEFAULT = strDefaultWas
         End Try
     End Sub
+    ' Issue 53: a weekly booking of four, its third edited with 모든 일정 (all four take the new memo
+    ' and move an hour later, each on its own day), then removed with 모든 일정 (none is left).
+    <Fact>
+    Public Sub RepeatedBookingEditAndRemoveReachAllOfItsGroup()
+        Session.SignIn()
+        Dim strTag As String = "RG" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(60 + New Random().Next(0, 3000))
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember(strTag & " 마", "01066611011")
+            Dim fnSaved As Func(Of List(Of DataRow)) = Function() DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey)).Rows.Cast(Of DataRow)().OrderBy(Function(r) CDate(r("ReserveDate"))).ToList()
+            ans.Fill(GetType(frmPlanLoopSet)) = Sub(f)
+                                                    CType(f, frmPlanLoopSet).dtpEndDate.Value = dtpDay.AddDays(21)
+                                                    Dialogs.Click(CType(f, frmPlanLoopSet).btnOk)
+                                                End Sub
+            ans.Fill(GetType(frmPlanLoopModifyOption)) = Sub(f) Dialogs.Click(CType(f, frmPlanLoopModifyOption).btnSelectAll)
+            Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpDay, 15, 30, 16, 30)
+            Dialogs.Click(frm.btnSaveLoop)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Dim third As DataRow = fnSaved()(2)
+            Dim edit As New frmMemberReserveAdd(intKey, CInt(third("ReserveKey")), "", "", "", "")
+            edit.Show()
+            Dialogs.Pump(500)
+            edit.txtEtcMemo.Text = strTag & " 창가"
+            SelectCode(edit.lbReserveTimeHour, 16)
+            Dialogs.Click(edit.btnOk)
+            Dialogs.Pump(300)
+            edit.Dispose()
+            Assert.Equal({0, 7, 14, 21}.Select(Function(d) dtpDay.AddDays(d).AddHours(16.5).ToString("MM-dd HH:mm ") & strTag & " 창가").ToArray(),
+                         fnSaved().Select(Function(r) CDate(r("ReserveDate")).ToString("MM-dd HH:mm ") & r("EtcMemo").ToString()).ToArray())
+            Assert.True(FUNC_RESERVE.fnMemberReserveRemove(CInt(third("ReserveKey")), CInt(third("ReserveGroupKey"))))
+            Assert.Empty(fnSaved())
+        End Using
+    End Sub
 End Class
