@@ -538,4 +538,28 @@ Public Class MemberTests
         VARS.VARS_PATH = strOldPath
         IO.Directory.Delete(strFolder, True)
     End Sub
+    ' Issue 53: 자동 (the member number numbered) fills one more than the account's greatest member
+    ' number.
+    <Fact>
+    Public Sub AutoMemberNumberIsTheNextOne()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim lngNo As Long = 900000000L + New Random().Next(0, 99999999)
+            Dim frm As New frmMemberAddNew()
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.txtMemberNo.Text = lngNo.ToString()
+            frm.txtMemberName.Text = "번호회원 " & lngNo
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+            Dim auto As New frmMemberAddNew()
+            auto.Show()
+            Dialogs.Pump(300)
+            auto.chkAutoMemberNo.Checked = True
+            Dialogs.Pump(200)
+            Assert.Equal((lngNo + 1).ToString(), auto.txtMemberNo.Text)
+            auto.Dispose()
+        End Using
+    End Sub
 End Class

@@ -672,4 +672,43 @@ Public Class ReserveTests
             Assert.Empty(fnSaved())
         End Using
     End Sub
+    ' Issue 53: 요청 예약 lists the requests made from outside (as the web booking page stores them,
+    ' OutTF), not a booking made here; a non-member's request reads the non-member's display name
+    ' and no gender (not 여).
+    <Fact>
+    Public Sub RequestListLeavesOutInHouseBookingsAndReadsTheNonMembersName()
+        Session.SignIn()
+        Dim strTag As String = "RQ" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(1)
+        Using ans As New Answers()
+            Dim rename As New frmNonMemberModify()
+            rename.Show()
+            Dialogs.Pump(300)
+            rename.txtNewName.Text = strTag & " 손님"
+            Dialogs.Click(rename.btnOk)
+            rename.Dispose()
+            Dim intKey As Integer = fnAddMember(strTag & " 차", "01066612012")
+            Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpDay, 10, 0, 10, 0)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            For Each request As Integer() In {New Integer() {intKey, 11}, New Integer() {-1, 12}}
+                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ReserveKey", 0),
+                                           New SqlClient.SqlParameter("@MemberKey", request(0)), New SqlClient.SqlParameter("@ReserveStatus", "요청"), New SqlClient.SqlParameter("@OutTF", True),
+                                           New SqlClient.SqlParameter("@ReserveDate", dtpDay.AddHours(request(1))), New SqlClient.SqlParameter("@ReserveEnd", dtpDay.AddHours(request(1))),
+                                           New SqlClient.SqlParameter("@RequestMent", strTag))
+            Next
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            WaitList(list)
+            list.TabControl1.SelectedTab = list.tabOutReserve
+            WaitList(list)
+            Dim items As List(Of ListViewItem) = list.lvOutReserveList.Items.Cast(Of ListViewItem)().Where(Function(i) {intKey, -1}.Contains(CInt(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("MemberKey")))).ToList()
+            Assert.Equal({"11:00 " & strTag & " 차", "12:00 " & strTag & " 손님"}, items.Select(Function(i) CDate(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("ReserveDate")).ToString("HH:mm ") & i.SubItems(6).Text).ToArray())
+            Assert.Equal(0, items(1).ImageIndex)
+            host.Dispose()
+        End Using
+    End Sub
 End Class
