@@ -638,4 +638,77 @@ Public Class ReserveTests
             cfg.CONFIG_HOME_DEFAULT = strDefaultWas
         End Try
     End Sub
+    ' Issue 53: a weekly booking of four, its third edited with 모든 일정 (all four take the new memo
+    ' and move an hour later, each on its own day), then removed with 모든 일정 (none is left).
+    <Fact>
+    Public Sub RepeatedBookingEditAndRemoveReachAllOfItsGroup()
+        Session.SignIn()
+        Dim strTag As String = "RG" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(60 + New Random().Next(0, 3000))
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember(strTag & " 마", "01066611011")
+            Dim fnSaved As Func(Of List(Of DataRow)) = Function() DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey)).Rows.Cast(Of DataRow)().OrderBy(Function(r) CDate(r("ReserveDate"))).ToList()
+            ans.Fill(GetType(frmPlanLoopSet)) = Sub(f)
+                                                    CType(f, frmPlanLoopSet).dtpEndDate.Value = dtpDay.AddDays(21)
+                                                    Dialogs.Click(CType(f, frmPlanLoopSet).btnOk)
+                                                End Sub
+            ans.Fill(GetType(frmPlanLoopModifyOption)) = Sub(f) Dialogs.Click(CType(f, frmPlanLoopModifyOption).btnSelectAll)
+            Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpDay, 15, 30, 16, 30)
+            Dialogs.Click(frm.btnSaveLoop)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Dim third As DataRow = fnSaved()(2)
+            Dim edit As New frmMemberReserveAdd(intKey, CInt(third("ReserveKey")), "", "", "", "")
+            edit.Show()
+            Dialogs.Pump(500)
+            edit.txtEtcMemo.Text = strTag & " 창가"
+            SelectCode(edit.lbReserveTimeHour, 16)
+            Dialogs.Click(edit.btnOk)
+            Dialogs.Pump(300)
+            edit.Dispose()
+            Assert.Equal({0, 7, 14, 21}.Select(Function(d) dtpDay.AddDays(d).AddHours(16.5).ToString("MM-dd HH:mm ") & strTag & " 창가").ToArray(),
+                         fnSaved().Select(Function(r) CDate(r("ReserveDate")).ToString("MM-dd HH:mm ") & r("EtcMemo").ToString()).ToArray())
+            Assert.True(FUNC_RESERVE.fnMemberReserveRemove(CInt(third("ReserveKey")), CInt(third("ReserveGroupKey"))))
+            Assert.Empty(fnSaved())
+        End Using
+    End Sub
+    ' Issue 53: 요청 예약 lists the requests made from outside (as the web booking page stores them,
+    ' OutTF), not a booking made here; a non-member's request reads the non-member's display name
+    ' and no gender (not 여).
+    <Fact>
+    Public Sub RequestListLeavesOutInHouseBookingsAndReadsTheNonMembersName()
+        Session.SignIn()
+        Dim strTag As String = "RQ" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(1)
+        Using ans As New Answers()
+            Dim rename As New frmNonMemberModify()
+            rename.Show()
+            Dialogs.Pump(300)
+            rename.txtNewName.Text = strTag & " 손님"
+            Dialogs.Click(rename.btnOk)
+            rename.Dispose()
+            Dim intKey As Integer = fnAddMember(strTag & " 차", "01066612012")
+            Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpDay, 10, 0, 10, 0)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            For Each request As Integer() In {New Integer() {intKey, 11}, New Integer() {-1, 12}}
+                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ReserveKey", 0),
+                                           New SqlClient.SqlParameter("@MemberKey", request(0)), New SqlClient.SqlParameter("@ReserveStatus", "요청"), New SqlClient.SqlParameter("@OutTF", True),
+                                           New SqlClient.SqlParameter("@ReserveDate", dtpDay.AddHours(request(1))), New SqlClient.SqlParameter("@ReserveEnd", dtpDay.AddHours(request(1))),
+                                           New SqlClient.SqlParameter("@RequestMent", strTag))
+            Next
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            WaitList(list)
+            list.TabControl1.SelectedTab = list.tabOutReserve
+            WaitList(list)
+            Dim items As List(Of ListViewItem) = list.lvOutReserveList.Items.Cast(Of ListViewItem)().Where(Function(i) {intKey, -1}.Contains(CInt(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("MemberKey")))).ToList()
+            Assert.Equal({"11:00 " & strTag & " 차", "12:00 " & strTag & " 손님"}, items.Select(Function(i) CDate(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("ReserveDate")).ToString("HH:mm ") & i.SubItems(6).Text).ToArray())
+            Assert.Equal(0, items(1).ImageIndex)
+            host.Dispose()
+        End Using
+    End Sub
 End Class
