@@ -16,6 +16,7 @@
 ' and sums to it. A key Source@lo..hi answers a row for every value lo to hi (0 where none); a
 ' fixed #v@lo..hi puts all the line's rows at v (below lo: in every running total). A line with no
 ' key (and no lo..hi) answers one row even where no row matches, as an aggregate does.
+' The first line's sixth part (schema.txt's writes) is read on each row that the lines match.
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 
@@ -24,6 +25,11 @@ Public Module Groups
     Public Function Run(spec As ProcSpec, params As Dictionary(Of String, String)) As DataTable
         Dim dtAnswer As DataTable = Nothing
         Dim lineOf As New Dictionary(Of DataRow, ProcSpec)
+        ' The sixth part of the first line is read on each row that any line matches (a login
+        ' adding one to the account's login count), before the rows are counted.
+        For Each part As ProcSpec In {spec}.Concat(spec.Also).Where(Function(p) spec.Effects.Count > 0)
+            Verbs.Matching(Store.GetTable(part.Table), part.Filters, params, False).ForEach(Sub(r) Verbs.Effects(spec, r))
+        Next
         For Each part As ProcSpec In {spec}.Concat(spec.Also)
             ' A key Source@lo..hi: each group answers a row for every value lo to hi, its counts and
             ' sums over that value's rows (a month without sales answers 0).

@@ -21,15 +21,16 @@ Public Module Verbs
             Case "empty"
                 Return Answer(spec.Columns, New List(Of DataRow), Nothing)
             Case "config"
-                ' One row from the plain names, then one for each further set the file holds
-                ' under the names ending .2, .3, ... (the first column's name tells that it's there).
+                ' One row from the plain names (a column Name=Key reads the setting Key), then one
+                ' for each further set the file holds under the names ending .2, .3, ... (the first
+                ' column's name tells that it's there).
                 Dim dtConfig As New DataTable("config")
                 Dim configRows As New List(Of DataRow)
                 Dim strSuffix As String = ""
                 Do
                     Dim row As DataRow = dtConfig.NewRow()
                     For Each col As ColumnSpec In spec.Columns
-                        Store.Put(row, col.Name, If(Config.ContainsKey(col.Source & strSuffix), Config(col.Source & strSuffix), ""))
+                        Store.Put(row, col.Source, If(Config.ContainsKey(col.Source & strSuffix), Config(col.Source & strSuffix), ""))
                     Next
                     configRows.Add(row)
                     strSuffix = "." & (configRows.Count + 1)
@@ -235,11 +236,11 @@ Public Module Verbs
             Dim made As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)=new((?:&\w+(?:=\w+)?)*)\]$")
             Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
             If {"0", "-1", ""}.Contains(strHere) AndAlso Not made.Success Then Continue For
-            ' A source Src&Col&Col#value writes only where this row (or the call) holds Col True or
-            ' Col as value.
+            ' A source Src&Col&Col#value&Col>#value writes only where this row (or the call) holds
+            ' Col True, Col as value, or Col above value.
             Dim conds As String() = Regex.Split(eff.Source, "&(?![^\[]*\])")
             Dim strSource As String = conds(0)
-            If Not conds.Skip(1).All(Function(f) Canon(Value(row, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
+            If Not conds.Skip(1).All(Function(f) If(f.Contains(">#"), ToNumber(Value(row, f.Split(">"c)(0))) > ToNumber(f.Split("#"c)(1)), Canon(Value(row, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1"))) Then Continue For
             ' A source that reads a join writes nothing where the join finds no row (an UPDATE ... FROM).
             If strSource.Contains("[") AndAlso Value(row, strSource.TrimStart("-"c, "+"c)) = "" Then Continue For
             Dim intSign As Integer = If(strSource.StartsWith("-"), -1, If(strSource.StartsWith("+"), 1, 0))

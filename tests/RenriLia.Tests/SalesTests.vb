@@ -553,4 +553,72 @@ Public Class SalesTests
             Return AddMember("빈판매회원-" & strTag)
         End Using
     End Function
+
+    ' A sale paid partly with 3,000 of the member's 10,000 points (none earned) is sent (발송): 배송
+    ' 현황 lists the sale's product on its delivery. Refunded, it gives the spent points back.
+    <Fact>
+    Public Sub DeliveryListsItsSaleAndARefundGivesBackTheSpentPoints()
+        Session.SignIn()
+        Dim strP As String = "배송P-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strP, 20000)
+            intMemberKey = AddMember("배송회원-" & strTag)
+            Dim pointAdd As New frmMemberPointAdd(intMemberKey, 0)
+            pointAdd.Show()
+            Dialogs.Pump(300)
+            pointAdd.txtRegPoint.SetMoneyValue = 10000
+            Dialogs.Click(pointAdd.btnOk)
+            Dialogs.Pump(300)
+            pointAdd.Dispose()
+        End Using
+        Dim seen As New List(Of String)
+        Dim sale As frmMemberPaymentAddNew = OpenSale(intMemberKey)
+        Dialogs.Click(Tile(sale.pnlMenu, strP).txtProductTitle)
+        WithDialog(Of frmMemberPaymentAddMethod)(seen,
+            Sub(f)
+                f.chkPointUseTF.Checked = True
+                f.txtMemberUsePoint.Text = "3000"
+                f.chkPointDepositTF.Checked = False
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(sale.btnOk))
+        Dialogs.Pump(500)
+        Dim fnPoints As Func(Of Integer) = Function() CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO",
+                                                                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                                     New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Rows(0)("MemberPoint"))
+        Assert.Equal(7000, fnPoints())
+
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabPayment)
+        list.txtPayKeyword.Text = strTag
+        Reload(list)
+        Dim fnItem As Func(Of ListViewItem) = Function() list.lvPaymentPaymentList.Items.Cast(Of ListViewItem)().First(Function(li) li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(c) c.Text = strP))
+        fnItem().Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmMemberLogisAdd)(seen, Sub(f)
+                                                   f.txtLogisNumber.Text = "700" & strTag
+                                                   Dialogs.Click(f.btnOk)
+                                               End Sub, Sub() Dialogs.Click(list.btnLogisAdd))
+        list.TabControl1.SelectedTab = list.tabLogis
+        WaitFor(list.BackgroundWorker1)
+        list.txtLogisKeyword.Text = "700" & strTag
+        Reload(list)
+        Assert.Contains(Rows(list.lvPaymentLogis), Function(r) r.Contains("|700" & strTag & "|") AndAlso r.Contains("|" & strP & "|"))
+
+        list.TabControl1.SelectedTab = list.tabPayment
+        WaitFor(list.BackgroundWorker1)
+        fnItem().Selected = True
+        Dialogs.Pump(100)
+        Dim strPoint As String = ""
+        WithDialog(Of frmMemberRefundAdd)(seen,
+            Sub(f)
+                strPoint = f.txtRefundPoint.Text
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnPaymentRefund))
+        Assert.Equal("3,000", strPoint)
+        Assert.Contains(seen, Function(s) s.Contains("환불 처리가 완료되었습니다"))
+        Assert.Equal(10000, fnPoints())
+        list.ParentForm.Dispose()
+    End Sub
 End Class

@@ -29,10 +29,12 @@ Namespace RiverControl
         End Function
 
         ''' <summary>The selected item's first value as a number; 0 when nothing is selected or the
-        ''' value is no number (a header item's "").</summary>
+        ''' value is no number (a header item's ""), but -1 (a list's "all") for a header's "" beside
+        ''' an item keyed "0", from which it stays apart (거래처 구분 beside 매입처).</summary>
         Public Function fnGetSelectedKey() As Integer
             Dim objCode As Object = SelectedCode()
-            If objCode Is Nothing OrElse IsDBNull(objCode) OrElse Not IsNumeric(objCode) Then Return 0
+            If objCode Is Nothing OrElse IsDBNull(objCode) Then Return 0
+            If Not IsNumeric(objCode) Then Return If(objCode.ToString() = "" AndAlso Items.OfType(Of RcCode)().Any(Function(i) "0".Equals(If(i.fnCode(0), "").ToString())), -1, 0)
             Return CInt(objCode)
         End Function
 
