@@ -1037,4 +1037,23 @@ Public Class CallerIdPlanTests
             driver.Dispose()
         End Try
     End Sub
+
+    ' The first-call message is the one for numbers no member holds (미등록 번호 수신시 전송할
+    ' 메시지): a member's first call sends none.
+    <Fact>
+    Public Sub MembersFirstCallSendsNoFirstCallMessage()
+        Session.SignIn()
+        Dim strMember As String = fnMobile()
+        Dim intMemberKey As Integer = fnAddMember("첫통화회원" & strMember.Substring(7), strMember)
+        VARS_CID.VAR_CID_UNREG_SMS_SEND_TF = True
+        VARS_CID.VAR_CID_UNREG_SMS_NUMBER = "0212345678"
+        VARS_CID.VAR_CID_UNREG_SMS_MESSAGE = "첫 통화 감사합니다"
+        Try
+            Assert.Equal(intMemberKey, FUNC_CID.fnPhoneInsert(strMember, "0212345678", True))
+        Finally
+            VARS_CID.VAR_CID_UNREG_SMS_SEND_TF = False
+        End Try
+        Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CO_SMS..SP_TRAN_SEL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+        Assert.DoesNotContain(dt.Rows.Cast(Of DataRow)(), Function(r) r("Phone").ToString() = strMember)
+    End Sub
 End Class

@@ -527,7 +527,7 @@ Public Class KioskToolsTests
     ''' onto A4 images at 100 dots per inch (the system preview needs a printer, and this machine
     ''' has none); the window is then closed. Saved to /tmp/kiosk-NAME-N.png on a try by hand.
     ''' </summary>
-    Private Shared Function fnPreviewPages(preview As PrintPreviewDialog, strName As String) As List(Of Drawing.Bitmap)
+    Friend Shared Function fnPreviewPages(preview As PrintPreviewDialog, strName As String) As List(Of Drawing.Bitmap)
         sbShot(strName & "-preview")
         Dim doc As Drawing.Printing.PrintDocument = preview.Document
         Dim fnCall As Action(Of String, Object) = Sub(strMethod, arg) GetType(Drawing.Printing.PrintDocument).GetMethod(strMethod, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(doc, {arg})
@@ -555,7 +555,7 @@ Public Class KioskToolsTests
     End Function
 
     ''' <summary>The count of dark pixels in the part of the image given (fractions of its size).</summary>
-    Private Shared Function fnInk(bmp As Drawing.Bitmap, x0 As Double, y0 As Double, x1 As Double, y1 As Double) As Integer
+    Friend Shared Function fnInk(bmp As Drawing.Bitmap, x0 As Double, y0 As Double, x1 As Double, y1 As Double) As Integer
         Dim n As Integer = 0
         For x As Integer = CInt(bmp.Width * x0) To CInt(bmp.Width * x1) - 1
             For y As Integer = CInt(bmp.Height * y0) To CInt(bmp.Height * y1) - 1

@@ -731,7 +731,8 @@ Public Class MessageTests
 
     ' Issue 44: a printed page faxed (the fax window as a member's printout opens it, with the file):
     ' the page lands inside the FTP folder, where the fax list's attachment (TR_DOCNAME, under the
-    ' fax set's base) names it; the list shows it in progress, and cancelled once cancelled.
+    ' fax set's base) names it; reserved for tomorrow, the list shows it in progress, and cancelled
+    ' once cancelled.
     <Fact>
     Public Sub FaxPageLandsInTheFtpFolderAndTheListShowsAndCancelsIt()
         Session.SignIn()
@@ -747,11 +748,13 @@ Public Class MessageTests
             Dim frm As New frmFaxSend(0, strTag & " 팩스", "", "0212349999", strTag & " 견적서", strPage)
             frm.Show()
             Dialogs.Pump(300)
+            frm.chkReserveTF.Checked = True
             Dialogs.Click(frm.btnOk)
             Dialogs.Pump(300)
             Assert.Contains(answers.Seen, Function(s) s.Contains("팩스 전송이 완료되었습니다"))
             frm.Dispose()
 
+            sms.dtpFaxFade.fnSetEndDate = Today.AddDays(1)
             sms.TabControl1.SelectedTab = sms.tabFaxList
             Dim fnRow = Function() sms.lvSmsFaxList.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems(4).Text = strTag & " 견적서")
             Dim sw As Stopwatch = Stopwatch.StartNew()
@@ -812,5 +815,39 @@ Public Class MessageTests
         FUNC_CID.fnPhoneInsert("01066608008", "0212345678", True)
         Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CO_SMS..SP_TRAN_SEL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
         Assert.Single(dt.Rows.Cast(Of DataRow)(), Function(r) r("Message").ToString() = strTag & " 첫 통화 감사합니다" AndAlso r("Phone").ToString() = "01066608008")
+    End Sub
+
+    ' A fax already sent (stored by the test's own calls as the send stores one, a minute ago) is
+    ' not cancelled: the fax list's cancel answers that none can be.
+    <Fact>
+    Public Sub SentFaxIsNotCancelled()
+        Session.SignIn()
+        Using answers As New Answers()
+            Dim intFax As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CO_SMS_FAX..USP_Fax_Send_FOR_FileName",
+                                                                    New SqlClient.SqlParameter("@UserIdx", VARS.VARS_LOGIN_USER_KEY),
+                                                                    New SqlClient.SqlParameter("@MemberIdx", 0),
+                                                                    New SqlClient.SqlParameter("@MemberName", strTag)))
+            DBCONN.fnGetExecProcScalar(0, "CS_SMS_FAX_SEND",
+                                       New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@FaxIdx", intFax),
+                                       New SqlClient.SqlParameter("@FaxNumber", "0212349998"),
+                                       New SqlClient.SqlParameter("@FaxTitle", strTag & " 보낸 팩스"),
+                                       New SqlClient.SqlParameter("@SendDate", Now.AddMinutes(-1)))
+            Dim host As New Form With {.Width = 1400, .Height = 900}
+            Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+            host.Controls.Add(sms)
+            host.Show()
+            Dialogs.Pump(500)
+            sms.TabControl1.SelectedTab = sms.tabFaxList
+            Dim fnRow = Function() sms.lvSmsFaxList.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems(4).Text = strTag & " 보낸 팩스")
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                WaitList(sms)
+            Loop While fnRow() Is Nothing AndAlso sw.ElapsedMilliseconds < 15000
+            fnRow().Selected = True
+            Dialogs.Click(sms.btnFaxCancel)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("취소할 수 있는 팩스가 없습니다"))
+            host.Dispose()
+        End Using
     End Sub
 End Class

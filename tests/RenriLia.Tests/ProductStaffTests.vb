@@ -856,4 +856,35 @@ Public Class ProductStaffTests
             Next
         End Using
     End Sub
+
+    ' The supplier list opens on its header (거래처 구분): it lists a sales-only supplier, as
+    ' 매출처 does; 매입처 leaves it out.
+    <Fact>
+    Public Sub SupplierListHeaderListsASalesOnlySupplier()
+        Session.SignIn()
+        Dim strAgent As String = "소매처-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        WithDialog(Of frmAgentAdd)(seen,
+            Sub(f)
+                f.txtAgentTitle.Text = strAgent
+                f.rdoAgentType1.Checked = True
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnAgentAdd))
+        For Each pick In {(0, True), (1, True), (2, False)}
+            list.cboAgentType.SelectedIndex = pick.Item1
+            Dialogs.Click(list.btnAgentKeyword)
+            Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+            Assert.Equal(pick.Item2, Rows(list.lvAgent).Any(Function(r) r.Contains(strAgent)))
+        Next
+        main.Dispose()
+    End Sub
 End Class

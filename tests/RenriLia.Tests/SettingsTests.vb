@@ -464,4 +464,40 @@ Public Class SettingsTests
         Assert.EndsWith("|상품명", strItems)
         Assert.Equal(0, If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0) - lngReports)
     End Sub
+
+    ' My Page's payment list (결제 내역), on an open pay request (stored by the test's own call as a
+    ' recharge stores one): 영수증 answers that only paid ones have a receipt; 거래명세표's preview
+    ' shows the service's seller block (the stand-in's made-up seller).
+    <Fact>
+    Public Sub MyPageReceiptOfAnUnpaidRequestAndItsStatementWithTheSeller()
+        Session.SignIn()
+        Dim strPayer As String = "명세" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        DBCONN.fnGetExecProcScalar(1, "CO_CALROFEN..CS_PAY_INSERT",
+                                   New SqlClient.SqlParameter("@ProjectKey", 15),
+                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlClient.SqlParameter("@PayDiv", "sms"),
+                                   New SqlClient.SqlParameter("@PayOption", ""),
+                                   New SqlClient.SqlParameter("@ReqPrice", 11000),
+                                   New SqlClient.SqlParameter("@UserName", strPayer))
+        Dim seen As New List(Of String)
+        Dim page As New frmConfigMyPage()
+        sbAnswering(seen, Function(f) Nothing, Sub()
+                                                   page.Show()
+                                                   Dialogs.Pump(500)
+                                                   sbSelect(page.lvConfig, "C")
+                                                   page.lvPayment.Items.Cast(Of ListViewItem)().Single(Function(i) RiverControl.RcCode.fnCtype(i.Tag).fnCode("UserName").ToString() = strPayer).Selected = True
+                                                   Dialogs.Pump(200)
+                                                   Dialogs.Click(page.btnPgReceipt)
+                                               End Sub)
+        Assert.Contains(seen, Function(s) s.Contains("결제한 거래만 영수증 확인이 가능합니다."))
+
+        Dim pages As List(Of Drawing.Bitmap) = Nothing
+        sbAnswering(seen, Function(f) If(TypeOf f Is PrintPreviewDialog, Sub() pages = KioskToolsTests.fnPreviewPages(DirectCast(f, PrintPreviewDialog), "statement"), Nothing),
+                    Sub() Dialogs.Click(page.btnTranReceipt))
+        page.Dispose()
+        Assert.True(pages IsNot Nothing, String.Join(vbLf, seen))
+        ' The seller's values stand in its block's first row (등록번호) and its sixth (이메일).
+        Assert.True(KioskToolsTests.fnInk(pages(0), 0.61, 0.115, 0.86, 0.124) > 50, "no seller number")
+        Assert.True(KioskToolsTests.fnInk(pages(0), 0.61, 0.19, 0.86, 0.197) > 50, "no seller e-mail")
+    End Sub
 End Class

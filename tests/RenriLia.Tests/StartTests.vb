@@ -37,4 +37,16 @@ Public Class StartTests
             login.Dispose()
         End Using
     End Sub
+
+    ' Each sign-in counts one in the account's login count (its main window's prompts start after 20).
+    <Fact>
+    Public Sub EachLoginCountsOne()
+        Using New Dialogs()
+            fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            Dim intFirst As Integer = VARS.VARS_LOGIN_COUNT
+            fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            Assert.True(intFirst > 0)
+            Assert.Equal(intFirst + 1, VARS.VARS_LOGIN_COUNT)
+        End Using
+    End Sub
 End Class
