@@ -403,7 +403,7 @@ Partial Public Class frmConfigAttend
                     VARS_ATTEND_IN_NAME = "입장"
                 End If
                 If VARS_ATTEND_OUT_NAME.Length = 0 Then
-                    VARS_ATTEND_OUT_NAME = "입장"
+                    VARS_ATTEND_OUT_NAME = "퇴장"
                 End If
 
                 ' When this flag is set, sbDocUpdate runs instead. Here that path writes no work

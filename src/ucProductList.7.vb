@@ -332,11 +332,11 @@ Partial Public Class ucProductList
                 Next
             End If
 
-            ' Rows use the same date range and keyword as the movement list, with StockDiv 1 and
+            ' Rows use the same date range and keyword as the movement list, with StockDiv 0 (출고) and
             ' CashTF and TaxTF both 0.
             dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_STOCK_SELECT_LIST",
                                                      New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                                                     New SqlClient.SqlParameter("@StockDiv", 1),
+                                                     New SqlClient.SqlParameter("@StockDiv", 0),
                                                      New SqlClient.SqlParameter("@CashTF", 0),
                                                      New SqlClient.SqlParameter("@TaxTF", 0),
                                                      New SqlClient.SqlParameter("@StartDate", Me.dtpStockDate.fnGetStartDate),

@@ -3,7 +3,8 @@
 ' answers one row. A column's source:
 '   count                 the rows of the group
 '   exists                1 where the group has rows, else 0 (a day marked or not)
-'   sum(Col), sum(Col)/N  the total of Col over the group (divided by N and rounded, e.g. thousands);
+'   sum(Col), sum(Col)/N  the total of Col over the group (divided by N and rounded, e.g. thousands;
+'                         /count: by the group's rows, an average); Col may be a join (a day's sales);
 '                         ...@Source=value (count, exists and sum): over the group's rows whose
 '                         Source is that value (...@Source!=value: whose Source isn't); ... ending
 '                         .. (count.., with a key Source@lo..hi): over the rows whose value is at
@@ -99,7 +100,7 @@ Public Module Groups
     Private Function Measure(strSource As String, rows As List(Of DataRow)) As String
         If strSource Is Nothing Then Return ""
         If strSource.StartsWith("#") Then Return strSource.Substring(1)
-        Dim fn As Match = Regex.Match(strSource, "^(?:sum\((\w+)\)(?:/(\d+))?|count|exists)(?:@(.+?)(!?)=(\w+))?$")
+        Dim fn As Match = Regex.Match(strSource, "^(?:sum\((.+?)\)(?:/(\d+|count))?|count|exists)(?:@(.+?)(!?)=(\w+))?$")
         If Not fn.Success Then Return Verbs.Value(rows(0), strSource)
         ' (The placeholder row of a line that matched none, which isn't in its table, counts none.)
         rows = rows.Where(Function(r) r.RowState <> DataRowState.Detached).ToList()
@@ -107,7 +108,7 @@ Public Module Groups
         If strSource.StartsWith("count") Then Return rows.Count.ToString(CultureInfo.InvariantCulture)
         If strSource.StartsWith("exists") Then Return If(rows.Count > 0, "1", "0")
         Dim decSum As Decimal = rows.Sum(Function(r) Verbs.ToNumber(Verbs.Value(r, fn.Groups(1).Value)))
-        If fn.Groups(2).Success Then decSum = Math.Round(decSum / CDec(fn.Groups(2).Value))
+        If fn.Groups(2).Success AndAlso rows.Count > 0 Then decSum = Math.Round(decSum / If(fn.Groups(2).Value = "count", rows.Count, CDec(fn.Groups(2).Value)))
         Return decSum.ToString(CultureInfo.InvariantCulture)
     End Function
 

@@ -225,15 +225,15 @@ Public Module Verbs
 
     ' The writes a new row makes in other tables (a line's sixth part, the stored procedure's
     ' UPDATE): TABLE.Col[Key] (and &Flag..., columns that row must hold True, or &Col#value) of the rows whose Key
-    ' equals the new row's takes the source read on the new row; a source -Param or +Param changes
-    ' it by that much. TABLE.Col[Key=new&C1&C2=Src] makes a new row of TABLE instead (an INSERT): its
+    ' equals the new row's (TABLE.Col[Key=KeyHere]: the new row's KeyHere) takes the source read on
+    ' the new row; a source -Param or +Param changes it by that much. TABLE.Col[Key=new&C1&C2=Src] makes a new row of TABLE instead (an INSERT): its
     ' Key numbered as an insert numbers it, holding this row's UserKey, C1 and C2 (read from Src) and
     ' Col from the source.
     Friend Sub Effects(spec As ProcSpec, row As DataRow)
         For Each eff As ColumnSpec In spec.Effects
-            Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)((?:&\w+(?:#\w+)?)*)\]$")
+            Dim m As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)(?:=(\w+))?((?:&\w+(?:#\w+)?)*)\]$")
             Dim made As Match = Regex.Match(eff.Name, "^(\w+)\.(\w+)\[(\w+)=new((?:&\w+(?:=\w+)?)*)\]$")
-            Dim strHere As String = If(m.Success, Canon(Value(row, m.Groups(3).Value)), "")
+            Dim strHere As String = If(m.Success, Canon(Value(row, If(m.Groups(4).Success, m.Groups(4).Value, m.Groups(3).Value))), "")
             If {"0", "-1", ""}.Contains(strHere) AndAlso Not made.Success Then Continue For
             ' A source Src&Col&Col#value writes only where this row (or the call) holds Col True or
             ' Col as value.
@@ -255,7 +255,7 @@ Public Module Verbs
                 Continue For
             End If
             Dim dtThere As DataTable = Store.GetTable(m.Groups(1).Value)
-            Dim flags As String() = m.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
+            Dim flags As String() = m.Groups(5).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
             For Each r As DataRow In dtThere.Rows
                 If Canon(Value(r, m.Groups(3).Value)) <> strHere OrElse Not flags.All(Function(f) Canon(Value(r, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
                 Store.Put(r, m.Groups(2).Value, If(intSign = 0, Value(row, strSource),
@@ -398,6 +398,9 @@ Public Module Verbs
         If strCol.StartsWith("'") Then
             Return Regex.Replace(strCol.Trim("'"c), "\{(\w+)(?::([^}]+))?\}", Function(m) If(m.Groups(2).Success, ToDate(Value(row, m.Groups(1).Value), row).ToString(m.Groups(2).Value, CultureInfo.InvariantCulture), Value(row, m.Groups(1).Value)))
         End If
+        ' floor(Col/N)*M: the value down to a multiple (floor(TempHigh/5)*5: its 5-degree band).
+        Dim band As Match = Regex.Match(strCol, "^floor\((\w+)/(\d+)\)\*(\d+)$")
+        If band.Success Then Return (Math.Floor(ToNumber(Value(row, band.Groups(1).Value)) / CDec(band.Groups(2).Value)) * CDec(band.Groups(3).Value)).ToString(CultureInfo.InvariantCulture)
         ' day(Col), month(Col), year(Col), hour(Col), weekday(Col): a part of a date (weekday 1 is
         ' Sunday); daysago(Col): the whole days from the date to today (0 today).
         Dim part As Match = Regex.Match(strCol, "^(day|month|year|hour|weekday|daysago)\((\w+)\)$")

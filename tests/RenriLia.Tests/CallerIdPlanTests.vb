@@ -1037,4 +1037,28 @@ Public Class CallerIdPlanTests
             driver.Dispose()
         End Try
     End Sub
+
+    ' Issue 54: 회사일정 opens on this month: a plan of another day of the month (stored as the plan
+    ' window stores it) is on its month calendar from the start.
+    <Fact>
+    Public Sub CompanyPlansOpenOnTheMonthsPlans()
+        Session.SignIn()
+        Dim strTitle As String = "월일정-" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtmDay As Date = If(Today.Day = 1, Today.AddDays(1), Today.AddDays(1 - Today.Day)).AddHours(10)
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PlanKey", 0),
+                                   New SqlClient.SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY), New SqlClient.SqlParameter("@PlanDate", dtmDay),
+                                   New SqlClient.SqlParameter("@PlanTitle", strTitle))
+        Using New Dialogs()
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim community As New ucCommunityList("tabBizPlan") With {.Dock = DockStyle.Fill}
+            host.Controls.Add(community)
+            host.Show()
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While (community.BackgroundWorker1.IsBusy OrElse sw.ElapsedMilliseconds < 1000) AndAlso sw.ElapsedMilliseconds < 10000
+            Assert.Contains(community.UcCalendar1.getCalendar.Appointments.Cast(Of RiverSchedule.Data.Appointment)(), Function(a) a.Subject.Contains(strTitle))
+            host.Dispose()
+        End Using
+    End Sub
 End Class

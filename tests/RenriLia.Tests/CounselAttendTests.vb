@@ -349,4 +349,26 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+
+    ' Issue 54: 출입 등록 offers the member's passes alone, not the goods they bought (both as the
+    ' sale windows record them).
+    <Fact>
+    Public Sub CheckInWindowOffersPassesAndNoGoods()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intKey As Integer = fnAddMember("출입상품 회원", "")
+            For Each sold In {("1개월권", 1), ("아메리카노", 0)}
+                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                           New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intKey),
+                                           New SqlParameter("@ProductName", sold.Item1), New SqlParameter("@ProductType", sold.Item2),
+                                           New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Today.AddMonths(1)))
+            Next
+            Dim add As New frmMemberAttendAdd(intKey, 0, Now)
+            add.Show()
+            Dialogs.Pump(300)
+            Dim offered As String() = add.cboMemberPayment.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray()
+            add.Dispose()
+            Assert.Equal({"회원권 선택", "[기간] 1개월권 (~" & Today.AddMonths(1).ToString("yyyy-MM-dd") & ")"}, offered)
+        End Using
+    End Sub
 End Class

@@ -7,8 +7,10 @@ Imports System.Windows.Forms.DataVisualization.Charting
 <Collection("Program")>
 Public Class HomeStatusTests
     Private ReadOnly strTag As String = Guid.NewGuid().ToString("N").Substring(0, 6)
+    Private ReadOnly fixture As ServerFixture
 
     Public Sub New(fixture As ServerFixture)
+        Me.fixture = fixture
     End Sub
 
     Private Shared Function AddMember(strName As String) As Integer
@@ -25,12 +27,13 @@ Public Class HomeStatusTests
     End Function
 
     ' A product of this test's own, and sales of it, as the product and sale windows make them.
-    Private Shared Sub AddProduct(strName As String, intPrice As Integer)
+    Private Shared Sub AddProduct(strName As String, intPrice As Integer, Optional strGroup As String = "")
         Dim frm As New frmProductAdd(0)
         frm.Show()
         Dialogs.Pump(200)
         frm.txtProductName.Text = strName
         frm.txtProductPrice.SetMoneyValue = intPrice
+        If strGroup <> "" Then Choose(frm.cboProductGroup, strGroup)
         Dialogs.Click(frm.btnOk)
         Dialogs.Pump(200)
         Assert.Equal(DialogResult.OK, frm.DialogResult)
@@ -591,6 +594,81 @@ Public Class HomeStatusTests
             ' The member group chosen keeps the day to its member's sale (the other member's is left out).
             Choose(status.cboMemberGroupDaily, strGroup)
             Assert.Equal(Today.Day - 1 & ":" & Today.Day & "일=1", Points(status, strProduct, 0)("Series3"))
+            frm.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 54: 상품별 판매 under a product group lists that group's products alone.
+    <Fact>
+    Public Sub ProductSalesUnderAGroupListItsProductsAlone()
+        Session.SignIn()
+        Dim strDrink As String = "음료-" & strTag, strClass As String = "수업-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            For Each strGroup As String In {strDrink, strClass}
+                Proc("CS_USER_PRODUCT_GROUP_INSERT", "GroupKey", 0, "GroupName", strGroup)
+            Next
+            VARS_COMBO.dtProductGroup = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_GROUP_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            AddProduct("라떼-" & strTag, 5000, strDrink)
+            AddProduct("요가-" & strTag, 30000, strClass)
+            intMemberKey = AddMember("그룹판매-" & strTag)
+        End Using
+        ' Sold as the sale window stores a sale (its product tiles show one group at a time).
+        For Each strProduct As String In {"라떼-" & strTag, "요가-" & strTag}
+            Dim dtProduct As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@SearchKeyword", strProduct))
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intMemberKey, "ProductKey", dtProduct.Rows(0)("ProductKey"), "PayPrice", 5000, "SellDate", Now)
+        Next
+
+        Dim status As New ucStatusPayment()
+        Using New Dialogs()
+            Dim frm As Form = Host(status)
+            status.TabControl1.SelectedTab = status.tabPayProduct
+            WaitFor(status.BackgroundWorker1)
+            For Each pick In {(strDrink, "라떼-"), (strClass, "요가-")}
+                Choose(status.cboProductGroup, pick.Item1)
+                WaitFor(status.BackgroundWorker1)
+                Assert.Equal({pick.Item2 & strTag, "합계"}, status.lvPayGraphProduct.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+            Next
+            frm.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 54: 날씨별 판매 groups the period's sales by the day's weather as the stand-in's weather
+    ' table holds it (the service's feed can't be had: written into its data folder before the
+    ' stand-in reads it), counting the days and averaging a day's sales; the temperatures by
+    ' 5-degree bands the same way. Sales stored as the sale window stores them.
+    <Fact>
+    Public Sub WeatherSalesGroupTwoDaysOfOneWeather()
+        Session.SignIn()
+        Dim days As Date() = {Today.AddDays(-21), Today.AddDays(-20), Today.AddDays(-19)}
+        Dim dtWeather As New DataTable("CALROFEN_WEATHER")
+        For Each strCol As String In {"_Time", "WeatherKey", "WeatherDate", "WeatherText", "TempHigh", "TempLow"}
+            dtWeather.Columns.Add(strCol)
+        Next
+        dtWeather.Rows.Add(Now.ToString("s"), 1, days(0).ToString("s"), "맑음", 12, 3)
+        dtWeather.Rows.Add(Now.ToString("s"), 2, days(1).ToString("s"), "맑음", 14, -2)
+        dtWeather.Rows.Add(Now.ToString("s"), 3, days(2).ToString("s"), "비", 8, 4)
+        dtWeather.WriteXml(IO.Path.Combine(fixture.DataFolder, "CALROFEN_WEATHER.xml"), XmlWriteMode.WriteSchema)
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            intMemberKey = AddMember("날씨회원-" & strTag)
+        End Using
+        For i As Integer = 0 To 2
+            Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intMemberKey, "ProductName", "날씨상품-" & strTag, "PayPrice", {10000, 20000, 7000}(i), "SellDate", days(i).AddHours(12))
+        Next
+
+        Dim status As New ucStatusPayment()
+        Using New Dialogs()
+            Dim frm As Form = Host(status)
+            status.TabControl1.SelectedTab = status.tabPayWeather
+            WaitFor(status.BackgroundWorker1)
+            status.dtpPayGraphWeather.fnSetStartDate = days(0)
+            status.dtpPayGraphWeather.fnSetEndDate = days(2)
+            WaitFor(status.BackgroundWorker1)
+            Dim fnRows = Function(lv As ListView) lv.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text)))
+            Assert.Equal({"맑음|2|30,000|15,000", "비|1|7,000|7,000"}, fnRows(status.lvPaymentWeather))
+            Assert.Equal({"5℃ ~ 10℃|1|7,000|7,000", "10℃ ~ 15℃|2|30,000|15,000"}, fnRows(status.lvPaymentTempHigh))
+            Assert.Equal({"-5℃ ~ 0℃|1|20,000|20,000", "0℃ ~ 5℃|2|17,000|8,500"}, fnRows(status.lvPaymentTempLow))
             frm.Dispose()
         End Using
     End Sub

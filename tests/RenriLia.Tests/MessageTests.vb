@@ -813,4 +813,47 @@ Public Class MessageTests
         Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CO_SMS..SP_TRAN_SEL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
         Assert.Single(dt.Rows.Cast(Of DataRow)(), Function(r) r("Message").ToString() = strTag & " 첫 통화 감사합니다" AndAlso r("Phone").ToString() = "01066608008")
     End Sub
+
+    ' Issue 54: 문자 on a row of the e-mail list (a mail stored by the test's own call, as the e-mail
+    ' window stores one) lists its member with name and mobile, and the SMS goes to that mobile.
+    <Fact>
+    Public Sub SmsFromAnEmailRowReachesItsMember()
+        Session.SignIn()
+        Using answers As New Answers()
+            Dim intKey As Integer = AddMember(strTag & " 메일문자", "01066610010")
+            DBCONN.fnGetExecProcScalar(0, "CS_EMAIL_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@MemberKey", intKey), New SqlClient.SqlParameter("@EmailUserName", strTag & " 메일문자"),
+                                       New SqlClient.SqlParameter("@EmailAddr", strTag & "@example.com"), New SqlClient.SqlParameter("@EmailTitle", strTag & " 메일"))
+            Dim sms As ucSms = OpenMessages(answers, "0912345678")
+            Dim row As ListViewItem
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                sms.TabControl1.SelectedTab = sms.tabSmsSend
+                WaitList(sms)
+                sms.TabControl1.SelectedTab = sms.tabEmailList
+                WaitList(sms)
+                row = sms.lvSmsEmailList.Items.Cast(Of ListViewItem)().SingleOrDefault(Function(i) i.SubItems(5).Text = strTag & " 메일")
+            Loop While row Is Nothing AndAlso sw.ElapsedMilliseconds < 30000
+            row.Selected = True
+            Dim strListed As String = Nothing
+            answers.Reply("충전하시겠습니까", DialogResult.No)
+            ' Filled once (the window's texts change while it sends, which would read as a new question).
+            answers.When(Of frmSmsSendNew)(Sub(f) If strListed Is Nothing Then f.BeginInvoke(Sub()
+                                                                    Dim i As ListViewItem = f.lvSmsMember.Items(0)
+                                                                    strListed = i.Text & "|" & i.SubItems(4).Text
+                                                                    i.Checked = True
+                                                                    f.chkAdverTF.Checked = False
+                                                                    f.UcMsgBox1.txtContents.Text = strTag & " 메일 확인 부탁드립니다"
+                                                                    Dialogs.Click(f.btnOk)
+                                                                    If f.Visible Then f.DialogResult = DialogResult.Cancel
+                                                                End Sub))
+            Dialogs.Click(sms.btnEmailSms)
+            Dialogs.Pump(500)
+            Assert.Equal(strTag & " 메일문자|010-6661-0010", strListed)
+            Assert.Contains(answers.Seen, Function(s) s.StartsWith("frmSmsSendResult") AndAlso s.Contains("전송 성공 1"))
+            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CO_SMS..SP_TRAN_SEL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            Assert.Equal({strTag & " 메일 확인 부탁드립니다|01066610010"}, dt.Rows.Cast(Of DataRow)().Select(Function(r) r("Message").ToString() & "|" & r("Phone").ToString()).Where(Function(t) t.StartsWith(strTag)))
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
 End Class

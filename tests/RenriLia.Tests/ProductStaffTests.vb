@@ -615,6 +615,8 @@ Public Class ProductStaffTests
             Sub() Dialogs.Click(list.btnStaffAttend))
         Dialogs.Pump(500)
         Assert.Contains(Rows(list.lvStaffAttend), Function(r) r.Contains("정상 출근-" & strTag))
+        ' Issue 54: on first view the tab shows the list its switch (목록) names, not the calendar.
+        Assert.True(list.lvStaffAttend.Visible AndAlso Not list.calStaffAttend.Visible, "the attendance tab shows its calendar under 목록")
 
         ' A holiday the owner enters from the staff list (a request until accepted), then accepted on the holiday tab.
         Row(list.lvStaff, strA).Selected = True
@@ -855,5 +857,32 @@ Public Class ProductStaffTests
                 Assert.Equal("10:30", CDate(dtRule.Rows.Cast(Of DataRow)().Single()("MonStart")).ToString("HH:mm"))
             Next
         End Using
+    End Sub
+
+    ' Issue 54: 홈택스용 엑셀 on the stock tab (출고내역, the shop the supplier) holds the product's
+    ' sale (출고) and not its purchase (입고).
+    <Fact>
+    Public Sub TaxExportHoldsASaleAndNotAPurchase()
+        Session.SignIn()
+        Dim strP As String = "세금상품-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strP, 11000)
+        StockFromList(list, seen, strP, True, 20)
+        StockFromList(list, seen, strP, False, 5)
+        Reload(list.TabControl1, list.tabStock, list.BackgroundWorker1)
+        ' The question and the save window answered Cancel: the export goes on (No alone stops it), no file.
+        Using New Dialogs(DialogResult.Cancel)
+            Dialogs.Click(list.btnStockTaxExcel)
+            Dialogs.Pump(300)
+        End Using
+        Assert.Equal({"5"}, list.lvTax.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(23).Text = strP).Select(Function(i) i.SubItems(25).Text))
+        main.Dispose()
     End Sub
 End Class

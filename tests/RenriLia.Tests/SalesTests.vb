@@ -553,4 +553,62 @@ Public Class SalesTests
             Return AddMember("빈판매회원-" & strTag)
         End Using
     End Function
+
+    ' Issue 54: a member's coupon (stored by the test's own calls, as the coupon send stores it) is
+    ' found for another member only with 다른 회원 쿠폰 사용 가능 ticked; used in the member's sale
+    ' (the sale window of 회원 → 판매), it is counted as used and refused the next time.
+    <Fact>
+    Public Sub CouponUsedInASaleIsRefusedAgainAndAnotherMembersIsFoundWhenTicked()
+        Session.SignIn()
+        Dim strP As String = "쿠폰상품-" & strTag, strNumber As String = "CP" & strTag
+        Dim intMember, intOther As Integer
+        Using New Dialogs()
+            AddProduct(strP, 10000)
+            intMember = AddMember("쿠폰회원-" & strTag)
+            intOther = AddMember("쿠폰남-" & strTag)
+        End Using
+        Dim intCoupon As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_COUPON_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                        New SqlClient.SqlParameter("@CouponKey", 0), New SqlClient.SqlParameter("@CouponTitle", "쿠폰-" & strTag),
+                                        New SqlClient.SqlParameter("@SaleRate", 0), New SqlClient.SqlParameter("@SalePrice", 2000),
+                                        New SqlClient.SqlParameter("@LimitDate", Now.AddMonths(1)), New SqlClient.SqlParameter("@MinPayPrice", 0)))
+        DBCONN.fnGetExecProcScalar(0, "CS_COUPON_NUMBER_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@CouponKey", intCoupon),
+                                   New SqlClient.SqlParameter("@CouponNumber", strNumber), New SqlClient.SqlParameter("@MemberKey", intMember))
+        ' The coupon window of a sale of 10,000 for a member: the number checked, the box ticked or not.
+        Dim fnCheck = Function(intKey As Integer, blnAny As Boolean) As String
+                          Dim f As New frmMemberCouponApply(intKey, 10000)
+                          f.Show()
+                          Dialogs.Pump(200)
+                          f.txtCouponNumber.Text = strNumber
+                          f.chkAnyMemberTF.Checked = blnAny
+                          Dialogs.Click(f.btnCouponValidate)
+                          Dim strStatus As String = f.txtCouponStatus.Text
+                          f.Dispose()
+                          Return strStatus
+                      End Function
+        Assert.StartsWith("할인쿠폰이 없습니다", fnCheck(intOther, False))
+        Assert.Equal("쿠폰-" & strTag & " / 2,000원 할인 쿠폰", fnCheck(intOther, True))
+
+        Dim seen As New List(Of String)
+        Dim sale As New frmMemberPaymentAdd(intMember, 0)
+        sale.Show()
+        Dialogs.Pump(300)
+        sale.txtSearchKeyword.Text = strTag
+        Dialogs.Click(sale.btnKeywordSearch)
+        sale.lvProduct.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(1).Text = strP).Selected = True
+        Dialogs.Click(sale.btnProductAdd)
+        WithDialog(Of frmMemberCouponApply)(seen, Sub(f)
+                                                      f.txtCouponNumber.Text = strNumber
+                                                      Dialogs.Click(f.btnCouponValidate)
+                                                      Dialogs.Click(f.btnOk)
+                                                  End Sub, Sub() Dialogs.Click(sale.btnCouponApply))
+        Using dialogs As New Dialogs()
+            Dialogs.Click(sale.btnOk)
+            Dialogs.Pump(500)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("상품 판매가 완료되었습니다"))
+        End Using
+        sale.Dispose()
+        Assert.StartsWith("이미 사용한 할인쿠폰입니다", fnCheck(intMember, False))
+        Dim dtCoupon As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_COUPON_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@CouponKey", intCoupon))
+        Assert.Equal(1, CInt(dtCoupon.Rows(0)("CouponCountUse")))
+    End Sub
 End Class

@@ -464,4 +464,22 @@ Public Class SettingsTests
         Assert.EndsWith("|상품명", strItems)
         Assert.Equal(0, If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0) - lngReports)
     End Sub
+
+    ' Issue 54: 출입 설정 saved with no exit label announces exits as 퇴장 (the sign-in's own
+    ' default), not as 입장.
+    <Fact>
+    Public Sub AttendSettingsWithNoExitLabelFallBackToTheExitWord()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim frm As New frmConfigAttend()
+            frm.Show()
+            Dialogs.Pump(500)
+            frm.txtAttendOutName.Text = ""
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
+            frm.Dispose()
+        End Using
+        Assert.Equal("퇴장", VARS_ATTEND.VARS_ATTEND_OUT_NAME)
+    End Sub
 End Class

@@ -114,8 +114,9 @@ Namespace RiverControl
                         SetTerm(dteStart, dteStart)
                     Case ViewMode.Day, ViewMode.Month, ViewMode.Week
                         ' The same periods when a screen picks them at run time (a period choice);
-                        ' as a designer's first setting they leave the term on today.
-                        If IsHandleCreated Then fnSetViewMode = {ViewMode.Days, ViewMode.Months, ViewMode.View_WeekOnly}(Array.IndexOf({ViewMode.Day, ViewMode.Month, ViewMode.Week}, value))
+                        ' as a designer's first setting Day and Week leave the term on today and
+                        ' Month sets this month (a month's calendar).
+                        If IsHandleCreated OrElse value = ViewMode.Month Then fnSetViewMode = {ViewMode.Days, ViewMode.Months, ViewMode.View_WeekOnly}(Array.IndexOf({ViewMode.Day, ViewMode.Month, ViewMode.Week}, value))
                         mViewMode = value
                 End Select
             End Set

@@ -54,6 +54,8 @@ Namespace RiverControl
         Public Event CheckedChanged(sender As Object, e As EventArgs)
 
         Private mSelected As OnOff = OnOff.On
+        ' No side is set until the first setting (the designer's), which raises CheckedChanged.
+        Private mSet As Boolean
         Private m3rdStatus As Boolean
         Private mOnText As String = ""
         Private mOffText As String = ""
@@ -73,7 +75,8 @@ Namespace RiverControl
             End Get
             Set(value As OnOff)
                 If value = OnOff.Third AndAlso Not m3rdStatus Then value = OnOff.Off
-                If value = mSelected Then Return
+                If value = mSelected AndAlso mSet Then Return
+                mSet = True
                 mSelected = value
                 Invalidate()
                 OnCheckedChanged(EventArgs.Empty)
