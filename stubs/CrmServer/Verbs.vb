@@ -570,6 +570,7 @@ Public Module Verbs
                     t = If(rows.All(Function(r) IsBoolean(Value(r, col.Source))), GetType(Boolean), GetType(Integer))
                 Case "n" : t = GetType(Decimal)
                 Case "d" : t = GetType(DateTime)
+                Case "x" : t = GetType(Byte())
             End Select
             Dim dc As DataColumn = dt.Columns.Add(col.Name, t)
             If t Is GetType(DateTime) Then dc.DateTimeMode = DataSetDateTime.Unspecified
@@ -587,6 +588,8 @@ Public Module Verbs
                     drNew(dc) = ToNumber(strValue)
                 ElseIf dc.DataType Is GetType(DateTime) Then
                     drNew(dc) = ToDate(strValue, row)
+                ElseIf dc.DataType Is GetType(Byte()) Then
+                    drNew(dc) = Convert.FromBase64String(strValue)
                 Else
                     drNew(dc) = strValue
                 End If
