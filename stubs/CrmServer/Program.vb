@@ -10,6 +10,9 @@ Imports System.Text
 Module Program
 
     Public Config As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+    ' The file web server's address of the FTP paths the program builds (FtpDirBase and on), where
+    ' the stand-in serves an FTP folder.
+    Public FilesUrl As String = ""
 
     Function Main(args As String()) As Integer
         If args.Length < 2 Then
@@ -29,6 +32,7 @@ Module Program
         Dim listener As New HttpListener()
         listener.Prefixes.Add("http://127.0.0.1:" & args(0) & "/")
         listener.Start()
+        If args.Length > 2 Then FilesUrl = "http://127.0.0.1:" & args(0) & "/" & If(Config.ContainsKey("FtpDirBase"), Config("FtpDirBase").TrimStart("/"c), "")
         Console.WriteLine("CrmServer: listening on http://127.0.0.1:{0}/, {1} procedures, data in {2}", args(0), Schema.Procs.Count, Store.Folder)
 
         ' One request at a time: the data files are never written by two requests at once.

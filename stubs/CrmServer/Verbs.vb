@@ -394,9 +394,12 @@ Public Module Verbs
         ' service filling a message's {이름} with its recipient's name).
         Dim fill As Match = Regex.Match(strCol, "^(\w+) with (\{[^}]+\})=(.+)$")
         If fill.Success Then Return Value(row, fill.Groups(1).Value).Replace(fill.Groups(2).Value, Value(row, fill.Groups(3).Value))
-        ' 'text {Col} text {Col:format}': a text made of the row's values (a date in the format given).
+        ' 'text {Col} text {Col:format}': a text made of the row's values (a date in the format given,
+        ' {Col%N} the number modulo N); {files}: the address the stand-in serves uploads under.
         If strCol.StartsWith("'") Then
-            Return Regex.Replace(strCol.Trim("'"c), "\{(\w+)(?::([^}]+))?\}", Function(m) If(m.Groups(2).Success, ToDate(Value(row, m.Groups(1).Value), row).ToString(m.Groups(2).Value, CultureInfo.InvariantCulture), Value(row, m.Groups(1).Value)))
+            Return Regex.Replace(strCol.Trim("'"c), "\{(\w+)(?:%(\d+))?(?::([^}]+))?\}", Function(m) If(m.Groups(1).Value = "files", Program.FilesUrl,
+                If(m.Groups(3).Success, ToDate(Value(row, m.Groups(1).Value), row).ToString(m.Groups(3).Value, CultureInfo.InvariantCulture),
+                If(m.Groups(2).Success, (ToNumber(Value(row, m.Groups(1).Value)) Mod CInt(m.Groups(2).Value)).ToString(CultureInfo.InvariantCulture), Value(row, m.Groups(1).Value)))))
         End If
         ' day(Col), month(Col), year(Col), hour(Col), weekday(Col): a part of a date (weekday 1 is
         ' Sunday); daysago(Col): the whole days from the date to today (0 today).

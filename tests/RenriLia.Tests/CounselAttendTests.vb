@@ -349,4 +349,121 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' Issue 50: a check-in by hand on a 10-visit pass takes a visit off the pass; 출입 내역 shows the
+    ' member's group and age range and the pass's name and use; 쿠폰 사용 lists that use alone, not
+    ' the exit without a pass.
+    <Fact>
+    Public Sub HandCheckInTakesAVisitOffThePassAndListsItsUse()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim strTag As String = "CP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intKey As Integer = fnAddMember(strTag & " 쿠폰", "")
+            Dim intGroup As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@GroupKey", 0), New SqlParameter("@GroupName", strTag & " 반")))
+            Dim intAge As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_CFG_AGERANGE_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@AgeRangeKey", 0), New SqlParameter("@AgeRangeName", strTag & " 20대")))
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_ALL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intKey),
+                                       New SqlParameter("@MemberGroupKey", intGroup), New SqlParameter("@MemberGroupTF", True), New SqlParameter("@AgeRange", intAge), New SqlParameter("@AgeRangeTF", True))
+            Dim intPass As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intKey), New SqlParameter("@ProductName", "10회권"),
+                                       New SqlParameter("@ProductType", 2), New SqlParameter("@RemainCount", 10), New SqlParameter("@LimitMinuteTF", False),
+                                       New SqlParameter("@SellDate", Now), New SqlParameter("@StartDate", Today), New SqlParameter("@LimitDate", Today.AddMonths(1))))
+            ' In on the pass, out without one; the window opened next tells the visits left.
+            Dim remains As New List(Of String)
+            For Each intSeed As Integer In {intPass, 0, intPass}
+                Dim add As New frmMemberAttendAdd(intKey, 0, Now) With {.intSeedPayKey = intSeed}
+                add.Show()
+                Dialogs.Pump(300)
+                add.rdoAttendType.Checked = intSeed > 0
+                Dialogs.Pump(100)
+                remains.Add(add.txtRemainCount.Text)
+                If remains.Count < 3 Then Dialogs.Click(add.btnOk) : Assert.Equal(DialogResult.OK, add.DialogResult)
+                add.Dispose()
+            Next
+            Assert.Equal({"/ 10회 남음", "", "/ 9회 남음"}, remains)
+
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
+            attend.TabControl1.SelectedTab = attend.tabAttendList
+            attend.txtMemberSearch1.Text = strTag
+            Dialogs.Click(attend.btnMemberSearch1)
+            Dialogs.Pump(1500)
+            Dim texts As List(Of String) = attend.lvAttendList.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("/", {4, 6, 9, 11, 12}.Select(Function(c) i.SubItems(c).Text))).ToList()
+            Dim strMember As String = strTag & " 반/" & strTag & " 20대/"
+            Assert.Equal({strMember & VARS_ATTEND.VARS_ATTEND_IN_NAME & "/10회권/1회", strMember & VARS_ATTEND.VARS_ATTEND_OUT_NAME & "//"}, texts.OrderBy(Function(t) t.Length).Reverse())
+            attend.TabControl1.SelectedTab = attend.tabAttendCoupon
+            attend.txtCouponSearch.Text = strTag
+            Dialogs.Click(attend.btnCouponSearch)
+            Dialogs.Pump(1500)
+            Assert.Equal({"10회권=1"}, attend.lvAttendCoupon.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(8).Text & "=" & i.SubItems(9).Text))
+            Assert.Contains("총차감 1회", attend.stCoupon.Text)
+            main.Dispose()
+        End Using
+    End Sub
+    ' Issue 50: a counsel marked 완료 from 상담중 현황 leaves that list and the home's 상담중 목록;
+    ' one still in progress stays on both.
+    <Fact>
+    Public Sub FinishedCounselLeavesTheInProgressLists()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim strTag As String = "CD" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim keys As New List(Of Integer)
+            For Each strName As String In {strTag & " 완료", strTag & " 진행"}
+                keys.Add(fnAddMember(strName, ""))
+                Dim add As New frmMemberCounselAdd(keys.Last(), 0)
+                add.Show()
+                Dialogs.Pump(300)
+                add.txtCounselContents.Text = strName
+                Dialogs.Click(add.btnOk)
+                add.Dispose()
+            Next
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim counsel As ucCounselList = fnOpenMenu(Of ucCounselList)(main, main.btnCounsel)
+            counsel.TabControl1.SelectedTab = counsel.tabCounseling
+            Dialogs.Pump(1500)
+            counsel.lvCounselCounseling.Items.Cast(Of ListViewItem)().Single(Function(i) CInt(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("MemberKey")) = keys(0)).Selected = True
+            Dialogs.Pump(300)
+            Dialogs.Click(counsel.btnCounselingModifyComplete)
+            Dialogs.Pump(1500)
+            Assert.Equal({keys(1)}, fnRows(counsel.lvCounselCounseling).Select(Function(r) CInt(r("MemberKey"))).Where(Function(k) keys.Contains(k)))
+            Dim home As ucHome = fnOpenMenu(Of ucHome)(main, main.btnHome)
+            Dialogs.Click(home.btnRefresh)
+            Dialogs.Pump(1500)
+            Assert.Equal({keys(1)}, fnRows(home.lvCounsel).Select(Function(r) CInt(r("MemberKey"))).Where(Function(k) keys.Contains(k)))
+            main.Dispose()
+        End Using
+    End Sub
+
+    ' Issue 50: 출석부's 만기 회원 lists the member marked ended, and 등록 회원 the other.
+    <Fact>
+    Public Sub AttendanceRegisterNarrowsToEndedOrRegisteredMembers()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim strTag As String = "AB" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            For Each strName As String In {strTag & " 만기", strTag & " 등록"}
+                Dim intKey As Integer = fnAddMember(strName, "")
+                If strName.EndsWith("만기") Then DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_ALL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intKey),
+                                                                     New SqlParameter("@End", True), New SqlParameter("@EndTF", True), New SqlParameter("@EndDate", Today), New SqlParameter("@EndDateTF", True))
+                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_ATTEND_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@AttendKey", 0),
+                                           New SqlParameter("@MemberKey", intKey), New SqlParameter("@AttendType", 0), New SqlParameter("@AttendDate", Now))
+            Next
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
+            attend.TabControl1.SelectedTab = attend.tabAttendBoard
+            attend.txtMemberSearchBoard.Text = strTag
+            Dim listed As New List(Of String)
+            For Each strStatus As String In {"만기 회원", "등록 회원"}
+                ReserveTests.SelectText(attend.cboMemberStatusBoard, strStatus)
+                Dialogs.Click(attend.btnMemberSearchBoard)
+                Dialogs.Pump(1500)
+                listed.Add(String.Join(",", attend.lvAttendBoard.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).Where(Function(t) t <> "")))
+            Next
+            Assert.Equal({strTag & " 만기", strTag & " 등록"}, listed)
+            main.Dispose()
+        End Using
+    End Sub
 End Class

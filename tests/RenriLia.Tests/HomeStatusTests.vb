@@ -594,4 +594,31 @@ Public Class HomeStatusTests
             frm.Dispose()
         End Using
     End Sub
+    ' Issue 50: the booking statistics' daily chart has a point for every day of the month, so a
+    ' booking of the 3rd and one of the 5th cancelled sit on their own days, the cancel on the 5th.
+    <Fact>
+    Public Sub BookingChartPutsEachPointOnItsOwnDay()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intMemberKey As Integer = AddMember("일자예약-" & strTag)
+            For Each intDay As Integer In {3, 5}
+                Dim intKey As Integer = CInt(Proc("CS_MEMBER_RESERVE_INSERT", "ReserveKey", 0, "MemberKey", intMemberKey, "ReserveStatus", "예약중", "ReserveDate", New Date(Today.Year, Today.Month, intDay, 10, 0, 0)))
+                If intDay = 5 Then Assert.True(FUNC_RESERVE.fnMemberReserveCancel(intKey, "사정-" & strTag))
+            Next
+        End Using
+        Using New Dialogs()
+            Dim reserve As New ucStatusReserve()
+            Dim frm As Form = Host(reserve)
+            WaitFor(reserve.BackgroundWorker1)
+            reserve.chkStatusAll.Checked = True
+            reserve.chkStatusD.Checked = True
+            WaitFor(reserve.BackgroundWorker1)
+            Dialogs.Click(reserve.btnSearchDaily)
+            WaitFor(reserve.BackgroundWorker1)
+            Dim fnPlaced = Function(strSeries As String) String.Join(" ", reserve.chartReserveDaily.Series(strSeries).Points.Select(Function(p As DataPoint, i As Integer) i & ":" & p.AxisLabel & "=" & p.YValues(0)).Where(Function(t) Not t.EndsWith("=0")))
+            Assert.Equal("2:3일=1 4:5일=1", fnPlaced("Series1"))
+            Assert.Equal("4:5일=1", fnPlaced("Series3"))
+            frm.Dispose()
+        End Using
+    End Sub
 End Class

@@ -393,4 +393,45 @@ Public Class OnlineCommunityTests
                          dialogs.Seen.Skip(1).Select(Function(s) s.Substring(s.IndexOf(":"c) + 2).Trim()))
         End Using
     End Sub
+    ' Issue 50: an album's uploaded photo is read back into its frame when the album is opened.
+    <Fact>
+    Public Sub AlbumOpenedShowsItsUploadedPhoto()
+        Session.SignIn()
+        Dim strTag As String = "AL" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim strJpg As String = Path.Combine(Path.GetTempPath(), strTag & ".jpg")
+        Using bmp As New Drawing.Bitmap(300, 200)
+            bmp.Save(strJpg, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Using ftp As New LocalFtp(), ans As New ReserveTests.Answers()
+            ans.Fill(GetType(frmOnlineMemberAppConfig)) = Sub(f)
+                                                              Dim cfg As frmOnlineMemberAppConfig = CType(f, frmOnlineMemberAppConfig)
+                                                              ReserveTests.SelectText(cfg.cboAppDivKey, "회원앱 1")
+                                                              cfg.chkAppUseTF.Checked = True
+                                                              cfg.chkUseAlbumTF.Checked = True
+                                                              Dialogs.Click(cfg.btnOk)
+                                                          End Sub
+            ans.Fill(GetType(frmOnlineAlbumAdd)) = Sub(f)
+                                                       Dim album As frmOnlineAlbumAdd = CType(f, frmOnlineAlbumAdd)
+                                                       album.txtAlbumName.Text = strTag
+                                                       album.txtAlbumContents.Text = "사진"
+                                                       album.lvAlbumPhoto.Items.Add("1", 0).Tag = strJpg
+                                                       album.lvAlbumPhoto.Items(0).SubItems.Add(Path.GetFileName(strJpg))
+                                                       Dialogs.Click(album.btnOk)
+                                                   End Sub
+            Dim list As New ucOnlineList()
+            Dim host As Form = fnHost(list)
+            WaitWorker(list.BackgroundWorker1)
+            list.TabControl1.SelectedTab = list.tabAlbum
+            WaitWorker(list.BackgroundWorker1)
+            Dialogs.Click(list.btnAlbumAdd)
+            Assert.True(fnWaitFor(list.BackgroundWorker1, Function() list.lvAlbum.Items.Cast(Of ListViewItem)().Any(Function(it) it.SubItems(1).Text = strTag)))
+            list.lvAlbum.Items.Cast(Of ListViewItem)().First(Function(it) it.SubItems(1).Text = strTag).Selected = True
+            Dialogs.Pump(500)
+            Dim photo As ucMemberPhoto = list.pnlPhotoList.Controls.OfType(Of ucMemberPhoto)().Single()
+            Assert.NotNull(photo.picMemberPhoto.Image)
+            Assert.Contains(list.pnlPhotoList.Controls.OfType(Of Label)(), Function(l) l.Text = Path.GetFileName(strJpg))
+            host.Dispose()
+        End Using
+        File.Delete(strJpg)
+    End Sub
 End Class

@@ -464,4 +464,26 @@ Public Class SettingsTests
         Assert.EndsWith("|상품명", strItems)
         Assert.Equal(0, If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0) - lngReports)
     End Sub
+    ' Issue 50: a second 연령 of a name already taken is refused with the window's own message, and
+    ' the name is stored once.
+    <Fact>
+    Public Sub TakenAgeRangeNameIsRefused()
+        Session.SignIn()
+        Dim strName As String = "AG" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using dialogs As New Dialogs()
+            For Each result As DialogResult In {DialogResult.OK, DialogResult.None}
+                Dim add As New frmConfigAgeRangeAdd()
+                add.Show()
+                Dialogs.Pump(200)
+                add.txtAgeRangeName.Text = strName
+                Dialogs.Click(add.btnOk)
+                Dialogs.Pump(200)
+                Assert.Equal(result, add.DialogResult)
+                add.Dispose()
+            Next
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("이미 등록된 연령대입니다"))
+        End Using
+        Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_CFG_AGERANGE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+        Assert.Single(dt.Rows.Cast(Of DataRow)(), Function(r) r("AgeRangeName").ToString() = strName)
+    End Sub
 End Class
