@@ -69,9 +69,9 @@ Namespace RiverControl
         Private ReadOnly arrAreas As String() = {"서울", "부산", "대구", "인천", "광주", "대전", "울산", "세종",
             "경기", "강원", "충북", "충남", "전북", "전남", "경북", "경남", "제주"}
 
-        ''' <summary>The regions (value 0, 1, ... in this order); the header carries -1.</summary>
+        ''' <summary>The regions (value 1, 2, ... in this order: 0 and -1 are no region to the program); the header carries -1.</summary>
         Public Sub fnSetComboWeatherArea(cbo As ComboBox, strHeaderText As String)
-            fnFill(cbo, strHeaderText, -1, arrAreas.Select(Function(s, i) New RcCode(s, New Object() {i})))
+            fnFill(cbo, strHeaderText, -1, arrAreas.Select(Function(s, i) New RcCode(s, New Object() {i + 1})))
         End Sub
 
         Private ReadOnly arrLogis As String() = {"CJ대한통운", "우체국택배", "한진택배", "롯데택배", "로젠택배",
