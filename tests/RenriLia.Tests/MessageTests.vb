@@ -755,6 +755,8 @@ Public Class MessageTests
             frm.Dispose()
 
             sms.dtpFaxFade.fnSetEndDate = Today.AddDays(1)
+            ' (The date's change loads the open list: the fax tab's own load waits for it.)
+            WaitList(sms)
             sms.TabControl1.SelectedTab = sms.tabFaxList
             Dim fnRow = Function() sms.lvSmsFaxList.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems(4).Text = strTag & " 견적서")
             Dim sw As Stopwatch = Stopwatch.StartNew()
