@@ -34,6 +34,17 @@ Public Class frm00ShowDialog
             _TabOrderManager.SetTabOrder(TabOrderManager.TabScheme.AcrossFirst)
         End If
 
+        ' Mono takes a number typed into a NumericUpDown into its Value only on Enter (Windows' Value
+        ' takes it at once): taken when the box is left, before the button that reads it is clicked.
+        Dim fnNumbers As Func(Of Control, IEnumerable(Of NumericUpDown)) = Nothing
+        fnNumbers = Function(c) c.Controls.OfType(Of NumericUpDown)().Concat(c.Controls.Cast(Of Control)().SelectMany(fnNumbers))
+        For Each nud As NumericUpDown In fnNumbers(Me)
+            AddHandler nud.Leave, Sub()
+                                      Dim decTyped As Decimal
+                                      If Decimal.TryParse(nud.Text, decTyped) Then nud.Value = Math.Min(nud.Maximum, Math.Max(nud.Minimum, decTyped))
+                                  End Sub
+        Next
+
         fnAddWorking(WORK_WINDOW, "[" & Me.Text & "] 실행", 0, 0, 0, 0, False)
     End Sub
 

@@ -607,7 +607,9 @@ Public Class MemberTests
                 frm.Show()
                 Dialogs.Pump(300)
                 frm.chkLockerTF.Checked = True
-                frm.nudLockerNumber.Value = intNumber
+                ' The number typed into its box (its text box, as a user types), the box left, OK pressed.
+                frm.nudLockerNumber.Controls.OfType(Of TextBox)().Single().Text = CStr(intNumber)
+                GetType(Control).GetMethod("OnLeave", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.nudLockerNumber, {EventArgs.Empty})
                 Dialogs.Click(frm.btnOk)
                 Dialogs.Pump(300)
                 Assert.Equal(intKey = keys(0), frm.DialogResult = DialogResult.OK)
@@ -623,6 +625,7 @@ Public Class MemberTests
         list.txtLockerSearch.Text = strTag
         Dim rows As List(Of ListViewItem) = fnTab(list, list.tabLockerList, list.lvMemberListLocker)
         Assert.Equal({strTag & " 가"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
+        Assert.Contains(CStr(intNumber), rows.Single().SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text))
         host.Dispose()
     End Sub
 
