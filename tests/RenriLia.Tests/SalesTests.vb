@@ -679,4 +679,21 @@ Public Class SalesTests
         Dim dtCoupon As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_COUPON_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@CouponKey", intCoupon))
         Assert.Equal(1, CInt(dtCoupon.Rows(0)("CouponCountUse")))
     End Sub
+
+    ' A saved coupon (stored as its add window stores it, its period the combo's key 2) is offered
+    ' by the issuing window's 쿠폰 가져오기 list with its period, 1개월.
+    <Fact>
+    Public Sub SavedCouponIsOfferedWithItsPeriod()
+        Session.SignIn()
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOCOUPON_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlClient.SqlParameter("@AutoCouponKey", 0), New SqlClient.SqlParameter("@AutoCouponTitle", "저장쿠폰-" & strTag),
+                                   New SqlClient.SqlParameter("@SaleRate", 0), New SqlClient.SqlParameter("@SalePrice", 1000),
+                                   New SqlClient.SqlParameter("@LimitDate", 2), New SqlClient.SqlParameter("@MinPayPrice", 0))
+        Dim frm As New frmAutoCouponList()
+        frm.Show()
+        Dialogs.Pump(300)
+        Dim row As ListViewItem = frm.lvAutoCoupon.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "저장쿠폰-" & strTag)
+        Assert.Equal("1개월", row.SubItems(row.SubItems.Count - 1).Text)
+        frm.Dispose()
+    End Sub
 End Class
