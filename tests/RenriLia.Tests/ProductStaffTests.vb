@@ -639,6 +639,17 @@ Public Class ProductStaffTests
             Dialogs.Click(list.btnStaffHolidayAccept)
             Dialogs.Pump(500)
         End Using
+        ' Issue 52: right after that reload nothing is selected: 승인 and 반려 ask for a row and
+        ' write no error report.
+        Dim lngReports As Long = MainWindowTests.fnReportLength()
+        Using dialogs As New Dialogs()
+            Dialogs.Click(list.btnStaffHolidayAccept)
+            Dialogs.Click(list.btnStaffHolidayDeny)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("승인할 휴가 내역을 선택하여 주세요."))
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("반려할 휴가 내역을 선택하여 주세요."))
+        End Using
+        Assert.Equal("", MainWindowTests.fnReportsSince(lngReports))
         holiday = Row(list.lvStaffHoliday, "가족 행사-" & strTag)
         Assert.Contains(holiday.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "승인")
 
@@ -901,53 +912,6 @@ Public Class ProductStaffTests
         Assert.Equal(Today.Month & "월=6000", fnPoints("Series2"))
         main.Dispose()
     End Sub
-    ''' <summary>
-    ''' Issue 52: 승인 and 반려 right after the holiday list reloaded (on an accept), with no row
-    ''' selected, ask for a row and write no error report.
-    ''' </summary>
-    <Fact>
-    Public Sub HolidayAcceptAfterAReloadAsksForARow()
-        Dim lngReports As Long = MainWindowTests.fnReportLength()
-        Session.SignIn()
-        Dim strA As String = "박직원-" & strTag
-        Dim seen As New List(Of String)
-        Dim main As New frmMainMdi5()
-        Dim list As ucStaffList
-        Using New Dialogs()
-            main.Show()
-            Dialogs.Pump(1000)
-            list = OpenMenu(Of ucStaffList)(main, main.btnStaff)
-        End Using
-        WaitList(list)
-        AddStaffFromList(list, seen, strA)
-        WaitList(list)
-        Row(list.lvStaff, strA).Selected = True
-        Dialogs.Pump(300)
-        WithDialog(Of frmStaffHolidayAdd)(seen,
-            Sub(f)
-                f.chkHolidayDiv1.Checked = True
-                f.txtUseDays.Text = "1"
-                f.txtUseReason.Text = "병원-" & strTag
-                Dialogs.Click(f.btnOk)
-            End Sub,
-            Sub() Dialogs.Click(list.btnStaffHoliday))
-        list.TabControl1.SelectedTab = list.tabStaffHoliday
-        Dialogs.Pump(500)
-        Row(list.lvStaffHoliday, "병원-" & strTag).Selected = True
-        Dialogs.Pump(200)
-        Using dialogs As New Dialogs()
-            Dialogs.Click(list.btnStaffHolidayAccept)
-            Dialogs.Pump(500)
-            Dialogs.Click(list.btnStaffHolidayAccept)
-            Dialogs.Click(list.btnStaffHolidayDeny)
-            Dialogs.Pump(300)
-            Assert.Contains(dialogs.Seen, Function(s) s.Contains("승인할 휴가 내역을 선택하여 주세요."))
-            Assert.Contains(dialogs.Seen, Function(s) s.Contains("반려할 휴가 내역을 선택하여 주세요."))
-        End Using
-        Assert.Equal("", MainWindowTests.fnReportsSince(lngReports))
-        main.Dispose()
-    End Sub
-
     ' The supplier list opens on its header (거래처 구분): it lists a sales-only supplier, as
     ' 매출처 does; 매입처 leaves it out.
     <Fact>
