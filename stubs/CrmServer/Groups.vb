@@ -28,9 +28,11 @@ Public Module Groups
         Dim lineOf As New Dictionary(Of DataRow, ProcSpec)
         ' The sixth part of the first line is read on each row that any line matches (a login
         ' adding one to the account's login count), before the rows are counted.
-        For Each part As ProcSpec In {spec}.Concat(spec.Also).Where(Function(p) spec.Effects.Count > 0)
-            Verbs.Matching(Store.GetTable(part.Table), part.Filters, params, False).ForEach(Sub(r) Verbs.Effects(spec, r))
-        Next
+        If spec.Effects.Count > 0 Then
+            For Each part As ProcSpec In {spec}.Concat(spec.Also)
+                Verbs.Matching(Store.GetTable(part.Table), part.Filters, params, False).ForEach(Sub(r) Verbs.Effects(spec, r))
+            Next
+        End If
         For Each part As ProcSpec In {spec}.Concat(spec.Also)
             ' A key Source@lo..hi: each group answers a row for every value lo to hi, its counts and
             ' sums over that value's rows (a month without sales answers 0).

@@ -123,7 +123,8 @@ Public Module Verbs
                 Return Answer(KeyColumns(spec), New List(Of DataRow) From {row}, Nothing)
             Case "update", "save"
                 rows = Matching(dt, spec.Filters.Where(Function(f) Not f.StartsWith("unique(")).ToList(), params, True)
-                If spec.Verb = "save" AndAlso Taken(spec, dt, params, rows) IsNot Nothing Then Return Taken(spec, dt, params, rows)
+                Dim dtRefused As DataTable = If(spec.Verb = "save", Taken(spec, dt, params, rows), Nothing)
+                If dtRefused IsNot Nothing Then Return dtRefused
                 ' Later columns Col=Param?Flag: only these are written, each where the parameter Flag
                 ' is true; Col may be TABLE.Col[Key], the joined row (made where there is none).
                 Dim flagged As List(Of ColumnSpec) = spec.Columns.Skip(1).Where(Function(c) c.Source.Contains("?")).ToList()
