@@ -326,7 +326,7 @@ Public Module Verbs
     ' Rows whose filter columns equal the parameters given (a filter Col=Param compares column Col
     ' with parameter Param, Col=#value with that value). With blnNeedOne (update, delete), a call
     ' that gives none of the filters names no row.
-    Friend Function Matching(dt As DataTable, filters As List(Of String), params As Dictionary(Of String, String), blnNeedOne As Boolean) As List(Of DataRow)
+    Friend Function Matching(dt As DataTable, filters As List(Of String), params As Dictionary(Of String, String), blnNeedOne As Boolean, Optional ByRef intNarrowing As Integer = 0) As List(Of DataRow)
         ' last(Key): of the rows the filters before it leave, only the last (the latest written) of
         ' each Key goes on to the filters after it (a member's latest check-in, then whether it's in).
         Dim intLast As Integer = filters.FindIndex(Function(f) f.StartsWith("last("))
@@ -338,6 +338,7 @@ Public Module Verbs
         Dim given As New List(Of String())
         Dim searches As New List(Of String())
         Dim ranges As New List(Of String())
+        Dim eithers As New List(Of List(Of DataRow))
         For Each strFilter As String In filters
             ' A filter ending "unless Param=v1/v2" doesn't narrow where the parameter is one of those
             ' values (a choice that means "all", a flag that lifts the filter) or isn't given.
@@ -348,13 +349,25 @@ Public Module Verbs
                 If Not params.TryGetValue(unless.Groups(2).Value, strGiven) OrElse unless.Groups(3).Value.Split("/"c).Any(Function(v) Canon(v) = Canon(strGiven)) Then Continue For
                 f = unless.Groups(1).Value
             End If
+            ' F1 or F2: the rows that any of its parts lets through, each read as a filter of its
+            ' own; a part that doesn't narrow (a choice not made) is left out, and where none is
+            ' left the filter doesn't narrow.
+            If f.Contains(" or ") Then
+                Dim anyOf As List(Of DataRow) = Nothing
+                For Each strPart As String In Regex.Split(f, "\s+or\s+")
+                    Dim intPart As Integer = 0
+                    Dim some As List(Of DataRow) = Matching(dt, {strPart}.ToList(), params, False, intPart)
+                    If intPart > 0 Then anyOf = If(anyOf, New List(Of DataRow)).Union(some).ToList()
+                Next
+                If anyOf IsNot Nothing Then eithers.Add(anyOf)
+                Continue For
+            End If
             ' Filter?Param=value: the filter holds only where the call gives Param as that value
-            ' (one choice of a list, such as 재직 or 퇴사).
+            ' (one choice of a list, such as 재직 or 퇴사); ?P1=v1&P2=v2: where it gives each.
             ' Such a filter narrows even where its parameter is 0 (the owner's own LoginKey).
             Dim blnChosen As Boolean = f.Contains("?")
             If blnChosen Then
-                Dim strWhen As String() = f.Substring(f.IndexOf("?"c) + 1).Split("="c)
-                If Not params.ContainsKey(strWhen(0).Trim()) OrElse Canon(params(strWhen(0).Trim())) <> Canon(strWhen(1)) Then Continue For
+                If Not f.Substring(f.IndexOf("?"c) + 1).Split("&"c).All(Function(c) params.ContainsKey(c.Split("="c)(0).Trim()) AndAlso Canon(params(c.Split("="c)(0).Trim())) = Canon(c.Split("="c)(1))) Then Continue For
                 f = f.Substring(0, f.IndexOf("?"c)).Trim()
             End If
             ' Col1+Col2~Param: a keyword search; the row has the parameter's text in one of the
@@ -396,11 +409,12 @@ Public Module Verbs
             given.Add({parts(0).Trim(), params(strParam)})
         Next
         Dim rows As New List(Of DataRow)
+        intNarrowing = given.Count + searches.Count + ranges.Count + eithers.Count
         If blnNeedOne AndAlso given.Count = 0 Then Return rows
         For Each row As DataRow In dt.Rows
             If given.All(Function(f) Holds(row, f(0), f(1)) <> (f.Length > 2 AndAlso f(2) = "!")) AndAlso
                searches.All(Function(f) f(0).Split("+"c).Any(Function(c) Value(row, c.Trim()).ToLowerInvariant().Contains(f(1)))) AndAlso
-               ranges.All(Function(f) InRange(Value(row, f(0)), f(1), f(2), row)) Then rows.Add(row)
+               ranges.All(Function(f) InRange(Value(row, f(0)), f(1), f(2), row)) AndAlso eithers.All(Function(l) l.Contains(row)) Then rows.Add(row)
         Next
         Return rows
     End Function

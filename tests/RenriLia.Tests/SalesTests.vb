@@ -696,4 +696,74 @@ Public Class SalesTests
         Assert.Equal("1개월", row.SubItems(row.SubItems.Count - 1).Text)
         frm.Dispose()
     End Sub
+
+    ' Issue 60: a set (its two parts 1 each, stored through the set and part windows) is a tile of
+    ' the sale window with 세트 ticked and none with it unticked; sold, it stores its parts as sale rows.
+    <Fact>
+    Public Sub SetSoldFromTheSaleWindowStoresItsParts()
+        Session.SignIn()
+        Dim strA As String = "샴푸-" & strTag, strB As String = "린스-" & strTag, strSet As String = "헤어세트-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strA, 8000)
+            AddProduct(strB, 6000)
+            intMemberKey = AddMember("세트회원-" & strTag)
+            Dim frmSet As New frmProductAddSet(0)
+            frmSet.Show()
+            Dialogs.Pump(200)
+            frmSet.txtProductName.Text = strSet
+            Dialogs.Click(frmSet.btnOk)
+            Dialogs.Pump(200)
+            frmSet.Dispose()
+            Dim intSetKey As Integer = CInt(DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                            New SqlClient.SqlParameter("@SearchKeyword", strSet)).Rows(0)("ProductKey"))
+            For Each strPart As String In {strA, strB}
+                Dim frmPart As New frmProductSetProductAdd With {.intProductKey = intSetKey}
+                frmPart.Show()
+                Dialogs.Pump(200)
+                frmPart.cboSetProduct.SelectedItem = frmPart.cboSetProduct.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = strPart)
+                frmPart.txtSetProductCount.Text = "1"
+                Dialogs.Click(frmPart.btnOk)
+                Dialogs.Pump(200)
+                frmPart.Dispose()
+            Next
+        End Using
+        Dim sale As frmMemberPaymentAddNew = OpenSale(intMemberKey)
+        Dialogs.Click(Tile(sale.pnlMenu, strSet).txtProductTitle)
+        Dialogs.Pump(200)
+        sale.chkSetProductTF.Checked = False
+        Dialogs.Pump(200)
+        Assert.DoesNotContain(sale.pnlMenu.Controls.OfType(Of ucProductItem)(), Function(p) p.txtProductTitle.Text = strSet)
+        Dim seen As New List(Of String)
+        WithDialog(Of frmMemberPaymentAddMethod)(seen, Sub(f) Dialogs.Click(f.btnOk), Sub() Dialogs.Click(sale.btnOk))
+        Dialogs.Pump(500)
+        Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                         New SqlClient.SqlParameter("@MemberKey", intMemberKey))
+        Assert.Equal({strA, strB}, dt.Rows.Cast(Of DataRow)().Select(Function(r) r("ProductName").ToString()).OrderBy(Function(n) n.StartsWith("린스")).ToArray())
+    End Sub
+
+    ' Issue 60: a product marked 인기 상품 gives the sale window its 인기 상품 group, which lists it
+    ' and not a product that isn't marked.
+    <Fact>
+    Public Sub FavouriteProductIsListedUnderItsGroup()
+        Session.SignIn()
+        Dim strF As String = "인기-" & strTag, strN As String = "보통-" & strTag
+        Using New Dialogs()
+            AddProduct(strN, 1000)
+            Dim frm As New frmProductAdd(0)
+            frm.Show()
+            Dialogs.Pump(200)
+            frm.txtProductName.Text = strF
+            frm.txtProductPrice.SetMoneyValue = 2000
+            frm.chkFavorTF.Checked = True
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+        End Using
+        Dim sale As frmMemberPaymentAddNew = OpenSale(-99)
+        Dialogs.Click(sale.pnlCategory.Controls.OfType(Of RiverButton)().Single(Function(b) CInt(b.Tag) = -2))
+        Dialogs.Pump(200)
+        Assert.Equal({strF}, sale.pnlMenu.Controls.OfType(Of ucProductItem)().Select(Function(p) p.txtProductTitle.Text).ToArray())
+        sale.Dispose()
+    End Sub
 End Class
