@@ -480,6 +480,8 @@ Public Module Verbs
         ' may be another source (Col=TABLE.Col[Key]?A:B: where the row is the first that join finds).
         Dim choice As Match = Regex.Match(strCol, "^(\w+)=([^?]+)\?([^:]+):(.+)$")
         If choice.Success Then Return Value(row, If(Canon(Value(row, choice.Groups(1).Value)) = Canon(Value(row, choice.Groups(2).Value)), choice.Groups(3).Value, choice.Groups(4).Value))
+        ' -Col: the value negated (a stock movement out).
+        If strCol.StartsWith("-") Then Return (-ToNumber(Value(row, strCol.Substring(1)))).ToString(CultureInfo.InvariantCulture)
         If strCol.Contains("+") Then Return strCol.Split("+"c).Sum(Function(s) ToNumber(Value(row, s.Trim()))).ToString(CultureInfo.InvariantCulture)
         ' Keys A/B/...: the first whose value here isn't empty names the row; KeyThere$=KeyHere: the
         ' key there ends with the value here (a number given in part, such as a phone's last digits).

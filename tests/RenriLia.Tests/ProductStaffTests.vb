@@ -969,4 +969,37 @@ Public Class ProductStaffTests
         Assert.Equal({"5"}, list.lvTax.Items.Cast(Of ListViewItem)().Where(Function(i) i.SubItems(23).Text = strP).Select(Function(i) i.SubItems(25).Text))
         main.Dispose()
     End Sub
+
+    ' Issue 60: 상품 정보 (opened from the stock tab) lists on 재고 변동 the product's 입고 and 출고
+    ' with their counts and the stock after each, and not another product's 입고.
+    <Fact>
+    Public Sub StockHistoryListsTheProductsOwnMovements()
+        Session.SignIn()
+        Dim strA As String = "이력상품-" & strTag, strB As String = "이웃상품-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strA, 5000)
+        AddProductFromList(list, seen, strB, 5000)
+        StockFromList(list, seen, strA, True, 20)
+        StockFromList(list, seen, strA, False, 5)
+        StockFromList(list, seen, strB, True, 3)
+        Dialogs.Click(list.btnProductStockRefresh)
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Row(list.lvProductStock, strA).Selected = True
+        Dialogs.Pump(100)
+        Dim before As List(Of frmProductInfo) = Application.OpenForms.OfType(Of frmProductInfo)().ToList()
+        Dialogs.Click(list.btnProductStockProductDetail)
+        Dim info As frmProductInfo = Application.OpenForms.OfType(Of frmProductInfo)().Except(before).Single()
+        Reload(info.TabControl1, info.TabControl1.SelectedTab, info.BackgroundWorker1)
+        Reload(info.TabControl1, info.tabStockList, info.BackgroundWorker1)
+        Assert.Equal({"거래처|20|20", "거래처|-5|15"}, Rows(info.lvStockList).Select(Function(r) String.Join("|", r.Split("|"c)(2), r.Split("|"c)(4), r.Split("|"c)(5))).ToArray())
+        info.Dispose()
+        main.Dispose()
+    End Sub
 End Class
