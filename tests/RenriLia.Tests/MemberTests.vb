@@ -705,4 +705,31 @@ Public Class MemberTests
         End Using
         host.Dispose()
     End Sub
+    ' Issue 57: 회원 정보's list shows the 부서 saved with the member (its company details).
+    <Fact>
+    Public Sub MemberInfoListShowsTheMembersDepartment()
+        Session.SignIn()
+        Dim strTag As String = "MJ" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim frm As New frmMemberAddNew()
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.txtMemberName.Text = strTag
+            frm.txtMobile1.Text = "01055516016"
+            frm.txtJobPart.Text = strTag & " 영업부"
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim info As New ucMemberInfo(strTag) With {.Dock = DockStyle.Fill}
+        host.Controls.Add(info)
+        host.Show()
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(200)
+        Loop While (info.BackgroundWorkerList.IsBusy OrElse info.lvMember.Items.Count = 0) AndAlso sw.ElapsedMilliseconds < 10000
+        Assert.Equal(strTag & " 영업부", info.lvMember.Items.Cast(Of ListViewItem)().Single().SubItems(info.chJobPart.Index).Text)
+        host.Dispose()
+    End Sub
 End Class
