@@ -517,4 +517,66 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' Issue 58: the card window's member box shows the member's group and point balance.
+    <Fact>
+    Public Sub CardWindowShowsTheMembersGroupAndPoints()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim strCard As String = New Random().Next(100000, 999999).ToString()
+            Dim intKey As Integer = fnAddMember("포인트회원 " & strCard, strCard)
+            Dim intGroup As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@GroupKey", 0), New SqlParameter("@GroupName", strCard & " VIP")))
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_ALL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intKey),
+                                       New SqlParameter("@MemberGroupKey", intGroup), New SqlParameter("@MemberGroupTF", True))
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_POINT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PointKey", 0),
+                                       New SqlParameter("@MemberKey", intKey), New SqlParameter("@MemberPoint", 15000))
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intKey),
+                                       New SqlParameter("@ProductName", "1개월권"), New SqlParameter("@ProductType", 1),
+                                       New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1)))
+            Dim auto As New frmAutoAttendCheck()
+            auto.Show()
+            Dialogs.Pump(500)
+            sbType(auto, strCard)
+            Dialogs.Pump(1000)
+            Assert.Equal({strCard & " VIP", "15,000"}, {auto.txtMemberGroup.Text, auto.txtMemberPoint.Text})
+            auto.Close()
+        End Using
+    End Sub
+    ' Issue 58: 쿠폰 사용 lists a card entry on a visit pass, with the member's group and age range,
+    ' and not its exit, which carries the pass but takes nothing off it.
+    <Fact>
+    Public Sub CouponUseListsTheEntryAndNotItsExit()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim strCard As String = New Random().Next(100000, 999999).ToString()
+            Dim strTag As String = "CU" & strCard
+            Dim intKey As Integer = fnAddMember(strTag & " 쿠폰", strCard)
+            Dim intGroup As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@GroupKey", 0), New SqlParameter("@GroupName", strTag & " 반")))
+            Dim intAge As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_CFG_AGERANGE_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@AgeRangeKey", 0), New SqlParameter("@AgeRangeName", strTag & " 20대")))
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_ALL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intKey),
+                                       New SqlParameter("@MemberGroupKey", intGroup), New SqlParameter("@MemberGroupTF", True), New SqlParameter("@AgeRange", intAge), New SqlParameter("@AgeRangeTF", True))
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PaymentKey", 0),
+                                       New SqlParameter("@MemberKey", intKey), New SqlParameter("@ProductName", "10회권"), New SqlParameter("@ProductType", 2),
+                                       New SqlParameter("@RemainCount", 10), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1)))
+            Dim auto As New frmAutoAttendCheck()
+            auto.Show()
+            Dialogs.Pump(500)
+            sbType(auto, strCard)
+            Dialogs.Pump(1000)
+            sbType(auto, strCard)
+            Dialogs.Pump(1000)
+            Assert.Equal(strTag & " 쿠폰님께서 " & VARS_ATTEND.VARS_ATTEND_OUT_NAME & "하였습니다.", auto.txtCardNumber.Text)
+            auto.Close()
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
+            attend.TabControl1.SelectedTab = attend.tabAttendCoupon
+            attend.txtCouponSearch.Text = strTag
+            Dialogs.Click(attend.btnCouponSearch)
+            Dialogs.Pump(1500)
+            Assert.Equal({strTag & " 반/" & strTag & " 20대/10회권=1"}, attend.lvAttendCoupon.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("/", {4, 6, 8}.Select(Function(c) i.SubItems(c).Text)) & "=" & i.SubItems(9).Text))
+            main.Dispose()
+        End Using
+    End Sub
 End Class
