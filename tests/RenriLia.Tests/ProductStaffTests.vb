@@ -871,7 +871,7 @@ Public Class ProductStaffTests
             Next
         End Using
     End Sub
-    ''' <summary>Issue 53: 직원 → 회원 관리's 판매 chart counts this month's sale by the staff member picked in the sale's method window, with its sum.</summary>
+    ''' <summary>Issue 53: 직원 → 회원 관리's 판매 chart counts this month's sale by the staff member picked in the sale's method window, with its sum in thousands (전체 금액(천원), issue 58).</summary>
     <Fact>
     Public Sub StaffChartCountsTheirSale()
         Session.SignIn()
@@ -909,7 +909,7 @@ Public Class ProductStaffTests
         Dialogs.Pump(500)
         Dim fnPoints As Func(Of String, String) = Function(strSeries) String.Join(",", list.chartMemberData.Series(strSeries).Points.Select(Function(p) p.AxisLabel & "=" & p.YValues(0)))
         Assert.Equal(Today.Month & "월=1", fnPoints("Series1"))
-        Assert.Equal(Today.Month & "월=6000", fnPoints("Series2"))
+        Assert.Equal(Today.Month & "월=6", fnPoints("Series2"))
         main.Dispose()
     End Sub
     ' The supplier list opens on its header (거래처 구분): it lists a sales-only supplier, as
