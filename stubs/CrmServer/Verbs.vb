@@ -338,6 +338,7 @@ Public Module Verbs
         Dim given As New List(Of String())
         Dim searches As New List(Of String())
         Dim ranges As New List(Of String())
+        Dim subs As New List(Of KeyValuePair(Of String, HashSet(Of String)))
         For Each strFilter As String In filters
             ' A filter ending "unless Param=v1/v2" doesn't narrow where the parameter is one of those
             ' values (a choice that means "all", a flag that lifts the filter) or isn't given.
@@ -357,6 +358,14 @@ Public Module Verbs
                 If Not params.ContainsKey(strWhen(0).Trim()) OrElse Canon(params(strWhen(0).Trim())) <> Canon(strWhen(1)) Then Continue For
                 f = f.Substring(0, f.IndexOf("?"c)).Trim()
             End If
+            ' Col in NAME: the rows whose Col is among the first column's values of the rows that
+            ' line NAME's filters leave for this call (a subquery: a member list's shared filters).
+            Dim inLine As Match = Regex.Match(f, "^(\w+)\s+in\s+(\w+)$")
+            If inLine.Success Then
+                Dim spec As ProcSpec = Schema.Procs(inLine.Groups(2).Value)
+                subs.Add(New KeyValuePair(Of String, HashSet(Of String))(inLine.Groups(1).Value, New HashSet(Of String)(Matching(Store.GetTable(spec.Table), spec.Filters, params, False).Select(Function(r) Canon(Value(r, spec.Columns(0).Source))))))
+                Continue For
+            End If
             ' Col1+Col2~Param: a keyword search; the row has the parameter's text in one of the
             ' columns (an empty keyword doesn't narrow).
             ' Col>=Param, Col<=Param: a range (dates or numbers); a date bound with no time of day
@@ -365,7 +374,7 @@ Public Module Verbs
             If (f.Contains(">") OrElse f.Contains("<")) AndAlso Not f.Contains("[") Then
                 ' The column may be a part of a date (year(Col) < RegYear), the bound a fixed #value
                 ' (UnPayPrice>#0, LimitDate>=now-#0: from today).
-                Dim range As Match = Regex.Match(f, "^([\w()]+)\s*([<>]=?)\s*(now-)?(#?\w+)$")
+                Dim range As Match = Regex.Match(f, "^([\w()]+)\s*([<>]=?)\s*(now-)?(#?-?\w+)$")
                 ' Col>now: the bound is the server's time (a reservation still to come).
                 Dim strBound As String = If(range.Groups(4).Value.StartsWith("#"), range.Groups(4).Value.Substring(1), If(range.Groups(4).Value = "now", Now.ToString("s", CultureInfo.InvariantCulture), Nothing))
                 If range.Success AndAlso (strBound IsNot Nothing OrElse params.TryGetValue(range.Groups(4).Value, strBound)) AndAlso strBound.Trim().Length > 0 Then
@@ -382,7 +391,7 @@ Public Module Verbs
             ' The column is all before the last = (a join's key may hold one).
             Dim parts As String() = If(f.Contains("="), {f.Substring(0, f.LastIndexOf("="c)), f.Substring(f.LastIndexOf("="c) + 1)}, {f})
             Dim strParam As String = parts(parts.Length - 1).Trim()
-            ' Col!=#value: the rows whose column isn't that value.
+            ' Col!=#value (Col!=Param): the rows whose column isn't that value.
             If strParam.StartsWith("#") Then
                 given.Add({parts(0).Trim().TrimEnd("!"c), strParam.Substring(1), If(parts(0).Trim().EndsWith("!"), "!", "")})
                 Continue For
@@ -393,28 +402,32 @@ Public Module Verbs
             ' (a list's header), doesn't narrow a select.
             Dim strCol As String = Regex.Replace(parts(0).Trim(), "\[.*\]$", "")
             If Not blnNeedOne AndAlso Not blnChosen AndAlso ((strCol.EndsWith("Key") OrElse strCol.EndsWith("Idx") OrElse strCol.EndsWith(")")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) OrElse Canon(params(strParam)) = "-1") Then Continue For
-            given.Add({parts(0).Trim(), params(strParam)})
+            given.Add({parts(0).Trim().TrimEnd("!"c), params(strParam), If(parts(0).Trim().EndsWith("!"), "!", "")})
         Next
         Dim rows As New List(Of DataRow)
         If blnNeedOne AndAlso given.Count = 0 Then Return rows
         For Each row As DataRow In dt.Rows
             If given.All(Function(f) Holds(row, f(0), f(1)) <> (f.Length > 2 AndAlso f(2) = "!")) AndAlso
                searches.All(Function(f) f(0).Split("+"c).Any(Function(c) Value(row, c.Trim()).ToLowerInvariant().Contains(f(1)))) AndAlso
-               ranges.All(Function(f) InRange(Value(row, f(0)), f(1), f(2), row)) Then rows.Add(row)
+               ranges.All(Function(f) InRange(Value(row, f(0)), f(1), f(2), row)) AndAlso
+               subs.All(Function(f) f.Value.Contains(Canon(Value(row, f.Key)))) Then rows.Add(row)
         Next
         Return rows
     End Function
 
     ' A filter on a join TABLE.Col[Key] holds where any row of TABLE joined to this one has the
     ' value (one of a plan's members); other filters compare the column's own value. The key may
-    ' add conditions on that row, &Col=#v, &Col>=#v, &Col<=#v (a member holding a pass).
+    ' add conditions on that row, &Col=#v, &Col>=#v, &Col<=#v (a member holding a pass); Col may be
+    ' a part of a date (daysago(SellDate)<=#30) and the bound a parameter (SellDate>=PayStart: a
+    ' bound the call doesn't give, or gives empty, holds).
     Private Function Holds(row As DataRow, strCol As String, strValue As String) As Boolean
-        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(\w+)((?:&\w+[<>]?=#\w+)*)\]$")
+        Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(\w+)((?:&[\w()]+[<>]?=#?-?\w+)*)\]$")
         If Not join.Success Then Return Canon(Value(row, strCol)) = Canon(strValue)
         Dim strHere As String = Canon(Value(row, join.Groups(3).Value))
-        Dim conds As List(Of Match) = join.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(c) Regex.Match(c, "^(\w+)([<>]?)=#(\w+)$")).ToList()
+        Dim conds As List(Of Match) = join.Groups(4).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(c) Regex.Match(c, "^([\w()]+)([<>]?)=(#?)(-?\w+)$")).ToList()
+        Dim fnBound = Function(c As Match) If(c.Groups(3).Value = "#", c.Groups(4).Value, Value(row, "@" & c.Groups(4).Value))
         Return Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Any(Function(r) Canon(Value(r, join.Groups(3).Value)) = strHere AndAlso Canon(Value(r, join.Groups(2).Value)) = Canon(strValue) AndAlso
-            conds.All(Function(c) If(c.Groups(2).Value = "", Canon(Value(r, c.Groups(1).Value)) = Canon(c.Groups(3).Value), (ToNumber(Value(r, c.Groups(1).Value)) - ToNumber(c.Groups(3).Value)) * If(c.Groups(2).Value = ">", 1, -1) >= 0)))
+            conds.All(Function(c) fnBound(c).Trim() = "" OrElse If(c.Groups(2).Value = "", Canon(Value(r, c.Groups(1).Value)) = Canon(fnBound(c)), InRange(Value(r, c.Groups(1).Value), c.Groups(2).Value & "=", fnBound(c), r))))
     End Function
 
     ' One row: the count of the rows (or, for sum, the total of the first column's source) in the

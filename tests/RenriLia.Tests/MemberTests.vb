@@ -705,4 +705,117 @@ Public Class MemberTests
         End Using
         host.Dispose()
     End Sub
+    ' Issue 57: 회원 조회's 회원 상태 narrows the list: 만기 회원 lists only the member saved as 만기.
+    <Fact>
+    Public Sub ExpiredStatusListsOnlyTheExpiredMember()
+        Session.SignIn()
+        Dim strTag As String = "MX" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            fnAdd(strTag & " 가", "01055516016")
+            Dim frm As New frmMemberAddNew()
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.txtMemberName.Text = strTag & " 나"
+            frm.txtMobile1.Text = "01055516017"
+            frm.chkEndTF.Checked = True
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        fnTab(list, list.tabMemberListAll, list.lvMemberListAll)
+        ReserveTests.SelectText(list.cboMemberStatusAll, "만기 회원")
+        Dim rows As List(Of ListViewItem) = fnFind(list, strTag)
+        Assert.Equal({strTag & " 나"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
+        host.Dispose()
+    End Sub
+
+    ' Issue 57: a tag chosen on 회원 조회 lists only the members that hold it.
+    <Fact>
+    Public Sub TagNarrowsTheMemberList()
+        Session.SignIn()
+        Dim strTag As String = "MG" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim tag As New frmConfigTagAdd()
+            tag.Show()
+            Dialogs.Pump(200)
+            tag.txtTagName.Text = strTag & " 태그"
+            Dialogs.Click(tag.btnOk)
+            Dialogs.Pump(200)
+            tag.Dispose()
+            VARS_COMBO.fnInitDataSet()
+            Dim intKey As Integer = fnAdd(strTag & " 가", "01055518018")
+            fnAdd(strTag & " 나", "01055518019")
+            Dim frm As New frmMemberTagModify(intKey)
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.lvTag.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = strTag & " 태그").Checked = True
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        fnTab(list, list.tabMemberListAll, list.lvMemberListAll)
+        ReserveTests.SelectText(list.cboMemberTagAll, strTag & " 태그")
+        Dim rows As List(Of ListViewItem) = fnFind(list, strTag)
+        Assert.Equal({strTag & " 가"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
+        host.Dispose()
+    End Sub
+
+    ' Issue 57: a staff member without 모든 회원 조회, signed in, finds only the members whose
+    ' 담당자 she is.
+    <Fact>
+    Public Sub StaffWithoutAllMembersSeesOnlyHerMembers()
+        Session.SignIn()
+        Dim strTag As String = "MF" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim strId As String = strTag.ToLowerInvariant()
+        Try
+            Using New Dialogs()
+                Dim staff As New frmStaffAdd()
+                staff.Show()
+                Dialogs.Pump(300)
+                staff.txtLoginName.Text = strTag & " 직원"
+                staff.chkUseTF.Checked = True
+                staff.txtLoginId.Text = strId
+                Dialogs.Click(staff.btnDupliCheck)
+                staff.txtLoginPwd.Text = "pw" & strId
+                staff.txtLoginPwd2.Text = "pw" & strId
+                staff.chkAllMemberShowTF.Checked = False
+                Dialogs.Click(staff.btnOk)
+                Dialogs.Pump(300)
+                staff.Dispose()
+                VARS_COMBO.fnInitDataSet()
+                fnAdd(strTag & " 가", "01055519019")
+                Dim frm As New frmMemberAddNew()
+                frm.Show()
+                Dialogs.Pump(300)
+                frm.txtMemberName.Text = strTag & " 나"
+                frm.txtMobile1.Text = "01055519020"
+                ReserveTests.SelectText(frm.cboUserName, strTag & " 직원")
+                Assert.Equal(strTag & " 직원", frm.cboUserName.Text)
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(200)
+                frm.Dispose()
+                Session.fnLogin(strId, "pw" & strId).Dispose()
+            End Using
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            fnTab(list, list.tabMemberListAll, list.lvMemberListAll)
+            Dim rows As List(Of ListViewItem) = fnFind(list, strTag)
+            Assert.Equal({strTag & " 나"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
+            host.Dispose()
+        Finally
+            Using New Dialogs()
+                Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            End Using
+        End Try
+    End Sub
 End Class

@@ -895,4 +895,34 @@ Public Class MessageTests
             sms.ParentForm.Dispose()
         End Using
     End Sub
+    ' Issue 57: the send tab's recipients chosen by 회원 상태 (만기 회원) hold only the expired member.
+    <Fact>
+    Public Sub RecipientsByStatusHoldOnlyThatStatus()
+        Session.SignIn()
+        Using New Answers()
+            AddMember(strTag & " 가", "01066611011")
+            Dim frm As New frmMemberAddNew()
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.txtMemberName.Text = strTag & " 나"
+            frm.txtMobile1.Text = "01066611012"
+            frm.chkEndTF.Checked = True
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+            Dim host As New Form With {.Width = 1400, .Height = 900}
+            Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+            host.Controls.Add(sms)
+            host.Show()
+            Dialogs.Pump(500)
+            WaitList(sms)
+            sms.TabControl1.SelectedTab = sms.tabSmsSend
+            WaitList(sms)
+            ReserveTests.SelectText(sms.cboMemberStatus, "만기 회원")
+            WaitList(sms)
+            FindMembers(sms)
+            Assert.Equal({strTag & " 나"}, sms.lvSmsMember.Items.Cast(Of ListViewItem)().Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
+            host.Dispose()
+        End Using
+    End Sub
 End Class
