@@ -387,7 +387,7 @@ Public Module Verbs
             If (f.Contains(">") OrElse f.Contains("<")) AndAlso Not f.Contains("[") Then
                 ' The column may be a part of a date (year(Col) < RegYear), the bound a fixed #value
                 ' (UnPayPrice>#0, LimitDate>=now-#0: from today).
-                Dim range As Match = Regex.Match(f, "^([\w()]+)\s*([<>]=?)\s*(now-)?(#?-?\w+)$")
+                Dim range As Match = Regex.Match(f, "^([\w()/@]+)\s*([<>]=?)\s*(now-)?(#?-?\w+)$")
                 ' Col>now: the bound is the server's time (a reservation still to come).
                 Dim strBound As String = If(range.Groups(4).Value.StartsWith("#"), range.Groups(4).Value.Substring(1), If(range.Groups(4).Value = "now", Now.ToString("s", CultureInfo.InvariantCulture), Nothing))
                 If range.Success AndAlso (strBound IsNot Nothing OrElse params.TryGetValue(range.Groups(4).Value, strBound)) AndAlso strBound.Trim().Length > 0 Then
@@ -485,6 +485,17 @@ Public Module Verbs
         If part.Success Then
             Dim dtm As DateTime = ToDate(Value(row, part.Groups(2).Value), row)
             Return CStr(Choose(Array.IndexOf({"day", "month", "year", "hour", "weekday", "daysago"}, part.Groups(1).Value) + 1, dtm.Day, dtm.Month, dtm.Year, dtm.Hour, CInt(dtm.DayOfWeek) + 1, (Today - dtm.Date).Days))
+        End If
+        ' next(Month/Day/From): the first date on or after From (a column, now or @Param) that falls
+        ' on that month and day (a birthday's next return); never where there is none.
+        Dim nxt As Match = Regex.Match(strCol, "^next\((\w+)/(\w+)/(@?\w+)\)$")
+        If nxt.Success Then
+            Dim intMonth As Integer = CInt(ToNumber(Value(row, nxt.Groups(1).Value))), intDay As Integer = CInt(ToNumber(Value(row, nxt.Groups(2).Value)))
+            Dim dtmFrom As DateTime = ToDate(Value(row, nxt.Groups(3).Value), row).Date
+            For intYear As Integer = dtmFrom.Year To dtmFrom.Year + 8
+                If intMonth >= 1 AndAlso intMonth <= 12 AndAlso intDay >= 1 AndAlso intDay <= Date.DaysInMonth(intYear, intMonth) AndAlso New Date(intYear, intMonth, intDay) >= dtmFrom Then Return New Date(intYear, intMonth, intDay).ToString("s", CultureInfo.InvariantCulture)
+            Next
+            Return Date.MaxValue.ToString("s", CultureInfo.InvariantCulture)
         End If
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
         ' this row's (the stored procedures' join); "" where there is none. A number column other

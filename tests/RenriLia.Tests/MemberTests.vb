@@ -845,4 +845,81 @@ Public Class MemberTests
             End Using
         End Try
     End Sub
+
+    ' A member saved with a birthday on the 15th of the month given (no year).
+    Private Sub fnAddBorn(strName As String, strMobile As String, strMonth As String)
+        Dim frm As New frmMemberAddNew()
+        frm.Show()
+        Dialogs.Pump(300)
+        frm.txtMemberName.Text = strName
+        frm.txtMobile1.Text = strMobile
+        ' The month lists fill when the window is first activated (a window manager's doing,
+        ' which Xvfb has none of).
+        GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {EventArgs.Empty})
+        ReserveTests.SelectText(frm.cboBirthMonth, strMonth)
+        frm.txtBirthDay.Text = "15"
+        Dialogs.Click(frm.btnOk)
+        Dialogs.Pump(200)
+        frm.Dispose()
+    End Sub
+
+    ' Issue 57: 회원 조회 → 기념일 lists, for the month chosen, the member whose birthday falls in it
+    ' (from the birthday saved with the member) and not a member born in another month.
+    <Fact>
+    Public Sub AnniversaryTabListsTheMonthsBirthday()
+        Session.SignIn()
+        Dim strTag As String = "MB" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            fnAddBorn(strTag & " 가", "01055521021", "3월")
+            fnAddBorn(strTag & " 나", "01055521022", "7월")
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        fnTab(list, list.tabAnniDay, list.lvMemberListEvent)
+        ReserveTests.SelectText(list.cboEventMonth, "3월")
+        list.txtSearchKeywordEvent.Text = strTag
+        Dialogs.Click(list.btnSearchKeywordEvent)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(200)
+        Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+        Dim rows As List(Of ListViewItem) = list.lvMemberListEvent.Items.Cast(Of ListViewItem)().ToList()
+        Assert.Equal({strTag & " 가"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
+        Assert.Contains(CUSTOM_NAME_BIRTH, rows.Single().SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text))
+        host.Dispose()
+    End Sub
+
+    ' Issue 57: 상세 검색's 생일 range (this year's March) lists the member whose birthday falls in
+    ' it, whatever year she was born, and not a member born in July.
+    <Fact>
+    Public Sub BirthdayRangeNarrowsTheDetailSearch()
+        Session.SignIn()
+        Dim strTag As String = "MD" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            fnAddBorn(strTag & " 가", "01055522021", "3월")
+            fnAddBorn(strTag & " 나", "01055522022", "7월")
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        fnTab(list, list.tabMemberListAll, list.lvMemberListAll)
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As frmMemberSearchOptions In Application.OpenForms.OfType(Of frmMemberSearchOptions)().Where(Function(d) d.Modal AndAlso d.Visible).ToList()
+                                       f.chkBirthDateTF.Checked = True
+                                       f.dtpBirthDate.fnSetStartDate = New Date(Today.Year, 3, 1)
+                                       f.dtpBirthDate.fnSetEndDate = New Date(Today.Year, 3, 31)
+                                       f.DialogResult = DialogResult.OK
+                                   Next
+                               End Sub
+        timer.Start()
+        Dialogs.Click(list.btnMemberSearchDetailAll)
+        timer.Dispose()
+        Dim rows As List(Of ListViewItem) = fnFind(list, strTag)
+        Assert.Equal({strTag & " 가"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
+        host.Dispose()
+    End Sub
 End Class
