@@ -126,15 +126,17 @@ Public Module Verbs
                 Dim dtRefused As DataTable = If(spec.Verb = "save", Taken(spec, dt, params, rows), Nothing)
                 If dtRefused IsNot Nothing Then Return dtRefused
                 ' Later columns Col=Param?Flag: only these are written, each where the parameter Flag
-                ' is true; Col may be TABLE.Col[Key], the joined row (made where there is none).
+                ' is true (!Flag: false); Col may be TABLE.Col[Key], the joined row (made where there is
+                ' none); Param may be a #value.
                 Dim flagged As List(Of ColumnSpec) = spec.Columns.Skip(1).Where(Function(c) c.Source.Contains("?")).ToList()
                 For Each row As DataRow In rows
                     For Each col As ColumnSpec In flagged
-                        Dim strParam As String = col.Source.Split("?"c)(0), strFlag As String = col.Source.Split("?"c)(1)
-                        If Not params.ContainsKey(strFlag) OrElse ToNumber(params(strFlag)) = 0 OrElse Not params.ContainsKey(strParam) Then Continue For
+                        Dim strParam As String = col.Source.Split("?"c)(0), strFlag As String = col.Source.Split("?"c)(1).TrimStart("!"c)
+                        If Not params.ContainsKey(strFlag) OrElse (ToNumber(params(strFlag)) = 0) <> col.Source.Contains("?!") OrElse Not (params.ContainsKey(strParam) OrElse strParam.StartsWith("#")) Then Continue For
+                        Dim strNew As String = If(strParam.StartsWith("#"), strParam.Substring(1), params(strParam))
                         Dim join As Match = Regex.Match(col.Name, "^(\w+)\.(\w+)\[(\w+)\]$")
                         If Not join.Success Then
-                            Store.Put(row, col.Name, params(strParam))
+                            Store.Put(row, col.Name, strNew)
                             Continue For
                         End If
                         Dim dtThere As DataTable = Store.GetTable(join.Groups(1).Value)
@@ -148,7 +150,7 @@ Public Module Verbs
                             dtThere.Rows.Add(rowNew)
                             there.Add(rowNew)
                         End If
-                        there.ForEach(Sub(r) Store.Put(r, join.Groups(2).Value, params(strParam)))
+                        there.ForEach(Sub(r) Store.Put(r, join.Groups(2).Value, strNew))
                         Store.Save(dtThere)
                     Next
                     For Each kv In params
@@ -156,7 +158,7 @@ Public Module Verbs
                     Next
                     ' A later column Name=#value is written as that value (a status the procedure sets),
                     ' Name=now as the server's time.
-                    For Each col As ColumnSpec In spec.Columns.Skip(1).Where(Function(c) c.Source.StartsWith("#") OrElse c.Source = "now")
+                    For Each col As ColumnSpec In spec.Columns.Skip(1).Except(flagged).Where(Function(c) c.Source.StartsWith("#") OrElse c.Source = "now")
                         Store.Put(row, col.Name, Value(row, col.Source))
                     Next
                 Next
@@ -438,6 +440,10 @@ Public Module Verbs
         If strCol.Equals("now", StringComparison.OrdinalIgnoreCase) Then Return Now.ToString("s", CultureInfo.InvariantCulture)
         If strCol.StartsWith("#") Then Return strCol.Substring(1)
         If strCol.StartsWith("@") Then Return If(CallParams.ContainsKey(strCol.Substring(1)), CallParams(strCol.Substring(1)), "")
+        ' Col else Src: Col as stored, or Src where the row never had Col written (a setting not yet
+        ' saved answers the program's default).
+        Dim fallback As Match = Regex.Match(strCol, "^(\w+) else (.+)$")
+        If fallback.Success Then Return If(Store.Stored(row, fallback.Groups(1).Value), Value(row, fallback.Groups(2).Value))
         ' Col with {macro}=Src: Col's text with each {macro} in it replaced by Src's value (the
         ' service filling a message's {이름} with its recipient's name).
         Dim fill As Match = Regex.Match(strCol, "^(\w+) with (\{[^}]+\})=(.+)$")

@@ -288,4 +288,38 @@ Public Class MainWindowTests
         Assert.Equal("True True True", strFit)
         login.Dispose()
     End Sub
+
+    ' Issue 58: from the second sign-in the main window asks to hide the menus not used in the last
+    ' 30 days, not naming 상담 (a counsel stored today); 예 hides them, and the next sign-in reads
+    ' them hidden (a new start of the program begins with every menu shown) and 상담 shown.
+    <Fact>
+    Public Sub UnusedMenusAnsweredYesStayHiddenAtTheNextSignIn()
+        Using New Dialogs()
+            fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+        End Using
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_COUNSEL_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlClient.SqlParameter("@CounselKey", 0), New SqlClient.SqlParameter("@MemberKey", 0))
+        ' Each window answered 예 (the greeting, already seen, is left out).
+        Global.RenriLia.My.MySettings.Default.CONFIG_NEW_USER_GREETING_TF = True
+        Dim main As New frmMainMdi5()
+        Dim strAsked As String
+        Using dialogs As New Dialogs(DialogResult.Yes)
+            main.Show()
+            Dialogs.Pump(4000)
+            strAsked = dialogs.Seen.FirstOrDefault(Function(s) s.Contains("메뉴를 숨김"))
+        End Using
+        Assert.Contains("[배송, 예약, 출입]", strAsked)
+        Assert.False(main.btnReserve.Visible)
+        main.Dispose()
+
+        VARS_MENUUSE.VARS_USE_RESERVE_TF = True
+        VARS_MENUUSE.VARS_USE_LOGIS_TF = True
+        VARS_MENUUSE.VARS_USE_ATTEND_TF = True
+        Using New Dialogs()
+            fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+        End Using
+        Assert.Equal("False False False True True", String.Join(" ", VARS_MENUUSE.VARS_USE_RESERVE_TF, VARS_MENUUSE.VARS_USE_LOGIS_TF, VARS_MENUUSE.VARS_USE_ATTEND_TF,
+                                                                VARS_MENUUSE.VARS_USE_COUNSEL_TF, VARS_MENUUSE.VARS_USE_PAYMENT_TF))
+    End Sub
 End Class

@@ -619,6 +619,9 @@ Public Class SalesTests
         Assert.Equal("3,000", strPoint)
         Assert.Contains(seen, Function(s) s.Contains("환불 처리가 완료되었습니다"))
         Assert.Equal(10000, fnPoints())
+        ' Issue 58: the refund's points count no second time in 판매 현황's 포인트 line.
+        Reload(list)
+        Assert.Contains("포인트|1|3,000", Rows(list.lvPaymentPaymentStatus))
         list.ParentForm.Dispose()
     End Sub
 
@@ -695,5 +698,78 @@ Public Class SalesTests
         Dim row As ListViewItem = frm.lvAutoCoupon.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = "저장쿠폰-" & strTag)
         Assert.Equal("1개월", row.SubItems(row.SubItems.Count - 1).Text)
         frm.Dispose()
+    End Sub
+
+    ' Issue 58: a 10회권 refunded whole with 회원권 종료 (ticked as the window opens) ends: 출입 등록
+    ' offers it as 만기됨 and offers no refund row, and the card reader takes no visit from it.
+    <Fact>
+    Public Sub RefundWithPassEndEndsThePassAndOffersNoRefundRow()
+        Session.SignIn()
+        Dim strPass As String = "10회권-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            intMemberKey = AddMember("환불회원-" & strTag)
+        End Using
+        Dim intPaymentKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                            New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intMemberKey),
+                                            New SqlClient.SqlParameter("@ProductName", strPass), New SqlClient.SqlParameter("@ProductType", 2),
+                                            New SqlClient.SqlParameter("@PayCount", 1), New SqlClient.SqlParameter("@PayPrice", 100000), New SqlClient.SqlParameter("@PayMethod", "현금"),
+                                            New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now), New SqlClient.SqlParameter("@StartDate", Today),
+                                            New SqlClient.SqlParameter("@LimitDate", Today.AddMonths(1)), New SqlClient.SqlParameter("@RemainCount", 10)))
+        Using dialogs As New Dialogs()
+            Dim refund As New frmMemberRefundAdd(intMemberKey, intPaymentKey)
+            refund.Show()
+            Dialogs.Pump(300)
+            Assert.True(refund.chkServiceEndTF.Checked)
+            Dialogs.Click(refund.btnOk)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("환불 처리가 완료되었습니다"))
+            refund.Dispose()
+
+            Dim attend As New frmMemberAttendAdd(intMemberKey)
+            attend.Show()
+            Dialogs.Pump(500)
+            Assert.Equal({"회원권 선택", "[쿠폰] " & strPass & " (만기됨)"}, attend.cboMemberPayment.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray())
+            attend.Dispose()
+        End Using
+        Dim dtCard As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_INSERT_CARD", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                             New SqlClient.SqlParameter("@MemberInfoKey", intMemberKey), New SqlClient.SqlParameter("@AttendMethod", "CARD"))
+        Assert.Equal(-1, CInt(dtCard.Rows(0)("AttendType")))
+    End Sub
+
+    ' Issue 58: 청구 현황's 일괄 수정 of two bills with 수납자 ticked pays both (they leave the list)
+    ' and keeps their 납부 일자, which was not ticked.
+    <Fact>
+    Public Sub BulkEditPaysTwoBillsAndKeepsAnUntickedField()
+        Session.SignIn()
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            intMemberKey = AddMember("청구회원-" & strTag)
+        End Using
+        Dim dtmPaid As Date = Today.AddDays(-3).AddHours(10)
+        For Each strName As String In {"청구A-" & strTag, "청구B-" & strTag}
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intMemberKey),
+                                       New SqlClient.SqlParameter("@ProductName", strName), New SqlClient.SqlParameter("@PayCount", 1),
+                                       New SqlClient.SqlParameter("@PayPrice", 5000), New SqlClient.SqlParameter("@PayMethod", "현금"),
+                                       New SqlClient.SqlParameter("@SellDate", dtmPaid), New SqlClient.SqlParameter("@PayDate", dtmPaid),
+                                       New SqlClient.SqlParameter("@CashCreditTF", True))
+        Next
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabCashCredit)
+        Dim fnMine = Function() list.lvPaymentCashCredit.Items.Cast(Of ListViewItem)().Where(Function(li) li.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(c) c.Text.Contains("청구회원-" & strTag))).ToList()
+        Assert.Equal(2, fnMine().Count)
+        fnMine().ForEach(Sub(li) li.Checked = True)
+        Dim seen As New List(Of String)
+        WithDialog(Of frmCashCreditModify)(seen, Sub(f)
+                                                     f.chkPayUserNameTF.Checked = True
+                                                     Dialogs.Click(f.btnOk)
+                                                 End Sub, Sub() Dialogs.Click(list.btnCashCreditModify))
+        WaitFor(list.BackgroundWorker1)
+        Assert.Empty(fnMine())
+        Dim dtBills As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                              New SqlClient.SqlParameter("@MemberKey", intMemberKey))
+        Assert.Equal(2, dtBills.Rows.Count)
+        Assert.All(dtBills.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(dtmPaid, CDate(r("PayDate"))))
+        list.ParentForm.Dispose()
     End Sub
 End Class
