@@ -61,7 +61,9 @@ Partial Public Class ucMemberList : Inherits uc00UserControl
     ''' <remarks></remarks>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Try
-            ' Tab names not matched here load nothing and the progress panel just closes.
+            ' Tab names not matched here load nothing and the progress panel just closes. The lists
+            ' are filled on the UI thread: Mono hangs when a scrolled list is cleared from the worker's.
+            Invoke(Sub()
             Select Case TabControl1.SelectedTab.Name
                 Case tabMemberListAll.Name : UpdateList_MemberListAll()
                 Case tabMemberListTerm.Name : UpdateList_MemberListTerm()
@@ -80,6 +82,7 @@ Partial Public Class ucMemberList : Inherits uc00UserControl
 
                 Case tabAnniDay.Name : UpdateList_Event()
             End Select
+                   End Sub)
         Catch ex As Exception
             ' Errors are reported here instead of reaching RunWorkerCompleted, so the progress
             ' panel is still hidden.

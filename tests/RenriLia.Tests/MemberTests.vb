@@ -705,4 +705,34 @@ Public Class MemberTests
         End Using
         host.Dispose()
     End Sub
+    ' Issue 59: 회원 조회 scrolled to the right (to read 마지막 판매) and searched again lists its
+    ' rows, time after time; the reload used to hang the program.
+    <Fact>
+    Public Sub MemberListReloadsAfterScrollingRight()
+        Session.SignIn()
+        Dim strTag As String = "MH" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            fnAdd(strTag, "01055516016")
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        Assert.Single(fnFind(list, strTag))
+        ' The list's horizontal scroll bar paged to its right end, then 찾기.
+        Dim bar As ScrollBar = CType(GetType(ListView).GetField("h_scroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(list.lvMemberListAll), ScrollBar)
+        For i As Integer = 1 To 40
+            bar.Value = bar.Maximum - bar.LargeChange + 1
+            Dialogs.Pump(300)
+            ' 찾기, the window's events run without a pause while the list reloads.
+            Dialogs.Click(list.btnMemberSearchAll)
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Application.DoEvents()
+            Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+            Assert.Equal({strTag}, list.lvMemberListAll.Items.Cast(Of ListViewItem)().Select(Function(r) r.SubItems(1).Text).ToArray())
+        Next
+        host.Dispose()
+    End Sub
 End Class
