@@ -219,11 +219,10 @@ sbRtn:
             fnUpdateAdverMsg()
         End If
 
-        ' The total is the success count times the unit price for strMsgKind. A kind that matches
-        ' no case leaves the total at 0.
+        ' The total is the success count times the unit price of the message type (strMsgType).
         Dim intTotalPrice As Integer = 0
         ' 가격계산
-        Select Case strMsgKind
+        Select Case strMsgType
             Case "SMS"
                 intTotalPrice = intResult * intPriceSms
             Case "LMS"

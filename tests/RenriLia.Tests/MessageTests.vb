@@ -895,4 +895,30 @@ Public Class MessageTests
             sms.ParentForm.Dispose()
         End Using
     End Sub
+    ' Issue 59: the result window of an SMS sent from the 메시지 tab reads the amount the screen
+    ' priced it at (the plan's 14원 an SMS), not 0원.
+    <Fact>
+    Public Sub SentSmsResultReadsItsPrice()
+        Session.SignIn()
+        Using answers As New Answers()
+            AddMember(strTag & " 금액", "01066611011")
+            Dim sms As ucSms = OpenMessages(answers, "0222345678")
+            FindMembers(sms)
+            sms.lvSmsMember.Items.Cast(Of ListViewItem)().Single().Checked = True
+            sms.chkAdverTF.Checked = False
+            sms.UcMsgBox1.txtContents.Text = strTag & " 내일 휴무입니다"
+            Assert.Equal("1명 (비용 14원)", sms.txtMemberCount.Text)
+            answers.Reply("충전하시겠습니까", DialogResult.No)
+            answers.When(Of RiverControl.frmSmsNotice)(Sub(f) f.DialogResult = DialogResult.OK)
+            Dim strUseMoney As String = Nothing
+            answers.When(Of frmSmsSendResult)(Sub(f)
+                                                  strUseMoney = f.txtUseMoney.Text
+                                                  f.DialogResult = DialogResult.OK
+                                              End Sub)
+            Dialogs.Click(sms.btnSmsSend)
+            Dialogs.Pump(500)
+            Assert.Equal("14", strUseMoney)
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
 End Class
