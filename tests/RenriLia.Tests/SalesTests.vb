@@ -842,4 +842,24 @@ Public Class SalesTests
         Assert.All(dtBills.Rows.Cast(Of DataRow)(), Sub(r) Assert.Equal(dtmPaid, CDate(r("PayDate"))))
         list.ParentForm.Dispose()
     End Sub
+
+    ' The sale window's 견적서 makes the statement of the chosen product (its 규격 read with it).
+    <Fact>
+    Public Sub QuoteFromTheSaleWindowReadsItsProduct()
+        Session.SignIn()
+        Dim strP As String = "견적-" & strTag
+        Using New Dialogs()
+            AddProduct(strP, 3000)
+        End Using
+        Dim sale As frmMemberPaymentAddNew = OpenSale(-99)
+        Dialogs.Click(Tile(sale.pnlMenu, strP).txtProductTitle)
+        Dialogs.Pump(200)
+        ' A row the statement can't read writes an error report and leaves the statement empty.
+        Dim strLog As String = IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData), "RiverControl", "ErrorReport.log")
+        Dim fnLength = Function() If(IO.File.Exists(strLog), New IO.FileInfo(strLog).Length, 0L)
+        Dim lngFrom As Long = fnLength()
+        WithDialog(Of RiverControl.frmTranReceiptPublish)(New List(Of String), Sub(f) f.Close(), Sub() Dialogs.Click(sale.btnPrint))
+        Assert.Equal(lngFrom, fnLength())
+        sale.Dispose()
+    End Sub
 End Class
