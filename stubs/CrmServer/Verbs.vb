@@ -407,23 +407,24 @@ Public Module Verbs
             Dim parts As String() = If(f.Contains("="), {f.Substring(0, f.LastIndexOf("="c)), f.Substring(f.LastIndexOf("="c) + 1)}, {f})
             Dim strParam As String = parts(parts.Length - 1).Trim()
             ' Col!=#value (Col!=Param): the rows whose column isn't that value.
+            Dim strLeft As String = parts(0).Trim(), strNot As String = If(strLeft.EndsWith("!"), "!", "")
             If strParam.StartsWith("#") Then
-                given.Add({parts(0).Trim().TrimEnd("!"c), strParam.Substring(1), If(parts(0).Trim().EndsWith("!"), "!", "")})
+                given.Add({strLeft.TrimEnd("!"c), strParam.Substring(1), strNot})
                 Continue For
             End If
             If Not params.ContainsKey(strParam) Then Continue For
             ' A key filter (...Key, ...Idx, or a join TABLE.Key[...]), or one on a part of a date
             ' (year(Col)...), given as 0, -1 or "" (the program's "all"), and any filter given as -1
             ' (a list's header), doesn't narrow a select.
-            Dim strCol As String = Regex.Replace(parts(0).Trim(), "\[.*\]$", "")
+            Dim strCol As String = Regex.Replace(strLeft, "\[.*\]$", "")
             If Not blnNeedOne AndAlso Not blnChosen AndAlso ((strCol.EndsWith("Key") OrElse strCol.EndsWith("Idx") OrElse strCol.EndsWith(")")) AndAlso {"0", "-1", ""}.Contains(Canon(params(strParam))) OrElse Canon(params(strParam)) = "-1") Then Continue For
-            given.Add({parts(0).Trim().TrimEnd("!"c), params(strParam), If(parts(0).Trim().EndsWith("!"), "!", "")})
+            given.Add({strLeft.TrimEnd("!"c), params(strParam), strNot})
         Next
         Dim rows As New List(Of DataRow)
         intNarrowing = given.Count + searches.Count + ranges.Count + eithers.Count + subs.Count
         If blnNeedOne AndAlso given.Count = 0 Then Return rows
         For Each row As DataRow In dt.Rows
-            If given.All(Function(f) Holds(row, f(0), f(1)) <> (f.Length > 2 AndAlso f(2) = "!")) AndAlso
+            If given.All(Function(f) Holds(row, f(0), f(1)) <> (f(2) = "!")) AndAlso
                searches.All(Function(f) f(0).Split("+"c).Any(Function(c) Value(row, c.Trim()).ToLowerInvariant().Contains(f(1)))) AndAlso
                ranges.All(Function(f) InRange(Value(row, f(0)), f(1), f(2), row)) AndAlso eithers.All(Function(l) l.Contains(row)) AndAlso
                subs.All(Function(f) f.Value.Contains(Canon(Value(row, f.Key)))) Then rows.Add(row)
