@@ -504,6 +504,10 @@ Public Module Verbs
             Next
             Return Date.MaxValue.ToString("s", CultureInfo.InvariantCulture)
         End If
+        ' list(TABLE[Key]:Src): Src read on each row of TABLE whose Key is this row's, the values not
+        ' empty joined by ", " (a member's tag names).
+        Dim many As Match = Regex.Match(strCol, "^list\((\w+)\[(\w+)\]:(.+)\)$")
+        If many.Success Then Return String.Join(", ", Store.GetTable(many.Groups(1).Value).Rows.Cast(Of DataRow)().Where(Function(r) Canon(Value(r, many.Groups(2).Value)) = Canon(Value(row, many.Groups(2).Value))).Select(Function(r) Value(r, many.Groups(3).Value)).Where(Function(v) v <> ""))
         ' TABLE.Col[Key] or TABLE.Col[KeyThere=KeyHere]: Col of the row of TABLE whose key equals
         ' this row's (the stored procedures' join); "" where there is none. A number column other
         ' than a key adds up over all the rows that match (a total, such as a member's points). A+B adds two sources.

@@ -952,4 +952,90 @@ Public Class MemberTests
         Next
         host.Dispose()
     End Sub
+    ' Issue 63: 회원 연기 lists, for the keyword typed, a 연기 of a member's month pass with the
+    ' member's name and the pass (as its 구분 and name).
+    <Fact>
+    Public Sub DelayListShowsTheMembersNameAndPass()
+        Session.SignIn()
+        Dim strTag As String = "MY" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            For Each m In {(" 가", "01055523023"), (" 나", "01055523024")}
+                Dim intKey As Integer = fnAdd(strTag & m.Item1, m.Item2)
+                Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                           New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intKey),
+                                           New SqlClient.SqlParameter("@ProductName", "1개월권"), New SqlClient.SqlParameter("@ProductType", 1),
+                                           New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@LimitDate", Today.AddMonths(1))))
+                Dim delay As New frmMemberDelayAdd(intKey, intPayment)
+                delay.Show()
+                Dialogs.Pump(300)
+                delay.txtDelayName.Text = "출장"
+                Dialogs.Click(delay.btnOk)
+                Dialogs.Pump(200)
+                delay.Dispose()
+            Next
+        End Using
+        ' The account sells passes (a 기간 product), which the tab is shown for.
+        VARS.VARS_PAYMENT_SERVICE_COUNT = 1
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        fnTab(list, list.tabMemberDelay, list.lvMemberDelay)
+        list.txtDelayKeyword.Text = strTag & " 가"
+        Dialogs.Click(list.btnDelaySearch)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(200)
+        Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+        Dim row As ListViewItem = list.lvMemberDelay.Items.Cast(Of ListViewItem)().Single()
+        Assert.Equal({strTag & " 가", "기간", "1개월권"}, {list.chMemberNameDelay, list.ColumnHeader37, list.ColumnHeader35}.Select(Function(c) row.SubItems(c.Index).Text).ToArray())
+        host.Dispose()
+    End Sub
+
+    ' Issue 63: 회원 태그 lists the tag a member holds in its 회원 태그 column.
+    <Fact>
+    Public Sub TagTabShowsTheMembersTag()
+        Session.SignIn()
+        Dim strTag As String = "MZ" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim tag As New frmConfigTagAdd()
+            tag.Show()
+            Dialogs.Pump(200)
+            tag.txtTagName.Text = strTag & " 태그"
+            Dialogs.Click(tag.btnOk)
+            Dialogs.Pump(200)
+            tag.Dispose()
+            Dim frm As New frmMemberTagModify(fnAdd(strTag & " 가", "01055524024"))
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.lvTag.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = strTag & " 태그").Checked = True
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+        End Using
+        ' Tags are in use (설정's 태그 사용), which the tab is shown for.
+        VARS_MENUUSE.VARS_USE_TAG_TF = True
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dim row As ListViewItem = fnTab(list, list.tabMemberListTag, list.lvMemberListTag).Single(Function(r) r.SubItems(list.chMemberNameTag.Index).Text = strTag & " 가")
+        Assert.Equal(strTag & " 태그", row.SubItems(list.ColumnHeader31.Index).Text)
+        host.Dispose()
+    End Sub
+
+    ' Issue 63: 회원 태그 offers 성별 as 기간 does (the list copied onto itself first stays).
+    <Fact>
+    Public Sub TagTabOffersGender()
+        Session.SignIn()
+        ' Tags are in use (설정's 태그 사용), which the tab is shown for.
+        VARS_MENUUSE.VARS_USE_TAG_TF = True
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        Assert.Equal({"성별 선택", "남", "여"}, list.cboGenderTag.Items.Cast(Of Object)().Select(Function(o) o.ToString()).ToArray())
+        host.Dispose()
+    End Sub
 End Class

@@ -168,14 +168,16 @@ Namespace RiverControl
 
         ''' <summary>Fills cboTarget with the items of cboSource and selects the same position.</summary>
         Public Shared Sub fnSetComboCopy(cboSource As ComboBox, cboTarget As ComboBox)
+            ' The source's items and choice are taken first: a copy onto itself leaves its list as it was.
+            Dim items(cboSource.Items.Count - 1) As Object
+            cboSource.Items.CopyTo(items, 0)
+            Dim intIndex As Integer = cboSource.SelectedIndex
             cboTarget.BeginUpdate()
             Try
                 cboTarget.Items.Clear()
-                For Each item As Object In cboSource.Items
-                    cboTarget.Items.Add(item)
-                Next
-                If cboSource.SelectedIndex >= 0 AndAlso cboSource.SelectedIndex < cboTarget.Items.Count Then
-                    cboTarget.SelectedIndex = cboSource.SelectedIndex
+                cboTarget.Items.AddRange(items)
+                If intIndex >= 0 AndAlso intIndex < cboTarget.Items.Count Then
+                    cboTarget.SelectedIndex = intIndex
                 ElseIf cboTarget.Items.Count > 0 Then
                     cboTarget.SelectedIndex = 0
                 End If
