@@ -579,4 +579,32 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' Issue 63: 그룹 chosen on 출입 내역 lists only the check-ins of the members in that group.
+    <Fact>
+    Public Sub GroupChosenNarrowsTheAttendList()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim strTag As String = "AG" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intGroup As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@GroupKey", 0), New SqlParameter("@GroupName", strTag & " VIP")))
+            For Each strName As String In {strTag & " 가", strTag & " 나"}
+                Dim intKey As Integer = fnAddMember(strName, "")
+                If strName.EndsWith("가") Then DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_ALL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intKey),
+                                                                    New SqlParameter("@MemberGroupKey", intGroup), New SqlParameter("@MemberGroupTF", True))
+                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_ATTEND_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@AttendKey", 0),
+                                           New SqlParameter("@MemberKey", intKey), New SqlParameter("@AttendType", 0), New SqlParameter("@AttendDate", Now))
+            Next
+            VARS_COMBO.fnInitDataSet()
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
+            attend.TabControl1.SelectedTab = attend.tabAttendList
+            attend.txtMemberSearch1.Text = strTag
+            ReserveTests.SelectText(attend.cboMemberGroup, strTag & " VIP")
+            Dialogs.Click(attend.btnMemberSearch1)
+            Dialogs.Pump(1500)
+            Assert.Equal({strTag & " 가"}, fnRows(attend.lvAttendList).Select(Function(r) r("MemberName").ToString()))
+            main.Dispose()
+        End Using
+    End Sub
 End Class

@@ -952,4 +952,89 @@ Public Class MemberTests
         Next
         host.Dispose()
     End Sub
+    ' Issue 63: 담당자 chosen on 전체 회원 조회 lists only the members whose 담당자 she is.
+    <Fact>
+    Public Sub StaffChosenNarrowsTheMemberList()
+        Session.SignIn()
+        Dim strTag As String = "MS" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim staff As New frmStaffAdd()
+            staff.Show()
+            Dialogs.Pump(300)
+            staff.txtLoginName.Text = strTag & " 직원"
+            staff.chkUseTF.Checked = True
+            staff.txtLoginId.Text = strTag.ToLowerInvariant()
+            Dialogs.Click(staff.btnDupliCheck)
+            staff.txtLoginPwd.Text = "pw" & strTag
+            staff.txtLoginPwd2.Text = "pw" & strTag
+            Dialogs.Click(staff.btnOk)
+            Dialogs.Pump(300)
+            staff.Dispose()
+            VARS_COMBO.fnInitDataSet()
+            fnAdd(strTag & " 가", "01055523023")
+            Dim frm As New frmMemberAddNew()
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.txtMemberName.Text = strTag & " 나"
+            frm.txtMobile1.Text = "01055523024"
+            ReserveTests.SelectText(frm.cboUserName, strTag & " 직원")
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        fnTab(list, list.tabMemberListAll, list.lvMemberListAll)
+        ReserveTests.SelectText(list.cboUserNameAll, strTag & " 직원")
+        Dim rows As List(Of ListViewItem) = fnFind(list, strTag)
+        Assert.Equal({strTag & " 나"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
+        host.Dispose()
+    End Sub
+
+    ' Issue 63: 그룹 chosen on 회원 메모 lists only the memos of the members in that group.
+    <Fact>
+    Public Sub GroupChosenNarrowsTheMemoTab()
+        Session.SignIn()
+        Dim strTag As String = "MN" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim group As New frmConfigGroupAdd()
+            group.Show()
+            Dialogs.Pump(200)
+            group.txtGroupName.Text = strTag & " 그룹"
+            Dialogs.Click(group.btnOk)
+            Dialogs.Pump(200)
+            group.Dispose()
+            VARS_COMBO.fnInitDataSet()
+            For Each strName As String In {strTag & " 가", strTag & " 나"}
+                Dim frm As New frmMemberAddNew()
+                frm.Show()
+                Dialogs.Pump(300)
+                frm.txtMemberName.Text = strName
+                frm.txtMobile1.Text = If(strName.EndsWith("가"), "01055524024", "01055524025")
+                If strName.EndsWith("가") Then ReserveTests.SelectText(frm.cboMemberGroup, strTag & " 그룹")
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(200)
+                Dim memo As New frmMemberMemoAdd(frm.fnGetMemberKey())
+                frm.Dispose()
+                memo.Show()
+                Dialogs.Pump(300)
+                memo.txtMemberMemo.Text = strName & " 메모"
+                Dialogs.Click(memo.btnOk)
+                Dialogs.Pump(200)
+                memo.Dispose()
+            Next
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        list.txtMemoKeyword.Text = strTag
+        ReserveTests.SelectText(list.cboMemberGroupMemo, strTag & " 그룹")
+        Dim rows As List(Of ListViewItem) = fnTab(list, list.tabMemberMemo, list.lvMemberListMemo)
+        Assert.Equal({strTag & " 가 메모"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.EndsWith(" 메모"))).ToArray())
+        host.Dispose()
+    End Sub
 End Class
