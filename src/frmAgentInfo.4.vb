@@ -187,7 +187,7 @@ Partial Public Class frmAgentInfo
 #End Region
 
 #Region " EVENTS : 하단 영역을 드래그 해서 위로 올릴 경우 상단 탭 영역의 사이즈 제한 "
-    Private Sub Splitter2_SplitterMoved(sender As Object, e As SplitterEventArgs)
+    Private Sub Splitter2_SplitterMoved(sender As Object, e As SplitterEventArgs) Handles Splitter2.SplitterMoved
         ' The cap applies only once loading has finished, so layout done while the form is still
         ' loading is not clamped.
         If FORM_LOAD_COMPLETE_TF Then
@@ -201,10 +201,10 @@ Partial Public Class frmAgentInfo
 #End Region
 
 #Region " EVENTS : 스플리터 마우스 인 아웃 "
-    Private Sub Splitter2_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub Splitter2_MouseEnter(sender As Object, e As EventArgs) Handles Splitter2.MouseEnter
         Splitter2.BackColor = Color.OrangeRed
     End Sub
-    Private Sub Splitter2_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub Splitter2_MouseLeave(sender As Object, e As EventArgs) Handles Splitter2.MouseLeave
         Splitter2.BackColor = Color.FromArgb(180, 180, 180)
     End Sub
 #End Region

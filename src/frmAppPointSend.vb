@@ -369,11 +369,11 @@ Public Class frmAppPointSend
         Call sbPointSum()
     End Sub
 
-    Private Sub txtCashPerPoint_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtCashPerPoint_TextChanged(sender As Object, e As EventArgs) Handles txtCashPerPoint.TextChanged
         Call sbPointSum()
     End Sub
 
-    Private Sub txtCreditPerPoint_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtCreditPerPoint_TextChanged(sender As Object, e As EventArgs) Handles txtCreditPerPoint.TextChanged
         Call sbPointSum()
     End Sub
 

@@ -239,13 +239,13 @@ Partial Public Class frmConfigService
         RcUserLib.fnShowWebPage("https://admin.innopay.co.kr")
     End Sub
 
-    Private Sub btnCopy_Click(sender As Object, e As EventArgs)
+    Private Sub btnCopy_Click(sender As Object, e As EventArgs) Handles btnCopy.Click
         Dim strUrl As String = txtNotiUrl.Text
         Clipboard.SetText(strUrl)
         MsgBox("결제 데이터 통보 URL이 복사되었습니다. 가맹점 관리자에 붙여넣기하여 주세요.", MsgBoxStyle.Information)
     End Sub
 
-    Private Sub txtNotiUrl_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtNotiUrl_KeyEnter(sender As Object, e As EventArgs) Handles txtNotiUrl.KeyEnter
         Dim strUrl As String = txtNotiUrl.Text
         Clipboard.SetText(strUrl)
         MsgBox("결제 데이터 통보 URL이 복사되었습니다. 가맹점 관리자에 붙여넣기하여 주세요.", MsgBoxStyle.Information)
@@ -360,11 +360,11 @@ Partial Public Class frmConfigService
         End Try
     End Sub
 
-    Private Sub btnKsCatDownload_Click(sender As Object, e As EventArgs)
+    Private Sub btnKsCatDownload_Click(sender As Object, e As EventArgs) Handles btnKsCatDownload.Click
         RcUserLib.fnShowWebPage("https://download.vendor.example:14010/setup/KSCAT_Setup.msi")
     End Sub
 
-    Private Sub btnKsCatManual_Click(sender As Object, e As EventArgs)
+    Private Sub btnKsCatManual_Click(sender As Object, e As EventArgs) Handles btnKsCatManual.Click
         RcUserLib.fnShowWebPage("https://manual.vendor.example/KSCAT")
     End Sub
 

@@ -115,7 +115,7 @@ Partial Public Class frmConfigService
         End Try
     End Sub
 
-    Private Sub btnBaroErpHelp_Click(sender As Object, e As EventArgs)
+    Private Sub btnBaroErpHelp_Click(sender As Object, e As EventArgs) Handles btnBaroErpHelp.Click
         RcUserLib.fnShowWebPage("https://blog.example/crmhelp/1001")
     End Sub
 

@@ -195,12 +195,12 @@ Partial Public Class frmMemberPaymentAdd
             sbCalSumPrice()
         End If
     End Sub
-    Private Sub txtSalePrice_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtSalePrice_TextChanged(sender As Object, e As EventArgs) Handles txtSalePrice.TextChanged
         If txtSalePrice.Text.Length <> 0 Then
             sbCalSumPrice()
         End If
     End Sub
-    Private Sub txtUnPayPrice_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtUnPayPrice_TextChanged(sender As Object, e As EventArgs) Handles txtUnPayPrice.TextChanged
         If txtUnPayPrice.Text.Length <> 0 Then
             sbCalSumPrice()
         End If

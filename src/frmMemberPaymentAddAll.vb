@@ -508,11 +508,11 @@ Public Class frmMemberPaymentAddAll
         If txtProductPoint.Text.Length = 0 Then Exit Sub
         sbCalSumPrice()
     End Sub
-    Private Sub txtSalePrice_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtSalePrice_TextChanged(sender As Object, e As EventArgs) Handles txtSalePrice.TextChanged
         If txtSalePrice.Text.Length = 0 Then Exit Sub
         sbCalSumPrice()
     End Sub
-    Private Sub txtUnPayPrice_TextChanged(sender As Object, e As EventArgs)
+    Private Sub txtUnPayPrice_TextChanged(sender As Object, e As EventArgs) Handles txtUnPayPrice.TextChanged
         If txtUnPayPrice.Text.Length = 0 Then Exit Sub
         sbCalSumPrice()
     End Sub

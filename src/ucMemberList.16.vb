@@ -258,7 +258,7 @@ Partial Public Class ucMemberList
         End If
     End Sub
 
-    Private Sub btnTagSet_Click(sender As Object, e As EventArgs)
+    Private Sub btnTagSet_Click(sender As Object, e As EventArgs) Handles btnTagSet.Click
         sbMemberTagSet()
     End Sub
 

@@ -178,7 +178,7 @@ Partial Public Class ucMemberList
     ''' <summary>
     ''' 더블클릭으로 회원 상세정보 표시
     ''' </summary>
-    Private Sub lvMemberListRent_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvMemberListRent_DoubleClick(sender As Object, e As EventArgs) Handles lvMemberListRent.DoubleClick
         ' A setting of 1 opens the edit form and 2 opens the info popup. Any other value ignores
         ' the double-click.
         If VARS_DOUBLE_POPUP = 1 Then
@@ -562,7 +562,7 @@ Partial Public Class ucMemberList
     ''' <summary>
     ''' 회원 태그 일괄 수정
     ''' </summary>
-    Private Sub btnModifyTagModifyAll_Click(sender As Object, e As EventArgs)
+    Private Sub btnModifyTagModifyAll_Click(sender As Object, e As EventArgs) Handles btnModifyTagModifyAll.Click
         '체크 인원체크
         If Me.lvMemberListModify.CheckedItems.Count < 2 Then
             ShowMsg("일괄 수정 대상 회원을 최소 2명이상 체크하여 주세요.(목록에서 마우스 우클릭을 하면, 전체 체크를 할 수 있습니다.)", vbExclamation)

@@ -241,7 +241,7 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub dtpMemoDate_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpMemoDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpMemoDate.DateValueChanged
 
         update_list()
 
@@ -395,7 +395,7 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub btnFileRefresh_Click(sender As Object, e As EventArgs)
+    Private Sub btnFileRefresh_Click(sender As Object, e As EventArgs) Handles btnFileRefresh.Click
 
         update_list()
 
@@ -413,19 +413,19 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub dtpFileDate_DateValueChanged(sender As Object, e As EventArgs)
+    Private Sub dtpFileDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpFileDate.DateValueChanged
 
         update_list()
 
     End Sub
 
-    Private Sub btnFileMemberPopup_Click(sender As Object, e As EventArgs)
+    Private Sub btnFileMemberPopup_Click(sender As Object, e As EventArgs) Handles btnFileMemberPopup.Click
 
         FUNC_MEMBER.fnMemberPopup(Me.ParentForm, intMemberKey)
 
     End Sub
 
-    Private Sub btnFileModify_Click(sender As Object, e As EventArgs)
+    Private Sub btnFileModify_Click(sender As Object, e As EventArgs) Handles btnFileModify.Click
 
         If intMemberDataKey = 0 Then
             FUNC_MSGBOX.ShowMsg("수정할 문서를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
@@ -541,20 +541,20 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub btnFileSms_Click(sender As Object, e As EventArgs)
+    Private Sub btnFileSms_Click(sender As Object, e As EventArgs) Handles btnFileSms.Click
 
         FUNC_MEMBER.fnMemberSmsSend(Me.ParentForm, intMemberKey, lvMemberListFile)
 
     End Sub
 
-    Private Sub btnFileExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnFileExcel_Click(sender As Object, e As EventArgs) Handles btnFileExcel.Click
 
         RiverControl.RcExcel.fnExcelOutput(lvMemberListFile, "회원문서", My.Settings.CONFIG_EXCEL_CODEPAGE)
         FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "회원 문서 엑셀 변환")
 
     End Sub
 
-    Private Sub btnFilePrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnFilePrint_Click(sender As Object, e As EventArgs) Handles btnFilePrint.Click
 
         Dim clsList As New RiverControl.RcPrintV2(lvMemberListFile, "회원문서", dtpFileDate.fnGetPrintDate, cboMemberGroupFile.fnGetSelectedText, cboUserNameFile.fnGetSelectedText, lvMemberListFile.Items.Count & "명", VARS.VARS_LOGIN_COMPANY_TITLE)
         clsList.sbPrintDocument()

@@ -309,7 +309,7 @@ Partial Public Class ucMemberList
 
     End Sub
 
-    Private Sub lvMemberListRent_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvMemberListRent_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvMemberListRent.SelectedIndexChanged
 
         intMemberKey = lvMemberListRent.fnSelectKey("MemberKey")
         intMemberDataKey = lvMemberListRent.fnSelectKey("PaymentKey")

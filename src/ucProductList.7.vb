@@ -464,7 +464,7 @@ Partial Public Class ucProductList
         Call RiverControl.RcExcel.fnExcelOutputNonCSV(Me.lvTax, "출고내역_홈택스용", True, True, True)
     End Sub
 
-    Private Sub btnStockTaxPub_Click(sender As Object, e As EventArgs)
+    Private Sub btnStockTaxPub_Click(sender As Object, e As EventArgs) Handles btnStockTaxPub.Click
         If Me.lvStock.SelectedItems.Count = 0 Then FUNC_MSGBOX.ShowMsg("계산서 발행 완료할 거래를 선택하여 주세요.", MsgBoxStyle.Exclamation) : Exit Sub
 
         Try

@@ -170,7 +170,7 @@ Partial Public Class ucProductList
         sbProductStockProductDetail()
     End Sub
 
-    Private Sub lvModifyAll_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvModifyAll_DoubleClick(sender As Object, e As EventArgs) Handles lvModifyAll.DoubleClick
         sbProductStockProductDetail()
     End Sub
 
@@ -340,7 +340,7 @@ Partial Public Class ucProductList
 
     End Sub
 
-    Private Sub lvModifyAll_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvModifyAll_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvModifyAll.SelectedIndexChanged
         If lvModifyAll.SelectedItems.Count = 0 Then
             intProductKey = 0
             Exit Sub

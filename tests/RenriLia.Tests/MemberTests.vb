@@ -952,4 +952,104 @@ Public Class MemberTests
         Next
         host.Dispose()
     End Sub
+    ' Issue 65: 전체 회원 조회's toolbar 태그 opens the tag window of the member selected, and 일괄
+    ' 수정's 태그 수정 the bulk tag window for the members ticked.
+    <Fact>
+    Public Sub TagButtonsOpenTheTagWindows()
+        Session.SignIn()
+        Dim strTag As String = "MI" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            fnAdd(strTag & " 가", "01055523023")
+            fnAdd(strTag & " 나", "01055523024")
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        fnFind(list, strTag).Single(Function(r) r.SubItems(1).Text = strTag & " 나").Selected = True
+        Dialogs.Pump(100)
+        Using ans As New ReserveTests.Answers()
+            Dim strName As String = Nothing
+            ans.Fill(GetType(frmMemberTagModify)) = Sub(f)
+                                                         strName = DirectCast(f, frmMemberTagModify).txtMemberName.Text
+                                                         f.DialogResult = DialogResult.Cancel
+                                                     End Sub
+            Dialogs.Click(list.btnTagSet)
+            Assert.Contains(strTag & " 나", strName)
+            list.txtMemberSearchModify.Text = strTag
+            For Each row As ListViewItem In fnTab(list, list.tabMemberListModify, list.lvMemberListModify)
+                row.Checked = True
+            Next
+            ans.Fill(GetType(frmMemberTagModifyAll)) = Sub(f)
+                                                            strName = "all"
+                                                            f.DialogResult = DialogResult.Cancel
+                                                        End Sub
+            Dialogs.Click(list.btnModifyTagModifyAll)
+            Assert.Equal("all", strName)
+        End Using
+        host.Dispose()
+    End Sub
+
+    ' Issue 65: the 문서 tab's refresh button lists a document added since it loaded, and a range
+    ' chosen in its date box reloads it for that range.
+    <Fact>
+    Public Sub DocumentTabReloadsForTheChosenRange()
+        Session.SignIn()
+        Dim strTag As String = "MF" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intKey As Integer
+        Using New Dialogs()
+            intKey = fnAdd(strTag, "01055524025")
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        list.txtFileKeyword.Text = strTag
+        Assert.Empty(fnTab(list, list.tabMemberDoc, list.lvMemberListFile))
+        Dim strFolder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "renrilia-doc-" & Guid.NewGuid().ToString("N"))).FullName
+        IO.File.WriteAllText(IO.Path.Combine(strFolder, "계약서.txt"), strTag)
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Using ftp As New OnlineCommunityTests.LocalFtp(), ans As New ReserveTests.Answers()
+            Dim frm As New frmMemberFileAdd(intKey)
+            ans.Fill(GetType(CommonDialog).GetNestedType("DialogForm", flags)) =
+                Sub(f)
+                    Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(frm.OpenFileDialog1), ComboBox)
+                    Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(frm.OpenFileDialog1), Button)
+                    cboName.Text = strFolder
+                    Dialogs.Click(btnOpen)
+                    Dim sw As Stopwatch = Stopwatch.StartNew()
+                    Do
+                        Dialogs.Pump(200)
+                        cboName.Text = "계약서.txt"
+                        Dialogs.Click(btnOpen)
+                    Loop Until f.DialogResult = DialogResult.OK OrElse sw.ElapsedMilliseconds > 10000
+                End Sub
+            frm.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnFileOpen)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(500)
+            frm.Dispose()
+        End Using
+        ' The rows once the reload that a step started has ended.
+        Dim fnRows As Func(Of Integer) = Function()
+                                             Dim sw As Stopwatch = Stopwatch.StartNew()
+                                             Do
+                                                 Dialogs.Pump(200)
+                                             Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+                                             Dialogs.Pump(200)
+                                             Return list.lvMemberListFile.Items.Count
+                                         End Function
+        Dialogs.Click(list.btnFileRefresh)
+        Assert.Equal(1, fnRows())
+        ' Last month chosen, one end at a time: the list reloads empty.
+        Dim dteFirst As Date = Today.AddDays(1 - Today.Day)
+        list.dtpFileDate.fnSetStartDate = dteFirst.AddMonths(-1)
+        Assert.Equal(1, fnRows())
+        list.dtpFileDate.fnSetEndDate = dteFirst.AddDays(-1)
+        Assert.Equal(0, fnRows())
+        host.Dispose()
+    End Sub
 End Class
