@@ -1002,4 +1002,26 @@ Public Class ProductStaffTests
         info.Dispose()
         main.Dispose()
     End Sub
+    ' Issue 65: 입출고 현황's 계산서 발행 marks the selected entry's 계산서 as 발행.
+    <Fact>
+    Public Sub StockTaxIssueMarksTheSelectedEntry()
+        Session.SignIn()
+        Dim strA As String = "계산서상품-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strA, 3000)
+        StockFromList(list, seen, strA, True, 4)
+        Assert.Equal("×", StockRow(list, strA, "4").SubItems(17).Text)
+        StockRow(list, strA, "4").Selected = True
+        Dialogs.Pump(100)
+        Dialogs.Click(list.btnStockTaxPub)
+        Assert.Equal("발행", StockRow(list, strA, "4").SubItems(17).Text)
+        main.Dispose()
+    End Sub
 End Class
