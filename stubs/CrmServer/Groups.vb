@@ -18,6 +18,10 @@
 ' fixed #v@lo..hi puts all the line's rows at v (below lo: in every running total). A line with no
 ' key (and no lo..hi) answers one row even where no row matches, as an aggregate does.
 ' The first line's sixth part (schema.txt's writes) is read on each row that the lines match.
+' A later filter order(Col) of the first line answers all the lines' rows in order of Col (ties keep
+' their order), a column run(Col2) holding the running total of Col2 down that order; only then do
+' the first line's filters after it narrow the answer (a product's stock movements of three kinds,
+' each with the stock after it, listed for a range of dates).
 Imports System.Globalization
 Imports System.Text.RegularExpressions
 
@@ -26,6 +30,7 @@ Public Module Groups
     Public Function Run(spec As ProcSpec, params As Dictionary(Of String, String)) As DataTable
         Dim dtAnswer As DataTable = Nothing
         Dim lineOf As New Dictionary(Of DataRow, ProcSpec)
+        Dim intOrder As Integer = spec.Filters.FindIndex(Function(f) f.StartsWith("order("))
         ' The sixth part of the first line is read on each row that any line matches (a login
         ' adding one to the account's login count), before the rows are counted.
         If spec.Effects.Count > 0 Then
@@ -38,7 +43,7 @@ Public Module Groups
             ' sums over that value's rows (a month without sales answers 0).
             Dim spread As ColumnSpec = part.Columns.FirstOrDefault(Function(c) Regex.IsMatch(c.Source, "@\d+\.\.\d+$"))
             Dim keys As List(Of ColumnSpec) = part.Columns.Where(Function(c) IsKey(c.Source) AndAlso c IsNot spread).ToList()
-            Dim rows As List(Of DataRow) = Verbs.Matching(Store.GetTable(part.Table), part.Filters, params, False)
+            Dim rows As List(Of DataRow) = Verbs.Matching(Store.GetTable(part.Table), If(part Is spec AndAlso intOrder >= 0, part.Filters.Take(intOrder).ToList(), part.Filters), params, False)
             Dim dtGroups As New DataTable()
             For Each col As ColumnSpec In part.Columns
                 If Not dtGroups.Columns.Contains(col.Name) Then dtGroups.Columns.Add(col.Name)
@@ -82,7 +87,19 @@ Public Module Groups
                 lineOf(dtAnswer.Rows(i)) = part
             Next
         Next
-        Return dtAnswer
+        If intOrder < 0 Then Return dtAnswer
+        Dim sorted As List(Of DataRow) = dtAnswer.Rows.Cast(Of DataRow)().OrderBy(Function(r) r(spec.Filters(intOrder).Substring(6).TrimEnd(")"c))).ToList()
+        For Each col As ColumnSpec In spec.Columns.Where(Function(c) c.Source.StartsWith("run("))
+            Dim decRun As Decimal = 0
+            For Each dr As DataRow In sorted
+                decRun += Verbs.ToNumber(dr(col.Source.Substring(4).TrimEnd(")"c)).ToString())
+                dr(col.Name) = decRun
+            Next
+        Next
+        Dim kept As List(Of DataRow) = Verbs.Matching(dtAnswer, spec.Filters.Skip(intOrder + 1).ToList(), params, False)
+        Dim dtSorted As DataTable = dtAnswer.Clone()
+        sorted.Where(Function(r) kept.Contains(r)).ToList().ForEach(Sub(r) dtSorted.ImportRow(r))
+        Return dtSorted
     End Function
 
     ' Rows of two lines that name one group: every column is a key in both or in neither, and the

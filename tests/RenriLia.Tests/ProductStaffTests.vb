@@ -1002,4 +1002,81 @@ Public Class ProductStaffTests
         info.Dispose()
         main.Dispose()
     End Sub
+
+    ' Issue 64: 재고 변동 (and its chart) lists beside a product's 입고 of 3 its 재고 실사 to 5 and a
+    ' member sale taking one off, in date order, the stock after each ending at 현재고 (4); the 실사
+    ' row's 수정 opens that count.
+    <Fact>
+    Public Sub StockHistoryListsACountAndASaleEndingAtTheStock()
+        Session.SignIn()
+        Dim strP As String = "실사상품-" & strTag, strMember As String = "변동회원-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strP, 5000)
+        StockFromList(list, seen, strP, True, 3, intDaysAgo:=2)
+        Dialogs.Click(list.btnProductStockRefresh)
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Row(list.lvProductStock, strP).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductRealStockAdd)(seen,
+            Sub(f)
+                f.txtRealStockCount.SetMoneyValue = 5
+                f.dtpRealDate.Value = Now.AddDays(-1)
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductStockStockCheck))
+        WithDialog(Of frmProductModify)(seen,
+            Sub(f)
+                f.chkAutoStockOutTF.Checked = True
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductStockProductModify))
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            Dim frmMember As New frmMemberAddSimple(0)
+            frmMember.Show()
+            Dialogs.Pump(200)
+            frmMember.txtMemberName.Text = strMember
+            Dialogs.Click(frmMember.btnOk)
+            Dialogs.Pump(200)
+            intMemberKey = CInt(frmMember.fnGetMemberKey())
+            frmMember.Dispose()
+            Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
+            sale.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strP).txtProductTitle)
+            Dialogs.Click(sale.btnOk)
+            Dialogs.Pump(500)
+            sale.Dispose()
+        End Using
+        Dialogs.Click(list.btnProductStockRefresh)
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Row(list.lvProductStock, strP).Selected = True
+        Dialogs.Pump(100)
+        Dialogs.Click(list.btnProductStockProductDetail)
+        Dim info As frmProductInfo = Application.OpenForms.OfType(Of frmProductInfo)().Single()
+        Reload(info.TabControl1, info.TabControl1.SelectedTab, info.BackgroundWorker1)
+        Reload(info.TabControl1, info.tabStockList, info.BackgroundWorker1)
+        Assert.Equal({"거래처||3|3", "실사||2|5", "회원|" & strMember & "|-1|4"}, Rows(info.lvStockList).Select(Function(r) String.Join("|", r.Split("|"c).Skip(2).Take(4))).ToArray())
+        Assert.Equal("4", info.txtStockCount.Text)
+        info.lvStockList.Items(1).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductRealStockAdd)(seen,
+            Sub(f)
+                seen.Add("수정 " & f.txtRealStockCount.Text)
+                f.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub() Dialogs.Click(info.btnStockListModify))
+        Assert.Contains("수정 5", seen)
+        Reload(info.TabControl1, info.tabStockGraph, info.BackgroundWorker1)
+        Assert.Equal({3.0, 5.0, 4.0}, info.chartStockGraph.Series("Series1").Points.Select(Function(p) p.YValues(0)).ToArray())
+        info.Dispose()
+        main.Dispose()
+    End Sub
 End Class
