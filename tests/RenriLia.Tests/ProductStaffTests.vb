@@ -1005,7 +1005,7 @@ Public Class ProductStaffTests
 
     ' Issue 64: 재고 변동 (and its chart) lists beside a product's 입고 of 3 its 재고 실사 to 5 and a
     ' member sale taking one off, in date order, the stock after each ending at 현재고 (4); the 실사
-    ' row's 수정 opens that count.
+    ' row's 수정 opens that count, and its memo changed there leaves the count's change as it was.
     <Fact>
     Public Sub StockHistoryListsACountAndASaleEndingAtTheStock()
         Session.SignIn()
@@ -1070,10 +1070,14 @@ Public Class ProductStaffTests
         WithDialog(Of frmProductRealStockAdd)(seen,
             Sub(f)
                 seen.Add("수정 " & f.txtRealStockCount.Text)
-                f.DialogResult = DialogResult.Cancel
+                f.txtRealEtcMemo.Text = "월말실사"
+                Dialogs.Click(f.btnOk)
             End Sub,
             Sub() Dialogs.Click(info.btnStockListModify))
         Assert.Contains("수정 5", seen)
+        ' Its memo changed, the count still made 2 of 3.
+        Reload(info.TabControl1, info.tabStockList, info.BackgroundWorker1)
+        Assert.Equal("실사||2|5", String.Join("|", Rows(info.lvStockList)(1).Split("|"c).Skip(2).Take(4)))
         Reload(info.TabControl1, info.tabStockGraph, info.BackgroundWorker1)
         Assert.Equal({3.0, 5.0, 4.0}, info.chartStockGraph.Series("Series1").Points.Select(Function(p) p.YValues(0)).ToArray())
         info.Dispose()
