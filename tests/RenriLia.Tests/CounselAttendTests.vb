@@ -579,4 +579,63 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' Issue 64: a second hand check-in of the same member, time and type is refused; one row stays.
+    <Fact>
+    Public Sub DuplicateHandCheckInIsRefused()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim strTag As String = "DU" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intKey As Integer = fnAddMember(strTag & " 중복", "")
+            For i As Integer = 1 To 2
+                Dim add As New frmMemberAttendAdd(intKey)
+                add.Show()
+                Dialogs.Pump(300)
+                add.rsTimeDiv.Checked = False
+                add.dtpAttendTime.Value = Today.AddHours(7).AddMinutes(24)
+                Dialogs.Click(add.btnOk)
+                Dialogs.Pump(200)
+                add.Dispose()
+            Next
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("선택한 회원에게 동일 시간, 유형의 출입 기록이 존재합니다."))
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
+            attend.TabControl1.SelectedTab = attend.tabAttendList
+            attend.txtMemberSearch1.Text = strTag
+            Dialogs.Click(attend.btnMemberSearch1)
+            Dialogs.Pump(1500)
+            Assert.Equal(1, attend.lvAttendList.Items.Count)
+            main.Dispose()
+        End Using
+    End Sub
+    ' Issue 64: after a 10회권 refunded with 회원권 종료, the card window tells 만기회원 and shows the
+    ' pass (0 visits left, its own end date), not the refund row.
+    <Fact>
+    Public Sub CardWindowShowsThePassNotItsRefund()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim strCard As String = New Random().Next(100000, 999999).ToString()
+            Dim intKey As Integer = fnAddMember("환불카드 " & strCard, strCard)
+            Dim intPass As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intKey), New SqlParameter("@ProductName", "10회권"),
+                                       New SqlParameter("@ProductType", 2), New SqlParameter("@PayCount", 1), New SqlParameter("@PayPrice", 100000), New SqlParameter("@PayMethod", "현금"),
+                                       New SqlParameter("@SellDate", Now), New SqlParameter("@PayDate", Now), New SqlParameter("@StartDate", Today),
+                                       New SqlParameter("@LimitDate", Today.AddMonths(1)), New SqlParameter("@RemainCount", 10)))
+            Dim refund As New frmMemberRefundAdd(intKey, intPass)
+            refund.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(refund.btnOk)
+            Dialogs.Pump(300)
+            refund.Dispose()
+            Dim auto As New frmAutoAttendCheck()
+            auto.Show()
+            Dialogs.Pump(500)
+            sbType(auto, strCard)
+            Dialogs.Pump(1000)
+            Assert.Equal("환불카드 " & strCard & "님은 만기회원입니다.", auto.txtCardNumber.Text)
+            Assert.Equal("잔여 0회 (~ " & Today.AddMonths(1).ToString("yyyy-MM-dd") & ")", auto.txtProgramInfo.Text)
+            auto.Close()
+        End Using
+    End Sub
 End Class

@@ -1002,4 +1002,37 @@ Public Class ProductStaffTests
         info.Dispose()
         main.Dispose()
     End Sub
+
+    ' Issue 64: 중복 확인 refuses an id that another staff member signs in with.
+    <Fact>
+    Public Sub StaffIdTakenByAnotherStaffMemberIsRefused()
+        Session.SignIn()
+        Dim strId As String = "taken" & strTag
+        Using dialogs As New Dialogs()
+            Dim add As New frmStaffAdd()
+            add.Show()
+            Dialogs.Pump(300)
+            add.txtLoginName.Text = "박민지-" & strTag
+            add.chkUseTF.Checked = True
+            add.txtLoginId.Text = strId
+            Dialogs.Click(add.btnDupliCheck)
+            add.txtLoginPwd.Text = "pw" & strId
+            add.txtLoginPwd2.Text = "pw" & strId
+            Dialogs.Click(add.btnOk)
+            Dialogs.Pump(300)
+            Assert.Equal(DialogResult.OK, add.DialogResult)
+            add.Dispose()
+            Dim other As New frmStaffAdd()
+            other.Show()
+            Dialogs.Pump(300)
+            other.txtLoginName.Text = "이준호-" & strTag
+            other.chkUseTF.Checked = True
+            other.txtLoginId.Text = strId
+            Dialogs.Click(other.btnDupliCheck)
+            Dialogs.Pump(200)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("아쉽지만 누군가 사용중인 아이디입니다."))
+            Assert.True(other.txtLoginId.Enabled)
+            other.Dispose()
+        End Using
+    End Sub
 End Class
