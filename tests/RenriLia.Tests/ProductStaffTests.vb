@@ -1003,7 +1003,7 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
-    ' Issue 64: 중복 확인 refuses an id that another staff member signs in with.
+    ' Issue 64: 중복 확인 refuses an id that another staff member signs in with, and so does the save.
     <Fact>
     Public Sub StaffIdTakenByAnotherStaffMemberIsRefused()
         Session.SignIn()
@@ -1031,7 +1031,13 @@ Public Class ProductStaffTests
             Dialogs.Click(other.btnDupliCheck)
             Dialogs.Pump(200)
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("아쉽지만 누군가 사용중인 아이디입니다."))
-            Assert.True(other.txtLoginId.Enabled)
+            ' Saved anyway (the window's own check reads the box while its panel is disabled): refused.
+            other.txtLoginPwd.Text = "pw" & strId
+            other.txtLoginPwd2.Text = "pw" & strId
+            Dialogs.Click(other.btnOk)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("사용중인 아이디입니다. 다른 아이디를 입력하세요."))
+            Assert.NotEqual(DialogResult.OK, other.DialogResult)
             other.Dispose()
         End Using
     End Sub
