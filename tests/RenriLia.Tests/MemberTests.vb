@@ -953,7 +953,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
     ' Issue 63: 회원 연기 lists, for the keyword typed, a 연기 of a member's month pass with the
-    ' member's name and the pass (as its 구분 and name).
+    ' member's name and the pass (as its 구분, name and end, which the 연기 moved).
     <Fact>
     Public Sub DelayListShowsTheMembersNameAndPass()
         Session.SignIn()
@@ -989,6 +989,8 @@ Public Class MemberTests
         Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
         Dim row As ListViewItem = list.lvMemberDelay.Items.Cast(Of ListViewItem)().Single()
         Assert.Equal({strTag & " 가", "기간", "1개월권"}, {list.chMemberNameDelay, list.ColumnHeader37, list.ColumnHeader35}.Select(Function(c) row.SubItems(c.Index).Text).ToArray())
+        ' The 연기 (2 days by default) moved the pass's end.
+        Assert.Contains(RiverControl.RcUserLib.fnFormatDate(Today.AddMonths(1).AddDays(2)), row.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text))
         host.Dispose()
     End Sub
 
