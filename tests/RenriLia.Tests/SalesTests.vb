@@ -862,4 +862,19 @@ Public Class SalesTests
         Assert.Equal(lngFrom, fnLength())
         sale.Dispose()
     End Sub
+
+    ' 일반 회계's 계산서 발행 marks the selected entry's 세금계산서 as 발행.
+    <Fact>
+    Public Sub AccountTaxIssueMarksTheSelectedEntry()
+        Session.SignIn()
+        AddAccount(False, "계산서-" & strTag, 7000, Today)
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
+        list.txtAccountKeyword.Text = strTag
+        Reload(list)
+        Assert.Contains("|×|×|×", Rows(list.lvPaymentAccount).Single())
+        list.lvPaymentAccount.Items(0).Selected = True
+        Dialogs.Click(list.btnStockTaxPub)
+        WaitFor(list.BackgroundWorker1)
+        Assert.Contains("|×|발행|×", Rows(list.lvPaymentAccount).Single())
+    End Sub
 End Class
