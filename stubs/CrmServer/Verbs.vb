@@ -275,12 +275,14 @@ Public Module Verbs
             Dim flags As String() = m.Groups(5).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
             For Each r As DataRow In dtThere.Rows
                 If Canon(Value(r, m.Groups(3).Value)) <> strHere OrElse Not flags.All(Function(f) Canon(Value(r, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
-                ' A date column is moved by that many days (a pass's end by a 연기).
+                ' A ...Date column is moved by that many days (a pass's end by a 연기); one without a date stays.
+                Dim strCol As String = m.Groups(2).Value
                 Dim dtmWas As DateTime
+                Dim blnDate As Boolean = strCol.EndsWith("Date")
+                If intSign <> 0 AndAlso blnDate AndAlso Not DateTime.TryParse(Value(r, strCol), dtmWas) Then Continue For
                 Dim dblBy As Double = If(intSign = 0, 0, intSign * ToNumber(Value(row, strSource.Substring(1))))
-                Store.Put(r, m.Groups(2).Value, If(intSign = 0, Value(row, strSource),
-                    If(ColumnSpec.KindOf(m.Groups(2).Value) = "d" AndAlso DateTime.TryParse(Value(r, m.Groups(2).Value), dtmWas), dtmWas.AddDays(dblBy).ToString("s", CultureInfo.InvariantCulture),
-                    (ToNumber(Value(r, m.Groups(2).Value)) + dblBy).ToString(CultureInfo.InvariantCulture))))
+                Store.Put(r, strCol, If(intSign = 0, Value(row, strSource), If(blnDate, dtmWas.AddDays(dblBy).ToString("s", CultureInfo.InvariantCulture),
+                    (ToNumber(Value(r, strCol)) + dblBy).ToString(CultureInfo.InvariantCulture))))
             Next
             Store.Save(dtThere)
         Next

@@ -1227,4 +1227,42 @@ Public Class MemberTests
         Assert.Equal(0, fnRows())
         host.Dispose()
     End Sub
+
+    ' 일괄 수정's 일괄 연장 moves the end of each ticked member's pass by the days given.
+    <Fact>
+    Public Sub BulkExtensionMovesEachTickedMembersPass()
+        Session.SignIn()
+        Dim strTag As String = "MX" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New ReserveTests.Answers()
+            Dim payments As New List(Of Integer)
+            For Each m In {(" 가", "01055524031"), (" 나", "01055524032")}
+                Dim intKey As Integer = fnAdd(strTag & m.Item1, m.Item2)
+                payments.Add(CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                  New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intKey),
+                                  New SqlClient.SqlParameter("@ProductName", "1개월권"), New SqlClient.SqlParameter("@ProductType", 1),
+                                  New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@LimitDate", Today.AddMonths(1)))))
+            Next
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            Dialogs.Pump(500)
+            list.txtMemberSearchModify.Text = strTag
+            fnTab(list, list.tabMemberListModify, list.lvMemberListModify).ForEach(Sub(r) r.Checked = True)
+            ans.Fill(GetType(frmMemberDelayAddAll)) = Sub(f)
+                                                          Dim dlg = DirectCast(f, frmMemberDelayAddAll)
+                                                          dlg.nudDelayDays.Value = 3
+                                                          dlg.txtDelayName.Text = "휴관"
+                                                          Dialogs.Click(dlg.btnOk)
+                                                      End Sub
+            Dialogs.Click(list.btnDelayAddAll)
+            Dialogs.Pump(300)
+            For Each intPayment As Integer In payments
+                Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                 New SqlClient.SqlParameter("@PaymentKey", intPayment))
+                Assert.Equal(Today.AddMonths(1).AddDays(3), CDate(dt.Rows(0)("LimitDate")).Date)
+            Next
+            host.Dispose()
+        End Using
+    End Sub
 End Class
