@@ -275,11 +275,11 @@ Public Module Verbs
             Dim flags As String() = m.Groups(5).Value.Split({"&"c}, StringSplitOptions.RemoveEmptyEntries)
             For Each r As DataRow In dtThere.Rows
                 If Canon(Value(r, m.Groups(3).Value)) <> strHere OrElse Not flags.All(Function(f) Canon(Value(r, f.Split("#"c)(0))) = If(f.Contains("#"), Canon(f.Split("#"c)(1)), "1")) Then Continue For
-                ' A ...Date column is moved by that many days (a pass's end by a 연기); one without a date stays.
+                ' A ...Date column is moved by that many days (a pass's end by a 연기); one never written stays.
                 Dim strCol As String = m.Groups(2).Value
                 Dim dtmWas As DateTime
                 Dim blnDate As Boolean = strCol.EndsWith("Date")
-                If intSign <> 0 AndAlso blnDate AndAlso Not DateTime.TryParse(Value(r, strCol), dtmWas) Then Continue For
+                If intSign <> 0 AndAlso blnDate AndAlso Not DateTime.TryParse(Store.Stored(r, strCol), dtmWas) Then Continue For
                 Dim dblBy As Double = If(intSign = 0, 0, intSign * ToNumber(Value(row, strSource.Substring(1))))
                 Store.Put(r, strCol, If(intSign = 0, Value(row, strSource), If(blnDate, dtmWas.AddDays(dblBy).ToString("s", CultureInfo.InvariantCulture),
                     (ToNumber(Value(r, strCol)) + dblBy).ToString(CultureInfo.InvariantCulture))))
