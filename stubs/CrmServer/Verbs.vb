@@ -86,6 +86,18 @@ Public Module Verbs
                             Store.Put(other, kv.Key, If(blnDate, (dtmOther + (dtmNew - dtmWas)).ToString("s", CultureInfo.InvariantCulture), kv.Value))
                         Next
                     Next
+                    ' The edit moves what the row's insert moved by +Param/-Param by the difference, the
+                    ' call's value less the row's (a 연기 whose days change moves its pass's end again).
+                    Dim rowBy As DataRow = dt.Clone().Rows.Add(row.ItemArray)
+                    Dim moves As New ProcSpec
+                    For Each eff As ColumnSpec In spec.Effects
+                        Dim strParam As String = Regex.Split(eff.Source, "&(?![^\[]*\])")(0).TrimStart("-"c, "+"c)
+                        If (eff.Source.StartsWith("-") OrElse eff.Source.StartsWith("+")) AndAlso params.ContainsKey(strParam) Then
+                            moves.Effects.Add(eff)
+                            Store.Put(rowBy, strParam, (ToNumber(params(strParam)) - ToNumber(Value(row, strParam))).ToString(CultureInfo.InvariantCulture))
+                        End If
+                    Next
+                    Effects(moves, rowBy)
                     ' A later column Name=once is written only when the row is made (opening points),
                     ' Name=ifgiven only where the call gives it a value (a password left blank).
                     For Each kv In params.Where(Function(p) Not Keeps(spec, p))

@@ -1265,4 +1265,34 @@ Public Class MemberTests
             host.Dispose()
         End Using
     End Sub
+
+    ' A 연기 edited from 2 days to 5 moves its pass's end by the 3 days more.
+    <Fact>
+    Public Sub EditedDelayMovesThePassByItsNewDays()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd("MZ" & Guid.NewGuid().ToString("N").Substring(0, 6), "01055524041")
+            Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intKey),
+                                       New SqlClient.SqlParameter("@ProductName", "1개월권"), New SqlClient.SqlParameter("@ProductType", 1),
+                                       New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@LimitDate", Today.AddMonths(1))))
+            For Each intDelayKey As Integer In {0, -1}
+                If intDelayKey = -1 Then
+                    intDelayKey = CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_DELAY_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                  New SqlClient.SqlParameter("@MemberKey", intKey)).Rows(0)("DelayKey"))
+                End If
+                Dim delay As New frmMemberDelayAdd(intKey, If(intDelayKey = 0, intPayment, 0), intDelayKey)
+                delay.Show()
+                Dialogs.Pump(300)
+                delay.txtDelayName.Text = "출장"
+                If intDelayKey <> 0 Then delay.dtpDelayEndDate.Value = delay.dtpDelayStartDate.Value.AddDays(4)
+                Dialogs.Click(delay.btnOk)
+                Dialogs.Pump(200)
+                delay.Dispose()
+            Next
+            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                             New SqlClient.SqlParameter("@PaymentKey", intPayment))
+            Assert.Equal(Today.AddMonths(1).AddDays(5), CDate(dt.Rows(0)("LimitDate")).Date)
+        End Using
+    End Sub
 End Class
