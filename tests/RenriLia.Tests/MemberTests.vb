@@ -8,6 +8,14 @@ Public Class MemberTests
         Me.fixture = fixture
     End Sub
 
+    ' A month pass (1개월권) sold to the member, ending a month from today.
+    Private Shared Function fnPass(intKey As Integer) As Integer
+        Return CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                    New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intKey),
+                    New SqlClient.SqlParameter("@ProductName", "1개월권"), New SqlClient.SqlParameter("@ProductType", 1),
+                    New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@LimitDate", Today.AddMonths(1))))
+    End Function
+
     ' Saves the add window as a user would: name and mobile typed, then OK.
     Private Function fnAdd(strName As String, strMobile As String) As Integer
         Dim frm As New frmMemberAddNew()
@@ -961,10 +969,7 @@ Public Class MemberTests
         Using New Dialogs()
             For Each m In {(" 가", "01055523023"), (" 나", "01055523024")}
                 Dim intKey As Integer = fnAdd(strTag & m.Item1, m.Item2)
-                Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                                           New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intKey),
-                                           New SqlClient.SqlParameter("@ProductName", "1개월권"), New SqlClient.SqlParameter("@ProductType", 1),
-                                           New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@LimitDate", Today.AddMonths(1))))
+                Dim intPayment As Integer = fnPass(intKey)
                 Dim delay As New frmMemberDelayAdd(intKey, intPayment)
                 delay.Show()
                 Dialogs.Pump(300)
@@ -1237,10 +1242,7 @@ Public Class MemberTests
             Dim payments As New List(Of Integer)
             For Each m In {(" 가", "01055524031"), (" 나", "01055524032")}
                 Dim intKey As Integer = fnAdd(strTag & m.Item1, m.Item2)
-                payments.Add(CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                                  New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intKey),
-                                  New SqlClient.SqlParameter("@ProductName", "1개월권"), New SqlClient.SqlParameter("@ProductType", 1),
-                                  New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@LimitDate", Today.AddMonths(1)))))
+                payments.Add(fnPass(intKey))
             Next
             Dim host As New Form With {.Width = 1300, .Height = 800}
             Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
@@ -1272,10 +1274,7 @@ Public Class MemberTests
         Session.SignIn()
         Using New Dialogs()
             Dim intKey As Integer = fnAdd("MZ" & Guid.NewGuid().ToString("N").Substring(0, 6), "01055524041")
-            Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                                       New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intKey),
-                                       New SqlClient.SqlParameter("@ProductName", "1개월권"), New SqlClient.SqlParameter("@ProductType", 1),
-                                       New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@LimitDate", Today.AddMonths(1))))
+            Dim intPayment As Integer = fnPass(intKey)
             For Each intDelayKey As Integer In {0, -1}
                 If intDelayKey = -1 Then
                     intDelayKey = CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_DELAY_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
