@@ -497,9 +497,9 @@ Public Class HomeStatusTests
         Using New Dialogs()
             intKim = AddMember(strKim)
             intLee = AddMember(strLee)
-            ' Kim checks in twice today; Lee only last month, which the register of this month
-            ' leaves out.
-            For Each pair In {Tuple.Create(intKim, Now), Tuple.Create(intKim, Now), Tuple.Create(intLee, Now.AddMonths(-1))}
+            ' Kim checks in twice today (at two times: a second check-in at the same time is
+            ' refused); Lee only last month, which the register of this month leaves out.
+            For Each pair In {Tuple.Create(intKim, Now), Tuple.Create(intKim, Today.AddSeconds(1)), Tuple.Create(intLee, Now.AddMonths(-1))}
                 Proc("CS_MEMBER_ATTEND_INSERT", "AttendKey", 0, "MemberKey", pair.Item1, "AttendType", 0, "AttendDate", pair.Item2)
             Next
             ' Kim holds a pass; Lee has bought a plain item only.
