@@ -87,12 +87,13 @@ Public Module Verbs
                         Next
                     Next
                     ' The edit moves what the row's insert moved by +Param/-Param by the difference, the
-                    ' call's value less the row's (a 연기 whose days change moves its pass's end again).
+                    ' call's value less the row's (a 연기 whose days change moves its pass's end again); a
+                    ' parameter the line keeps (Name=once) moves nothing (an edited check-in's pass).
                     Dim rowBy As DataRow = dt.Clone().Rows.Add(row.ItemArray)
                     Dim moves As New ProcSpec
                     For Each eff As ColumnSpec In spec.Effects
                         Dim strParam As String = Regex.Split(eff.Source, "&(?![^\[]*\])")(0).TrimStart("-"c, "+"c)
-                        If (eff.Source.StartsWith("-") OrElse eff.Source.StartsWith("+")) AndAlso params.ContainsKey(strParam) Then
+                        If (eff.Source.StartsWith("-") OrElse eff.Source.StartsWith("+")) AndAlso params.ContainsKey(strParam) AndAlso Not Keeps(spec, New KeyValuePair(Of String, String)(strParam, params(strParam))) Then
                             moves.Effects.Add(eff)
                             Store.Put(rowBy, strParam, (ToNumber(params(strParam)) - ToNumber(Value(row, strParam))).ToString(CultureInfo.InvariantCulture))
                         End If

@@ -668,4 +668,50 @@ Public Class CounselAttendTests
             auto.Close()
         End Using
     End Sub
+
+    ' Issue 68: 출입 수정 of an entry that took two visits off a 10회권, its memo alone changed, keeps
+    ' the entry on the pass with its use, and the pass its visits left.
+    <Fact>
+    Public Sub EditedCheckInKeepsItsPass()
+        Session.SignIn()
+        Using ans As New ReserveTests.Answers()
+            Dim strTag As String = "EP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intKey As Integer = fnAddMember(strTag & " 수정", "")
+            Dim intPass As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intKey), New SqlParameter("@ProductName", "10회권"),
+                                       New SqlParameter("@ProductType", 2), New SqlParameter("@RemainCount", 10), New SqlParameter("@LimitMinuteTF", False),
+                                       New SqlParameter("@SellDate", Now), New SqlParameter("@StartDate", Today), New SqlParameter("@LimitDate", Today.AddMonths(1))))
+            Dim add As New frmMemberAttendAdd(intKey, 0, Now) With {.intSeedPayKey = intPass}
+            add.Show()
+            Dialogs.Pump(300)
+            add.nudMinusCount.Value = 2
+            Dialogs.Click(add.btnOk)
+            add.Dispose()
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
+            attend.TabControl1.SelectedTab = attend.tabAttendList
+            attend.txtMemberSearch1.Text = strTag
+            Dialogs.Click(attend.btnMemberSearch1)
+            Dialogs.Pump(1500)
+            attend.lvAttendList.Items(0).Selected = True
+            ans.Fill(GetType(frmMemberAttendAdd)) = Sub(f)
+                                                        CType(f, frmMemberAttendAdd).txtAttendResult.Text = "메모만 수정"
+                                                        Dialogs.Click(CType(f, frmMemberAttendAdd).btnOk)
+                                                    End Sub
+            Dialogs.Click(attend.btnAttendModify)
+            Dialogs.Pump(1500)
+            Assert.Contains(ans.Seen, Function(s) s.Contains("출입 수정이 완료되었습니다."))
+            Assert.Equal({"10회권/2회"}, attend.lvAttendList.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(11).Text & "/" & i.SubItems(12).Text))
+            Dim again As New frmMemberAttendAdd(intKey, 0, Now) With {.intSeedPayKey = intPass}
+            again.Show()
+            Dialogs.Pump(300)
+            again.rdoAttendType.Checked = True
+            Dialogs.Pump(100)
+            Assert.Equal("/ 8회 남음", again.txtRemainCount.Text)
+            again.Dispose()
+            main.Dispose()
+        End Using
+    End Sub
 End Class
