@@ -1132,4 +1132,37 @@ Public Class CallerIdPlanTests
             host.Dispose()
         End Using
     End Sub
+
+    ' Issue 68: a missed call, stored as the main window stores the device's missed calls, is listed
+    ' as 수신 and 부재, and the call list's footer counts it under 부재.
+    <Fact>
+    Public Sub MissedCallCountsAsMissed()
+        Session.SignIn()
+        Dim strPhone As String = fnMobile()
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_CALL_INSERT_ABSENCE", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlParameter("@PhoneNumber", strPhone), New SqlParameter("@RcvTelNumber", "0212345678"), New SqlParameter("@RegDate", Now))
+        Dim host As New Form With {.Width = 1400, .Height = 900}
+        Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+        Try
+            Using New Dialogs()
+                host.Controls.Add(sms)
+                host.Show()
+                Dialogs.Pump(500)
+                sms.TabControl1.SelectedTab = sms.tabCallList
+                sms.txtCallKeyword.Text = strPhone
+                Dim fnRows = Function() sms.lvSmsCallList.Items.Cast(Of ListViewItem)().Select(Function(i) RiverControl.RcCode.fnCtype(i.Tag).fnCodeRow("PhoneNumber").ToString()).ToList()
+                Dim sw As Stopwatch = Stopwatch.StartNew()
+                Do
+                    Dialogs.Pump(200)
+                    If Not sms.BackgroundWorker1.IsBusy AndAlso Not fnRows().SequenceEqual({strPhone}) Then Dialogs.Click(sms.btnCallRefresh)
+                Loop Until (fnRows().SequenceEqual({strPhone}) AndAlso Not sms.BackgroundWorker1.IsBusy) OrElse sw.ElapsedMilliseconds > 10000
+                Dim item As ListViewItem = sms.lvSmsCallList.Items(0)
+                Assert.Equal("수신", item.Text)
+                Assert.Contains(item.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "부재")
+                Assert.Contains("수신 1건   |   발신 0건   |   부재 1건", sms.statusCall.Text)
+            End Using
+        Finally
+            host.Dispose()
+        End Try
+    End Sub
 End Class
