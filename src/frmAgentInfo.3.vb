@@ -295,7 +295,7 @@ Partial Public Class frmAgentInfo
     End Sub
 
     ' info detail
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
         ' Clearing the remembered product key stops the new tab's list from re-selecting an old
         ' row.
         intMemberDataKey = 0

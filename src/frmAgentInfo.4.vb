@@ -38,7 +38,7 @@ Partial Public Class frmAgentInfo
         ' "_품목현황".
         RiverControl.RcExcel.fnExcelOutput(lvProduct, txtAgentTel.Text + "_품목현황", My.Settings.CONFIG_EXCEL_CODEPAGE)
     End Sub
-    Private Sub btnProductPrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnProductPrint_Click(sender As Object, e As EventArgs) Handles btnProductPrint.Click
 
         Dim strCondition As String = ""
         If cboProductGroup.fnGetSelectedText.Length > 0 Then
@@ -65,10 +65,10 @@ Partial Public Class frmAgentInfo
     Private Sub dtpStockDate_DateValueChanged(sender As Object, e As EventArgs) Handles dtpStockDate.DateValueChanged
         Call update_info_detail()
     End Sub
-    Private Sub txtProductStockKeyword_KeyEnter(sender As Object, e As EventArgs)
+    Private Sub txtProductStockKeyword_KeyEnter(sender As Object, e As EventArgs) Handles txtProductStockKeyword.KeyEnter
         Call update_info_detail()
     End Sub
-    Private Sub btnProductStockKeyword_Click(sender As Object, e As EventArgs)
+    Private Sub btnProductStockKeyword_Click(sender As Object, e As EventArgs) Handles btnProductStockKeyword.Click
         Call update_info_detail()
     End Sub
     '수정 : 버튼
@@ -76,7 +76,7 @@ Partial Public Class frmAgentInfo
         Call sbProductStockModify()
     End Sub
     '수정 : 리스트뷰 더블클릭
-    Private Sub lvProductStock_DoubleClick(sender As Object, e As EventArgs)
+    Private Sub lvProductStock_DoubleClick(sender As Object, e As EventArgs) Handles lvProductStock.DoubleClick
         Call sbProductStockModify()
     End Sub
     '수정 : 실행
@@ -92,10 +92,10 @@ Partial Public Class frmAgentInfo
         End If
 
     End Sub
-    Private Sub btnProductStockExcel_Click(sender As Object, e As EventArgs)
+    Private Sub btnProductStockExcel_Click(sender As Object, e As EventArgs) Handles btnProductStockExcel.Click
         RiverControl.RcExcel.fnExcelOutput(lvProductStock, txtAgentTel.Text + "_품목거래", My.Settings.CONFIG_EXCEL_CODEPAGE)
     End Sub
-    Private Sub btnProductStockPrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnProductStockPrint_Click(sender As Object, e As EventArgs) Handles btnProductStockPrint.Click
 
         Dim strCondition As String = ""
         If cboStockDiv.fnGetSelectedText.Length > 0 Then
@@ -226,7 +226,7 @@ Partial Public Class frmAgentInfo
         End Try
     End Sub
     '품목거래
-    Private Sub lvProductStock_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lvProductStock_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvProductStock.SelectedIndexChanged
         If lvProductStock.SelectedItems.Count = 0 Then
             intMemberDataKey = 0
             Exit Sub
