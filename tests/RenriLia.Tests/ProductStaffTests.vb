@@ -213,7 +213,7 @@ Public Class ProductStaffTests
     End Function
 
     ''' <summary>Stock taken in or out through frmProductStockAdd, opened from the products' stock tab.</summary>
-    Private Shared Sub StockFromList(list As ucProductList, seen As List(Of String), strProduct As String, blnIn As Boolean, intCount As Integer, Optional strAgent As String = Nothing, Optional intDaysAgo As Integer = 0)
+    Private Shared Sub StockFromList(list As ucProductList, seen As List(Of String), strProduct As String, blnIn As Boolean, intCount As Integer, Optional strAgent As String = Nothing, Optional intDaysAgo As Integer = 0, Optional blnPaid As Boolean = True)
         Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
         Dialogs.Click(list.btnProductStockRefresh)
         Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
@@ -224,6 +224,7 @@ Public Class ProductStaffTests
                 If strAgent IsNot Nothing Then f.cboAgentDiv.SelectedItem = f.cboAgentDiv.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = strAgent)
                 f.dtpStockDate.Value = Today.AddDays(-intDaysAgo)
                 f.chkTaxFreeTF.Checked = True
+                f.chkPayTF.Checked = blnPaid
                 f.txtProductCount.Text = intCount.ToString()
                 Dialogs.Click(f.btnOk)
             End Sub,
@@ -1143,5 +1144,78 @@ Public Class ProductStaffTests
             Assert.NotEqual(DialogResult.OK, other.DialogResult)
             other.Dispose()
         End Using
+    End Sub
+
+    ''' <summary>
+    ''' A supplier with two 입고 this month of a product bought at 5,000 (10 and 9 unpaid: 95,000원), its
+    ''' 거래처 정보 opened from the supplier list and its first tab loaded.
+    ''' </summary>
+    Private Function AgentInfoWithTwoStockIns(main As frmMainMdi5, seen As List(Of String)) As frmAgentInfo
+        Dim strP As String = "거래품목-" & strTag, strAgent As String = "거래상사-" & strTag
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        WithDialog(Of frmProductAdd)(seen,
+            Sub(f)
+                f.txtProductName.Text = strP
+                f.txtProductPriceIn.SetMoneyValue = 5000
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAdd))
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        WithDialog(Of frmAgentAdd)(seen,
+            Sub(f)
+                f.txtAgentTitle.Text = strAgent
+                f.rdoAgentType0.Checked = True
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnAgentAdd))
+        StockFromList(list, seen, strP, True, 10, strAgent)
+        StockFromList(list, seen, strP, True, 9, strAgent, blnPaid:=False)
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        Row(list.lvAgent, strAgent).Selected = True
+        Dialogs.Pump(100)
+        Dialogs.Click(list.btnAgentDetail)
+        Dim info As frmAgentInfo = Application.OpenForms.OfType(Of frmAgentInfo)().Single()
+        Reload(info.TabControl1, info.TabControl1.SelectedTab, info.BackgroundWorker1)
+        Return info
+    End Function
+
+    ' Issue 69: 거래처 정보's 품목 거래 tab lists the supplier's two 입고 when chosen, and 수정 opens
+    ' the selected one.
+    <Fact>
+    Public Sub AgentInfoStockTabListsItsEntriesAndEditsOne()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim info As frmAgentInfo = AgentInfoWithTwoStockIns(main, seen)
+        Reload(info.TabControl1, info.tabProductStock, info.BackgroundWorker1)
+        Assert.Equal({"입고|10", "입고|9"}, Rows(info.lvProductStock).Select(Function(r) r.Split("|"c)(0) & "|" & r.Split("|"c)(2)).OrderBy(Function(r) r).ToArray())
+        Row(info.lvProductStock, "9").Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductStockAdd)(seen,
+            Sub(f)
+                seen.Add("수정 " & f.txtProductCount.Text)
+                f.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub() Dialogs.Click(info.btnProductStockModify))
+        Assert.Contains("수정 9", seen)
+        info.Dispose()
+        main.Dispose()
+    End Sub
+
+    ' Issue 68: 거래처 정보's status counts the supplier's two 입고 (95,000원) as 매입, the unpaid one
+    ' (45,000원) as 미지급.
+    <Fact>
+    Public Sub AgentStatusCountsItsStockIn()
+        Session.SignIn()
+        Dim main As New frmMainMdi5()
+        Dim info As frmAgentInfo = AgentInfoWithTwoStockIns(main, New List(Of String))
+        Assert.Equal({"2건", "95천원", "0건", "1건", "45천원"}, {info.txtTranCountIn, info.txtTranPriceIn, info.txtTranCountOut, info.txtUncolCountIn, info.txtUncolPriceIn}.Select(Function(t) t.Text).ToArray())
+        info.Dispose()
+        main.Dispose()
     End Sub
 End Class
