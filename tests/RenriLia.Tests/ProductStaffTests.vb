@@ -1208,13 +1208,15 @@ Public Class ProductStaffTests
     End Sub
 
     ' Issue 68: 거래처 정보's status counts the supplier's two 입고 (95,000원) as 매입, the unpaid one
-    ' (45,000원) as 미지급.
+    ' (45,000원) as 미지급, as its 미수 / 미지급 tab lists it.
     <Fact>
     Public Sub AgentStatusCountsItsStockIn()
         Session.SignIn()
         Dim main As New frmMainMdi5()
         Dim info As frmAgentInfo = AgentInfoWithTwoStockIns(main, New List(Of String))
         Assert.Equal({"2건", "95천원", "0건", "1건", "45천원"}, {info.txtTranCountIn, info.txtTranPriceIn, info.txtTranCountOut, info.txtUncolCountIn, info.txtUncolPriceIn}.Select(Function(t) t.Text).ToArray())
+        Reload(info.TabControl1, info.tabUnPayList, info.BackgroundWorker1)
+        Assert.Equal({"45,000"}, info.lvUncollect.Items.Cast(Of ListViewItem)().Select(Function(li) li.SubItems(5).Text).ToArray())
         info.Dispose()
         main.Dispose()
     End Sub
