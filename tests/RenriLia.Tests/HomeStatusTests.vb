@@ -699,4 +699,29 @@ Public Class HomeStatusTests
             frm.Dispose()
         End Using
     End Sub
+
+    ' Issue 68: 만기 회원권 lists the pass that runs out this month, not its refund.
+    <Fact>
+    Public Sub ExpiringPassesLeaveRefundsOut()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intKey As Integer = AddMember("환불회원-" & strTag)
+            Dim intPass As Integer = CInt(Proc("CS_MEMBER_PAYMENT_INSERT", "PaymentKey", 0, "MemberKey", intKey, "ProductName", "10회권-" & strTag, "ProductType", 2, "PayCount", 1,
+                                               "PayPrice", 100000, "PayMethod", "현금", "SellDate", Now, "PayDate", Now, "LimitDate", Today, "RemainCount", 10))
+            Dim refund As New frmMemberRefundAdd(intKey, intPass)
+            refund.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(refund.btnOk)
+            Dialogs.Pump(300)
+            refund.Dispose()
+        End Using
+        Dim mem As New ucStatusMember()
+        Dim frm As Form = Host(mem)
+        WaitFor(mem.BackgroundWorker1)
+        mem.TabControl1.SelectedTab = mem.tabPaymentSecede
+        WaitFor(mem.BackgroundWorker1)
+        Dim pass As ListViewItem = Assert.Single(mem.lvStatusPaymentSecede.Items.Cast(Of ListViewItem)())
+        Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "100,000")
+        frm.Dispose()
+    End Sub
 End Class
