@@ -877,4 +877,51 @@ Public Class SalesTests
         WaitFor(list.BackgroundWorker1)
         Assert.Contains("|×|발행|×", Rows(list.lvPaymentAccount).Single())
     End Sub
+
+    ' Issue 68: a member sale of a product sold with 재고 자동 차감, deleted from the member window,
+    ' gives its stock back.
+    <Fact>
+    Public Sub DeletedSaleGivesItsStockBack()
+        Session.SignIn()
+        Dim strName As String = "샴푸-" & strTag
+        Dim fnStock As Func(Of Object, Integer) = Function(key) CInt(DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                                               New SqlClient.SqlParameter("@ProductKey", key)).Rows(0)("StockCount"))
+        Dim intMember As Integer
+        Using New Dialogs()
+            intMember = AddMember("재고회원-" & strTag)
+        End Using
+        Dim objProduct As Object = DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ProductKey", 0),
+                                                              New SqlClient.SqlParameter("@ProductName", strName), New SqlClient.SqlParameter("@ProductType", 0), New SqlClient.SqlParameter("@UseTF", True),
+                                                              New SqlClient.SqlParameter("@StockTF", True), New SqlClient.SqlParameter("@StockCount", 18), New SqlClient.SqlParameter("@AutoStockOutTF", True))
+        Dim sale As frmMemberPaymentAddNew = OpenSale(intMember)
+        Dialogs.Click(Tile(sale.pnlMenu, strName).txtProductTitle)
+        Using New Dialogs()
+            Dialogs.Click(sale.btnOk)
+            Dialogs.Pump(500)
+        End Using
+        sale.Dispose()
+        Assert.Equal(17, fnStock(objProduct))
+        Dim infoBefore As List(Of frmMemberInfo) = Application.OpenForms.OfType(Of frmMemberInfo)().ToList()
+        FUNC_MEMBER.fnMemberPopup(Nothing, intMember)
+        Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Except(infoBefore).Single()
+        Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
+        ' 판매, the first tab, shows its list once the user comes back to it from another; the row is
+        ' picked once the list is on screen.
+        For Each tab As TabPage In {detail.tabMemberMemo, detail.tabMemberPayNew}
+            WaitFor(detail.BackgroundWorker1)
+            detail.TabControl1.SelectedTab = tab
+        Next
+        WaitFor(detail.BackgroundWorker1)
+        While Not detail.lvPayNewProduct.IsHandleCreated
+            Dialogs.Pump(100)
+        End While
+        detail.lvPayNewProduct.Items(0).Selected = True
+        Dialogs.Pump(100)
+        Using New Dialogs(DialogResult.Yes)
+            detail.mnuPaymentRemove.PerformClick()
+            Dialogs.Pump(500)
+        End Using
+        info.Dispose()
+        Assert.Equal(18, fnStock(objProduct))
+    End Sub
 End Class
