@@ -115,6 +115,21 @@ Public Module Verbs
                     If joins.Count > 0 AndAlso Value(rowGiven, joins(0).Source) = "" Then
                         Return Answer(spec.Columns, New List(Of DataRow) From {dt.NewRow()}, Nothing)
                     End If
+                    ' A later filter Col in NAME makes a row, and its writes, for each value that line
+                    ' NAME answers, holding it in Col (a 일괄 연장's row for each pass it moves).
+                    Dim strEach As String = spec.Filters.Skip(1).FirstOrDefault(Function(f) Regex.IsMatch(f, "^\w+\s+in\s+\w+$"))
+                    If strEach IsNot Nothing Then
+                        Dim specEach As ProcSpec = Schema.Procs(Regex.Split(strEach, "\s+in\s+")(1))
+                        Dim given As New Dictionary(Of String, String)(params, StringComparer.OrdinalIgnoreCase)
+                        row = dt.NewRow()
+                        For Each rowEach As DataRow In Matching(Store.GetTable(specEach.Table), specEach.Filters, params, False)
+                            given(strEach.Split(" "c)(0)) = Value(rowEach, specEach.Columns(0).Source)
+                            row = Insert(dt, spec, given)
+                            Effects(spec, row)
+                        Next
+                        Store.Save(dt)
+                        Return Answer(KeyColumns(spec), New List(Of DataRow) From {row}, Nothing)
+                    End If
                     row = Insert(dt, spec, params)
                     For Each col As ColumnSpec In joins
                         Store.Put(row, col.Name, Value(rowGiven, col.Source))

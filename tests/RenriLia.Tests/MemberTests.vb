@@ -1233,10 +1233,12 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' 일괄 수정's 일괄 연장 moves the end of each ticked member's pass by the days given.
+    ' 일괄 수정's 일괄 연장 moves the end of each ticked member's pass by the days given; 회원 연기
+    ' lists a row for each, naming the pass and its new end (issue 68).
     <Fact>
     Public Sub BulkExtensionMovesEachTickedMembersPass()
         Session.SignIn()
+        VARS.VARS_PAYMENT_SERVICE_COUNT = 1
         Dim strTag As String = "MX" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Using ans As New ReserveTests.Answers()
             Dim payments As New List(Of Integer)
@@ -1263,6 +1265,12 @@ Public Class MemberTests
                 Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                  New SqlClient.SqlParameter("@PaymentKey", intPayment))
                 Assert.Equal(Today.AddMonths(1).AddDays(3), CDate(dt.Rows(0)("LimitDate")).Date)
+            Next
+            list.txtDelayKeyword.Text = strTag
+            Dim rows As List(Of ListViewItem) = fnTab(list, list.tabMemberDelay, list.lvMemberDelay)
+            Assert.Equal(2, rows.Count)
+            For Each row As ListViewItem In rows
+                Assert.Equal({"기간", "1개월권", RiverControl.RcUserLib.fnFormatDate(Today.AddMonths(1).AddDays(3))}, {"구분", "회원권", "이용기간"}.Select(Function(h) fnCell(list.lvMemberDelay, row, h)).ToArray())
             Next
             host.Dispose()
         End Using
