@@ -1294,4 +1294,107 @@ Public Class MemberTests
             Assert.Equal(Today.AddMonths(1).AddDays(5), CDate(dt.Rows(0)("LimitDate")).Date)
         End Using
     End Sub
+
+    ' A staff member (id strTag lower-cased) without 모든 회원 조회, and the keys of two members: "가",
+    ' and "나" whose 담당자 she is.
+    Private Function fnStaffMembers(strTag As String) As Integer()
+        Dim staff As New frmStaffAdd()
+        staff.Show()
+        Dialogs.Pump(300)
+        staff.txtLoginName.Text = strTag & " 직원"
+        staff.chkUseTF.Checked = True
+        staff.txtLoginId.Text = strTag.ToLowerInvariant()
+        Dialogs.Click(staff.btnDupliCheck)
+        staff.txtLoginPwd.Text = "pw" & strTag.ToLowerInvariant()
+        staff.txtLoginPwd2.Text = "pw" & strTag.ToLowerInvariant()
+        staff.chkAllMemberShowTF.Checked = False
+        Dialogs.Click(staff.btnOk)
+        Dialogs.Pump(300)
+        staff.Dispose()
+        VARS_COMBO.fnInitDataSet()
+        Dim intOther As Integer = fnAdd(strTag & " 가", "01055568001")
+        Dim frm As New frmMemberAddNew()
+        frm.Show()
+        Dialogs.Pump(300)
+        frm.txtMemberName.Text = strTag & " 나"
+        frm.txtMobile1.Text = "01055568002"
+        ReserveTests.SelectText(frm.cboUserName, strTag & " 직원")
+        Dialogs.Click(frm.btnOk)
+        Dialogs.Pump(200)
+        Dim intHers As Integer = frm.fnGetMemberKey()
+        frm.Dispose()
+        Return {intOther, intHers}
+    End Function
+
+    ' Issue 68: a staff member without 모든 회원 조회 sees on 회원 메모 only her members' memos.
+    <Fact>
+    Public Sub StaffWithoutAllMembersSeesOnlyHerMembersMemos()
+        Session.SignIn()
+        Dim strTag As String = "MS" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Using New Dialogs()
+                Dim keys As Integer() = fnStaffMembers(strTag)
+                For i As Integer = 0 To 1
+                    Dim memo As New frmMemberMemoAdd(keys(i))
+                    memo.Show()
+                    Dialogs.Pump(300)
+                    memo.txtMemberMemo.Text = strTag & {" 가", " 나"}(i) & " 메모"
+                    Dialogs.Click(memo.btnOk)
+                    Dialogs.Pump(200)
+                    memo.Dispose()
+                Next
+                Session.fnLogin(strTag.ToLowerInvariant(), "pw" & strTag.ToLowerInvariant()).Dispose()
+            End Using
+            Dim host As New Form With {.Width = 1300, .Height = 800}
+            Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            list.txtMemoKeyword.Text = strTag
+            Dim rows As List(Of ListViewItem) = fnTab(list, list.tabMemberMemo, list.lvMemberListMemo)
+            Assert.Equal({strTag & " 나 메모"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.EndsWith(" 메모"))).ToArray())
+            host.Dispose()
+        Finally
+            Using New Dialogs()
+                Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            End Using
+        End Try
+    End Sub
+
+    ' Issue 68: on 판매 현황 she sees her member's sale and the non-member's (key -1), not the other's.
+    <Fact>
+    Public Sub StaffWithoutAllMembersSeesHerMembersAndNonMemberSales()
+        Session.SignIn()
+        Dim strTag As String = "MP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Try
+            Using New Dialogs()
+                Dim keys As Integer() = fnStaffMembers(strTag)
+                For Each intKey As Integer In {keys(0), keys(1), -1}
+                    DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                               New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intKey),
+                                               New SqlClient.SqlParameter("@ProductName", strTag & " " & intKey), New SqlClient.SqlParameter("@PayCount", 1),
+                                               New SqlClient.SqlParameter("@PayPrice", 1000), New SqlClient.SqlParameter("@SellDate", Now))
+                Next
+                Session.fnLogin(strTag.ToLowerInvariant(), "pw" & strTag.ToLowerInvariant()).Dispose()
+                Dim host As New Form With {.Width = 1300, .Height = 800}
+                Dim list As New ucPaymentList With {.Dock = DockStyle.Fill}
+                host.Controls.Add(list)
+                host.Show()
+                list.TabControl1.SelectedTab = list.tabPayment
+                list.txtPayKeyword.Text = strTag
+                Dialogs.Pump(500)
+                Dialogs.Click(list.btnPaymentRefresh)
+                Dim sw As Stopwatch = Stopwatch.StartNew()
+                Do
+                    Dialogs.Pump(200)
+                Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+                Dim cells As List(Of String) = list.lvPaymentPaymentList.Items.Cast(Of ListViewItem)().SelectMany(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text)).ToList()
+                Assert.Equal({strTag & " " & keys(1), strTag & " -1"}, {keys(0), keys(1), -1}.Select(Function(k) strTag & " " & k).Where(Function(t) cells.Contains(t)).ToArray())
+                host.Dispose()
+            End Using
+        Finally
+            Using New Dialogs()
+                Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            End Using
+        End Try
+    End Sub
 End Class
