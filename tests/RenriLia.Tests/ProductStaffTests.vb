@@ -1203,6 +1203,12 @@ Public Class ProductStaffTests
             End Sub,
             Sub() Dialogs.Click(info.btnProductStockModify))
         Assert.Contains("수정 9", seen)
+        ' Enter in the keyword box, handed on as the message loop does, lists the rows that hold it: none here.
+        info.txtProductStockKeyword.Text = "없는거래"
+        Dim msg As Message = Message.Create(info.txtProductStockKeyword.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+        If Not info.txtProductStockKeyword.PreProcessMessage(msg) Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(info.txtProductStockKeyword, {msg})
+        Reload(info.TabControl1, info.tabProductStock, info.BackgroundWorker1)
+        Assert.Empty(info.lvProductStock.Items)
         info.Dispose()
         main.Dispose()
     End Sub

@@ -225,12 +225,12 @@ Namespace RiverControl
             mHint.Visible = mHint.Text.Length > 0 AndAlso TextLength = 0 AndAlso Not Focused
         End Sub
 
-        ' Enter goes to the form's AcceptButton when it has one; otherwise on to KeyDown (and so
-        ' to KeyEnter).
+        ' Enter goes to the form's AcceptButton when it has one shown; otherwise on to KeyDown (and
+        ' so to KeyEnter).
         Protected Overrides Function ProcessDialogKey(keyData As Keys) As Boolean
             If keyData = Keys.Enter Then
                 Dim frm As Form = FindForm()
-                If frm Is Nothing OrElse frm.AcceptButton Is Nothing Then Return False
+                If frm Is Nothing OrElse frm.AcceptButton Is Nothing OrElse Not DirectCast(frm.AcceptButton, Control).Visible Then Return False
             End If
             Return MyBase.ProcessDialogKey(keyData)
         End Function
