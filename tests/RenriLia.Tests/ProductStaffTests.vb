@@ -1184,8 +1184,8 @@ Public Class ProductStaffTests
         Return info
     End Function
 
-    ' Issue 69: 거래처 정보's 품목 거래 tab lists the supplier's two 입고 when chosen, and 수정 opens
-    ' the selected one.
+    ' Issue 69: 거래처 정보's 품목 거래 tab lists the supplier's two 입고 when chosen, 수정 opens
+    ' the selected one, and Enter in its keyword box lists the rows that hold the keyword.
     <Fact>
     Public Sub AgentInfoStockTabListsItsEntriesAndEditsOne()
         Session.SignIn()
