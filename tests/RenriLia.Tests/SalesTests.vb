@@ -905,16 +905,14 @@ Public Class SalesTests
         FUNC_MEMBER.fnMemberPopup(Nothing, intMember)
         Dim info As frmMemberInfo = Application.OpenForms.OfType(Of frmMemberInfo)().Except(infoBefore).Single()
         Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
-        ' 판매, the first tab, shows its list once the user comes back to it from another; the row is
-        ' picked once the list is on screen.
+        ' 판매, the first tab, shows its list once the user comes back to it from another.
         For Each tab As TabPage In {detail.tabMemberMemo, detail.tabMemberPayNew}
             WaitFor(detail.BackgroundWorker1)
             detail.TabControl1.SelectedTab = tab
         Next
         WaitFor(detail.BackgroundWorker1)
-        While Not detail.lvPayNewProduct.IsHandleCreated
-            Dialogs.Pump(100)
-        End While
+        ' Mono raises the list's selection event only once the list has its handle.
+        Assert.NotEqual(IntPtr.Zero, detail.lvPayNewProduct.Handle)
         detail.lvPayNewProduct.Items(0).Selected = True
         Dialogs.Pump(100)
         Using New Dialogs(DialogResult.Yes)
