@@ -118,13 +118,13 @@ Public Module Verbs
                     End If
                     ' A later filter Col in NAME makes a row, and its writes, for each value that line
                     ' NAME answers, holding it in Col (a 일괄 연장's row for each pass it moves).
-                    Dim strEach As String = spec.Filters.Skip(1).FirstOrDefault(Function(f) Regex.IsMatch(f, "^\w+\s+in\s+\w+$"))
-                    If strEach IsNot Nothing Then
-                        Dim specEach As ProcSpec = Schema.Procs(Regex.Split(strEach, "\s+in\s+")(1))
+                    Dim inEach As Match = spec.Filters.Skip(1).Select(Function(f) Regex.Match(f, "^(\w+)\s+in\s+(\w+)$")).FirstOrDefault(Function(m) m.Success)
+                    If inEach IsNot Nothing Then
+                        Dim specEach As ProcSpec = Schema.Procs(inEach.Groups(2).Value)
                         Dim given As New Dictionary(Of String, String)(params, StringComparer.OrdinalIgnoreCase)
                         row = dt.NewRow()
                         For Each rowEach As DataRow In Matching(Store.GetTable(specEach.Table), specEach.Filters, params, False)
-                            given(strEach.Split(" "c)(0)) = Value(rowEach, specEach.Columns(0).Source)
+                            given(inEach.Groups(1).Value) = Value(rowEach, specEach.Columns(0).Source)
                             row = Insert(dt, spec, given)
                             Effects(spec, row)
                         Next
