@@ -665,14 +665,19 @@ Public Class CallerIdPlanTests
                                                         Dialogs.Click(doc.btnOk)
                                                     End Sub},
                 {GetType(CommonDialog).GetNestedType("DialogForm", flags), Sub(f)
-                                                                                ' The folder typed in the dialog's name box and opened,
+                                                                                ' The folder typed in the dialog's name box and opened (the
+                                                                                ' first time: later it opens in the last file's folder),
                                                                                 ' then the file's name and Open.
                                                                                 Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(doc.OpenFileDialog1), ComboBox)
                                                                                 Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(doc.OpenFileDialog1), Button)
                                                                                 ' (The dialog is shown again with its last answer still set.)
                                                                                 f.DialogResult = DialogResult.None
-                                                                                cboName.Text = strFolder
-                                                                                Dialogs.Click(btnOpen)
+                                                                                ' (Mono's dialog hangs when its folder is changed while it
+                                                                                ' still draws the shown folder's thumbnails, as on a later show.)
+                                                                                If files.Count = 3 Then
+                                                                                    cboName.Text = strFolder
+                                                                                    Dialogs.Click(btnOpen)
+                                                                                End If
                                                                                 ' (The folder loads in the background and clears the box.)
                                                                                 Dim strFile As String = Path.GetFileName(files.Dequeue())
                                                                                 Dim sw As Stopwatch = Stopwatch.StartNew()
