@@ -17,7 +17,7 @@ Public Class MemberTests
     End Function
 
     ' Saves the add window as a user would: name and mobile typed, then OK.
-    Private Function fnAdd(strName As String, strMobile As String) As Integer
+    Private Shared Function fnAdd(strName As String, strMobile As String) As Integer
         Dim frm As New frmMemberAddNew()
         frm.Show()
         Dialogs.Pump(300)
@@ -345,7 +345,7 @@ Public Class MemberTests
         IO.Directory.Delete(strFolder, True)
     End Sub
     ' The member screen (회원 정보) in a window of its own, on the member given.
-    Private Shared Function fnShowMemberInfo(intKey As Integer) As ucMemberInfo
+    Friend Shared Function fnShowMemberInfo(intKey As Integer) As ucMemberInfo
         Dim host As New Form With {.Width = 1300, .Height = 800}
         Dim info As New ucMemberInfo With {.Dock = DockStyle.Fill}
         host.Controls.Add(info)
@@ -1305,7 +1305,7 @@ Public Class MemberTests
 
     ' A staff member (id strTag lower-cased) without 모든 회원 조회, and the keys of two members: "가",
     ' and "나" whose 담당자 she is.
-    Private Function fnStaffMembers(strTag As String) As Integer()
+    Friend Shared Function fnStaffMembers(strTag As String) As Integer()
         Dim staff As New frmStaffAdd()
         staff.Show()
         Dialogs.Pump(300)
@@ -1404,5 +1404,37 @@ Public Class MemberTests
                 Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
             End Using
         End Try
+    End Sub
+
+    ' Issue 72: a member removed takes her 연기 rows along, as she takes her check-ins: 회원 연기
+    ' lists none for her.
+    <Fact>
+    Public Sub RemovedMemberLeavesNoDelayRow()
+        Session.SignIn()
+        VARS.VARS_PAYMENT_SERVICE_COUNT = 1
+        Dim strTag As String = "MR" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd(strTag, "01055569001")
+            Dim delay As New frmMemberDelayAdd(intKey, fnPass(intKey))
+            delay.Show()
+            Dialogs.Pump(300)
+            delay.txtDelayName.Text = strTag & " 휴관"
+            Dialogs.Click(delay.btnOk)
+            Dialogs.Pump(200)
+            delay.Dispose()
+            Dim frm As New frmMemberRemove(intKey)
+            frm.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        list.txtDelayKeyword.Text = strTag
+        Assert.Empty(fnTab(list, list.tabMemberDelay, list.lvMemberDelay))
+        host.Dispose()
     End Sub
 End Class

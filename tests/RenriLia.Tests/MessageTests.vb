@@ -951,4 +951,69 @@ Public Class MessageTests
             sms.ParentForm.Dispose()
         End Using
     End Sub
+
+    ' Issue 72: 통화 목록 keeps the received call of a member removed afterwards, with no name
+    ' (통화 통계 counts it too).
+    <Fact>
+    Public Sub CallListKeepsTheCallOfARemovedMember()
+        Session.SignIn()
+        Dim strPhone As String = "01066613013"
+        Using New Dialogs()
+            Dim intKey As Integer = AddMember(strTag & " 통화", strPhone)
+            FUNC_CID.fnPhoneInsert(strPhone, "0212345678", True)
+            Dim frm As New frmMemberRemove(intKey)
+            frm.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+        End Using
+        Dim host As New Form With {.Width = 1400, .Height = 900}
+        Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+        host.Controls.Add(sms)
+        host.Show()
+        Dialogs.Pump(500)
+        sms.TabControl1.SelectedTab = sms.tabCallList
+        sms.txtCallKeyword.Text = strPhone
+        ' A search asked for while the list still loads is dropped: asked again once it's done.
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            WaitList(sms)
+            Dialogs.Click(sms.btnCallRefresh)
+            WaitList(sms)
+        Loop Until sms.lvSmsCallList.Items.Count > 0 OrElse sw.ElapsedMilliseconds > 10000
+        Dim row As ListViewItem = sms.lvSmsCallList.Items.Cast(Of ListViewItem)().Single()
+        Assert.Equal({"수신", "010-6661-3013", "(모름)"}, {row.Text, row.SubItems(4).Text, row.SubItems(5).Text})
+        host.Dispose()
+    End Sub
+
+    ' A staff member without 모든 회원 조회 (whose views send her scope) finds on a member's 통화 tab
+    ' the call of her own member, none of another's.
+    <Fact>
+    Public Sub StaffWithoutAllMembersSeesOnlyHerMembersCalls()
+        Session.SignIn()
+        Try
+            Dim keys As Integer()
+            Using New Dialogs()
+                keys = MemberTests.fnStaffMembers(strTag)
+                FUNC_CID.fnPhoneInsert("01055568001", "0212345678", True)
+                FUNC_CID.fnPhoneInsert("01055568002", "0212345678", True)
+                Session.fnLogin(strTag.ToLowerInvariant(), "pw" & strTag.ToLowerInvariant()).Dispose()
+            End Using
+            Dim counts As New List(Of Integer)
+            For Each intKey As Integer In keys
+                Dim info As ucMemberInfo = MemberTests.fnShowMemberInfo(intKey)
+                Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
+                detail.TabControl1.SelectedTab = detail.tabMemberCall
+                Dialogs.Pump(500)
+                counts.Add(detail.lvMemberInfoCall.Items.Count)
+                info.ParentForm.Dispose()
+            Next
+            Assert.Equal({0, 1}, counts)
+        Finally
+            Using New Dialogs()
+                Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            End Using
+        End Try
+    End Sub
 End Class
