@@ -51,7 +51,8 @@ Public Class ProcSpec
     Public Columns As New List(Of ColumnSpec)
     ' Writes the procedure makes in other tables (the line's sixth part; see Verbs.Effects).
     Public Effects As New List(Of ColumnSpec)
-    ' Further lines of the same group procedure: their rows follow this line's (a UNION).
+    ' Further lines of the same group procedure: their rows follow this line's (a UNION); of an
+    ' update: each writes the rows it names too.
     Public Also As New List(Of ProcSpec)
 End Class
 
@@ -78,7 +79,7 @@ Public Module Schema
                     If s.Trim().Length > 0 Then spec.Effects.Add(New ColumnSpec(s))
                 Next
             End If
-            If spec.Verb = "group" AndAlso Procs.ContainsKey(spec.Name) AndAlso Procs(spec.Name).Verb = "group" Then
+            If {"group", "update"}.Contains(spec.Verb) AndAlso Procs.ContainsKey(spec.Name) AndAlso Procs(spec.Name).Verb = spec.Verb Then
                 Procs(spec.Name).Also.Add(spec)
             Else
                 Procs(spec.Name) = spec

@@ -9,10 +9,9 @@ Public Module Verbs
     ' The call's parameters, which a join's key @Param reads.
     Private CallParams As New Dictionary(Of String, String)
 
-    Public Function Run(strProc As String, params As Dictionary(Of String, String)) As DataTable
+    Public Function Run(strProc As String, params As Dictionary(Of String, String), Optional spec As ProcSpec = Nothing) As DataTable
         CallParams = params
-        Dim spec As ProcSpec = Nothing
-        If Not Schema.Procs.TryGetValue(strProc, spec) Then
+        If spec Is Nothing AndAlso Not Schema.Procs.TryGetValue(strProc, spec) Then
             Console.WriteLine("MISSING {0}: {1}", strProc, String.Join(", ", params.Select(Function(kv) kv.Key & "=" & kv.Value)))
             Return New DataTable("item")
         End If
@@ -194,6 +193,13 @@ Public Module Verbs
                     rows.Add(Insert(dt, spec, params))
                 End If
                 Store.Save(dt)
+                ' An update's further lines write the rows they name too (a procedure with branches, each
+                ' line's #value=Param choosing it); the answer counts them all.
+                Dim dtUpdated As DataTable = Total(spec, rows, True)
+                For Each specAlso As ProcSpec In spec.Also
+                    dtUpdated.Rows(0)(0) = CDec(dtUpdated.Rows(0)(0)) + CDec(Run(strProc, params, specAlso).Rows(0)(0))
+                Next
+                Return dtUpdated
             Case "delete"
                 rows = Matching(dt, spec.Filters, params, True)
                 If rows.Count = 1 Then rows = InGroup(dt, spec, params, rows(0))

@@ -922,4 +922,55 @@ Public Class SalesTests
         info.Dispose()
         Assert.Equal(18, fnStock(objProduct))
     End Sub
+
+    ' Issue 72: an entry of 일반 회계 opens from 거래 내역's 수정 in 수입지출 등록, its edit is saved
+    ' on the entry, and 삭제 asks and deletes it.
+    <Fact>
+    Public Sub AccountEntryIsEditedAndDeletedFromTheList()
+        Session.SignIn()
+        AddAccount(False, "배송비-" & strTag, 12000, Today)
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
+        list.txtAccountKeyword.Text = strTag
+        Reload(list)
+        ' Mono raises the list's selection event only once the list has its handle.
+        Assert.NotEqual(IntPtr.Zero, list.lvPaymentAccount.Handle)
+        list.lvPaymentAccount.Items(0).Selected = True
+        Dialogs.Pump(100)
+        Dim strOpened As String = ""
+        WithDialog(Of frmAccountAdd)(New List(Of String), Sub(f)
+                                                                strOpened = f.txtAccountDetail.Text
+                                                                f.txtPrice.SetMoneyValue = 15000
+                                                                Dialogs.Click(f.btnOk)
+                                                            End Sub, Sub() Dialogs.Click(list.btnAccountModify))
+        WaitFor(list.BackgroundWorker1)
+        Assert.Equal("배송비-" & strTag, strOpened)
+        Assert.Contains("|배송비-" & strTag & "||15,000|", Rows(list.lvPaymentAccount).Single())
+        list.lvPaymentAccount.Items(0).Selected = True
+        Dialogs.Pump(100)
+        Using New Dialogs(DialogResult.Yes)
+            Dialogs.Click(list.btnAccountRemove)
+            WaitFor(list.BackgroundWorker1)
+        End Using
+        Assert.Empty(Rows(list.lvPaymentAccount))
+        list.ParentForm.Dispose()
+    End Sub
+
+    ' Issue 72: 거래 내역's 계산서 발행 on a 입고 row marks the stock row's 세금계산서 as 발행.
+    <Fact>
+    Public Sub AccountTaxIssueMarksTheSelectedStockRow()
+        Session.SignIn()
+        DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_STOCK_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@StockKey", 0),
+                                   New SqlClient.SqlParameter("@StockDiv", True), New SqlClient.SqlParameter("@StockCount", 5), New SqlClient.SqlParameter("@StockDate", Now),
+                                   New SqlClient.SqlParameter("@PayTF", False), New SqlClient.SqlParameter("@TaxTF", False), New SqlClient.SqlParameter("@EtcMemo", "입고-" & strTag))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
+        list.chkViewStockTF.Checked = True
+        list.txtAccountKeyword.Text = strTag
+        Reload(list)
+        Assert.Contains("|×|×|×", Rows(list.lvPaymentAccount).Single())
+        list.lvPaymentAccount.Items(0).Selected = True
+        Dialogs.Click(list.btnStockTaxPub)
+        WaitFor(list.BackgroundWorker1)
+        Assert.Contains("|×|발행|×", Rows(list.lvPaymentAccount).Single())
+        list.ParentForm.Dispose()
+    End Sub
 End Class
