@@ -955,22 +955,53 @@ Public Class SalesTests
         list.ParentForm.Dispose()
     End Sub
 
-    ' Issue 72: 거래 내역's 계산서 발행 on a 입고 row marks the stock row's 세금계산서 as 발행.
+    ' Issue 72: 거래 내역's 계산서 발행 on a 입고 row and on a sale marks each row's 세금계산서 as 발행.
     <Fact>
-    Public Sub AccountTaxIssueMarksTheSelectedStockRow()
+    Public Sub AccountTaxIssueMarksTheSelectedStockAndSaleRows()
         Session.SignIn()
         DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_STOCK_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@StockKey", 0),
                                    New SqlClient.SqlParameter("@StockDiv", True), New SqlClient.SqlParameter("@StockCount", 5), New SqlClient.SqlParameter("@StockDate", Now),
                                    New SqlClient.SqlParameter("@PayTF", False), New SqlClient.SqlParameter("@TaxTF", False), New SqlClient.SqlParameter("@EtcMemo", "입고-" & strTag))
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@ProductName", "판매-" & strTag), New SqlClient.SqlParameter("@PayCount", 1), New SqlClient.SqlParameter("@PayPrice", 9000),
+                                   New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
         Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
         list.chkViewStockTF.Checked = True
         list.txtAccountKeyword.Text = strTag
         Reload(list)
-        Assert.Contains("|×|×|×", Rows(list.lvPaymentAccount).Single())
+        Assert.Equal(2, Rows(list.lvPaymentAccount).Count)
+        Assert.DoesNotContain(Rows(list.lvPaymentAccount), Function(r) r.Contains("발행"))
+        ' One row at a time: the list picks one.
+        For i As Integer = 0 To 1
+            list.lvPaymentAccount.Items(i).Selected = True
+            Dialogs.Click(list.btnStockTaxPub)
+            WaitFor(list.BackgroundWorker1)
+        Next
+        Assert.All(Rows(list.lvPaymentAccount), Sub(r) Assert.Contains("|발행|", r))
+        list.ParentForm.Dispose()
+    End Sub
+
+    ' 거래 내역's 거래처 정보 opens the selected entry's 거래처.
+    <Fact>
+    Public Sub AccountEntryOpensItsAgent()
+        Session.SignIn()
+        Dim intAgentKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_AGENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                          New SqlClient.SqlParameter("@AgentKey", 0), New SqlClient.SqlParameter("@AgentTitle", "거래처-" & strTag)))
+        DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@AccountKey", 0),
+                                   New SqlClient.SqlParameter("@AccountDiv", False), New SqlClient.SqlParameter("@AgentKey", intAgentKey), New SqlClient.SqlParameter("@AccountDetail", "배송비-" & strTag),
+                                   New SqlClient.SqlParameter("@Price", 12000), New SqlClient.SqlParameter("@AccountDate", Now))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
+        list.txtAccountKeyword.Text = strTag
+        Reload(list)
+        Assert.NotEqual(IntPtr.Zero, list.lvPaymentAccount.Handle)
         list.lvPaymentAccount.Items(0).Selected = True
-        Dialogs.Click(list.btnStockTaxPub)
-        WaitFor(list.BackgroundWorker1)
-        Assert.Contains("|×|발행|×", Rows(list.lvPaymentAccount).Single())
+        Dialogs.Pump(100)
+        Dim strOpened As String = ""
+        WithDialog(Of frmAgentAdd)(New List(Of String), Sub(f)
+                                                            strOpened = f.txtAgentTitle.Text
+                                                            f.DialogResult = DialogResult.Cancel
+                                                        End Sub, Sub() Dialogs.Click(list.btnAgentDetail))
+        Assert.Equal("거래처-" & strTag, strOpened)
         list.ParentForm.Dispose()
     End Sub
 End Class
