@@ -3,7 +3,7 @@
 ' show an entry's Contents as a tooltip, and raise the schedule events on the mouse:
 ' click on an entry = AppointmentSelected, double-click on an entry = AppointmentEdit,
 ' click on an empty place = SlotSelected, double-click on an empty place = AppointmentCreate,
-' drag of an entry to another place = AppointmentMove. Print prints the whole schedule.
+' drag of an entry to another place = AppointmentMove. Print shows the whole schedule in a preview whose print button prints it.
 
 Imports System.ComponentModel
 Imports System.Drawing.Printing
@@ -188,6 +188,8 @@ Namespace Global.RiverSchedule
             Using doc As New PrintDocument()
                 AddHandler doc.PrintPage,
                     Sub(sender As Object, e As PrintPageEventArgs)
+                        ' Mono's printer page (its clip bounds empty) measures in points and draws text only through a transform: the page's hundredths of an inch are made points.
+                        If e.Graphics.VisibleClipBounds.IsEmpty Then e.Graphics.PageUnit = GraphicsUnit.Point : e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
                         Dim bounds As Rectangle = e.MarginBounds
                         Dim top As Integer = bounds.Top
                         If title.Length > 0 Then
@@ -208,6 +210,14 @@ Namespace Global.RiverSchedule
                     End Sub
                 Using preview As New PrintPreviewDialog()
                     preview.Document = doc
+                    ' Mono's preview answers its print button (the first of its tool bar) with a console line only.
+                    For Each bar As ToolBar In preview.Controls.OfType(Of ToolBar)()
+                        AddHandler bar.ButtonClick, Sub(s, e)
+                                                        If bar.Buttons.IndexOf(e.Button) <> 0 Then Exit Sub
+                                                        doc.PrintController = New StandardPrintController
+                                                        doc.Print()
+                                                    End Sub
+                    Next
                     preview.ShowDialog(FindForm())
                 End Using
             End Using
