@@ -711,4 +711,32 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
+    ' Issue 73: 예약 → 주간 현황 → 출력 shows the week in a print preview whose print button (the first
+    ' of its tool bar) prints it: the printed page holds its title, where the preview shows it.
+    <Fact>
+    Public Sub WeekPrintPrintsFromItsPreview()
+        Session.SignIn()
+        Using ans As New Answers()
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            WaitList(list)
+            list.TabControl1.SelectedTab = list.tabWeek
+            WaitList(list)
+            ans.Fill(GetType(PrintPreviewDialog)) = Sub(f)
+                                                        Dim bar As ToolBar = f.Controls.OfType(Of ToolBar)().Single()
+                                                        GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
+                                                        f.DialogResult = DialogResult.Cancel
+                                                    End Sub
+            Dim dtmPrint As Date = Now
+            Dialogs.Click(list.btnWeekPrint)
+            Assert.Empty(ans.Seen)
+            Dim words As List(Of KeyValuePair(Of String, Double())) = KioskToolsTests.fnPrintedWords(dtmPrint, "주간")
+            Assert.Equal({"주간", "예약현황"}, words.Select(Function(w) w.Key).ToArray())
+            ' The title stands at the top margin (one inch, 72 pt), as the preview shows it, not under the schedule.
+            Assert.InRange(words(0).Value(1), 72, 80)
+            host.Dispose()
+        End Using
+    End Sub
 End Class
