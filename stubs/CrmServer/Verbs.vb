@@ -188,6 +188,7 @@ Public Module Verbs
                     For Each col As ColumnSpec In spec.Columns.Skip(1).Except(flagged).Where(Function(c) c.Source.StartsWith("#") OrElse c.Source = "now")
                         Store.Put(row, col.Name, Value(row, col.Source))
                     Next
+                    Effects(spec, row)
                 Next
                 If rows.Count = 0 AndAlso spec.Verb = "save" Then
                     rows.Add(Insert(dt, spec, params))
