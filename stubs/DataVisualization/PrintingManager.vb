@@ -1,6 +1,6 @@
 ' Stand-in for the framework's charting library (System.Windows.Forms.DataVisualization), which
 ' Mono doesn't implement: a chart's printing, which draws the chart on the page of its own print
-' document, scaled into the page's margins.
+' document, scaled into the page's margins, and its print preview, whose print button prints it.
 
 Imports System.Drawing.Printing
 
@@ -18,15 +18,28 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
 
         Public Property PrintDocument As PrintDocument
 
-        ''' <summary>Shows the chart's print document in a print preview window.</summary>
+        ''' <summary>Shows the chart's print document in a print preview window whose print button prints it.</summary>
         Public Sub PrintPreview()
             Using dialog As New PrintPreviewDialog()
                 dialog.Document = PrintDocument
+                ' Mono's preview answers its print button (the first of its tool bar) with a console line only.
+                For Each bar As ToolBar In dialog.Controls.OfType(Of ToolBar)()
+                    AddHandler bar.ButtonClick, Sub(s, e)
+                                                    If bar.Buttons.IndexOf(e.Button) <> 0 Then Exit Sub
+                                                    Dim controller = PrintDocument.PrintController
+                                                    PrintDocument.PrintController = New StandardPrintController()
+                                                    PrintDocument.Print()
+                                                    PrintDocument.PrintController = controller
+                                                End Sub
+                Next
                 dialog.ShowDialog()
             End Using
         End Sub
 
+        ' Mono's printer page (its clip bounds empty) measures in points and draws text only through a
+        ' transform: the page's hundredths of an inch are made points, as RiverControl's print does.
         Private Sub PrintPage(sender As Object, e As PrintPageEventArgs)
+            If e.Graphics.VisibleClipBounds.IsEmpty Then e.Graphics.PageUnit = GraphicsUnit.Point : e.Graphics.Transform = New Drawing2D.Matrix(0.72F, 0, 0, 0.72F, 0, 0)
             Dim size = If(chart.Width > 0 AndAlso chart.Height > 0, chart.Size, New Size(600, 400))
             Dim margins = e.MarginBounds
             Dim scale = Math.Min(margins.Width / size.Width, margins.Height / size.Height)
