@@ -724,4 +724,40 @@ Public Class HomeStatusTests
         Assert.Contains(pass.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "100,000")
         frm.Dispose()
     End Sub
+
+    ' Issue 73: 상품별 판매's 출력 prints the chart from its preview's print button (the first of its
+    ' tool bar): the page reaches the printer, its legend naming the product sold and its axis
+    ' reaching 12월 within the page.
+    <Fact>
+    Public Sub ProductSalesChartPrintsFromItsPreview()
+        Session.SignIn()
+        Dim strProduct As String = "차트상품-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            AddProduct(strProduct, 7000)
+            intMemberKey = AddMember("차트회원-" & strTag)
+        End Using
+        Sell(intMemberKey, strProduct)
+        Dim status As New ucStatusPayment()
+        Dim frm As Form = Host(status)
+        status.TabControl1.SelectedTab = status.tabPayProduct
+        WaitFor(status.BackgroundWorker1)
+        Dim dtmPrint As Date = Now
+        Using tmr As New Timer With {.Interval = 100}
+            AddHandler tmr.Tick, Sub()
+                                     Dim preview As PrintPreviewDialog = Application.OpenForms.OfType(Of PrintPreviewDialog)().FirstOrDefault(Function(f) f.Visible)
+                                     If preview Is Nothing Then Exit Sub
+                                     tmr.Stop()
+                                     Dim bar As ToolBar = preview.Controls.OfType(Of ToolBar)().Single()
+                                     GetType(ToolBar).GetMethod("OnButtonClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(bar, {New ToolBarButtonClickEventArgs(bar.Buttons(0))})
+                                     preview.DialogResult = DialogResult.Cancel
+                                 End Sub
+            tmr.Start()
+            Dialogs.Click(status.btnPrintPayGraphProduct)
+        End Using
+        Dim words As List(Of KeyValuePair(Of String, Double())) = KioskToolsTests.fnPrintedWords(dtmPrint, strProduct)
+        Assert.Contains(words, Function(w) w.Key = strProduct)
+        Assert.Contains(words, Function(w) w.Key = "12월")
+        frm.Dispose()
+    End Sub
 End Class

@@ -360,7 +360,7 @@ Public Class KioskToolsTests
     ''' folder that the machine's cups-pdf setting names) made of a job printed since dtmFrom that
     ''' holds strText, read with pdftotext -bbox: each word and its box (x0, y0, x1, y1) in points.
     ''' </summary>
-    Private Shared Function fnPrintedWords(dtmFrom As Date, strText As String) As List(Of KeyValuePair(Of String, Double()))
+    Friend Shared Function fnPrintedWords(dtmFrom As Date, strText As String) As List(Of KeyValuePair(Of String, Double()))
         Dim strOut As String = ""
         Dim sw As Stopwatch = Stopwatch.StartNew()
         Do
