@@ -21,6 +21,8 @@ Namespace Global.System.Windows.Forms.DataVisualization.Charting
         ''' <summary>Shows the chart's print document in a print preview window whose print button prints it.</summary>
         Public Sub PrintPreview()
             Using dialog As New PrintPreviewDialog()
+                ' Mono's preview keeps a controller that an earlier preview left on the document, and then shows no page.
+                PrintDocument.PrintController = New StandardPrintController()
                 dialog.Document = PrintDocument
                 ' Mono's preview answers its print button (the first of its tool bar) with a console line only.
                 For Each bar As ToolBar In dialog.Controls.OfType(Of ToolBar)()
