@@ -1226,4 +1226,36 @@ Public Class ProductStaffTests
         info.Dispose()
         main.Dispose()
     End Sub
+
+    ' 직원 → 그룹 권한: a group unticked on a later save is taken from the staff member.
+    <Fact>
+    Public Sub GroupRightsUntickedOnALaterSaveAreTakenAway()
+        Session.SignIn()
+        Dim intLoginKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                          New SqlClient.SqlParameter("@LoginKey", 0), New SqlClient.SqlParameter("@LoginName", "권한-" & strTag), New SqlClient.SqlParameter("@AllGroupShowTF", False)))
+        For Each strGroup As String In {"가-", "나-"}
+            DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@GroupKey", 0), New SqlClient.SqlParameter("@GroupName", strGroup & strTag))
+        Next
+        Dim fnSave = Function(strUnticked As String) As String()
+                         Dim frm As New frmStaffMemberGroupPermit(intLoginKey)
+                         frm.Show()
+                         Dialogs.Pump(300)
+                         For Each li As ListViewItem In frm.lvGroup.Items
+                             If li.Text.EndsWith(strTag) Then li.Checked = Not li.Text.StartsWith(strUnticked)
+                         Next
+                         Using New Dialogs()
+                             Dialogs.Click(frm.btnOk)
+                             Dialogs.Pump(200)
+                         End Using
+                         frm.Dispose()
+                         frm = New frmStaffMemberGroupPermit(intLoginKey)
+                         frm.Show()
+                         Dialogs.Pump(300)
+                         Dim ticked As String() = frm.lvGroup.CheckedItems.Cast(Of ListViewItem)().Select(Function(li) li.Text).ToArray()
+                         frm.Dispose()
+                         Return ticked
+                     End Function
+        Assert.Equal({"가-" & strTag, "나-" & strTag}, fnSave("없음"))
+        Assert.Equal({"가-" & strTag}, fnSave("나-"))
+    End Sub
 End Class
