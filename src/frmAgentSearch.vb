@@ -115,8 +115,10 @@ Public Class frmAgentSearch
     End Sub
 
     Private Sub txtKeyword_GotFocus(sender As Object, e As EventArgs) Handles txtKeyword.GotFocus
-        ' While the keyword box has focus, Enter runs the search instead of confirming the dialog.
-        Me.AcceptButton = btnSearch
+        ' While the keyword box has focus, Enter runs the search (KeyEnter) instead of confirming the
+        ' dialog. No AcceptButton rather than btnSearch: Mono focuses the AcceptButton before its click,
+        ' so the Leave below swapped in btnOk first and the click was dropped.
+        Me.AcceptButton = Nothing
     End Sub
 
     Private Sub txtKeyword_Leave(sender As Object, e As EventArgs) Handles txtKeyword.Leave

@@ -73,6 +73,9 @@ Partial Public Class ucMemberInfoDetail
         ' Permissions are applied after the default tab is chosen, so they act on the tab already
         ' selected.
         Call sbInitPermit()
+        ' sbInitPermit may dispose the selected tab; Mono then keeps the index but leaves the page
+        ' that moves into it hidden, where Windows shows it.
+        If TabControl1.TabPages.Count > 0 Then TabControl1.SelectedTab.Show()
 
         FORM_LOAD_COMPLETE_TF = True
 

@@ -1437,4 +1437,25 @@ Public Class MemberTests
         Assert.Empty(fnTab(list, list.tabMemberDelay, list.lvMemberDelay))
         host.Dispose()
     End Sub
+
+    ' The member screen opens on its first tab (판매) showing that tab's sales list at once, with
+    ' the member's sale in it, without another tab chosen first.
+    <Fact>
+    Public Sub FirstTabShowsTheSalesListAtOnce()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd("MS" & Guid.NewGuid().ToString("N").Substring(0, 6), "01055570001")
+            fnPass(intKey)
+            Dim info As ucMemberInfo = fnShowMemberInfo(intKey)
+            Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While detail.lvPayNewProduct.Items.Count = 0 AndAlso sw.ElapsedMilliseconds < 10000
+            Assert.Same(detail.tabMemberPayNew, detail.TabControl1.SelectedTab)
+            Assert.Equal("1개월권", fnCell(detail.lvPayNewProduct, detail.lvPayNewProduct.Items(0), "내역"))
+            Assert.True(detail.lvPayNewProduct.Visible)
+            info.ParentForm.Dispose()
+        End Using
+    End Sub
 End Class

@@ -1226,4 +1226,41 @@ Public Class ProductStaffTests
         info.Dispose()
         main.Dispose()
     End Sub
+
+    ' 거래처 검색, opened from 재고 관리's 매입처 검색: Enter in its keyword box lists the 거래처 that
+    ' hold the keyword.
+    <Fact>
+    Public Sub AgentSearchEnterListsTheMatchingAgent()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        Reload(list.TabControl1, list.tabAgent, list.BackgroundWorker1)
+        For Each strAgent As String In {"검색가-" & strTag, "검색나-" & strTag}
+            WithDialog(Of frmAgentAdd)(seen,
+                Sub(f)
+                    f.txtAgentTitle.Text = strAgent
+                    Dialogs.Click(f.btnOk)
+                End Sub,
+                Sub() Dialogs.Click(list.btnAgentAdd))
+        Next
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        WithDialog(Of frmAgentSearch)(seen,
+            Sub(f)
+                f.txtKeyword.Focus()
+                f.txtKeyword.Text = "검색나-" & strTag
+                Dim msg As Message = Message.Create(f.txtKeyword.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
+                If Not f.txtKeyword.PreProcessMessage(msg) Then GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.txtKeyword, {msg})
+                seen.AddRange(Rows(f.lvAgent).Select(Function(r) "행 " & r.Split("|"c)(1)))
+                f.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub() Dialogs.Click(list.btnAgentSearch))
+        Assert.Equal({"행 검색나-" & strTag}, seen.Where(Function(s) s.StartsWith("행 ")).ToArray())
+        main.Dispose()
+    End Sub
 End Class
