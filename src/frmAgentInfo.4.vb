@@ -88,6 +88,7 @@ Partial Public Class frmAgentInfo
         blnTransState = FUNC_STOCK.fnAccountStockModify(intMemberDataKey)
 
         If blnTransState Then
+            Call update_info()
             Call update_info_detail()
         End If
 
@@ -143,6 +144,7 @@ Partial Public Class frmAgentInfo
                 ' The lists are reloaded only when the dialog returns OK, so a cancelled edit
                 ' keeps the current rows and selection.
                 If frm.ShowDialog() = DialogResult.OK Then
+                    Call update_info()
                     Call update_info_detail()
                 End If
             ElseIf intDealDiv = 2 Then
@@ -159,6 +161,7 @@ Partial Public Class frmAgentInfo
             ElseIf intDealDiv = 3 Then
                 Dim blnTrnasState As Boolean = FUNC_STOCK.fnAccountStockModify(intMemberDataKey)
                 If blnTrnasState Then
+                    Call update_info()
                     Call update_info_detail()
                 End If
             End If

@@ -1295,4 +1295,36 @@ Public Class ProductStaffTests
         Assert.Equal({"행 검색나-" & strTag}, seen.Where(Function(s) s.StartsWith("행 ")).ToArray())
         main.Dispose()
     End Sub
+
+    ' 거래처 정보 → 미수 / 미지급: an unpaid 지출 of the supplier ticked 결제 완료 through 수정 leaves the
+    ' list, and the 미지급 figures above it follow.
+    <Fact>
+    Public Sub AgentUnpaidSettledLeavesTheStatus()
+        Session.SignIn()
+        Dim intAgent As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_AGENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@AgentKey", 0), New SqlClient.SqlParameter("@AgentType", 0), New SqlClient.SqlParameter("@AgentTitle", "미지급상사-" & strTag)))
+        DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@AccountKey", 0),
+                                   New SqlClient.SqlParameter("@AccountDiv", False), New SqlClient.SqlParameter("@AgentKey", intAgent), New SqlClient.SqlParameter("@AccountDetail", "종이-" & strTag),
+                                   New SqlClient.SqlParameter("@Price", 12000), New SqlClient.SqlParameter("@AccountDate", Now), New SqlClient.SqlParameter("@PayTF", False))
+        Dim seen As New List(Of String)
+        Dim info As New frmAgentInfo()
+        info.Show()
+        info.fnSetAgentKey(intAgent)
+        Reload(info.TabControl1, info.TabControl1.SelectedTab, info.BackgroundWorker1)
+        Reload(info.TabControl1, info.tabUnPayList, info.BackgroundWorker1)
+        Assert.Equal({"1건", "12천원"}, {info.txtUncolCountIn.Text, info.txtUncolPriceIn.Text})
+        Assert.NotEqual(IntPtr.Zero, info.lvUncollect.Handle)
+        info.lvUncollect.Items(0).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmAccountAdd)(seen,
+            Sub(f)
+                f.chkPayTF.Checked = True
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(info.btnUncollectModify))
+        Reload(info.TabControl1, info.tabUnPayList, info.BackgroundWorker1)
+        Assert.Empty(info.lvUncollect.Items)
+        Assert.Equal({"0건", "0천원"}, {info.txtUncolCountIn.Text, info.txtUncolPriceIn.Text})
+        info.Dispose()
+    End Sub
 End Class
