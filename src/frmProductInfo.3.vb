@@ -146,9 +146,10 @@ Partial Public Class frmProductInfo
     End Sub
 
     Private Sub btnProductStockRemove_Click(sender As Object, e As EventArgs) Handles btnProductStockRemove.Click
-        ' Removal also works on intMemberDataKey. The list reloads only when the removal returns
-        ' True.
+        ' Removal also works on intMemberDataKey. The header and the list reload only when the
+        ' removal returns True.
         If FUNC_STOCK.fnAccountStockRemove(intMemberDataKey, True) Then
+            update_info()
             update_info_detail()
         End If
     End Sub

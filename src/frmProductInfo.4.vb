@@ -52,6 +52,7 @@ Partial Public Class frmProductInfo
         ' Refreshes only when the edit reports success; a cancelled edit leaves the lists as they
         ' are.
         If FUNC_STOCK.fnProductRealStockModify(intProductKey, intMemberDataKey) = True Then
+            update_info()
             update_info_detail()
         End If
     End Sub

@@ -1327,4 +1327,38 @@ Public Class ProductStaffTests
         Assert.Equal({"0건", "0천원"}, {info.txtUncolCountIn.Text, info.txtUncolPriceIn.Text})
         info.Dispose()
     End Sub
+
+    ' 품목 정보: a 입고 removed from the product's own 입출고 list, its stock restored, shows the
+    ' product's new 현재고 at once.
+    <Fact>
+    Public Sub ProductInfoStockRemovedShowsTheNewCount()
+        Session.SignIn()
+        Dim strA As String = "삭제재고-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strA, 5000)
+        StockFromList(list, seen, strA, True, 20)
+        Row(list.lvProductStock, strA).Selected = True
+        Dialogs.Pump(100)
+        Dialogs.Click(list.btnProductStockProductDetail)
+        Dim info As frmProductInfo = Application.OpenForms.OfType(Of frmProductInfo)().Single()
+        Reload(info.TabControl1, info.tabProductStock, info.BackgroundWorker1)
+        Assert.Equal("20", info.txtStockCount.Text)
+        Assert.NotEqual(IntPtr.Zero, info.lvProductStock.Handle)
+        info.lvProductStock.Items(0).Selected = True
+        Dialogs.Pump(100)
+        Using New Dialogs(DialogResult.Yes)
+            Dialogs.Click(info.btnProductStockRemove)
+            Dialogs.Pump(300)
+        End Using
+        Assert.Equal("0", info.txtStockCount.Text)
+        info.Dispose()
+        main.Dispose()
+    End Sub
 End Class
