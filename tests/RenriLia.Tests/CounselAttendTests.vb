@@ -714,4 +714,30 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' 일별 출입: a member only checked in shows the entry's time and no exit time.
+    <Fact>
+    Public Sub DayListShowsNoExitForAMemberOnlyCheckedIn()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim strName As String = "DL" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim add As New frmMemberAttendAdd(fnAddMember(strName, ""), 0, Now)
+            add.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(add.btnOk)
+            add.Dispose()
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
+            attend.TabControl1.SelectedTab = attend.tabDailyAttend
+            ReserveTests.SelectText(attend.cboMemberStatusDay, "전체 회원")
+            attend.txtMemberSearchDay.Text = strName
+            Dialogs.Click(attend.btnMemberSearchDay)
+            Dialogs.Pump(1500)
+            Dim item As ListViewItem = attend.lvAttendDay.Items.Cast(Of ListViewItem)().Single()
+            Assert.NotEqual("", item.SubItems(8).Text)
+            Assert.Equal({strName, ""}, {item.SubItems(1).Text, item.SubItems(9).Text})
+            main.Dispose()
+        End Using
+    End Sub
 End Class
