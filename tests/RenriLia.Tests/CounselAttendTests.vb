@@ -740,4 +740,30 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' 월별 현황: a member counselled this month shows the counsel, one never counselled 미상담.
+    <Fact>
+    Public Sub MonthlyListShowsTheMonthsCounselOrNone()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim strTag As String = "CM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intKey As Integer = fnAddMember(strTag & " 상담", "")
+            fnAddMember(strTag & " 없음", "")
+            Dim add As New frmMemberCounselAdd(intKey, 0)
+            add.Show()
+            Dialogs.Pump(300)
+            add.txtCounselContents.Text = strTag & " 내용"
+            Dialogs.Click(add.btnOk)
+            add.Dispose()
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim counsel As ucCounselList = fnOpenMenu(Of ucCounselList)(main, main.btnCounsel)
+            counsel.TabControl1.SelectedTab = counsel.tabMonthly
+            counsel.txtMonthlyMemberSearch.Text = strTag
+            Dialogs.Click(counsel.btnMonthlyMemberSearch)
+            Dialogs.Pump(1500)
+            Assert.Equal({strTag & " 상담/" & strTag & " 내용", strTag & " 없음/미상담"}, counsel.lvCounselMonthly.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text & "/" & If(i.SubItems(8).Text = "미상담", "미상담", i.SubItems(12).Text)).OrderBy(Function(s) s, StringComparer.Ordinal))
+            main.Dispose()
+        End Using
+    End Sub
 End Class
