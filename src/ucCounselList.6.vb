@@ -27,6 +27,7 @@ Partial Public Class ucCounselList
                 New SqlParameter("@UserName", RcCode.fnGetComboTextValue(cboMonthlyUserName)),
                 New SqlParameter("@MemberGroupKey", cboMonthlyMemberGroup.fnGetSelectedKey),
                 New SqlParameter("@MemberTagKey", cboMonthlyMemberTag.fnGetSelectedKey),
+                New SqlParameter("@MemberStatus", cboMonthlyMemberStatus.fnGetSelectedKey),
                 New SqlParameter("@StartDate", dtpMonthlyDate.fnGetStartDate),
                 New SqlParameter("@EndDate", dtpMonthlyDate.fnGetEndDate),
                 New SqlParameter("@SearchKeyword", txtMonthlyMemberSearch.Text)})

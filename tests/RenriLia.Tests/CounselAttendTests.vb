@@ -763,6 +763,11 @@ Public Class CounselAttendTests
             Dialogs.Click(counsel.btnMonthlyMemberSearch)
             Dialogs.Pump(1500)
             Assert.Equal({strTag & " 상담/" & strTag & " 내용", strTag & " 없음/미상담"}, counsel.lvCounselMonthly.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text & "/" & If(i.SubItems(8).Text = "미상담", "미상담", i.SubItems(12).Text)).OrderBy(Function(s) s, StringComparer.Ordinal))
+            ' 만기 회원 alone: neither new member.
+            counsel.cboMonthlyMemberStatus.SelectedIndex = 3
+            Dialogs.Click(counsel.btnMonthlyMemberSearch)
+            Dialogs.Pump(1500)
+            Assert.Empty(counsel.lvCounselMonthly.Items)
             main.Dispose()
         End Using
     End Sub
