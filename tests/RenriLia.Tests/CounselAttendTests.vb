@@ -740,4 +740,40 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' 일별 출입: one row a member, the day's entry and exit on it; a member who didn't come counts
+    ' as 결석, and 출입 회원만 leaves them out.
+    <Fact>
+    Public Sub DayListShowsEachMemberOnceWithEntryAndExit()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim strTag As String = "DM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intKey As Integer = fnAddMember(strTag & " 출석", "")
+            fnAddMember(strTag & " 결석", "")
+            For Each dtm As DateTime In {Today.AddHours(9), Today.AddHours(11).AddMinutes(30)}
+                Dim add As New frmMemberAttendAdd(intKey)
+                add.Show()
+                Dialogs.Pump(300)
+                add.rdoAttendType.Checked = (dtm.Hour = 9)
+                add.rsTimeDiv.Checked = False
+                add.dtpAttendTime.Value = dtm
+                Dialogs.Click(add.btnOk)
+                add.Dispose()
+            Next
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
+            attend.TabControl1.SelectedTab = attend.tabDailyAttend
+            ReserveTests.SelectText(attend.cboMemberStatusDay, "전체 회원")
+            attend.txtMemberSearchDay.Text = strTag
+            Dialogs.Click(attend.btnMemberSearchDay)
+            Dialogs.Pump(1500)
+            Assert.Equal({strTag & " 결석///", strTag & " 출석/09:00/11:30/150분"}, attend.lvAttendDay.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("/", {1, 8, 9, 10}.Select(Function(c) i.SubItems(c).Text))).OrderBy(Function(t) t))
+            Assert.Contains("결석 1명", attend.stAttendDay.Text)
+            attend.chkAttendViewTF.Checked = True
+            Dialogs.Pump(1500)
+            Assert.Equal({strTag & " 출석"}, attend.lvAttendDay.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text))
+            main.Dispose()
+        End Using
+    End Sub
 End Class

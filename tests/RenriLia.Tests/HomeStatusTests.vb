@@ -529,11 +529,11 @@ Public Class HomeStatusTests
             Dim lee As ListViewItem = Assert.Single(rows, Function(i) i.SubItems(1).Text = strLee)
             Assert.Equal("0", lee.SubItems(39).Text)
             Assert.DoesNotContain(lee.SubItems.Cast(Of ListViewItem.ListViewSubItem)(), Function(c) c.Text = "○")
-            ' The day's list: today's two check-ins, not last month's.
+            ' The day's list: one row a member, Kim's first check-in today on it, not last month's.
             attend.TabControl1.SelectedTab = attend.tabDailyAttend
             WaitFor(attend.BackgroundWorker1)
-            Dim names As List(Of String) = attend.lvAttendDay.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToList()
-            Assert.Equal({strKim, strKim}, names.Where(Function(n) n.EndsWith(strTag)))
+            Dim names As List(Of String) = attend.lvAttendDay.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text & "/" & i.SubItems(8).Text).ToList()
+            Assert.Equal({strKim & "/00:00"}, names.Where(Function(n) n.StartsWith(strKim)))
             frm.Dispose()
 
             ' A work log written here lists its writer.
