@@ -760,4 +760,38 @@ Public Class HomeStatusTests
         Assert.Contains(words, Function(w) w.Key = "12월")
         frm.Dispose()
     End Sub
+
+    ' 담당자별 판매: on 담당자 a sale counts to its member's staff member, on 수납자 to who took it.
+    <Fact>
+    Public Sub SalesByStaffCountToTheMembersStaffMember()
+        Session.SignIn()
+        Dim strStaff As String = "담당-" & strTag
+        Dim strProduct As String = "담당상품-" & strTag
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LoginKey", 0), New SqlClient.SqlParameter("@LoginName", strStaff))
+            VARS_COMBO.dtUserNameAll = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT_COMBO", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            AddProduct(strProduct, 9000)
+            Dim member As New frmMemberAddSimple(0)
+            member.Show()
+            Dialogs.Pump(200)
+            member.txtMemberName.Text = "담당회원-" & strTag
+            Choose(member.cboUserName, strStaff)
+            Dialogs.Click(member.btnOk)
+            Dialogs.Pump(200)
+            intMemberKey = CInt(member.fnGetMemberKey())
+            member.Dispose()
+        End Using
+        Sell(intMemberKey, strProduct)
+        Dim status As New ucStatusPayment()
+        Dim frm As Form = Host(status)
+        status.TabControl1.SelectedTab = status.tabPayUser
+        WaitFor(status.BackgroundWorker1)
+        Dim row As ListViewItem = status.lvPayGraphUser.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = strStaff)
+        Assert.Equal("9", row.SubItems(Today.Month).Text)
+        status.rsPayUserTF.Checked = False
+        WaitFor(status.BackgroundWorker1)
+        Assert.DoesNotContain(status.lvPayGraphUser.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strStaff)
+        frm.Dispose()
+    End Sub
 End Class
