@@ -1290,4 +1290,41 @@ Public Class KioskToolsTests
         Assert.Contains(fnPrintedWords(dtmPrint, strProduct), Function(w) w.Key = strProduct)
         host.Dispose()
     End Sub
+
+    ' 도구 → 거래처 엑셀 입력, 사업자번호 중복 제외 ticked: a row whose business number another
+    ' 거래처 holds is counted 중복 and not stored.
+    <Fact>
+    Public Sub AgentExcelImportCountsARepeatedBusinessNumberAsDuplicate()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strFile As String = fnSheet({
+            New String() {"거래처구분", "거래처", "전화번호", "팩스번호", "홈페이지", "은행", "계좌번호", "예금주", "이름", "휴대폰", "이메일", "상호", "대표자", "등록번호", "소재지", "업태", "종목", "메모"},
+            New String() {"매입", "거래A " & strTag, "", "", "", "", "", "", "", "", "", "", "", "10" & strTag, "", "", "", ""},
+            New String() {"매입", "거래B " & strTag, "", "", "", "", "", "", "", "", "", "", "", "10" & strTag, "", "", "", ""}})
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Dim frm As New frmAgentAddByExcel("")
+        frm.Show()
+        Dialogs.Pump(300)
+        Dim seen As New List(Of String)
+        ' The file as the picker takes it: its folder typed in the name box and opened, then its name.
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
+            {GetType(CommonDialog).GetNestedType("DialogForm", flags), Sub(f)
+                                                                          Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(frm.OpenFileDialog1), ComboBox)
+                                                                          Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(frm.OpenFileDialog1), Button)
+                                                                          cboName.Text = IO.Path.GetDirectoryName(strFile)
+                                                                          Dialogs.Click(btnOpen)
+                                                                          Dim sw As Stopwatch = Stopwatch.StartNew()
+                                                                          Do
+                                                                              Dialogs.Pump(200)
+                                                                              cboName.Text = IO.Path.GetFileName(strFile)
+                                                                              Dialogs.Click(btnOpen)
+                                                                          Loop Until f.DialogResult = DialogResult.OK OrElse sw.ElapsedMilliseconds > 10000
+                                                                      End Sub}},
+                   Sub() Dialogs.Click(frm.btnLoad))
+        Assert.True(frm.chkDupliCheckTF.Checked)
+        sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)), Sub() Dialogs.Click(frm.btnOk), Function(x) DialogResult.Yes)
+        Assert.Contains(seen, Function(x) x.Contains("1건의 거래처 등록이 완료되었습니다. (중복: 1건"))
+        frm.Dispose()
+        IO.File.Delete(strFile)
+    End Sub
 End Class
