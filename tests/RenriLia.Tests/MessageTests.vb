@@ -1016,4 +1016,41 @@ Public Class MessageTests
             End Using
         End Try
     End Sub
+
+    ' 메시지 통계 with a sender number chosen counts that number's texts alone.
+    <Fact>
+    Public Sub MessageStatisticsCountTheChosenSendersTextsAlone()
+        Session.SignIn()
+        Dim strSender As String = "02" & (New Random()).Next(10000000, 99999999).ToString()
+        Using answers As New Answers()
+            AddMember(strTag & " 통계", "01066612012")
+            Dim sms As ucSms = OpenMessages(answers, strSender)
+            FindMembers(sms)
+            sms.lvSmsMember.Items.Cast(Of ListViewItem)().Single().Checked = True
+            sms.chkAdverTF.Checked = False
+            sms.UcMsgBox1.txtContents.Text = strTag & " 통계 문자"
+            answers.Reply("충전하시겠습니까", DialogResult.No)
+            answers.When(Of RiverControl.frmSmsNotice)(Sub(f) f.DialogResult = DialogResult.OK)
+            answers.When(Of frmSmsSendResult)(Sub(f) f.DialogResult = DialogResult.OK)
+            Dialogs.Click(sms.btnSmsSend)
+            Dialogs.Pump(500)
+            sms.ParentForm.Dispose()
+            ' A text of today from another of the account's numbers.
+            DBCONN.fnGetExecProcScalar(0, "CS_SMS_SEND", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@Phone", "01066612013"),
+                                       New SqlClient.SqlParameter("@Sender", "0299990000"), New SqlClient.SqlParameter("@Message", strTag), New SqlClient.SqlParameter("@SendDate", Now), New SqlClient.SqlParameter("@SendDiv", "S"))
+            Dim host As New Form With {.Width = 1400, .Height = 900}
+            Dim status As New ucSms With {.Dock = DockStyle.Fill}
+            host.Controls.Add(status)
+            host.Show()
+            WaitList(status)
+            status.TabControl1.SelectedTab = status.tabMsgStatus
+            WaitList(status)
+            status.cboMsgStatusSender.SelectedIndex = status.cboMsgStatusSender.Items.Cast(Of Object)().ToList().FindIndex(Function(o) o.ToString() = strTag)
+            Dialogs.Click(status.btnMsgStatusRefresh)
+            WaitList(status)
+            Dim row As ListViewItem = status.lvSmsMsgStatus.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text = Today.Day & "일")
+            Assert.Equal("1", row.SubItems(1).Text)
+            host.Dispose()
+        End Using
+    End Sub
 End Class
