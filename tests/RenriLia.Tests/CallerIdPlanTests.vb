@@ -855,11 +855,12 @@ Public Class CallerIdPlanTests
         End Try
     End Sub
 
-    ' Issue 37: the message screen's call list narrows by its dates and its keyword: of a number's
-    ' call today, its call of months ago (stored by the test's own call) and another number's call
-    ' today, the number typed finds today's alone; the call statistics count today's two by day.
+    ' Issue 37: the message screen's call list narrows by its dates, its keyword and its staff member:
+    ' of a number's call today, its call of months ago (stored by the test's own call), another
+    ' number's call today and one a staff member took, the number typed finds today's alone, the
+    ' staff member chosen the one they took; the call statistics count today's three by day.
     <Fact>
-    Public Sub CallListNarrowsByDateAndKeyword()
+    Public Sub CallListNarrowsByDateKeywordAndStaff()
         Session.SignIn()
         Dim strPhone As String = fnMobile()
         Dim strOther As String = fnMobile()
@@ -869,6 +870,12 @@ Public Class CallerIdPlanTests
                                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                    New SqlParameter("@PhoneNumber", strPhone),
                                    New SqlParameter("@RegDate", Now.AddDays(-100)))
+        ' A call taken by a staff member.
+        Dim strStaff As String = "수신" & strOther.Substring(7)
+        Dim strTaken As String = fnMobile()
+        DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", 0), New SqlParameter("@LoginName", strStaff))
+        VARS_COMBO.fnInitDataSet()
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_CALL_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PhoneNumber", strTaken), New SqlParameter("@ReceiveTF", True), New SqlParameter("@RcvUserName", strStaff))
         Dim host As New Form With {.Width = 1400, .Height = 900}
         Dim sms As New ucSms With {.Dock = DockStyle.Fill}
         Try
@@ -887,8 +894,17 @@ Public Class CallerIdPlanTests
                     If Not sms.BackgroundWorker1.IsBusy AndAlso Not fnRows().SequenceEqual({strPhone}) Then Dialogs.Click(sms.btnCallRefresh)
                 Loop Until (fnRows().SequenceEqual({strPhone}) AndAlso Not sms.BackgroundWorker1.IsBusy) OrElse sw.ElapsedMilliseconds > 10000
                 Assert.Equal({strPhone}, fnRows())
+                ' The staff member chosen: the call they took alone.
+                sms.txtCallKeyword.Text = ""
+                sms.cboRcvUserName.SelectedItem = sms.cboRcvUserName.Items.Cast(Of Object)().Single(Function(c) c.ToString() = strStaff)
+                sw.Restart()
+                Do
+                    Dialogs.Pump(200)
+                    If Not sms.BackgroundWorker1.IsBusy AndAlso Not fnRows().SequenceEqual({strTaken}) Then Dialogs.Click(sms.btnCallRefresh)
+                Loop Until (fnRows().SequenceEqual({strTaken}) AndAlso Not sms.BackgroundWorker1.IsBusy) OrElse sw.ElapsedMilliseconds > 10000
+                Assert.Equal({strTaken}, fnRows())
 
-                ' The call statistics of the period shown count today's two received calls, not
+                ' The call statistics of the period shown count today's three received calls, not
                 ' the one of months ago.
                 sms.TabControl1.SelectedTab = sms.tabCallStatus
                 Dim stats As New List(Of String)
@@ -898,7 +914,7 @@ Public Class CallerIdPlanTests
                     If Not sms.BackgroundWorker1.IsBusy Then stats = sms.lvSmsCallStatus.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join("|", i.Text, i.SubItems(1).Text, i.SubItems(2).Text, i.SubItems(4).Text)).ToList()
                     If Not sms.BackgroundWorker1.IsBusy AndAlso stats.Count = 0 Then Dialogs.Click(sms.btnCallStatusRefresh)
                 Loop Until stats.Count > 0 OrElse sw.ElapsedMilliseconds > 10000
-                Assert.Equal({Now.Day & "일|2|0|2"}, stats)
+                Assert.Equal({Now.Day & "일|3|0|3"}, stats)
             End Using
         Finally
             host.Dispose()
