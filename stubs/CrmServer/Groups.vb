@@ -9,6 +9,9 @@
 '                         Source is that value (...@Source!=value: whose Source isn't); ... ending
 '                         .. (count.., with a key Source@lo..hi): over the rows whose value is at
 '                         most this row's (a running total)
+'   again(Col), again(Col/Col2)  the share in percent (one decimal) of the group's values of Col that
+'                         stand on two rows or more (of other values of Col2): the members who came
+'                         back (a second booking, counsel or purchase), of all who came
 '   #value                that value
 '   anything else         a key: a stored or joined column, or a part of a date (day(Col),
 '                         month(Col), year(Col), hour(Col), weekday(Col))
@@ -118,13 +121,19 @@ Public Module Groups
 
     Private Function IsKey(strSource As String) As Boolean
         If Regex.IsMatch(strSource, "@\d+\.\.\d+$") Then Return True
-        Return Not (strSource.StartsWith("count") OrElse strSource.StartsWith("exists") OrElse strSource.StartsWith("sum(") OrElse strSource.StartsWith("#"))
+        Return Not (strSource.StartsWith("count") OrElse strSource.StartsWith("exists") OrElse strSource.StartsWith("sum(") OrElse strSource.StartsWith("again(") OrElse strSource.StartsWith("#"))
     End Function
 
     ' The value of a column's source over a group's rows (a key reads the first row).
     Private Function Measure(strSource As String, rows As List(Of DataRow)) As String
         If strSource Is Nothing Then Return ""
         If strSource.StartsWith("#") Then Return strSource.Substring(1)
+        Dim again As Match = Regex.Match(strSource, "^again\((.+?)(?:/(.+))?\)$")
+        If again.Success Then
+            Dim byCol = rows.Where(Function(r) r.RowState <> DataRowState.Detached).GroupBy(Function(r) Verbs.Value(r, again.Groups(1).Value)).ToList()
+            Dim intBack As Integer = byCol.Where(Function(g) g.Select(Function(r) If(again.Groups(2).Success, CObj(Verbs.Value(r, again.Groups(2).Value)), r)).Distinct().Count() > 1).Count
+            Return If(byCol.Count = 0, "0", Math.Round(100D * intBack / byCol.Count, 1).ToString(CultureInfo.InvariantCulture))
+        End If
         Dim fn As Match = Regex.Match(strSource, "^(?:sum\((.+?)\)(?:/(\d+|count))?|count|exists)(?:@(.+?)(!?)=(\w+))?$")
         If Not fn.Success Then Return Verbs.Value(rows(0), strSource)
         ' (The placeholder row of a line that matched none, which isn't in its table, counts none.)

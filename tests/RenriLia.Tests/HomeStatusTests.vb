@@ -794,4 +794,31 @@ Public Class HomeStatusTests
         Assert.DoesNotContain(status.lvPayGraphUser.Items.Cast(Of ListViewItem)(), Function(i) i.Text = strStaff)
         frm.Dispose()
     End Sub
+
+    ' 재예약율 (and 재상담율, 재구매율 the same way): the share of the period's members who booked
+    ' again within it. One of two came back; the other's second booking falls after the period.
+    <Fact>
+    Public Sub RebookingRateCountsTheMembersWhoBookedAgainInThePeriod()
+        Session.SignIn()
+        Dim dteStart As New Date(Today.Year - 3, 3, 1)
+        Using New Dialogs()
+            Dim intBack As Integer = AddMember("재예약-" & strTag)
+            Dim intOnce As Integer = AddMember("한번예약-" & strTag)
+            For Each pair In {Tuple.Create(intBack, 5), Tuple.Create(intBack, 20), Tuple.Create(intOnce, 10), Tuple.Create(intOnce, 40)}
+                Proc("CS_MEMBER_RESERVE_INSERT", "ReserveKey", 0, "MemberKey", pair.Item1, "ReserveStatus", "예약중", "ReserveDate", dteStart.AddDays(pair.Item2).AddHours(10))
+            Next
+        End Using
+        Using New Dialogs()
+            Dim reserve As New ucStatusReserve()
+            Dim frm As Form = Host(reserve)
+            WaitFor(reserve.BackgroundWorker1)
+            reserve.dtpBookingDaily.fnSetStartDate = dteStart
+            reserve.dtpBookingDaily.fnSetEndDate = dteStart.AddMonths(1).AddDays(-1)
+            WaitFor(reserve.BackgroundWorker1)
+            Dialogs.Click(reserve.btnSearchDaily)
+            WaitFor(reserve.BackgroundWorker1)
+            Assert.Equal("50%", reserve.txtStatusDailyD.Text)
+            frm.Dispose()
+        End Using
+    End Sub
 End Class
