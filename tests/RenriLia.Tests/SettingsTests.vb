@@ -540,4 +540,29 @@ Public Class SettingsTests
         Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_CFG_AGERANGE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
         Assert.Single(dt.Rows.Cast(Of DataRow)(), Function(r) r("AgeRangeName").ToString() = strName)
     End Sub
+    ' 출입 설정's 입장/퇴장 names are read back at the next sign-in.
+    <Fact>
+    Public Sub AttendNamesOutliveSignIn()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            ' 시스템 설정 saved once: the account's own settings row, which the sign-in reads.
+            Dim sys As New frmConfigSystem()
+            sys.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(sys.btnOk)
+            Dialogs.Pump(300)
+            sys.Dispose()
+            Dim frm As New frmConfigAttend()
+            frm.Show()
+            Dialogs.Pump(500)
+            frm.txtAttendInName.Text = "등원"
+            frm.txtAttendOutName.Text = "하원"
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+        End Using
+        Assert.Equal("등원", VARS_ATTEND.VARS_ATTEND_IN_NAME)
+        Assert.Equal("하원", VARS_ATTEND.VARS_ATTEND_OUT_NAME)
+    End Sub
 End Class
