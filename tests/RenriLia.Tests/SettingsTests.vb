@@ -565,4 +565,19 @@ Public Class SettingsTests
         Assert.Equal("등원", VARS_ATTEND.VARS_ATTEND_IN_NAME)
         Assert.Equal("하원", VARS_ATTEND.VARS_ATTEND_OUT_NAME)
     End Sub
+    ' 시스템 설정 → 담당자 관리 shows the account owner's name as 이름(관리자).
+    <Fact>
+    Public Sub StaffPageShowsTheOwnersName()
+        Session.SignIn()
+        Using New Dialogs()
+            For Each blnSave As Boolean In {True, False}
+                Dim sys As New frmConfigSystem()
+                sys.Show()
+                Dialogs.Pump(500)
+                If blnSave Then Dialogs.Click(sys.btnOk) Else Assert.Equal("김대표", sys.txtUserName.Text)
+                Dialogs.Pump(300)
+                sys.Dispose()
+            Next
+        End Using
+    End Sub
 End Class
