@@ -580,35 +580,35 @@ Public Class SettingsTests
             Next
         End Using
     End Sub
-    ' 로고 설정's main logo, once uploaded, is the main window's logo at the next sign-in.
+    ' 로고 설정's login logo, once uploaded, is still the login window's logo after the next sign-in.
     <Fact>
-    Public Sub MainLogoIsShownAfterSignIn()
+    Public Sub LoginLogoOutlivesSignIn()
         Session.SignIn()
         Dim strFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(strFolder)
         Using bmp As New Drawing.Bitmap(128, 72)
-            bmp.Save(IO.Path.Combine(strFolder, "logo.png"), Drawing.Imaging.ImageFormat.Png)
+            bmp.Save(IO.Path.Combine(strFolder, "logo.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
         End Using
         Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
         Using ftp As New OnlineCommunityTests.LocalFtp(), ans As New ReserveTests.Answers()
             Dim sys As New frmConfigSystem()
             ans.Fill(GetType(CommonDialog).GetNestedType("DialogForm", flags)) =
                 Sub(f)
-                    Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(sys.OpenFileDialog3), ComboBox)
-                    Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(sys.OpenFileDialog3), Button)
-                    cboName.Text = IO.Path.Combine(strFolder, "logo.png")
+                    Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(sys.OpenFileDialog1), ComboBox)
+                    Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(sys.OpenFileDialog1), Button)
+                    cboName.Text = IO.Path.Combine(strFolder, "logo.jpg")
                     Dialogs.Click(btnOpen)
                 End Sub
             sys.Show()
             Dialogs.Pump(500)
-            Dialogs.Click(sys.btnMainImage)
+            Dialogs.Click(sys.btnLoginImage)
             Dialogs.Pump(1000)
             Dialogs.Click(sys.btnOk)
             Dialogs.Pump(300)
             sys.Dispose()
-            Assert.Contains(ans.Seen, Function(s) s.Contains("메인 로고가 등록되었습니다"))
+            Assert.Contains(ans.Seen, Function(s) s.Contains("로그인 로고가 등록되었습니다"))
             Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
         End Using
-        Assert.NotEqual("", VARS.VARS_PROGRAM_MAIN_LOGO)
+        Assert.NotEqual("", Global.RenriLia.My.MySettings.Default.CONFIG_LOGIN_LOGO_IMAGE)
     End Sub
 End Class
