@@ -540,4 +540,75 @@ Public Class SettingsTests
         Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_CFG_AGERANGE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
         Assert.Single(dt.Rows.Cast(Of DataRow)(), Function(r) r("AgeRangeName").ToString() = strName)
     End Sub
+    ' 출입 설정's 입장/퇴장 names are read back at the next sign-in.
+    <Fact>
+    Public Sub AttendNamesOutliveSignIn()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            ' 시스템 설정 saved once: the account's own settings row, which the sign-in reads.
+            Dim sys As New frmConfigSystem()
+            sys.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(sys.btnOk)
+            Dialogs.Pump(300)
+            sys.Dispose()
+            Dim frm As New frmConfigAttend()
+            frm.Show()
+            Dialogs.Pump(500)
+            frm.txtAttendInName.Text = "등원"
+            frm.txtAttendOutName.Text = "하원"
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+        End Using
+        Assert.Equal("등원", VARS_ATTEND.VARS_ATTEND_IN_NAME)
+        Assert.Equal("하원", VARS_ATTEND.VARS_ATTEND_OUT_NAME)
+    End Sub
+    ' 시스템 설정 → 담당자 관리 shows the account owner's name as 이름(관리자).
+    <Fact>
+    Public Sub StaffPageShowsTheOwnersName()
+        Session.SignIn()
+        Using New Dialogs()
+            For Each blnSave As Boolean In {True, False}
+                Dim sys As New frmConfigSystem()
+                sys.Show()
+                Dialogs.Pump(500)
+                If blnSave Then Dialogs.Click(sys.btnOk) Else Assert.Equal("김대표", sys.txtUserName.Text)
+                Dialogs.Pump(300)
+                sys.Dispose()
+            Next
+        End Using
+    End Sub
+    ' 로고 설정's login logo, once uploaded, is still the login window's logo after the next sign-in.
+    <Fact>
+    Public Sub LoginLogoOutlivesSignIn()
+        Session.SignIn()
+        Dim strFolder As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        IO.Directory.CreateDirectory(strFolder)
+        Using bmp As New Drawing.Bitmap(128, 72)
+            bmp.Save(IO.Path.Combine(strFolder, "logo.jpg"), Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
+        Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        Using ftp As New OnlineCommunityTests.LocalFtp(), ans As New ReserveTests.Answers()
+            Dim sys As New frmConfigSystem()
+            ans.Fill(GetType(CommonDialog).GetNestedType("DialogForm", flags)) =
+                Sub(f)
+                    Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(sys.OpenFileDialog1), ComboBox)
+                    Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(sys.OpenFileDialog1), Button)
+                    cboName.Text = IO.Path.Combine(strFolder, "logo.jpg")
+                    Dialogs.Click(btnOpen)
+                End Sub
+            sys.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(sys.btnLoginImage)
+            Dialogs.Pump(1000)
+            Dialogs.Click(sys.btnOk)
+            Dialogs.Pump(300)
+            sys.Dispose()
+            Assert.Contains(ans.Seen, Function(s) s.Contains("로그인 로고가 등록되었습니다"))
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+        End Using
+        Assert.NotEqual("", Global.RenriLia.My.MySettings.Default.CONFIG_LOGIN_LOGO_IMAGE)
+    End Sub
 End Class
