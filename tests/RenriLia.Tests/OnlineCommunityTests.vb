@@ -489,4 +489,25 @@ Public Class OnlineCommunityTests
         End Using
         File.Delete(strJpg)
     End Sub
+    ' 업무메모's keyword (찾기) leaves out the memos that don't hold it.
+    <Fact>
+    Public Sub MemoSearchKeepsToItsKeyword()
+        Session.SignIn()
+        Dim strTag As String = "MS" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New ReserveTests.Answers()
+            ans.Fill(GetType(frmPrivateMemoAdd)) = Sub(f)
+                                                       CType(f, frmPrivateMemoAdd).txtMemoContents.Text = strTag & " 택배 발송"
+                                                       Dialogs.Click(CType(f, frmPrivateMemoAdd).btnOk)
+                                                   End Sub
+            Dim list As New ucCommunityList("tabMemo")
+            Dim host As Form = fnHost(list)
+            WaitWorker(list.BackgroundWorker1)
+            Dialogs.Click(list.btnMemoAdd)
+            Assert.True(fnWaitFor(list.BackgroundWorker1, Function() list.lvMemo.Items.Cast(Of ListViewItem)().Any(Function(it) it.SubItems(2).Text = strTag & " 택배 발송")))
+            list.txtMemoKeyword.Text = strTag & " 재고"
+            Dialogs.Click(list.btnMemoSearch)
+            Assert.True(fnWaitFor(list.BackgroundWorker1, Function() list.lvMemo.Items.Count = 0))
+            host.Dispose()
+        End Using
+    End Sub
 End Class

@@ -739,4 +739,35 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
+    ' 회사일정 with 완료 일정 표시 unticked leaves a completed plan off its calendar.
+    <Fact>
+    Public Sub CompletedPlanLeavesTheCalendarWithItsBoxUnticked()
+        Session.SignIn()
+        Dim strTag As String = "CP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New Answers()
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim community As New ucCommunityList("tabBizPlan") With {.Dock = DockStyle.Fill}
+            host.Controls.Add(community)
+            host.Show()
+            Dialogs.Pump(1000)
+            ans.Fill(GetType(frmPlanAdd)) = Sub(f)
+                                                CType(f, frmPlanAdd).txtPlanTitle.Text = strTag & " 재고 조사"
+                                                CType(f, frmPlanAdd).chkCompleteTF.Checked = True
+                                                Dialogs.Click(CType(f, frmPlanAdd).btnOk)
+                                            End Sub
+            Dialogs.Click(community.btnPlanAdd)
+            Dim fnShown As Func(Of Boolean) = Function()
+                                                  Dim sw As Stopwatch = Stopwatch.StartNew()
+                                                  Do
+                                                      Dialogs.Pump(200)
+                                                  Loop While community.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+                                                  Dialogs.Pump(300)
+                                                  Return community.UcCalendar1.getCalendar.Appointments.Cast(Of RiverSchedule.Data.Appointment)().Any(Function(a) a.Subject.Contains(strTag))
+                                              End Function
+            Assert.True(fnShown())
+            community.chkCompleteTF.Checked = False
+            Assert.False(fnShown())
+            host.Dispose()
+        End Using
+    End Sub
 End Class
