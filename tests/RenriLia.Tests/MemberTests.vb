@@ -1458,4 +1458,34 @@ Public Class MemberTests
             info.ParentForm.Dispose()
         End Using
     End Sub
+    ' 회원 조회 → 회원 메모: a memo written in 회원 메모 등록 is removed there with 메모 삭제.
+    <Fact>
+    Public Sub MemoListRemovesAMemberMemo()
+        Session.SignIn()
+        Dim strTag As String = "MM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim memo As New frmMemberMemoAdd(fnAdd(strTag, "01055572001"))
+            memo.Show()
+            Dialogs.Pump(300)
+            memo.txtMemberMemo.Text = strTag & " 메모"
+            Dialogs.Click(memo.btnOk)
+            Dialogs.Pump(200)
+            memo.Dispose()
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        list.txtMemoKeyword.Text = strTag
+        Dim row As ListViewItem = fnTab(list, list.tabMemberMemo, list.lvMemberListMemo).Single()
+        Dim h As IntPtr = list.lvMemberListMemo.Handle
+        row.Selected = True
+        Dialogs.Pump(200)
+        Using New Dialogs(DialogResult.Yes)
+            Dialogs.Click(list.btnMemoRemove)
+            Dialogs.Pump(500)
+        End Using
+        Assert.Empty(fnTab(list, list.tabMemberMemo, list.lvMemberListMemo))
+        host.Dispose()
+    End Sub
 End Class
