@@ -60,6 +60,7 @@ Partial Public Class frmMemberAddNew
     Private Sub frmMemberAdd_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         sbInitCustomName()
         sbInitCombo()
+        frmMemberAddNew_Activated(Me, EventArgs.Empty)
         sbInitPermit()
 
         ' Set last, after every init step, so it never reads True while initialization is running.
@@ -68,8 +69,7 @@ Partial Public Class frmMemberAddNew
 
     Private Sub frmMemberAddNew_Activated(sender As Object, e As EventArgs) Handles Me.Activated
         ' Activated fires every time the form regains focus. The empty-list check fills these
-        ' combos only on the first activation. Load runs before that, so sbInitCombo sees these
-        ' combos still empty.
+        ' combos once: Load calls this before the member's values load into them.
         If cboBirthMonth.Items.Count = 0 Then
             Call RcCombo.fnSetComboMonth(cboBirthMonth, "월", "")
             ' Selects the first entry so the combo never starts with no selection.

@@ -1488,4 +1488,34 @@ Public Class MemberTests
         Assert.Empty(fnTab(list, list.tabMemberMemo, list.lvMemberListMemo))
         host.Dispose()
     End Sub
+    ' 정보 수정 saves the birth month the member was registered with: the month list is filled
+    ' before her values load into it.
+    <Fact>
+    Public Sub EditKeepsTheBirthMonth()
+        Session.SignIn()
+        Dim strTag As String = "ME" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim add As New frmMemberAddNew()
+            add.Show()
+            Dialogs.Pump(300)
+            add.txtMemberName.Text = strTag
+            add.txtMobile1.Text = "01055573001"
+            ReserveTests.SelectText(add.cboBirthMonth, "3월")
+            Dialogs.Click(add.btnOk)
+            Dialogs.Pump(200)
+            Dim intKey As Integer = add.fnGetMemberKey()
+            add.Dispose()
+            Dim frm As New frmMemberAddNew(intKey, "")
+            frm.Show()
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While frm.txtMemberName.Text <> strTag AndAlso sw.ElapsedMilliseconds < 10000
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey))
+            Assert.Equal(3, CInt(dt.Rows(0)("BirthMonth")))
+        End Using
+    End Sub
 End Class
