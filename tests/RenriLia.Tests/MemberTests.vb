@@ -1458,4 +1458,64 @@ Public Class MemberTests
             info.ParentForm.Dispose()
         End Using
     End Sub
+    ' 회원 조회 → 회원 메모: a memo written in 회원 메모 등록 is removed there with 메모 삭제.
+    <Fact>
+    Public Sub MemoListRemovesAMemberMemo()
+        Session.SignIn()
+        Dim strTag As String = "MM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim memo As New frmMemberMemoAdd(fnAdd(strTag, "01055572001"))
+            memo.Show()
+            Dialogs.Pump(300)
+            memo.txtMemberMemo.Text = strTag & " 메모"
+            Dialogs.Click(memo.btnOk)
+            Dialogs.Pump(200)
+            memo.Dispose()
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        list.txtMemoKeyword.Text = strTag
+        Dim row As ListViewItem = fnTab(list, list.tabMemberMemo, list.lvMemberListMemo).Single()
+        Dim h As IntPtr = list.lvMemberListMemo.Handle
+        row.Selected = True
+        Dialogs.Pump(200)
+        Using New Dialogs(DialogResult.Yes)
+            Dialogs.Click(list.btnMemoRemove)
+            Dialogs.Pump(500)
+        End Using
+        Assert.Empty(fnTab(list, list.tabMemberMemo, list.lvMemberListMemo))
+        host.Dispose()
+    End Sub
+    ' 정보 수정 saves the birth month the member was registered with: the month list is filled
+    ' before her values load into it.
+    <Fact>
+    Public Sub EditKeepsTheBirthMonth()
+        Session.SignIn()
+        Dim strTag As String = "ME" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim add As New frmMemberAddNew()
+            add.Show()
+            Dialogs.Pump(300)
+            add.txtMemberName.Text = strTag
+            add.txtMobile1.Text = "01055573001"
+            ReserveTests.SelectText(add.cboBirthMonth, "3월")
+            Dialogs.Click(add.btnOk)
+            Dialogs.Pump(200)
+            Dim intKey As Integer = add.fnGetMemberKey()
+            add.Dispose()
+            Dim frm As New frmMemberAddNew(intKey, "")
+            frm.Show()
+            Dim sw As Stopwatch = Stopwatch.StartNew()
+            Do
+                Dialogs.Pump(200)
+            Loop While frm.txtMemberName.Text <> strTag AndAlso sw.ElapsedMilliseconds < 10000
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey))
+            Assert.Equal(3, CInt(dt.Rows(0)("BirthMonth")))
+        End Using
+    End Sub
 End Class
