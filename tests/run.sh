@@ -1,7 +1,8 @@
 #!/usr/bin/env bash
 # Builds everything, then runs the tests under Xvfb, each test in a process of its own with
-# its own server stand-in and its own user folders: the program keeps its state in globals and in
-# the user's settings, as a desktop program does. Closes on the counts.
+# its own server stand-in and its own user folders (its own home too: Mono's file dialog keeps its
+# last folder there): the program keeps its state in globals and in the user's settings, as a
+# desktop program does. Closes on the counts.
 set -uo pipefail
 cd "$(dirname "$0")/.."
 dotnet build RenriLia.sln || exit 1
@@ -10,7 +11,7 @@ passed=0; failed=0
 # steps wait on timing that a loaded machine can stretch.
 run_test() {
     home=$(mktemp -d)
-    out=$(XDG_DATA_HOME="$home/data" XDG_CONFIG_HOME="$home/config" timeout 900 xvfb-run -a dotnet test \
+    out=$(HOME="$home" XDG_DATA_HOME="$home/data" XDG_CONFIG_HOME="$home/config" timeout 900 xvfb-run -a dotnet test \
           tests/RenriLia.Tests/RenriLia.Tests.vbproj --no-build --filter "FullyQualifiedName=RenriLia.Tests.$1" 2>&1)
     rm -rf "$home"
     echo "$out" | grep -v ": warning "

@@ -596,8 +596,13 @@ Public Class SettingsTests
                 Sub(f)
                     Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(sys.OpenFileDialog1), ComboBox)
                     Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(sys.OpenFileDialog1), Button)
-                    cboName.Text = IO.Path.Combine(strFolder, "logo.jpg")
-                    Dialogs.Click(btnOpen)
+                    ' (The dialog loads its folder in the background and may clear the box: asked again.)
+                    Dim sw As Stopwatch = Stopwatch.StartNew()
+                    Do
+                        cboName.Text = IO.Path.Combine(strFolder, "logo.jpg")
+                        Dialogs.Click(btnOpen)
+                        Dialogs.Pump(200)
+                    Loop Until f.DialogResult = DialogResult.OK OrElse sw.ElapsedMilliseconds > 10000
                 End Sub
             sys.Show()
             Dialogs.Pump(500)
