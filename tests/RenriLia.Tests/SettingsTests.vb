@@ -596,16 +596,21 @@ Public Class SettingsTests
                 Sub(f)
                     Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(sys.OpenFileDialog1), ComboBox)
                     Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(sys.OpenFileDialog1), Button)
-                    ' (The dialog loads its folder in the background and may clear the box: asked again.)
+                    ' The file's name once the dialog has drawn its folder's thumbnails: Mono's dialog
+                    ' hangs when it changes folder or closes while it still draws them. (It loads the
+                    ' folder in the background and may clear the box: asked again.)
                     Dim sw As Stopwatch = Stopwatch.StartNew()
                     Do
-                        cboName.Text = IO.Path.Combine(strFolder, "logo.jpg")
-                        Dialogs.Click(btnOpen)
                         Dialogs.Pump(200)
+                        cboName.Text = "logo.jpg"
+                        Dialogs.Click(btnOpen)
                     Loop Until f.DialogResult = DialogResult.OK OrElse sw.ElapsedMilliseconds > 10000
                 End Sub
             sys.Show()
             Dialogs.Pump(500)
+            ' The dialog opens in the logo's folder, not in the last one (the program's own folder, where
+            ' other tests leave images).
+            sys.OpenFileDialog1.InitialDirectory = strFolder
             Dialogs.Click(sys.btnLoginImage)
             Dialogs.Pump(1000)
             Dialogs.Click(sys.btnOk)
