@@ -568,8 +568,7 @@ Public Module Verbs
         ' last(TABLE.Col[...]): Col of the last written of the rows the join finds (a member's latest sale);
         ' min(...), max(...): the earliest or latest date of them (a member's first entry of a day).
         Dim pick As Match = Regex.Match(strCol, "^(last|min|max)\((\w+\.\w+\[.+\])\)$")
-        Dim blnLast As Boolean = pick.Success
-        If blnLast Then strCol = pick.Groups(2).Value
+        If pick.Success Then strCol = pick.Groups(2).Value
         Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(.+)\]$")
         If join.Success Then
             For Each strKeys As String In join.Groups(3).Value.Split("/"c)
@@ -583,8 +582,10 @@ Public Module Verbs
                 Dim matches As List(Of DataRow) = Store.GetTable(join.Groups(1).Value).Rows.Cast(Of DataRow)().Where(Function(r) If(blnEnds, Value(r, strThere).Trim().EndsWith(strHere), Canon(Value(r, strThere)) = strHere) AndAlso
                     pairs.Skip(1).All(Function(p) If(p.Contains(">"), ToNumber(Value(r, p.Split(">"c)(0))) > ToNumber(Value(row, p.Split(">"c)(1))), Canon(Value(r, p.Split("="c)(0))) = Canon(Value(row, fnHere(p)))))).ToList()
                 If matches.Count = 0 Then Return ""
-                If pick.Groups(1).Value <> "last" Then matches = matches.OrderBy(Function(r) ToDate(Value(r, join.Groups(2).Value), r)).ToList()
-                If blnLast Then Return Value(If(pick.Groups(1).Value = "min", matches(0), matches.Last()), join.Groups(2).Value)
+                If pick.Success Then
+                    If pick.Groups(1).Value <> "last" Then matches = matches.OrderBy(Function(r) ToDate(Value(r, join.Groups(2).Value), r)).ToList()
+                    Return Value(If(pick.Groups(1).Value = "min", matches(0), matches.Last()), join.Groups(2).Value)
+                End If
                 If ColumnSpec.KindOf(join.Groups(2).Value) <> "n" OrElse join.Groups(2).Value.EndsWith("Key") Then Return Value(matches(0), join.Groups(2).Value)
                 Return matches.Sum(Function(r) ToNumber(Value(r, join.Groups(2).Value))).ToString(CultureInfo.InvariantCulture)
             Next
