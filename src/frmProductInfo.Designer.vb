@@ -303,8 +303,8 @@ Partial Class frmProductInfo
         Me.ColumnHeader44.Text = "결제"
         Me.ColumnHeader45.Text = "결제수단"
         Me.ColumnHeader46.Text = "결제일"
-        Me.ColumnHeader47.Text = "영수증"
-        Me.ColumnHeader48.Text = "계산서"
+        Me.ColumnHeader47.Text = "계산서"
+        Me.ColumnHeader48.Text = "명세서"
         Me.ColumnHeader4.Text = "메모"
         Me.Panel3.Controls.AddRange(New System.Windows.Forms.Control() {Me.cboStockDiv, Me.txtProductStockKeyword, Me.btnProductStockKeyword, Me.btnProductStockAdd, Me.btnProductStockModify, Me.btnProductStockRemove, Me.btnProductStockExcel, Me.btnProductStockPrint})
         Me.cboStockDiv.Location = New System.Drawing.Point(8, 8)
