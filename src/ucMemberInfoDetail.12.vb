@@ -128,7 +128,7 @@ Partial Public Class ucMemberInfoDetail
 
                 stMemberInfoCall.fnClear()
 
-                stMemberInfoCall.fnSetText1("검색 " & RcUserLib.fnFormatComma(dt.Rows.Count) & "건")
+                stMemberInfoCall.fnSetText1("검색 " & RcUserLib.fnFormatComma(dtData.Rows.Count) & "건")
                 stMemberInfoCall.fnSetText2("수신 " & RcUserLib.fnFormatComma(intSumReceive) & "건")
                 stMemberInfoCall.fnSetText3("발신 " & RcUserLib.fnFormatComma(intSumSend) & "건")
                 stMemberInfoCall.fnSetText4("부재 " & RcUserLib.fnFormatComma(intSumMiss) & "건")

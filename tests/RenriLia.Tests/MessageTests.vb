@@ -988,7 +988,7 @@ Public Class MessageTests
     End Sub
 
     ' A staff member without 모든 회원 조회 (whose views send her scope) finds on a member's 통화 tab
-    ' the call of her own member, none of another's.
+    ' the call of her own member, none of another's, and the tab's footer counts the calls listed.
     <Fact>
     Public Sub StaffWithoutAllMembersSeesOnlyHerMembersCalls()
         Session.SignIn()
@@ -1007,6 +1007,7 @@ Public Class MessageTests
                 detail.TabControl1.SelectedTab = detail.tabMemberCall
                 Dialogs.Pump(500)
                 counts.Add(detail.lvMemberInfoCall.Items.Count)
+                Assert.Contains("검색 " & detail.lvMemberInfoCall.Items.Count & "건", detail.stMemberInfoCall.Text)
                 info.ParentForm.Dispose()
             Next
             Assert.Equal({0, 1}, counts)
