@@ -565,9 +565,10 @@ Public Module Verbs
         ' Key&Key2There=Key2Here: every pair holds; a KeyHere @Param is the call's parameter (a row of
         ' a service list joined to the account's own row of it). Key&ColThere>#value: only the rows
         ' there whose Col is above the value (a sale's earned points, not those spent).
-        ' last(TABLE.Col[...]): Col of the last written of the rows the join finds (a member's latest sale);
+        ' last(TABLE.Col[...]): Col of the last written of the rows the join finds; .../DateCol): of the one
+        ' latest by DateCol, ties the last written (a member's latest sale);
         ' min(...), max(...): the earliest or latest date of them (a member's first entry of a day).
-        Dim pick As Match = Regex.Match(strCol, "^(last|min|max)\((\w+\.\w+\[.+\])\)$")
+        Dim pick As Match = Regex.Match(strCol, "^(last|min|max)\((\w+\.\w+\[.+\])(?:/(\w+))?\)$")
         If pick.Success Then strCol = pick.Groups(2).Value
         Dim join As Match = Regex.Match(strCol, "^(\w+)\.(\w+)\[(.+)\]$")
         If join.Success Then
@@ -583,7 +584,7 @@ Public Module Verbs
                     pairs.Skip(1).All(Function(p) If(p.Contains(">"), ToNumber(Value(r, p.Split(">"c)(0))) > ToNumber(Value(row, p.Split(">"c)(1))), Canon(Value(r, p.Split("="c)(0))) = Canon(Value(row, fnHere(p)))))).ToList()
                 If matches.Count = 0 Then Return ""
                 If pick.Success Then
-                    If pick.Groups(1).Value <> "last" Then matches = matches.OrderBy(Function(r) ToDate(Value(r, join.Groups(2).Value), r)).ToList()
+                    If pick.Groups(1).Value <> "last" OrElse pick.Groups(3).Success Then matches = matches.OrderBy(Function(r) ToDate(Value(r, If(pick.Groups(3).Success, pick.Groups(3).Value, join.Groups(2).Value)), r)).ToList()
                     Return Value(If(pick.Groups(1).Value = "min", matches(0), matches.Last()), join.Groups(2).Value)
                 End If
                 If ColumnSpec.KindOf(join.Groups(2).Value) <> "n" OrElse join.Groups(2).Value.EndsWith("Key") Then Return Value(matches(0), join.Groups(2).Value)

@@ -1518,4 +1518,55 @@ Public Class MemberTests
             Assert.Equal(3, CInt(dt.Rows(0)("BirthMonth")))
         End Using
     End Sub
+    ' Issue 76: the All tab's latest sale and check-in go by their own date and time: a sale dated
+    ' back (판매 일자) and a check-in at an earlier 임의 시간, each written last, are not the latest.
+    <Fact>
+    Public Sub MemberListLatestSaleGoesByItsOwnDate()
+        Session.SignIn()
+        Dim strTag As String = "MD" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intKey As Integer
+        Using New Dialogs()
+            HomeStatusTests.AddProduct(strTag & " 샴푸", 10000)
+            HomeStatusTests.AddProduct(strTag & " 린스", 8000)
+            intKey = fnAdd(strTag, "01055576001")
+        End Using
+        HomeStatusTests.Sell(intKey, strTag & " 샴푸")
+        Dim sale As New frmMemberPaymentAddNew(intKey, 0, 0, 0, 0)
+        Using tmr As New Timer With {.Interval = 20}
+            AddHandler tmr.Tick, Sub()
+                                     For Each f As Form In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+                                         If TypeOf f Is frmMemberPaymentAddMethod Then DirectCast(f, frmMemberPaymentAddMethod).dtpSellDate.Value = Today.AddDays(-6)
+                                         f.DialogResult = DialogResult.OK
+                                     Next
+                                 End Sub
+            tmr.Start()
+            sale.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strTag & " 린스").txtProductTitle)
+            Dialogs.Pump(200)
+            Dialogs.Click(sale.btnOk)
+            Dialogs.Pump(500)
+        End Using
+        sale.Dispose()
+        Using New Dialogs()
+            For Each intMinutes As Integer In {20 * 60 + 15, 9 * 60}
+                Dim attend As New frmMemberAttendAdd(intKey)
+                attend.Show()
+                Dialogs.Pump(300)
+                attend.rsTimeDiv.Checked = False
+                attend.dtpAttendTime.Value = Today.AddMinutes(intMinutes)
+                Dialogs.Click(attend.btnOk)
+                attend.Dispose()
+            Next
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim list As New ucMemberList With {.Dock = DockStyle.Fill}
+        host.Controls.Add(list)
+        host.Show()
+        Dialogs.Pump(500)
+        Dim row As ListViewItem = fnFind(list, strTag).Single()
+        Assert.Equal({strTag & " 샴푸", "10,000", Today.ToString("yyyy-MM-dd"), "20:15"},
+                     {list.chLastPayment, list.chLastPayPrice, list.chLastPayDate, list.chAttendToday}.Select(Function(c) row.SubItems(c.Index).Text).ToArray())
+        host.Dispose()
+    End Sub
 End Class
