@@ -77,11 +77,12 @@ Public Module Verbs
                 If rows.Count > 0 Then
                     row = rows(0)
                     ' The rows of its group that a later filter group(...) takes in (see InGroup) are
-                    ' written too, each keeping its key and moving each date as far as this row's moves.
+                    ' written too, each keeping its key and moving each date (by its name or a later
+                    ' column Name:d) as far as this row's moves.
                     For Each other As DataRow In InGroup(dt, spec, params, row).Skip(1)
                         For Each kv In params.Where(Function(p) Not Keeps(spec, p) AndAlso Not p.Key.Equals(strKeyParam, StringComparison.OrdinalIgnoreCase))
                             Dim dtmNew, dtmWas, dtmOther As DateTime
-                            Dim blnDate As Boolean = ColumnSpec.KindOf(kv.Key) = "d" AndAlso DateTime.TryParse(kv.Value, dtmNew) AndAlso DateTime.TryParse(Value(row, kv.Key), dtmWas) AndAlso DateTime.TryParse(Value(other, kv.Key), dtmOther)
+                            Dim blnDate As Boolean = If(spec.Columns.Skip(1).FirstOrDefault(Function(c) c.Name.Equals(kv.Key, StringComparison.OrdinalIgnoreCase)), New ColumnSpec(kv.Key)).Kind = "d" AndAlso DateTime.TryParse(kv.Value, dtmNew) AndAlso DateTime.TryParse(Value(row, kv.Key), dtmWas) AndAlso DateTime.TryParse(Value(other, kv.Key), dtmOther)
                             Store.Put(other, kv.Key, If(blnDate, (dtmOther + (dtmNew - dtmWas)).ToString("s", CultureInfo.InvariantCulture), kv.Value))
                         Next
                     Next

@@ -770,4 +770,40 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
+    ' Issue 76: with 종료 시간 사용 on, a weekly booking of four (10:00-11:00), its second edited to
+    ' 12:00-13:00 with 향후 일정: each later booking starts at 12:00 and ends at 13:00 on its own day.
+    <Fact>
+    Public Sub RepeatedBookingEditOfLaterOnesMovesTheirEnds()
+        Session.SignIn()
+        Dim strTag As String = "RE" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(60 + New Random().Next(0, 3000))
+        VARS_RESERVE.VARS_RESERVE_END_TIME_TF = True
+        Try
+            Using ans As New Answers()
+                Dim intKey As Integer = fnAddMember(strTag & " 바", "01066613013")
+                Dim fnSaved As Func(Of List(Of DataRow)) = Function() DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey)).Rows.Cast(Of DataRow)().OrderBy(Function(r) CDate(r("ReserveDate"))).ToList()
+                ans.Fill(GetType(frmPlanLoopSet)) = Sub(f)
+                                                        CType(f, frmPlanLoopSet).dtpEndDate.Value = dtpDay.AddDays(21)
+                                                        Dialogs.Click(CType(f, frmPlanLoopSet).btnOk)
+                                                    End Sub
+                ans.Fill(GetType(frmPlanLoopModifyOption)) = Sub(f) Dialogs.Click(CType(f, frmPlanLoopModifyOption).btnSelectAfter)
+                Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpDay, 10, 0, 11, 0)
+                Dialogs.Click(frm.btnSaveLoop)
+                Dialogs.Pump(300)
+                frm.Dispose()
+                Dim edit As New frmMemberReserveAdd(intKey, CInt(fnSaved()(1)("ReserveKey")), "", "", "", "")
+                edit.Show()
+                Dialogs.Pump(500)
+                SelectCode(edit.lbReserveTimeHour, 12)
+                SelectCode(edit.lbReserveEndHour, 13)
+                Dialogs.Click(edit.btnOk)
+                Dialogs.Pump(300)
+                edit.Dispose()
+                Assert.Equal({0, 7, 14, 21}.Select(Function(d) dtpDay.AddDays(d).AddHours(If(d = 0, 10, 12)).ToString("MM-dd HH:mm ") & dtpDay.AddDays(d).AddHours(If(d = 0, 11, 13)).ToString("MM-dd HH:mm")).ToArray(),
+                             fnSaved().Select(Function(r) CDate(r("ReserveDate")).ToString("MM-dd HH:mm ") & CDate(r("ReserveEnd")).ToString("MM-dd HH:mm")).ToArray())
+            End Using
+        Finally
+            VARS_RESERVE.VARS_RESERVE_END_TIME_TF = False
+        End Try
+    End Sub
 End Class
