@@ -1004,4 +1004,27 @@ Public Class SalesTests
         Assert.Equal("거래처-" & strTag, strOpened)
         list.ParentForm.Dispose()
     End Sub
+    ' Issue 76: 거래 내역 lists an entry, a sale and a 입고 written in that order by their dates, and
+    ' its 잔액 runs down that order.
+    <Fact>
+    Public Sub AccountListRunsItsBalanceByDate()
+        Session.SignIn()
+        DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@AccountKey", 0),
+                                   New SqlClient.SqlParameter("@AccountDiv", False), New SqlClient.SqlParameter("@AccountDetail", "배송비-" & strTag),
+                                   New SqlClient.SqlParameter("@Price", 12000), New SqlClient.SqlParameter("@AccountDate", Today.AddHours(10)))
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@ProductName", "판매-" & strTag), New SqlClient.SqlParameter("@PayCount", 1), New SqlClient.SqlParameter("@PayPrice", 50000),
+                                   New SqlClient.SqlParameter("@SellDate", Today.AddHours(9)), New SqlClient.SqlParameter("@PayDate", Today.AddHours(9)))
+        DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_STOCK_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@StockKey", 0),
+                                   New SqlClient.SqlParameter("@StockDiv", True), New SqlClient.SqlParameter("@StockCount", 5), New SqlClient.SqlParameter("@PriceSum", 5000),
+                                   New SqlClient.SqlParameter("@StockDate", Today.AddHours(8)), New SqlClient.SqlParameter("@PayTF", False), New SqlClient.SqlParameter("@EtcMemo", "입고-" & strTag))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
+        list.chkViewStockTF.Checked = True
+        list.txtAccountKeyword.Text = strTag
+        Reload(list)
+        Dim strDay As String = Today.ToString("yyyy-MM-dd ")
+        Assert.Equal({strDay & "08:00 -5,000", strDay & "09:00 45,000", strDay & "10:00 33,000"},
+                     list.lvPaymentAccount.Items.Cast(Of ListViewItem)().Select(Function(li) li.Text & " " & li.SubItems(6).Text))
+        list.ParentForm.Dispose()
+    End Sub
 End Class
