@@ -40,8 +40,17 @@ Public Module Verbs
         Dim dt As DataTable = Store.GetTable(spec.Table)
         Dim rows As List(Of DataRow)
         Select Case spec.Verb
-            Case "select"
-                Return Answer(spec.Columns, Matching(dt, spec.Filters, params, False), dt)
+            Case "select", "setting"
+                rows = Matching(dt, spec.Filters, params, False)
+                ' setting: where no row matches, one holding the filters' values alone (an account's
+                ' settings before it saved any, each read as nothing stored reads).
+                If rows.Count = 0 AndAlso spec.Verb = "setting" Then
+                    rows.Add(dt.NewRow())
+                    For Each f As String In spec.Filters
+                        Store.Put(rows(0), f.Split("="c)(0), If(params.ContainsKey(f.Split("="c).Last()), params(f.Split("="c).Last()), ""))
+                    Next
+                End If
+                Return Answer(spec.Columns, rows, dt)
             Case "count"
                 Return Total(spec, Matching(dt, spec.Filters, params, False), True)
             Case "sum"

@@ -1004,4 +1004,36 @@ Public Class SalesTests
         Assert.Equal("거래처-" & strTag, strOpened)
         list.ParentForm.Dispose()
     End Sub
+
+    ' After 시스템 설정 is saved, a sale in cash with 포인트 적립 and 자동 적립 still earns the program's rate (10%).
+    <Fact>
+    Public Sub SaleAfterSystemSettingsSavedEarnsItsPoints()
+        Session.SignIn()
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            Dim sys As New frmConfigSystem()
+            sys.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(sys.btnOk)
+            Dialogs.Pump(300)
+            sys.Dispose()
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            AddProduct("샴푸-" & strTag, 10000)
+            intMemberKey = AddMember("적립회원-" & strTag)
+        End Using
+        Dim seen As New List(Of String)
+        Dim sale As frmMemberPaymentAddNew = OpenSale(intMemberKey)
+        Dialogs.Click(Tile(sale.pnlMenu, "샴푸-" & strTag).txtProductTitle)
+        Dialogs.Pump(200)
+        WithDialog(Of frmMemberPaymentAddMethod)(seen,
+            Sub(f)
+                f.chkPointDepositTF.Checked = True
+                f.chkAutoPointTF.Checked = True
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(sale.btnOk))
+        Dialogs.Pump(500)
+        Assert.Equal(1000, CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                           New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Rows(0)("MemberPoint")))
+    End Sub
 End Class

@@ -621,4 +621,29 @@ Public Class SettingsTests
         End Using
         Assert.NotEqual("", Global.RenriLia.My.MySettings.Default.CONFIG_LOGIN_LOGO_IMAGE)
     End Sub
+
+    ' On an account that never saved 시스템 설정, 출입 설정's names are read back at the next sign-in,
+    ' and 시스템 설정 shows the owner's name as 이름(관리자).
+    <Fact>
+    Public Sub AttendNamesOutliveSignInBeforeSystemSettings()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim frm As New frmConfigAttend()
+            frm.Show()
+            Dialogs.Pump(500)
+            frm.txtAttendInName.Text = "입실"
+            frm.txtAttendOutName.Text = "퇴실"
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            Dim sys As New frmConfigSystem()
+            sys.Show()
+            Dialogs.Pump(500)
+            Assert.Equal("김대표", sys.txtUserName.Text)
+            sys.Dispose()
+        End Using
+        Assert.Equal("입실", VARS_ATTEND.VARS_ATTEND_IN_NAME)
+        Assert.Equal("퇴실", VARS_ATTEND.VARS_ATTEND_OUT_NAME)
+    End Sub
 End Class
