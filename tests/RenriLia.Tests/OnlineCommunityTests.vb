@@ -510,4 +510,24 @@ Public Class OnlineCommunityTests
             host.Dispose()
         End Using
     End Sub
+    ' 업무메모 written by the owner (no staff) shows the owner's name as its 작성자.
+    <Fact>
+    Public Sub OwnersMemoShowsItsWriter()
+        Session.SignIn()
+        Dim strTag As String = "MW" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New ReserveTests.Answers()
+            ans.Fill(GetType(frmPrivateMemoAdd)) = Sub(f)
+                                                       CType(f, frmPrivateMemoAdd).txtMemoContents.Text = strTag & " 작성자"
+                                                       Dialogs.Click(CType(f, frmPrivateMemoAdd).btnOk)
+                                                   End Sub
+            Dim list As New ucCommunityList("tabMemo")
+            Dim host As Form = fnHost(list)
+            WaitWorker(list.BackgroundWorker1)
+            Dialogs.Click(list.btnMemoAdd)
+            Assert.True(fnWaitFor(list.BackgroundWorker1, Function() list.lvMemo.Items.Cast(Of ListViewItem)().Any(Function(it) it.SubItems(2).Text = strTag & " 작성자")))
+            Dim row As ListViewItem = list.lvMemo.Items.Cast(Of ListViewItem)().First(Function(it) it.SubItems(2).Text = strTag & " 작성자")
+            Assert.Equal(VARS.VARS_LOGIN_USER_NAME, row.SubItems(3).Text)
+            host.Dispose()
+        End Using
+    End Sub
 End Class
