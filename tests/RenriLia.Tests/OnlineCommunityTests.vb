@@ -510,9 +510,10 @@ Public Class OnlineCommunityTests
             host.Dispose()
         End Using
     End Sub
-    ' 업무메모 written by the owner (no staff) shows the owner's name as its 작성자.
+
+    ' 업무메모 and a 회사일정 plan written by the owner (no staff) show the owner's name as their 작성자.
     <Fact>
-    Public Sub OwnersMemoShowsItsWriter()
+    Public Sub OwnersMemoAndPlanShowTheirWriter()
         Session.SignIn()
         Dim strTag As String = "MW" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Using ans As New ReserveTests.Answers()
@@ -528,6 +529,21 @@ Public Class OnlineCommunityTests
             Dim row As ListViewItem = list.lvMemo.Items.Cast(Of ListViewItem)().First(Function(it) it.SubItems(2).Text = strTag & " 작성자")
             Assert.Equal(VARS.VARS_LOGIN_USER_NAME, row.SubItems(3).Text)
             host.Dispose()
+
+            ' The owner's plan of the day shows the same writer in 일정 더보기.
+            ans.Fill(GetType(frmPlanAdd)) = Sub(f)
+                                                CType(f, frmPlanAdd).txtPlanTitle.Text = strTag & " 일정"
+                                                Dialogs.Click(CType(f, frmPlanAdd).btnOk)
+                                            End Sub
+            Using add As New frmPlanAdd(Today.AddHours(23))
+                add.ShowDialog()
+            End Using
+            Using day As New frmPlanDayDetail With {.dtpPlanDate = Today}
+                day.Show()
+                Dialogs.Pump(500)
+                Dim plan As ListViewItem = day.lvPlan.Items.Cast(Of ListViewItem)().First(Function(it) it.SubItems(1).Text = strTag & " 일정")
+                Assert.Equal(VARS.VARS_LOGIN_USER_NAME, plan.SubItems(plan.SubItems.Count - 1).Text)
+            End Using
         End Using
     End Sub
 End Class
