@@ -381,11 +381,13 @@ Public Module Verbs
     ' that gives none of the filters names no row.
     Friend Function Matching(dt As DataTable, filters As List(Of String), params As Dictionary(Of String, String), blnNeedOne As Boolean, Optional ByRef intNarrowing As Integer = 0) As List(Of DataRow)
         ' last(Key): of the rows the filters before it leave, only the last (the latest written) of
-        ' each Key goes on to the filters after it (a member's latest check-in, then whether it's in).
+        ' each Key goes on to the filters after it (a member's latest check-in, then whether it's in);
+        ' last(Key/DateCol): the latest by DateCol, ties the last written.
         Dim intLast As Integer = filters.FindIndex(Function(f) f.StartsWith("last("))
         If intLast >= 0 Then
-            Dim strKey As String = filters(intLast).Substring(5).TrimEnd(")"c)
-            Dim lasts As List(Of DataRow) = Matching(dt, filters.Take(intLast).ToList(), params, blnNeedOne).GroupBy(Function(r) Canon(Value(r, strKey))).Select(Function(g) g.Last()).ToList()
+            Dim strKey As String = filters(intLast).Substring(5).TrimEnd(")"c).Split("/"c)(0)
+            Dim strBy As String = filters(intLast).Substring(5).TrimEnd(")"c).Split("/"c).Last()
+            Dim lasts As List(Of DataRow) = Matching(dt, filters.Take(intLast).ToList(), params, blnNeedOne).OrderBy(Function(r) If(strBy = strKey, Date.MinValue, ToDate(Value(r, strBy), r))).GroupBy(Function(r) Canon(Value(r, strKey))).Select(Function(g) g.Last()).ToList()
             Return Matching(dt, filters.Skip(intLast + 1).ToList(), params, False).Where(Function(r) lasts.Contains(r)).ToList()
         End If
         Dim given As New List(Of String())

@@ -809,4 +809,34 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' The side panel goes by each member's latest check-in by its time: an exit by hand at an earlier
+    ' 임의 시간, written after the entry of now, leaves the member 출석, not 다녀감.
+    <Fact>
+    Public Sub SidePanelGoesByTheLatestCheckInTime()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim strTag As String = "ST" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intKey As Integer = fnAddMember(strTag & " 가", "")
+            For Each blnEntry As Boolean In {True, False}
+                Dim add As New frmMemberAttendAdd(intKey)
+                add.Show()
+                Dialogs.Pump(300)
+                add.rdoAttendType.Checked = blnEntry
+                add.rsTimeDiv.Checked = blnEntry
+                If Not blnEntry Then add.dtpAttendTime.Value = Today.AddMinutes(1)
+                Dialogs.Click(add.btnOk)
+                add.Dispose()
+            Next
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim panel As ucAttendMember = main.UcAttendMember1
+            panel.UpdateListMember()
+            Dialogs.Pump(300)
+            Dim fnNames = Function(flow As FlowLayoutPanel) flow.Controls.OfType(Of ucMemberItem)().Select(Function(m) CType(m.Tag, RiverControl.RcCode).fnCodeRow()("MemberName").ToString()).Where(Function(n) n.StartsWith(strTag)).ToList()
+            Assert.Equal({strTag & " 가"}, fnNames(panel.FlowLayoutPanel1))
+            Assert.Empty(fnNames(panel.FlowLayoutPanel2))
+            main.Dispose()
+        End Using
+    End Sub
 End Class

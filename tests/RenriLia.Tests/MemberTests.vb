@@ -1569,4 +1569,28 @@ Public Class MemberTests
                      {list.chLastPayment, list.chLastPayPrice, list.chLastPayDate, list.chAttendToday}.Select(Function(c) row.SubItems(c.Index).Text).ToArray())
         host.Dispose()
     End Sub
+    ' 회원 정보's 예약 내역 shows the member's latest booking by its day: one for an earlier day,
+    ' booked after it, is not the latest.
+    <Fact>
+    Public Sub MemberInfoListShowsTheLatestBookingByItsDay()
+        Session.SignIn()
+        Dim strTag As String = "MR" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        host.Show()
+        Using ans As New ReserveTests.Answers()
+            Dim intKey As Integer = fnAdd(strTag, "01055576002")
+            ans.Fill(GetType(frmMemberReserveAdd)) = Sub(f) Dialogs.Click(CType(f, frmMemberReserveAdd).btnOk)
+            For Each intDays As Integer In {20, 10}
+                Assert.True(FUNC_RESERVE.fnMemberReserveAdd(host, intKey, 0, Today.AddDays(intDays).AddHours(10).ToString("yyyy-MM-dd HH:mm:ss"), "", "", ""))
+            Next
+        End Using
+        Dim info As New ucMemberInfo(strTag) With {.Dock = DockStyle.Fill}
+        host.Controls.Add(info)
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(200)
+        Loop While (info.BackgroundWorkerList.IsBusy OrElse info.lvMember.Items.Count = 0) AndAlso sw.ElapsedMilliseconds < 10000
+        Assert.Equal(Today.AddDays(20).AddHours(10).ToString(), info.lvMember.Items.Cast(Of ListViewItem)().Single().SubItems(info.chReserveInfo.Index).Text)
+        host.Dispose()
+    End Sub
 End Class
