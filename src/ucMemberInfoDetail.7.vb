@@ -232,6 +232,13 @@ Partial Public Class ucMemberInfoDetail
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
 
+        ' Mono's ListView, unlike Windows' (which hands each row to the list's own thread), takes no
+        ' rows safely from another thread: a redraw meanwhile paints a red cross. The lists fill on
+        ' the control's thread.
+        If InvokeRequired Then
+            Invoke(New Action(Sub() BackgroundWorker1_DoWork(sender, e)))
+            Exit Sub
+        End If
         ' BackgroundWorker실행
         intDisplayDataKey = intMemberKey
 
