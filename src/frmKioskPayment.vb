@@ -292,6 +292,7 @@ Public Class frmKioskPayment
         txtPointUnit.Visible = False
 
         arProduct.Clear()
+        Me.pnlProducts.Controls.Clear()
         pnlSale.Visible = False
         pnlPointUse.Visible = False
         pnlPay.Visible = False

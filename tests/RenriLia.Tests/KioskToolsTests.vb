@@ -1327,4 +1327,43 @@ Public Class KioskToolsTests
         frm.Dispose()
         IO.File.Delete(strFile)
     End Sub
+    ' 도구 → 키오스크 판매 정보 open beside a sale: when the sale window closes, the kiosk greets
+    ' the next customer with no product line left from the last order.
+    <Fact>
+    Public Sub KioskPaymentScreenDropsTheOrderWhenTheSaleWindowCloses()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strProduct As String = "키오스크비움 " & strTag
+        Dim intMemberKey As Integer = fnAddMember("키오스크비움 " & strTag, "010" & fnDigits())
+        sbAnswerBy(New List(Of String), New Dictionary(Of Type, Action(Of Form)),
+                   Sub()
+                       Dim prod As New frmProductAdd(0)
+                       prod.Show()
+                       Dialogs.Pump(200)
+                       prod.txtProductName.Text = strProduct
+                       prod.txtProductPrice.SetMoneyValue = 2000
+                       Dialogs.Click(prod.btnOk)
+                       Dialogs.Pump(200)
+                       prod.Dispose()
+                   End Sub)
+        Dim myForms As Object = GetType(frmKioskPayment).Assembly.GetType("RenriLia.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim kiosk As frmKioskPayment = DirectCast(myForms.GetType().GetProperty("frmKioskPayment").GetValue(myForms), frmKioskPayment)
+        kiosk.Show()
+        Dialogs.Pump(500)
+        Dim sale As New frmMemberPaymentAddNew(intMemberKey, 0, 0, 0, 0)
+        sale.Show()
+        Dialogs.Pump(300)
+        sale.txtSearchKeyword.Text = strProduct
+        Dialogs.Click(sale.pnlCategory.Controls.OfType(Of RiverControl.RiverButton)().Single(Function(b) CInt(b.Tag) = -1))
+        Dialogs.Pump(200)
+        Dialogs.Click(sale.pnlMenu.Controls.OfType(Of ucProductItem)().Single(Function(p) p.txtProductTitle.Text = strProduct).txtProductTitle)
+        Dialogs.Pump(300)
+        Assert.Single(kiosk.pnlProducts.Controls.OfType(Of ucKioskPayItem)())
+        sale.Close()
+        Dialogs.Pump(300)
+        Assert.Equal("안녕하세요!", kiosk.txtMemberName.Text)
+        Assert.Empty(kiosk.pnlProducts.Controls.OfType(Of ucKioskPayItem)())
+        sale.Dispose()
+        kiosk.Close()
+    End Sub
 End Class
