@@ -646,4 +646,23 @@ Public Class SettingsTests
         Assert.Equal("입실", VARS_ATTEND.VARS_ATTEND_IN_NAME)
         Assert.Equal("퇴실", VARS_ATTEND.VARS_ATTEND_OUT_NAME)
     End Sub
+    ' 시스템 설정 saved (as the kiosk sale screen's 환경설정 opens it) before the booking settings
+    ' ever were: the next sign-in keeps the booking grid's own gap and hours, so 예약 등록 opens.
+    <Fact>
+    Public Sub SystemSettingsSavedFirstLeaveTheBookingGridsDefaults()
+        Session.SignIn()
+        Dim seen As New List(Of String)
+        Dim sys As New frmConfigSystem("D")
+        sys.Show()
+        Dialogs.Pump(300)
+        sbAnswering(seen, Function(f) Nothing, Sub() Dialogs.Click(sys.btnOk))
+        sys.Dispose()
+        Assert.Contains(seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
+        Using New Dialogs()
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+        End Using
+        Assert.Equal(5, VARS_RESERVE.VARS_RESERVE_MINUTE_GAP)
+        Assert.Equal(0, VARS_RESERVE.VARS_RESERVE_BIZ_HOUR_START)
+        Assert.Equal(23, VARS_RESERVE.VARS_RESERVE_BIZ_HOUR_END)
+    End Sub
 End Class
