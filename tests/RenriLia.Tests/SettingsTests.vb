@@ -647,7 +647,8 @@ Public Class SettingsTests
         Assert.Equal("퇴실", VARS_ATTEND.VARS_ATTEND_OUT_NAME)
     End Sub
     ' 시스템 설정 saved (as the kiosk sale screen's 환경설정 opens it) before the booking settings
-    ' ever were: the next sign-in keeps the booking grid's own gap and hours, so 예약 등록 opens.
+    ' ever were: the next sign-in keeps the booking grid's own gap and hours, so 예약 등록 opens, and
+    ' its 24-hour times and booking pop-up.
     <Fact>
     Public Sub SystemSettingsSavedFirstLeaveTheBookingGridsDefaults()
         Session.SignIn()
@@ -664,5 +665,7 @@ Public Class SettingsTests
         Assert.Equal(5, VARS_RESERVE.VARS_RESERVE_MINUTE_GAP)
         Assert.Equal(0, VARS_RESERVE.VARS_RESERVE_BIZ_HOUR_START)
         Assert.Equal(23, VARS_RESERVE.VARS_RESERVE_BIZ_HOUR_END)
+        Assert.Equal("HH:mm", VARS_RESERVE.VARS_RESERVE_24HOUR_FORMAT)
+        Assert.True(VARS_RESERVE.VARS_RESERVE_POPUP_TF)
     End Sub
 End Class
