@@ -1361,4 +1361,29 @@ Public Class ProductStaffTests
         info.Dispose()
         main.Dispose()
     End Sub
+
+    ' 직원 → 급여: a staff member's 기본급 comes from their 급여 계약.
+    <Fact>
+    Public Sub StaffPayOpensWithTheContractBase()
+        Session.SignIn()
+        Dim strName As String = "계약급-" & strTag
+        Dim intLoginKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                          New SqlClient.SqlParameter("@LoginKey", 0), New SqlClient.SqlParameter("@LoginName", strName)))
+        Dim contract As New frmStaffSalaryAdd(intLoginKey)
+        contract.Show()
+        Dialogs.Pump(300)
+        contract.txtSalaryBase.SetMoneyValue = 2500000
+        contract.txtSalaryPrice.SetMoneyValue = 30000000
+        Using New Dialogs()
+            Dialogs.Click(contract.btnOk)
+            Dialogs.Pump(300)
+        End Using
+        contract.Dispose()
+        Dim pay As New frmStaffPayAdd()
+        pay.Show()
+        Dialogs.Pump(500)
+        Dim row As DataGridViewRow = pay.DataGrid1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("LoginName").Value.ToString() = strName)
+        Assert.Equal("2,500,000", row.Cells("SalaryBase").FormattedValue)
+        pay.Dispose()
+    End Sub
 End Class
