@@ -1386,4 +1386,33 @@ Public Class ProductStaffTests
         Assert.Equal("2,500,000", row.Cells("SalaryBase").FormattedValue)
         pay.Dispose()
     End Sub
+
+    ' 상품 관리: a product given a 판매 옵션 shows "+1" in the list's 옵션 column.
+    <Fact>
+    Public Sub ProductWithAnOptionShowsItsCount()
+        Session.SignIn()
+        Dim strA As String = "옵션샴푸-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strA, 12000)
+        Row(list.lvProduct, strA).Selected = True
+        Dialogs.Pump(300)
+        WithDialog(Of frmProductOptionAdd)(seen,
+            Sub(f)
+                f.txtOptionName.Text = "대용량"
+                f.txtOptionPrice.SetMoneyValue = 15000
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnOptionAdd))
+        Dialogs.Click(list.btnKeywordSearch)
+        Reload(list.TabControl1, list.TabControl1.SelectedTab, list.BackgroundWorker1)
+        Assert.Equal("+1", Row(list.lvProduct, strA).SubItems(2).Text)
+        main.Dispose()
+    End Sub
 End Class
