@@ -372,6 +372,7 @@ Partial Public Class ucProductList
                         lvi.SubItems.Add("")
                         lvi.SubItems.Add("")
                         lvi.SubItems.Add("")
+                        lvi.SubItems.Add("")
 
                         If CBool(drRow("UseTF")) = True Then
                             lvi.SubItems.Add("○").ForeColor = Color.MediumSeaGreen

@@ -1415,4 +1415,28 @@ Public Class ProductStaffTests
         Assert.Equal("+1", Row(list.lvProduct, strA).SubItems(2).Text)
         main.Dispose()
     End Sub
+
+    ' 상품 관리: a set product's sale mark stands under 판매, and its 과세 cell stays blank.
+    <Fact>
+    Public Sub SetProductSaleMarkStandsUnderSale()
+        Session.SignIn()
+        Dim strSet As String = "판매세트-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        WithDialog(Of frmProductAddSet)(seen,
+            Sub(f)
+                f.txtProductName.Text = strSet
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAddSet))
+        Dim lviSet As ListViewItem = Row(list.lvProduct, strSet)
+        Assert.Equal({"", "○"}, {lviSet.SubItems(9).Text, lviSet.SubItems(10).Text})
+        main.Dispose()
+    End Sub
 End Class
