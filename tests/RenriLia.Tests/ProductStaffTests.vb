@@ -1361,4 +1361,82 @@ Public Class ProductStaffTests
         info.Dispose()
         main.Dispose()
     End Sub
+
+    ' 직원 → 급여: a staff member's 기본급 comes from their 급여 계약.
+    <Fact>
+    Public Sub StaffPayOpensWithTheContractBase()
+        Session.SignIn()
+        Dim strName As String = "계약급-" & strTag
+        Dim intLoginKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                          New SqlClient.SqlParameter("@LoginKey", 0), New SqlClient.SqlParameter("@LoginName", strName)))
+        Dim contract As New frmStaffSalaryAdd(intLoginKey)
+        contract.Show()
+        Dialogs.Pump(300)
+        contract.txtSalaryBase.SetMoneyValue = 2500000
+        contract.txtSalaryPrice.SetMoneyValue = 30000000
+        Using New Dialogs()
+            Dialogs.Click(contract.btnOk)
+            Dialogs.Pump(300)
+        End Using
+        contract.Dispose()
+        Dim pay As New frmStaffPayAdd()
+        pay.Show()
+        Dialogs.Pump(500)
+        Dim row As DataGridViewRow = pay.DataGrid1.Rows.Cast(Of DataGridViewRow)().Single(Function(r) r.Cells("LoginName").Value.ToString() = strName)
+        Assert.Equal("2,500,000", row.Cells("SalaryBase").FormattedValue)
+        pay.Dispose()
+    End Sub
+
+    ' 상품 관리: a product given a 판매 옵션 shows "+1" in the list's 옵션 column.
+    <Fact>
+    Public Sub ProductWithAnOptionShowsItsCount()
+        Session.SignIn()
+        Dim strA As String = "옵션샴푸-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strA, 12000)
+        Row(list.lvProduct, strA).Selected = True
+        Dialogs.Pump(300)
+        WithDialog(Of frmProductOptionAdd)(seen,
+            Sub(f)
+                f.txtOptionName.Text = "대용량"
+                f.txtOptionPrice.SetMoneyValue = 15000
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnOptionAdd))
+        Dialogs.Click(list.btnKeywordSearch)
+        Reload(list.TabControl1, list.TabControl1.SelectedTab, list.BackgroundWorker1)
+        Assert.Equal("+1", Row(list.lvProduct, strA).SubItems(2).Text)
+        main.Dispose()
+    End Sub
+
+    ' 상품 관리: a set product's sale mark stands under 판매, and its 과세 cell stays blank.
+    <Fact>
+    Public Sub SetProductSaleMarkStandsUnderSale()
+        Session.SignIn()
+        Dim strSet As String = "판매세트-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        WithDialog(Of frmProductAddSet)(seen,
+            Sub(f)
+                f.txtProductName.Text = strSet
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAddSet))
+        Dim lviSet As ListViewItem = Row(list.lvProduct, strSet)
+        Assert.Equal({"", "○"}, {lviSet.SubItems(9).Text, lviSet.SubItems(10).Text})
+        main.Dispose()
+    End Sub
 End Class
