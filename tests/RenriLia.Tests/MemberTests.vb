@@ -1593,4 +1593,34 @@ Public Class MemberTests
         Assert.Equal(Today.AddDays(20).AddHours(10).ToString(), info.lvMember.Items.Cast(Of ListViewItem)().Single().SubItems(info.chReserveInfo.Index).Text)
         host.Dispose()
     End Sub
+
+    ' A pass handed to another member (판매 현황 → 회원 변경) keeps its 연기: the pass's 연기 내역
+    ' lists it under its new member.
+    <Fact>
+    Public Sub HandedPassKeepsItsDelay()
+        Session.SignIn()
+        VARS.VARS_PAYMENT_SERVICE_COUNT = 1
+        Dim strTag As String = "MH" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim intFrom As Integer = fnAdd(strTag & " 가", "01055581001")
+            Dim intTo As Integer = fnAdd(strTag & " 나", "01055581002")
+            Dim intPayment As Integer = fnPass(intFrom)
+            Dim delay As New frmMemberDelayAdd(intFrom, intPayment)
+            delay.Show()
+            Dialogs.Pump(300)
+            delay.txtDelayName.Text = strTag & " 휴관"
+            Dialogs.Click(delay.btnOk)
+            Dialogs.Pump(200)
+            delay.Dispose()
+            ' The call 회원 변경 makes once the new member is picked (src/ucPaymentList.12.vb).
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_MEMBER", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@PaymentKey", intPayment), New SqlClient.SqlParameter("@OldMemberKey", intFrom),
+                                       New SqlClient.SqlParameter("@MemberKey", intTo))
+            Dim modify As New frmMemberPaymentModify2(intTo, intPayment)
+            modify.Show()
+            Dialogs.Pump(500)
+            Assert.Contains(modify.lvMemberDelay.Items.Cast(Of ListViewItem)(), Function(it) it.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(c) c.Text = strTag & " 휴관"))
+            modify.Dispose()
+        End Using
+    End Sub
 End Class
