@@ -385,9 +385,10 @@ Public Module Verbs
         ' last(Key/DateCol): the latest by DateCol, ties the last written.
         Dim intLast As Integer = filters.FindIndex(Function(f) f.StartsWith("last("))
         If intLast >= 0 Then
-            Dim strKey As String = filters(intLast).Substring(5).TrimEnd(")"c).Split("/"c)(0)
-            Dim strBy As String = filters(intLast).Substring(5).TrimEnd(")"c).Split("/"c).Last()
-            Dim lasts As List(Of DataRow) = Matching(dt, filters.Take(intLast).ToList(), params, blnNeedOne).OrderBy(Function(r) If(strBy = strKey, Date.MinValue, ToDate(Value(r, strBy), r))).GroupBy(Function(r) Canon(Value(r, strKey))).Select(Function(g) g.Last()).ToList()
+            Dim parts As String() = filters(intLast).Substring(5).TrimEnd(")"c).Split("/"c)
+            Dim before As IEnumerable(Of DataRow) = Matching(dt, filters.Take(intLast).ToList(), params, blnNeedOne)
+            If parts.Length > 1 Then before = before.OrderBy(Function(r) ToDate(Value(r, parts(1)), r))
+            Dim lasts As List(Of DataRow) = before.GroupBy(Function(r) Canon(Value(r, parts(0)))).Select(Function(g) g.Last()).ToList()
             Return Matching(dt, filters.Skip(intLast + 1).ToList(), params, False).Where(Function(r) lasts.Contains(r)).ToList()
         End If
         Dim given As New List(Of String())
