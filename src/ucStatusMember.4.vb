@@ -119,6 +119,8 @@ Partial Public Class ucStatusMember
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        ' The lists and charts are filled on the UI thread: Mono does not survive controls filled from the worker's own.
+        Invoke(New MethodInvoker(Sub()
         Try
 
             ' The tab is matched by Name, so a tab whose name matches none of these branches
@@ -162,6 +164,7 @@ Partial Public Class ucStatusMember
             ' and only hides the progress panel.
             fnErrorReport(Me.Text, ex)
         End Try
+                                 End Sub))
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
