@@ -546,4 +546,46 @@ Public Class OnlineCommunityTests
             End Using
         End Using
     End Sub
+    ' 업무메모 unticked 다른 계정과 공유 stays its writer's: a staff member's private memo is left out of
+    ' the owner's list, the shared one shows.
+    <Fact>
+    Public Sub PrivateMemoIsLeftOutOfAnothersList()
+        Session.SignIn()
+        Dim strTag As String = "PM" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim strId As String = strTag.ToLowerInvariant()
+        Using New Dialogs()
+            Dim staff As New frmStaffAdd()
+            staff.Show()
+            Dialogs.Pump(300)
+            staff.txtLoginName.Text = strTag & " 직원"
+            staff.chkUseTF.Checked = True
+            staff.txtLoginId.Text = strId
+            Dialogs.Click(staff.btnDupliCheck)
+            staff.txtLoginPwd.Text = "pw" & strId
+            staff.txtLoginPwd2.Text = "pw" & strId
+            Dialogs.Click(staff.btnOk)
+            Dialogs.Pump(300)
+            staff.Dispose()
+            Session.fnLogin(strId, "pw" & strId).Dispose()
+            For Each blnShare As Boolean In {False, True}
+                Dim memo As New frmPrivateMemoAdd()
+                memo.Show()
+                Dialogs.Pump(300)
+                memo.txtMemoContents.Text = strTag & " " & blnShare.ToString()
+                memo.chkShareTF.Checked = blnShare
+                Dialogs.Click(memo.btnOk)
+                Dialogs.Pump(300)
+                memo.Dispose()
+            Next
+            Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+        End Using
+        Dim list As New ucCommunityList("tabMemo")
+        Dim host As Form = fnHost(list)
+        WaitWorker(list.BackgroundWorker1)
+        list.txtMemoKeyword.Text = strTag
+        Dialogs.Click(list.btnMemoSearch)
+        Assert.True(fnWaitFor(list.BackgroundWorker1, Function() list.lvMemo.Items.Count > 0))
+        Assert.Equal({strTag & " True"}, list.lvMemo.Items.Cast(Of ListViewItem)().Select(Function(it) it.SubItems(2).Text).ToArray())
+        host.Dispose()
+    End Sub
 End Class
