@@ -286,9 +286,13 @@ Partial Public Class ucSms
             Me.UcMsgBox1.sbInitSmsStatus()
             Me.btnSmsSend.Enabled = Me.UcMsgBox1.fnGetValidTF
 
-            ' Items are cleared before the refill, so sender numbers are not listed twice.
+            ' Items are cleared before the refill, so sender numbers are not listed twice; the
+            ' lists' sender filters are refilled as the tab's load fills them.
             Me.cboSender.Items.Clear()
             fnSetAutoComboSmsSender(Me.cboSender, "")
+            For Each cbo As RiverCombo In {cboSendSender, cboMsgStatusSender}
+                cbo.Items.Clear() : fnSetAutoComboSmsSender(cbo, "발신번호") : cbo.SelectedIndex = 0
+            Next
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try

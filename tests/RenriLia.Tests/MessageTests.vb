@@ -1054,4 +1054,18 @@ Public Class MessageTests
             host.Dispose()
         End Using
     End Sub
+
+    ' A sender number registered from the tab's 발신번호 button is offered at once by the sent list's
+    ' and the statistics' sender filters.
+    <Fact>
+    Public Sub SenderRegisteredFromTheTabIsOfferedByItsFilters()
+        Session.SignIn()
+        Dim strSender As String = "02" & (New Random()).Next(10000000, 99999999).ToString()
+        Using answers As New Answers()
+            Dim sms As ucSms = OpenMessages(answers, strSender)
+            Assert.Contains(sms.cboSendSender.Items.Cast(Of Object)(), Function(o) o.ToString() = strTag)
+            Assert.Contains(sms.cboMsgStatusSender.Items.Cast(Of Object)(), Function(o) o.ToString() = strTag)
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
 End Class
