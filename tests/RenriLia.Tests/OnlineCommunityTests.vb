@@ -546,7 +546,7 @@ Public Class OnlineCommunityTests
             End Using
         End Using
     End Sub
-    ' 업무메모 unticked 다른 계정과 공유 stays its writer's: a staff member's private memo is left out of
+    ' 업무메모 (and 회사일정) unticked 다른 계정과 공유 stays its writer's: a staff member's private memo is left out of
     ' the owner's list, the shared one shows.
     <Fact>
     Public Sub PrivateMemoIsLeftOutOfAnothersList()
@@ -576,8 +576,21 @@ Public Class OnlineCommunityTests
                 Dialogs.Click(memo.btnOk)
                 Dialogs.Pump(300)
                 memo.Dispose()
+                Dim plan As New frmPlanAdd(Today.AddHours(23))
+                plan.Show()
+                Dialogs.Pump(300)
+                plan.txtPlanTitle.Text = strTag & " " & blnShare.ToString()
+                plan.chkShareTF.Checked = blnShare
+                Dialogs.Click(plan.btnOk)
+                Dialogs.Pump(300)
+                plan.Dispose()
             Next
             Session.fnLogin(ServerFixture.UserId, ServerFixture.UserPwd).Dispose()
+            Using day As New frmPlanDayDetail With {.dtpPlanDate = Today, .blnShareTF = False}
+                day.Show()
+                Dialogs.Pump(500)
+                Assert.Equal({strTag & " True"}, day.lvPlan.Items.Cast(Of ListViewItem)().Select(Function(it) it.SubItems(1).Text).Where(Function(t) t.StartsWith(strTag)).ToArray())
+            End Using
         End Using
         Dim list As New ucCommunityList("tabMemo")
         Dim host As Form = fnHost(list)
