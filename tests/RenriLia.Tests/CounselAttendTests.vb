@@ -839,4 +839,30 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+
+    ' A non-member's counsel reads the non-member display name in the counsel list, the program's
+    ' default before 비회원 표시명 변경 has been saved, not "(모름)".
+    <Fact>
+    Public Sub NonMemberCounselShowsTheDisplayNameBeforeAnySave()
+        Session.SignIn()
+        Using ans As New ReserveTests.Answers()
+            Dim strTag As String = "ND" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim main As New frmMainMdi5() With {.Width = 1600, .Height = 1000}
+            main.Show()
+            Dialogs.Pump(1500)
+            ans.Fill(GetType(frmMemberCounselAdd)) = Sub(f)
+                                                            CType(f, frmMemberCounselAdd).txtCounselContents.Text = strTag & " 방문 문의"
+                                                            Dialogs.Click(CType(f, frmMemberCounselAdd).btnOk)
+                                                            If f.Visible Then f.DialogResult = DialogResult.Cancel
+                                                        End Sub
+            main.mnuNonCounselAdd.PerformClick()
+            Dialogs.Pump(500)
+            Dim counsel As ucCounselList = fnOpenMenu(Of ucCounselList)(main, main.btnCounsel)
+            counsel.TabControl1.SelectedTab = counsel.tabTable
+            Dialogs.Pump(1500)
+            Dim item As ListViewItem = counsel.lvCounselMember.Items.Cast(Of ListViewItem)().Single(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow()("CounselContents").ToString() = strTag & " 방문 문의")
+            Assert.Equal(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, item.SubItems(1).Text)
+            main.Dispose()
+        End Using
+    End Sub
 End Class
