@@ -419,11 +419,9 @@ Public Class frmMemberRefundAdd
 
                     ' 결제 포인트를 차감
                     If intNotUse > 0 Then
-                        ' Dividing gives a Double that is rounded to whole won on assignment to
-                        ' the Long, before it is multiplied. Example: 100,000 points over 30 days
-                        ' with 10 left gives 3,333 per day, so 33,330.
-                        intMoney = (intPricePoint / intNotUse)
-                        intMoney = (intMoney * intUse)
+                        ' Rounded to whole won only after multiplying, so the refund never exceeds
+                        ' what was paid. Example: 100,000 points over 30 days with 10 left, 33,333.
+                        intMoney = intPricePoint / intNotUse * intUse
                     Else
                         intMoney = intPricePoint
                     End If
@@ -440,10 +438,8 @@ Public Class frmMemberRefundAdd
                     ' 결제금액 + 결제포인트를 차감
                     If intNotUse > 0 Then
                         ' This works on intPriceAll, the sum of SalePrice, UnPayPrice and
-                        ' PayPrice. Example: 300,000 over 30 days with 10 left gives 10,000 per
-                        ' day, so 100,000.
-                        intMoney = (intPriceAll / intNotUse)
-                        intMoney = (intMoney * intUse)
+                        ' PayPrice. Example: 300,000 over 30 days with 10 left gives 100,000.
+                        intMoney = intPriceAll / intNotUse * intUse
                     Else
                         intMoney = intPriceAll
                     End If

@@ -1059,4 +1059,31 @@ Public Class SalesTests
         Assert.Equal(1000, CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                            New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Rows(0)("MemberPoint")))
     End Sub
+
+    ' A 50,000 쿠폰 begun today and refunded 일할 with 절사 안함 offers what was paid, not 50,014 (the
+    ' daily share was rounded to the won before it was multiplied by the days left).
+    <Fact>
+    Public Sub ProRataRefundOfAnUnusedCouponOffersNoMoreThanWasPaid()
+        Session.SignIn()
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            intMemberKey = AddMember("일할회원-" & strTag)
+        End Using
+        Dim intPaymentKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                            New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intMemberKey),
+                                            New SqlClient.SqlParameter("@ProductName", "쿠폰-" & strTag), New SqlClient.SqlParameter("@ProductType", 2),
+                                            New SqlClient.SqlParameter("@PayCount", 1), New SqlClient.SqlParameter("@PayPrice", 50000), New SqlClient.SqlParameter("@PayMethod", "현금"),
+                                            New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now), New SqlClient.SqlParameter("@StartDate", Today),
+                                            New SqlClient.SqlParameter("@LimitDate", Today.AddDays(34)), New SqlClient.SqlParameter("@RemainCount", 10)))
+        Using New Dialogs()
+            Dim refund As New frmMemberRefundAdd(intMemberKey, intPaymentKey)
+            refund.Show()
+            Dialogs.Pump(300)
+            refund.rcCalDay.Checked = True
+            refund.rcCeiling.Checked = False
+            Dialogs.Pump(100)
+            Assert.Equal("50,000", refund.txtRefundPrice.Text)
+            refund.Dispose()
+        End Using
+    End Sub
 End Class
