@@ -1059,4 +1059,26 @@ Public Class SalesTests
         Assert.Equal(1000, CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                            New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Rows(0)("MemberPoint")))
     End Sub
+    ' 판매 내역 수정 saved unchanged keeps a 무통장 sale's bank (it stores the bank list's third column).
+    <Fact>
+    Public Sub SaleEditSavedUnchangedKeepsItsBank()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intMemberKey As Integer = AddMember("은행회원-" & strTag)
+            DBCONN.fnGetExecProcScalar(0, "CS_USER_BANK_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@BankKey", 0),
+                                       New SqlClient.SqlParameter("@BankCreditTF", False), New SqlClient.SqlParameter("@BankName", "국민-" & strTag), New SqlClient.SqlParameter("@UseTF", True))
+            Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                       New SqlClient.SqlParameter("@MemberKey", intMemberKey), New SqlClient.SqlParameter("@ProductName", "판매-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
+                                       New SqlClient.SqlParameter("@PayPrice", 12000), New SqlClient.SqlParameter("@PayMethod", "무통장"), New SqlClient.SqlParameter("@PayBank", "국민-" & strTag),
+                                       New SqlClient.SqlParameter("@SellDate", Today.AddHours(9)), New SqlClient.SqlParameter("@PayDate", Today.AddHours(9))))
+            Dim modify As New frmMemberPaymentModify2(intMemberKey, intPayment)
+            modify.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(modify.btnOk)
+            Dialogs.Pump(300)
+            modify.Dispose()
+            Assert.Equal("국민-" & strTag, DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@AllMemberTF", True),
+                                                                  New SqlClient.SqlParameter("@AllGroupTF", True), New SqlClient.SqlParameter("@PaymentKey", intPayment)).Rows(0)("PayBank").ToString())
+        End Using
+    End Sub
 End Class
