@@ -1081,4 +1081,27 @@ Public Class SalesTests
                                                                   New SqlClient.SqlParameter("@AllGroupTF", True), New SqlClient.SqlParameter("@PaymentKey", intPayment)).Rows(0)("PayBank").ToString())
         End Using
     End Sub
+    ' 판매 내역 수정's 매입 금액, changed and saved, is what the sale answers after (not the product's).
+    <Fact>
+    Public Sub SaleEditKeepsItsChangedInPrice()
+        Session.SignIn()
+        Using New Dialogs()
+            AddProduct("매입-" & strTag, 12000)
+            Dim intProductKey As Integer = CInt(DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                          New SqlClient.SqlParameter("@SearchKeyword", "매입-" & strTag)).Rows(0)("ProductKey"))
+            Dim intMemberKey As Integer = AddMember("매입회원-" & strTag)
+            Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                       New SqlClient.SqlParameter("@MemberKey", intMemberKey), New SqlClient.SqlParameter("@ProductKey", intProductKey), New SqlClient.SqlParameter("@PayCount", 1),
+                                       New SqlClient.SqlParameter("@PayPrice", 12000), New SqlClient.SqlParameter("@SellDate", Today.AddHours(9)), New SqlClient.SqlParameter("@PayDate", Today.AddHours(9))))
+            Dim modify As New frmMemberPaymentModify2(intMemberKey, intPayment)
+            modify.Show()
+            Dialogs.Pump(500)
+            modify.txtInPrice.SetMoneyValue = 3000
+            Dialogs.Click(modify.btnOk)
+            Dialogs.Pump(300)
+            modify.Dispose()
+            Assert.Equal(3000, CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@AllMemberTF", True),
+                                                               New SqlClient.SqlParameter("@AllGroupTF", True), New SqlClient.SqlParameter("@PaymentKey", intPayment)).Rows(0)("ProductPriceIn")))
+        End Using
+    End Sub
 End Class
