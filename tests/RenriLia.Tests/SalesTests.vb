@@ -1093,7 +1093,7 @@ Public Class SalesTests
         Using New Dialogs()
             Dim intMemberKey As Integer = AddMember("은행회원-" & strTag)
             DBCONN.fnGetExecProcScalar(0, "CS_USER_BANK_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@BankKey", 0),
-                                       New SqlClient.SqlParameter("@BankCreditTF", False), New SqlClient.SqlParameter("@BankName", "국민-" & strTag), New SqlClient.SqlParameter("@UseTF", True))
+                                       New SqlClient.SqlParameter("@BankCreditTF", True), New SqlClient.SqlParameter("@BankName", "국민-" & strTag), New SqlClient.SqlParameter("@UseTF", True))
             Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
                                        New SqlClient.SqlParameter("@MemberKey", intMemberKey), New SqlClient.SqlParameter("@ProductName", "판매-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
                                        New SqlClient.SqlParameter("@PayPrice", 12000), New SqlClient.SqlParameter("@PayMethod", "무통장"), New SqlClient.SqlParameter("@PayBank", "국민-" & strTag),

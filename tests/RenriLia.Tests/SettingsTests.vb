@@ -263,6 +263,19 @@ Public Class SettingsTests
                                                                       End Sub, Nothing), Sub() Dialogs.Click(basic.btnBankAdd))
         Dim row As ListViewItem = basic.lvBank.Items.Cast(Of ListViewItem)().Single(Function(i) i.SubItems(2).Text = strTag & " 통장")
         Assert.Equal("은행 1", row.SubItems(1).Text)
+        ' A card is offered in the card lists, the bank in the bank lists, each apart.
+        sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigBankAdd, Sub()
+                                                                          Dim card = DirectCast(f, frmConfigBankAdd)
+                                                                          card.cboBankSmsKey.SelectedIndex = 1
+                                                                          card.txtBankName.Text = strTag & " 카드"
+                                                                          card.rdoBankCredit.Checked = False
+                                                                          Dialogs.Click(card.btnOk)
+                                                                      End Sub, Nothing), Sub() Dialogs.Click(basic.btnBankAdd))
+        Dim cboBanks As New ComboBox(), cboCards As New ComboBox()
+        FUNC_COMBO.fnSetAutoComboBank(cboBanks, "은행 선택")
+        FUNC_COMBO.fnSetAutoComboCredit(cboCards, "카드 선택")
+        Assert.Equal({strTag & " 통장"}, fnTexts(cboBanks).Where(Function(t) t.StartsWith(strTag)).ToArray())
+        Assert.Equal({strTag & " 카드"}, fnTexts(cboCards).Where(Function(t) t.StartsWith(strTag)).ToArray())
         basic.Dispose()
 
         Dim receipt As New frmConfigReceipt()
