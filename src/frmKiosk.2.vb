@@ -369,10 +369,11 @@ Partial Public Class frmKiosk
                     blnCheckCovid19TF = CBool(dr("CheckCovid19"))
                 Next
             Else
-                ' With no kiosk row, only these defaults apply. The auth type, keypad layout and
-                ' colours, notice panel, health-check flags and intActiveBoxColor keep their
-                ' earlier values.
+                ' With no kiosk row, only these defaults apply (no notice, as an empty one). The auth
+                ' type, keypad layout and colours, health-check flags and intActiveBoxColor keep
+                ' their earlier values.
                 txtCompanyTitle.Text = VARS.VARS_LOGIN_COMPANY_TITLE
+                pnlOneLineNotice.Visible = False
                 blnKeypadPwdTF = False
                 blnKeypadHiddenTF = False
                 pnlKiosk.BackgroundImage = My.Resources.k_default

@@ -219,6 +219,7 @@ Public Class frmKioskPayment
                 blnKeypadHiddenTF = False
                 blnShowMemberNameTF = True
                 blnShowPointTF = True
+                pnlOneLineNotice.Visible = False
                 Me.pnlKiosk.BackgroundImage = Nothing
                 Me.pnlKiosk.BackColor = Color.White
             End If
@@ -245,7 +246,7 @@ Public Class frmKioskPayment
     ''' </summary>
     Public Sub fnSetMemberKey(MemberKey As Integer, MemberName As String, MemberMobile As String, MemberPoint As Integer)
         intMemberKey = MemberKey
-        strMemberName = MemberName
+        strMemberName = If(MemberKey > 0, MemberName, VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER)
         strMemberMobile = MemberMobile
         intMemberPoint = MemberPoint
 

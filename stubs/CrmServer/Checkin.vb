@@ -1,7 +1,7 @@
 ' Stand-in for the maker's data service: the checkin verb of schema.txt, the kiosk's check-in
 ' (a stored procedure with branches that the other verbs can't say). From the parameters
-' MemberInfoKey, CardNumber or PhoneNumber (the member's key, card number, or the last digits of
-' the mobile number), KioskPwd (the kiosk's PIN, where its keypad asks one: only a member whose
+' MemberInfoKey, CardNumber or PhoneNumber (the member's key, or the last digits of the card
+' number or of the mobile number), KioskPwd (the kiosk's PIN, where its keypad asks one: only a member whose
 ' KioskPwd it is is found) and PaymentInfoKey (a membership picked on the kiosk):
 '   no member, or several            no row written; MemberKey 0, MemberCnt the members found
 '   an entry today not yet left      an exit (AttendType 1) on that entry's membership
@@ -30,7 +30,7 @@ Public Module Checkin
 
         Dim members As List(Of DataRow) = Store.GetTable("MEMBER").Rows.Cast(Of DataRow)().Where(fnMine).Where(
             Function(r) If(Verbs.ToNumber(fnParam("MemberInfoKey")) > 0, Verbs.Canon(Verbs.Value(r, "MemberKey")) = Verbs.Canon(fnParam("MemberInfoKey")),
-                        If(fnParam("CardNumber").Length > 0, Verbs.Value(r, "CardNumber").Trim() = fnParam("CardNumber"),
+                        If(fnParam("CardNumber").Length > 0, Verbs.Value(r, "CardNumber").Trim().EndsWith(fnParam("CardNumber")),
                            fnDigits(fnParam("PhoneNumber")).Length > 0 AndAlso fnDigits(Verbs.Value(r, "Mobile1")).EndsWith(fnDigits(fnParam("PhoneNumber")))))).Where(
             Function(r) fnParam("KioskPwd").Length = 0 OrElse Verbs.Value(r, "KioskPwd").Trim() = fnParam("KioskPwd")).ToList()
         Store.Put(rowAnswer, "MemberCnt", members.Count.ToString(CultureInfo.InvariantCulture))

@@ -6,7 +6,8 @@
 ' sale started and settled (and a room's time membership taken alone, or picked of two, and its time
 ' taken off at settlement; the choice's refusals), a coupon made, given, used and refused once used, a label and a member
 ' form printed to a preview (and from its print button) or a file, a product label's barcode, and products and sales imported
-' from Excel.
+' from Excel; the kiosks' notice hidden where none was saved, a non-member greeted by the non-member's
+' name on the payment screen, and check-in by a card number's last four digits.
 Imports System.Data.SqlClient
 
 <Collection("Program")>
@@ -1365,5 +1366,78 @@ Public Class KioskToolsTests
         Assert.Empty(kiosk.pnlProducts.Controls.OfType(Of ucKioskPayItem)())
         sale.Dispose()
         kiosk.Close()
+    End Sub
+    <Fact>
+    Public Sub KioskPaymentScreenGreetsANonMemberByTheNonMembersName()
+        Session.SignIn()
+        Dim myForms As Object = GetType(frmKioskPayment).Assembly.GetType("RenriLia.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim kiosk As frmKioskPayment = DirectCast(myForms.GetType().GetProperty("frmKioskPayment").GetValue(myForms), frmKioskPayment)
+        kiosk.Show()
+        Dialogs.Pump(500)
+        ' 비회원 → 판매 등록 (mnuNonPaymentAdd: member key -1).
+        Dim sale As New frmMemberPaymentAddNew(-1, 0, 0, 0, -1)
+        sale.Show()
+        Dialogs.Pump(300)
+        Assert.Equal(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER & "님", kiosk.txtMemberName.Text)
+        sale.Close()
+        Dialogs.Pump(300)
+        sale.Dispose()
+        kiosk.Close()
+    End Sub
+    <Fact>
+    Public Sub KiosksShowNoNoticeWhereNoneWasSaved()
+        Session.SignIn()
+        ' 도구 → 키오스크 출석 체크 and 키오스크 판매 정보, before (or without) a notice was saved.
+        Dim kiosk As New frmKiosk()
+        kiosk.Show()
+        Dialogs.Pump(500)
+        Assert.False(kiosk.pnlOneLineNotice.Visible, kiosk.txtOneLineNotice.Text)
+        kiosk.Close()
+        Dim myForms As Object = GetType(frmKioskPayment).Assembly.GetType("RenriLia.My.MyProject").GetProperty("Forms", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim pay As frmKioskPayment = DirectCast(myForms.GetType().GetProperty("frmKioskPayment").GetValue(myForms), frmKioskPayment)
+        pay.Show()
+        Dialogs.Pump(500)
+        Assert.False(pay.pnlOneLineNotice.Visible, pay.txtOneLineNotice.Text)
+        pay.Close()
+    End Sub
+    <Fact>
+    Public Sub KioskChecksInByTheCardNumbersLastFourDigits()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strCard As String = fnDigits()
+        Dim intMemberKey As Integer = fnAddMember("카드고객 " & strTag, "010" & fnDigits())
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_CARD_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey),
+                                   New SqlParameter("@CardNumber", strCard), New SqlParameter("@KioskPwd", ""))
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PaymentKey", 0),
+                                   New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@ProductName", "카드권 " & strTag), New SqlParameter("@ProductType", 2),
+                                   New SqlParameter("@RemainCount", 5), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1)))
+        ' 설정 → 출입 설정: 키오스크 인증 "카드번호 4자리" (code 4).
+        Dim fnSetAuth As Action(Of Integer) = Sub(intAuth)
+                                                  Dim cfg As New frmConfigAttend()
+                                                  cfg.Show()
+                                                  Dialogs.Pump(500)
+                                                  cfg.cboKeypadAuthType.fnSetKey("") = intAuth
+                                                  cfg.chkKeypadPwdTF.Checked = False
+                                                  cfg.chkCheckCovid19.Checked = False
+                                                  cfg.chkCheckBodyTemp.Checked = False
+                                                  Dialogs.Click(cfg.btnOk)
+                                                  Dialogs.Pump(300)
+                                                  cfg.Dispose()
+                                              End Sub
+        Using New ReserveTests.Answers()
+            fnSetAuth(4)
+            Try
+                Dim kiosk As New frmKiosk()
+                kiosk.Show()
+                Dialogs.Pump(800)
+                sbKeyIn(kiosk, strCard.Substring(4))
+                Dialogs.Pump(500)
+                Assert.True(kiosk.pnlMemberInfo.Visible, kiosk.txtMessage.Text)
+                Assert.Equal("카드권 " & strTag, kiosk.txtProgramName.Text)
+                kiosk.Close()
+            Finally
+                fnSetAuth(1)
+            End Try
+        End Using
     End Sub
 End Class
