@@ -375,6 +375,7 @@ Partial Public Class frmKiosk
                 txtCompanyTitle.Text = VARS.VARS_LOGIN_COMPANY_TITLE
                 pnlOneLineNotice.Visible = False
                 blnKeypadPwdTF = False
+                txtitlePwd.Visible = False : pnlMemberPwd.Visible = False
                 blnKeypadHiddenTF = False
                 pnlKiosk.BackgroundImage = My.Resources.k_default
                 txtAttendMessage.ForeColor = Color.Black

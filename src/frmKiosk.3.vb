@@ -140,7 +140,7 @@ Partial Public Class frmKiosk
                         intMessage = 5
                         Timer1.Stop()
                         sbPlayMessage(strVoiceSelectMember)
-                        Dim open As New frmKioskMemberSelect(strMemberInputMobile)
+                        Dim open As New frmKioskMemberSelect(strCardNumber & strMemberInputMobile)
                         If Me.TopMost Then open.TopMost = True
                         If open.ShowDialog() = Windows.Forms.DialogResult.OK Then
                             sbConfirm(open.fnGetMemberKey, 0)

@@ -1440,4 +1440,64 @@ Public Class KioskToolsTests
             End Try
         End Using
     End Sub
+    ' 출입 설정 인증 방법 카드번호 4자리: where two members' cards end in the typed digits, the kiosk's
+    ' member choice lists these two alone.
+    <Fact>
+    Public Sub KioskCardCheckInOffersOnlyTheMembersOfTheTypedDigits()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strLast As String = fnDigits().Substring(4)
+        For Each strFirst As String In {"1111", "2222"}
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_CARD_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@KioskPwd", ""),
+                                       New SqlParameter("@MemberKey", fnAddMember("카드쌍 " & strFirst & strTag, "010" & fnDigits())), New SqlParameter("@CardNumber", strFirst & strLast))
+        Next
+        fnAddMember("카드외 " & strTag, "010" & fnDigits())
+        Dim fnSetAuth As Action(Of Integer) = Sub(intAuth)
+                                                  Dim cfg As New frmConfigAttend()
+                                                  cfg.Show()
+                                                  Dialogs.Pump(500)
+                                                  cfg.cboKeypadAuthType.fnSetKey("") = intAuth
+                                                  cfg.chkKeypadPwdTF.Checked = False
+                                                  cfg.chkCheckCovid19.Checked = False
+                                                  cfg.chkCheckBodyTemp.Checked = False
+                                                  Dialogs.Click(cfg.btnOk)
+                                                  Dialogs.Pump(300)
+                                                  cfg.Dispose()
+                                              End Sub
+        Dim names As New List(Of String)
+        Using ans As New ReserveTests.Answers()
+            fnSetAuth(4)
+            Try
+                ans.Fill(GetType(frmKioskMemberSelect)) = Sub(f)
+                                                              names.AddRange(CType(f, frmKioskMemberSelect).lvMember.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text))
+                                                              f.DialogResult = DialogResult.Cancel
+                                                          End Sub
+                Dim kiosk As New frmKiosk()
+                kiosk.Show()
+                Dialogs.Pump(800)
+                sbKeyIn(kiosk, strLast)
+                Dialogs.Pump(500)
+                kiosk.Close()
+            Finally
+                fnSetAuth(1)
+            End Try
+        End Using
+        Assert.Equal({"카드쌍 1111" & strTag, "카드쌍 2222" & strTag}, names.OrderBy(Function(s) s).ToArray())
+    End Sub
+    ' A fresh account (no kiosk settings saved, here another account's key): 키오스크 출석 체크 shows
+    ' no PIN box, as its setting is off.
+    <Fact>
+    Public Sub KioskShowsNoPinBoxWhereNoSettingsWereSaved()
+        Session.SignIn()
+        VARS.VARS_LOGIN_USER_KEY = ServerFixture.UserKey + 1000
+        Try
+            Dim kiosk As New frmKiosk()
+            kiosk.Show()
+            Dialogs.Pump(500)
+            Assert.False(kiosk.pnlMemberPwd.Visible)
+            kiosk.Close()
+        Finally
+            VARS.VARS_LOGIN_USER_KEY = ServerFixture.UserKey
+        End Try
+    End Sub
 End Class
