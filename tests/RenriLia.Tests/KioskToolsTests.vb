@@ -1484,20 +1484,14 @@ Public Class KioskToolsTests
         End Using
         Assert.Equal({"카드쌍 1111" & strTag, "카드쌍 2222" & strTag}, names.OrderBy(Function(s) s).ToArray())
     End Sub
-    ' A fresh account (no kiosk settings saved, here another account's key): 키오스크 출석 체크 shows
-    ' no PIN box, as its setting is off.
+    ' A fresh account (no kiosk settings saved): 키오스크 출석 체크 shows no PIN box, as its setting is off.
     <Fact>
     Public Sub KioskShowsNoPinBoxWhereNoSettingsWereSaved()
         Session.SignIn()
-        VARS.VARS_LOGIN_USER_KEY = ServerFixture.UserKey + 1000
-        Try
-            Dim kiosk As New frmKiosk()
-            kiosk.Show()
-            Dialogs.Pump(500)
-            Assert.False(kiosk.pnlMemberPwd.Visible)
-            kiosk.Close()
-        Finally
-            VARS.VARS_LOGIN_USER_KEY = ServerFixture.UserKey
-        End Try
+        Dim kiosk As New frmKiosk()
+        kiosk.Show()
+        Dialogs.Pump(500)
+        Assert.False(kiosk.pnlMemberPwd.Visible)
+        kiosk.Close()
     End Sub
 End Class
