@@ -681,4 +681,28 @@ Public Class SettingsTests
         Assert.Equal("HH:mm", VARS_RESERVE.VARS_RESERVE_24HOUR_FORMAT)
         Assert.True(VARS_RESERVE.VARS_RESERVE_POPUP_TF)
     End Sub
+    ' 상담 구분 설정: a division added twice under one name is refused the second time
+    ' (이미 등록한 상담 구분입니다) and the list holds it once.
+    <Fact>
+    Public Sub CounselDivNameTakenIsRefused()
+        Session.SignIn()
+        Dim strName As String = "D" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim seen As New List(Of String)
+        Dim frm As New frmConfigCounsel()
+        frm.Show()
+        Dialogs.Pump(300)
+        sbSelect(frm.lvConfig, "A")
+        For i As Integer = 1 To 2
+            sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigCounselDivAdd, Sub()
+                                                                                    DirectCast(f, frmConfigCounselDivAdd).txtCounselDivName.Text = strName
+                                                                                    Dialogs.Click(DirectCast(f, frmConfigCounselDivAdd).btnOk)
+                                                                                    If f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
+                                                                                End Sub, Nothing), Sub() Dialogs.Click(frm.btnCounselDivAdd))
+        Next
+        Dim lst As List(Of String) = fnTexts(frm.lvCounselDiv)
+        frm.Dispose()
+        Assert.Contains(seen, Function(s) s.Contains("이미 등록한 상담 구분입니다"))
+        Assert.Single(lst.Where(Function(s) s = strName))
+    End Sub
+
 End Class
