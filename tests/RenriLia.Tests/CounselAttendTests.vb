@@ -865,4 +865,39 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' 답변하기 (답변시 완료 일시 및 상태는 자동으로 변경됩니다): a counsel answered is 처리완료 and
+    ' leaves 상담중 현황.
+    <Fact>
+    Public Sub RepliedCounselIsFinished()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intMemberKey As Integer = fnAddMember("RP" & Guid.NewGuid().ToString("N").Substring(0, 6), "")
+            Dim add As New frmMemberCounselAdd(intMemberKey, 0)
+            add.Show()
+            Dialogs.Pump(300)
+            add.txtCounselContents.Text = "답변 완료 상담"
+            Dialogs.Click(add.btnOk)
+            add.Dispose()
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim counsel As ucCounselList = fnOpenMenu(Of ucCounselList)(main, main.btnCounsel)
+            counsel.TabControl1.SelectedTab = counsel.tabCounseling
+            Dialogs.Pump(1500)
+            Dim row As DataRow = fnRows(counsel.lvCounselCounseling).Single(Function(r) CInt(r("MemberKey")) = intMemberKey)
+            Dim reply As New frmMemberCounselReply(intMemberKey, CInt(row("CounselKey")))
+            reply.Show()
+            Dialogs.Pump(500)
+            reply.txtCounselSolution.Text = "답변입니다."
+            Dialogs.Click(reply.btnOk)
+            reply.Dispose()
+            Dialogs.Click(counsel.btnCounselingRefresh)
+            Dialogs.Pump(1500)
+            Assert.DoesNotContain(fnRows(counsel.lvCounselCounseling), Function(r) CInt(r("MemberKey")) = intMemberKey)
+            counsel.TabControl1.SelectedTab = counsel.tabTable
+            Dialogs.Pump(1500)
+            Assert.Equal("처리완료", fnRows(counsel.lvCounselMember).Single(Function(r) CInt(r("MemberKey")) = intMemberKey)("CounselStatus").ToString())
+            main.Dispose()
+        End Using
+    End Sub
 End Class
