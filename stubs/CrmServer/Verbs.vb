@@ -101,6 +101,7 @@ Public Module Verbs
                     Dim rowBy As DataRow = dt.Clone().Rows.Add(row.ItemArray)
                     Dim moves As New ProcSpec
                     For Each eff As ColumnSpec In spec.Effects
+                        If eff.Source = "delete" Then moves.Effects.Add(eff)
                         Dim strParam As String = Regex.Split(eff.Source, "&(?![^\[]*\])")(0).TrimStart("-"c, "+"c)
                         If (eff.Source.StartsWith("-") OrElse eff.Source.StartsWith("+")) AndAlso params.ContainsKey(strParam) AndAlso Not Keeps(spec, New KeyValuePair(Of String, String)(strParam, params(strParam))) Then
                             moves.Effects.Add(eff)

@@ -806,4 +806,39 @@ Public Class ReserveTests
             VARS_RESERVE.VARS_RESERVE_END_TIME_TF = False
         End Try
     End Sub
+
+    ' A booking's product, picked in 상품 선택, reads back under its own name (the stand-in stored
+    ' the row under a new number in ProductKey and answered no name), and an edit saves it once.
+    <Fact>
+    Public Sub BookedProductReadsBackByNameAfterAnEdit()
+        Session.SignIn()
+        Dim strTag As String = "RP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New Answers()
+            HomeStatusTests.AddProduct(strTag & " 커트", 20000)
+            Dim intKey As Integer = fnAddMember(strTag & " 사", "01066614014")
+            ans.Fill(GetType(frmMemberReserveProductSelect)) = Sub(f)
+                                                                   Dim frmProduct As frmMemberReserveProductSelect = CType(f, frmMemberReserveProductSelect)
+                                                                   frmProduct.lvProduct.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = strTag & " 커트")).Selected = True
+                                                                   Dialogs.Click(frmProduct.btnProductAdd)
+                                                                   Dialogs.Click(frmProduct.btnOk)
+                                                               End Sub
+            Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(3), 15, 0, 16, 0)
+            Dialogs.Click(frm.btnProductSelect)
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Dim intReserveKey As Integer = CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey)).Rows(0)("ReserveKey"))
+            Dim edit As New frmMemberReserveAdd(intKey, intReserveKey, "", "", "", "")
+            edit.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(edit.btnOk)
+            Dialogs.Pump(300)
+            edit.Dispose()
+            Dim products As New frmMemberReserveProductSelect(intReserveKey)
+            products.update_reserve_product()
+            Assert.Equal({strTag & " 커트"}, products.lvBuyList.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).Where(Function(s) s <> "합계").ToArray())
+            products.Dispose()
+        End Using
+    End Sub
 End Class
