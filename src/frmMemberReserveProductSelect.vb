@@ -636,7 +636,8 @@ Public Class frmMemberReserveProductSelect
         Dim lngSumPrice As Long = 0
         Dim lngSumSale As Long = 0
         Try
-            For Each lvItem As ListViewItem In lvBuyList.Items
+            ' Over a copy: under Mono removing the old 합계 row mid-loop skipped the line after it.
+            For Each lvItem As ListViewItem In lvBuyList.Items.Cast(Of ListViewItem)().ToList()
                 If InStr(lvItem.Tag.GetType.ToString.ToUpper, "RCCODE") > 0 Then
                     Dim rc As RiverControl.RcCode = RiverControl.RcCode.fnCtype(lvItem.Tag)
                     If CStr(rc.fnCode(RC_ProductSale)).ToString.Length > 0 Then

@@ -841,4 +841,29 @@ Public Class ReserveTests
             products.Dispose()
         End Using
     End Sub
+
+    ' 예약 상품 선택's 합계 row sums the products picked for a saved booking (under Mono its rebuild
+    ' skipped the line after the old 합계 row it removed, so the first product picked left it at 0).
+    <Fact>
+    Public Sub ProductPickedForABookingIsInItsTotal()
+        Session.SignIn()
+        Dim strTag As String = "RS" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New Answers()
+            HomeStatusTests.AddProduct(strTag & " 펌", 30000)
+            Dim intKey As Integer = fnAddMember(strTag & " 아", "01066615015")
+            Dim booking As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(4), 10, 0, 11, 0)
+            Dialogs.Click(booking.btnOk)
+            Dialogs.Pump(300)
+            booking.Dispose()
+            Dim frm As New frmMemberReserveProductSelect(CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey)).Rows(0)("ReserveKey")))
+            frm.Show()
+            Dialogs.Pump(500)
+            frm.lvProduct.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = strTag & " 펌")).Selected = True
+            Dialogs.Click(frm.btnProductAdd)
+            Dialogs.Pump(200)
+            Dim rowSum As ListViewItem = frm.lvBuyList.Items(frm.lvBuyList.Items.Count - 1)
+            Assert.Equal({"합계", "30,000"}, {rowSum.Text, rowSum.SubItems(frm.chPriceSum.Index).Text})
+            frm.Dispose()
+        End Using
+    End Sub
 End Class
