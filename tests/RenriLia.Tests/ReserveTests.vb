@@ -806,4 +806,64 @@ Public Class ReserveTests
             VARS_RESERVE.VARS_RESERVE_END_TIME_TF = False
         End Try
     End Sub
+
+    ' A booking's product, picked in 상품 선택, reads back under its own name (the stand-in stored
+    ' the row under a new number in ProductKey and answered no name), and an edit saves it once.
+    <Fact>
+    Public Sub BookedProductReadsBackByNameAfterAnEdit()
+        Session.SignIn()
+        Dim strTag As String = "RP" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New Answers()
+            HomeStatusTests.AddProduct(strTag & " 커트", 20000)
+            Dim intKey As Integer = fnAddMember(strTag & " 사", "01066614014")
+            ans.Fill(GetType(frmMemberReserveProductSelect)) = Sub(f)
+                                                                   Dim frmProduct As frmMemberReserveProductSelect = CType(f, frmMemberReserveProductSelect)
+                                                                   frmProduct.lvProduct.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = strTag & " 커트")).Selected = True
+                                                                   Dialogs.Click(frmProduct.btnProductAdd)
+                                                                   Dialogs.Click(frmProduct.btnOk)
+                                                               End Sub
+            Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(3), 15, 0, 16, 0)
+            Dialogs.Click(frm.btnProductSelect)
+            Dialogs.Pump(300)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Dim intReserveKey As Integer = CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey)).Rows(0)("ReserveKey"))
+            Dim edit As New frmMemberReserveAdd(intKey, intReserveKey, "", "", "", "")
+            edit.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(edit.btnOk)
+            Dialogs.Pump(300)
+            edit.Dispose()
+            Dim products As New frmMemberReserveProductSelect(intReserveKey)
+            products.update_reserve_product()
+            Assert.Equal({strTag & " 커트"}, products.lvBuyList.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).Where(Function(s) s <> "합계").ToArray())
+            products.Dispose()
+        End Using
+    End Sub
+
+    ' 예약 상품 선택's 합계 row sums the products picked for a saved booking (under Mono its rebuild
+    ' skipped the line after the old 합계 row it removed, so the first product picked left it at 0).
+    <Fact>
+    Public Sub ProductPickedForABookingIsInItsTotal()
+        Session.SignIn()
+        Dim strTag As String = "RS" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ans As New Answers()
+            HomeStatusTests.AddProduct(strTag & " 펌", 30000)
+            Dim intKey As Integer = fnAddMember(strTag & " 아", "01066615015")
+            Dim booking As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(4), 10, 0, 11, 0)
+            Dialogs.Click(booking.btnOk)
+            Dialogs.Pump(300)
+            booking.Dispose()
+            Dim frm As New frmMemberReserveProductSelect(CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey)).Rows(0)("ReserveKey")))
+            frm.Show()
+            Dialogs.Pump(500)
+            frm.lvProduct.Items.Cast(Of ListViewItem)().First(Function(i) i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Any(Function(s) s.Text = strTag & " 펌")).Selected = True
+            Dialogs.Click(frm.btnProductAdd)
+            Dialogs.Pump(200)
+            Dim rowSum As ListViewItem = frm.lvBuyList.Items(frm.lvBuyList.Items.Count - 1)
+            Assert.Equal({"합계", "30,000"}, {rowSum.Text, rowSum.SubItems(frm.chPriceSum.Index).Text})
+            frm.Dispose()
+        End Using
+    End Sub
 End Class
