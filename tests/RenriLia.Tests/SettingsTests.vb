@@ -703,6 +703,26 @@ Public Class SettingsTests
         frm.Dispose()
         Assert.Contains(seen, Function(s) s.Contains("이미 등록한 상담 구분입니다"))
         Assert.Single(lst.Where(Function(s) s = strName))
+        ' 상담 항목 and 상담 차트 refuse a name taken alike.
+        Using dialogs As New Dialogs()
+            For i As Integer = 1 To 2
+                Dim ques As New frmConfigCounselQuesAdd()
+                ques.Show()
+                Dialogs.Pump(200)
+                ques.txtQuesTitle.Text = strName
+                Dialogs.Click(ques.btnOk)
+                ques.Dispose()
+                Dim chart As New frmConfigCounselChartAdd()
+                chart.Show()
+                Dialogs.Pump(200)
+                chart.txtChartName.Text = strName
+                chart.txtChartFileName.Text = "chart.png"
+                Dialogs.Click(chart.btnOk)
+                chart.Dispose()
+            Next
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("이미 등록한 상담 항목입니다"))
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("이미 등록한 상담 차트명입니다"))
+        End Using
     End Sub
 
 End Class
