@@ -822,44 +822,25 @@ Public Class HomeStatusTests
         End Using
     End Sub
 
-    ' 상담 통계 with 담당자 left unchosen: the 담당자 series counts every counsel of the day, as 전체
-    ' does, not only those that have no staff member.
+    ' 상담 통계 with 상담 구분 and 담당자 left unchosen: their series count every counsel of the day, as
+    ' 전체 does, not only those that have no division or no staff member.
     <Fact>
-    Public Sub CounselStatisticsStaffSeriesCountsAllWithNoStaffChosen()
-        Session.SignIn()
-        Using New Dialogs()
-            Dim intMemberKey As Integer = AddMember("통계담당-" & strTag)
-            For Each strUser As String In {"담당-" & strTag, ""}
-                Proc("CS_MEMBER_COUNSEL_INSERT", "CounselKey", 0, "MemberKey", intMemberKey, "CounselUserName", strUser, "RegDate", Now)
-            Next
-            Dim counsel As New ucStatusCounsel()
-            Dim frm As Form = Host(counsel)
-            WaitFor(counsel.BackgroundWorker1)
-            counsel.chkDailyStatusB.Checked = True
-            WaitFor(counsel.BackgroundWorker1)
-            Dim fnToday = Function(strSeries As String) counsel.chartReserveDaily.Series(strSeries).Points.Single(Function(p As DataPoint) p.AxisLabel = Today.Day & "일").YValues(0)
-            Assert.Equal(fnToday("Series1"), fnToday("Series3"))
-            frm.Dispose()
-        End Using
-    End Sub
-
-    ' 상담 통계 with 상담 구분 left unchosen: the 구분 series counts every counsel of the day, as 전체
-    ' does, not only those that have no division.
-    <Fact>
-    Public Sub CounselStatisticsDivisionSeriesCountsAllWithNoDivisionChosen()
+    Public Sub CounselStatisticsSeriesCountAllWithNothingChosen()
         Session.SignIn()
         Using New Dialogs()
             Dim intMemberKey As Integer = AddMember("통계구분-" & strTag)
-            For Each strDiv As String In {"구분-" & strTag, ""}
-                Proc("CS_MEMBER_COUNSEL_INSERT", "CounselKey", 0, "MemberKey", intMemberKey, "CounselDivName", strDiv, "RegDate", Now)
+            For Each strText As String In {"-" & strTag, ""}
+                Proc("CS_MEMBER_COUNSEL_INSERT", "CounselKey", 0, "MemberKey", intMemberKey, "CounselDivName", strText, "CounselUserName", strText, "RegDate", Now)
             Next
             Dim counsel As New ucStatusCounsel()
             Dim frm As Form = Host(counsel)
             WaitFor(counsel.BackgroundWorker1)
             counsel.chkDailyStatusA.Checked = True
             WaitFor(counsel.BackgroundWorker1)
+            counsel.chkDailyStatusB.Checked = True
+            WaitFor(counsel.BackgroundWorker1)
             Dim fnToday = Function(strSeries As String) counsel.chartReserveDaily.Series(strSeries).Points.Single(Function(p As DataPoint) p.AxisLabel = Today.Day & "일").YValues(0)
-            Assert.Equal(fnToday("Series1"), fnToday("Series2"))
+            Assert.Equal({2.0, 2.0, 2.0}, {fnToday("Series1"), fnToday("Series2"), fnToday("Series3")})
             frm.Dispose()
         End Using
     End Sub
