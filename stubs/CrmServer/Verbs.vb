@@ -526,7 +526,10 @@ Public Module Verbs
         ' Col else Src: Col as stored, or Src where the row never had Col written (a setting not yet
         ' saved answers the program's default); a join TABLE.Col[Key] else Src: Src where the join finds no value.
         Dim fallback As Match = Regex.Match(strCol, "^(\w+|\w+\.\w+\[\w+\]) else (.+)$")
-        If fallback.Success AndAlso fallback.Groups(1).Value.Contains("[") Then Return If(Value(row, fallback.Groups(1).Value) <> "", Value(row, fallback.Groups(1).Value), Value(row, fallback.Groups(2).Value))
+        If fallback.Success AndAlso fallback.Groups(1).Value.Contains("[") Then
+            Dim strJoined As String = Value(row, fallback.Groups(1).Value)
+            Return If(strJoined <> "", strJoined, Value(row, fallback.Groups(2).Value))
+        End If
         If fallback.Success Then Return If(Store.Stored(row, fallback.Groups(1).Value), Value(row, fallback.Groups(2).Value))
         ' Col with {macro}=Src: Col's text with each {macro} in it replaced by Src's value (the
         ' service filling a message's {이름} with its recipient's name).
