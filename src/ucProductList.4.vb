@@ -395,7 +395,7 @@ Partial Public Class ucProductList
                 Next
             End If
 
-            stProduct.fnSetText2("상품 " & dt.Rows.Count & "건")
+            stProduct.fnSetText2("상품 " & lvProduct.Items.Count & "건")
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally

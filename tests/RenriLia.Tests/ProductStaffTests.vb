@@ -1439,4 +1439,33 @@ Public Class ProductStaffTests
         Assert.Equal({"", "○"}, {lviSet.SubItems(9).Text, lviSet.SubItems(10).Text})
         main.Dispose()
     End Sub
+    ' 상품 관리: 찾기 with a product selected counts the products listed, not the selected one's options.
+    <Fact>
+    Public Sub SearchWithAProductSelectedCountsTheProducts()
+        Session.SignIn()
+        Dim strA As String = "옵션린스-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        AddProductFromList(list, seen, strA, 5000)
+        AddProductFromList(list, seen, "비누-" & strTag, 3000)
+        Row(list.lvProduct, strA).Selected = True
+        Dialogs.Pump(300)
+        WithDialog(Of frmProductOptionAdd)(seen,
+            Sub(f)
+                f.txtOptionName.Text = "대용량"
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnOptionAdd))
+        list.txtSearchKeyword.Text = strTag
+        Dialogs.Click(list.btnKeywordSearch)
+        Dialogs.Pump(500)
+        Assert.Contains("상품 2건", list.stProduct.Text)
+        main.Dispose()
+    End Sub
 End Class
