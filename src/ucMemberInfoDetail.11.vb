@@ -182,7 +182,7 @@ Partial Public Class ucMemberInfoDetail
 
             If rsAttendView.Checked Then
                 stMemberInfoAttend.fnClear()
-                stMemberInfoAttend.fnSetText1(dtData.Rows.Count & "건")
+                stMemberInfoAttend.fnSetText1(dtAttend.Rows.Count & "건")
                 stMemberInfoAttend.fnSetText2(VARS_ATTEND.VARS_ATTEND_IN_NAME & " " & RiverControl.RcUserLib.fnFormatComma(intAttendIn.ToString) & "건")
                 stMemberInfoAttend.fnSetText3(VARS_ATTEND.VARS_ATTEND_OUT_NAME & " " & RiverControl.RcUserLib.fnFormatComma(intAttendOut.ToString) & "건")
             Else

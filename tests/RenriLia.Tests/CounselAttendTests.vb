@@ -900,4 +900,35 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' Issue 81: 회원 정보's 출입 tab counts the check-ins it lists, not the rows the 포인트 tab loaded.
+    <Fact>
+    Public Sub MemberAttendTabCountsItsCheckIns()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intKey As Integer = fnAddMember("MA" & Guid.NewGuid().ToString("N").Substring(0, 6), "")
+            For Each intHour As Integer In {9, 10}
+                Dim add As New frmMemberAttendAdd(intKey)
+                add.Show()
+                Dialogs.Pump(300)
+                add.rsTimeDiv.Checked = False
+                add.dtpAttendTime.Value = Today.AddHours(intHour)
+                Dialogs.Click(add.btnOk)
+                add.Dispose()
+            Next
+            For i As Integer = 1 To 3
+                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_POINT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PointKey", 0),
+                                           New SqlParameter("@MemberKey", intKey), New SqlParameter("@MemberPoint", 500))
+            Next
+            Dim info As ucMemberInfo = MemberTests.fnShowMemberInfo(intKey)
+            Dim detail As ucMemberInfoDetail = info.UcMemberInfoDetail1
+            For Each tab As TabPage In {detail.tabMemberPoint, detail.tabMemberAttend}
+                detail.TabControl1.SelectedTab = tab
+                Dialogs.Pump(500)
+            Next
+            Assert.Equal(3, detail.lvMemberInfoPoint.Items.Count)
+            Assert.Equal(2, detail.lvMemberInfoAttend.Items.Count)
+            Assert.StartsWith("2건", detail.stMemberInfoAttend.Text)
+            info.ParentForm.Dispose()
+        End Using
+    End Sub
 End Class
