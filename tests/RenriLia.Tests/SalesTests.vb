@@ -1131,4 +1131,17 @@ Public Class SalesTests
                                                                New SqlClient.SqlParameter("@AllGroupTF", True), New SqlClient.SqlParameter("@PaymentKey", intPayment)).Rows(0)("ProductPriceIn")))
         End Using
     End Sub
+    ' Issue 80: 거래 내역 shows a non-member's sale under the non-member's display name as 거래처.
+    <Fact>
+    Public Sub AccountListNamesTheNonMemberOfASale()
+        Session.SignIn()
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@MemberKey", -1), New SqlClient.SqlParameter("@ProductName", "샴푸-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
+                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
+        list.txtAccountKeyword.Text = strTag
+        Reload(list)
+        Assert.Equal(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, list.lvPaymentAccount.Items.Cast(Of ListViewItem)().Single().SubItems(8).Text)
+        list.ParentForm.Dispose()
+    End Sub
 End Class
