@@ -43,12 +43,17 @@ Public Module Verbs
             Case "select", "setting"
                 rows = Matching(dt, spec.Filters, params, False)
                 ' setting: where no row matches, one holding the filters' values alone (an account's
-                ' settings before it saved any, each read as nothing stored reads).
+                ' settings before it saved any, each read as nothing stored reads); where the table holds
+                ' rows of no account (its defaults from data/), the account's own stored copy of them.
                 If rows.Count = 0 AndAlso spec.Verb = "setting" Then
-                    rows.Add(dt.NewRow())
-                    For Each f As String In spec.Filters
-                        Store.Put(rows(0), f.Split("="c)(0), If(params.ContainsKey(f.Split("="c).Last()), params(f.Split("="c).Last()), ""))
+                    Dim defaults As List(Of DataRow) = dt.Rows.Cast(Of DataRow)().Where(Function(r) Store.Stored(r, "UserKey") Is Nothing).ToList()
+                    rows.AddRange(If(defaults.Count > 0, defaults.Select(Function(r) dt.Rows.Add(r.ItemArray)).ToList(), {dt.NewRow()}.ToList()))
+                    For Each row As DataRow In rows
+                        For Each f As String In spec.Filters
+                            Store.Put(row, f.Split("="c)(0), If(params.ContainsKey(f.Split("="c).Last()), params(f.Split("="c).Last()), ""))
+                        Next
                     Next
+                    If defaults.Count > 0 Then Store.Save(dt)
                 End If
                 Return Answer(spec.Columns, rows, dt)
             Case "count"
@@ -166,7 +171,7 @@ Public Module Verbs
                 ' Later columns Col=Param?Flag: only these are written, each where the parameter Flag
                 ' is true (!Flag: false); Col may be TABLE.Col[Key], the joined row (made where there is
                 ' none); Param may be a #value.
-                Dim flagged As List(Of ColumnSpec) = spec.Columns.Skip(1).Where(Function(c) c.Source.Contains("?")).ToList()
+                Dim flagged As List(Of ColumnSpec) = spec.Columns.Skip(1).Where(Function(c) c.Source.Contains("?") AndAlso Not c.Source.Split("?"c)(0).Contains("=")).ToList()
                 For Each row As DataRow In rows
                     For Each col As ColumnSpec In flagged
                         Dim strParam As String = col.Source.Split("?"c)(0), strFlag As String = col.Source.Split("?"c)(1).TrimStart("!"c)
@@ -195,8 +200,8 @@ Public Module Verbs
                         If flagged.Count = 0 AndAlso Not spec.Filters.Any(Function(f) f.Split("="c).Last().Trim().Equals(kv.Key, StringComparison.OrdinalIgnoreCase)) AndAlso Not Keeps(spec, kv) Then Store.Put(row, kv.Key, kv.Value)
                     Next
                     ' A later column Name=#value is written as that value (a status the procedure sets),
-                    ' Name=now as the server's time.
-                    For Each col As ColumnSpec In spec.Columns.Skip(1).Except(flagged).Where(Function(c) c.Source.StartsWith("#") OrElse c.Source = "now")
+                    ' Name=now as the server's time, Name=Col=#value?A:B as that choice read on the row.
+                    For Each col As ColumnSpec In spec.Columns.Skip(1).Except(flagged).Where(Function(c) c.Source.StartsWith("#") OrElse c.Source = "now" OrElse c.Source.Contains("?"))
                         Store.Put(row, col.Name, Value(row, col.Source))
                     Next
                     Effects(spec, row)
@@ -231,12 +236,14 @@ Public Module Verbs
                 Store.Save(dt)
                 Return dtAnswer
             Case "swap"
-                ' Key1 and Key2 name two rows (by the key column in filters); they exchange places.
-                Dim strKey As String = spec.Filters(0)
+                ' Key1 and Key2 (Col=P1/P2: the parameters P1 and P2) name two rows (by the key column
+                ' in filters); they exchange places.
+                Dim strKey As String = spec.Filters(0).Split("="c)(0)
+                Dim keyParams As String() = (spec.Filters(0) & "=Key1/Key2").Split("="c)(1).Split("/"c)
                 Dim p1 As New Dictionary(Of String, String)(params, StringComparer.OrdinalIgnoreCase)
                 Dim p2 As New Dictionary(Of String, String)(params, StringComparer.OrdinalIgnoreCase)
-                p1(strKey) = If(params.ContainsKey("Key1"), params("Key1"), "")
-                p2(strKey) = If(params.ContainsKey("Key2"), params("Key2"), "")
+                p1(strKey) = If(params.ContainsKey(keyParams(0)), params(keyParams(0)), "")
+                p2(strKey) = If(params.ContainsKey(keyParams(1)), params(keyParams(1)), "")
                 Dim filters As New List(Of String) From {strKey, "UserKey"}
                 Dim r1 As List(Of DataRow) = Matching(dt, filters, p1, True)
                 Dim r2 As List(Of DataRow) = Matching(dt, filters, p2, True)

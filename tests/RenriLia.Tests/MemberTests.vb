@@ -1623,4 +1623,36 @@ Public Class MemberTests
             modify.Dispose()
         End Using
     End Sub
+
+    ' 회원 정보 → 컬럼 변경: in 리스트 항목 편집, 호칭 hidden and 별명 widened and moved up; 회원 정보's
+    ' list shows them so once the window closes.
+    <Fact>
+    Public Sub MemberInfoColumnsHiddenWidenedAndMoved()
+        Session.SignIn()
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim info As New ucMemberInfo("") With {.Dock = DockStyle.Fill}
+        host.Controls.Add(info)
+        host.Show()
+        Dialogs.Pump(500)
+        Using ans As New ReserveTests.Answers()
+            ans.Fill(GetType(frmListColumnModify)) = Sub(f)
+                                                        Dim frm As frmListColumnModify = CType(f, frmListColumnModify)
+                                                        Dim fnPick = Sub(strText As String)
+                                                                         frm.lvListColumn.SelectedItems.Clear()
+                                                                         frm.lvListColumn.Items.Cast(Of ListViewItem)().Where(Function(it) it.Text = strText).ToList().ForEach(Sub(it) it.Selected = True)
+                                                                     End Sub
+                                                        fnPick("호칭")
+                                                        Dialogs.Click(frm.btnVisibleChange)
+                                                        fnPick("별명")
+                                                        Dialogs.Click(frm.btnWidthChange)
+                                                        Dialogs.Click(frm.btnOrderUp)
+                                                        Dialogs.Click(frm.btnCancel)
+                                                    End Sub
+            Dialogs.Click(info.btnListColumnModify)
+            Dialogs.Pump(300)
+        End Using
+        Assert.Equal({0, 100}, {info.chCallName.Width, info.chNickName.Width})
+        Assert.True(info.chNickName.DisplayIndex < info.chCallName.DisplayIndex)
+        host.Dispose()
+    End Sub
 End Class
