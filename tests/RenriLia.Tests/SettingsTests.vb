@@ -725,4 +725,33 @@ Public Class SettingsTests
         End Using
     End Sub
 
+    ' 예약 시간 설정: a time registered for 화 and 목 is listed under each of them, and 삭제 on the
+    ' 화 one removes that day's alone.
+    <Fact>
+    Public Sub ReserveTimeIsListedUnderEachTickedDay()
+        Session.SignIn()
+        Dim frm As New frmConfigReserveTimeList()
+        frm.Show()
+        Dialogs.Pump(300)
+        sbAnswering(New List(Of String), Function(f) If(TypeOf f Is frmConfigReserveTimeAdd, Sub()
+                                                                                             Dim add As frmConfigReserveTimeAdd = DirectCast(f, frmConfigReserveTimeAdd)
+                                                                                             add.dtpReserveTime.Value = Today.AddHours(13).AddMinutes(35)
+                                                                                             add.chkOutReserveTueTF.Checked = True
+                                                                                             add.chkOutReserveThuTF.Checked = True
+                                                                                             Dialogs.Click(add.btnOk)
+                                                                                         End Sub, Nothing), Sub() Dialogs.Click(frm.btnReserveTimeAdd))
+        Dim fnAt = Function(lv As ListView) lv.Items.Cast(Of ListViewItem)().FirstOrDefault(Function(i) i.SubItems(1).Text = "13:35")
+        Assert.NotNull(fnAt(frm.lvTue))
+        Assert.NotNull(fnAt(frm.lvThu))
+        fnAt(frm.lvTue).Selected = True
+        Dialogs.Pump(200)
+        Using New Dialogs(DialogResult.Yes)
+            Dialogs.Click(frm.btnReserveTimeRemove)
+            Dialogs.Pump(300)
+        End Using
+        Assert.Null(fnAt(frm.lvTue))
+        Assert.NotNull(fnAt(frm.lvThu))
+        frm.Dispose()
+    End Sub
+
 End Class
