@@ -931,4 +931,31 @@ Public Class CounselAttendTests
             info.ParentForm.Dispose()
         End Using
     End Sub
+    ' 완료 writes a counsel's 완료 일시: the time it was set 처리완료, not the time it was taken.
+    <Fact>
+    Public Sub CompletedCounselShowsItsCompletionTime()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intMemberKey As Integer = fnAddMember("CT" & Guid.NewGuid().ToString("N").Substring(0, 6), "")
+            Dim add As New frmMemberCounselAdd(intMemberKey, 0)
+            add.Show()
+            Dialogs.Pump(300)
+            add.txtCounselContents.Text = "완료 일시 상담"
+            Dialogs.Click(add.btnOk)
+            add.Dispose()
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim counsel As ucCounselList = fnOpenMenu(Of ucCounselList)(main, main.btnCounsel)
+            counsel.TabControl1.SelectedTab = counsel.tabTable
+            Dialogs.Pump(1500)
+            counsel.lvCounselMember.Items.Cast(Of ListViewItem)().Single(Function(i) CInt(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("MemberKey")) = intMemberKey).Selected = True
+            Dialogs.Pump(300)
+            Dim dtmBefore As Date = Now.AddSeconds(-1)
+            Dialogs.Click(counsel.btnCounselModifyComplete)
+            Dialogs.Pump(1500)
+            Assert.True(CDate(fnRows(counsel.lvCounselMember).Single(Function(r) CInt(r("MemberKey")) = intMemberKey)("CompDate")) >= dtmBefore)
+            main.Dispose()
+        End Using
+    End Sub
 End Class
