@@ -866,4 +866,47 @@ Public Class ReserveTests
             frm.Dispose()
         End Using
     End Sub
+    ' 예약 → 주간 현황 shows the blocks of time alone (예약 불가, 구분 시간), not a room's (구분 호실),
+    ' which the room view shows in its room's column.
+    <Fact>
+    Public Sub WeekViewLeavesOutARoomsBlockedTime()
+        Session.SignIn()
+        Dim strTag As String = "RB" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(100 + New Random().Next(0, 200))
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVEROOM_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ReserveRoomKey", 0),
+                                   New SqlClient.SqlParameter("@ReserveRoomName", strTag & " 룸"), New SqlClient.SqlParameter("@RoomPwd", ""))
+        VARS_COMBO.fnInitDataSet()
+        Using ans As New Answers()
+            For Each intType As Integer In {0, 2}
+                Dim frm As New frmReserveCloseAdd()
+                frm.Show()
+                Dialogs.Pump(300)
+                frm.dtpReserveDate.Value = dtpDay
+                frm.dtpReserveTimeStart.Value = dtpDay.AddHours(12)
+                frm.dtpReserveTimeEnd.Value = dtpDay.AddHours(13)
+                frm.rsCloseType.fnSetValue = intType
+                SelectText(frm.cboReserveRoom, strTag & " 룸")
+                frm.txtEtcMemo.Text = strTag & " " & intType
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(200)
+                frm.Dispose()
+            Next
+            ' The week shows its blocks where it holds a booking.
+            Dim booking As frmMemberReserveAdd = fnBookingForm(fnAddMember(strTag & " 자", "01066616016"), dtpDay, 10, 0, 11, 0)
+            Dialogs.Click(booking.btnOk)
+            Dialogs.Pump(300)
+            booking.Dispose()
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            WaitList(list)
+            list.TabControl1.SelectedTab = list.tabWeek
+            WaitList(list)
+            list.dtpWeekDate.fnSetStartDate = dtpDay
+            WaitList(list)
+            Assert.Equal({strTag & " 2"}, list.dayWeek.Appointments.Cast(Of RiverSchedule.Data.Appointment)().Where(Function(a) a.Subject = "예약 불가").Select(Function(a) a.Contents).ToArray())
+            host.Dispose()
+        End Using
+    End Sub
 End Class
