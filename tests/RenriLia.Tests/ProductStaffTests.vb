@@ -1468,4 +1468,29 @@ Public Class ProductStaffTests
         Assert.Contains("상품 2건", list.stProduct.Text)
         main.Dispose()
     End Sub
+    ' 직원 → 급여: a 지급 item stands only among the pay columns and a 공제 item only among the deductions.
+    <Fact>
+    Public Sub StaffPayShowsEachItemOnceUnderItsKind()
+        Session.SignIn()
+        Dim strPay As String = "식대-" & strTag, strCut As String = "연금-" & strTag
+        For Each kv In {New KeyValuePair(Of String, Boolean)(strPay, True), New KeyValuePair(Of String, Boolean)(strCut, False)}
+            Dim item As New frmStaffPayItemAdd()
+            item.Show()
+            Dialogs.Pump(300)
+            item.txtPayItemName.Text = kv.Key
+            item.chkPayItemType.Checked = kv.Value
+            Using New Dialogs()
+                Dialogs.Click(item.btnOk)
+                Dialogs.Pump(300)
+            End Using
+            item.Dispose()
+        Next
+        Dim pay As New frmStaffPayAdd()
+        pay.Show()
+        Dialogs.Pump(500)
+        Dim cols As List(Of DataGridViewColumn) = pay.DataGrid1.Columns.Cast(Of DataGridViewColumn)().ToList()
+        Assert.Equal({"1"}, cols.Where(Function(c) c.HeaderText = strPay).Select(Function(c) c.Tag.ToString()).ToArray())
+        Assert.Equal({"2"}, cols.Where(Function(c) c.HeaderText = strCut).Select(Function(c) c.Tag.ToString()).ToArray())
+        pay.Dispose()
+    End Sub
 End Class
