@@ -1144,4 +1144,17 @@ Public Class SalesTests
         Assert.Equal(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, list.lvPaymentAccount.Items.Cast(Of ListViewItem)().Single().SubItems(8).Text)
         list.ParentForm.Dispose()
     End Sub
+    ' 판매 누계: the non-member's row totals its sales overall (전체) as it does the year's.
+    <Fact>
+    Public Sub YearTotalCountsTheNonMembersSalesOverall()
+        Session.SignIn()
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@MemberKey", -1), New SqlClient.SqlParameter("@ProductName", "누계-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
+                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabPayTotal)
+        Dim cells As String() = Rows(list.lvPaymentMemberTotal)(list.lvPaymentMemberTotal.Items.Cast(Of ListViewItem)().ToList().FindIndex(Function(li) RcCode.fnCtype(li.Tag).fnCode("MemberKey") = "-1")).Split("|"c)
+        Dim intYear As Integer = CInt(cells(31).Replace(",", "")), intAll As Integer = CInt(cells(33).Replace(",", ""))
+        Assert.True(intYear >= 10000 AndAlso intAll >= intYear, String.Join("|", cells))
+        list.ParentForm.Dispose()
+    End Sub
 End Class
