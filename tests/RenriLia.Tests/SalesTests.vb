@@ -1157,4 +1157,30 @@ Public Class SalesTests
         Assert.True(intYear >= 10000 AndAlso intAll >= intYear, String.Join("|", cells))
         list.ParentForm.Dispose()
     End Sub
+    ' 배송 현황 → 배송 수정: the delivery edited keeps its sale (판매내역).
+    <Fact>
+    Public Sub DeliveryEditedFromTheListKeepsItsSale()
+        Session.SignIn()
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            intMemberKey = AddMember("배송수정-" & strTag)
+        End Using
+        Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@MemberKey", intMemberKey), New SqlClient.SqlParameter("@ProductName", "택배상품-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
+                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now)))
+        Dim seen As New List(Of String)
+        WithDialog(Of frmMemberLogisAdd)(seen, Sub(f)
+                                                   f.txtLogisNumber.Text = "800" & strTag
+                                                   Dialogs.Click(f.btnOk)
+                                               End Sub, Sub() FUNC_LOGIS.fnMemberLogisAdd(intMemberKey, 0, intPayment))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabLogis)
+        list.txtLogisKeyword.Text = "800" & strTag
+        Reload(list)
+        list.lvPaymentLogis.Items(0).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmMemberLogisAdd)(seen, Sub(f) Dialogs.Click(f.btnOk), Sub() Dialogs.Click(list.btnLogisModify))
+        Reload(list)
+        Assert.Contains("|택배상품-" & strTag & "|", Rows(list.lvPaymentLogis).Single())
+        list.ParentForm.Dispose()
+    End Sub
 End Class
