@@ -1183,4 +1183,25 @@ Public Class SalesTests
         Assert.Contains("|택배상품-" & strTag & "|", Rows(list.lvPaymentLogis).Single())
         list.ParentForm.Dispose()
     End Sub
+    ' 일괄 배송 → 발송 on a non-member's sale: the delivery window takes no member's name or phone.
+    <Fact>
+    Public Sub BulkDeliveryOfANonMembersSaleTakesNoMembersAddress()
+        Session.SignIn()
+        Using New Dialogs()
+            AddMember("배송받는-" & strTag)
+        End Using
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@MemberKey", -1), New SqlClient.SqlParameter("@ProductName", "일괄-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
+                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabLogisExcel)
+        list.lvLogisExcel.Items.Cast(Of ListViewItem)().Last(Function(li) li.SubItems(6).Text = "일괄-" & strTag).Selected = True
+        Dialogs.Pump(100)
+        Dim strName As String = Nothing, strMobile As String = Nothing
+        WithDialog(Of frmMemberLogisAdd)(New List(Of String), Sub(f)
+                                                                  strName = f.txtRcvName.Text : strMobile = f.txtRcvMobile.Text
+                                                                  Dialogs.Click(f.btnCancel)
+                                                              End Sub, Sub() Dialogs.Click(list.btnLogisLogisAdd))
+        Assert.Equal("", strName & strMobile)
+        list.ParentForm.Dispose()
+    End Sub
 End Class
