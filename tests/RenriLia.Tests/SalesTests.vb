@@ -1144,4 +1144,64 @@ Public Class SalesTests
         Assert.Equal(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, list.lvPaymentAccount.Items.Cast(Of ListViewItem)().Single().SubItems(8).Text)
         list.ParentForm.Dispose()
     End Sub
+    ' 판매 누계: the non-member's row totals its sales overall (전체) as it does the year's.
+    <Fact>
+    Public Sub YearTotalCountsTheNonMembersSalesOverall()
+        Session.SignIn()
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@MemberKey", -1), New SqlClient.SqlParameter("@ProductName", "누계-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
+                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabPayTotal)
+        Dim cells As String() = Rows(list.lvPaymentMemberTotal)(list.lvPaymentMemberTotal.Items.Cast(Of ListViewItem)().ToList().FindIndex(Function(li) RcCode.fnCtype(li.Tag).fnCode("MemberKey") = "-1")).Split("|"c)
+        Dim intYear As Integer = CInt(cells(31).Replace(",", "")), intAll As Integer = CInt(cells(33).Replace(",", ""))
+        Assert.True(intYear >= 10000 AndAlso intAll >= intYear, String.Join("|", cells))
+        list.ParentForm.Dispose()
+    End Sub
+    ' 배송 현황 → 배송 수정: the delivery edited keeps its sale (판매내역).
+    <Fact>
+    Public Sub DeliveryEditedFromTheListKeepsItsSale()
+        Session.SignIn()
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            intMemberKey = AddMember("배송수정-" & strTag)
+        End Using
+        Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@MemberKey", intMemberKey), New SqlClient.SqlParameter("@ProductName", "택배상품-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
+                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now)))
+        Dim seen As New List(Of String)
+        WithDialog(Of frmMemberLogisAdd)(seen, Sub(f)
+                                                   f.txtLogisNumber.Text = "800" & strTag
+                                                   Dialogs.Click(f.btnOk)
+                                               End Sub, Sub() FUNC_LOGIS.fnMemberLogisAdd(intMemberKey, 0, intPayment))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabLogis)
+        list.txtLogisKeyword.Text = "800" & strTag
+        Reload(list)
+        list.lvPaymentLogis.Items(0).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmMemberLogisAdd)(seen, Sub(f) Dialogs.Click(f.btnOk), Sub() Dialogs.Click(list.btnLogisModify))
+        Reload(list)
+        Assert.Contains("|택배상품-" & strTag & "|", Rows(list.lvPaymentLogis).Single())
+        list.ParentForm.Dispose()
+    End Sub
+    ' 일괄 배송 → 발송 on a non-member's sale: the delivery window takes no member's name or phone.
+    <Fact>
+    Public Sub BulkDeliveryOfANonMembersSaleTakesNoMembersAddress()
+        Session.SignIn()
+        Using New Dialogs()
+            AddMember("배송받는-" & strTag)
+        End Using
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@MemberKey", -1), New SqlClient.SqlParameter("@ProductName", "일괄-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
+                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabLogisExcel)
+        list.lvLogisExcel.Items.Cast(Of ListViewItem)().Last(Function(li) li.SubItems(6).Text = "일괄-" & strTag).Selected = True
+        Dialogs.Pump(100)
+        Dim strName As String = Nothing, strMobile As String = Nothing
+        WithDialog(Of frmMemberLogisAdd)(New List(Of String), Sub(f)
+                                                                  strName = f.txtRcvName.Text : strMobile = f.txtRcvMobile.Text
+                                                                  Dialogs.Click(f.btnCancel)
+                                                              End Sub, Sub() Dialogs.Click(list.btnLogisLogisAdd))
+        Assert.Equal("", strName & strMobile)
+        list.ParentForm.Dispose()
+    End Sub
 End Class
