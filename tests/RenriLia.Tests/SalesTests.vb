@@ -242,6 +242,13 @@ Public Class SalesTests
         Return list
     End Function
 
+    ''' <summary>A sale of one item at 10,000, sold now, to the member given (-1: a non-member); its PaymentKey.</summary>
+    Private Shared Function InsertSale(intMemberKey As Integer, strProductName As String) As Integer
+        Return CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@MemberKey", intMemberKey), New SqlClient.SqlParameter("@ProductName", strProductName), New SqlClient.SqlParameter("@PayCount", 1),
+                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now)))
+    End Function
+
     ''' <summary>A hand entry in the account book (frmAccountAdd), income or expense, on the day given.</summary>
     Private Shared Sub AddAccount(blnIncome As Boolean, strDetail As String, intPrice As Integer, dtmDay As Date)
         Using New Dialogs()
@@ -1135,9 +1142,7 @@ Public Class SalesTests
     <Fact>
     Public Sub AccountListNamesTheNonMemberOfASale()
         Session.SignIn()
-        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
-                                   New SqlClient.SqlParameter("@MemberKey", -1), New SqlClient.SqlParameter("@ProductName", "샴푸-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
-                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
+        InsertSale(-1, "샴푸-" & strTag)
         Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
         list.txtAccountKeyword.Text = strTag
         Reload(list)
@@ -1148,9 +1153,7 @@ Public Class SalesTests
     <Fact>
     Public Sub YearTotalCountsTheNonMembersSalesOverall()
         Session.SignIn()
-        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
-                                   New SqlClient.SqlParameter("@MemberKey", -1), New SqlClient.SqlParameter("@ProductName", "누계-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
-                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
+        InsertSale(-1, "누계-" & strTag)
         Dim list As ucPaymentList = OpenList(Function(l) l.tabPayTotal)
         Dim cells As String() = Rows(list.lvPaymentMemberTotal)(list.lvPaymentMemberTotal.Items.Cast(Of ListViewItem)().ToList().FindIndex(Function(li) RcCode.fnCtype(li.Tag).fnCode("MemberKey") = "-1")).Split("|"c)
         Dim intYear As Integer = CInt(cells(31).Replace(",", "")), intAll As Integer = CInt(cells(33).Replace(",", ""))
@@ -1165,9 +1168,7 @@ Public Class SalesTests
         Using New Dialogs()
             intMemberKey = AddMember("배송수정-" & strTag)
         End Using
-        Dim intPayment As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
-                                   New SqlClient.SqlParameter("@MemberKey", intMemberKey), New SqlClient.SqlParameter("@ProductName", "택배상품-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
-                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now)))
+        Dim intPayment As Integer = InsertSale(intMemberKey, "택배상품-" & strTag)
         Dim seen As New List(Of String)
         WithDialog(Of frmMemberLogisAdd)(seen, Sub(f)
                                                    f.txtLogisNumber.Text = "800" & strTag
@@ -1190,9 +1191,7 @@ Public Class SalesTests
         Using New Dialogs()
             AddMember("배송받는-" & strTag)
         End Using
-        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
-                                   New SqlClient.SqlParameter("@MemberKey", -1), New SqlClient.SqlParameter("@ProductName", "일괄-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
-                                   New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
+        InsertSale(-1, "일괄-" & strTag)
         Dim list As ucPaymentList = OpenList(Function(l) l.tabLogisExcel)
         list.lvLogisExcel.Items.Cast(Of ListViewItem)().Last(Function(li) li.SubItems(6).Text = "일괄-" & strTag).Selected = True
         Dialogs.Pump(100)
