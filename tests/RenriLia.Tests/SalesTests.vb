@@ -1203,4 +1203,28 @@ Public Class SalesTests
         Assert.Equal("", strName & strMobile)
         list.ParentForm.Dispose()
     End Sub
+    ' Issue 85: 배송 현황 names a non-member's delivery by the non-member's display name, not "(모름)".
+    <Fact>
+    Public Sub DeliveryListNamesTheNonMemberOfASale()
+        Session.SignIn()
+        Dim intPayment As Integer = InsertSale(-1, "비회원배송-" & strTag)
+        WithDialog(Of frmMemberLogisAdd)(New List(Of String), Sub(f)
+                                                                  f.txtLogisNumber.Text = "900" & strTag
+                                                                  Dialogs.Click(f.btnOk)
+                                                              End Sub, Sub() FUNC_LOGIS.fnMemberLogisAdd(-1, 0, intPayment))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabLogis)
+        list.txtLogisKeyword.Text = "900" & strTag
+        Reload(list)
+        Assert.Equal(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, list.lvPaymentLogis.Items.Cast(Of ListViewItem)().Single().SubItems(1).Text)
+        list.ParentForm.Dispose()
+    End Sub
+    ' Issue 85: 판매 누계 shows the non-member's row's 성별 as 모름, not 여.
+    <Fact>
+    Public Sub YearTotalShowsTheNonMembersGenderUnknown()
+        Session.SignIn()
+        InsertSale(-1, "성별-" & strTag)
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabPayTotal)
+        Assert.Equal("모름", list.lvPaymentMemberTotal.Items.Cast(Of ListViewItem)().First(Function(li) RcCode.fnCtype(li.Tag).fnCode("MemberKey") = "-1").SubItems(4).Text)
+        list.ParentForm.Dispose()
+    End Sub
 End Class
