@@ -429,8 +429,9 @@ Public Module Verbs
             End If
             ' Filter?Param=value: the filter holds only where the call gives Param as that value
             ' (one choice of a list, such as 재직 or 퇴사); ?P1=v1&P2=v2: where it gives each.
-            ' Such a filter narrows even where its parameter is 0 (the owner's own LoginKey).
-            Dim blnChosen As Boolean = f.Contains("?")
+            ' Such a filter narrows even where its parameter is 0 (the owner's own LoginKey). A
+            ' search's ? is a column's choice (Col=#value?A:B), not this.
+            Dim blnChosen As Boolean = f.Contains("?") AndAlso Not f.Contains("~")
             If blnChosen Then
                 If Not f.Substring(f.IndexOf("?"c) + 1).Split("&"c).All(Function(c) params.ContainsKey(c.Split("="c)(0).Trim()) AndAlso Canon(params(c.Split("="c)(0).Trim())) = Canon(c.Split("="c)(1))) Then Continue For
                 f = f.Substring(0, f.IndexOf("?"c)).Trim()

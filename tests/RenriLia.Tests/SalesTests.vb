@@ -1149,6 +1149,17 @@ Public Class SalesTests
         Assert.Equal(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, list.lvPaymentAccount.Items.Cast(Of ListViewItem)().Single().SubItems(8).Text)
         list.ParentForm.Dispose()
     End Sub
+    ' Issue 85: 거래 내역's search finds a non-member's sale by the name its 거래처 shows.
+    <Fact>
+    Public Sub AccountSearchFindsANonMembersSaleByItsName()
+        Session.SignIn()
+        InsertSale(-1, "린스-" & strTag)
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabAccount)
+        list.txtAccountKeyword.Text = VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER
+        Reload(list)
+        Assert.Contains("린스-" & strTag, list.lvPaymentAccount.Items.Cast(Of ListViewItem)().Select(Function(li) li.SubItems(3).Text))
+        list.ParentForm.Dispose()
+    End Sub
     ' 판매 누계: the non-member's row totals its sales overall (전체) as it does the year's.
     <Fact>
     Public Sub YearTotalCountsTheNonMembersSalesOverall()
