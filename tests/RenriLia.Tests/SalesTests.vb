@@ -1160,6 +1160,27 @@ Public Class SalesTests
         Assert.Contains("린스-" & strTag, list.lvPaymentAccount.Items.Cast(Of ListViewItem)().Select(Function(li) li.SubItems(3).Text))
         list.ParentForm.Dispose()
     End Sub
+    ' 판매 현황, 배송 현황 and 판매 누계 find a non-member's sale by the name they show for it, as 거래 내역 does.
+    <Fact>
+    Public Sub SalesDeliveryAndTotalSearchFindANonMembersSaleByItsName()
+        Session.SignIn()
+        Dim intPayment As Integer = InsertSale(-1, "샴푸-" & strTag)
+        WithDialog(Of frmMemberLogisAdd)(New List(Of String), Sub(f)
+                                                                  f.txtLogisNumber.Text = "600" & strTag
+                                                                  Dialogs.Click(f.btnOk)
+                                                              End Sub, Sub() FUNC_LOGIS.fnMemberLogisAdd(-1, 0, intPayment))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabPayment)
+        For Each search In {Tuple.Create(Of TabPage, Control, ListView)(list.tabPayment, list.txtPayKeyword, list.lvPaymentPaymentList),
+                            Tuple.Create(Of TabPage, Control, ListView)(list.tabLogis, list.txtLogisKeyword, list.lvPaymentLogis),
+                            Tuple.Create(Of TabPage, Control, ListView)(list.tabPayTotal, list.txtTotalMemberSearch, list.lvPaymentMemberTotal)}
+            list.TabControl1.SelectedTab = search.Item1
+            WaitFor(list.BackgroundWorker1)
+            search.Item2.Text = VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER
+            Reload(list)
+            Assert.Contains(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, search.Item3.Items.Cast(Of ListViewItem)().Select(Function(li) li.SubItems(1).Text))
+        Next
+        list.ParentForm.Dispose()
+    End Sub
     ' 판매 누계: the non-member's row totals its sales overall (전체) as it does the year's.
     <Fact>
     Public Sub YearTotalCountsTheNonMembersSalesOverall()
