@@ -55,7 +55,14 @@ Public Module Verbs
                     Next
                     If defaults.Count > 0 Then Store.Save(dt)
                 End If
-                Return Answer(spec.Columns, rows, dt)
+                ' A filter order(Col): the rows in order of the answer's Col, ties as written (a list
+                ' of bookings by their date).
+                Dim dtRows As DataTable = Answer(spec.Columns, rows, dt)
+                Dim strOrder As String = spec.Filters.FirstOrDefault(Function(f) f.StartsWith("order("))
+                If strOrder Is Nothing Then Return dtRows
+                Dim dtOrdered As DataTable = dtRows.Clone()
+                dtRows.Rows.Cast(Of DataRow)().OrderBy(Function(r) r(strOrder.Substring(6).TrimEnd(")"c))).ToList().ForEach(Sub(r) dtOrdered.ImportRow(r))
+                Return dtOrdered
             Case "count"
                 Return Total(spec, Matching(dt, spec.Filters, params, False), True)
             Case "sum"

@@ -711,6 +711,37 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
+    ' Issue 85: 예약 → 목록 보기 lists the bookings in order of their date, not as they were written
+    ' (the next day's booking made first).
+    <Fact>
+    Public Sub ReserveListIsInOrderOfDate()
+        Session.SignIn()
+        Dim strTag As String = "RO" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(60 + New Random().Next(0, 3000))
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember(strTag & " 카", "01066613013")
+            For Each slot As Integer() In {New Integer() {1, 14}, New Integer() {0, 10}}
+                Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpDay.AddDays(slot(0)), slot(1), 0, slot(1), 0)
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(300)
+                frm.Dispose()
+            Next
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            WaitList(list)
+            list.TabControl1.SelectedTab = list.tabReserveList
+            WaitList(list)
+            list.dtpReserveDate2.fnSetStartDate = dtpDay
+            list.dtpReserveDate2.fnSetEndDate = dtpDay.AddDays(1)
+            list.txtReserveKeyword.Text = strTag
+            Dialogs.Click(list.btnReserveSearch)
+            WaitList(list)
+            Assert.Equal({dtpDay.AddHours(10), dtpDay.AddDays(1).AddHours(14)}, list.lvReserveMemberList.Items.Cast(Of ListViewItem)().Select(Function(i) CDate(CType(i.Tag, RiverControl.RcCode).fnCodeRow()("ReserveDate"))).ToArray())
+            host.Dispose()
+        End Using
+    End Sub
     ' Issue 73: 예약 → 주간 현황 → 출력 shows the week in a print preview whose print button (the first
     ' of its tool bar) prints it: the printed page holds its title, where the preview shows it.
     <Fact>

@@ -754,4 +754,24 @@ Public Class SettingsTests
         frm.Dispose()
     End Sub
 
+    ' Issue 85: 예약 시간 설정 lists a day's times in order of time: 10:00, then 09:00, added for 월
+    ' read 09:00 above 10:00.
+    <Fact>
+    Public Sub ReserveTimesAreListedInOrderOfTime()
+        Session.SignIn()
+        Dim frm As New frmConfigReserveTimeList()
+        frm.Show()
+        Dialogs.Pump(300)
+        For Each intHour As Integer In {10, 9}
+            sbAnswering(New List(Of String), Function(f) If(TypeOf f Is frmConfigReserveTimeAdd, Sub()
+                                                                                                 Dim add As frmConfigReserveTimeAdd = DirectCast(f, frmConfigReserveTimeAdd)
+                                                                                                 add.dtpReserveTime.Value = Today.AddHours(intHour)
+                                                                                                 add.chkOutReserveMonTF.Checked = True
+                                                                                                 Dialogs.Click(add.btnOk)
+                                                                                             End Sub, Nothing), Sub() Dialogs.Click(frm.btnReserveTimeAdd))
+        Next
+        Assert.Equal({"09:00", "10:00"}, frm.lvMon.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(1).Text).ToArray())
+        frm.Dispose()
+    End Sub
+
 End Class
