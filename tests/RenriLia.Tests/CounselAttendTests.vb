@@ -255,7 +255,8 @@ Public Class CounselAttendTests
     End Sub
 
     ' Issue 36: a non-member's counsel, from the main window's non-member menu, is saved, and it
-    ' and a non-member's booking show the display name set in 비회원 표시명 변경.
+    ' and a non-member's booking show the display name set in 비회원 표시명 변경, and are found by it
+    ' in 상담 현황's and 목록 보기's 검색.
     <Fact>
     Public Sub NonMemberCounselAndBookingShowTheDisplayName()
         Session.SignIn()
@@ -294,6 +295,10 @@ Public Class CounselAttendTests
             Dialogs.Pump(1500)
             Dim item As ListViewItem = counsel.lvCounselMember.Items.Cast(Of ListViewItem)().Single(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow()("CounselContents").ToString() = strTag & " 전화 문의")
             Assert.Equal(strTag & " 손님", item.SubItems(1).Text)
+            counsel.txtSearchKeyword.Text = strTag & " 손님"
+            Dialogs.Click(counsel.btnKeywordSearch)
+            Dialogs.Pump(1500)
+            Assert.Single(counsel.lvCounselMember.Items)
 
             Dim reserve As ucReserveList = fnOpenMenu(Of ucReserveList)(main, main.btnReserve)
             reserve.TabControl1.SelectedTab = reserve.tabToday
@@ -303,6 +308,14 @@ Public Class CounselAttendTests
             ReserveTests.WaitList(reserve)
             Dim row As DataRow = reserve.lvReserveToday.Items.Cast(Of ListViewItem)().Select(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow()).Single(Function(r) CInt(r("MemberKey")) = -1)
             Assert.Equal(strTag & " 손님", row("MemberName").ToString())
+            reserve.TabControl1.SelectedTab = reserve.tabReserveList
+            ReserveTests.WaitList(reserve)
+            reserve.dtpReserveDate2.fnSetStartDate = Today.AddDays(1)
+            reserve.dtpReserveDate2.fnSetEndDate = Today.AddDays(1)
+            reserve.txtReserveKeyword.Text = strTag & " 손님"
+            Dialogs.Click(reserve.btnReserveSearch)
+            ReserveTests.WaitList(reserve)
+            Assert.Single(reserve.lvReserveMemberList.Items)
             main.Dispose()
         End Using
     End Sub
