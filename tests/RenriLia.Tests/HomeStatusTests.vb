@@ -264,6 +264,28 @@ Public Class HomeStatusTests
         End Using
     End Sub
 
+    ' The home payment calendar counts an income entered by hand in the account book, as it does
+    ' an expense.
+    <Fact>
+    Public Sub HomePaymentCalendarCountsAHandIncome()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim entry As New frmAccountAdd(True)
+            entry.Show()
+            Dialogs.Pump(200)
+            entry.txtAccountDetail.Text = "수기수입-" & strTag
+            entry.txtPrice.SetMoneyValue = 5000
+            Dialogs.Click(entry.btnOk)
+            Dialogs.Pump(200)
+            entry.Dispose()
+            Dim home As New ucHome()
+            Dim frm As Form = Host(home)
+            WaitFor(home.BackgroundWorker1)
+            Assert.Equal("수입 5,000원 / 지출 0원", home.txtCalendarStatus.Text)
+            frm.Dispose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CounselStatisticsPeriodChoicesSetTheRange()
         Session.SignIn()
