@@ -340,41 +340,44 @@ Partial Public Class ucSms
 #Region " Backgroundworker event "
 
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' Only the tab selected when the work starts is filled; a tab not named here gets no work.
-        Select Case TabControl1.SelectedTab.Name
-            Case tabSmsSend.Name
-                UpdateList_Member() '환자리스트
+        ' Only the tab selected when the work starts is filled; a tab not named here gets no work. The
+        ' lists are filled on the UI thread (Mono's controls fail when filled from the worker's).
+        Invoke(Sub()
+                   Select Case TabControl1.SelectedTab.Name
+                       Case tabSmsSend.Name
+                           UpdateList_Member() '환자리스트
 
-            Case tabCoupon.Name
-                UpdateList_Coupon() '쿠폰리스트
+                       Case tabCoupon.Name
+                           UpdateList_Coupon() '쿠폰리스트
 
-            Case tabSmsList.Name
-                UpdateList_SMS()      '문자
+                       Case tabSmsList.Name
+                           UpdateList_SMS()      '문자
 
-            Case tabTalk.Name
-                UpdateList_TALK()     '알림톡
+                       Case tabTalk.Name
+                           UpdateList_TALK()     '알림톡
 
-            Case tabCallList.Name
-                UpdateList_Call()     '콜 히스트로이
+                       Case tabCallList.Name
+                           UpdateList_Call()     '콜 히스트로이
 
-            Case tabRecordList.Name
-                UpdateList_Record() '녹취
+                       Case tabRecordList.Name
+                           UpdateList_Record() '녹취
 
-            Case tabFaxList.Name
-                UpdateList_Fax()
+                       Case tabFaxList.Name
+                           UpdateList_Fax()
 
-            Case tabEmailList.Name
-                UpdateList_Email()
+                       Case tabEmailList.Name
+                           UpdateList_Email()
 
-            Case tab080Deny.Name
-                UpdateList_Deny()
+                       Case tab080Deny.Name
+                           UpdateList_Deny()
 
-            Case tabMsgStatus.Name
-                UpdateList_MsgStatus()
+                       Case tabMsgStatus.Name
+                           UpdateList_MsgStatus()
 
-            Case tabCallStatus.Name
-                UpdateList_CallStatus()
-        End Select
+                       Case tabCallStatus.Name
+                           UpdateList_CallStatus()
+                   End Select
+               End Sub)
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As System.Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged

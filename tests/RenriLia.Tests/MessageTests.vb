@@ -1068,4 +1068,49 @@ Public Class MessageTests
             sms.ParentForm.Dispose()
         End Using
     End Sub
+
+    ' Issue 84: with 문자 현황 filled, the tabs switched in quick succession (통화 목록, 문자 현황,
+    ' 이메일 현황, ...) while the screen redraws the list leave 문자 현황, shown last, with its texts
+    ' and write no error report (an exception an event leaves is reported as Main reports it).
+    <Fact>
+    Public Sub SentListHoldsItsRowsAfterQuickTabSwitches()
+        Session.SignIn()
+        For Each strText As String In Enumerable.Range(1, 100).Select(Function(n) " " & n)
+            DBCONN.fnGetExecProcScalar(0, "CS_SMS_SEND",
+                                       New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlClient.SqlParameter("@Phone", "01066614014"),
+                                       New SqlClient.SqlParameter("@Message", strTag & strText),
+                                       New SqlClient.SqlParameter("@SendDiv", "S"),
+                                       New SqlClient.SqlParameter("@SendDate", Now.AddMinutes(-1)))
+        Next
+        Dim lngReports As Long = MainWindowTests.fnReportLength()
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(sender, e) fnErrorReport("MAIN:ThreadException", e.Exception)
+        AddHandler Application.ThreadException, onError
+        Dim host As New Form With {.Width = 1400, .Height = 900}
+        Try
+            Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+            host.Controls.Add(sms)
+            host.Show()
+            Dialogs.Pump(500)
+            WaitList(sms)
+            sms.TabControl1.SelectedTab = sms.tabSmsList
+            WaitList(sms)
+            For intRound As Integer = 1 To 8
+                For Each tab As TabPage In {sms.tabCallList, sms.tabSmsList, sms.tabEmailList, sms.tabSmsList, sms.tabCallList, sms.tabSmsList}
+                    sms.TabControl1.SelectedTab = tab
+                    Dim sw As Stopwatch = Stopwatch.StartNew()
+                    Do
+                        sms.lvSmsSmsList.Invalidate()
+                        Application.DoEvents()
+                    Loop While sw.ElapsedMilliseconds < 20 * intRound
+                Next
+            Next
+            WaitList(sms)
+            Assert.Equal(100, sms.lvSmsSmsList.Items.Cast(Of ListViewItem)().Count(Function(i) i.SubItems(5).Text.StartsWith(strTag)))
+            Assert.Equal("", MainWindowTests.fnReportsSince(lngReports))
+        Finally
+            RemoveHandler Application.ThreadException, onError
+            host.Dispose()
+        End Try
+    End Sub
 End Class
