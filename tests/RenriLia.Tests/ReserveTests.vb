@@ -570,6 +570,41 @@ Public Class ReserveTests
         End Using
     End Sub
 
+    ' The hourly panel of 예약 현황 counts a no-show (부도) under 예약 no more, as the list's 예약 count
+    ' beside it doesn't.
+    <Fact>
+    Public Sub HourlyPanelLeavesANoShowOutOfItsBookings()
+        Session.SignIn()
+        Dim dtpDay As Date = Today.AddDays(4 + New Random().Next(0, 3000))
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember("RN" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 부", "01066611011")
+            For Each intMinute As Integer In {0, 30}
+                Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, dtpDay, 10, intMinute, 10, intMinute)
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(300)
+                frm.Dispose()
+            Next
+            Dim dtAll As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intKey))
+            Dim intNoShow As Integer = CInt(dtAll.Rows.Cast(Of DataRow)().Single(Function(r) CDate(r("ReserveDate")) = dtpDay.AddHours(10.5))("ReserveKey"))
+            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_UPDATE_NOSHOW", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ReserveKey", intNoShow))
+
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            WaitList(list)
+            list.TabControl1.SelectedTab = list.tabToday
+            WaitList(list)
+            list.dtpReserveDateToday.fnSetStartDate = dtpDay
+            list.dtpReserveDateToday.fnSetEndDate = dtpDay
+            Dialogs.Click(list.btnReserveRefreshToday)
+            WaitList(list)
+            Dim hours As List(Of String) = list.lvReserveTodaySum.Items.Cast(Of ListViewItem)().Where(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow() IsNot Nothing).Select(Function(i) CType(i.Tag, RiverControl.RcCode).fnCodeRow()("ReserveTime").ToString() & ": " & i.SubItems(1).Text & " " & i.SubItems(2).Text).ToList()
+            Assert.Equal({"10: 1건 -"}, hours)
+            host.Dispose()
+        End Using
+    End Sub
+
     ' Issue 34: a booking's request, memo and product text come back into the booking window when it
     ' is opened to edit (they came back as "0").
     <Fact>
