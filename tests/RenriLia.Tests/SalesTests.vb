@@ -249,6 +249,14 @@ Public Class SalesTests
                                    New SqlClient.SqlParameter("@PayPrice", 10000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now)))
     End Function
 
+    ''' <summary>A delivery of the sale given, entered in 배송 정보 입력 (frmMemberLogisAdd) with the 운송장 number given.</summary>
+    Private Shared Sub AddDelivery(intMemberKey As Integer, intPayment As Integer, strNumber As String)
+        WithDialog(Of frmMemberLogisAdd)(New List(Of String), Sub(f)
+                                                                  f.txtLogisNumber.Text = strNumber
+                                                                  Dialogs.Click(f.btnOk)
+                                                              End Sub, Sub() FUNC_LOGIS.fnMemberLogisAdd(intMemberKey, 0, intPayment))
+    End Sub
+
     ''' <summary>A hand entry in the account book (frmAccountAdd), income or expense, on the day given.</summary>
     Private Shared Sub AddAccount(blnIncome As Boolean, strDetail As String, intPrice As Integer, dtmDay As Date)
         Using New Dialogs()
@@ -1165,10 +1173,7 @@ Public Class SalesTests
     Public Sub SalesDeliveryAndTotalSearchFindANonMembersSaleByItsName()
         Session.SignIn()
         Dim intPayment As Integer = InsertSale(-1, "샴푸-" & strTag)
-        WithDialog(Of frmMemberLogisAdd)(New List(Of String), Sub(f)
-                                                                  f.txtLogisNumber.Text = "600" & strTag
-                                                                  Dialogs.Click(f.btnOk)
-                                                              End Sub, Sub() FUNC_LOGIS.fnMemberLogisAdd(-1, 0, intPayment))
+        AddDelivery(-1, intPayment, "600" & strTag)
         Dim list As ucPaymentList = OpenList(Function(l) l.tabPayment)
         For Each search In {Tuple.Create(Of TabPage, Control, ListView)(list.tabPayment, list.txtPayKeyword, list.lvPaymentPaymentList),
                             Tuple.Create(Of TabPage, Control, ListView)(list.tabLogis, list.txtLogisKeyword, list.lvPaymentLogis),
@@ -1202,10 +1207,7 @@ Public Class SalesTests
         End Using
         Dim intPayment As Integer = InsertSale(intMemberKey, "택배상품-" & strTag)
         Dim seen As New List(Of String)
-        WithDialog(Of frmMemberLogisAdd)(seen, Sub(f)
-                                                   f.txtLogisNumber.Text = "800" & strTag
-                                                   Dialogs.Click(f.btnOk)
-                                               End Sub, Sub() FUNC_LOGIS.fnMemberLogisAdd(intMemberKey, 0, intPayment))
+        AddDelivery(intMemberKey, intPayment, "800" & strTag)
         Dim list As ucPaymentList = OpenList(Function(l) l.tabLogis)
         list.txtLogisKeyword.Text = "800" & strTag
         Reload(list)
@@ -1240,10 +1242,7 @@ Public Class SalesTests
     Public Sub DeliveryListNamesTheNonMemberOfASale()
         Session.SignIn()
         Dim intPayment As Integer = InsertSale(-1, "비회원배송-" & strTag)
-        WithDialog(Of frmMemberLogisAdd)(New List(Of String), Sub(f)
-                                                                  f.txtLogisNumber.Text = "900" & strTag
-                                                                  Dialogs.Click(f.btnOk)
-                                                              End Sub, Sub() FUNC_LOGIS.fnMemberLogisAdd(-1, 0, intPayment))
+        AddDelivery(-1, intPayment, "900" & strTag)
         Dim list As ucPaymentList = OpenList(Function(l) l.tabLogis)
         list.txtLogisKeyword.Text = "900" & strTag
         Reload(list)
