@@ -1307,19 +1307,23 @@ Public Class KioskToolsTests
         frm.Show()
         Dialogs.Pump(300)
         Dim seen As New List(Of String)
-        ' The file as the picker takes it: its folder typed in the name box and opened, then its name.
+        ' The picker opens in a folder of the sheet's own (Mono's picker was seen to close every window
+        ' just after it was sent to the temp folder, with its thousands of entries),
+        ' and takes the file by its name; it is closed if it never does, so the test fails, not hangs.
+        frm.OpenFileDialog1.InitialDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "renrilia-doc-" & Guid.NewGuid().ToString("N"))).FullName
+        IO.File.Move(strFile, IO.Path.Combine(frm.OpenFileDialog1.InitialDirectory, IO.Path.GetFileName(strFile)))
+        strFile = IO.Path.Combine(frm.OpenFileDialog1.InitialDirectory, IO.Path.GetFileName(strFile))
         sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
             {GetType(CommonDialog).GetNestedType("DialogForm", flags), Sub(f)
                                                                           Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(frm.OpenFileDialog1), ComboBox)
                                                                           Dim btnOpen = DirectCast(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(frm.OpenFileDialog1), Button)
-                                                                          cboName.Text = IO.Path.GetDirectoryName(strFile)
-                                                                          Dialogs.Click(btnOpen)
                                                                           Dim sw As Stopwatch = Stopwatch.StartNew()
                                                                           Do
                                                                               Dialogs.Pump(200)
                                                                               cboName.Text = IO.Path.GetFileName(strFile)
                                                                               Dialogs.Click(btnOpen)
                                                                           Loop Until f.DialogResult = DialogResult.OK OrElse sw.ElapsedMilliseconds > 10000
+                                                                          If f.DialogResult <> DialogResult.OK Then f.DialogResult = DialogResult.Cancel
                                                                       End Sub}},
                    Sub() Dialogs.Click(frm.btnLoad))
         Assert.True(frm.chkDupliCheckTF.Checked)
