@@ -653,9 +653,9 @@ Public Class KioskToolsTests
         Assert.InRange(name(1), 28, 170)
         host.Dispose()
     End Sub
-    ''' <summary>An .xlsx sheet (MiniExcel, as the program reads one): the headings, then the rows.</summary>
+    ''' <summary>An .xlsx sheet (MiniExcel, as the program reads one) in a folder of its own: the headings, then the rows.</summary>
     Private Shared Function fnSheet(rows As String()()) As String
-        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "kiosk-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        Dim strFile As String = IO.Path.Combine(IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "renrilia-doc-" & Guid.NewGuid().ToString("N"))).FullName, "kiosk.xlsx")
         Dim sheet As List(Of Dictionary(Of String, Object)) = rows.Select(Function(r) Enumerable.Range(0, r.Length).ToDictionary(Function(i) "C" & i, Function(i) CObj(r(i)))).ToList()
         MiniExcelLibs.MiniExcel.SaveAs(strFile, sheet, printHeader:=False)
         Return strFile
@@ -1310,9 +1310,7 @@ Public Class KioskToolsTests
         ' The picker opens in a folder of the sheet's own (Mono's picker was seen to close every window
         ' just after it was sent to the temp folder, with its thousands of entries),
         ' and takes the file by its name; it is closed if it never does, so the test fails, not hangs.
-        frm.OpenFileDialog1.InitialDirectory = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "renrilia-doc-" & Guid.NewGuid().ToString("N"))).FullName
-        IO.File.Move(strFile, IO.Path.Combine(frm.OpenFileDialog1.InitialDirectory, IO.Path.GetFileName(strFile)))
-        strFile = IO.Path.Combine(frm.OpenFileDialog1.InitialDirectory, IO.Path.GetFileName(strFile))
+        frm.OpenFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(strFile)
         sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)) From {
             {GetType(CommonDialog).GetNestedType("DialogForm", flags), Sub(f)
                                                                           Dim cboName = DirectCast(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(frm.OpenFileDialog1), ComboBox)
