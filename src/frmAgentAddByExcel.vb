@@ -14,6 +14,7 @@ Public Class frmAgentAddByExcel
     Private Sub frmMemberAddByExcel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Shows the file name passed to the constructor, which may be empty.
         txtFileName.Text = strFileName
+        btnOk.Enabled = False
     End Sub
 
     Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
@@ -22,6 +23,7 @@ Public Class frmAgentAddByExcel
             ' Cleared before the dialog opens, so rows from an earlier file do not remain after a
             ' new selection is cancelled or fails.
             ds = New DataSet
+            btnOk.Enabled = False
             If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 strFileName = OpenFileDialog1.FileName
                 txtFileName.Text = strFileName

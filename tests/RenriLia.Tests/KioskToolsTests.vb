@@ -1292,21 +1292,9 @@ Public Class KioskToolsTests
         host.Dispose()
     End Sub
 
-    ' 도구 → 거래처 엑셀 입력, 사업자번호 중복 제외 ticked: a row whose business number another
-    ' 거래처 holds is counted 중복 and not stored.
-    <Fact>
-    Public Sub AgentExcelImportCountsARepeatedBusinessNumberAsDuplicate()
-        Session.SignIn()
-        Dim strTag As String = fnDigits()
-        Dim strFile As String = fnSheet({
-            New String() {"거래처구분", "거래처", "전화번호", "팩스번호", "홈페이지", "은행", "계좌번호", "예금주", "이름", "휴대폰", "이메일", "상호", "대표자", "등록번호", "소재지", "업태", "종목", "메모"},
-            New String() {"매입", "거래A " & strTag, "", "", "", "", "", "", "", "", "", "", "", "10" & strTag, "", "", "", ""},
-            New String() {"매입", "거래B " & strTag, "", "", "", "", "", "", "", "", "", "", "", "10" & strTag, "", "", "", ""}})
+    ''' <summary>Presses 불러오기 and takes the sheet in its picker; the other windows are noted in seen and answered OK.</summary>
+    Private Shared Sub sbPickSheet(frm As frmAgentAddByExcel, strFile As String, seen As List(Of String))
         Dim flags As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
-        Dim frm As New frmAgentAddByExcel("")
-        frm.Show()
-        Dialogs.Pump(300)
-        Dim seen As New List(Of String)
         ' The picker opens in a folder of the sheet's own (Mono's picker was seen to close every window
         ' just after it was sent to the temp folder, with its thousands of entries),
         ' and takes the file by its name; it is closed if it never does, so the test fails, not hangs.
@@ -1324,9 +1312,48 @@ Public Class KioskToolsTests
                                                                           If f.DialogResult <> DialogResult.OK Then f.DialogResult = DialogResult.Cancel
                                                                       End Sub}},
                    Sub() Dialogs.Click(frm.btnLoad))
+    End Sub
+
+    ' 도구 → 거래처 엑셀 입력, 사업자번호 중복 제외 ticked: a row whose business number another
+    ' 거래처 holds is counted 중복 and not stored.
+    <Fact>
+    Public Sub AgentExcelImportCountsARepeatedBusinessNumberAsDuplicate()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strFile As String = fnSheet({
+            New String() {"거래처구분", "거래처", "전화번호", "팩스번호", "홈페이지", "은행", "계좌번호", "예금주", "이름", "휴대폰", "이메일", "상호", "대표자", "등록번호", "소재지", "업태", "종목", "메모"},
+            New String() {"매입", "거래A " & strTag, "", "", "", "", "", "", "", "", "", "", "", "10" & strTag, "", "", "", ""},
+            New String() {"매입", "거래B " & strTag, "", "", "", "", "", "", "", "", "", "", "", "10" & strTag, "", "", "", ""}})
+        Dim frm As New frmAgentAddByExcel("")
+        frm.Show()
+        Dialogs.Pump(300)
+        Dim seen As New List(Of String)
+        sbPickSheet(frm, strFile, seen)
         Assert.True(frm.chkDupliCheckTF.Checked)
         sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)), Sub() Dialogs.Click(frm.btnOk), Function(x) DialogResult.Yes)
         Assert.Contains(seen, Function(x) x.Contains("1건의 거래처 등록이 완료되었습니다. (중복: 1건"))
+        frm.Dispose()
+        IO.File.Delete(strFile)
+    End Sub
+
+    ' 도구 → 거래처 엑셀 입력 with a sheet the header check refuses (거래처 read 업체명): 확인 stays
+    ' greyed and the sheet's row is not stored.
+    <Fact>
+    Public Sub AgentExcelImportKeepsOkDisabledForARefusedSheet()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim strFile As String = fnSheet({
+            New String() {"거래처구분", "업체명", "전화번호", "팩스번호", "홈페이지", "은행", "계좌번호", "예금주", "이름", "휴대폰", "이메일", "상호", "대표자", "등록번호", "소재지", "업태", "종목", "메모"},
+            New String() {"매입", "거부됨 " & strTag, "", "", "", "", "", "", "", "", "", "", "", "", "", "", "", ""}})
+        Dim frm As New frmAgentAddByExcel("")
+        frm.Show()
+        Dialogs.Pump(300)
+        Dim seen As New List(Of String)
+        sbPickSheet(frm, strFile, seen)
+        Assert.Contains(seen, Function(x) x.Contains("입력 가능한 지정된 엑셀 파일이 아닙니다"))
+        If frm.btnOk.Enabled Then sbAnswerBy(seen, New Dictionary(Of Type, Action(Of Form)), Sub() Dialogs.Click(frm.btnOk), Function(x) DialogResult.Yes)
+        Assert.Empty(DBCONN.fnGetExecProcSelect(0, "CS_USER_AGENT_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@SearchKeyword", strTag)).Rows)
+        Assert.False(frm.btnOk.Enabled)
         frm.Dispose()
         IO.File.Delete(strFile)
     End Sub
