@@ -31,6 +31,12 @@ Partial Public Class ucPaymentList
     Private Sub btnTotalRefresh_Click(sender As Object, e As EventArgs) Handles btnTotalRefresh.Click
         Call update_list()
     End Sub
+    Private Sub txtTotalMemberSearch_KeyEnter(sender As Object, e As EventArgs) Handles txtTotalMemberSearch.KeyEnter
+        Call update_list()
+    End Sub
+    Private Sub btnTotalMemberSearch_Click(sender As Object, e As EventArgs) Handles btnTotalMemberSearch.Click
+        Call update_list()
+    End Sub
     Private Sub btnTotalMemberPopup_Click(sender As Object, e As EventArgs) Handles btnTotalMemberPopup.Click
         FUNC_MEMBER.fnMemberPopup(ParentForm, intMemberKey)
     End Sub

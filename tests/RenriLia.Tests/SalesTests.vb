@@ -1258,4 +1258,19 @@ Public Class SalesTests
         Assert.Equal("모름", list.lvPaymentMemberTotal.Items.Cast(Of ListViewItem)().First(Function(li) RcCode.fnCtype(li.Tag).fnCode("MemberKey") = "-1").SubItems(4).Text)
         list.ParentForm.Dispose()
     End Sub
+    ' Issue 88: 판매 누계's 찾기 lists the keyword's member only.
+    <Fact>
+    Public Sub YearTotalSearchButtonListsTheKeywordsMemberOnly()
+        Session.SignIn()
+        Using New Dialogs()
+            InsertSale(AddMember("김철수-" & strTag), "누계찾기-" & strTag)
+            InsertSale(AddMember("이영희-" & strTag), "누계찾기-" & strTag)
+        End Using
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabPayTotal)
+        list.txtTotalMemberSearch.Text = "김철수-" & strTag
+        Dialogs.Click(list.btnTotalMemberSearch)
+        WaitFor(list.BackgroundWorker1)
+        Assert.Equal({"김철수-" & strTag, ""}, list.lvPaymentMemberTotal.Items.Cast(Of ListViewItem)().Select(Function(li) li.SubItems(1).Text))
+        list.ParentForm.Dispose()
+    End Sub
 End Class
