@@ -1157,6 +1157,19 @@ Public Class SalesTests
         Assert.Equal(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, list.lvPaymentAccount.Items.Cast(Of ListViewItem)().Single().SubItems(8).Text)
         list.ParentForm.Dispose()
     End Sub
+    ' 미납 현황 names a non-member's unpaid sale as the other lists do, and finds it by that name.
+    <Fact>
+    Public Sub UnpaidListNamesAndFindsANonMembersSale()
+        Session.SignIn()
+        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", 0),
+                                   New SqlClient.SqlParameter("@MemberKey", -1), New SqlClient.SqlParameter("@ProductName", "미납-" & strTag), New SqlClient.SqlParameter("@PayCount", 1),
+                                   New SqlClient.SqlParameter("@PayPrice", 6000), New SqlClient.SqlParameter("@UnPayPrice", 4000), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now))
+        Dim list As ucPaymentList = OpenList(Function(l) l.tabUnPay)
+        list.txtSearchKeyword.Text = VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER
+        Reload(list)
+        Assert.Contains(Rows(list.lvPaymentUnPay), Function(r) r.StartsWith("|" & VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER & "|") AndAlso r.Contains("|미납-" & strTag & "|1|0|4,000|6,000|"))
+        list.ParentForm.Dispose()
+    End Sub
     ' Issue 85: 거래 내역's search finds a non-member's sale by the name its 거래처 shows.
     <Fact>
     Public Sub AccountSearchFindsANonMembersSaleByItsName()
