@@ -777,6 +777,27 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
+
+    ' A member's 예약 현황 window counts a booking whose time has passed as 완료, as the lists show it,
+    ' and one still to come not (its 완료 read 0건: no booking is stored as 완료).
+    <Fact>
+    Public Sub MemberReserveStatusCountsAPassedBookingAsDone()
+        Session.SignIn()
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember("RS" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 완", "01066617017")
+            For Each intDay As Integer In {-1, 1}
+                Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(intDay), 10, 0, 10, 0)
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(300)
+                frm.Dispose()
+            Next
+            FUNC_RESERVE.fnMemberReserveStatus(Nothing, intKey)
+            Dialogs.Pump(500)
+            Dim frmStatus As frmMemberReserveStatus = Application.OpenForms.OfType(Of frmMemberReserveStatus)().Single()
+            Assert.Equal({"2건", "1건"}, {frmStatus.txtReserveCount.Text, frmStatus.txtReserveCom.Text})
+            frmStatus.Dispose()
+        End Using
+    End Sub
     ' Issue 73: 예약 → 주간 현황 → 출력 shows the week in a print preview whose print button (the first
     ' of its tool bar) prints it: the printed page holds its title, where the preview shows it.
     <Fact>
