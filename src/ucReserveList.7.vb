@@ -31,9 +31,6 @@ Partial Public Class ucReserveList
 
             dayWeek.Date = CDate(dtpWeekDate.fnGetStartDate)
 
-            ' Blocked slots are queried, and dayWeek.Appointments is replaced, only when the
-            ' reservation query returns at least one row.
-            If Dt.Rows.Count > 0 Then
                 Dim r As DataRow
 
                 For Each r In Dt.Rows
@@ -185,7 +182,6 @@ Partial Public Class ucReserveList
                 ' ordered together.
                 appts.SortAppointments()
                 dayWeek.Appointments = appts
-            End If
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally

@@ -777,6 +777,38 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
+    ' 예약 → 주간 현황 shows a blocked time (예약 불가, 구분 시간) of a week that holds no booking (it was
+    ' loaded only for a week with one).
+    <Fact>
+    Public Sub WeekViewShowsABlockedTimeOfAWeekWithNoBooking()
+        Session.SignIn()
+        Dim strTag As String = "WB" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim dtpDay As Date = Today.AddDays(100 + New Random().Next(0, 200))
+        Using ans As New Answers()
+            Dim frm As New frmReserveCloseAdd()
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.dtpReserveDate.Value = dtpDay
+            frm.dtpReserveTimeStart.Value = dtpDay.AddHours(12)
+            frm.dtpReserveTimeEnd.Value = dtpDay.AddHours(13)
+            frm.rsCloseType.fnSetValue = 2
+            frm.txtEtcMemo.Text = strTag
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+            Dim host As New Form With {.Width = 1300, .Height = 850}
+            Dim list As New ucReserveList With {.Dock = DockStyle.Fill}
+            host.Controls.Add(list)
+            host.Show()
+            WaitList(list)
+            list.TabControl1.SelectedTab = list.tabWeek
+            WaitList(list)
+            list.dtpWeekDate.fnSetStartDate = dtpDay
+            WaitList(list)
+            Assert.Equal({"예약 불가@" & dtpDay.AddHours(12).ToString("yyyy-MM-dd HH:mm") & " " & strTag}, list.dayWeek.Appointments.Cast(Of RiverSchedule.Data.Appointment)().Select(Function(a) a.Subject & "@" & a.DateStart.ToString("yyyy-MM-dd HH:mm") & " " & a.Contents).ToArray())
+            host.Dispose()
+        End Using
+    End Sub
 
     ' A member's 예약 현황 window counts a booking whose time has passed as 완료, as the lists show it,
     ' and one still to come not (its 완료 read 0건: no booking is stored as 완료).
