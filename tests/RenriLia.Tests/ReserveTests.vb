@@ -798,6 +798,27 @@ Public Class ReserveTests
             frmStatus.Dispose()
         End Using
     End Sub
+
+    ' The same window's 시간대 table counts the member's bookings by their hour, with 예약 and 방문
+    ' (the passed ones); it listed each booking as "시~시" with 0 and 0.
+    <Fact>
+    Public Sub MemberReserveStatusCountsBookingsByTimeBand()
+        Session.SignIn()
+        Using ans As New Answers()
+            Dim intKey As Integer = fnAddMember("RT" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 시", "01066617018")
+            For Each intDay As Integer In {-1, 1, 2}
+                Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(intDay), If(intDay = 2, 14, 10), 0, If(intDay = 2, 15, 11), 0)
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(300)
+                frm.Dispose()
+            Next
+            FUNC_RESERVE.fnMemberReserveStatus(Nothing, intKey)
+            Dialogs.Pump(500)
+            Dim frmStatus As frmMemberReserveStatus = Application.OpenForms.OfType(Of frmMemberReserveStatus)().Single()
+            Assert.Equal({"10시~11시 2 1 50%", "14시~15시 1 0 0%"}, frmStatus.lvAnaBookingTime.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray())
+            frmStatus.Dispose()
+        End Using
+    End Sub
     ' Issue 73: 예약 → 주간 현황 → 출력 shows the week in a print preview whose print button (the first
     ' of its tool bar) prints it: the printed page holds its title, where the preview shows it.
     <Fact>
