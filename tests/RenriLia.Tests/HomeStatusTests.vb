@@ -286,6 +286,31 @@ Public Class HomeStatusTests
         End Using
     End Sub
 
+    ' A stock purchase (입고) counts in the home payment calendar's expense, as 거래 내역 counts it.
+    <Fact>
+    Public Sub HomePaymentCalendarCountsAStockPurchase()
+        Session.SignIn()
+        Dim strProduct As String = "입고상품-" & strTag
+        Using New Dialogs()
+            AddProduct(strProduct, 6000)
+            Dim dtProduct As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@SearchKeyword", strProduct))
+            Dim stock As New frmProductStockAdd(CInt(dtProduct.Rows(0)("ProductKey")), True)
+            stock.Show()
+            Dialogs.Pump(300)
+            stock.chkPriceInputTF.Checked = True
+            stock.txtPriceOne.SetMoneyValue = 4000
+            stock.txtProductCount.Text = "2"
+            Dialogs.Click(stock.btnOk)
+            Dialogs.Pump(300)
+            stock.Dispose()
+            Dim home As New ucHome()
+            Dim frm As Form = Host(home)
+            WaitFor(home.BackgroundWorker1)
+            Assert.Equal("수입 0원 / 지출 8,000원", home.txtCalendarStatus.Text)
+            frm.Dispose()
+        End Using
+    End Sub
+
     <Fact>
     Public Sub CounselStatisticsPeriodChoicesSetTheRange()
         Session.SignIn()
