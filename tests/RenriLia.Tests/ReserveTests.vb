@@ -810,22 +810,27 @@ Public Class ReserveTests
         End Using
     End Sub
 
+    ' Books the member through the booking window for an hour at each {days from today, hour}, then
+    ' opens the member's 예약 현황 window.
+    Private Shared Function fnStatusOfBookings(intKey As Integer, ParamArray bookings As Integer()()) As frmMemberReserveStatus
+        For Each booking As Integer() In bookings
+            Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(booking(0)), booking(1), 0, booking(1) + 1, 0)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+        Next
+        FUNC_RESERVE.fnMemberReserveStatus(Nothing, intKey)
+        Dialogs.Pump(500)
+        Return Application.OpenForms.OfType(Of frmMemberReserveStatus)().Single()
+    End Function
+
     ' A member's 예약 현황 window counts a booking whose time has passed as 완료, as the lists show it,
     ' and one still to come not (its 완료 read 0건: no booking is stored as 완료).
     <Fact>
     Public Sub MemberReserveStatusCountsAPassedBookingAsDone()
         Session.SignIn()
         Using ans As New Answers()
-            Dim intKey As Integer = fnAddMember("RS" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 완", "01066617017")
-            For Each intDay As Integer In {-1, 1}
-                Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(intDay), 10, 0, 10, 0)
-                Dialogs.Click(frm.btnOk)
-                Dialogs.Pump(300)
-                frm.Dispose()
-            Next
-            FUNC_RESERVE.fnMemberReserveStatus(Nothing, intKey)
-            Dialogs.Pump(500)
-            Dim frmStatus As frmMemberReserveStatus = Application.OpenForms.OfType(Of frmMemberReserveStatus)().Single()
+            Dim frmStatus As frmMemberReserveStatus = fnStatusOfBookings(fnAddMember("RS" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 완", "01066617017"), {-1, 10}, {1, 10})
             Assert.Equal({"2건", "1건"}, {frmStatus.txtReserveCount.Text, frmStatus.txtReserveCom.Text})
             frmStatus.Dispose()
         End Using
@@ -837,16 +842,7 @@ Public Class ReserveTests
     Public Sub MemberReserveStatusCountsBookingsByTimeBand()
         Session.SignIn()
         Using ans As New Answers()
-            Dim intKey As Integer = fnAddMember("RT" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 시", "01066617018")
-            For Each intDay As Integer In {-1, 1, 2}
-                Dim frm As frmMemberReserveAdd = fnBookingForm(intKey, Today.AddDays(intDay), If(intDay = 2, 14, 10), 0, If(intDay = 2, 15, 11), 0)
-                Dialogs.Click(frm.btnOk)
-                Dialogs.Pump(300)
-                frm.Dispose()
-            Next
-            FUNC_RESERVE.fnMemberReserveStatus(Nothing, intKey)
-            Dialogs.Pump(500)
-            Dim frmStatus As frmMemberReserveStatus = Application.OpenForms.OfType(Of frmMemberReserveStatus)().Single()
+            Dim frmStatus As frmMemberReserveStatus = fnStatusOfBookings(fnAddMember("RT" & Guid.NewGuid().ToString("N").Substring(0, 6) & " 시", "01066617018"), {-1, 10}, {1, 10}, {2, 14})
             Assert.Equal({"10시~11시 2 1 50%", "14시~15시 1 0 0%"}, frmStatus.lvAnaBookingTime.Items.Cast(Of ListViewItem)().Select(Function(i) String.Join(" ", i.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))).ToArray())
             frmStatus.Dispose()
         End Using
