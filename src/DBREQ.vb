@@ -43,7 +43,7 @@ Module DBREQ
             strMsgBox = "qry=" & strProc & "&auth=" & VARS_SERVER_AUTH_ID & "&time=" & timeStr & "&p=" & PROJECT_NAME
             For Each p As SqlParameter In pa
                 If p.ParameterName.TrimStart("@").Length > 0 Then
-                    If p.Value IsNot DBNull.Value Then
+                    If p.Value IsNot Nothing AndAlso p.Value IsNot DBNull.Value Then
                         strMsgBox += "&" & p.ParameterName.TrimStart("@") & "=" & RiverControl.RcUserLib.fnGetUrlEncodeUtf8(p.Value.ToString())
                     End If
                 End If
@@ -80,6 +80,7 @@ Module DBREQ
             rstr.Close()
 
             re = rq.GetResponse()
+            Using re
             If re.StatusCode = HttpStatusCode.OK Then
                 sm = re.GetResponseStream
                 dsResult.ReadXml(sm)
@@ -102,6 +103,7 @@ Module DBREQ
                     Return fnGetServerReqSelect(strProc, pa)
                 End If
             End If
+            End Using
         Catch ex As Exception
             If URL_TYPE < 2 Then
                 URL_TYPE += 1
