@@ -128,6 +128,7 @@ Module FUNC_COMBO
         ' Runs strProc and fills cboTarget from its result. The query runs before BeginUpdate, so
         ' the list is not frozen while the database call is pending.
         Dim dt As New DataTable
+        Dim blnBeginUpdateTF As Boolean = False
 
         Try
             Dim arrSqlParam As New ArrayList
@@ -163,6 +164,7 @@ Module FUNC_COMBO
             dt = DBCONN.fnGetExecProcSelect(0, strProc, arrParam)
 
             cboTarget.BeginUpdate()
+            blnBeginUpdateTF = True
 
             If strHeaderText.Length > 0 Then cboTarget.Items.Add(New RcCode(strHeaderText, New Object() {"0"}))
 
@@ -207,7 +209,7 @@ Module FUNC_COMBO
             Else
                 cboTarget.Enabled = True
             End If
-            cboTarget.EndUpdate()
+            If blnBeginUpdateTF = True Then cboTarget.EndUpdate()
         End Try
     End Sub
 
@@ -597,6 +599,7 @@ Module FUNC_COMBO
         Dim au = New System.Data.SqlClient.SqlDataAdapter
 
         Dim dt As DataTable = New DataTable
+        Dim blnBeginUpdateTF As Boolean = False
 
         Try
             Dim selectcommand As New SqlClient.SqlDataAdapter("CO_CALROFEN..CS_BOARD_DIV_SELECT", cn)
@@ -615,6 +618,7 @@ Module FUNC_COMBO
             End If
 
             cboTarget.BeginUpdate()
+            blnBeginUpdateTF = True
 
             ' The header is added only after the query has succeeded, so a failed query leaves no
             ' header.
@@ -650,7 +654,7 @@ Module FUNC_COMBO
         Catch ex As Exception
             fnErrorReport("FUNC_COMBO:fnSetAutoCombo", ex)
         Finally
-            cboTarget.EndUpdate()
+            If blnBeginUpdateTF = True Then cboTarget.EndUpdate()
         End Try
 
         '드롭다운 목록크기 자동조정(수정: 2017.03.07)
