@@ -46,6 +46,7 @@ Module FUNC_COUNSEL
                 frmMemberCounselView.Owner = OwnerForm
                 frmMemberCounselView.Show()
             End If
+            If result <> System.Windows.Forms.DialogResult.No Then frmMemberCounselView.Dispose()
         Catch ex As Exception
             fnErrorReport("FUNC_COUNSEL:fnMemberCounselDetail", ex)
         End Try
@@ -81,6 +82,7 @@ Module FUNC_COUNSEL
         Try
             Dim frmView = New frmMemberCounselReserveModify(intMemberKey)
             Dim result As DialogResult = frmView.ShowDialog
+            frmView.Dispose()
             If result = System.Windows.Forms.DialogResult.OK Then
                 ' After a saved change, today's reserved counsel list is reloaded so the popup
                 ' data matches.
