@@ -12,7 +12,7 @@ Module FUNC_GIFT
         Try
             FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_WINDOW, "기프트샵", intMemberKey, 0, 0, 0, False)
 
-            Dim frmGift As New RiverControl.frmGiftShop
+            Using frmGift As New RiverControl.frmGiftShop
             ' The same project key 15 is passed to the payment calls in FUNC_PAY.
             frmGift.intProjectKey = 15
             frmGift.intUserKey = VARS.VARS_LOGIN_USER_KEY
@@ -31,6 +31,7 @@ Module FUNC_GIFT
             If frmGift.strSendResult.Equals("OK") Then
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, String.Format("선물발송({0})", frmGift.strSendGoodsName), intMemberKey, 0, 0, 0, False)
             End If
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport("FUNC_GIFT:sbSendGift", ex)
@@ -48,7 +49,7 @@ Module FUNC_GIFT
         Try
             FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_WINDOW, "기프트샵 (일괄)", 0, 0, 0, 0, False)
 
-            Dim frmGift As New RiverControl.frmGiftShop
+            Using frmGift As New RiverControl.frmGiftShop
             frmGift.intProjectKey = 15
             frmGift.intUserKey = VARS.VARS_LOGIN_USER_KEY
             frmGift.strUserName = VARS.VARS_LOGIN_COMPANY_TITLE
@@ -60,6 +61,7 @@ Module FUNC_GIFT
             If frmGift.strSendResult.Equals("OK") Then
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, String.Format("선물발송({0} {1}건)", frmGift.strSendGoodsName, frmGift.intSendCount), 0, 0, 0, 0, False)
             End If
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport("FUNC_GIFT:sbSendGift", ex)
