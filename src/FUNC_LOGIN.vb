@@ -313,17 +313,24 @@ Module FUNC_LOGIN
 							Dim processName As String = "RecordOn"
 							' GetProcessesByName returns an empty array when nothing matches, and
 							' UBound of an empty array is -1.
-							If UBound(Process.GetProcessesByName(processName)) >= 0 Then
-								For Each itm As Process In Process.GetProcessesByName(processName)
-									If itm.HasExited = False Then
-										If Not itm.MainWindowHandle = IntPtr.Zero Then
-											VARS_CID.VAR_RECORD_PROCESS = True
-											' This exits only the process loop, not the row loop.
-											Exit For
+							Dim procs As Process() = Process.GetProcessesByName(processName)
+							Try
+								If UBound(procs) >= 0 Then
+									For Each itm As Process In procs
+										If itm.HasExited = False Then
+											If Not itm.MainWindowHandle = IntPtr.Zero Then
+												VARS_CID.VAR_RECORD_PROCESS = True
+												' This exits only the process loop, not the row loop.
+												Exit For
+											End If
 										End If
-									End If
+									Next
+								End If
+							Finally
+								For Each p As Process In procs
+									p.Dispose()
 								Next
-							End If
+							End Try
 						Catch ex As Exception
 
 						End Try
@@ -421,6 +428,26 @@ Module FUNC_LOGIN
                     VARS_CUSTOMNAME.CUSTOM_NAME_WEDDING = r("Wedding").ToString
                     VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERPOINT = r("MemberPoint").ToString
                 Next
+            Else
+                VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNO = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNAME = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_CALLNAME = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_NICKNAME = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERGROUP = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_AGERANGE = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_USERNAME = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_MOBILE1 = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_MOBILE2 = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_TELNUM = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_FAXNUM = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_TELMEMO = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_REGREASON = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_ADVERCHANNEL = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_CARNAME = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_CARNUMBER = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_BIRTH = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_WEDDING = ""
+                VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERPOINT = ""
             End If
 
             ' This must be evaluated before the defaults below fill the labels. The flag is False
@@ -524,6 +551,8 @@ Module FUNC_LOGIN
                 For Each r As DataRow In dt.Rows
                     VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER = r("MemberName").ToString
                 Next
+            Else
+                VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER = ""
             End If
             If VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER.Length = 0 Then
                 VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER = "비회원"
