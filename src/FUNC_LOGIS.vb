@@ -11,6 +11,7 @@ Module FUNC_LOGIS
             If f.ShowDialog() = DialogResult.OK Then
                 fnMemberLogisAdd = True
             End If
+            f.Dispose()
 
         Catch ex As Exception
             fnErrorReport("FUNC_MEMBER:fnMemberLogisAdd", ex)
@@ -66,7 +67,7 @@ Module FUNC_LOGIS
             If blnDeliveryCompTF = False Then
                 ' Runs only after the dialog closes, so it checks whatever page the user last left
                 ' open, and only for records not yet marked delivered.
-                If f.fnGetDocumentBody.IndexOf("배송완료") > 0 Then
+                If f.fnGetDocumentBody.IndexOf("배송완료") >= 0 Then
                     If ShowMsg("배송이 완료되었습니다." & vbNewLine & "지금 배송상태를 완료로 변경하시겠습니까?", MsgBoxStyle.Question + MsgBoxStyle.YesNo) = DialogResult.Yes Then
                         ' The inner Try reports a failed status update with the record key and
                         ' still lets f.Dispose below run.
