@@ -20,8 +20,10 @@ Module FUNC_MEMBER
         If VARS_NAME_MASK_TF = 1 Then
             ' The same key always maps to the same row, so a member keeps one substitute name
             ' across screens. Example: key 17 with 5 rows in dtCallName uses row 2.
-            Dim intIdx As Integer = intMemberKey Mod dtCallName.Rows.Count
-            strName = dtCallName.Rows(intIdx).Item("CallName").ToString
+            If dtCallName.Rows.Count > 0 Then
+                Dim intIdx As Integer = Math.Abs(intMemberKey Mod dtCallName.Rows.Count)
+                strName = dtCallName.Rows(intIdx).Item("CallName").ToString
+            End If
         ElseIf VARS_NAME_MASK_TF = 2 Then
             If strMemberName.Length > 0 Then
                 ' Mode 2 keeps the first character and replaces each remaining one with ○.
