@@ -416,7 +416,7 @@ Module FUNC_SMS
                     Next
                 End If
             Catch ex As Exception
-
+                fnErrorReport("FUNC_SMS:fnAuthRealName", ex)
             End Try
 
         Catch ex As Exception
