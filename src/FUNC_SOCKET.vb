@@ -7,6 +7,8 @@ Module FUNC_SOCKET
 
     Private client As TcpClient
     Private readBuffer(READ_BUFFER_SIZE) As Byte
+    Private pendingText As New StringBuilder()
+    Private utf8Decoder As Decoder = Encoding.UTF8.GetDecoder()
 
     '컨트롤 초기화 및 이벤트 핸들러 등록, 커넥션 연결
     Public Sub InitSocketOpen()
@@ -93,14 +95,25 @@ Module FUNC_SOCKET
 
         Try
             intBytesRead = client.GetStream().EndRead(ar)
-            ' Zero bytes means the stream ended; no further read is started.
+            ' Zero bytes means the stream ended; the client is closed and no further read is started.
             If intBytesRead < 1 Then
+                VAR_CID_MULTI_SERVER_SOCKET_OPEN_TF = False
+                pendingText.Clear()
+                utf8Decoder.Reset()
+                client.Close()
                 Exit Sub
             End If
-            ' Drops the last two bytes received. Each completed read is handled as one command.
-            msg = System.Text.Encoding.UTF8.GetString(readBuffer, 0, intBytesRead - 2)
-
-            ProcessCommands(msg)
+            ' Received text is collected and each CR LF terminated line is handled as one command.
+            Dim chars(utf8Decoder.GetCharCount(readBuffer, 0, intBytesRead)) As Char
+            Dim intCharCount As Integer = utf8Decoder.GetChars(readBuffer, 0, intBytesRead, chars, 0)
+            pendingText.Append(chars, 0, intCharCount)
+            Dim intEnd As Integer = pendingText.ToString().IndexOf(vbCrLf)
+            Do While intEnd >= 0
+                msg = pendingText.ToString(0, intEnd)
+                pendingText.Remove(0, intEnd + 2)
+                ProcessCommands(msg)
+                intEnd = pendingText.ToString().IndexOf(vbCrLf)
+            Loop
             '데이터 읽기 시작 및 콜백 함수 지정
             client.GetStream().BeginRead(readBuffer, 0, READ_BUFFER_SIZE, AddressOf DoRead, Nothing)
         Catch ex As Exception
