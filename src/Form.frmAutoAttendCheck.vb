@@ -282,7 +282,8 @@ Public Class frmAutoAttendCheck
                         ' reader sends around the number.
                         strMessage = strMessage.Replace(Chr(2), "").Replace(Chr(3), "").Replace(vbCr, "").Replace(vbLf, "")
 
-                        txtCardNumber.Text = strMessage
+                        Dim strShow As String = strMessage
+                        Me.Invoke(New MethodInvoker(Sub() txtCardNumber.Text = strShow))
                     End If
                 End If
 
