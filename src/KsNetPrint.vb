@@ -136,8 +136,9 @@ Public Class KsNetPrint
         If Not lv Is Nothing Then
             For Each item As ListViewItem In lv.Items
                 lvList.Items.Add("").Tag = RcCode.fnCtype(item.Tag)
-                intPriceSale += RcCode.fnCtype(item.Tag).fnCode(COLUMN_SALE)
-                intPriceUnPay += RcCode.fnCtype(item.Tag).fnCode(COLUMN_UNCOLLECT)
+                ' A list view's tag holds the sale at 12 and the unpaid amount at 13.
+                intPriceSale += RcCode.fnCtype(item.Tag).fnCode(12)
+                intPriceUnPay += RcCode.fnCtype(item.Tag).fnCode(13)
             Next
         End If
     End Sub
@@ -721,16 +722,18 @@ Public Class KsNetPrint
                                         If strItemName.Length > 12 Then
                                             strItemName = strItemName.Substring(0, 12)
                                         End If
-                                        strPrint = fnFormatComma(rcData.fnCode(COLUMN_COUNT))
-                                        intBlankCnt = 15 - strPrint.Length - CStr(rcData.fnCode(COLUMN_NAME)).Length
+                                        ' The list view's tags (FUNC_PAYMENT, frmMemberPaymentAdd) hold 1 count, 2 line
+                                        ' total and 12 sale.
+                                        strPrint = fnFormatComma(rcData.fnCode(2))
+                                        intBlankCnt = 15 - strPrint.Length - CStr(rcData.fnCode(1)).Length
                                         If intBlankCnt < 0 Then
                                             intBlankCnt = 0
                                         End If
-                                        strPrint = rcData.fnCode(COLUMN_NAME) & Space(intBlankCnt) & strPrint
+                                        strPrint = CStr(rcData.fnCode(1)) & Space(intBlankCnt) & strPrint
 
                                         CATAsyncPrintString(getText(strItemName, strPrint, 1), 1)
-                                        If rcData.fnCode(COLUMN_SALE) > 0 Then
-                                            strPrint = "(할인 -" & fnFormatComma(rcData.fnCode(COLUMN_SALE)) & ")"
+                                        If rcData.fnCode(12) > 0 Then
+                                            strPrint = "(할인 -" & fnFormatComma(rcData.fnCode(12)) & ")"
                                             CATAsyncPrintString(getText("", strPrint, 1), 1)
                                         End If
                                         rcData = Nothing
