@@ -23,9 +23,13 @@ Module Main
 			' executable. Any failure, such as missing write rights, is ignored and startup goes
 			' on.
 			regKey = Registry.ClassesRoot.CreateSubKey("vcrmopen")
-			regKey.SetValue("URL protocol", "")
-			regKey.CreateSubKey("shell").CreateSubKey("open").CreateSubKey("command").SetValue("", Application.StartupPath &
-								String.Format("\{0}.exe", Process.GetCurrentProcess().ProcessName))
+			Using regKey
+				regKey.SetValue("URL protocol", "")
+				Using cmdKey As RegistryKey = regKey.CreateSubKey("shell\open\command")
+					cmdKey.SetValue("", """" & Application.StartupPath &
+								String.Format("\{0}.exe", Process.GetCurrentProcess().ProcessName) & """")
+				End Using
+			End Using
 		Catch ex As Exception
 		End Try
 
