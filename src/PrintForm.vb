@@ -135,6 +135,8 @@ Public Class PrintForm
             ppv.WindowState = FormWindowState.Maximized
             sbPreviewPrintButton(ppv)
             ppv.ShowDialog()
+            ppv.Dispose()
+            pd.Dispose()
 
         Catch ex As Exception
             fnErrorReport("PrintForm:sbPrintDocument", ex)
@@ -172,6 +174,8 @@ Public Class PrintForm
         Dim g As Graphics = Graphics.FromImage(bmp)
         PrintPage(g)
         bmp.Save(strFileName, Imaging.ImageFormat.Jpeg)
+        g.Dispose()
+        bmp.Dispose()
     End Sub
 
     ''' <summary>
@@ -207,10 +211,12 @@ Public Class PrintForm
                         ' -1 means no background. As an ARGB value it would otherwise be opaque
                         ' white.
                         If drf("BackColor") <> -1 Then
-                            g.FillRectangle(New SolidBrush(Color.FromArgb(drf("BackColor"))), r)
+                            Using brBack As New SolidBrush(Color.FromArgb(drf("BackColor")))
+                                g.FillRectangle(brBack, r)
+                            End Using
                         End If
 
-                        pen = New Pen(New SolidBrush(Color.FromArgb(drf("BorderColor"))))
+                        pen = New Pen(Color.FromArgb(drf("BorderColor")))
 
                         ' A border style outside 1 to 6 leaves the pen solid at its default width.
                         Select Case CInt(drf("BorderStyle"))
@@ -251,6 +257,7 @@ Public Class PrintForm
                         If drf("BorderBottomTF") Then
                             g.DrawLine(pen, r.X, r.Y + r.Height, r.X + r.Width, r.Y + r.Height)
                         End If
+                        pen.Dispose()
 
                         ' Font size is in points, so text size does not depend on the millimetre
                         ' page unit.
@@ -290,23 +297,23 @@ Public Class PrintForm
                         If intMemberKey = 0 And intProductKey = 0 Then
                             Select Case CInt(drf("ItemType"))
                                 Case 1
-                                    g.DrawString(drf("PrintItemName").ToString, ft, New SolidBrush(Color.FromArgb(drf("TextColor"))), r, sf)
+                                    sbDrawText(g, drf("PrintItemName").ToString, ft, drf("TextColor"), r, sf)
 
                                 Case 2
-                                    g.DrawString("{" & drf("MemberItemName").ToString & "}", ft, New SolidBrush(Color.FromArgb(drf("TextColor"))), r, sf)
+                                    sbDrawText(g, "{" & drf("MemberItemName").ToString & "}", ft, drf("TextColor"), r, sf)
 
                                 Case 3
-                                    g.DrawString("{" & drf("QuesTitle").ToString & "}", ft, New SolidBrush(Color.FromArgb(drf("TextColor"))), r, sf)
+                                    sbDrawText(g, "{" & drf("QuesTitle").ToString & "}", ft, drf("TextColor"), r, sf)
 
                                 Case 5
-                                    g.DrawString("{" & drf("ProductItemName").ToString & "}", ft, New SolidBrush(Color.FromArgb(drf("TextColor"))), r, sf)
+                                    sbDrawText(g, "{" & drf("ProductItemName").ToString & "}", ft, drf("TextColor"), r, sf)
                             End Select
 
                         Else
 
                             Select Case CInt(drf("ItemType"))
                                 Case 1
-                                    g.DrawString(drf("PrintItemName").ToString, ft, New SolidBrush(Color.FromArgb(drf("TextColor"))), r, sf)
+                                    sbDrawText(g, drf("PrintItemName").ToString, ft, drf("TextColor"), r, sf)
 
                                 Case 2
                                     If CInt(drf("MemberItemKey")) = 85 Then  '이미지 (획득 사진)
@@ -323,13 +330,13 @@ Public Class PrintForm
                                             g.DrawImage(img, r)
                                         End If
                                     Else
-                                        g.DrawString(fnGetMemberInfo(drf("MemberColumn").ToString), ft, New SolidBrush(Color.FromArgb(drf("TextColor"))), r, sf)
+                                        sbDrawText(g, fnGetMemberInfo(drf("MemberColumn").ToString), ft, drf("TextColor"), r, sf)
                                     End If
 
                                 Case 3
                                     ' Only the first answer row with this question key is used.
                                     ' Any lookup failure leaves the box blank.
-                                    g.DrawString(fnGetCounselInfo(drf("CounselAnswerKey")), ft, New SolidBrush(Color.FromArgb(drf("TextColor"))), r, sf)
+                                    sbDrawText(g, fnGetCounselInfo(drf("CounselAnswerKey")), ft, drf("TextColor"), r, sf)
 
                                 Case 5
                                     If CInt(drf("ProductItemKey")) = 9 Then
@@ -344,8 +351,12 @@ Public Class PrintForm
                                             ' is sized with the same mm-to-hundredths conversion,
                                             ' for example about 157 pixels for a 40 mm box, and is
                                             ' then scaled into the box.
+                                            ' The symbology encodes digit pairs, so an odd digit
+                                            ' count gets a leading zero.
+                                            Dim strBarCode As String = fnGetProductInfo("BarCode").ToString
+                                            If strBarCode.Length Mod 2 = 1 Then strBarCode = "0" & strBarCode
                                             Dim img As Image = btc.Encode(BarcodeLib.TYPE.Interleaved2of5,
-                                                fnGetProductInfo("BarCode"),
+                                                strBarCode,
                                                 Color.Black, Color.White, drf("BoxWidth") / 0.254, drf("BoxHeight") / 0.254)
 
                                             If img IsNot Nothing Then
@@ -353,11 +364,12 @@ Public Class PrintForm
                                             End If
                                         End If
                                     Else
-                                        g.DrawString(fnGetProductInfo(drf("ProductColumn").ToString), ft, New SolidBrush(Color.FromArgb(drf("TextColor"))), r, sf)
+                                        sbDrawText(g, fnGetProductInfo(drf("ProductColumn").ToString), ft, drf("TextColor"), r, sf)
                                     End If
 
                             End Select
                         End If
+                        ft.Dispose()
                     End If
 
                     If CInt(drf("ItemType")) = 4 Then
@@ -406,7 +418,7 @@ Public Class PrintForm
                     If intPaymentKey > 0 Then
                         If dtPayment.Rows.Count > 0 Then
                             If dtPayment.Columns.Contains(strColumnName) Then
-                                strResult = dtPayment.Rows(0)(strColumnName)
+                                strResult = dtPayment.Rows(0)(strColumnName).ToString
                             End If
                         End If
                     End If
@@ -414,7 +426,7 @@ Public Class PrintForm
                     If intCounselKey > 0 Then
                         If dtCounsel.Rows.Count > 0 Then
                             If dtCounsel.Columns.Contains(strColumnName) Then
-                                strResult = dtCounsel.Rows(0)(strColumnName)
+                                strResult = dtCounsel.Rows(0)(strColumnName).ToString
                             End If
                         End If
                     End If
@@ -422,7 +434,7 @@ Public Class PrintForm
                     If intReserveKey > 0 Then
                         If dtReserve.Rows.Count > 0 Then
                             If dtReserve.Columns.Contains(strColumnName) Then
-                                strResult = dtReserve.Rows(0)(strColumnName)
+                                strResult = dtReserve.Rows(0)(strColumnName).ToString
                             End If
                         End If
                     End If
@@ -519,6 +531,7 @@ Public Class PrintForm
     ''' </summary>
     Public Function fnGetCounselInfo(intQuesKey As Integer)
         Dim strResult As String = ""
+        If intCounselKey <= 0 Then Return strResult
         Try
             Dim strAnswerText = dtCounselAnswer.Select("QuesKey = " & intQuesKey)(0)("AnswerText").ToString
             strResult = strAnswerText
@@ -528,4 +541,10 @@ Public Class PrintForm
         End Try
         Return strResult
     End Function
+
+    Private Sub sbDrawText(g As Graphics, strText As String, ft As Font, intColor As Integer, r As Rectangle, sf As StringFormat)
+        Using br As New SolidBrush(Color.FromArgb(intColor))
+            g.DrawString(strText, ft, br, r, sf)
+        End Using
+    End Sub
 End Class
