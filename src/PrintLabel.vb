@@ -28,6 +28,7 @@ Public Class PrintLabel
 
     Dim strNameTail As String = ""
     Dim intStartPosition As Integer = 0
+    Dim intStartPositionSet As Integer = 0
 
     Dim lvList As ListView
     Dim dtItem As DataTable
@@ -107,6 +108,7 @@ Public Class PrintLabel
     End Sub
     Public Sub SetStartPosition(ByVal StartPosition As Integer)
         intStartPosition = StartPosition
+        intStartPositionSet = StartPosition
     End Sub
 
     Public Sub sbPrintDocument()
@@ -144,6 +146,7 @@ Public Class PrintLabel
             Dim sngHeight As Single = 0.0
 
             Dim intItemLine As Integer = 0
+            Dim sngTop As Single = 0.0
             Dim intPosX As Integer = 0
             Dim intPosY As Integer = 0
 
@@ -163,6 +166,7 @@ Public Class PrintLabel
                         Else
                             If intItemCurr <= intItemCount Then
                                 intItemLine = 0
+                                sngTop = 0
                                 ' A zip row draws 7 mm high boxes, so the other rows share what is
                                 ' left. Example: a 50 mm label with inner margin and 5 template
                                 ' rows gives (50 - 4 - 7) / 4 = 9.75 mm per row.
@@ -184,16 +188,16 @@ Public Class PrintLabel
 
                                 Dim dr As DataRow
                                 ' Template rows are stacked top to bottom in OrderNumber order,
-                                ' each taking sngHeight.
+                                ' each taking sngHeight, or 7 mm for a zip row.
                                 For Each dr In dtItem.Select("", "OrderNumber")
                                     If blnInnerMarginTF = True Then
                                         recArea = New RectangleF(intMarginLeft + (intWidth + intGapHorizon) * intPosX + 2,
-                                                                 intMarginTop + (intHeight + intGapVertical) * intPosY + sngHeight * intItemLine + 2,
+                                                                 intMarginTop + (intHeight + intGapVertical) * intPosY + sngTop + 2,
                                                                  intWidth - 4,
                                                                  sngHeight)
                                     Else
                                         recArea = New RectangleF(intMarginLeft + (intWidth + intGapHorizon) * intPosX,
-                                                                 intMarginTop + (intHeight + intGapVertical) * intPosY + sngHeight * intItemLine,
+                                                                 intMarginTop + (intHeight + intGapVertical) * intPosY + sngTop,
                                                                  intWidth,
                                                                  sngHeight)
                                     End If
@@ -251,17 +255,19 @@ Public Class PrintLabel
                                             For intZip As Integer = 0 To strZip.Length - 1
                                                 If blnInnerMarginTF = True Then
                                                     recZip = New Rectangle((intMarginLeft + (intWidth + intGapHorizon) * intPosX + intZip * 8 + 2),
-                                                                           (intMarginTop + (intHeight + intGapVertical) * intPosY + sngHeight * intItemLine),
+                                                                           (intMarginTop + (intHeight + intGapVertical) * intPosY + sngTop + 2),
                                                                            6,
                                                                            7)
                                                 Else
                                                     recZip = New Rectangle((intMarginLeft + (intWidth + intGapHorizon) * intPosX + intZip * 8),
-                                                                           (intMarginTop + (intHeight + intGapVertical) * intPosY + sngHeight * intItemLine),
+                                                                           (intMarginTop + (intHeight + intGapVertical) * intPosY + sngTop),
                                                                            6,
                                                                            7)
                                                 End If
                                                 If strZip.Substring(intZip, 1) <> "-" Then
-                                                    ev.Graphics.DrawRectangle(New Pen(New SolidBrush(Color.Black), 0.1), recZip)
+                                                    Using penZip As New Pen(Color.Black, 0.1F)
+                                                        ev.Graphics.DrawRectangle(penZip, recZip)
+                                                    End Using
                                                 End If
                                                 ev.Graphics.DrawString(strZip.Substring(intZip, 1), itemFont, colBlack, recZip, strCenter)
                                             Next
@@ -270,6 +276,8 @@ Public Class PrintLabel
                                             ev.Graphics.DrawString(rowMember.Item(dr("ItemName")), itemFont, colBlack, recArea, strAlign)
                                     End Select
 
+                                    itemFont.Dispose()
+                                    If dr("ItemName").ToString() = "MemberZip" Then sngTop += 7 Else sngTop += sngHeight
                                     intItemLine += 1
                                 Next
 
@@ -299,6 +307,7 @@ Public Class PrintLabel
 
                 intItemCount = lvList.Items.Count - 1
                 intItemCurr = 0
+                intStartPosition = intStartPositionSet
 
             End If
         Catch ex As Exception
