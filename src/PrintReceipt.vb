@@ -904,10 +904,10 @@ Public Class PrintReceipt
                         Case 0          ' 확률
                             Dim random As Random = New Random
 
-                            ' A coupon is issued when the setting is at most a random 0–99, so the
-                            ' chance is (100 − setting)%. A setting of 30 gives a 70% chance, 0
-                            ' always issues and 100 never does.
-                            If intReceiptCouponCaseValue <= random.Next(100) Then
+                            ' A coupon is issued when a random 0–99 is below the setting, so the
+                            ' chance is setting%. A setting of 30 gives a 30% chance, 0 never
+                            ' issues and 100 always does.
+                            If random.Next(100) < intReceiptCouponCaseValue Then
                                 blnCreateCoupon = True
                             End If
 
