@@ -87,10 +87,12 @@ Module VARS
                     ' Each row overwrites the pair, so with several rows the last one wins.
                     For Each dr As DataRow In dt.Rows
                         ' A DBNull column cannot convert to String; the exception ends the load
-                        ' silently and keeps any key already assigned, which then stops later
-                        ' calls from querying again.
-                        VARS_FCM_APIKEY = dr("FcmApiKey")
-                        VARS_FCM_SENDERID = dr("FcmSenderId")
+                        ' silently. Both columns are read before either is assigned, so the pair
+                        ' is never left half set.
+                        Dim apiKey As String = dr("FcmApiKey")
+                        Dim senderId As String = dr("FcmSenderId")
+                        VARS_FCM_APIKEY = apiKey
+                        VARS_FCM_SENDERID = senderId
                     Next
                 End If
             End If
