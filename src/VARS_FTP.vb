@@ -40,8 +40,8 @@ Module VARS_FTP
                             FtpHostname = dr("FtpHost")
                             FtpUsername = dr("FtpId")
                             FtpPassword = dr("FtpPwd")
-                            ' A DBNull here cannot convert; the exception ends the load silently
-                            ' and keeps whatever was already assigned.
+                            ' A DBNull here cannot convert; the exception is traced and every
+                            ' setting is cleared, so the next call loads again.
                             FtpPort = dr("FtpPort")
                             FtpWorkDir = dr("FtpDirBase")
                         ElseIf dr("FtpDiv").ToString.ToLower.Equals("fax") Then
@@ -55,6 +55,17 @@ Module VARS_FTP
                 End If
             End If
         Catch ex As Exception
+            System.Diagnostics.Trace.WriteLine(ex.ToString())
+            FtpHostname = ""
+            FtpUsername = ""
+            FtpPassword = ""
+            FtpPort = 0
+            FtpWorkDir = ""
+            FtpHostnameFax = ""
+            FtpUsernameFax = ""
+            FtpPasswordFax = ""
+            FtpPortFax = 0
+            FtpWorkDirFax = ""
 
         End Try
     End Sub
