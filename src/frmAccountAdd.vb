@@ -303,8 +303,8 @@ Public Class frmAccountAdd
 
 
     Private Sub chkSameAccountDateTF_CheckedChanged() Handles chkSameAccountDateTF.CheckedChanged
-        dtpPayDate.Enabled = Not chkSameAccountDateTF.Checked
-        dtpPayTime.Enabled = Not chkSameAccountDateTF.Checked
+        dtpPayDate.Enabled = chkPayTF.Checked And Not chkSameAccountDateTF.Checked
+        dtpPayTime.Enabled = chkPayTF.Checked And Not chkSameAccountDateTF.Checked
         If chkSameAccountDateTF.Checked Then
             dtpPayDate.Value = dtpAccountDate.Value
             dtpPayTime.Value = dtpAccountTime.Value
