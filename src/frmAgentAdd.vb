@@ -184,7 +184,7 @@ Public Class frmAgentAdd
             End If
 
             Dim sHashText As String = fnGetMD5("zensatec" & sBankNumber & txtBankNumber.Text)
-            Dim sResult As String = fnHttpWebReq("http://banking-name.example/kb/getBankingName.aspx?mnrcvBnkCd=" & sBankNumber & "&mnrcvAcno=" & txtBankNumber.Text & "&hash=" & sHashText, "", "POST", "UTF-8", "")
+            Dim sResult As String = fnHttpWebReq("http://banking-name.example/kb/getBankingName.aspx?mnrcvBnkCd=" & Uri.EscapeDataString(sBankNumber) & "&mnrcvAcno=" & Uri.EscapeDataString(txtBankNumber.Text) & "&hash=" & sHashText, "", "POST", "UTF-8", "")
 
             iCodeValue = sResult.Substring(0, 2)
             iCodeText = sResult.Substring(2)
