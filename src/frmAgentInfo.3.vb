@@ -174,11 +174,11 @@ Partial Public Class frmAgentInfo
             txtAgentTitle.Text = ""
             txtAgentTel.Text = ""
             txtAgentFax.Text = ""
-            txtAgentHomepage.Text = "0"
-            txtBankInfo.Text = "0"
-            txtEtcMemo.Text = "0"
+            txtAgentHomepage.Text = ""
+            txtBankInfo.Text = ""
+            txtEtcMemo.Text = ""
 
-            txtAgentUserName.Text = "0"
+            txtAgentUserName.Text = ""
             txtAgentMobile.Text = ""
             txteSeroEmail.Text = ""
             txtCompanyTitle.Text = ""
@@ -316,6 +316,7 @@ Partial Public Class frmAgentInfo
     ''' The loader is chosen by the selected tab's name. Any other tab loads nothing.
     ''' </summary>
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        Me.Invoke(New MethodInvoker(Sub()
         Select Case TabControl1.SelectedTab.Name
             Case tabProduct.Name
                 update_product()
@@ -324,6 +325,7 @@ Partial Public Class frmAgentInfo
             Case tabUnPayList.Name
                 update_uncollect()
         End Select
+                                    End Sub))
     End Sub
     Private Sub update_product()
         Try
