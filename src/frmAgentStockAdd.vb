@@ -116,7 +116,7 @@ Public Class frmAgentStockAdd
                         '중복 여부 체크
                         For Each item As ListViewItem In lvProductStock.Items
 
-                            ' There is no Exit For, so every row with this key is updated.
+                            ' Only the first row with this key is updated.
                             ' sbProductAdd does not merge rows, so one product can appear more
                             ' than once.
                             If intProductKey = CInt(RcCode.fnCtype(item.Tag).fnCode(0)) Then
@@ -159,6 +159,7 @@ Public Class frmAgentStockAdd
                                 item.SubItems(chPriceSum.Index).Text = RcUserLib.fnFormatComma(lngPriceSum) '거래 총액
                                 item.SubItems(chPriceVat.Index).Text = RcUserLib.fnFormatComma(lngPriceVat)   '부가세
 
+                                Exit For
                             End If
 
                         Next
@@ -367,15 +368,15 @@ Public Class frmAgentStockAdd
                     FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "거래처 출고 등록(" & intCompleteCount & "건)", 0, 0, 0, 0, False)
                     FUNC_MSGBOX.ShowMsg(intCompleteCount & "건의 품목 거래 출고가 완료되었습니다.", MsgBoxStyle.Information)
                 End If
+
+                '공동 확인 버튼 클리어 
+                Me.DialogResult = DialogResult.OK
             End If
 
             '실패 수량이 있을때
             If intFalseCount > 0 Then
                 FUNC_MSGBOX.ShowMsg(intFalseCount & "건의 거래 오류가 발생하였습니다. 거래 내용을 확인하시기 바랍니다.", MsgBoxStyle.Exclamation)
             End If
-
-            '공동 확인 버튼 클리어 
-            Me.DialogResult = DialogResult.OK
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
@@ -393,10 +394,12 @@ Public Class frmAgentStockAdd
 
     Private Sub btnBarCode_Click(sender As Object, e As EventArgs) Handles btnBarCode.Click
         Try
-            Dim frmSearch As New frmProductSearchBarcode
-            ' Every scan raised while the search dialog is open adds or increments a row here.
-            AddHandler frmSearch.BardCodeScanned, AddressOf update_product_barcode
-            frmSearch.ShowDialog()
+            Using frmSearch As New frmProductSearchBarcode
+                ' Every scan raised while the search dialog is open adds or increments a row here.
+                AddHandler frmSearch.BardCodeScanned, AddressOf update_product_barcode
+                frmSearch.ShowDialog()
+                RemoveHandler frmSearch.BardCodeScanned, AddressOf update_product_barcode
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex, "sbCallBardCode")
         End Try
@@ -413,7 +416,7 @@ Public Class frmAgentStockAdd
     Private Sub sbProductAdd()
         Try
             ' The search dialog receives the direction so its prices match rows added by barcode.
-            Dim frmSearch As New frmAgentStockProductAdd(rsStockDiv.Checked)
+            Using frmSearch As New frmAgentStockProductAdd(rsStockDiv.Checked)
             Dim blSearchDoalog As DialogResult = frmSearch.ShowDialog()
 
             ' Yes means add and open the search again; OK adds once. Any other result adds
@@ -457,6 +460,7 @@ Public Class frmAgentStockAdd
                 End If
 
             End If
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
