@@ -50,7 +50,7 @@ Public Class frmAppMemberInfo
                     '아이디
                     If dr("AppId").ToString.Length > 0 Then
                         '앱 회원가입으로 가입한 회원의 경우
-                        txtAppId.Text = "(" & dr("AppId").ToString.Substring(0, 4) & StrDup(dr("AppId").ToString.Length - 4, "*") & ")"
+                        txtAppId.Text = "(" & dr("AppId").ToString.Substring(0, Math.Min(4, dr("AppId").ToString.Length)) & StrDup(Math.Max(dr("AppId").ToString.Length - 4, 0), "*") & ")"
                     ElseIf dr("NaverIdx").ToString.Length > 0 Then
                         '네이버로 가입한 회원의 경우
                         txtAppId.Text = "(네이버 아이디로 로그인)"
@@ -71,8 +71,8 @@ Public Class frmAppMemberInfo
                     '이메일
                     strMobileNumber = dr("EmailAddr").ToString
                     If strMobileNumber.Split("@"c).Length > 1 Then
-                        txtEmailAddr.Text = strMobileNumber.Split("@"c)(0).ToString.Substring(0, 2) & StrDup(strMobileNumber.Split("@"c)(0).ToString.Length - 2, "*") & "@" &
-                                            strMobileNumber.Split("@"c)(1).ToString.Substring(0, 2) & StrDup(strMobileNumber.Split("@"c)(1).ToString.Length - 2, "*")
+                        txtEmailAddr.Text = strMobileNumber.Split("@"c)(0).ToString.Substring(0, Math.Min(2, strMobileNumber.Split("@"c)(0).ToString.Length)) & StrDup(Math.Max(strMobileNumber.Split("@"c)(0).ToString.Length - 2, 0), "*") & "@" &
+                                            strMobileNumber.Split("@"c)(1).ToString.Substring(0, Math.Min(2, strMobileNumber.Split("@"c)(1).ToString.Length)) & StrDup(Math.Max(strMobileNumber.Split("@"c)(1).ToString.Length - 2, 0), "*")
                     Else
                         ' An address without "@" shows blank rather than unmasked.
                         txtEmailAddr.Text = ""
