@@ -123,6 +123,7 @@ Public Class frmAppPointSend
                         ' A positive result means the broadcast was sent, and -1 means the point
                         ' app is not running.
                         If result > 0 Then
+                            isSuccess = True
                             Call FUNC_MSGBOX.ShowMsg(VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERPOINT & " 적립 요청이 전송되었습니다.", MsgBoxStyle.Information)
                         ElseIf result = -1 Then
                             Call FUNC_MSGBOX.ShowMsg("요청을 전송할 수 없습니다." & vbCrLf & "(" & "비타민CRM포인트 앱이 실행되지 않았습니다." & ")", MsgBoxStyle.Exclamation)
@@ -188,8 +189,8 @@ Public Class frmAppPointSend
     End Sub
 
     Private Sub btnPayCash_Click(sender As Object, e As EventArgs) Handles btnPayCash.Click
-        strFocusText = "A"
         chkAutoPointTF.Checked = True
+        strFocusText = "A"
         txtInputCredit.Visible = False
         txtInputCash.Visible = True
         txtInputPoint.Visible = False
