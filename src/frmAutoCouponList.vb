@@ -27,12 +27,14 @@ Public Class frmAutoCouponList
                     ' Tag keeps the whole row for the selection handler and fnGetCouponData.
                     lvi.Tag = New RiverControl.RcCode("", dr)
                     lvi.Text = dr("AutoCouponTitle").ToString()
-                    ' A rate wins over a fixed price; with both zero no discount cell is added, so
-                    ' the minimum payment lands under the discount column.
+                    ' A rate wins over a fixed price; with both zero the discount cell is left
+                    ' blank.
                     If dr("SaleRate") > 0 Then
                         lvi.SubItems.Add(dr("SaleRate") & "% 할인")
                     ElseIf dr("SalePrice") > 0 Then
                         lvi.SubItems.Add(RiverControl.RcUserLib.fnFormatComma(dr("SalePrice")) & "원 할인")
+                    Else
+                        lvi.SubItems.Add("")
                     End If
                     lvi.SubItems.Add(RiverControl.RcUserLib.fnFormatComma(dr("MinPayPrice")) & "원")
                     ' Period codes 0 to 5 map to one week through one year; other codes leave the
