@@ -79,7 +79,7 @@ Public Class frmAutoProductReturn
 
                 Case Is > 1
                     Try
-                        Dim _frm As New frmAutoProductReturnMemberSelect(dt)
+                        Using _frm As New frmAutoProductReturnMemberSelect(dt)
                         If _frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                             intMemberKey = _frm.fnGetMemberKey()
 
@@ -99,6 +99,7 @@ Public Class frmAutoProductReturn
                             ' Cancelling the picker clears the screen without returning anything.
                             Call initForm()
                         End If
+                        End Using
 
                     Catch ex As Exception
                         Call fnErrorReport(Me.Text, ex, "CS_USER_PRODUCT_SELECT")
