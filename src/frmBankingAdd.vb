@@ -107,7 +107,7 @@ Public Class frmBankingAdd
             ShowMsg("보낸분/받는분을 입력하여 주세요.", MsgBoxStyle.Exclamation)
             txtBankingUserName.Focus()
             Return False
-        ElseIf txtPriceIn.GetMoneyValueInt = 0 And txtPriceOut.GetMoneyValueInt = 0 Then
+        ElseIf (rdoAccountType.Checked AndAlso txtPriceIn.GetMoneyValueInt = 0) OrElse (Not rdoAccountType.Checked AndAlso txtPriceOut.GetMoneyValueInt = 0) Then
             ShowMsg("거래 금액을 입력하여 주세요.", MsgBoxStyle.Exclamation)
             txtPriceIn.Focus()
             txtPriceOut.Focus()
@@ -145,8 +145,8 @@ Public Class frmBankingAdd
                                                New SqlClient.SqlParameter("@BankingDate", dateAcTime),
                                                New SqlClient.SqlParameter("@BankingDetail", txtBankingDetail.Text),
                                                New SqlClient.SqlParameter("@BankingUserName", txtBankingUserName.Text),
-                                               New SqlClient.SqlParameter("@PriceIn", txtPriceIn.GetMoneyValueInt),
-                                               New SqlClient.SqlParameter("@PriceOut", txtPriceOut.GetMoneyValueInt),
+                                               New SqlClient.SqlParameter("@PriceIn", If(rdoAccountType.Checked, txtPriceIn.GetMoneyValueInt, 0)),
+                                               New SqlClient.SqlParameter("@PriceOut", If(rdoAccountType.Checked, 0, txtPriceOut.GetMoneyValueInt)),
                                                New SqlClient.SqlParameter("@PriceBalance", txtPriceBalance.GetMoneyValueInt),
                                                New SqlClient.SqlParameter("@BankingShop", ""),
                                                New SqlClient.SqlParameter("@BankingMemo", txtBankingMemo.Text),
