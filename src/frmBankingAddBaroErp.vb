@@ -43,7 +43,7 @@ Public Class frmBankingAddBaroErp
         AddHandler erp.evTranError, AddressOf evTranError
 
         '바로ERP 로그인인 경우에는 강제로 다시 로그인 할 수 있도록 설정
-        If (strBaroErpId.Length = 0 Or strBaroErpId.Length = 0) Then
+        If (strBaroErpId.Length = 0 Or strBaroErpPwd.Length = 0) Then
             lvBankingBank.Enabled = False
             btnTranCheck.Enabled = False
             btnBaroErpLogin.Enabled = True
@@ -222,6 +222,7 @@ Public Class frmBankingAddBaroErp
                         webBrowser.IsWebBrowserContextMenuEnabled = False
                         webBrowser.WebBrowserShortcutsEnabled = False
                         webBrowser.ScriptErrorsSuppressed = True
+                        AddHandler webBrowser.DocumentCompleted, Sub(s, ev) BeginInvoke(New MethodInvoker(AddressOf DirectCast(s, System.Windows.Forms.WebBrowser).Dispose))
                         webBrowser.DocumentText = "<html><head><script>window.open('https://obiz.kbstar.com/quics?page=C066759', '_blank', 'width=480,height=350,resizable=yes,scrollbars=no,toolbar=no,menubar=no,location=no,directories=no,status=no');</script></head></html>"
                     Catch ex As Exception
                     End Try
