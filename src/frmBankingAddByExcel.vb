@@ -118,7 +118,7 @@ Public Class frmBankingAddByExcel
         btnOk.Enabled = False
         btnCancel.Enabled = False
 
-        If ds.Tables(0).Rows.Count > 3000 + 1 Then
+        If ds.Tables(0).Rows.Count > 3000 Then
             Call FUNC_MSGBOX.ShowMsg("한번에 최대 3000건의 거래 내역을 등록할 수 있습니다.", MsgBoxStyle.Exclamation)
             Return False
         End If
@@ -164,7 +164,8 @@ Public Class frmBankingAddByExcel
 
     Private Sub sbSave()
         Try
-            Me.Cursor = Cursors.WaitCursor
+            Me.Invoke(New MethodInvoker(Sub() Me.Cursor = Cursors.WaitCursor))
+            Dim intSaveBankKey As Integer = CInt(Me.Invoke(New Func(Of Integer)(Function() cboBankingBank.fnGetSelectedKey)))
             Dim iCnt As Integer = 0
             Dim ddPer As Single = 0.0
             Dim iResultCntSuccess As Integer = 0
@@ -245,7 +246,7 @@ Public Class frmBankingAddByExcel
                                                              New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                              New SqlParameter("@BankingKey", 0),
                                                              New SqlParameter("@AccountDivKey", -1),
-                                                             New SqlParameter("@BankKey", cboBankingBank.fnGetSelectedKey),
+                                                             New SqlParameter("@BankKey", intSaveBankKey),
                                                              New SqlParameter("@BankingDate", strBankingDateTime),
                                                              New SqlParameter("@BankingDetail", strBankingDetail),
                                                              New SqlParameter("@BankingUserName", strBankingUserName),
@@ -270,7 +271,7 @@ Public Class frmBankingAddByExcel
                 End Try
             Next
 
-            pnlProgress.Visible = False
+            Me.Invoke(New MethodInvoker(Sub() pnlProgress.Visible = False))
             ' The success count is always logged, even when it is zero. The duplicate entry is
             ' added only when there were duplicates.
             Call FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "통장 거래 일괄 등록(" & iResultCntSuccess & "건)", 0, 0, 0, 0, False)
@@ -279,15 +280,15 @@ Public Class frmBankingAddByExcel
             End If
 
             If iResultCntSuccess > 0 Then
-                Call FUNC_MSGBOX.ShowMsg(iResultCntSuccess.ToString & "건의 거래 등록이 완료되었습니다.", MsgBoxStyle.Information)
+                Me.Invoke(New MethodInvoker(Sub() FUNC_MSGBOX.ShowMsg(iResultCntSuccess.ToString & "건의 거래 등록이 완료되었습니다.", MsgBoxStyle.Information)))
             ElseIf iResultCntDup > 0 Then
-                Call FUNC_MSGBOX.ShowMsg(iResultCntDup & "건의 거래가 중복으로 등록되지 않았습니다.", MsgBoxStyle.Exclamation)
+                Me.Invoke(New MethodInvoker(Sub() FUNC_MSGBOX.ShowMsg(iResultCntDup & "건의 거래가 중복으로 등록되지 않았습니다.", MsgBoxStyle.Exclamation)))
             End If
-            Me.DialogResult = Windows.Forms.DialogResult.OK
+            Me.Invoke(New MethodInvoker(Sub() Me.DialogResult = Windows.Forms.DialogResult.OK))
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally
-            Me.Cursor = Cursors.Default
+            Me.Invoke(New MethodInvoker(Sub() Me.Cursor = Cursors.Default))
         End Try
     End Sub
 
