@@ -5,6 +5,7 @@ Public Class frmBaroErpTranCheck
 	Dim strBaroErpId As String = VARS_BAROERP.VAR_BAROERP_ID
 	Dim strBaroErpPwd As String = VARS_BAROERP.VAR_BAROERP_PWD
 	Dim erp As BaroErp = New BaroErp(DBCONN.ConnectionStringMain, "PJ_RenriLia")
+	Dim wbOther As System.Windows.Forms.WebBrowser = Nothing
 
 	Private Sub frmBaroErpTranCheck_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
@@ -12,7 +13,7 @@ Public Class frmBaroErpTranCheck
 		AddHandler erp.evTranCompleted, New BaroErp.evTranCompletedEventHandler(AddressOf evTranCompleted)
 		AddHandler erp.evTranError, New BaroErp.evTranErrorEventHandler(AddressOf evTranError)
 
-		If strBaroErpId.Length = 0 Or strBaroErpId.Length = 0 Then
+		If strBaroErpId.Length = 0 Or strBaroErpPwd.Length = 0 Then
 			cboBankingBank.Enabled = False
 			btnTranCheck.Enabled = False
 			btnBaroErpLogin.Enabled = True
@@ -27,6 +28,10 @@ Public Class frmBaroErpTranCheck
 	Private Sub frmBaroErpTranCheck_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
 		If erp IsNot Nothing Then
 			erp.close()
+		End If
+		If wbOther IsNot Nothing Then
+			wbOther.Dispose()
+			wbOther = Nothing
 		End If
 	End Sub
 
@@ -82,7 +87,12 @@ Public Class frmBaroErpTranCheck
 					Else
 						If FUNC_MSGBOX.ShowMsg("타행 거래 내역을 조회하기 위해서 스타CMS 거래내역 가져오기를 실행하시겠습니까?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = Windows.Forms.DialogResult.Yes Then
 							Try
+								If wbOther IsNot Nothing Then
+									wbOther.Dispose()
+									wbOther = Nothing
+								End If
 								Dim wb As System.Windows.Forms.WebBrowser = New System.Windows.Forms.WebBrowser()
+								wbOther = wb
 								wb.AllowWebBrowserDrop = False
 								wb.IsWebBrowserContextMenuEnabled = False
 								wb.WebBrowserShortcutsEnabled = False
@@ -128,9 +138,9 @@ Public Class frmBaroErpTranCheck
 
 			If dt.Rows.Count > 0 Then
 				For Each dr As DataRow In dt.Rows
-					' Lists only accounts whose name contains 예금 at an index above 0. The RcCode
+					' Lists only accounts whose name contains 예금. The RcCode
 					' keeps the whole row so btnTranCheck_Click can read fiorgcd and acno.
-					If dr("acnname").ToString().IndexOf("예금") > 0 Then
+					If dr("acnname").ToString().IndexOf("예금") >= 0 Then
 						strTitle = BaroErp.fnGetBankName(dr("fiorgcd")) & " [" & dr("acno") & "]"
 						Dim fc As RiverControl.RcCode = New RiverControl.RcCode(strTitle, dr)
 						If dr.Item("fiorgcd").ToString.Equals("BK0004") Then
