@@ -10,6 +10,8 @@ Public Class frmBaroErpTranResult
     Public Property ErpRegNo As String = ""
     Dim erp As New RiverControl.BaroErp(DBCONN.ConnectionStringMain, "PJ_RenriLia")
     Dim intTryCnt As Integer = 0
+    Dim wbPopup As WebBrowser = Nothing
+    Dim blnCompleted As Boolean = False
 
     Private Sub frmBaroErpTranResult_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         sbCallBrowser()
@@ -24,6 +26,7 @@ Public Class frmBaroErpTranResult
     Private Sub frmBaroErpTranResult_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Timer1.Stop()
         If erp Is Nothing = False Then erp.close()
+        If wbPopup Is Nothing = False Then wbPopup.Dispose()
     End Sub
 
     ''' <summary>
@@ -39,7 +42,7 @@ Public Class frmBaroErpTranResult
             ' The embedded WebBrowser runs on Internet Explorer, so the popup script is used only
             ' when Internet Explorer is installed; otherwise the default browser is opened.
             If IO.File.Exists("C:\Program Files\Internet Explorer\iexplore.exe") = True Then
-                Dim wb As New WebBrowser() With {
+                wbPopup = New WebBrowser() With {
                     .AllowWebBrowserDrop = False,
                     .IsWebBrowserContextMenuEnabled = False,
                     .WebBrowserShortcutsEnabled = False,
@@ -58,7 +61,7 @@ Public Class frmBaroErpTranResult
     Private Sub sbBaroErpLogin()
         If strBaroErpId.Length = 0 Or strBaroErpPwd.Length = 0 Then
             Try
-                Dim q As New RiverControl.frmBaroErpLogin(Me.Icon, strBaroErpId)
+                Using q As New RiverControl.frmBaroErpLogin(Me.Icon, strBaroErpId)
                 If (q.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
                     strBaroErpId = q.fnGetId()
                     strBaroErpPwd = q.fnGetPwd()
@@ -66,6 +69,7 @@ Public Class frmBaroErpTranResult
                     strBaroErpId = VARS_BAROERP.VAR_BAROERP_ID
                     strBaroErpPwd = VARS_BAROERP.VAR_BAROERP_PWD
                 End If
+                End Using
             Catch ex As Exception
 
             End Try
@@ -106,7 +110,9 @@ Public Class frmBaroErpTranResult
                 For Each row As DataRow In dt.Rows
                     ' The flag is compared upper-cased, so "y" also counts. Exit For limits the
                     ' status update, work log and message to one per result table.
-                    If row.Item("prcss_fnsh_yn").ToString.ToUpper = "Y" Then
+                    If row.Item("prcss_fnsh_yn").ToString.ToUpper = "Y" AndAlso blnCompleted = False Then
+                        blnCompleted = True
+                        Timer1.Stop()
                         DBCONN.fnGetExecProcScalar(0, "CS_KB_TRAN_UPDATE_STATUS", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@TranKey", TranKey),
                                New SqlClient.SqlParameter("@TranStatus", "완료")})
                         FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "대량 이체", 0, 0, 0, 0, False)
