@@ -333,6 +333,7 @@ Public Class frmBaroErpTransfer
 
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
+            Return False
         End Try
 
         Dim DR As System.Windows.Forms.DialogResult = ShowMsg("대량이체를 하시겠습니까?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question)
@@ -378,12 +379,12 @@ Public Class frmBaroErpTransfer
                         Else
                             tranPrice = 0
                         End If
-                        bankOwner = vRow.Cells("BankOwner").Value
+                        bankOwner = Convert.ToString(vRow.Cells("BankOwner").Value)
                         ' An empty account owner falls back to the member name, and that name is
                         ' both sent and stored.
-                        If bankOwner.Length = 0 Then bankOwner = vRow.Cells("MemberName").Value
+                        If bankOwner.Length = 0 Then bankOwner = Convert.ToString(vRow.Cells("MemberName").Value)
 
-                        tranMemo = vRow.Cells("EtcMemo").Value
+                        tranMemo = Convert.ToString(vRow.Cells("EtcMemo").Value)
 
                         ' This repeats the bank-code and price rules from fnFormValidCheck. A
                         ' ticked row that fails them is neither queued nor recorded.
