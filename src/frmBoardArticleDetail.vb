@@ -63,6 +63,9 @@ Public Class frmBoardArticleDetail
                                  New SqlClient.SqlParameter("@ArticleKey", intBoardArticleKey)
                                  )
 
+            For i As Integer = pnlCommentList.Controls.Count - 1 To 0 Step -1
+                pnlCommentList.Controls(i).Dispose()
+            Next
             pnlCommentList.Controls.Clear()
 
             Dim ucComment As ucComment
