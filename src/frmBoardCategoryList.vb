@@ -21,6 +21,7 @@ Public Class frmBoardCategoryList
                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             lvBoardCategory.BeginUpdate()
+            Dim intSelectKey As Integer = intCategoryKey
             lvBoardCategory.Items.Clear()
             If dt.Rows.Count > 0 Then
                 For Each rowData As DataRow In dt.Rows
@@ -31,7 +32,7 @@ Public Class frmBoardCategoryList
 
                     ' Restores the selection after a reload, so after an edit or a swap the same
                     ' category stays highlighted and scrolled into view.
-                    If intCategoryKey = CInt(rowData.Item("CategoryKey")) Then
+                    If intSelectKey = CInt(rowData.Item("CategoryKey")) Then
                         lvItem.Selected = True
                         lvItem.EnsureVisible()
                     End If
@@ -49,10 +50,11 @@ Public Class frmBoardCategoryList
 
     Private Sub btnCategoryAdd_Click(sender As Object, e As EventArgs) Handles btnCategoryAdd.Click
         Try
-            Dim frm As New frmBoardCategoryAdd
-            If frm.ShowDialog = DialogResult.OK Then
-                UpdateList_BoardCategory()
-            End If
+            Using frm As New frmBoardCategoryAdd
+                If frm.ShowDialog = DialogResult.OK Then
+                    UpdateList_BoardCategory()
+                End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
@@ -74,10 +76,11 @@ Public Class frmBoardCategoryList
         End If
 
         Try
-            Dim frm As New frmBoardCategoryAdd(intCategoryKey)
-            If frm.ShowDialog = DialogResult.OK Then
-                UpdateList_BoardCategory()
-            End If
+            Using frm As New frmBoardCategoryAdd(intCategoryKey)
+                If frm.ShowDialog = DialogResult.OK Then
+                    UpdateList_BoardCategory()
+                End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
