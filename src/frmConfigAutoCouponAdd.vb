@@ -139,7 +139,7 @@ Public Class frmConfigAutoCouponAdd
             If chkAutoPubTF.Checked = True Then
                 Select Case cboAutoPubCase.fnGetSelectedKey
                     Case 0
-                        If txtAutoPubCaseValue.GetMoneyValue <= 1 Or txtAutoPubCaseValue.GetMoneyValue > 99 Then
+                        If txtAutoPubCaseValue.GetMoneyValue < 1 Or txtAutoPubCaseValue.GetMoneyValue > 99 Then
                             ShowMsg("조건을 1에서 99사이의 %(퍼센트)로 입력하여 주세요.", MsgBoxStyle.Exclamation)
                             Return False
                         End If
