@@ -467,8 +467,7 @@ Public Class frmConfigAutoSmsEdit
             If txtMmsImage.Text.Length = 0 Then
                 If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
 
-                    Dim dataStream As System.IO.Stream
-                    dataStream = OpenFileDialog1.OpenFile()
+                    Using dataStream As System.IO.Stream = OpenFileDialog1.OpenFile()
 
                     '크기 체크
                     If dataStream.Length > 256000 Then
@@ -476,8 +475,7 @@ Public Class frmConfigAutoSmsEdit
                         Exit Sub
                     End If
 
-                    Dim myTempImage As System.Drawing.Image
-                    myTempImage = System.Drawing.Image.FromStream(dataStream)
+                    Using myTempImage As System.Drawing.Image = System.Drawing.Image.FromStream(dataStream)
 
                     ' Each side may be at most 1500 px, for example 1500 × 900 passes and 1501 ×
                     ' 10 fails.
@@ -485,8 +483,9 @@ Public Class frmConfigAutoSmsEdit
                         Call FUNC_MSGBOX.ShowMsg("이미지 크기는 1500px × 1500px 이하만 등록할 수 있습니다.", MsgBoxStyle.Exclamation)
                         Exit Sub
                     End If
+                    End Using
 
-                    dataStream.Close()
+                    End Using
 
                     '파일 첨부 신규 일경우 설정
                     blnNewAttachTF = True
