@@ -142,7 +142,7 @@ Public Class frmConfigAutoTalkEdit
             New SqlClient.SqlParameter("@TalkType", intTalkType),
             New SqlClient.SqlParameter("@UseTF", chkUseTF.Checked),
             New SqlClient.SqlParameter("@Receiver", CInt(RcCode.fnGetComboValue(cboReceiver))),
-            New SqlClient.SqlParameter("@Sender", RcCode.fnCtype(cboSender.SelectedItem).fnCode("SenderNumber").ToString),
+            New SqlClient.SqlParameter("@Sender", If(cboSender.SelectedItem Is Nothing, "", RcCode.fnCtype(cboSender.SelectedItem).fnCode("SenderNumber").ToString)),
             New SqlClient.SqlParameter("@SendTime", CInt(RcCode.fnGetComboValue(cboSendTime))),
             New SqlClient.SqlParameter("@TempKey", intTempKey)
             )
