@@ -28,7 +28,9 @@ Partial Public Class frmConfigBasic
         End Try
         ' This runs outside the Try. Selecting an item raises SelectedIndexChanged, which shows
         ' and fills that category's panel, so the index must fall within the items added above.
-        lvConfig.Items(intDisplayIndex).Selected = True
+        If intDisplayIndex < lvConfig.Items.Count Then
+            lvConfig.Items(intDisplayIndex).Selected = True
+        End If
     End Sub
 #End Region
 
@@ -354,6 +356,8 @@ Partial Public Class frmConfigBasic
                             .SubItems.Add(rowArray("SaleRate") & "% 할인")
                         ElseIf rowArray("SalePrice") > 0 Then
                             .SubItems.Add(RiverControl.RcUserLib.fnFormatComma(rowArray("SalePrice")) & "원 할인")
+                        Else
+                            .SubItems.Add("")
                         End If
                         '/// 자동발행
                         If CBool(rowArray("AutoPubTF")) Then
