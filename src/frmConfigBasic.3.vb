@@ -189,7 +189,7 @@ Partial Public Class frmConfigBasic
                     Key2 = CInt(RcCode.fnCtype(lvGroup.Items(lvGroup.SelectedItems(0).Index - 1).Tag).fnCodeRow("GroupKey"))
                     DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_UPDATE_SWAP",
                                                {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                                                New SqlParameter("@Key1", intKey),
+                                                New SqlParameter("@Key1", CInt(RcCode.fnCtype(lvGroup.SelectedItems(0).Tag).fnCodeRow("GroupKey"))),
                                                 New SqlParameter("@Key2", Key2)})
                     ' The list is reloaded after the swap so its order matches the stored order.
                     update_group()
@@ -214,7 +214,7 @@ Partial Public Class frmConfigBasic
                     Key2 = CInt(RcCode.fnCtype(lvGroup.Items(lvGroup.SelectedItems(0).Index + 1).Tag).fnCodeRow("GroupKey"))
                     DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_UPDATE_SWAP",
                                                {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                                                New SqlParameter("@Key1", intKey),
+                                                New SqlParameter("@Key1", CInt(RcCode.fnCtype(lvGroup.SelectedItems(0).Tag).fnCodeRow("GroupKey"))),
                                                 New SqlParameter("@Key2", Key2)})
                     update_group()
                 End If
@@ -263,9 +263,9 @@ Partial Public Class frmConfigBasic
         sbAgeRangeModify()
     End Sub
     Private Sub sbAgeRangeModify()
-        ' The age range edit, delete and reorder checks compare intKey with -1. The group and tag
-        ' paths compare it with 0.
-        If intKey = -1 Then
+        ' The age range reorder checks compare intKey with -1. The age range edit and delete, group
+        ' and tag paths compare it with 0.
+        If intKey = 0 Then
             FUNC_MSGBOX.ShowMsg("수정할 연령을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
         Else
             Try
@@ -281,7 +281,7 @@ Partial Public Class frmConfigBasic
     End Sub
 
     Private Sub btnAgeRangeRemove_Click(sender As Object, e As EventArgs) Handles btnAgeRangeRemove.Click
-        If intKey = -1 Then
+        If intKey = 0 Then
             FUNC_MSGBOX.ShowMsg("삭제할 연령을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
         Else
             If FUNC_MSGBOX.ShowMsg("선택한 연령을 삭제하시겠습니까?" & vbNewLine & "(마지막 확인 질문입니다.)", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = Windows.Forms.DialogResult.No Then
