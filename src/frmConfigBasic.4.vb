@@ -482,16 +482,19 @@ Partial Public Class frmConfigBasic
             Try
                 Me.Cursor = Cursors.WaitCursor
 
-                ' The procedure's result is not read. The key is cleared, the deletion logged and
-                ' the success message shown whenever the call does not throw.
-                fnGetExecProcScalar(0, "CS_USER_ACCOUNTDIV_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
-                                                                  , New SqlParameter("@AccountDivKey", intKey))
-                intKey = 0
+                ' Only a positive result is treated as a completed delete.
+                Dim intReturn As Integer = CInt(fnGetExecProcScalar(0, "CS_USER_ACCOUNTDIV_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                                                                  , New SqlParameter("@AccountDivKey", intKey)))
+                If intReturn > 0 Then
+                    intKey = 0
 
-                fnAddWorking(WORK_DELETE, "[설정] 계정 삭제", 0, 0, 0, 0, False)
+                    fnAddWorking(WORK_DELETE, "[설정] 계정 삭제", 0, 0, 0, 0, False)
 
-                ShowMsg("선택한 계정이 삭제되었습니다.", MsgBoxStyle.Information)
-                update_accountdiv()
+                    ShowMsg("선택한 계정이 삭제되었습니다.", MsgBoxStyle.Information)
+                    update_accountdiv()
+                Else
+                    ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
+                End If
             Catch ex As Exception
                 fnErrorReport(Me.Text, ex)
             Finally
