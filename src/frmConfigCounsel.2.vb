@@ -8,7 +8,7 @@ Partial Public Class frmConfigCounsel
 
             ' Sections are added only for the master user (login key 0) or an administrator. For
             ' anyone else lvConfig stays empty, and selecting by intDisplayIndex further down
-            ' throws ArgumentOutOfRangeException.
+            ' is skipped.
             If VARS_LOGIN_LOGINUSER_KEY = 0 Or VARS_ADMIN_PERMIT_TF = True Then
 
                 ' Tags mark the section and are deliberately out of letter order (F, A, C, B, D,
@@ -39,7 +39,7 @@ Partial Public Class frmConfigCounsel
 
         ' This requires intDisplayIndex to be between 0 and Items.Count - 1. With the six sections
         ' above, the valid range is 0 to 5.
-        lvConfig.Items.Item(intDisplayIndex).Selected = True
+        If lvConfig.Items.Count > 0 Then lvConfig.Items.Item(intDisplayIndex).Selected = True
 
 
     End Sub
