@@ -19,7 +19,7 @@ Partial Public Class frmConfigCounsel
             intKey = 0
 
             ' Hiding every panel first leaves at most one visible; an unknown tag leaves all
-            ' hidden. intKey is reset because the category, chart and answer lists all share it,
+            ' hidden. intKey is reset because the category and chart lists share it,
             ' so a key kept from one list would otherwise be reselected in, or edited or deleted
             ' from, another.
             pnlCounselInfo.Visible = False
@@ -251,8 +251,7 @@ Partial Public Class frmConfigCounsel
                             .SubItems.Add("×").ForeColor = Color.OrangeRed
                         End If
 
-                        ' This matches on intQuesKey rather than intKey, because intKey holds the
-                        ' answer key while the answer list is in use.
+                        ' This matches on intQuesKey, the question list's own key.
                         If intQuesKey = CInt(dr("QuesKey")) Then
                             .Selected = True
                             .EnsureVisible()
@@ -301,7 +300,7 @@ Partial Public Class frmConfigCounsel
                             .SubItems.Add("×").ForeColor = Color.OrangeRed
                         End If
 
-                        If intKey = CInt(dr("AnswerKey")) Then
+                        If intAnswerKey = CInt(dr("AnswerKey")) Then
                             .Selected = True
                             .EnsureVisible()
                         End If

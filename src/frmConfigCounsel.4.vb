@@ -4,6 +4,8 @@ Imports System.Data.SqlClient
 Partial Public Class frmConfigCounsel
     Inherits frm00ShowDialog
 
+    Private intAnswerKey As Integer = 0
+
 #Region "상담 구분"
 
     Private Sub btnCounselChartAdd_Click(sender As Object, e As EventArgs) Handles btnCounselChartAdd.Click
@@ -280,13 +282,13 @@ Partial Public Class frmConfigCounsel
     Private Sub lvQuesAnswer_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvQuesAnswer.SelectedIndexChanged
         '선택하지 않았으면 실행안함.
         If lvQuesAnswer.SelectedItems.Count = 0 Then
-            intKey = 0
+            intAnswerKey = 0
             Exit Sub
         End If
 
         Try
-            ' This writes the same intKey that the category handlers use.
-            intKey = CInt(RcCode.fnCtype(lvQuesAnswer.SelectedItems(0).Tag).fnCodeRow("AnswerKey"))
+            ' The answer key is kept apart from the intKey that the category handlers use.
+            intAnswerKey = CInt(RcCode.fnCtype(lvQuesAnswer.SelectedItems(0).Tag).fnCodeRow("AnswerKey"))
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         Finally
@@ -339,13 +341,13 @@ Partial Public Class frmConfigCounsel
             Exit Sub
         End If
 
-        If intKey = 0 Then
+        If intAnswerKey = 0 Then
             ShowMsg("수정할 답변을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
 
         Try
-            Dim frm As New frmConfigCounselQuesAnswerAdd(intQuesKey, intKey)
+            Dim frm As New frmConfigCounselQuesAnswerAdd(intQuesKey, intAnswerKey)
             If frm.ShowDialog = DialogResult.OK Then
                 update_counselques_answer()
             End If
@@ -361,7 +363,7 @@ Partial Public Class frmConfigCounsel
             Exit Sub
         End If
 
-        If intKey = 0 Or lvQuesAnswer.SelectedItems.Count = 0 Then
+        If intAnswerKey = 0 Or lvQuesAnswer.SelectedItems.Count = 0 Then
             ShowMsg("순서를 변경할 답변을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -376,7 +378,7 @@ Partial Public Class frmConfigCounsel
                 fnGetExecProcScalar(0, "CS_USER_QUES_ANSWER_UPDATE_SWAP",
                                  New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlParameter("@QuesKey", intQuesKey),
-                                 New SqlParameter("@Key1", intKey),
+                                 New SqlParameter("@Key1", intAnswerKey),
                                  New SqlParameter("@Key2", intKey2)
                                       )
 
@@ -395,7 +397,7 @@ Partial Public Class frmConfigCounsel
             Exit Sub
         End If
 
-        If intKey = 0 Or lvQuesAnswer.SelectedItems.Count = 0 Then
+        If intAnswerKey = 0 Or lvQuesAnswer.SelectedItems.Count = 0 Then
             ShowMsg("순서를 변경할 답변을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -408,7 +410,7 @@ Partial Public Class frmConfigCounsel
                 fnGetExecProcScalar(0, "CS_USER_QUES_ANSWER_UPDATE_SWAP",
                                  New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlParameter("@QuesKey", intQuesKey),
-                                 New SqlParameter("@Key1", intKey),
+                                 New SqlParameter("@Key1", intAnswerKey),
                                  New SqlParameter("@Key2", intKey2)
                                       )
 
