@@ -105,6 +105,8 @@ Public Class frmConfigCounselChartAdd
                     'CounselChartKey가 존재할 경우, 파일이 첨부되었다면
                     'FTP 서버로 파일 업로드 후 결과 확인
                     Call sbDocUpdate(intResult)
+                    ' Keep the saved key so that a retry updates the same chart.
+                    If Me.DialogResult <> Windows.Forms.DialogResult.OK Then intCounselChartKey = intResult
                 Else
                     'CounselChartKey가 존재할 경우, 파일에 변경없음
                     If intCounselChartKey = 0 Then
@@ -197,6 +199,8 @@ Public Class frmConfigCounselChartAdd
         Catch ex As Exception
             Call fnErrorReport(Me.Text, ex)
         Finally
+            ' Without a completed save the attachment is still pending.
+            If Me.DialogResult <> Windows.Forms.DialogResult.OK Then blnNewAttachTF = True
             ProgressBar.Visible = False
             Me.Cursor = Cursors.Default
         End Try
