@@ -56,6 +56,7 @@ Public Class frmConfigCounselDivAdd : Inherits frm00ShowDialog
         ' Only empty text is rejected. MaxLength caps the name at 10 characters.
         If txtCounselDivName.Text.Length = 0 Then
             ShowMsg("상담 구분을 입력하여 주세요.", MsgBoxStyle.Exclamation)
+            pnlMain.Enabled = True : btnOk.Enabled = True : btnCancel.Enabled = True
             txtCounselDivName.Focus()
             Return False
         End If
@@ -99,6 +100,7 @@ Public Class frmConfigCounselDivAdd : Inherits frm00ShowDialog
                 FUNC_MSGBOX.ShowMsg("이미 등록한 상담 구분입니다.", MsgBoxStyle.Exclamation)
                 ' The name is cleared so the duplicate cannot be resubmitted unchanged.
                 txtCounselDivName.Text = ""
+                pnlMain.Enabled = True : btnOk.Enabled = True : btnCancel.Enabled = True
                 txtCounselDivName.Focus()
             Else
                 FUNC_MSGBOX.ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
