@@ -112,9 +112,11 @@ Public Class frmConfigFormAddShare
         End If
 
         Try
-            Dim frmPreview As New frmConfigFormReceipt(Me.intUserKey, Me.intFormKey)
-            frmPreview.ShowDialog()
+            Using frmPreview As New frmConfigFormReceipt(Me.intUserKey, Me.intFormKey)
+                frmPreview.ShowDialog()
+            End Using
         Catch ex As Exception
+            Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
     End Sub
 
