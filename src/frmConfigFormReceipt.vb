@@ -281,13 +281,15 @@ Public Class frmConfigFormReceipt
 
                 Dim g = Graphics.FromImage(bmpPrint)
                 g.CompositingQuality = Drawing2D.CompositingQuality.HighQuality
-                g.FillRectangle(New SolidBrush(Color.White), g.ClipBounds)
+                g.FillRectangle(Brushes.White, g.ClipBounds)
 
                 ' TrackBar1 runs from 1 to its default maximum of 10, so the opacity passed is 0.1
                 ' to 1.0.
                 If imgBackground IsNot Nothing Then
                     pnlBackgroundOpacity.Visible = True
-                    g.DrawImage(fnGetImageOpacity(imgBackground, TrackBar1.Value / 10), New Rectangle(0, 0, intFormWidth * sngPrintRate, intFormHeight * sngPrintRate))
+                    Using imgOpacity As Image = fnGetImageOpacity(imgBackground, TrackBar1.Value / 10)
+                        g.DrawImage(imgOpacity, New Rectangle(0, 0, intFormWidth * sngPrintRate, intFormHeight * sngPrintRate))
+                    End Using
                 Else
                     pnlBackgroundOpacity.Visible = False
                 End If
@@ -295,7 +297,7 @@ Public Class frmConfigFormReceipt
                 '가이드
                 If chkShowGuideTF.Checked Then
                     Dim pGuid As Pen
-                    pGuid = New Pen(New SolidBrush(Color.FromArgb(196, 74, 255, 255)))
+                    pGuid = New Pen(Color.FromArgb(196, 74, 255, 255))
                     pGuid.DashStyle = Drawing2D.DashStyle.Dash
 
                     ' Guide lines are drawn every 10 form units in both directions, including 0.
@@ -306,6 +308,7 @@ Public Class frmConfigFormReceipt
                     For j As Integer = 0 To intFormHeight Step 10
                         g.DrawLine(pGuid, 0, j * sngPrintRate, intFormWidth * sngPrintRate, j * sngPrintRate)
                     Next
+                    pGuid.Dispose()
                 End If
 
                 Dim rectF As Rectangle
@@ -314,8 +317,8 @@ Public Class frmConfigFormReceipt
                 Dim sf As StringFormat = New StringFormat()
 
 
-                Dim pnSet As Pen = New Pen(New SolidBrush(Color.FromArgb(128, 70, 130, 180)))
-                Dim pnSel As Pen = New Pen(New SolidBrush(Color.FromArgb(30, 144, 255)))
+                Dim pnSet As Pen = New Pen(Color.FromArgb(128, 70, 130, 180))
+                Dim pnSel As Pen = New Pen(Color.FromArgb(30, 144, 255))
                 pnSel.Width = 2
 
 
@@ -356,10 +359,12 @@ Public Class frmConfigFormReceipt
                             '이미지면 스킵
                         Else
                             If row.fnCode("BackColor") <> -1 Then '투명이면 스킵
-                                g.FillRectangle(New SolidBrush(Color.FromArgb(CInt(row.fnCode("BackColor")))), rectF)
+                                Using brBack As New SolidBrush(Color.FromArgb(CInt(row.fnCode("BackColor"))))
+                                    g.FillRectangle(brBack, rectF)
+                                End Using
                             End If
 
-                            Dim pnBorder As Pen = New Pen(New SolidBrush(Color.FromArgb(CInt(row.fnCode("BorderColor")))))
+                            Dim pnBorder As Pen = New Pen(Color.FromArgb(CInt(row.fnCode("BorderColor"))))
 
                             Select Case CInt(row.fnCode("BorderStyle"))
                                 Case 0 '실선-안보임
@@ -392,6 +397,7 @@ Public Class frmConfigFormReceipt
                             If CBool(row.fnCode("BorderRightTF")) Then g.DrawLine(pnBorder, rectF.X + rectF.Width, rectF.Y, rectF.X + rectF.Width, rectF.Y + rectF.Height)
                             If CBool(row.fnCode("BorderTopTF")) Then g.DrawLine(pnBorder, rectF.X, rectF.Y, rectF.X + rectF.Width, rectF.Y)
                             If CBool(row.fnCode("BorderBottomTF")) Then g.DrawLine(pnBorder, rectF.X, rectF.Y + rectF.Height, rectF.X + rectF.Width, rectF.Y + rectF.Height)
+                            pnBorder.Dispose()
 
                             ' The font size is scaled by the same rate as positions, so text grows
                             ' and shrinks with the preview.
@@ -417,16 +423,19 @@ Public Class frmConfigFormReceipt
                                     sf.LineAlignment = StringAlignment.Far
                             End Select
 
+                            Dim brText As New SolidBrush(Color.FromArgb(CInt(row.fnCode("TextColor"))))
                             Select Case CInt(row.fnCode("ItemType"))
                                 Case 1
-                                    g.DrawString(row.fnCode("PrintItemName").ToString, font1, New SolidBrush(Color.FromArgb(CInt(row.fnCode("TextColor")))), rectB, sf)
+                                    g.DrawString(row.fnCode("PrintItemName").ToString, font1, brText, rectB, sf)
                                 Case 2
-                                    g.DrawString("{" & row.fnCode("MemberItemName").ToString & "}", font1, New SolidBrush(Color.FromArgb(CInt(row.fnCode("TextColor")))), rectB, sf)
+                                    g.DrawString("{" & row.fnCode("MemberItemName").ToString & "}", font1, brText, rectB, sf)
                                 Case 3
-                                    g.DrawString("{" & row.fnCode("QuesTitle").ToString & "}", font1, New SolidBrush(Color.FromArgb(CInt(row.fnCode("TextColor")))), rectB, sf)
+                                    g.DrawString("{" & row.fnCode("QuesTitle").ToString & "}", font1, brText, rectB, sf)
                                 Case 5
-                                    g.DrawString("{" & row.fnCode("ProductItemName").ToString & "}", font1, New SolidBrush(Color.FromArgb(CInt(row.fnCode("TextColor")))), rectB, sf)
+                                    g.DrawString("{" & row.fnCode("ProductItemName").ToString & "}", font1, brText, rectB, sf)
                             End Select
+                            brText.Dispose()
+                            font1.Dispose()
 
                             ' Selected items always get the thicker blue outline. Unselected ones
                             ' are outlined only when the item box option is checked.
@@ -440,8 +449,9 @@ Public Class frmConfigFormReceipt
                             ' selection outline.
                             If row.fnCode("ItemImage") IsNot DBNull.Value Then
 
-                                Dim img As Image = fnConvertDBByteToImage(row.fnCode("ItemImage"))
-                                g.DrawImage(img, rectF)
+                                Using img As Image = fnConvertDBByteToImage(row.fnCode("ItemImage"))
+                                    g.DrawImage(img, rectF)
+                                End Using
 
                                 If chkItemBoxTF.Checked And l.Selected = False Then g.DrawRectangle(pnSet, rectF)
                                 If l.Selected Then g.DrawRectangle(pnSel, rectF)
@@ -454,7 +464,14 @@ Public Class frmConfigFormReceipt
 
                 Next
 
+                g.Dispose()
+                pnSet.Dispose()
+                pnSel.Dispose()
+                sf.Dispose()
+
+                Dim imgOld As Image = picPrint.Image
                 picPrint.Image = bmpPrint
+                If imgOld IsNot Nothing Then imgOld.Dispose()
 
             Catch ex As Exception
                 fnErrorReport(MyBase.Text, ex)
@@ -803,7 +820,7 @@ Public Class frmConfigFormReceipt
 
             ' Starting at the form width makes the first Min take any position on the page. The
             ' result is the leftmost X among the selected items.
-            Dim XLeft As Integer = intFormWidth
+            Dim XLeft As Double = intFormWidth
             For Each l As ListViewItem In lvFormItem.SelectedItems
                 Dim row As RcCode = RcCode.fnCtype(l.Tag)
                 XLeft = Math.Min(XLeft, row.fnCode("LocationX"))
@@ -866,7 +883,7 @@ Public Class frmConfigFormReceipt
 
         Try
 
-            Dim XRight As Integer = 0
+            Dim XRight As Double = 0
             For Each l As ListViewItem In lvFormItem.SelectedItems
                 Dim row As RcCode = RcCode.fnCtype(l.Tag)
                 ' The rightmost right edge among the selection. Each box is then moved so its
@@ -893,12 +910,14 @@ Public Class frmConfigFormReceipt
 
         If ofd.ShowDialog() = DialogResult.OK Then
             ' Image.FromFile keeps the file open for as long as the image is alive.
+            If imgBackground IsNot Nothing Then imgBackground.Dispose()
             imgBackground = System.Drawing.Image.FromFile(ofd.FileName)
             draw()
         End If
     End Sub
 
     Private Sub btnClearBackground_Click(sender As Object, e As EventArgs) Handles btnClearBackground.Click
+        If imgBackground IsNot Nothing Then imgBackground.Dispose()
         imgBackground = Nothing
         draw()
     End Sub
