@@ -103,10 +103,9 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
             ' input.
             cboItemType.fnSetKey("") = 1
             txtPrintItemName.Text = ""
-            ' If the member or product list is empty, index 0 throws. The empty Catch then skips
-            ' the remaining resets.
-            cboMemberItemKey.SelectedIndex = 0
-            cboProductItemKey.SelectedIndex = 0
+            ' Index 0 is selected only when the member or product list has rows.
+            If (cboMemberItemKey.Items.Count > 0) Then cboMemberItemKey.SelectedIndex = 0
+            If (cboProductItemKey.Items.Count > 0) Then cboProductItemKey.SelectedIndex = 0
             If (cboCounselAnswerKey.Items.Count > 0) Then
                 cboCounselAnswerKey.SelectedIndex = 0
             Else
@@ -115,6 +114,8 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
                 cboCounselAnswerKey.Enabled = False
             End If
             txtItemImage.Text = ""
+            txtItemImage.Tag = ""
+            blnNewItemImageTF = False
             ' Position and size are only filled when empty, so a new item keeps the values of the
             ' previous one in this dialog.
             If (txtLocationX.Text.Length = 0) Then txtLocationX.Text = "10"
@@ -129,6 +130,8 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
     Public Sub fnSetItem(ByVal drItem As DataRow)
         Try
             intItemKey = drItem.Item("ItemKey")
+            txtItemImage.Tag = ""
+            blnNewItemImageTF = False
             ' The type is set before the fields so the panel shows the right inputs.
             cboItemType.fnSetKey("") = CInt(drItem.Item("ItemType"))
             ' Only the field of the stored type is loaded. The other type inputs keep whatever
@@ -286,7 +289,7 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
     End Function
     '-----------------------------------------------------------------------------------------------
     Private Sub btnOk_Click(sender As Object, e As EventArgs) Handles btnOk.Click
-        ' Result: above 0 saved; 0 stopped by validation or an exception before a value came back;
+        ' Result: above 0 saved; 0 stopped by validation or an exception;
         ' -2 item limit; -3 image limit; else error.
         Dim intResult As Integer = fnSave()
         If (intResult > 0) Then
@@ -375,10 +378,15 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
                 arParamImage(1) = New SqlClient.SqlParameter("@FormKey", intFormKey)
                 arParamImage(2) = New SqlClient.SqlParameter("@ItemKey", intResult)
                 ' Tag holds the full path. Text holds only the file name.
-                arParamImage(3) = New SqlClient.SqlParameter("@ItemImage", RiverControl.RcUserLib.fnConvertImageToDBByte(System.Drawing.Image.FromFile(txtItemImage.Tag.ToString)))
+                Using imgItem As System.Drawing.Image = System.Drawing.Image.FromFile(txtItemImage.Tag.ToString)
+                    arParamImage(3) = New SqlClient.SqlParameter("@ItemImage", RiverControl.RcUserLib.fnConvertImageToDBByte(imgItem))
+                End Using
                 intResult = DBCONN.fnGetExecProcScalar(0, "CS_FORM_ITEM_IMAGE_INSERT", arParamImage)
             End If
         Catch ex As Exception
+            ' Keep the saved item's key so that a retry updates the same item.
+            If intResult > 0 Then intItemKey = intResult
+            intResult = 0
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally
             pnlMain.Enabled = True
