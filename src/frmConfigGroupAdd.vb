@@ -281,10 +281,11 @@ Public Class frmConfigGroupAdd
 
         Try
             ' The second argument is 0 here, while the edit path passes the selected message key.
-            Dim frm As New frmConfigGroupMarketingSmsAdd(Me.intGroupKey, 0)
-            If frm.ShowDialog() = DialogResult.OK Then
-                update_marketing_sms()
-            End If
+            Using frm As New frmConfigGroupMarketingSmsAdd(Me.intGroupKey, 0)
+                If frm.ShowDialog() = DialogResult.OK Then
+                    update_marketing_sms()
+                End If
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
@@ -309,10 +310,11 @@ Public Class frmConfigGroupAdd
         Else
             Try
 
-                Dim frm As New frmConfigGroupMarketingSmsAdd(intGroupKey, intMarketingSmsKey)
-                If frm.ShowDialog() = DialogResult.OK Then
-                    update_marketing_sms()
-                End If
+                Using frm As New frmConfigGroupMarketingSmsAdd(intGroupKey, intMarketingSmsKey)
+                    If frm.ShowDialog() = DialogResult.OK Then
+                        update_marketing_sms()
+                    End If
+                End Using
             Catch ex As Exception
                 FUNC_COMMON.fnErrorReport(Me.Text, ex)
             End Try
