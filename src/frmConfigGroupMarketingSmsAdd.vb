@@ -212,6 +212,12 @@ Public Class frmConfigGroupMarketingSmsAdd
         cboSendTime.Enabled = chkUseTF.Checked
         chkAdverTF.Enabled = chkUseTF.Checked
 
+        If chkUseTF.Checked Then
+            Dim decDday As Decimal = txtGroupDday.Value
+            chkSendType_CheckedChanged()
+            If decDday >= txtGroupDday.Minimum AndAlso decDday <= txtGroupDday.Maximum Then txtGroupDday.Value = decDday
+        End If
+
     End Sub
 
     Private Sub chkSendType_CheckedChanged() Handles chkSendType.CheckedChanged
