@@ -28,6 +28,8 @@ Public Class frmConfigLoginUserAdd
         ' checkboxes ticked.
         If intLoginKey > 0 Then
             update_info()
+            ' Loading the name is not a change by the user, so the name-modify checkbox starts disabled.
+            rcNameModifyTF.Enabled = False
         End If
     End Sub
 
