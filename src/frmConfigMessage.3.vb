@@ -272,10 +272,12 @@ Partial Public Class frmConfigMessage
                 Else
                     Dim frm1 As New frmConfigSenderNumDocAdd(frm.intSenderKey)
                     frm1.ShowDialog()
+                    frm1.Dispose()
 
                     update_sendernum()
                 End If
             End If
+            frm.Dispose()
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
