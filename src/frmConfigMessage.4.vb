@@ -72,7 +72,7 @@ Partial Public Class frmConfigMessage
     End Sub
 
     Private Sub btnKakaoImageRemove_Click(sender As Object, e As EventArgs) Handles btnKakaoImageRemove.Click
-        If intKey = 0 Then
+        If intKey = 0 Or lvKakaoImage.SelectedItems.Count = 0 Then
             ShowMsg("삭제할 이미지를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Return
         End If
@@ -382,11 +382,11 @@ Partial Public Class frmConfigMessage
     End Sub
 
     ''' <summary>
-    ''' Only intKey is checked, so the value passed is whatever the list that last changed selection
-    ''' stored there.
+    ''' The selection count is checked as well as intKey, because intKey may still hold a key
+    ''' taken from a different list.
     ''' </summary>
     Private Sub sbAutoSmsModify()
-        If intKey = 0 Then
+        If intKey = 0 Or lvAutoSms.SelectedItems.Count = 0 Then
             ShowMsg("수정할 문자 항목을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Return
         End If
@@ -431,7 +431,7 @@ Partial Public Class frmConfigMessage
     End Sub
 
     Private Sub sbAutoTalkModify()
-        If intKey = 0 Then
+        If intKey = 0 Or lvTalk.SelectedItems.Count = 0 Then
             ShowMsg("수정할 알림톡 항목을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Return
         End If
