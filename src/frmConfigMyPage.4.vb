@@ -405,9 +405,12 @@ Partial Public Class frmConfigMyPage
                         Exit Sub
                     End If
 
+                    sbDocUpdate(OpenFileDialog1.FileName)
+                    If Not blnDojangUploaded Then
+                        Exit Sub
+                    End If
                     txtDojangImage.Text = OpenFileDialog1.SafeFileName
                     btnDojangImage.Text = "이미지삭제"
-                    sbDocUpdate(OpenFileDialog1.FileName)
                 End If
             Else
                 ' Any FTP error during delete is ignored, so the text box, button label and stored
@@ -426,8 +429,8 @@ Partial Public Class frmConfigMyPage
                 btnDojangImage.Text = "불러오기"
             End If
 
-            ' This runs after both branches. sbDocUpdate reports its own errors and returns
-            ' nothing, so the chosen file name is stored whatever the upload status. A cancelled
+            ' This runs after both branches. sbDocUpdate reports its own errors, and a failed
+            ' upload exits above, so only an uploaded file name is stored. A cancelled
             ' file dialog also reaches here and stores the still-empty name.
             DBCONN.fnGetExecProcScalar(0, "CS_USER_COMPANYINFO_UPDATE_IMAGE", {
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
@@ -438,7 +441,10 @@ Partial Public Class frmConfigMyPage
         End Try
     End Sub
 
+    Private blnDojangUploaded As Boolean = False
+
     Private Sub sbDocUpdate(strFileName As String)
+        blnDojangUploaded = False
         Try
             Me.Cursor = Cursors.WaitCursor
             ProgressBar.Visible = True
@@ -470,6 +476,7 @@ Partial Public Class frmConfigMyPage
                 ' Statuses other than Success and Failed, such as a skipped upload, show no
                 ' message.
                 If fs = FtpStatus.Success Then
+                    blnDojangUploaded = True
                     FUNC_MSGBOX.ShowMsg("이미지가 등록되었습니다.", MsgBoxStyle.Information)
                 ElseIf fs = FtpStatus.Failed Then
                     FUNC_MSGBOX.ShowMsg("파일 업로드에 실패하였습니다. 잠시 후 다시 시도해 보시기 바랍니다.", MsgBoxStyle.Exclamation)
