@@ -68,7 +68,7 @@ Partial Public Class frmConfigReceipt
                     chkKsPrintPayServiceTF.Checked = r("KsPrintPayServiceTF")
                     chkKsPrintPointTF.Checked = r("KsPrintPointTF")
                     chkKsPrintBarCodeTF.Checked = r("KsPrintBarCodeTF")
-                    rsKsPrintBarCodeType.Checked = r("KsPrintBarCodeType")
+                    rsKsPrintBarCodeType.Checked = (CInt(r("KsPrintBarCodeType")) = 1)
 
                     ' The sign path is read from local settings, and only when a terminal row
                     ' exists. With no row, the box keeps its designer text, and OK still writes
@@ -425,7 +425,7 @@ Partial Public Class frmConfigReceipt
                                        New SqlParameter("@KsPrintPayServiceTF", chkKsPrintPayServiceTF.Checked),
                                        New SqlParameter("@KsPrintPointTF", chkKsPrintPointTF.Checked),
                                        New SqlParameter("@KsPrintBarCodeTF", chkKsPrintBarCodeTF.Checked),
-                                       New SqlParameter("@KsPrintBarCodeType", IIf(rseReceiptBarCodeType.Checked = True, 1, 2)),
+                                       New SqlParameter("@KsPrintBarCodeType", IIf(rsKsPrintBarCodeType.Checked = True, 1, 2)),
                                        New SqlParameter("@KsSignType", cboKsSignType.fnGetSelectedCode))
 
             ' When a new watermark image was chosen, sbDocUpdate takes over. The work log,
