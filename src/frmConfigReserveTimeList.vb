@@ -101,11 +101,12 @@ Public Class frmConfigReserveTimeList
 
     Private Sub btnReserveTimeAdd_Click(sender As Object, e As EventArgs) Handles btnReserveTimeAdd.Click
         Try
-            Dim myFrm As New frmConfigReserveTimeAdd
-            ' The lists are reloaded only on OK, so cancelling leaves them unchanged.
-            If myFrm.ShowDialog() = DialogResult.OK Then
-                UpdateList_Time()
-            End If
+            Using myFrm As New frmConfigReserveTimeAdd
+                ' The lists are reloaded only on OK, so cancelling leaves them unchanged.
+                If myFrm.ShowDialog() = DialogResult.OK Then
+                    UpdateList_Time()
+                End If
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
@@ -132,11 +133,12 @@ Public Class frmConfigReserveTimeList
         End If
 
         Try
-            Dim myFrm As New frmConfigReserveTimeAdd
-            myFrm.intReserveTimeKey = intReserveTimeKey
-            If myFrm.ShowDialog() = DialogResult.OK Then
-                UpdateList_Time()
-            End If
+            Using myFrm As New frmConfigReserveTimeAdd
+                myFrm.intReserveTimeKey = intReserveTimeKey
+                If myFrm.ShowDialog() = DialogResult.OK Then
+                    UpdateList_Time()
+                End If
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
@@ -179,9 +181,9 @@ Public Class frmConfigReserveTimeList
     End Sub
 
 
-    Private Sub lvSun_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvWed.SelectedIndexChanged, lvTue.SelectedIndexChanged, lvSun.SelectedIndexChanged, lvFri.SelectedIndexChanged, lvThu.SelectedIndexChanged, lvSat.SelectedIndexChanged, lvMon.SelectedIndexChanged
+    Private Sub lvSun_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvWed.SelectedIndexChanged, lvTue.SelectedIndexChanged, lvSun.SelectedIndexChanged, lvFri.SelectedIndexChanged, lvThu.SelectedIndexChanged, lvSat.SelectedIndexChanged, lvMon.SelectedIndexChanged, lvWed.Enter, lvTue.Enter, lvSun.Enter, lvFri.Enter, lvThu.Enter, lvSat.Enter, lvMon.Enter
         ' The key is shared by all seven lists, so it always holds whatever the list that last
-        ' changed selection returned, and Modify, double-click and Remove act on that one key.
+        ' changed selection or was entered returned, and Modify, double-click and Remove act on that one key.
         intReserveTimeKey = CInt(CType(sender, RiverControl.RiverLsitView).fnSelectKey("ReserveTimeKey"))
     End Sub
 End Class
