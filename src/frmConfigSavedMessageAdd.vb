@@ -129,6 +129,10 @@ Public Class frmConfigSavedMessageAdd
                 ' The Finally below still re-enables the controls after Exit Sub.
                 If blnNewAttachTF Then
                     Call Me.sbDocUpdate(intFileKey)
+                    If Me.DialogResult <> DialogResult.OK Then
+                        blnNewAttachTF = True
+                        intMessageKey = intFileKey
+                    End If
                     Exit Sub
                 Else
                     If intMessageKey = 0 Then
@@ -238,7 +242,7 @@ Public Class frmConfigSavedMessageAdd
             ' blnNewAttachTF, so OK deletes the server file.
             If txtMmsImage.Text.Length = 0 Then
                 If OpenFileDialog1.ShowDialog = DialogResult.OK Then
-                    Dim imageStream As Stream = OpenFileDialog1.OpenFile()
+                    Using imageStream As Stream = OpenFileDialog1.OpenFile()
                     Dim fileSize As Long = imageStream.Length
                     ' The limit is 256000 bytes, matching the 256KB in the message.
                     If fileSize > 256000 Then
@@ -246,7 +250,7 @@ Public Class frmConfigSavedMessageAdd
                         Exit Sub
                     End If
 
-                    Dim img As Image = Image.FromStream(imageStream)
+                    Using img As Image = Image.FromStream(imageStream)
                     ' Each side may be at most 1500 px.
                     If img.Width > 1500 Or img.Height > 1500 Then
                         Call FUNC_MSGBOX.ShowMsg("이미지 크기는 1500px × 1500px 이하만 등록할 수 있습니다.", MsgBoxStyle.Exclamation)
@@ -260,6 +264,8 @@ Public Class frmConfigSavedMessageAdd
                     ' only the file name.
                     txtMmsImage.Tag = OpenFileDialog1.FileName
                     btnMmsImage.Text = "이미지삭제"
+                    End Using
+                    End Using
                 End If
             Else
                 blnNewAttachTF = True
