@@ -278,6 +278,14 @@ Public Class frmConfigSenderNumDocAdd
                 End If
             End Using
         Catch ex As Exception
+            Select Case intFileCount
+                Case 1
+                    txtImageCompany.Text = ""
+                Case 2
+                    txtImageCert.Text = ""
+                Case 3
+                    txtImageWork.Text = ""
+            End Select
             Call fnErrorReport(Me.Text, ex)
         Finally
             ProgressBar.Visible = False
