@@ -55,12 +55,13 @@ Public Class frmConfigSenderYellowIdAdd
 
         Try
             Cursor = Cursors.WaitCursor
+            strSenderKey = ""
             Me.dt = DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_KAKAOCHANNEL_SELECT",
                                                     New SqlClient.SqlParameter("@ChannelId", txtYellowId.Text))
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
-                    ' With several rows the last SenderKey wins. The field is written only when
-                    ' rows come back, so a key from an earlier click stays when nothing is found.
+                    ' With several rows the last SenderKey wins. The field is cleared before the
+                    ' lookup, so a key from an earlier click does not stay when nothing is found.
                     strSenderKey = dr("SenderKey")
                 Next
             End If
@@ -105,6 +106,7 @@ Public Class frmConfigSenderYellowIdAdd
         End If
 
         Try
+            strSenderKey = ""
             Dim bRes As Boolean = RcKakao.fnKakaoGetToken("@" & txtYellowId.Text, txtPhone.fnGetNumber(False), cboCategory.fnGetSelectedCode)
             If bRes Then
                 txtAuthToken.Enabled = True
