@@ -171,8 +171,8 @@ Partial Public Class frmConfigService
                     Me.txtKsCatErrText.Text = dr("KsCatErrMsg").ToString & vbCrLf & dr("KsCatErrDetail").ToString
                     Me.txtKsVatEmail.Text = dr("KsVatEmail").ToString
                     ' Runs after the Select for every returned row, so the VAT e-mail box ends
-                    ' enabled whatever the status is. It stays disabled only when no row exists.
-                    Me.txtKsVatEmail.Enabled = True
+                    ' enabled for every status except "A". It also stays disabled when no row exists.
+                    Me.txtKsVatEmail.Enabled = (dr("KsCatStatus").ToString <> "A")
                 Next
             Else
                 ' No KSNET row means registration can start, but there is nothing to attach a VAT
