@@ -18,9 +18,9 @@ Partial Public Class frmConfigService
             Try
                 ' The COM component is registered from the bundled DLL only when the lookup finds
                 ' nothing and the file exists. regsvr32 runs as a separate process that this code
-                ' does not wait for.
+                ' waits for before looking the module up again.
                 If RcUserLib.fnOcxTF("KTPCBiz").Length = 0 AndAlso IO.File.Exists(Application.StartupPath + "\KT\KTOpenAPI.dll") Then
-                    Process.Start("regsvr32", """" + Application.StartupPath + "\KT\KTOpenAPI.dll""")
+                    Process.Start("regsvr32", """" + Application.StartupPath + "\KT\KTOpenAPI.dll""").WaitForExit()
                 End If
                 If RcUserLib.fnOcxTF("KTPCBiz").Length > 0 Then
                     Me.Cursor = Cursors.WaitCursor
@@ -86,10 +86,10 @@ Partial Public Class frmConfigService
                 fnErrorReport(Me.Text, ex)
                 ' An exception mentioning CLASSNOTREG triggers an unregister and a fresh
                 ' registration of the bundled DLL. This only happens when the DLL file is present.
-                ' Neither regsvr32 process is waited for.
+                ' The unregister is waited for before the registration starts.
                 If ex.Message.IndexOf("CLASSNOTREG") > 0 AndAlso
                     IO.File.Exists(Application.StartupPath + "\KT\KTOpenAPI.dll") Then
-                    Process.Start("regsvr32", """" + Application.StartupPath + "\KT\KTOpenAPI.dll"" /u")
+                    Process.Start("regsvr32", """" + Application.StartupPath + "\KT\KTOpenAPI.dll"" /u").WaitForExit()
                     Process.Start("regsvr32", """" + Application.StartupPath + "\KT\KTOpenAPI.dll""")
                 End If
             Finally
@@ -102,7 +102,7 @@ Partial Public Class frmConfigService
     Private Sub btnKtPwdFind_Click(sender As Object, e As EventArgs) Handles btnKtPwdFind.Click
         Try
             If RcUserLib.fnOcxTF("KTPCBiz").Length = 0 AndAlso IO.File.Exists(Application.StartupPath + "\KT\KTOpenAPI.dll") Then
-                Process.Start("regsvr32", """" + Application.StartupPath + "\KT\KTOpenAPI.dll""")
+                Process.Start("regsvr32", """" + Application.StartupPath + "\KT\KTOpenAPI.dll""").WaitForExit()
             End If
             If RcUserLib.fnOcxTF("KTPCBiz").Length > 0 Then
                 Dim KtApi As New KTPCBizLib.KTPCBizX
@@ -129,7 +129,7 @@ Partial Public Class frmConfigService
             Dim frmTemp As New RiverControl.frmStoreContactAdd(1, 15, VARS_LOGIN_USER_KEY, Me.Icon)
             frmTemp.ShowDialog()
         Catch ex As Exception
-
+            fnErrorReport(Me.Text, ex)
         End Try
     End Sub
 
@@ -224,15 +224,15 @@ Partial Public Class frmConfigService
         ' reselected.
         txtCidId.Text = "" : txtCidPwd.Text = ""
 
-        ' With "Z", the ID and password are locked, the alert checkboxes follow the multi-PC
-        ' option, and unknown-caller texts are turned off.
+        ' With "Z", the ID and password are locked, the view checkboxes follow the multi-PC
+        ' option, the call and SMS checkboxes are locked, and unknown-caller texts are turned off.
         If cboCidDiv.fnGetSelectedCode() = "Z" Then
             lblCidId.Text = "아이디" : lblCidPwd.Text = "비밀번호"
             txtCidHelp.Text = ""
             txtCidId.Enabled = False : txtCidPwd.Enabled = False
             chkViewAlertTF.Enabled = chkMultiCidTF.Checked : chkViewMemberTF.Enabled = chkMultiCidTF.Checked : chkViewPopupTF.Enabled = chkMultiCidTF.Checked
-            chkCallAlertTF.Enabled = chkMultiCidTF.Checked : chkCallMemberTF.Enabled = chkMultiCidTF.Checked : chkCallPopupTF.Enabled = chkMultiCidTF.Checked
-            chkSmsAlertTF.Enabled = chkMultiCidTF.Checked : chkSmsSoundTF.Enabled = chkMultiCidTF.Checked
+            chkCallAlertTF.Enabled = False : chkCallMemberTF.Enabled = False : chkCallPopupTF.Enabled = False
+            chkSmsAlertTF.Enabled = False : chkSmsSoundTF.Enabled = False
             chkUnRegSmsSendTF.Enabled = False
         Else
             txtCidId.Enabled = True : txtCidPwd.Enabled = True
@@ -277,10 +277,12 @@ Partial Public Class frmConfigService
                                         "하나의 공유기로 공유된 동일 네트워크상에서만 작동합니다."
         End Select
 
-        ' Refreshes the message and number fields to match the unknown-caller option after the
+        ' Refreshes the message, number and image fields to match the unknown-caller option after the
         ' provider change.
         txtUnRegSmsMessage.Enabled = chkUnRegSmsSendTF.Checked And chkUnRegSmsSendTF.Enabled
         cboUnRegSmsNumber.Enabled = chkUnRegSmsSendTF.Checked And chkUnRegSmsSendTF.Enabled
+        txtUnRegSmsImage.Enabled = chkUnRegSmsSendTF.Checked And chkUnRegSmsSendTF.Enabled
+        btnUnRegSmsImage.Enabled = chkUnRegSmsSendTF.Checked And chkUnRegSmsSendTF.Enabled
     End Sub
     ''' <summary>
     ''' For "Z", only the view checkboxes follow this option; the call and SMS checkboxes stay
