@@ -40,9 +40,9 @@ Public Class frmConfigStaff
         End Try
 
         ' Selecting this entry raises lvConfig_SelectedIndexChanged, which shows and loads the
-        ' first panel. It sits outside the Try and needs the menu to hold an entry at
+        ' first panel. It sits outside the Try and is skipped when the menu holds no entry at
         ' intDisplayIndex.
-        lvConfig.Items(intDisplayIndex).Selected = True
+        If intDisplayIndex < lvConfig.Items.Count Then lvConfig.Items(intDisplayIndex).Selected = True
     End Sub
 
     Private Sub lvConfig_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lvConfig.SelectedIndexChanged
