@@ -92,8 +92,8 @@ Partial Public Class frmConfigSystem
         Try
             ' CreateSubKey opens each level, or creates it if absent, down to the machine-wide Run
             ' key. Writing under LocalMachine needs administrator rights. Any failure in this
-            ' block is ignored, while CONFIG_AUTO_START has already been saved above.
-            Dim rkApp As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE").CreateSubKey("Microsoft").CreateSubKey("Windows").CreateSubKey("CurrentVersion").CreateSubKey("run")
+            ' block is reported when auto start is on, while CONFIG_AUTO_START has already been saved above.
+            Using rkApp As RegistryKey = Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\run")
             If chkAutoStartTF.Checked = True Then
                 rkApp.SetValue("RenriLia", Application.StartupPath & "\RenriLia.exe")
             Else
@@ -102,7 +102,9 @@ Partial Public Class frmConfigSystem
                 rkApp.SetValue("RenriLia", "")
                 rkApp.DeleteValue("RenriLia")
             End If
+            End Using
         Catch ex As Exception
+            If chkAutoStartTF.Checked Then Call FUNC_COMMON.fnErrorReport(Text, ex)
 
         End Try
         ' The database procedures run one after another with no shared transaction. If one throws,
@@ -303,23 +305,27 @@ Partial Public Class frmConfigSystem
 
     Private Sub btnShopInfo_Click(sender As Object, e As EventArgs) Handles btnShopInfo.Click
         Try
-            Dim frmConfigShopInfo As New RenriLia.frmConfigShopInfo(0)
+            Using frmConfigShopInfo As New RenriLia.frmConfigShopInfo(0)
             With frmConfigShopInfo
                 .intShopKey = 1
                 .ShowDialog()
             End With
+            End Using
         Catch ex As Exception
+            Call FUNC_COMMON.fnErrorReport(Text, ex)
 
         End Try
     End Sub
 
     Private Sub btnCompanyInfo_Click(sender As Object, e As EventArgs) Handles btnCompanyInfo.Click
         Try
-            Dim frmConfigCompanyInfo As New RenriLia.frmConfigCompanyInfo(0)
+            Using frmConfigCompanyInfo As New RenriLia.frmConfigCompanyInfo(0)
             With frmConfigCompanyInfo
                 .ShowDialog()
             End With
+            End Using
         Catch ex As Exception
+            Call FUNC_COMMON.fnErrorReport(Text, ex)
 
         End Try
     End Sub
