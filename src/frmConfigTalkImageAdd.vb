@@ -82,8 +82,8 @@ Public Class frmConfigTalkImageAdd
                     formData.Add(New StringContent(txtImageTitle.Text), "name")
                     formData.Add(streamContent, "image", strImageFileName)
 
-                    Dim client = New HttpClient()
-                    Dim response = client.PostAsync("https://api.biztalk.co.kr/v1/ft/upload_image", formData).Result
+                    Using client = New HttpClient()
+                    Using response = client.PostAsync("https://api.biztalk.co.kr/v1/ft/upload_image", formData).Result
                     ' A non-2xx status throws here, so nothing is saved.
                     response.EnsureSuccessStatusCode()
                     client.Dispose()
@@ -98,6 +98,8 @@ Public Class frmConfigTalkImageAdd
                             strImageUrlKakao = obj.SelectToken("image").ToString
                         End If
                     End If
+                    End Using
+                    End Using
                 End Using
             End If
 
@@ -152,8 +154,9 @@ Public Class frmConfigTalkImageAdd
                 strFileName = OpenFileDialog1.FileName
 
                 '// 파일 정보 취득
-                Dim st As System.IO.Stream = OpenFileDialog1.OpenFile
+                Using st As System.IO.Stream = OpenFileDialog1.OpenFile
                 Dim img As Image = Image.FromStream(st)
+                Try
 
                 '// 500KB 초과인 경우 사이즈 리사이징
                 If st.Length > 500000 Then
@@ -161,15 +164,15 @@ Public Class frmConfigTalkImageAdd
                     ' runs instead.
                     If img.Width > 720 And img.Height > 720 Then
                         '// 가로세로 720px 초과할 경우 720 사이즈 리사이징
-                        img = RiverControl.RcUserLib.fnResizeImage(img, 720)
-                        ' Every resize path writes the same temp file, overwriting any earlier
-                        ' pick.
-                        strFileName = VARS_PATH & "\temp\temp_talk.jpg"
+                        img = fnReplaceImage(img, RiverControl.RcUserLib.fnResizeImage(img, 720))
+                        ' Every resize path writes the same working file. A pick that passes the
+                        ' checks is copied to the upload file.
+                        strFileName = VARS_PATH & "\temp\temp_talk_pick.jpg"
                         img.Save(strFileName, ImageFormat.Jpeg)
                     Else
                         '// 가로세로 720px 이하이나 500KB 초과인 경우 500 사이즈 리사이징
-                        img = RiverControl.RcUserLib.fnResizeImage(img, 500)
-                        strFileName = VARS_PATH & "\temp\temp_talk.jpg"
+                        img = fnReplaceImage(img, RiverControl.RcUserLib.fnResizeImage(img, 500))
+                        strFileName = VARS_PATH & "\temp\temp_talk_pick.jpg"
                         img.Save(strFileName, ImageFormat.Jpeg)
                     End If
                 End If
@@ -177,8 +180,8 @@ Public Class frmConfigTalkImageAdd
                 If img.Width > 720 Or img.Height > 720 Then
                     '// 가로세로 720px 보다 크면 리사이징 작업 해준다.
                     If ShowMsg("이미지 파일은 720px × 720px 이하로만 등록이 가능합니다. 리사이징을 통하여 크기를 줄이시겠습니까?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = Windows.Forms.DialogResult.Yes Then
-                        img = RiverControl.RcUserLib.fnResizeImage(img, 720)
-                        strFileName = VARS_PATH & "\temp\temp_talk.jpg"
+                        img = fnReplaceImage(img, RiverControl.RcUserLib.fnResizeImage(img, 720))
+                        strFileName = VARS_PATH & "\temp\temp_talk_pick.jpg"
                         img.Save(strFileName, ImageFormat.Jpeg)
                     Else
                         ' Declining leaves strImageFileName unchanged, so an earlier accepted file
@@ -201,13 +204,26 @@ Public Class frmConfigTalkImageAdd
                 Else
                     ' Only a file that passes every check is kept for upload. The box shows the
                     ' picked name even when the upload will send the resized temp file.
+                    If strFileName <> OpenFileDialog1.FileName Then
+                        strFileName = VARS_PATH & "\temp\temp_talk.jpg"
+                        File.Copy(VARS_PATH & "\temp\temp_talk_pick.jpg", strFileName, True)
+                    End If
                     strImageFileName = strFileName
                     txtImageFileName.Text = OpenFileDialog1.SafeFileName
                 End If
+                Finally
+                    img.Dispose()
+                End Try
+                End Using
             End If
 
         Catch ex As Exception
             fnErrorReport(Text, ex)
         End Try
     End Sub
+
+    Private Function fnReplaceImage(img As Image, newImg As Image) As Image
+        If newImg IsNot img Then img.Dispose()
+        Return newImg
+    End Function
 End Class
