@@ -44,6 +44,7 @@ Public Class frmConfigVisitPurposeAdd
         ' Only an empty box is rejected; a name made of spaces passes.
         If txtVisitTitle.Text.Length = 0 Then
             ShowMsg("방문 목적을 입력하여 주세요.", MsgBoxStyle.Exclamation)
+            pnlMain.Enabled = True
             txtVisitTitle.Focus()
             Return False
         End If
@@ -83,6 +84,7 @@ Public Class frmConfigVisitPurposeAdd
                 '이미 방문목적이 등록된 경우
                 ShowMsg("이미 등록된 방문 목적입니다.", MsgBoxStyle.Exclamation)
                 txtVisitTitle.Text = ""
+                pnlMain.Enabled = True
                 txtVisitTitle.Focus()
             Else
                 '프로시저 수행이 어떤 사유에 의해서 실패한 경우
