@@ -79,15 +79,15 @@ Public Class frmCouponAdd
                     txtEtcMemo.Text = rowInfo("EtcMemo")
 
                     ' These are disabled after the switch is set, so any re-enabling done by the
-                    ' switch handler has already happened. Title and memo stay editable, matching
-                    ' the fields the update sends.
+                    ' switch handler has already happened. Title, expiry and memo stay editable,
+                    ' matching the fields the update sends.
                     txtCouponDesc.Enabled = False
                     rdoSaleType.Enabled = False
                     txtSaleRate.Enabled = False
                     txtMaxSalePrice.Enabled = False
                     txtSalePrice.Enabled = False
                     txtMinPayPrice.Enabled = False
-                    dtpLimitDate.Enabled = False
+                    dtpLimitDate.Enabled = True
                 Next
             End If
 
