@@ -131,6 +131,9 @@ Public Class frmCustomerBoardDetail
                                New SqlParameter("@ArticleKey", intBoardArticleKey))
             Dim intCommentLoginKey As Integer = 0
             Dim intCommentHeight As Integer = 0
+            For i As Integer = pnlCommentList.Controls.Count - 1 To 0 Step -1
+                pnlCommentList.Controls(i).Dispose()
+            Next
             pnlCommentList.Controls.Clear()
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -185,7 +188,7 @@ Public Class frmCustomerBoardDetail
             Const strFileOpenFolder As String = "/Service/Customer/"
             Dim onlyfilePath As String = strFileOpenFolder & Now.Year & "/c_" & intBoardArticleKey & fileExt & ".crm"
 
-            Dim dlg As New SaveFileDialog
+            Using dlg As New SaveFileDialog
             dlg.FileName = strDocFileName
             strLocalFileName = ""
 
@@ -210,6 +213,7 @@ Public Class frmCustomerBoardDetail
                     End If
                 End Using
             End If
+            End Using
         Catch ex As Exception
             Call fnErrorReport("FUNC_FILE:fnMemberFileDownload", ex)
             Exit Sub
