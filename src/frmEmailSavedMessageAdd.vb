@@ -45,6 +45,7 @@ Public Class frmEmailSavedMessageAdd
                 For Each dr As DataRow In dt.Rows
                     txtEmailTitle.Text = dr("EmailTitle").ToString
                     txtAttachFile.Text = dr("AttachLocalFile").ToString
+                    btnLoad.Text = If(txtAttachFile.Text.Length = 0, "불러오기", "첨부삭제")
                     cboMailTemplate.fnSetKey("") = dr("TemplateKey")
                     txtContentsTitle.Text = dr("EmailContentsTitle").ToString
                     txtContents.Text = dr("EmailContents").ToString
