@@ -385,6 +385,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
                         strEmailTitle = strEmailTitle.Replace(strMacroName, strMacroValue)
                         strEmailContents = strEmailContents.Replace(strMacroName, strMacroValue)
                     Next
+                    intEmailKey = 0
                     Try
                         ' The record is written before sending because its key goes into the
                         ' unsubscribe link and the image address. The stored body is the plain
