@@ -138,11 +138,12 @@ Public Class frmHeadUserRegister
 
     Private Sub btnMobileAuth_Click(sender As Object, e As EventArgs) Handles btnMobileAuth.Click
         Try
-            Dim frm As New RiverControl.frmMobileAuth("비타민CRM", My.Resources.vitamin_icon)
+            Using frm As New RiverControl.frmMobileAuth("비타민CRM", My.Resources.vitamin_icon)
 
             If frm.ShowDialog() = DialogResult.OK Then
                 txtUserMobile.Text = frm.fnGetNumber()
             End If
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
