@@ -128,7 +128,7 @@ Public Class frmHeadUserSmsTrans
             Me.Cursor = Cursors.WaitCursor
 
             Dim _retval As Integer = fnGetExecProcScalar(0, "CS_USER_USEINFO_SMSTRANS_INSERT",
-                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_HEADUSER_KEY),
                                             New SqlClient.SqlParameter("@RcvUserKey", intRcvUserKey),
                                             New SqlClient.SqlParameter("@RcvSmsMoney", txtRcvMoney.GetMoneyValueInt))
 
