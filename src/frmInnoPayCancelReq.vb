@@ -203,7 +203,7 @@ Public Class frmInnoPayCancelReq
 
             Dim hash As String = RiverControl.RcUserLib.fnGetMD5("zensatec" & value & txtAccountNumber.Text)
 
-            Dim getvalue As String = RiverControl.RcUserLib.fnHttpWebReq("http://bankcheck.example/kb/getBankingName.aspx?mnrcvBnkCd=" & value & "&mnrcvAcno=" & txtAccountNumber.Text & "&hash=" & hash, "", "POST", "UTF-8", "")
+            Dim getvalue As String = RiverControl.RcUserLib.fnHttpWebReq("http://bankcheck.example/kb/getBankingName.aspx?mnrcvBnkCd=" & Uri.EscapeDataString(value) & "&mnrcvAcno=" & Uri.EscapeDataString(txtAccountNumber.Text) & "&hash=" & Uri.EscapeDataString(hash), "", "POST", "UTF-8", "")
             strResult = getvalue.Substring(0, 2)
             strMessage = getvalue.Substring(2)
 
