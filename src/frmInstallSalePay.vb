@@ -36,13 +36,14 @@ Public Class frmInstallSalePay
                 Dim yy As Integer = 0
                 Dim tw As Integer = 0
                 Dim th As Integer = 0
-                ' xx and yy stay at 0 or below, while tw and th add up every screen's working-area
-                ' width and height to give the extent that saved positions are clamped to.
+                ' xx and yy stay at 0 or below, while tw adds up every screen's working-area width
+                ' and th takes the lowest working-area bottom (for screens side by side or stacked) to
+                ' give the extent that saved positions are clamped to.
                 For Each s As Screen In Screen.AllScreens() '전체 모니터 반복.
                     xx = Math.Min(xx, s.WorkingArea.X) '제일왼쪽 모니터 left값.
                     yy = Math.Min(yy, s.WorkingArea.Y) '제일위쪽 모니터 top값.
                     tw += (s).WorkingArea.Width '전체 넓이.
-                    th += (s).WorkingArea.Height '전체 높이.
+                    th = Math.Max(th, (s).WorkingArea.Bottom) '제일 아래쪽 모니터 bottom값.
                 Next
                 tw -= xx     '전체 넓이에서 화면 left값 빼기.
                 th -= yy     '전체 높이에서 화면 top값 빼기.
