@@ -38,9 +38,9 @@ Public Class frmKakaoImageSelect
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally
             cboImageUrl.EndUpdate()
-            ' Runs even if the query fails. After Items.Clear the index is -1, so this always
-            ' fires SelectedIndexChanged and resets name, URL and preview to the placeholder.
-            cboImageUrl.SelectedIndex = 0
+            ' Runs even if the query fails, but only when the list has items. After Items.Clear the
+            ' index is -1, so this fires SelectedIndexChanged and resets name, URL and preview to the placeholder.
+            If cboImageUrl.Items.Count > 0 Then cboImageUrl.SelectedIndex = 0
             Cursor = Cursors.Default
         End Try
     End Sub
@@ -90,6 +90,7 @@ Public Class frmKakaoImageSelect
         If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
             UpdateList_Message()
         End If
+        frm.Dispose()
 
     End Sub
 
