@@ -431,6 +431,7 @@ Partial Public Class frmKiosk
                 txtMemberName.Text = strMemberName
                 txtProgramName.Text = ""
                 txtProgramInfo.Text = ""
+                txtLockInfo.Text = ""
             End If
 
             If VARS_MENUUSE.VARS_USE_LOCKER_TF Then
