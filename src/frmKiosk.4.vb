@@ -104,6 +104,8 @@ Partial Public Class frmKiosk
         Dim strFile As String
 
         Try
+            Dim imgOld As Drawing.Image = picMemberPhoto.Image
+
             Try
                 ' -------------------------------------------------------------------------------
                 ' 회원사진 파일명
@@ -118,6 +120,8 @@ Partial Public Class frmKiosk
             Catch ex As Exception
                 picMemberPhoto.Image = Nothing
             End Try
+
+            If imgOld IsNot Nothing AndAlso imgOld IsNot picMemberPhoto.Image Then imgOld.Dispose()
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
@@ -135,7 +139,7 @@ Partial Public Class frmKiosk
     Private Sub mnuKioskConfig_Click(sender As Object, e As EventArgs) Handles mnuKioskConfig.Click
         Try
 
-            Dim f As New frmConfigAttend("C")
+            Using f As New frmConfigAttend("C")
 
             ' Keep the dialog above a topmost kiosk window.
             If Me.TopMost Then f.TopMost = True
@@ -146,6 +150,7 @@ Partial Public Class frmKiosk
 
                 update_config()
             End If
+            End Using
         Catch ex As Exception
             Call fnErrorReport(Me.Text, ex)
         End Try
