@@ -1005,7 +1005,7 @@ Partial Class frmKiosk
         'btnNum1
         '
         Me.btnNum1.Font = New System.Drawing.Font("맑은 고딕", 27.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
-        Me.btnNum1.ForeColor = System.Drawing.Color.Black
+        Me.btnNum1.ForeColor = System.Drawing.Color.White
         Me.btnNum1.Location = New System.Drawing.Point(584, 40)
         Me.btnNum1.Name = "btnNum1"
         Me.btnNum1.SetButtonStyle = RiverControl.RiverButton.ButtonColorStyle.bsRoundedCorner
