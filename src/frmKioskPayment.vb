@@ -185,7 +185,9 @@ Public Class frmKioskPayment
                             If IO.File.Exists(dr("KioskBackUserFile").ToString) Then
                                 ' Image.FromFile keeps the file open for as long as the image is
                                 ' in use.
+                                Dim imgOld As Image = Me.pnlKiosk.BackgroundImage
                                 Me.pnlKiosk.BackgroundImage = Image.FromFile(dr("KioskBackUserFile").ToString)
+                                If imgOld IsNot Nothing Then imgOld.Dispose()
                             Else
                                 Me.pnlKiosk.BackgroundImage = My.Resources.k_default
                             End If
@@ -270,6 +272,7 @@ Public Class frmKioskPayment
 
         arProduct.Clear()
         Me.pnlProducts.Controls.Clear()
+        intPointUse = 0
         txtUsePoint.Text = "0"
         txtUnCollectPrice.Text = "0"
         txtPointDeposit.Text = "0"
@@ -359,6 +362,7 @@ Public Class frmKioskPayment
             Dim blnNewTF As Boolean
             Dim intPrice As Integer
             Dim rsc As RcCode
+            Dim arKeep As New ArrayList
 
             intPriceSum = 0
             intPriceSale = 0
@@ -375,6 +379,7 @@ Public Class frmKioskPayment
                 If rsc.fnCode(COLUMN_RCCODE) Is Nothing Then
                     intProductKey = 0
                     intProductType = 5
+                    strOptionName = rsc.fnCode(COLUMN_OPTION).ToString
                 Else
                     Dim dr As DataRow = rsc.fnCode(COLUMN_RCCODE)
                     intProductKey = dr("ProductKey")
@@ -391,6 +396,7 @@ Public Class frmKioskPayment
                         If Item.fnGetProductKey = intProductKey And Item.fnGetOptionName = strOptionName Then
                             Item.fnSetProduct(rsc.fnCode(COLUMN_COUNT), rsc.fnCode(COLUMN_PRICE), rsc.fnCode(COLUMN_SALE), rsc.fnCode(COLUMN_UNCOLLECT))
                             blnNewTF = False
+                            arKeep.Add(Item)
                         End If
                     Next
 
@@ -419,6 +425,7 @@ Public Class frmKioskPayment
                         End With
 
                         Me.pnlProducts.Controls.Add(itemKioskPayItem)
+                        arKeep.Add(itemKioskPayItem)
                     End If
                 End If
 
@@ -433,6 +440,16 @@ Public Class frmKioskPayment
                 intPriceUncollect += rsc.fnCode(COLUMN_UNCOLLECT)
             Next
 
+            If Not blnOnlyPricingTF Then
+                For i As Integer = Me.pnlProducts.Controls.Count - 1 To 0 Step -1
+                    Dim ctlItem As Control = Me.pnlProducts.Controls(i)
+                    If Not arKeep.Contains(ctlItem) Then
+                        Me.pnlProducts.Controls.Remove(ctlItem)
+                        ctlItem.Dispose()
+                    End If
+                Next
+            End If
+
             ' This adds back the unpaid and sale amounts to show the gross, which is 20,000 in
             ' that example.
             txtOrderPrice.Text = RcUserLib.fnFormatComma(intPriceSum + intPriceUncollect + intPriceSale)
@@ -442,15 +459,19 @@ Public Class frmKioskPayment
 
             pnlPay.Visible = True
 
-            ' The sale and unpaid rows are only ever shown here. fnSetClear is what hides them.
+            ' The sale and unpaid rows are shown only while their totals are above zero.
             If intPriceSale > 0 Then
                 txtSalePrice.Text = RcUserLib.fnFormatComma(intPriceSale)
                 pnlSale.Visible = True
+            Else
+                pnlSale.Visible = False
             End If
 
             If intPriceUncollect > 0 Then
                 txtUnCollectPrice.Text = RcUserLib.fnFormatComma(intPriceUncollect)
                 pnlUncollect.Visible = True
+            Else
+                pnlUncollect.Visible = False
             End If
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
