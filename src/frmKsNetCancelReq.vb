@@ -101,6 +101,8 @@ Public Class frmKsNetCancelReq
             End If
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
+        Finally
+            pnlProcessing.Visible = False
         End Try
     End Sub
 
@@ -108,11 +110,13 @@ Public Class frmKsNetCancelReq
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            ' This inner Try reports refund errors but still lets the terminal cancel and logging
-            ' run.
+            ' Refunds are only recorded after the terminal cancel returns True.
+            Dim blnCancelTF As Boolean = ksnet.fnKsNetCancel(intCancelKsCatKey)
+
+            ' This inner Try reports refund errors but still lets the receipt and logging run.
             Try
                 '판매 환불 처리
-                If chkPayRefundTF.Checked = True Then
+                If blnCancelTF = True AndAlso chkPayRefundTF.Checked = True Then
                     ' Sales are found by the original key, but each refund row is stored with the
                     ' new intKsCatKey.
                     dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_KSCAT_SELECT",
@@ -149,7 +153,7 @@ Public Class frmKsNetCancelReq
             End Try
 
             ' The receipt, work log and OK result all depend on this cancel returning True.
-            If ksnet.fnKsNetCancel(intCancelKsCatKey) = True Then
+            If blnCancelTF = True Then
                 If chkPrintTF.Checked = True Then
                     Call FUNC_PAYMENT.fnMemberPaymentPrintReceipt(Me, intMemberKey, 0, intKsCatKey, "")
                 End If
