@@ -75,6 +75,7 @@ Public Class frmLabelPrint
                 ' Rows come back in OrderNumber order, so list index i and the row order match;
                 ' the up/down swaps rely on this.
                 Dim arrRTN As DataRow() = dtItem.Select("", "OrderNumber")
+                Array.Sort(arrRTN, Function(a As DataRow, b As DataRow) CInt(a("OrderNumber")).CompareTo(CInt(b("OrderNumber"))))
                 For Each dtRow As DataRow In arrRTN
                     Dim liList As ListViewItem = lvItems.Items.Add("", 0)
 
