@@ -224,7 +224,9 @@ Partial Public Class frmMainMdi5
                     Try
                         ' This writes to the LocalMachine Run key on the first login only. Without
                         ' write access it throws, and the empty catch skips the step.
-                        Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE").CreateSubKey("Microsoft").CreateSubKey("Windows").CreateSubKey("CurrentVersion").CreateSubKey("run").SetValue("RenriLia", Application.StartupPath + "\RenriLia.exe")
+                        Using runKey As RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("SOFTWARE\Microsoft\Windows\CurrentVersion\run")
+                            runKey.SetValue("RenriLia", Application.StartupPath + "\RenriLia.exe")
+                        End Using
                     Catch ex As Exception
                     End Try
                 Else
