@@ -129,7 +129,7 @@ Partial Public Class frmMainMdi5
     ''' Builds the shop selector from VARS_COMBO.dtShop. The outer check counts every row, removed
     ''' ones too, while intCount counts only rows with RemoveTF false. Example: 3 rows with 2
     ''' removed passes the check, but intCount ends at 1 and the selector is hidden. If every row is
-    ''' removed, intCount is 0 and the selector stays visible with only the "전체 매장" item.
+    ''' removed, intCount is 0 and the selector is hidden as well.
     ''' </summary>
     Private Sub sbShopListInit()
 
@@ -166,7 +166,7 @@ Partial Public Class frmMainMdi5
             End If
 
             '----- 대표 매장이 없을 경우 숨김처리 -----
-            If intCount = 1 Then
+            If intCount <= 1 Then
                 sslShopKey.Visible = False
                 sslShopKey.DropDownItems.Clear()
                 ToolStripSeparator5.Visible = False
