@@ -539,6 +539,7 @@ Partial Public Class frmMainMdi5
             Dim frm As New frmServiceList
             frm.ShowDialog()
         Catch ex As Exception
+            fnErrorReport(Me.Text, ex)
         End Try
     End Sub
 
