@@ -19,6 +19,9 @@ Partial Public Class frmMainMdi5
 
             ' All cached screens are cleared so that no control built for the previous store stays
             ' reachable through these fields.
+            Do While pnlMainContainer.Controls.Count > 0
+                pnlMainContainer.Controls(0).Dispose()
+            Loop
             pnlMainContainer.Controls.Clear()
             CurrentForm = Nothing
 
@@ -37,6 +40,7 @@ Partial Public Class frmMainMdi5
             statusPayment = Nothing
             statusReserve = Nothing
             statusCounsel = Nothing
+            statusPaymentShop = Nothing
 
             product = Nothing
             staff = Nothing
@@ -79,6 +83,9 @@ Partial Public Class frmMainMdi5
             Catch ex As Exception
             End Try
 
+            Do While pnlMainContainer.Controls.Count > 0
+                pnlMainContainer.Controls(0).Dispose()
+            Loop
             pnlMainContainer.Controls.Clear()
             CurrentForm = Nothing
 
@@ -97,6 +104,7 @@ Partial Public Class frmMainMdi5
             statusPayment = Nothing
             statusReserve = Nothing
             statusCounsel = Nothing
+            statusPaymentShop = Nothing
 
             product = Nothing
             staff = Nothing
@@ -289,9 +297,9 @@ Partial Public Class frmMainMdi5
     Private Sub fnUpdateLog(ByVal strMessage As String)
         ' Each append ends in vbCrLf, so N lines split into N+1 pieces. Past 1000 lines, one line
         ' is dropped from the top per append, which keeps the log near that size. The kept text
-        ' still begins with the line break of the dropped line.
+        ' starts after the line break of the dropped line.
         If txtLog.Text.Split(ControlChars.Cr).Length > 1000 Then
-            txtLog.Text = txtLog.Text.Substring(txtLog.Text.IndexOf(vbCrLf))
+            txtLog.Text = txtLog.Text.Substring(txtLog.Text.IndexOf(vbCrLf) + vbCrLf.Length)
         End If
         ' The timestamp uses 24-hour time, tab-separated from the message.
         txtLog.AppendText(Now.ToString("HH:mm:ss") & ControlChars.Tab & strMessage & vbCrLf)
