@@ -426,15 +426,20 @@ Partial Public Class frmMainMdi5
                     For Each row As DataRow In dt.Rows
                         If CInt(CDate(row("ChimeTime")).ToString("HHmm")) = CInt(Now.ToString("HHmm")) Then
                             Try
+                                If Not player Is Nothing Then
+                                    player.controls.stop()
+                                    player.close()
+                                End If
                                 player = New WMPLib.WindowsMediaPlayerClass
                             Catch ex As Exception
+                                player = Nothing
                                 fnErrorReport(Me.Text, ex)
                             End Try
 
                             ' The counter is reset here so the fade and the 30-second stop at the
                             ' end of the tick sub count from this chime's start.
                             intChimePlaySecond = 0
-                            If File.Exists(row("BellFilePath").ToString) Then
+                            If Not player Is Nothing AndAlso File.Exists(row("BellFilePath").ToString) Then
                                 player.URL = row("BellFilePath").ToString
                                 player.settings.volume = 100
                                 player.controls.play()

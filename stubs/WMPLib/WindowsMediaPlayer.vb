@@ -67,6 +67,11 @@ Namespace Global.WMPLib
             End Try
         End Sub
 
+        ''' <summary>Closes the file: what plays stops and its sound is released.</summary>
+        Public Sub close()
+            StopPlaying()
+        End Sub
+
         Friend Sub StopPlaying()
             SyncLock lock
                 If sound IsNot Nothing Then
