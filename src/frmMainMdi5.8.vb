@@ -210,6 +210,7 @@ Partial Public Class frmMainMdi5
                         axLG.Name = "LGUCID"
                         axLG.Enabled = True
                         AddHandler axLG.SendLoginResultEvent, AddressOf Me.AxLGUBaseOpenApi1_SendLoginResultEvent
+                        AddHandler axLG.SendCmdErrorEvent, AddressOf Me.AxLGUBaseOpenApi1_SendCmdErrorEvent
                         AddHandler axLG.SendRingEvent, AddressOf Me.AxLGUBaseOpenApi1_SendRingEvent
                         AddHandler axLG.SendChannelListEvent, AddressOf Me.AxLGUBaseOpenApi1_SendChannelListEvent
                         AddHandler axLG.SendChannelOutEvent, AddressOf Me.AxLGUBaseOpenApi1_SendChannelOutEvent

@@ -20,6 +20,7 @@ Namespace Global.AxLGUBASEOPENAPILib
         Public Event SendChannelListEvent(sender As Object, e As _DLGUBaseOpenApiEvents_SendChannelListEventEvent)
         Public Event SendChannelOutEvent(sender As Object, e As _DLGUBaseOpenApiEvents_SendChannelOutEventEvent)
         Public Event SendSMSEvent(sender As Object, e As _DLGUBaseOpenApiEvents_SendSMSEventEvent)
+        Public Event SendCmdErrorEvent(sender As Object, e As _DLGUBaseOpenApiEvents_SendCmdErrorEventEvent)
 
         ''' <summary>Designer state of the ActiveX control: kept, never read (Nothing is fine).</summary>
         <Browsable(False), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>
@@ -65,6 +66,10 @@ Namespace Global.AxLGUBASEOPENAPILib
 
         Public Sub RaiseSendSMSEvent(e As _DLGUBaseOpenApiEvents_SendSMSEventEvent)
             RaiseEvent SendSMSEvent(Me, e)
+        End Sub
+
+        Public Sub RaiseSendCmdErrorEvent(e As _DLGUBaseOpenApiEvents_SendCmdErrorEventEvent)
+            RaiseEvent SendCmdErrorEvent(Me, e)
         End Sub
 
     End Class
