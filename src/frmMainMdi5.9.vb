@@ -261,7 +261,7 @@ Partial Public Class frmMainMdi5
         Dim objConnection As CLS_UserConnection = Nothing
 
         Try
-            Dim objEnumerator As System.Collections.IDictionaryEnumerator = clients.GetEnumerator()
+            Dim objEnumerator As System.Collections.IDictionaryEnumerator = New System.Collections.Hashtable(clients).GetEnumerator()
             While objEnumerator.MoveNext()
                 objEntry = objEnumerator.Current
                 Try
@@ -510,7 +510,7 @@ Partial Public Class frmMainMdi5
         Dim objConnection As CLS_UserConnection = Nothing
         fnUpdateStatus("메시지", strMessage, False)
         Dim objEntry As DictionaryEntry
-        Dim objEnumerator As System.Collections.IDictionaryEnumerator = clientsApp.GetEnumerator()
+        Dim objEnumerator As System.Collections.IDictionaryEnumerator = New System.Collections.Hashtable(clientsApp).GetEnumerator()
         While objEnumerator.MoveNext()
             objEntry = objEnumerator.Current
             Try
