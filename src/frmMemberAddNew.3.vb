@@ -151,6 +151,12 @@ Partial Public Class frmMemberAddNew
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerMemberInfo.DoWork
 
+        ' The load reads and writes form controls, so it runs on the thread that owns the form.
+        If Me.InvokeRequired Then
+            Me.Invoke(New Action(Of Object, System.ComponentModel.DoWorkEventArgs)(AddressOf BackgroundWorker1_DoWork), sender, e)
+            Return
+        End If
+
         Try
             Cursor = Cursors.WaitCursor
 
