@@ -318,7 +318,7 @@ Partial Public Class frmMemberAddNew
             End If
             Dim strEnc As String = fnGetMD5("zensatec" & strBankCode & txtAccountNumber.Text)
 
-            Dim strReqUrl As String = "http://bankcheck.example/kb/getBankingName.aspx?mnrcvBnkCd=" & strBankCode & "&mnrcvAcno=" & txtAccountNumber.Text & "&hash=" & strEnc
+            Dim strReqUrl As String = "http://bankcheck.example/kb/getBankingName.aspx?mnrcvBnkCd=" & Uri.EscapeDataString(strBankCode) & "&mnrcvAcno=" & Uri.EscapeDataString(txtAccountNumber.Text) & "&hash=" & strEnc
             Dim strBankResult As String = fnHttpWebReq(strReqUrl, "", "POST", "UTF-8")
             strStatus = strBankResult.Substring(0, 2)
             strResult = strBankResult.Substring(2)
