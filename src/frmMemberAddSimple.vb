@@ -478,8 +478,9 @@ Public Class frmMemberAddSimple
 
             If (intMemberKeyNew > 0) Then
 
-                ' The company and bank-info rows are written with blank values after both an
-                ' insert and an update. Their return values are not checked.
+                ' The company and bank-info rows are written with blank values after an insert
+                ' only. Their return values are not checked.
+                If (intMemberKey = 0) Then
                 DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_COMPANY_INSERT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@MemberKey", intMemberKeyNew),
@@ -498,12 +499,14 @@ Public Class frmMemberAddSimple
                                       New SqlParameter("@BankNickname", ""),
                                       New SqlParameter("@AccountNumber", ""),
                                       New SqlParameter("@BankOwner", ""))
+                End If
 
                 ' A key of 0 here means a new registration. Storing the new key makes
                 ' fnGetMemberKey return it to the caller.
                 If (intMemberKey = 0) Then
 
                     intMemberKey = intMemberKeyNew
+                    My.Settings.CONFIG_MEMBER_AFTER_WORK = intOkAfterWorkType
 
                     Call FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "회원 등록 (심플모드)", intMemberKey)
 
@@ -553,10 +556,10 @@ Public Class frmMemberAddSimple
 
                             End If
 
-                            ' The staff notice is skipped when that staff member's registration id
-                            ' equals the admin's, so the same device is not notified twice under
-                            ' setting 3.
-                            If (strRegId.Length > 0 And VARS.VARS_LOGIN_USER_REGID_ADMIN <> strRegId And (VARS_AUTOSMS.PUSH_NEWMEM_TF = 2 Or VARS_AUTOSMS.PUSH_NEWMEM_TF = 3)) Then
+                            ' Under setting 3 the staff notice is skipped when that staff member's
+                            ' registration id equals the admin's, so the same device is not
+                            ' notified twice.
+                            If (strRegId.Length > 0 And (VARS.VARS_LOGIN_USER_REGID_ADMIN <> strRegId Or VARS_AUTOSMS.PUSH_NEWMEM_TF = 2) And (VARS_AUTOSMS.PUSH_NEWMEM_TF = 2 Or VARS_AUTOSMS.PUSH_NEWMEM_TF = 3)) Then
 
                                 rcFcm.SendNotify(strRegId, "회원 등록", strMsg)
 
@@ -577,7 +580,6 @@ Public Class frmMemberAddSimple
                 End If
 
                 My.Settings.CONFIG_AUTO_MEMBERNO = chkAutoMemberNo.Checked
-                My.Settings.CONFIG_MEMBER_AFTER_WORK = intOkAfterWorkType
                 My.Settings.Save()
 
                 ' Setting DialogResult closes the modal dialog and tells the caller the save
