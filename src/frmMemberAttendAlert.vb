@@ -131,6 +131,7 @@ Public Class frmMemberAttendAlert
         ' It restarts only when the pop-up is not pinned.
         Timer1.Stop()
         intAutoCloseForm = 0
+        Me.Opacity = 1
 
         fnMemberReserveAdd(Me.Owner, intMemberKey, 0, "", "", "", "")
 
@@ -140,6 +141,7 @@ Public Class frmMemberAttendAlert
     Private Sub btnCounselAdd_Click(sender As Object, e As EventArgs) Handles btnCounselAdd.Click
         Timer1.Stop()
         intAutoCloseForm = 0
+        Me.Opacity = 1
 
         fnMemberCounselAdd(Me.Owner, intMemberKey, 0)
 
@@ -149,6 +151,7 @@ Public Class frmMemberAttendAlert
     Private Sub btnMsgSend_Click(sender As Object, e As EventArgs) Handles btnMsgSend.Click
         Timer1.Stop()
         intAutoCloseForm = 0
+        Me.Opacity = 1
 
         fnMemberSmsSend(Me.Owner, intMemberKey, "", False)
 
