@@ -88,7 +88,7 @@ Public Class frmMemberAuth
     End If
     ' Only numbers starting with one of these mobile prefixes are accepted. The length check above
     ' keeps an empty number from reaching Substring.
-    Select Case strMemberMobile.Substring(0, 3)
+    Select Case strMemberMobile.PadRight(3).Substring(0, 3)
       Case "010", "011", "016", "017", "018", "019"
       Case Else
         Call FUNC_MSGBOX.ShowMsg("입력한 번호는 휴대전화 번호가 아닙니다.", MsgBoxStyle.Exclamation) : Exit Sub
