@@ -145,7 +145,7 @@ Public Class frmMemberCounselAlert
         '-----------------------------------------------------------------------------------------------------------
         ' 상담 추가
         '-----------------------------------------------------------------------------------------------------------
-        FUNC_COUNSEL.fnMemberCounselAdd(Me.ParentForm, intMemberKey, 0)
+        FUNC_COUNSEL.fnMemberCounselAdd(Owner, intMemberKey, 0)
 
         If intAutoCloseMax > 0 Then
             Timer1.Start()
