@@ -79,12 +79,12 @@ Public Class frmMemberCounselDetail
                         ' working area lies left of or above the origin.
                         intMinX = Math.Min(intMinX, scr.WorkingArea.X)
                         intMinY = Math.Min(intMinY, scr.WorkingArea.Y)
-                        intAllWidth += scr.WorkingArea.Width
-                        intAllHeight += scr.WorkingArea.Height
+                        intMaxX = Math.Max(intMaxX, scr.WorkingArea.Right)
+                        intMaxY = Math.Max(intMaxY, scr.WorkingArea.Bottom)
                     Next
 
-                    intAllWidth = intAllWidth - intMinX
-                    intAllHeight = intAllHeight - intMinY
+                    intAllWidth = intMaxX
+                    intAllHeight = intMaxY
 
                     ' Only the row whose FormName equals this form's Name applies. If there are
                     ' several, the last one wins. Me.Name is put into the filter text as it
@@ -299,6 +299,7 @@ Public Class frmMemberCounselDetail
                     ' When CounselTF is false no date is shown, only "미정" in OrangeRed.
                     If dr("CounselTF") Then
                         txtCounselReserve.Text = RcUserLib.fnFormatDateTime(dr("CounselReserve"), "yyyy-MM-dd HH:mm")
+                        txtCounselReserve.ForeColor = Color.Black
                     Else
                         txtCounselReserve.Text = "미정"
                         txtCounselReserve.ForeColor = Color.OrangeRed
