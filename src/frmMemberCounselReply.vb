@@ -253,8 +253,8 @@ Public Class frmMemberCounselReply
                     txtRegDate.Text = CStr(dr("RegDate"))
 
                     ' Stored text may use bare LF. A multiline TextBox only breaks lines on CRLF.
-                    txtCounselContents.Text = dr("CounselContents").ToString.Replace(vbLf, vbCrLf)
-                    txtCounselSolution.Text = dr("CounselSolution").ToString.Replace(vbLf, vbCrLf)
+                    txtCounselContents.Text = dr("CounselContents").ToString.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
+                    txtCounselSolution.Text = dr("CounselSolution").ToString.Replace(vbCrLf, vbLf).Replace(vbLf, vbCrLf)
 
                     ' 완료여부
                     If dr("CounselStatus").ToString = "처리완료" Then
@@ -472,6 +472,7 @@ Public Class frmMemberCounselReply
 
                 ' 폼 종료
                 Me.DialogResult = Windows.Forms.DialogResult.OK
+                If Not Me.Modal Then Me.Close()
 
             Else
 
