@@ -413,10 +413,11 @@ Public Class frmMemberCouponUseAdd
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "쿠폰 차감", intMemberKey, intPaymentKey, 0, 0, False)
 
                 '작업로그 저장
-                If intMemberAttendKey > 0 AndAlso intUseCount <> nudMinusCount.Value Then
-                    ' Written only when editing and the coupon count differs from the loaded
+                Dim decNewCount As Decimal = If(intProductType = 3, nudMinusTime.Value, nudMinusCount.Value)
+                If intMemberAttendKey > 0 AndAlso intUseCount <> decNewCount Then
+                    ' Written only when editing and the deducted amount differs from the loaded
                     ' amount. It records old→new, e.g. "쿠폰 차감(2→3)".
-                    FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "쿠폰 차감(" & intUseCount & "→" & nudMinusCount.Value & ")", intMemberKey, intPaymentKey, 0, 0, False)
+                    FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "쿠폰 차감(" & intUseCount & "→" & decNewCount & ")", intMemberKey, intPaymentKey, 0, 0, False)
                 End If
 
                 '출석키 설정
