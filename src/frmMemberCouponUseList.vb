@@ -120,6 +120,7 @@ Public Class frmMemberCouponUseList
             If frmAdd.ShowDialog = DialogResult.OK Then
                 update_coupon()
             End If
+            frmAdd.Dispose()
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
@@ -143,6 +144,7 @@ Public Class frmMemberCouponUseList
                 If frmModify.ShowDialog = DialogResult.OK Then
                     update_coupon()
                 End If
+                frmModify.Dispose()
             Catch ex As Exception
                 FUNC_COMMON.fnErrorReport(Me.Text, ex)
             End Try
