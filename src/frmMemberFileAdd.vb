@@ -209,7 +209,7 @@ Public Class frmMemberFileAdd
         End If
         '=======================================================================
         If intFileKey = 0 Then
-            If blnNewAttachTF = False Then
+            If blnNewAttachTF = False OrElse txtDocFileName.Text.Length = 0 Then
                 FUNC_MSGBOX.ShowMsg("첨부 문서를 등록하여 주세요.", MsgBoxStyle.Exclamation)
                 btnFileOpen.Focus()
                 Return False
@@ -248,6 +248,7 @@ Public Class frmMemberFileAdd
                 ' dialog.
                 If blnNewAttachTF Then
                     sbDocUpdate(intResult)
+                    intFileKey = intResult
                 Else
                     If intFileKey = 0 Then
                         FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "파일 등록", intMemberKey, 0, 0, 0, False)
