@@ -173,7 +173,7 @@ Public Class frmMemberFriendAdd
 
     Private Sub sbMemberSelect()
         Try
-            Dim child As New frmMemberSearch("")
+            Using child As New frmMemberSearch("")
             Dim checkval As DialogResult = child.ShowDialog()
 
             If checkval = Windows.Forms.DialogResult.OK Then
@@ -190,6 +190,7 @@ Public Class frmMemberFriendAdd
                 txtFriendMemberName.Visible = True
                 rcFriendMember.Visible = False
             End If
+            End Using
 
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
