@@ -217,12 +217,13 @@ Public Class frmMemberGalleryAdd
                     Catch ex As Exception
                     End Try
 
-                ElseIf intDelete = -99 Then
-                    ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
+                Else
+                    If intDelete = -99 Then ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
+                    Exit Sub
                 End If
             End If
 
-            ' This runs whatever the delete call returned, including -99.
+            ' This runs for new files and for stored photos whose delete succeeded.
             lvAlbumPhoto.SelectedItems(0).Remove()
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
@@ -256,7 +257,7 @@ Public Class frmMemberGalleryAdd
             For Each itm As ListViewItem In lvAlbumPhoto.Items
                 If itm.Tag.GetType = "".GetType Then
                     ' The returned value is the new photo key and names the uploaded file. A
-                    ' non-positive result skips that file without a message.
+                    ' non-positive result skips that file; the failure is reported after the loop.
                     intDelete = DBCONN.fnGetExecProcScalar(0, "CS_APP_ALBUM_PHOTO_INSERT",
                                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                            New SqlClient.SqlParameter("@AlbumKey", intFileKey),
@@ -298,6 +299,7 @@ Public Class frmMemberGalleryAdd
 
                         grp.Dispose()
                         bm.Dispose()
+                        Original.Dispose()
 
                         ' The local temp file uses the same name as the remote file and is
                         ' overwritten on each save.
@@ -311,6 +313,10 @@ Public Class frmMemberGalleryAdd
                         Dim ftpStatus As FluentFTP.FtpStatus = conn.UploadFile(strResizeFile, strFullPath & strUploadFile, FluentFTP.FtpRemoteExists.Overwrite, True)
 
                         If ftpStatus = FluentFTP.FtpStatus.Success Then
+                            Dim dtPhoto As New DataTable
+                            dtPhoto.Columns.Add("PhotoKey", GetType(Integer))
+                            dtPhoto.Columns.Add("PhotoFilename", GetType(String))
+                            itm.Tag = New RiverControl.RcCode("", dtPhoto.Rows.Add(intDelete, itm.SubItems(chFileName.Index).Text))
                             intCurrentFileCount += 1
                             pgbUpload.Value = intCurrentFileCount
                             pgbUpload.Invalidate()
@@ -336,6 +342,12 @@ Public Class frmMemberGalleryAdd
                     End If
                 End If
             Next
+
+            If intCurrentFileCount < intMaxFileCount Then
+                intGalleryKey = intFileKey
+                Me.Cursor = Cursors.Default
+                ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
+            End If
         End Using
     End Sub
 
