@@ -94,18 +94,14 @@ Public Class frmMemberInfo
                 dsFormSize.Clear()
                 dsFormSize.ReadXml(strXmlFileName)
 
-                ' Bounds start at 0, so screenMinX and screenMinY are never above 0. Max adds
-                ' every screen's working width and height, e.g. two 1920x1040 screens give 3840
-                ' and 2080.
+                ' Bounds start at 0, so screenMinX and screenMinY are never above 0. Max takes
+                ' the furthest right and bottom edge of any screen's working area.
                 For Each scrTemp As Screen In Screen.AllScreens
                     screenMinX = Math.Min(screenMinX, scrTemp.WorkingArea.X)
                     screenMinY = Math.Min(screenMinY, scrTemp.WorkingArea.Y)
-                    screenMaxX += scrTemp.WorkingArea.Width
-                    screenMaxY += scrTemp.WorkingArea.Height
+                    screenMaxX = Math.Max(screenMaxX, scrTemp.WorkingArea.Right)
+                    screenMaxY = Math.Max(screenMaxY, scrTemp.WorkingArea.Bottom)
                 Next
-
-                screenMaxX = screenMaxX - screenMinX
-                screenMaxY = screenMaxY - screenMinY
 
                 ' More than one saved row for this form name means the last row read wins.
                 For Each dataRowTemp As DataRow In dsFormSize.Tables("FormSize").Select("FormName='" & Me.Name & "'")
@@ -162,10 +158,11 @@ Public Class frmMemberInfo
                 Dim SizeHeight As Integer = 0
                 Dim dataRowTemp As DataRow
 
-                LocationX = Me.Location.X
-                LocationY = Me.Location.Y
-                SizeWidth = Me.Size.Width
-                SizeHeight = Me.Size.Height
+                Dim rectTemp As Rectangle = If(Me.WindowState = FormWindowState.Minimized, Me.RestoreBounds, Me.Bounds)
+                LocationX = rectTemp.X
+                LocationY = rectTemp.Y
+                SizeWidth = rectTemp.Width
+                SizeHeight = rectTemp.Height
 
                 dsFormSize.Clear()
                 dsFormSize.ReadXml(strXmlFileName)
