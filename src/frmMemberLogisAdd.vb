@@ -199,6 +199,7 @@ Public Class frmMemberLogisAdd
         If objPopup.ShowDialog() = DialogResult.OK Then
             txtRcvAddress.Text = objPopup.strAddress
         End If
+        objPopup.Dispose()
 
     End Sub
     Private Sub chkDeliveryCompTF_CheckedChanged() Handles chkDeliveryCompTF.CheckedChanged
