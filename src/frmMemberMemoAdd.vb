@@ -400,7 +400,11 @@ Public Class frmMemberMemoAdd
                 ' counter shows the trimmed length. The second pass is at or under 1000 bytes and
                 ' stops there. The limit is checked in bytes because multi-byte text can pass 1000
                 ' bytes before it reaches 1000 characters.
-                txtMemberMemo.Text = System.Text.Encoding.Default.GetString(System.Text.Encoding.Default.GetBytes(txtMemberMemo.Text), 0, 1000)
+                Dim strMemo As String = System.Text.Encoding.Default.GetString(System.Text.Encoding.Default.GetBytes(txtMemberMemo.Text), 0, 1000)
+                Do While strMemo.Length > 0 AndAlso (System.Text.Encoding.Default.GetByteCount(strMemo) > 1000 OrElse Not txtMemberMemo.Text.StartsWith(strMemo, StringComparison.Ordinal))
+                    strMemo = strMemo.Substring(0, strMemo.Length - 1)
+                Loop
+                txtMemberMemo.Text = strMemo
             End If
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
