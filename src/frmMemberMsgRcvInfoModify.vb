@@ -26,6 +26,11 @@ Public Class frmMemberMsgRcvInfoModify
 
     End Sub
 
+    Private Function fnAgreeDateText(ByVal value As Object) As String
+        If IsDBNull(value) OrElse value.ToString().Trim() = "" Then Return ""
+        Return CDate(value).ToString("yyyy-MM-dd HH:mm")
+    End Function
+
     Private Sub update_member()
         Try
             Cursor = Cursors.WaitCursor
@@ -69,41 +74,40 @@ Public Class frmMemberMsgRcvInfoModify
                     '1. 이용약관 동의
                     '문자
                     chkSmsTF.Checked = dr("SmsTF")
-                    ' CDate throws on a DBNull date. The Catch then reports the error, and every
-                    ' control after this one keeps its designer default, which is checked and
-                    ' "수신동의일시".
-                    txtSmsDate.Text = CDate(dr("SmsDate")).ToString("yyyy-MM-dd HH:mm") & " 수신 " & IIf(dr("SmsTF"), "동의", "거부")
+                    ' An empty date shows no date text, and the remaining controls are still
+                    ' filled from the row.
+                    txtSmsDate.Text = fnAgreeDateText(dr("SmsDate")) & " 수신 " & IIf(dr("SmsTF"), "동의", "거부")
                     txtSmsDate.ForeColor = IIf(dr("SmsTF"), Color.MediumSeaGreen, Color.OrangeRed)
 
                     '카톡
                     chkPushTF.Checked = dr("PushTF")
-                    txtPushDate.Text = CDate(dr("PushDate")).ToString("yyyy-MM-dd HH:mm") & " 수신 " & IIf(dr("PushTF"), "동의", "거부")
+                    txtPushDate.Text = fnAgreeDateText(dr("PushDate")) & " 수신 " & IIf(dr("PushTF"), "동의", "거부")
                     txtPushDate.ForeColor = IIf(dr("PushTF"), Color.MediumSeaGreen, Color.OrangeRed)
 
                     '이메일
                     chkEmailTF.Checked = dr("EmailTF")
-                    txtEmailDate.Text = CDate(dr("EmailDate")).ToString("yyyy-MM-dd HH:mm") & " 수신 " & IIf(dr("EmailTF"), "동의", "거부")
+                    txtEmailDate.Text = fnAgreeDateText(dr("EmailDate")) & " 수신 " & IIf(dr("EmailTF"), "동의", "거부")
                     txtEmailDate.ForeColor = IIf(dr("EmailTF"), Color.MediumSeaGreen, Color.OrangeRed)
 
                     '2. 마케팅정보 수신 동의
                     '문자
                     chkMarketingTF.Checked = dr("MarketingTF")
-                    txtMarketingDate.Text = CDate(dr("MarketingDate")).ToString("yyyy-MM-dd HH:mm") & " 수신 " & IIf(dr("MarketingTF"), "동의", "거부")
+                    txtMarketingDate.Text = fnAgreeDateText(dr("MarketingDate")) & " 수신 " & IIf(dr("MarketingTF"), "동의", "거부")
                     txtMarketingDate.ForeColor = IIf(dr("MarketingTF"), Color.MediumSeaGreen, Color.OrangeRed)
 
                     '카톡
                     chkMarketingPushTF.Checked = dr("MarketingPushTF")
-                    txtMarketingPushDate.Text = CDate(dr("MarketingPushDate")).ToString("yyyy-MM-dd HH:mm") & " 수신 " & IIf(dr("MarketingPushTF"), "동의", "거부")
+                    txtMarketingPushDate.Text = fnAgreeDateText(dr("MarketingPushDate")) & " 수신 " & IIf(dr("MarketingPushTF"), "동의", "거부")
                     txtMarketingPushDate.ForeColor = IIf(dr("MarketingPushTF"), Color.MediumSeaGreen, Color.OrangeRed)
 
                     '이메일
                     chkMarketingEmailTF.Checked = dr("MarketingEmailTF")
-                    txtMarketingEmailDate.Text = CDate(dr("MarketingEmailDate")).ToString("yyyy-MM-dd HH:mm") & " 수신 " & IIf(dr("MarketingEmailTF"), "동의", "거부")
+                    txtMarketingEmailDate.Text = fnAgreeDateText(dr("MarketingEmailDate")) & " 수신 " & IIf(dr("MarketingEmailTF"), "동의", "거부")
                     txtMarketingEmailDate.ForeColor = IIf(dr("MarketingEmailTF"), Color.MediumSeaGreen, Color.OrangeRed)
 
                     '팩스
                     chkMarketingFaxTF.Checked = dr("MarketingFaxTF")
-                    txtMarketingFaxDate.Text = CDate(dr("MarketingFaxDate")).ToString("yyyy-MM-dd HH:mm") & " 수신 " & IIf(dr("MarketingFaxTF"), "동의", "거부")
+                    txtMarketingFaxDate.Text = fnAgreeDateText(dr("MarketingFaxDate")) & " 수신 " & IIf(dr("MarketingFaxTF"), "동의", "거부")
                     txtMarketingFaxDate.ForeColor = IIf(dr("MarketingFaxTF"), Color.MediumSeaGreen, Color.OrangeRed)
 
                 Next
@@ -203,8 +207,9 @@ Public Class frmMemberMsgRcvInfoModify
         Try
             ' The request dialog gets the same member key. Nothing on this form is reloaded after
             ' it closes.
-            Dim frm As New frmMemberMsgRcvRequest(intMemberKey)
-            frm.ShowDialog()
+            Using frm As New frmMemberMsgRcvRequest(intMemberKey)
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
