@@ -16,11 +16,6 @@ Partial Public Class frmMemberPaymentAdd
             Exit Sub
         End If
 
-        If Me.lvBuyList.Items.Count > 20 Then
-            Call FUNC_MSGBOX.ShowMsg("한번에 최대 20종류의 상품만 판매할 수 있습니다.", MsgBoxStyle.Exclamation)
-            Exit Sub
-        End If
-
         Try
             Dim intProductType As Integer = 0
             Dim strProductName As String = ""
@@ -94,6 +89,12 @@ Partial Public Class frmMemberPaymentAdd
             End If
 
             If bolSkipAdd = False Then
+                ' At 20 rows a new kind is refused; a product already listed still counts up.
+                If Me.lvBuyList.Items.Count >= 20 Then
+                    Call FUNC_MSGBOX.ShowMsg("한번에 최대 20종류의 상품만 판매할 수 있습니다.", MsgBoxStyle.Exclamation)
+                    Exit Try
+                End If
+
                 Dim objLvi As ListViewItem = Me.lvBuyList.Items.Add("", 0)
                 ' Without this, the sub-item colours set below are ignored and the row style
                 ' applies.
