@@ -73,6 +73,8 @@ Partial Public Class frmMemberPaymentAdd
                         Dim strResultCreditCom As String = strRes.Split(":")(1)
                         If strResultCreditCom.Length > 0 Then
                             sbPayProcess(strResultCreditCom)
+                        Else
+                            sbPayProcess()
                         End If
                     Else
                         ' On Yes the sale is recorded with no terminal approval. intKsCatKey stays
