@@ -433,6 +433,9 @@ Public Class frmMemberPaymentAddAll
             If Modal = False Then Me.Close()
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
+            pnlMain.Enabled = True
+            btnOk.Enabled = True
+            btnCancel.Enabled = True
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -491,6 +494,7 @@ Public Class frmMemberPaymentAddAll
             ' option replaces it with the option price.
             If fnGetComboValue(cboProductOption) > 0 Then
                 txtPayPrice.SetMoneyValue = fnCtype(cboProductOption.SelectedItem).fnCodeRow("OptionPrice")
+                sbCalSumPrice()
             End If
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
@@ -568,6 +572,8 @@ Public Class frmMemberPaymentAddAll
                 cboBank.Enabled = False
                 cboCreditInstall.Enabled = False
             End If
+
+            sbCalSumPrice()
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
@@ -595,6 +601,8 @@ Public Class frmMemberPaymentAddAll
                             intMemberPoint = CInt(txtPayPrice.GetMoneyValueInt * VAR_POINT_CREDIT_PER / 100.0F)
                         End If
                     End If
+                Else
+                    intMemberPoint = CInt(txtProductPoint.GetMoneyValue)
                 End If
             Else
                 intMemberPoint = 0
