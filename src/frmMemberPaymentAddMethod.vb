@@ -48,7 +48,6 @@ Public Class frmMemberPaymentAddMethod
         FUNC_COMBO.fnSetAutoComboLoginUserName(cboPaymentUserName, "미지정", True)
         FUNC_COMBO.fnSetAutoComboCredit(cboBank, "카드 선택")
         FUNC_COMBO.fnSetAutoComboPayCreditInstall(cboCreditInstall, "")
-        FUNC_COMBO.fnSetAutoComboBank(cboBank, "은행 선택")
 
         ' Keys are minutes, e.g. 1440 * 3 = 4320 for three days. Key 0 is the header item that
         ' fnFormValidCheck rejects.
