@@ -299,6 +299,9 @@ Partial Public Class frmMemberPaymentAddNew
             ' The panel is hidden while it is cleared and refilled, to avoid repainting per tile.
             ' Finally shows it again even when the query fails.
             pnlMenu.Visible = False
+            While pnlMenu.Controls.Count > 0
+                pnlMenu.Controls(0).Dispose()
+            End While
             pnlMenu.Controls.Clear()
 
             update_product_view()
@@ -343,12 +346,14 @@ Partial Public Class frmMemberPaymentAddNew
                 Next
 
                 ' The warning panel shows only when rows were left out, which means more than 100
-                ' rows. With no rows this block is skipped, so the panel keeps its earlier state.
+                ' rows. With no rows the panel is hidden.
                 If intCnt < dtProduct.Rows.Count Then
                     pnlTooManyProduct.Visible = True
                 Else
                     pnlTooManyProduct.Visible = False
                 End If
+            Else
+                pnlTooManyProduct.Visible = False
             End If
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
