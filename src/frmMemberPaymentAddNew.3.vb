@@ -22,6 +22,9 @@ Partial Public Class frmMemberPaymentAddNew
 
             Dim dr As DataRow
 
+            Do While pnlSelected.Controls.Count > 0
+                pnlSelected.Controls(0).Dispose()
+            Loop
             pnlSelected.Controls.Clear()
 
             Dim intProductKey As Integer = 0
@@ -213,6 +216,8 @@ Partial Public Class frmMemberPaymentAddNew
                 ' 25,000. The whole remainder goes to card or to cash depending on the chosen
                 ' method.
                 intPayPrice = intPriceSum - frmPayMethod.fnGetPayPoint
+                intPayCredit = 0
+                intPayCash = 0
                 If frmPayMethod.fnGetPayMethod = "카드" Then
                     intPayCredit = intPayPrice
                 Else
@@ -391,6 +396,8 @@ Partial Public Class frmMemberPaymentAddNew
                             ' The sale is recorded only when the message part is not empty.
                             If strErrMsg.Length > 0 Then
                                 sbPayProcess(strErrMsg, -1)
+                            Else
+                                pnlProcessing.Visible = False
                             End If
                         Else
                             ' An empty result means the terminal request could not be made. The
