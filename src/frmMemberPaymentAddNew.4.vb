@@ -26,11 +26,12 @@ Partial Public Class frmMemberPaymentAddNew
 
     Private Sub btnConfigProductAdd_Click(sender As Object, e As EventArgs) Handles btnConfigProductAdd.Click
         Try
-            Dim frmPa = New frmProductAdd(0)
-            ' The list is reloaded only when the add dialog returns OK.
-            If frmPa.ShowDialog() = DialogResult.OK Then
-                update_product()
-            End If
+            Using frmPa = New frmProductAdd(0)
+                ' The list is reloaded only when the add dialog returns OK.
+                If frmPa.ShowDialog() = DialogResult.OK Then
+                    update_product()
+                End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
@@ -283,9 +284,9 @@ Partial Public Class frmMemberPaymentAddNew
                     dtpLimitDate = dtpSellDate.AddMonths(intLimitMonth).AddDays(intLimitDay)
                 End If
 
-                ' Each item is inserted inside its own Try. A failing insert only raises
-                ' intFailCount, the remaining items are still inserted, and rows already written
-                ' stay.
+                ' Each item is inserted inside its own Try. A failing insert raises intFailCount
+                ' and a thrown error is reported, the remaining items are still inserted, and rows
+                ' already written stay.
                 Try
 
                     If CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT",
@@ -327,6 +328,7 @@ Partial Public Class frmMemberPaymentAddNew
 
                 Catch ex As Exception
                     intFailCount += 1
+                    fnErrorReport(Me.Text, ex)
                 End Try
             Next
         Catch ex As Exception
@@ -482,10 +484,11 @@ Partial Public Class frmMemberPaymentAddNew
     '바코드 스캔
     Private Sub btnBarCodeSearch_Click(sender As Object, e As EventArgs) Handles btnBarCodeSearch.Click
         Try
-            Dim frmBar = New frmProductSearchBarcode
-            ' Products are added from the BardCodeScanned event, not from the dialog's result.
-            AddHandler frmBar.BardCodeScanned, AddressOf update_product_barcode
-            Call frmBar.ShowDialog()
+            Using frmBar = New frmProductSearchBarcode
+                ' Products are added from the BardCodeScanned event, not from the dialog's result.
+                AddHandler frmBar.BardCodeScanned, AddressOf update_product_barcode
+                Call frmBar.ShowDialog()
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex, "sbCallBardCode")
         End Try
