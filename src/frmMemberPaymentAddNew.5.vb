@@ -52,9 +52,12 @@ Partial Public Class frmMemberPaymentAddNew
                         rc.fnCode(5) += ProductSale
                         rc.fnCode(3) += 1
 
-                        ' The count on one line stops at 1000, but the product's discount above is
-                        ' still added on each click.
-                        If rc.fnCode(3) = 1001 Then rc.fnCode(3) = 1000
+                        ' The count on one line stops at 1000, and the product's discount added
+                        ' above is taken back when the count is capped.
+                        If rc.fnCode(3) = 1001 Then
+                            rc.fnCode(3) = 1000
+                            rc.fnCode(5) -= ProductSale
+                        End If
                     End If
 
                 Next
@@ -187,13 +190,18 @@ Partial Public Class frmMemberPaymentAddNew
             intCouponNumberKey = frmCoupon.fnGetCouponNumberKey
             Dim intSaleTotal As Long = frmCoupon.fnGetSalePrice
 
-            ' The coupon is spread by unit price only, not times count, e.g. 5000 over unit prices
-            ' 3000 and 4000 gives 3000 and 2000. Lines after the one that uses it up are left as
-            ' they were.
+            ' The coupon is spread by line price, unit price times count, e.g. 5000 over line prices
+            ' 3000 and 4000 gives 3000 and 2000. Lines after the one that uses it up carry no
+            ' discount.
             For Each rc As RiverControl.RcCode In arrSelected
-                If rc.fnCode(4) < intSaleTotal Then
-                    rc.fnCode(5) = rc.fnCode(4)
-                    intSaleTotal -= rc.fnCode(4)
+                rc.fnCode(5) = 0
+            Next
+
+            For Each rc As RiverControl.RcCode In arrSelected
+                Dim intLinePrice As Long = rc.fnCode(4) * rc.fnCode(3)
+                If intLinePrice < intSaleTotal Then
+                    rc.fnCode(5) = intLinePrice
+                    intSaleTotal -= intLinePrice
                 Else
                     rc.fnCode(5) = intSaleTotal
                     intSaleTotal = 0
