@@ -39,7 +39,7 @@ Partial Public Class frmMemberPaymentAddNew
                     frmPrint.fnSetSplitPrintTF(False)
                 End If
             Catch ex As Exception
-
+                fnErrorReport(Me.Text, ex)
             End Try
 
             frmPrint.fnSetDocumentType(2)
@@ -246,6 +246,7 @@ Partial Public Class frmMemberPaymentAddNew
                 End Select
             End If
 
+            frmPrint.Dispose()
 
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
