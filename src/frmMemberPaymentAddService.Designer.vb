@@ -748,7 +748,7 @@ Partial Class frmMemberPaymentAddService
         Me.nudLimitCount.Enabled = False
         Me.nudLimitCount.Location = New System.Drawing.Point(104, 520)
         Me.nudLimitCount.Maximum = New Decimal(New Integer() {2500, 0, 0, 0})
-        Me.nudLimitCount.Minimum = New Decimal(New Integer() {30, 0, 0, -2147483648})
+        Me.nudLimitCount.Minimum = New Decimal(New Integer() {0, 0, 0, 0})
         Me.nudLimitCount.Name = "nudLimitCount"
         Me.nudLimitCount.Size = New System.Drawing.Size(120, 25)
         Me.nudLimitCount.TabIndex = 40

@@ -889,7 +889,7 @@ Public Class frmMemberPaymentAddService
             '이용횟수/시간 Limit Count 세팅
             nudLimitCount.Value = 0
             nudLimitTime.Value = 0
-            ' Both counters were zeroed above. nudLimitCount accepts -30 to 2500 and nudLimitTime
+            ' Both counters were zeroed above. nudLimitCount accepts 0 to 2500 and nudLimitTime
             ' accepts 0 to 10000. A product value outside these ranges throws into the Catch,
             ' which also skips the tax flag and sbCalSumPrice.
             Select Case dc.fnCode("ProductType")
