@@ -476,9 +476,7 @@ Public Class frmMemberPaymentAddService
                         intKsCatKey = CInt(strResult.Split(":"c)(0))
                         strResultCreditCom = strResult.Split(":"c)(1)
 
-                        If strResultCreditCom.Length > 0 Then
-                            sbPayProcess(intKsCatKey, strResultCreditCom)
-                        End If
+                        sbPayProcess(intKsCatKey, strResultCreditCom)
                     Else
                         ' Yes records the sale with intKsCatKey 0, which means no approval data
                         ' and no KSNET note in the work log.
@@ -617,9 +615,10 @@ Public Class frmMemberPaymentAddService
                                                        New SqlParameter("@KsCatKey", intKsCatKey),
                                                        New SqlParameter("@TransactionKey", intTransactionKey))
                 Catch ex As Exception
-                    ' A failure here is reported, but the steps below (auto deduction, points,
-                    ' receipt, push, DialogResult) still run.
+                    ' A failure here is reported, and the steps below (auto deduction, points,
+                    ' receipt, push, DialogResult) are skipped.
                     FUNC_COMMON.fnErrorReport(MyBase.Text, ex)
+                    Exit Sub
                 End Try
 
                 '정액권 자동 차감
