@@ -280,6 +280,9 @@ Public Class frmMemberPaymentAddServiceNew
             ' The list is hidden while buttons are rebuilt. Finally shows it again even if the
             ' query fails.
             pnlMenu.Visible = False
+            Do While pnlMenu.Controls.Count > 0
+                pnlMenu.Controls(0).Dispose()
+            Loop
             pnlMenu.Controls.Clear()
 
             update_product_view()
@@ -1345,7 +1348,7 @@ Public Class frmMemberPaymentAddServiceNew
                         blnClickOption = True
                         resultXX.fnCode(3) += 1
 
-                        If resultXX.fnCode(3) = 10001 Then resultXX.fnCode(3) = 1000
+                        If resultXX.fnCode(3) > 1000 Then resultXX.fnCode(3) = 1000
                     End If
                 Next
 
@@ -1584,9 +1587,12 @@ Public Class frmMemberPaymentAddServiceNew
     End Sub
 
     Private Sub btnTranProcess_Click(sender As Object, e As EventArgs) Handles btnTranProcess.Click
+        TimerInnoPay.Stop()
         If FUNC_MSGBOX.ShowMsg("아직 결제 확인이 되지 않았습니다. 우선 판매 등록을 하시겠습니까?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) = DialogResult.Yes Then
             sbPayProcess("", 0)
             pnlProcessingInnoPay.Visible = False
+        Else
+            TimerInnoPay.Start()
         End If
     End Sub
 
