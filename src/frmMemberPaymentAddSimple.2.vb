@@ -83,7 +83,7 @@ Partial Public Class frmMemberPaymentAddSimple
         If UcSideMemberInfo1.fnGetMemberPoint() = 0 Then
             chkPointUseTF.Enabled = False
         Else
-            chkPointUseTF.Enabled = True
+            chkPointUseTF.Enabled = VARS_MENUUSE.VARS_USE_POINT_TF
         End If
 
         ' A key of -1 gets no coupon, no manual deposit and forced auto point. When app points are
@@ -371,6 +371,7 @@ Partial Public Class frmMemberPaymentAddSimple
             pnlPayment.Enabled = True
             btnOk.Enabled = True
             btnCancel.Enabled = True
+            pnlProcessing.Visible = False
         End Try
     End Sub
 
