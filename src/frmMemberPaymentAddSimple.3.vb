@@ -75,7 +75,7 @@ Partial Public Class frmMemberPaymentAddSimple
                                           New SqlClient.SqlParameter("@PayBank", strPayBank), _
                                           New SqlClient.SqlParameter("@CreditInstall", intPayCreditInstall))
             Catch ex As Exception
-
+                FUNC_COMMON.fnErrorReport(Me.Text, ex)
             End Try
             ' Everything below runs only when the transaction insert returned a positive key. If
             ' that insert throws or returns 0, the key stays 0, nothing else is written, the error
