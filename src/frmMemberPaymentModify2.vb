@@ -654,6 +654,7 @@ Public Class frmMemberPaymentModify2
 
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
+            Return False
         Finally
             pnlMain.Enabled = True
             btnOk.Enabled = True
@@ -677,11 +678,12 @@ Public Class frmMemberPaymentModify2
             ' 영수증 코드 생성
             If strEReceiptCode.Length = 0 Then
                 ' 8 random characters, stored on the payment before the page is opened.
-                strEReceiptCode = RcUserLib.fnGetRandomString(8, False)
+                Dim strNewCode As String = RcUserLib.fnGetRandomString(8, False)
                 Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_ERECEIPT", {
                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                     New SqlClient.SqlParameter("@PaymentKey", intMemberPaymentKey),
-                                    New SqlClient.SqlParameter("@eReceiptCode", strEReceiptCode)}))
+                                    New SqlClient.SqlParameter("@eReceiptCode", strNewCode)}))
+                strEReceiptCode = strNewCode
             End If
 
             ' 전자영수증 열기
