@@ -70,7 +70,7 @@ Public Class frmMemberPaymentOptions
             Exit Sub
         End If
 
-        If txtCredit.GetMoneyValueInt = 0 Then
+        If txtCredit.GetMoneyValueInt <= 0 Then
             Call FUNC_MSGBOX.ShowMsg("카드의 결제할 금액을 입력하여 주세요.", MsgBoxStyle.OkOnly + MsgBoxStyle.Exclamation)
             Exit Sub
         End If
