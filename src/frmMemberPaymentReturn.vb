@@ -42,7 +42,7 @@ Public Class frmMemberPaymentReturn
                     txtPayCount.Text = row("PayCount").ToString
                     txtLimitDate.Text = RiverControl.RcUserLib.fnFormatDate(row("StartDate")) & " ~ " & RiverControl.RcUserLib.fnFormatDate(row("LimitDate"))
 
-                    If CInt(row("ReturnTF")) = True Then
+                    If CBool(row("ReturnTF")) = False Then
                         chkReturnTF.Checked = True
 
                         dtpReturnDate.Value = Now
