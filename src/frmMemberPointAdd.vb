@@ -52,6 +52,7 @@ Public Class frmMemberPointAdd
             btnGiftSend.Visible = False
         Else
             update_member()
+            sbPointSum()
         End If
 
         ' The entry loads after the member, because setting rsPointDiv fires sbPointSum, which
@@ -267,7 +268,7 @@ Public Class frmMemberPointAdd
         ' The overspend check applies only to a single member. Bulk mode has no member total to
         ' compare against.
         If intMemberKey > 0 Then
-            If rsPointDiv.Checked = False AndAlso txtRegPoint.GetMoneyValue > intMemberPoint Then
+            If rsPointDiv.Checked = False AndAlso txtRegPoint.GetMoneyValue > intMemberPoint - intRegPoint Then
                 If ShowMsg("회원 " + CUSTOM_NAME_MEMBERPOINT + " 보다 더 많은 " + CUSTOM_NAME_MEMBERPOINT + "을(를) 입력하였습니다. 그래도 계속하시겠습니까?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = DialogResult.No Then
                     fnFormValidCheck = False
                     Exit Function
@@ -282,13 +283,14 @@ Public Class frmMemberPointAdd
                 If VARS_LOGIN_NAME_AUTH_TF = True Then
 
                     If fnGetSmsMoney("SmsMoney") > 0 Then
-                        Dim frm = New frmMemberAuth(intMemberKey)
-                        ' Only OK from the verification dialog lets the save continue.
-                        If frm.ShowDialog = DialogResult.OK Then
-                        Else
-                            fnFormValidCheck = False
-                            Exit Function
-                        End If
+                        Using frm = New frmMemberAuth(intMemberKey)
+                            ' Only OK from the verification dialog lets the save continue.
+                            If frm.ShowDialog = DialogResult.OK Then
+                            Else
+                                fnFormValidCheck = False
+                                Exit Function
+                            End If
+                        End Using
                     Else
                         ShowMsg("충전 잔액이 부족하여 인증 메시지를 발송할 수 없습니다.", MsgBoxStyle.Exclamation)
                         fnFormValidCheck = False
@@ -395,7 +397,7 @@ Public Class frmMemberPointAdd
                                 Data.Add("PointTitle", strPointDepositTitle)
                                 Data.Add("MemberPoint", IIf(rsPointDiv.Checked = True, txtRegPoint.GetMoneyValue, txtRegPoint.GetMoneyValue * -1))
                                 Data.Add("MemberPointSum", MemberPointSum)
-                                Dim strTitle = "포인트적립완료"
+                                Dim strTitle As String = If(rsPointDiv.Checked = True, "포인트적립완료", "포인트사용완료")
                                 Dim strResult As String = fcm.SendData(RegIds, "비타민CRM포인트", strTitle, Data)
                                 ' A non-empty return string is treated as the error text.
                                 If strResult.Length <> 0 Then
