@@ -73,6 +73,7 @@ Public Class frmMemberPrivacyAll
         pnlMain.Enabled = False : btnOk.Enabled = False : btnCancel.Enabled = False
 
         Dim i As Integer = 0
+        strModifier = ""
 
         If chkAgreeStatusTF.Checked Then strModifier += "동의상태, " : i += 1
         If chkAgreeSourceTF.Checked Then strModifier += "동의매체, " : i += 1
