@@ -348,7 +348,7 @@ Partial Public Class frmMemberReserveAdd
 
                 ' The first save uses the date already on the form. Only this save passes True as
                 ' the first argument.
-                sbSave(True, True, 0)
+                If Not sbSave(True, True, 0) Then Exit Sub
                 ' Resetting the key makes the next save a new booking instead of an edit of the
                 ' one just saved.
                 intMemberReserveKey = 0
@@ -357,7 +357,7 @@ Partial Public Class frmMemberReserveAdd
                     ' The save reads the date from the picker, so each repeat date is written
                     ' there first.
                     dtpReserveDate.Value = dtpSeedDates
-                    sbSave(False, True, 0)
+                    If Not sbSave(False, True, 0) Then Exit Sub
                     intMemberReserveKey = 0
                 Next
 
