@@ -127,7 +127,7 @@ Partial Public Class frmMemberReserveAdd
                     ' log.
                     If blnLoopTF = False Then
                         'PUSH API 연동
-                        If dtpStart.Month = Now.Month And dtpStart.Day = Now.Day Then
+                        If dtpStart.Date = Now.Date Then
                             FUNC_RESERVE.sbCheckNewReserve()
                             FUNC_COUNSEL.sbCheckNewCounsel()
                         End If
@@ -237,6 +237,9 @@ Partial Public Class frmMemberReserveAdd
                         End If
                     End If
 
+                    ' Only the print and loop paths keep the new key (the loop clears it again), so a
+                    ' second print edits the booking; OK and save-continue still see 0 for a new one.
+                    If blnLoopTF AndAlso intMemberReserveKey = 0 Then intMemberReserveKey = intReserveKey
                     sbSave = True
 
                 End If
@@ -245,6 +248,8 @@ Partial Public Class frmMemberReserveAdd
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
 
+        Finally
+            Cursor = Cursors.Default
         End Try
     End Function
 
@@ -317,6 +322,7 @@ Partial Public Class frmMemberReserveAdd
                 End If
             End If
         Catch ex As Exception
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
 
         End Try
     End Sub
