@@ -337,7 +337,9 @@ Public Class frmMemberReserveProductSelect
                             End If
                         Next
 
-                        If Not bGroup Then
+                        If Not bGroup AndAlso lvBuyList.Items.Count > 20 Then
+                            ShowMsg("한번에 최대 20종류의 상품만 판매할 수 있습니다.", MsgBoxStyle.Exclamation)
+                        ElseIf Not bGroup Then
                             Dim lvItem As ListViewItem = lvBuyList.Items.Add("", 0)
                             lvItem.UseItemStyleForSubItems = False
                             lvItem.Tag = New RiverControl.RcCode(strProductName, {intProductKey, intProductType, intProductCount, lngProductPrice,
@@ -374,7 +376,7 @@ Public Class frmMemberReserveProductSelect
 
         Dim bResult As Boolean = True
 
-        If lvBuyList.Items.Count = 0 Then
+        If fnGetProductCount() = 0 Then
             If ShowMsg("선택한 상품이 없습니다. 계속하시겠습니까?", vbQuestion + vbYesNo) = Windows.Forms.DialogResult.No Then
                 bResult = False
             End If
@@ -418,11 +420,12 @@ Public Class frmMemberReserveProductSelect
 
     Private Sub btnBarCodeSearch_Click(sender As System.Object, e As System.EventArgs) Handles btnBarCodeSearch.Click
         Try
-            Dim frm As New frmProductSearchBarcode()
-            ' Each scan raises BardCodeScanned with a product key, which update_product_barcode
-            ' adds to lvBuyList.
-            AddHandler frm.BardCodeScanned, AddressOf update_product_barcode
-            frm.ShowDialog()
+            Using frm As New frmProductSearchBarcode()
+                ' Each scan raises BardCodeScanned with a product key, which update_product_barcode
+                ' adds to lvBuyList.
+                AddHandler frm.BardCodeScanned, AddressOf update_product_barcode
+                frm.ShowDialog()
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex, "sbCallBardCode")
         End Try
@@ -554,8 +557,8 @@ Public Class frmMemberReserveProductSelect
                         ' The option column widens to 80 once any line gets a non-empty option.
                         If strOption.Length > 0 Then
                             chOption.Width = 80
-                            lvBuyList.SelectedItems(0).SubItems(chOption.Index).Text = strOption
                         End If
+                        lvBuyList.SelectedItems(0).SubItems(chOption.Index).Text = strOption
 
                         lvBuyList.SelectedItems(0).SubItems(chPrice.Index).Text = RiverControl.RcUserLib.fnFormatComma(lngPrice)
                         lvBuyList.SelectedItems(0).SubItems(chCount.Index).Text = lngCount
