@@ -1,4 +1,5 @@
 Imports RiverControl
+Imports System.Collections.Generic
 
 Public Class frmMemberTagModify
     Dim intMemberKey As Integer = 0
@@ -187,10 +188,20 @@ Public Class frmMemberTagModify
         End If
         Try
 
-            Dim frmConfig As New frmConfigTagAdd
-            If frmConfig.ShowDialog = Windows.Forms.DialogResult.OK Then
-                update_member()
-            End If
+            Using frmConfig As New frmConfigTagAdd
+                If frmConfig.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    Dim lstKnown As New List(Of String)
+                    Dim lstChecked As New List(Of String)
+                    For Each lvItem As ListViewItem In lvTag.Items
+                        lstKnown.Add(lvItem.Name)
+                        If lvItem.Checked Then lstChecked.Add(lvItem.Name)
+                    Next
+                    update_member()
+                    For Each lvItem As ListViewItem In lvTag.Items
+                        If lstKnown.Contains(lvItem.Name) Then lvItem.Checked = lstChecked.Contains(lvItem.Name)
+                    Next
+                End If
+            End Using
 
         Catch ex As Exception
             Call fnErrorReport(Me.Text, ex)
