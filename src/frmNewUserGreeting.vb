@@ -8,6 +8,7 @@ Public Class frmNewUserGreeting
             With New frmConfigShopInfo(0)
                 .intShopKey = 1
                 .ShowDialog()
+                .Dispose()
             End With
 
             ' Steps unlock strictly in order: buttons 2 to 5 start disabled, and each is enabled
@@ -26,6 +27,7 @@ Public Class frmNewUserGreeting
         Try
             With New frmConfigCompanyInfo(0)
                 .ShowDialog()
+                .Dispose()
             End With
 
             btnStep3.Enabled = True
@@ -42,6 +44,7 @@ Public Class frmNewUserGreeting
 
             With New frmConfigSystem("")
                 .ShowDialog()
+                .Dispose()
             End With
 
             btnStep4.Enabled = True
@@ -58,6 +61,7 @@ Public Class frmNewUserGreeting
 
             With New frmConfigMessage("")
                 .ShowDialog()
+                .Dispose()
             End With
 
             btnStep5.Enabled = True
@@ -73,6 +77,7 @@ Public Class frmNewUserGreeting
         Try
             With New frmConfigBasic
                 .ShowDialog()
+                .Dispose()
             End With
 
             ' The "don't show again" box stays disabled until the last step has run.
