@@ -37,10 +37,6 @@ Public Class frmOnlineAlbumAdd
                     ' Line breaks become CRLF for the multiline box. Both "a\r\nb" and "a\nb" end
                     ' up as "a\r\nb".
                     Me.txtAlbumContents.Text = dr.Item("AlbumContents").ToString.Replace(Chr(13), "").Replace(Chr(10), vbCrLf)
-
-                    ' For an existing album, the FTP directory year used when deleting its photos
-                    ' comes from the album's RegDate.
-                    Me.intAlbumYear = CDate(dr.Item("RegDate")).Year
                 Next dr
             End If
 
@@ -139,6 +135,7 @@ Public Class frmOnlineAlbumAdd
                 ' after the last upload.
                 If blnUploadFile = True Then
                     sbDocUpdate(intRegKey)
+                    Me.intAlbumKey = intRegKey
                 Else
                     If Me.intAlbumKey = 0 Then
                         FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "회원앱 앨범 작성", 0, 0, 0, 0, False)
@@ -227,7 +224,7 @@ Public Class frmOnlineAlbumAdd
                         ' Mod binds tighter than &, so user key 1234 gives "album/4/1234/<year>/".
                         ' This layout and the year must match the path used when the photo was
                         ' uploaded.
-                        strTargetDir = VARS_FTP.FtpWorkDir & "album/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/" & VARS.VARS_LOGIN_USER_KEY & "/" & Me.intAlbumYear & "/"
+                        strTargetDir = VARS_FTP.FtpWorkDir & "album/" & VARS.VARS_LOGIN_USER_KEY Mod 10 & "/" & VARS.VARS_LOGIN_USER_KEY & "/" & CDate(RiverControl.RcCode.fnCtype(Me.lvAlbumPhoto.SelectedItems(0).Tag).fnCode("RegDate")).Year & "/"
                         ' Same "<AlbumKey>_<PhotoKey>.jpg" name that sbDocUpdate gives the
                         ' uploaded file.
                         strFileName = Me.intAlbumKey & "_" & intPhotoKey & ".jpg"
@@ -244,6 +241,7 @@ Public Class frmOnlineAlbumAdd
                 ElseIf intRegKey = -99 Then
                     FUNC_MSGBOX.ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
                 End If
+                If intRegKey <= 0 Then Return
             End If
 
             Me.lvAlbumPhoto.SelectedItems(0).Remove()
@@ -305,8 +303,8 @@ Public Class frmOnlineAlbumAdd
                             ' example, 3000x2000 becomes 900x600 and 1200x1600 becomes 450x600.
                             ' Smaller images keep their own size.
                             If OriginalImage.Width > 900 Or OriginalImage.Height > 600 Then
-                                'If 폭이 길이보다 크면 then
-                                If OriginalImage.Width > OriginalImage.Height Then
+                                'If 가로세로비가 900:600보다 넓으면 then
+                                If OriginalImage.Width * 600 > OriginalImage.Height * 900 Then
                                     intResizeWidth = 900
                                     intResizeHeight = Math.Floor((900 * OriginalImage.Height) / OriginalImage.Width)
                                 Else
@@ -330,6 +328,7 @@ Public Class frmOnlineAlbumAdd
                             drawg.DrawImage(re_image, New Rectangle(0, 0, intResizeWidth, intResizeHeight), New Rectangle(0, 0, re_image.Width, re_image.Height), GraphicsUnit.Pixel)
                             drawg.Dispose()
                             re_image.Dispose()
+                            OriginalImage.Dispose()
 
                             ' The temp file has the same name as the remote file. It is written
                             ' under the app path's Temp folder.
@@ -347,6 +346,7 @@ Public Class frmOnlineAlbumAdd
                             '업로드
                             upload_result = ftpServer.UploadFile(strFilename, strTargetDir & strSaveFilename,, True)
                             If upload_result = FluentFTP.FtpStatus.Success Then
+                                item.Tag = fnSavedPhotoTag(intInsertID, item.SubItems(chFileName.Index).Text)
                                 Me.intCurrentFileCount += 1
                                 Me.pgbUpload.Value = Me.intCurrentFileCount
                                 Me.pgbUpload.Invalidate()
@@ -385,4 +385,12 @@ Public Class frmOnlineAlbumAdd
             Me.Cursor = Cursors.Default
         End Try
     End Sub
+
+    Private Function fnSavedPhotoTag(ByVal intPhotoKey As Integer, ByVal strPhotoFilename As String) As RiverControl.RcCode
+        Dim dtPhoto As New DataTable
+        dtPhoto.Columns.Add("PhotoKey", GetType(Integer))
+        dtPhoto.Columns.Add("PhotoFilename", GetType(String))
+        dtPhoto.Columns.Add("RegDate", GetType(Date))
+        Return New RiverControl.RcCode("", dtPhoto.Rows.Add(intPhotoKey, strPhotoFilename, Now))
+    End Function
 End Class
