@@ -119,8 +119,9 @@ Public Class frmOnlineCustomerDetail
 		End If
 
 		Try
-			Dim rFrm = New frmAppMemberInfo(intAppMemberKey, 0)
-			rFrm.ShowDialog()
+			Using rFrm = New frmAppMemberInfo(intAppMemberKey, 0)
+				rFrm.ShowDialog()
+			End Using
 		Catch ex As Exception
 			fnErrorReport(Me.Text, ex)
 		End Try
