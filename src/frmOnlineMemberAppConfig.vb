@@ -265,6 +265,7 @@ Public Class frmOnlineMemberAppConfig
                     chkUseReserveTF.Enabled = .fnCode("ApplyReserveTF")
                     chkUseCustomerTF.Enabled = .fnCode("ApplyCustomerTF")
                 End With
+                Call update_permit()
             End If
         Catch Ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, Ex)
