@@ -341,6 +341,14 @@ Public Class frmOnlineNoticeAdd
                 '이미지 업로드
                 If txtNoticeImageFile.Text.Length > 0 Then
 
+                    If strOldFileExt.Length > 0 AndAlso strOldFileExt <> strExt Then
+                        Try
+                            ftp.DeleteFile(FTPPath & "/on_" & CStr(intFileKey) & strOldFileExt & ".crm")
+                        Catch ex As Exception
+                            '삭제실패
+                        End Try
+                    End If
+
                     ' The remote name is the notice key plus the original extension plus ".crm".
                     ' For key 123 and "report.pdf" this gives "on_123.pdf.crm". Overwrite lets a
                     ' later edit replace the same name, and the True argument has FluentFTP create
@@ -369,6 +377,9 @@ Public Class frmOnlineNoticeAdd
                             Me.Close()
                         End If
                     ElseIf status = FtpStatus.Failed Then
+                        intNoticeKey = intFileKey
+                        chkSendPushTF.Checked = False
+                        chkSendPushTF.Enabled = False
                         '업로드에 실패하였습니다.
                         FUNC_MSGBOX.ShowMsg("파일 업로드에 실패하였습니다. 잠시 후 다시 시도해 보시기 바랍니다.", MsgBoxStyle.Exclamation)
                     End If
@@ -381,6 +392,17 @@ Public Class frmOnlineNoticeAdd
                     Catch ex As Exception
                         '삭제실패
                     End Try
+                    If intNoticeKey = 0 Then
+                        FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "회원앱 공지사항 작성", 0, 0, 0, 0, False)
+
+                        '메세지
+                        FUNC_MSGBOX.ShowMsg("공지사항 작성이 완료되었습니다.", MsgBoxStyle.Information)
+                    Else
+                        FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_UPDATE, "회원앱 공지사항 수정", 0, 0, 0, 0, False)
+
+                        '메세지
+                        FUNC_MSGBOX.ShowMsg("공지사항 수정이 완료되었습니다.", MsgBoxStyle.Information)
+                    End If
                     Me.DialogResult = DialogResult.OK
                     '폼 사라지기
                     If Me.Modal = False Then Me.Close()
