@@ -118,6 +118,8 @@ Public Class frmPayCashReceiptPublish
                     intKsCatKey = CInt(strRet.Split(":")(0))
                     If strRet.Split(":")(1).Length > 0 Then
                         sbPayProcess()
+                    Else
+                        pnlProcessing.Visible = False
                     End If
                 Else
                     pnlProcessing.Visible = False
@@ -127,6 +129,7 @@ Public Class frmPayCashReceiptPublish
                 FUNC_MSGBOX.ShowMsg("KSNET 가맹점만 이용할 수 있습니다.", MsgBoxStyle.Exclamation)
             End If
         Catch ex As Exception
+            pnlProcessing.Visible = False
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
     End Sub
@@ -152,6 +155,7 @@ Public Class frmPayCashReceiptPublish
                 FUNC_MSGBOX.ShowMsg("현금영수증이 발행되었습니다.", MsgBoxStyle.Exclamation)
                 Me.DialogResult = Windows.Forms.DialogResult.OK
             Else
+                pnlProcessing.Visible = False
                 FUNC_MSGBOX.ShowMsg("현금영수증 발행 처리는 완료되었지만, DB 처리에 오류가 발생하였습니다. 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
             End If
         Catch ex As Exception
