@@ -123,6 +123,7 @@ Public Class frmPayEReceiptPublish
             End If
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex, "납부정보 로드오류 - " & VARS.VARS_LOGIN_USER_KEY & "; " & intPaymentKey)
+            Me.btnOk.Enabled = False
         Finally
             Me.Cursor = Cursors.Default
         End Try
@@ -177,9 +178,9 @@ Public Class frmPayEReceiptPublish
                 Dim strMessage As String = Me.txtSmsMessage.Text & vbNewLine & Me.txtReceiptUrl.Text
 
                 ' Receiver choice 0 sends to Mobile1, 1 to Mobile2, and 2 to both. Choice 3 sends
-                ' to Mobile1 here.
+                ' to Mobile1 here when it is not empty.
                 If intSmsReceiverNumber = 0 Or intSmsReceiverNumber = 2 _
-                                            Or (intSmsReceiverNumber = 3) Then
+                                            Or (intSmsReceiverNumber = 3 And strMobile1.Length > 0) Then
                     If FUNC_SMS.fnSmsSend(strMobile1, strSmsSender, strMessage, intMemberKey, strMemberName, Now, "", True) > 0 Then
                         intSmsMsgTransmitCount += 1
                     End If
@@ -219,7 +220,7 @@ Public Class frmPayEReceiptPublish
     End Sub
 
 
-    Private Sub txtSmsMessage_TextChanged(sender As Object, e As EventArgs) Handles txtSmsMessage.TextChanged
+    Private Sub txtSmsMessage_TextChanged(sender As Object, e As EventArgs) Handles txtSmsMessage.TextChanged, txtReceiptUrl.TextChanged
         Try
             ' Counts bytes in the system ANSI code page, including the line break and URL that get
             ' appended when sending. At 80 bytes or more the label switches to long message. For
