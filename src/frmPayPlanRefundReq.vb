@@ -339,8 +339,8 @@ Public Class frmPayPlanRefundReq
                 Exit Sub
             End If
             Dim strHash As String = RcUserLib.fnGetMD5("YOUR_HASH_SALT" & strMnrcvBnkCd & txtAccountNumber.Text)
-            Dim strResult As String = RcUserLib.fnHttpWebReq("http://vendor.example/kb/getBankingName.aspx?mnrcvBnkCd=" & strMnrcvBnkCd &
-             "&mnrcvAcno=" & txtAccountNumber.Text &
+            Dim strResult As String = RcUserLib.fnHttpWebReq("http://vendor.example/kb/getBankingName.aspx?mnrcvBnkCd=" & Uri.EscapeDataString(strMnrcvBnkCd) &
+             "&mnrcvAcno=" & Uri.EscapeDataString(txtAccountNumber.Text) &
              "&hash=" & strHash, "", "POST", "UTF-8", ""
              )
             strRet = strResult.Substring(0, 2)
