@@ -112,7 +112,7 @@ Public Class frmPaySmsConfirmReq
             For Each li As ListViewItem In lvPayment.Items
                 Dim oCode As RiverControl.RcCode = RiverControl.RcCode.fnCtype(li.Tag)
 
-                If Not CBool(oCode.fnCode("PayTF")) Then
+                If Not CBool(oCode.fnCode("PayTF")) AndAlso Not CBool(oCode.fnCode("CancelTF")) AndAlso Not CBool(oCode.fnCode("RefundTF")) Then
                     ' The amount must match exactly: 33,000 entered matches only a ReqPrice of
                     ' 33000.
                     If CInt(txtPayPrice.GetMoneyValue) = CInt(oCode.fnCode("ReqPrice")) Then
