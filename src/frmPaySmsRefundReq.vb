@@ -240,6 +240,7 @@ Public Class frmPaySmsRefundReq
                                                                                        New SqlParameter("@RefundAccountNumber", txtAccountNumber.Text),
                                                                                        New SqlParameter("@RefundBankOwner", strRefundBankOwner)})
             If CInt(result) > 0 Then
+                btnOk.Enabled = False
                 Dim result2 = DBCONN.fnGetExecProcScalar(0, "CS_USER_USERINFO_UPDATE_REFUND", {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
                 If CInt(result2) > 0 Then
                     FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "잔액 환불 요청", 0, 0, 0, 0, False)
@@ -293,6 +294,7 @@ Public Class frmPaySmsRefundReq
             resultMsg = rs.Substring(2)
         Catch ex As Exception
             fnErrorReport(MyBase.Text, ex)
+            resultMsg = "예금주 조회에 실패하였습니다. 잠시 후 다시 시도하여 주세요."
         Finally
             Me.Cursor = Cursors.Default
         End Try
