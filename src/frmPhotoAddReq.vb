@@ -134,13 +134,14 @@ Public Class frmPhotoAddReq
     ' 매장정보변경
     Private Sub btnShopModify_Click(sender As Object, e As EventArgs) Handles btnShopModify.Click
         Try
-            Dim frmChildInstance As New frmConfigShopInfo(0) With {
+            Using frmChildInstance As New frmConfigShopInfo(0) With {
                 .intShopKey = 1
             }
-            ' The shop name is reloaded only when the child dialog returns OK.
-            If frmChildInstance.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                update_shop()
-            End If
+                ' The shop name is reloaded only when the child dialog returns OK.
+                If frmChildInstance.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    update_shop()
+                End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
