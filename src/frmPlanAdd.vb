@@ -11,6 +11,7 @@ Public Class frmPlanAdd
     Private dtpSeedDate As DateTime = Now       '달력에서 클릭시 선택된 날짜
     Private strSeedDate As String = ""
     Private intPlanColor As Integer = 0
+    Private blnNewPlan As Boolean = False       '신규 일정 여부
 
 #End Region '---------------------------------------------------------------------------------------------------'DEFINE
 
@@ -46,6 +47,7 @@ Public Class frmPlanAdd
         ' PlanKey may still be 0 here for a new plan. btnPlanMemberSelector_Click passes the real
         ' key once a save has produced one.
         fMember = New frmPlanMemberSelector(intPlanKey)
+        blnNewPlan = (intPlanKey = 0)
 
         If intPlanKey > 0 Then
             Call UpdateList_Plan() '정보가져오기
@@ -220,7 +222,7 @@ Public Class frmPlanAdd
                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
                 ' This first save stores the date currently shown. The loop then adds each date
                 ' from the recurrence dialog.
-                fnSave() '저장하기
+                If Not fnSave() Then Exit Sub '저장하기
 
                 ' fnSave leaves the new row's key in intPlanKey. Resetting it to 0 makes the next
                 ' fnSave insert a new row instead of updating the one just written.
@@ -228,7 +230,7 @@ Public Class frmPlanAdd
 
                 For Each dtpDate As Date In fLoop.fnGetDateList()
                     dtpPlanDate.Value = dtpDate
-                    fnSave() '저장하기
+                    If Not fnSave() Then Exit Sub '저장하기
                     intPlanKey = 0 '추가모드로 변경
                 Next
 
@@ -273,7 +275,7 @@ Public Class frmPlanAdd
 
             ' This is captured before fnSave because a successful save replaces intPlanKey with
             ' the returned key.
-            Dim blnInsertMode As Boolean = (intPlanKey = 0)
+            Dim blnInsertMode As Boolean = (intPlanKey = 0) OrElse blnNewPlan
             If fnSave(intGroupModifyType) Then
                 If blnInsertMode Then
                     Call fnAddWorking(WORK_INSERT, "일정 등록", 0, 0, 0, 0, False)
@@ -355,6 +357,8 @@ Public Class frmPlanAdd
             End If
         Catch ex As Exception
             Call fnErrorReport(Me.Text, ex)
+        Finally
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
 
