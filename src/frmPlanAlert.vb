@@ -105,6 +105,7 @@ Public Class frmPlanAlert
     Private Sub btnSendGift_Click(sender As Object, e As EventArgs) Handles btnGiftSend.Click
         Me.Timer1.Stop()
         Me.intAutoCloseForm = 0
+        Me.Opacity = 1.0
 
         FUNC_GIFT.sbSendGift(Me.lvMemberJoin)
 
@@ -115,6 +116,7 @@ Public Class frmPlanAlert
     Private Sub btnReserveAdd_Click(sender As Object, e As EventArgs) Handles btnPlanModify.Click
         Me.Timer1.Stop()
         Me.intAutoCloseForm = 0
+        Me.Opacity = 1.0
 
         Try
             ' The countdown is held while the edit dialog is open. The form is refreshed only if
@@ -155,6 +157,7 @@ Public Class frmPlanAlert
     Private Sub btnPin_Click(sender As Object, e As EventArgs) Handles btnPin.Click
         Me.ProgressBar.Visible = False
         Me.Timer1.Stop()
+        Me.Opacity = 1.0
 
         ' -1 marks the window as pinned. The gift and modify handlers check for it so they do not
         ' restart the timer.
