@@ -168,6 +168,29 @@ Public Class MemberTests
         Return strFile
     End Function
 
+    ' Issue 91: name masking 1 (a substitute name for each member) gives a name for a non-member's
+    ' key -1, and with no substitute names stored (as the stand-in has none), the name as given.
+    <Fact>
+    Public Sub MaskedNameOfANonMemberIsGiven()
+        Session.SignIn()
+        Dim intMask As Integer = VARS_MENUUSE.VARS_NAME_MASK_TF
+        Dim dtNames As DataTable = VARS_COMBO.dtCallName
+        Try
+            VARS_MENUUSE.VARS_NAME_MASK_TF = 1
+            VARS_COMBO.dtCallName = New DataTable()
+            VARS_COMBO.dtCallName.Columns.Add("CallName")
+            Assert.Equal("비회원", FUNC_MEMBER.fnGetName(-1, "비회원"))
+            For Each strName In {"고객님", "회원님", "손님"}
+                VARS_COMBO.dtCallName.Rows.Add(strName)
+            Next
+            ' -1 Mod 3 is -1, taken as row 1.
+            Assert.Equal("회원님", FUNC_MEMBER.fnGetName(-1, "비회원"))
+        Finally
+            VARS_MENUUSE.VARS_NAME_MASK_TF = intMask
+            VARS_COMBO.dtCallName = dtNames
+        End Try
+    End Sub
+
     ' Issue 13/22: members imported from an Excel file laid out as the member list's own Excel
     ' button writes it (its headings, the mobile under 휴대폰1): each lands in its own column, a row
     ' without a name is listed as failed with its reason, and a file with no 이름 column is refused.
