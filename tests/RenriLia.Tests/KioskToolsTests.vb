@@ -981,6 +981,34 @@ Public Class KioskToolsTests
         End Try
     End Sub
 
+    ' Issue 91: a 13-digit retail barcode (an odd digit count, which the symbology's digit pairs
+    ' don't take as it is) is drawn in its box too.
+    <Fact>
+    Public Sub ProductFormDrawsAThirteenDigitBarcode()
+        Session.SignIn()
+        Dim strTag As String = fnDigits()
+        Dim intProductKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlParameter("@ProductKey", 0), New SqlParameter("@ProductName", "소매상품 " & strTag), New SqlParameter("@ProductPrice", 1000),
+                                   New SqlParameter("@BarCode", "880" & strTag & "12"), New SqlParameter("@UseTF", True)))
+        Dim intFormKey As Integer = fnAddFormWithBox(2, "소매 바코드 라벨 " & strTag, 60, 30, 10, {{"ItemType", 5}, {"MemberItemKey", 0}, {"ProductItemKey", 9}, {"LocationX", 10}, {"LocationY", 10},
+                         {"BoxWidth", 40}, {"BoxHeight", 15}, {"BorderLeftTF", False}, {"BorderTopTF", False}, {"BorderRightTF", False},
+                         {"BorderBottomTF", False}, {"BorderStyle", 1}, {"TextAlign", 2}})
+        Dim strFile As String = IO.Path.Combine(IO.Path.GetTempPath(), "kiosk-barcode13-" & strTag & ".jpg")
+        Try
+            Using New Dialogs()
+                Dim prt As New PrintForm(intFormKey, 0, 0, 0, 0, intProductKey, 1)
+                prt.sbPrintPageFax(strFile)
+            End Using
+            Using page As New Drawing.Bitmap(strFile)
+                Dim intInk As Integer = fnInk(page, 10 / 210, 10 / 297, 50 / 210, 25 / 297)
+                Dim intBox As Integer = CInt(page.Width * 40 / 210) * CInt(page.Height * 15 / 297)
+                Assert.InRange(intInk, intBox \ 10, intBox * 3 \ 4)
+            End Using
+        Finally
+            IO.File.Delete(strFile)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DeferredSaleRoomTakesTheMembershipPickedOfTwo()
         Session.SignIn()
