@@ -227,7 +227,7 @@ Partial Public Class frmStaffAdd
             End If
 
             Dim strHash As String = RcUserLib.fnGetMD5("YOUR_HASH_KEY" & strBankCode & txtAccountNumber.Text)
-            Dim strJson As String = RcUserLib.fnHttpWebReq("http://bankcheck.example/kb/getBankingName.aspx?mnrcvBnkCd=" & strBankCode & "&mnrcvAcno=" & txtAccountNumber.Text & "&hash=" & strHash, "", "POST", "UTF-8", "")
+            Dim strJson As String = RcUserLib.fnHttpWebReq("http://bankcheck.example/kb/getBankingName.aspx?mnrcvBnkCd=" & Uri.EscapeDataString(strBankCode) & "&mnrcvAcno=" & Uri.EscapeDataString(txtAccountNumber.Text) & "&hash=" & strHash, "", "POST", "UTF-8", "")
 
             strResultCode = strJson.Substring(0, 2)
             strResultName = strJson.Substring(2)
