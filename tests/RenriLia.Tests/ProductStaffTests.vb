@@ -487,6 +487,45 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' 통장 거래 등록 (issue 91): an amount typed as 입금, the switch then turned to 출금 and the
+    ''' 출금 amount typed, is stored as that 출금 alone.
+    ''' </summary>
+    <Fact>
+    Public Sub BankingEntrySwitchedToWithdrawalStoresOnlyTheWithdrawal()
+        Session.SignIn()
+        Dim strBank As String = "은행전환-" & strTag
+        Using New Dialogs()
+            Dim frmBank As New frmConfigBankAdd(0)
+            frmBank.Show()
+            Dialogs.Pump(300)
+            frmBank.cboBankSmsKey.SelectedIndex = 1
+            frmBank.txtBankName.Text = strBank
+            Dialogs.Click(frmBank.btnOk)
+            Dialogs.Pump(300)
+            frmBank.Dispose()
+        End Using
+        Dim seen As New List(Of String)
+        Using New Dialogs()
+            Dim entry As New frmBankingAdd(0)
+            entry.Show()
+            Dialogs.Pump(300)
+            entry.cboBankingBank.SelectedItem = entry.cboBankingBank.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = strBank)
+            entry.txtBankingUserName.Text = "홍길동"
+            entry.txtBankingDetail.Text = "전환-" & strTag
+            entry.rdoAccountType.Checked = True
+            entry.txtPriceIn.SetMoneyValue = 30000
+            entry.rdoAccountType.Checked = False
+            entry.txtPriceOut.SetMoneyValue = 20000
+            Dialogs.Click(entry.btnOk)
+            Dialogs.Pump(300)
+            entry.Dispose()
+        End Using
+        Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_BANKING_SELECT_LIST", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@SearchKeyword", "전환-" & strTag))
+        Dim row As DataRow = Assert.Single(dt.Rows.Cast(Of DataRow)())
+        Assert.Equal({0, 20000}, {CInt(row("PriceIn")), CInt(row("PriceOut"))})
+    End Sub
+
     ''' <summary>The standards list's edit window opens on the standard picked, the first of two.</summary>
     <Fact>
     Public Sub StandardEditedIsTheOnePicked()
