@@ -725,6 +725,28 @@ Public Class SettingsTests
         End Using
     End Sub
 
+    ' 상담 설정 opened by a staff member who is neither the owner nor an administrator loads with
+    ' no sections listed, instead of failing on selecting the first section.
+    <Fact>
+    Public Sub CounselSettingsOpenForStaffWithoutSections()
+        Session.SignIn()
+        Dim intLoginKey As Integer = VARS.VARS_LOGIN_LOGINUSER_KEY
+        Dim blnAdmin As Boolean = VARS_MENUUSE.VARS_ADMIN_PERMIT_TF
+        VARS.VARS_LOGIN_LOGINUSER_KEY = 1
+        VARS_MENUUSE.VARS_ADMIN_PERMIT_TF = False
+        Try
+            Dim frm As New frmConfigCounsel()
+            frm.Show()
+            Dialogs.Pump(300)
+            Assert.True(frm.Visible)
+            Assert.Empty(frm.lvConfig.Items)
+            frm.Dispose()
+        Finally
+            VARS.VARS_LOGIN_LOGINUSER_KEY = intLoginKey
+            VARS_MENUUSE.VARS_ADMIN_PERMIT_TF = blnAdmin
+        End Try
+    End Sub
+
     ' 예약 시간 설정: a time registered for 화 and 목 is listed under each of them, and 삭제 on the
     ' 화 one removes that day's alone.
     <Fact>
