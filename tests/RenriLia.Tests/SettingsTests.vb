@@ -553,6 +553,33 @@ Public Class SettingsTests
         Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_CFG_AGERANGE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
         Assert.Single(dt.Rows.Cast(Of DataRow)(), Function(r) r("AgeRangeName").ToString() = strName)
     End Sub
+    ' 판매 계정: removing an account that the server no longer deletes (removed meanwhile) is not
+    ' reported as removed; the window shows its error message instead.
+    <Fact>
+    Public Sub AccountDivNotDeletedIsNotReportedRemoved()
+        Session.SignIn()
+        Dim strName As String = "AD" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Dim intAccountDivKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_ACCOUNTDIV_INSERT",
+                                                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                                         New SqlClient.SqlParameter("@AccountDivKey", 0),
+                                                                         New SqlClient.SqlParameter("@AccountDivType", True),
+                                                                         New SqlClient.SqlParameter("@AccountDivName", strName)))
+        Dim basic As New frmConfigBasic()
+        basic.Show()
+        Dialogs.Pump(300)
+        sbSelect(basic.lvConfig, "O")
+        basic.lvAccountDiv.Items.Cast(Of ListViewItem)().Single(Function(i) CInt(RiverControl.RcCode.fnCtype(i.Tag).fnCode("AccountDivKey")) = intAccountDivKey).Selected = True
+        Dialogs.Pump(200)
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_ACCOUNTDIV_DELETE", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlClient.SqlParameter("@AccountDivKey", intAccountDivKey))
+        Using dialogs As New Dialogs(DialogResult.Yes)
+            Dialogs.Click(basic.btnAccountRemove)
+            Dialogs.Pump(300)
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("선택한 계정이 삭제되었습니다"))
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("프로그램 오류가 발생하였습니다"))
+        End Using
+        basic.Dispose()
+    End Sub
     ' 출입 설정's 입장/퇴장 names are read back at the next sign-in.
     <Fact>
     Public Sub AttendNamesOutliveSignIn()
