@@ -423,9 +423,9 @@ Public Class frmMemberCounselDetail
             txtCounselMethod.Text = rcData.fnCodeRow("CounselMethod").ToString
             txtCounselUserName.Text = rcData.fnCodeRow("CounselUserName").ToString
             txtRegDate.Text = rcData.fnCodeRow("RegDate")
-            ' Stored line breaks are LF only. A multiline TextBox needs CrLf to break lines.
-            txtCounselContents.Text = rcData.fnCodeRow("CounselContents").ToString.Replace(ControlChars.Lf, ControlChars.CrLf)
-            txtCounselSolution.Text = rcData.fnCodeRow("CounselSolution").ToString.Replace(ControlChars.Lf, ControlChars.CrLf)
+            ' Stored line breaks may be LF or CrLf. A multiline TextBox needs CrLf to break lines.
+            txtCounselContents.Text = rcData.fnCodeRow("CounselContents").ToString.Replace(ControlChars.CrLf, ControlChars.Lf).Replace(ControlChars.Lf, ControlChars.CrLf)
+            txtCounselSolution.Text = rcData.fnCodeRow("CounselSolution").ToString.Replace(ControlChars.CrLf, ControlChars.Lf).Replace(ControlChars.Lf, ControlChars.CrLf)
 
             If rcData.fnCodeRow("AttachImage").ToString.Length > 0 Then
                 sbPhotoSelected(intCounselKey)
