@@ -179,6 +179,40 @@ Public Class CounselAttendTests
             reply.Dispose()
         End Using
     End Sub
+    ' Issue 91: a reply saved from the multiline box (CRLF breaks) opens again with the same breaks,
+    ' and saving it again stores it unchanged (no CR is added at each break).
+    <Fact>
+    Public Sub ReplyWithLineBreaksOpensAndSavesUnchanged()
+        Session.SignIn()
+        Using dialogs As New Dialogs()
+            Dim intMemberKey As Integer = fnAddMember("상담고객 줄바꿈", "")
+            Dim add As New frmMemberCounselAdd(intMemberKey, 0)
+            add.Show()
+            Dialogs.Pump(300)
+            add.txtCounselContents.Text = "줄바꿈 상담"
+            Dialogs.Click(add.btnOk)
+            Assert.Equal(DialogResult.OK, add.DialogResult)
+            add.Dispose()
+
+            Dim strSolution As String = "첫 줄" & vbCrLf & "둘째 줄"
+            Dim intCounselKey As Integer = CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT",
+                                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                    New SqlParameter("@MemberKey", intMemberKey)).Rows.Cast(Of DataRow)().Single()("CounselKey"))
+            For i As Integer = 1 To 2
+                Dim reply As New frmMemberCounselReply(intMemberKey, intCounselKey)
+                reply.Show()
+                Dialogs.Pump(500)
+                If i = 1 Then reply.txtCounselSolution.Text = strSolution Else Assert.Equal(strSolution, reply.txtCounselSolution.Text)
+                Dialogs.Click(reply.btnOk)
+                Assert.Equal(DialogResult.OK, reply.DialogResult)
+                reply.Dispose()
+            Next
+            Dim row As DataRow = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT",
+                                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                    New SqlParameter("@MemberKey", intMemberKey)).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal(strSolution, row("CounselSolution").ToString())
+        End Using
+    End Sub
     ' Issue 34: card check-in from the main window's tools menu (its own window, the handlers the
     ' main window joins): a member's card checks in and the main window opens the member; an unknown
     ' card is refused. Neither ends the program.
