@@ -1075,6 +1075,35 @@ Public Class SalesTests
                                                            New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Rows(0)("MemberPoint")))
     End Sub
 
+    ' 상품 일괄 판매 with 포인트 적립 on and 자동 적립 off deposits the points typed by hand, also when the
+    ' product is picked after they were typed (they were set back to 0).
+    <Fact>
+    Public Sub BulkSaleDepositsThePointsTypedByHand()
+        Session.SignIn()
+        Using New Dialogs()
+            AddProduct("일괄-" & strTag, 10000)
+            Dim intMemberKey As Integer = AddMember("일괄회원-" & strTag)
+            Dim dtTarget As New DataTable()
+            dtTarget.Columns.Add("MemberKey", GetType(Integer))
+            Dim lvTarget As New ListView With {.CheckBoxes = True}
+            lvTarget.Items.Add("").Tag = New RcCode("", dtTarget.Rows.Add(intMemberKey))
+            lvTarget.Items(0).Checked = True
+            Dim frm As New frmMemberPaymentAddAll(lvTarget)
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.chkPointDepositTF.Checked = True
+            frm.chkAutoPointTF.Checked = False
+            frm.txtProductPoint.SetMoneyValue = 700
+            frm.lvProduct.Items.Cast(Of ListViewItem)().Single(Function(li) li.SubItems(1).Text = "일괄-" & strTag).Selected = True
+            Dialogs.Pump(200)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Assert.Equal(700, CInt(DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                              New SqlClient.SqlParameter("@MemberKey", intMemberKey)).Rows(0)("MemberPoint")))
+        End Using
+    End Sub
+
     ' A 50,000 쿠폰 begun today and refunded 일할 with 절사 안함 offers what was paid, not 50,014 (the
     ' daily share was rounded to the won before it was multiplied by the days left).
     <Fact>
