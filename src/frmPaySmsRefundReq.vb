@@ -289,7 +289,7 @@ Public Class frmPaySmsRefundReq
                 Exit Sub
             End If
             Dim hash = RcUserLib.fnGetMD5("YOUR_HASH_SALT" & csBankCode & txtAccountNumber.Text)
-            Dim rs = RcUserLib.fnHttpWebReq("http://service.example/kb/getBankingName.aspx?mnrcvBnkCd=" & csBankCode & "&mnrcvAcno=" & txtAccountNumber.Text & "&hash=" & hash, "", "POST", "UTF-8", "")
+            Dim rs = RcUserLib.fnHttpWebReq("http://service.example/kb/getBankingName.aspx?mnrcvBnkCd=" & csBankCode & "&mnrcvAcno=" & Uri.EscapeDataString(txtAccountNumber.Text) & "&hash=" & hash, "", "POST", "UTF-8", "")
             resultCode = rs.Substring(0, 2)
             resultMsg = rs.Substring(2)
         Catch ex As Exception
