@@ -412,6 +412,22 @@ Public Class MemberTests
         End Using
     End Sub
 
+    ' Issue 91: the point window, opened for a new entry on a member with 1,500 points, shows
+    ' the total after it (1,500 before any amount is typed), not 0.
+    <Fact>
+    Public Sub PointWindowShowsTheMembersTotalOnOpening()
+        Session.SignIn()
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd("MP" & Guid.NewGuid().ToString("N").Substring(0, 6), "01055511012")
+            sbAddPoints(intKey, "1500")
+            Dim point As New frmMemberPointAdd(intKey, 0)
+            point.Show()
+            Dialogs.Pump(300)
+            Assert.Equal("1,500", point.txtMemberPointAfter.Text)
+            point.Dispose()
+        End Using
+    End Sub
+
     ' Issue 31: an edit of a member with point history keeps the balance (the window shows it
     ' read-only and sends it back with the rest).
     <Fact>
