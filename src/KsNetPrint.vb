@@ -824,11 +824,11 @@ Public Class KsNetPrint
                                         Select Case intReceiptCouponCase
                                             Case 0
                                                 Dim rdClass As New Random
-                                                ' The coupon is issued when the configured value is
-                                                ' at most a random draw from 0 to 99. For example, a
-                                                ' value of 30 issues on 70 of 100 draws. A value of
-                                                ' 0 or less always issues, and above 99 never does.
-                                                If intReceiptCouponCaseValue <= rdClass.Next(100) Then agreeCouponTF = True
+                                                ' The coupon is issued when a random draw from 0 to 99
+                                                ' is below the configured value. For example, a value
+                                                ' of 30 issues on 30 of 100 draws. A value of 0 or
+                                                ' less never issues, and above 99 always does.
+                                                If rdClass.Next(100) < intReceiptCouponCaseValue Then agreeCouponTF = True
                                             Case 1
                                                 ' Case 1 issues when the paid amount reaches the
                                                 ' configured value, and case 2 always issues. Any
