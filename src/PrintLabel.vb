@@ -189,7 +189,9 @@ Public Class PrintLabel
                                 Dim dr As DataRow
                                 ' Template rows are stacked top to bottom in OrderNumber order,
                                 ' each taking sngHeight, or 7 mm for a zip row.
-                                For Each dr In dtItem.Select("", "OrderNumber")
+                                Dim arrItem As DataRow() = dtItem.Select("", "OrderNumber")
+                                Array.Sort(arrItem, Function(a As DataRow, b As DataRow) CInt(a("OrderNumber")).CompareTo(CInt(b("OrderNumber"))))
+                                For Each dr In arrItem
                                     If blnInnerMarginTF = True Then
                                         recArea = New RectangleF(intMarginLeft + (intWidth + intGapHorizon) * intPosX + 2,
                                                                  intMarginTop + (intHeight + intGapVertical) * intPosY + sngTop + 2,
