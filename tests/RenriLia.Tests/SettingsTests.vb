@@ -420,6 +420,32 @@ Public Class SettingsTests
         list.Dispose()
     End Sub
 
+    ' Issue 91: the card terminal's barcode kind is saved from its own switch, not from the
+    ' e-receipt's, and reads back as saved.
+    <Fact>
+    Public Sub TerminalBarcodeKindIsSavedFromItsOwnSwitch()
+        Session.SignIn()
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_KSCAT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlClient.SqlParameter("@KsPrintBarCodeTF", True), New SqlClient.SqlParameter("@KsPrintBarCodeType", 1))
+        Dim seen As New List(Of String)
+        Dim receipt As New frmConfigReceipt()
+        receipt.Show()
+        Dialogs.Pump(500)
+        receipt.rseReceiptBarCodeType.Checked = True
+        receipt.rsKsPrintBarCodeType.Checked = False
+        sbAnswering(seen, Function(f) Nothing, Sub() Dialogs.Click(receipt.btnOk))
+        receipt.Dispose()
+        Assert.Contains(seen, Function(s) s.Contains("설정 정보가 변경되었습니다"))
+        Dim row As DataRow = DBCONN.fnGetExecProcSelect(0, "CS_USER_KSCAT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)).Rows(0)
+        Assert.Equal(2, CInt(row("KsPrintBarCodeType")))
+        receipt = New frmConfigReceipt()
+        receipt.Show()
+        Dialogs.Pump(500)
+        Assert.False(receipt.rsKsPrintBarCodeType.Checked)
+        Assert.True(receipt.rseReceiptBarCodeType.Checked)
+        receipt.Dispose()
+    End Sub
+
     ' Issue 38: a product label's layout, made from the settings, takes a field from the service's
     ' list of product fields, lists it, and closes without an error.
     <Fact>
@@ -619,6 +645,25 @@ Public Class SettingsTests
                 sys.Dispose()
             Next
         End Using
+    End Sub
+    ' Issue 91: a staff login without admin rights gets no staff menu entries, and the staff
+    ' settings still open instead of failing on the empty menu.
+    <Fact>
+    Public Sub StaffSettingsOpenForAStaffLoginWithoutAdminRights()
+        Session.SignIn()
+        Dim intLoginKey As Integer = VARS.VARS_LOGIN_LOGINUSER_KEY
+        Dim blnAdmin As Boolean = VARS_MENUUSE.VARS_ADMIN_PERMIT_TF
+        VARS.VARS_LOGIN_LOGINUSER_KEY = 5 : VARS_MENUUSE.VARS_ADMIN_PERMIT_TF = False
+        Dim staff As New frmConfigStaff()
+        Try
+            staff.Show()
+            Dialogs.Pump(300)
+            Assert.True(staff.Visible)
+            Assert.Empty(staff.lvConfig.Items)
+        Finally
+            staff.Dispose()
+            VARS.VARS_LOGIN_LOGINUSER_KEY = intLoginKey : VARS_MENUUSE.VARS_ADMIN_PERMIT_TF = blnAdmin
+        End Try
     End Sub
     ' 로고 설정's login logo, once uploaded, is still the login window's logo after the next sign-in.
     <Fact>
