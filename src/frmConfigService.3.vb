@@ -373,7 +373,7 @@ Partial Public Class frmConfigService
             ' If the control is not found, the bundled DLL is registered with regsvr32 (only if
             ' the file exists), then the check is repeated.
             If RcUserLib.fnOcxTF("KTPCBiz").Length = 0 Then
-                If IO.File.Exists(Application.StartupPath & "\KT\KTOpenAPI.dll") Then Process.Start("regsvr32", Chr(34) & Application.StartupPath & "\KT\KTOpenAPI.dll" & Chr(34))
+                If IO.File.Exists(Application.StartupPath & "\KT\KTOpenAPI.dll") Then Process.Start("regsvr32", Chr(34) & Application.StartupPath & "\KT\KTOpenAPI.dll" & Chr(34)).WaitForExit()
             End If
             If RcUserLib.fnOcxTF("KTPCBiz").Length > 0 Then
                 ' Answering No ends here, before the line sign-up is started.
@@ -389,11 +389,11 @@ Partial Public Class frmConfigService
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
             ' On a class-not-registered error, the DLL is unregistered and registered again so a
-            ' later click can find the class. Both regsvr32 runs are started without waiting for
-            ' them to finish.
+            ' later click can find the class. The unregister is waited for before the registration
+            ' starts.
             If ex.Message.IndexOf("CLASSNOTREG") > 0 Then
                 If IO.File.Exists(Application.StartupPath & "\KT\KTOpenAPI.dll") Then
-                    Process.Start("regsvr32", Chr(34) & Application.StartupPath & "\KT\KTOpenAPI.dll" & Chr(34) & " /u")
+                    Process.Start("regsvr32", Chr(34) & Application.StartupPath & "\KT\KTOpenAPI.dll" & Chr(34) & " /u").WaitForExit()
                     Process.Start("regsvr32", Chr(34) & Application.StartupPath & "\KT\KTOpenAPI.dll" & Chr(34))
                 End If
             End If
