@@ -482,7 +482,7 @@ Partial Public Class frmMainMdi5
     Private Sub frmCardRead(ByVal strCardNumber As String)
         ' The scanned number is forwarded only while frmCard is visible; otherwise it is dropped.
         If frmCard.Visible Then
-            frmCard.fnSetCardNumber(strCardNumber)
+            frmCard.Invoke(New MethodInvoker(Sub() frmCard.fnSetCardNumber(strCardNumber)))
         End If
     End Sub
 
