@@ -266,31 +266,29 @@ Public Class frmConfigSenderNumDocAdd
                             btnImageWork.Enabled = False
                     End Select
                 ElseIf result = FtpStatus.Failed Then
-                    Select Case intFileCount
-                        Case 1
-                            txtImageCompany.Text = ""
-                        Case 2
-                            txtImageCert.Text = ""
-                        Case 3
-                            txtImageWork.Text = ""
-                    End Select
+                    Call sbClearUploadedName()
                     Call ShowMsg("파일 업로드에 실패하였습니다. 잠시 후 다시 시도해 보시기 바랍니다.", vbExclamation)
                 End If
             End Using
         Catch ex As Exception
-            Select Case intFileCount
-                Case 1
-                    txtImageCompany.Text = ""
-                Case 2
-                    txtImageCert.Text = ""
-                Case 3
-                    txtImageWork.Text = ""
-            End Select
+            Call sbClearUploadedName()
             Call fnErrorReport(Me.Text, ex)
         Finally
             ProgressBar.Visible = False
             Cursor = Cursors.Default
         End Try
+    End Sub
+
+    ''' <summary>Empties the name box of the slot being uploaded, after a failed upload.</summary>
+    Private Sub sbClearUploadedName()
+        Select Case intFileCount
+            Case 1
+                txtImageCompany.Text = ""
+            Case 2
+                txtImageCert.Text = ""
+            Case 3
+                txtImageWork.Text = ""
+        End Select
     End Sub
 
     Private Sub btnImageCompany_Click(sender As Object, e As EventArgs) Handles btnImageCompany.Click
