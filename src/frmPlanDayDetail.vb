@@ -121,13 +121,14 @@ Public Class frmPlanDayDetail
 
         Try
 
-            Dim frm As New frmPlanAdd(intPlanKey, "")
+            Using frm As New frmPlanAdd(intPlanKey, "")
 
             ' The list is reloaded only when the edit dialog returns OK.
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 UpdateList_Plan()
                 sbCheckNewPlan()
             End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
