@@ -62,6 +62,7 @@ Public Class frmPrivateMemoAdd
         '메모 내용 체크
         If txtMemoContents.Text.Length = 0 Then
             Call FUNC_MSGBOX.ShowMsg("메모 내용을 입력하여 주세요.", MsgBoxStyle.Exclamation)
+            pnlMain.Enabled = True
             txtMemoContents.Focus()
             Return False
         End If
