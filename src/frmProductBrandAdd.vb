@@ -73,6 +73,7 @@ Public Class frmProductBrandAdd
 
         If txtBrandName.Text.Length = 0 Then
             ShowMsg("브랜드를 입력하여 주세요.", MsgBoxStyle.Exclamation)
+            pnlMain.Enabled = True
             txtBrandName.Focus()
             Return False
 
