@@ -53,11 +53,12 @@ Public Class frmProductBrandList
     Private Sub btnBrandAdd_Click(sender As Object, e As EventArgs) Handles btnBrandAdd.Click
         '브랜드 등록 화면.
         Try
-            Dim frm As New frmProductBrandAdd
+            Using frm As New frmProductBrandAdd
             ' The list is reloaded only when the dialog returns OK.
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 UpdateList_Brand()
             End If
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
@@ -80,10 +81,11 @@ Public Class frmProductBrandList
         End If
 
         Try
-            Dim frm As New frmProductBrandAdd(intBrandKey)
+            Using frm As New frmProductBrandAdd(intBrandKey)
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 UpdateList_Brand()
             End If
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
