@@ -115,6 +115,7 @@ Public Class frmProductFormPrint
                 End If
             Catch ex As Exception
                 fnErrorReport(Me.Text, ex)
+                Return False
             End Try
         End If
         Return True
