@@ -51,16 +51,16 @@ Partial Public Class frmProductInfo
     Private Sub sbStockRealModify()
         ' Refreshes only when the edit reports success; a cancelled edit leaves the lists as they
         ' are.
-        If FUNC_STOCK.fnProductRealStockModify(intProductKey, intMemberDataKey) = True Then
+        If FUNC_STOCK.fnProductRealStockModify(intProductKey, CInt(lvStockReal.fnSelectKey("RealStockKey"))) = True Then
             update_info()
             update_info_detail()
         End If
     End Sub
 
     Private Sub btnStockRealRemove_Click(sender As Object, e As EventArgs) Handles btnStockRealRemove.Click
-        ' Removes whatever row key was last selected in any list, then refreshes both views on
+        ' Removes the row selected in the stock-count list, then refreshes both views on
         ' success.
-        If FUNC_STOCK.fnProductRealStockRemove(intMemberDataKey) = True Then
+        If FUNC_STOCK.fnProductRealStockRemove(CInt(lvStockReal.fnSelectKey("RealStockKey"))) = True Then
             update_info()
             update_info_detail()
         End If
