@@ -121,11 +121,12 @@ Public Class frmProductModify
 
     Private Sub btnAgentSearch_Click(sender As Object, e As EventArgs) Handles btnAgentSearch.Click
         Try
-            Dim sf As New frmAgentSearch(0)
-            If sf.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' Cancelling the search leaves the current supplier selection unchanged.
-                cboAgent.fnSetKey("") = sf.fnGetAgentKey()
-            End If
+            Using sf As New frmAgentSearch(0)
+                If sf.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    ' Cancelling the search leaves the current supplier selection unchanged.
+                    cboAgent.fnSetKey("") = sf.fnGetAgentKey()
+                End If
+            End Using
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
