@@ -178,13 +178,14 @@ Public Class frmProductModifyAll
 
     Private Sub btnAgentSearch_Click(sender As Object, e As EventArgs) Handles btnAgentSearch.Click
         Try
-            Dim pub_Frm As New frmAgentSearch(0)
+            Using pub_Frm As New frmAgentSearch(0)
 
-            ' The combo key changes only when the search ends with OK. Errors are reported, not
-            ' rethrown.
-            If pub_Frm.ShowDialog = DialogResult.OK Then
-                Me.cboAgent.fnSetKey("") = pub_Frm.fnGetAgentKey()
-            End If
+                ' The combo key changes only when the search ends with OK. Errors are reported, not
+                ' rethrown.
+                If pub_Frm.ShowDialog = DialogResult.OK Then
+                    Me.cboAgent.fnSetKey("") = pub_Frm.fnGetAgentKey()
+                End If
+            End Using
 
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
