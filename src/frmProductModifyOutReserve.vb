@@ -151,12 +151,17 @@ Public Class frmProductModifyOutReserve
                 Dim intCHGHeight As Integer = 600
 
                 memStream = OpenFileDialog1.OpenFile()
-                imgsave = Image.FromStream(memStream)
+                Try
+                    imgsave = Image.FromStream(memStream)
+                Catch
+                    memStream.Close()
+                    Throw
+                End Try
                 ' Images within 900 × 600 keep their size. Larger ones are scaled to fit on one
                 ' side with the aspect ratio kept: 1800 × 1200 becomes 900 × 600, and 1200 × 1800
                 ' becomes floor(600 × 1200 / 1800) = 400 × 600.
                 If imgsave.Width > 900 Or imgsave.Height > 600 Then
-                    If imgsave.Width > imgsave.Height Then
+                    If CLng(imgsave.Width) * 600 > CLng(imgsave.Height) * 900 Then
                         intCHGWidth = 900
                         intCHGHeight = Math.Floor((900 * imgsave.Height / imgsave.Width))
                     Else
@@ -178,6 +183,7 @@ Public Class frmProductModifyOutReserve
                 g.DrawImage(chgImage, New Rectangle(0, 0, intCHGWidth, intCHGHeight), New Rectangle(0, 0, chgImage.Width, chgImage.Height), GraphicsUnit.Pixel)
                 g.Dispose()
                 chgImage.Dispose()
+                imgsave.Dispose()
 
                 '임시 파일로 만들기
                 ' Written through a stream: Mono's image saver takes the path's backslashes as part
