@@ -57,8 +57,8 @@ Public Class frmProductSearchBarcode
             dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", _
                                                           New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                           New SqlClient.SqlParameter("@BarCode", strBarCode))
-            ' Cleared only after the query returns; if it throws, the scanned text remains and new
-            ' keys append to it.
+            ' Cleared after the query returns; if it throws, the Catch block clears it so new keys
+            ' start a fresh barcode.
             strBarCode = ""
 
             If dt.Rows.Count > 0 Then
@@ -71,6 +71,8 @@ Public Class frmProductSearchBarcode
                 txtNotFound.Visible = True
             End If
         Catch ex As Exception
+            strBarCode = ""
+            intProductKey = 0
             FUNC_COMMON.fnErrorReport(Me.Text, ex, "CS_USER_PRODUCT_SELECT")
         Finally
             Me.Cursor = Cursors.Default
