@@ -36,7 +36,10 @@ Public Class frmProductSetProductAdd
                     ' locked, so only the option, count and discount can change.
                     cboSetProduct.fnSetKey("") = intSetProductKey
                     cboSetProduct.Enabled = False
-                    cboProductOption.Items.Add(dr("OptionName").ToString)
+                    update_product_option()
+                    If cboProductOption.FindStringExact(dr("OptionName").ToString) < 0 Then
+                        cboProductOption.Items.Add(dr("OptionName").ToString)
+                    End If
                     cboProductOption.Text = dr("OptionName")
 
                     txtSetProductCount.SetMoneyValue = dr("SetProductCount")
@@ -250,17 +253,18 @@ Public Class frmProductSetProductAdd
         sbCalSumPrice()
     End Sub
     ''' <summary>
-    ''' Order matters: the discount is clamped against the total left from the previous run, because
-    ''' the total is only recomputed on the next line. For example, a unit price of 10000 and a
+    ''' Order matters: the total is recomputed first, and the discount is then clamped against that
+    ''' new total. For example, a unit price of 10000 and a
     ''' count of 3 give 30000, and a discount of 5000 leaves 25000.
     ''' </summary>
     Private Sub sbCalSumPrice()
         Try
+            txtSetProductPrice.SetMoneyValue = txtProductPrice.GetMoneyValueInt * txtSetProductCount.GetMoneyValueInt
+
             If txtSetProductSale.GetMoneyValueInt > txtSetProductPrice.GetMoneyValueInt Then
                 txtSetProductSale.SetMoneyValue = txtSetProductPrice.GetMoneyValueInt
             End If
 
-            txtSetProductPrice.SetMoneyValue = txtProductPrice.GetMoneyValueInt * txtSetProductCount.GetMoneyValueInt
             txtSetProductPay.SetMoneyValue = txtSetProductPrice.GetMoneyValueInt - txtSetProductSale.GetMoneyValueInt
 
         Catch ex As Exception

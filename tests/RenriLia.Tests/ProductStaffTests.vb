@@ -581,17 +581,27 @@ Public Class ProductStaffTests
                 Dialogs.Click(f.btnOk)
             End Sub,
             Sub() Dialogs.Click(list.btnProductAddSet))
+        Dim strPay As String = ""
         For Each item In {(strA, 2), (strB, 1)}
             Row(list.lvProduct, strSet).Selected = True
             Dialogs.Pump(300)
             WithDialog(Of frmProductSetProductAdd)(seen,
                 Sub(f)
                     f.cboSetProduct.SelectedItem = f.cboSetProduct.Items.Cast(Of RcCode)().Single(Function(c) c.ToString() = item.Item1)
+                    If item.Item1 = strA Then
+                        ' A discount given before the count is lowered stays within the lowered total.
+                        f.txtSetProductCount.Text = "3"
+                        f.txtSetProductSale.Text = "25000"
+                        f.txtSetProductCount.Text = "2"
+                        strPay = f.txtSetProductPay.Text
+                        f.txtSetProductSale.Text = "0"
+                    End If
                     f.txtSetProductCount.Text = item.Item2.ToString()
                     Dialogs.Click(f.btnOk)
                 End Sub,
                 Sub() Dialogs.Click(list.btnOptionAdd))
         Next
+        Assert.Equal("0", strPay)
         Row(list.lvProduct, strSet).Selected = True
         Dialogs.Pump(300)
         Assert.Equal({strA & "|2", strB & "|1"}, Rows(list.lvOption).Select(Function(r) String.Join("|", r.Split("|"c).Take(2))).ToArray())
