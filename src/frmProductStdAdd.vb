@@ -57,8 +57,8 @@ Public Class frmProductStdAdd
         pnlMain.Enabled = False : btnOk.Enabled = False : btnCancel.Enabled = False
 
         '// 규격명 체크
-        If Me.txtStdName.Text.Length = 0 Then
-            ' Only an empty name is rejected; a name of spaces alone passes.
+        If Me.txtStdName.Text.Trim().Length = 0 Then
+            ' An empty name or a name of spaces alone is rejected.
             Call ShowMsg("규격명을 입력하여 주세요.", MsgBoxStyle.Exclamation)
             txtStdName.Focus()
             Return False
