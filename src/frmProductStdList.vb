@@ -26,6 +26,7 @@ Public Class frmProductStdList
             dt = DBCONN.fnGetExecProcSelect(SV_MAIN, "CS_USER_STD_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
             lvProductStd.BeginUpdate()
+            Dim nKeepKey As Integer = intStdKey
             lvProductStd.Items.Clear()
 
             If dt.Rows.Count > 0 Then
@@ -35,7 +36,7 @@ Public Class frmProductStdList
 
                     ' Reselecting by key keeps the moved or edited row selected after a reload, so
                     ' repeated up/down clicks keep moving the same item.
-                    If intStdKey = CInt(dr("StdKey")) Then
+                    If nKeepKey = CInt(dr("StdKey")) Then
                         Item.Selected = True
                         Item.EnsureVisible()
                     End If
@@ -53,10 +54,11 @@ Public Class frmProductStdList
     Private Sub btnStdAdd_Click(sender As Object, e As EventArgs) Handles btnStdAdd.Click
         Try
 
-            Dim frm As New frmProductStdAdd()
-            If frm.ShowDialog() = DialogResult.OK Then
-                UpdateList_Std()
-            End If
+            Using frm As New frmProductStdAdd()
+                If frm.ShowDialog() = DialogResult.OK Then
+                    UpdateList_Std()
+                End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
@@ -78,10 +80,11 @@ Public Class frmProductStdList
         End If
 
         Try
-            Dim frm As New frmProductStdAdd(intStdKey)
-            If frm.ShowDialog() = DialogResult.OK Then
-                UpdateList_Std()
-            End If
+            Using frm As New frmProductStdAdd(intStdKey)
+                If frm.ShowDialog() = DialogResult.OK Then
+                    UpdateList_Std()
+                End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
