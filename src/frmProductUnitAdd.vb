@@ -60,6 +60,7 @@ Public Class frmProductUnitAdd
         ' Only an empty entry is rejected. The designer caps the length at 20 characters.
         If txtUnitName.Text.Length = 0 Then
             FUNC_MSGBOX.ShowMsg("단위를 입력하여 주세요.", MsgBoxStyle.Exclamation)
+            pnlMain.Enabled = True
             txtUnitName.Focus()
             Return False
         End If
