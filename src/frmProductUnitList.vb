@@ -99,6 +99,7 @@ Public Class frmProductUnitList
             DBCONN.fnGetExecProcScalar(0, "CS_USER_UNIT_DELETE",
                                        New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@UnitKey", intUnitKey))
+            intUnitKey = 0
             UpdateList_Unit()
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
