@@ -8,10 +8,10 @@ Public Class frmProgramInfo
             dt = DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_PROJECT_SELECT",
                                       New SqlClient.SqlParameter("@ProjectKey", 15))
 
+            txtCurrentVersion.Text = Application.ProductVersion
             If dt.Rows.Count > 0 Then
                 ' With several rows, the last row's values win.
                 For Each row As DataRow In dt.Rows
-                    txtCurrentVersion.Text = Application.ProductVersion
                     ' Exact string match, so any difference from ProductVersion, older or newer,
                     ' offers the update.
                     If row("LastVersion").ToString = Application.ProductVersion Then
@@ -22,6 +22,8 @@ Public Class frmProgramInfo
                         btnUpdate.Visible = True
                     End If
                 Next
+            Else
+                txtLastVersion.Text = String.Empty
             End If
 
         Catch ex As Exception
@@ -48,7 +50,7 @@ Public Class frmProgramInfo
                         vbCrLf + "최신 버전을 다운로드 받아 새로 설치하시기 바랍니다.", vbInformation)
             End If
         Catch ex As Exception
-
+            fnErrorReport(Me.Text, ex)
         End Try
     End Sub
 
