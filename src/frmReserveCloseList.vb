@@ -123,7 +123,8 @@ Public Class frmReserveCloseList
         Try
 
             ' The list reloads only when the add form returns OK.
-            With New frmReserveCloseAdd
+            Using frmAdd As New frmReserveCloseAdd
+            With frmAdd
 
                 '// 창을 출력
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -132,6 +133,7 @@ Public Class frmReserveCloseList
                 End If
 
             End With
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
