@@ -63,7 +63,7 @@ Partial Class frmReserveText
         Me.txtReserveText.Font = New System.Drawing.Font("맑은 고딕", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(129, Byte))
         Me.txtReserveText.ForeColor = System.Drawing.Color.Black
         Me.txtReserveText.Location = New System.Drawing.Point(8, 64)
-        Me.txtReserveText.MaxLength = 40
+        Me.txtReserveText.MaxLength = 0
         Me.txtReserveText.Multiline = True
         Me.txtReserveText.Name = "txtReserveText"
         Me.txtReserveText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
