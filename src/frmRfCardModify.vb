@@ -51,7 +51,10 @@ Public Class frmRfCardModify
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey)})
 
-            ' With no rows, the old card, the PIN and strOldCardRF keep whatever they held before.
+            ' With no rows, the old card, the PIN and strOldCardRF stay blank.
+            strOldCardRF = ""
+            txtOldCard.Text = ""
+            txtKioskPwd.Text = ""
             If dt.Rows.Count > 0 Then
 
                 For Each row As DataRow In dt.Rows
@@ -96,7 +99,7 @@ Public Class frmRfCardModify
         btnCancel.Enabled = False
 
 
-        If txtNewCard.Text.Length = 0 Then
+        If txtNewCard.Text.Trim.Replace(" ", "").Length = 0 Then
 
             Call ShowMsg("입력한 카드 번호가 없습니다. 카드 번호를 입력하여 주세요.", MsgBoxStyle.Exclamation)
             Return False
