@@ -97,10 +97,11 @@ Public Class frmSavedMessageList
 
     Private Sub btnMessageAdd_Click(sender As Object, e As EventArgs) Handles btnMessageAdd.Click
         Try
-            Dim frmConfigSavedMessageAdd As New frmConfigSavedMessageAdd
-            If frmConfigSavedMessageAdd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                Call UpdateList_Message()
-            End If
+            Using frmConfigSavedMessageAdd As New frmConfigSavedMessageAdd
+                If frmConfigSavedMessageAdd.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    Call UpdateList_Message()
+                End If
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
@@ -118,10 +119,11 @@ Public Class frmSavedMessageList
             Try
                 ' The editor gets the selected message's key. The list reloads only when the
                 ' editor returns OK.
-                Dim frmConfigSavedMessageAdd As New frmConfigSavedMessageAdd(CInt(RiverControl.RcCode.fnCtype(lvMessage.SelectedItems(0).Tag).fnCodeRow.Item("MessageKey")))
-                If frmConfigSavedMessageAdd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                    Call UpdateList_Message()
-                End If
+                Using frmConfigSavedMessageAdd As New frmConfigSavedMessageAdd(CInt(RiverControl.RcCode.fnCtype(lvMessage.SelectedItems(0).Tag).fnCodeRow.Item("MessageKey")))
+                    If frmConfigSavedMessageAdd.ShowDialog = Windows.Forms.DialogResult.OK Then
+                        Call UpdateList_Message()
+                    End If
+                End Using
             Catch ex As Exception
                 FUNC_COMMON.fnErrorReport(Me.Text, ex)
             End Try
