@@ -26,21 +26,25 @@ Public Class frmServiceList
     ''' </summary>
     Private Sub btnServiceInternet_Click(sender As Object, e As EventArgs) Handles btnServiceInternet.Click, lblServiceInternet.Click
         Try
-            Dim fc As New RiverControl.frmStoreContactAdd(1, 15, VARS.VARS_LOGIN_USER_KEY, Me.Icon)
-            If fc.ShowDialog() = DialogResult.OK Then
-                Me.DialogResult = DialogResult.OK
-            End If
+            Using fc As New RiverControl.frmStoreContactAdd(1, 15, VARS.VARS_LOGIN_USER_KEY, Me.Icon)
+                If fc.ShowDialog() = DialogResult.OK Then
+                    Me.DialogResult = DialogResult.OK
+                End If
+            End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
     Private Sub btnServiceRecordOn_Click(sender As Object, e As EventArgs) Handles btnServiceRecordOn.Click, lblServiceRecordOn.Click
         Try
-            Dim fc As New RiverControl.frmStoreContactAdd(1, 15, VARS.VARS_LOGIN_USER_KEY, Me.Icon)
-            If fc.ShowDialog() = DialogResult.OK Then
-                Me.DialogResult = DialogResult.OK
-            End If
+            Using fc As New RiverControl.frmStoreContactAdd(1, 15, VARS.VARS_LOGIN_USER_KEY, Me.Icon)
+                If fc.ShowDialog() = DialogResult.OK Then
+                    Me.DialogResult = DialogResult.OK
+                End If
+            End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
 
         End Try
     End Sub
