@@ -95,12 +95,14 @@ Public Class frmSmsPayStep3
             dt = DBCONN.fnGetExecProcSelect(0,
                            "CS_USER_COMPANYINFO_SELECT",
                            New SqlClient.SqlParameter("@UserKey", intUserKey))
+            Dim blnCompanyTF As Boolean = False
             If dt.Rows.Count > 0 Then
                 For Each drw As DataRow In dt.Rows
-                    btnPayMethod5.Visible = drw("CompanyTF")
+                    blnCompanyTF = CBool(drw("CompanyTF"))
+                    btnPayMethod5.Visible = blnCompanyTF
                 Next
             End If
-            If btnPayMethod5.Visible AndAlso
+            If blnCompanyTF AndAlso
                 strProductCode.Equals("limitdate") AndAlso
                     ((intPayPrice >= 200000) Or (AddMonth >= 12)) Then
                 dt = DBCONN.fnGetExecProcSelect(1,
@@ -157,7 +159,7 @@ Public Class frmSmsPayStep3
 			Dim strCashNumber As String = ""
 
 			If strPayMethod = "무통장" Then
-				Dim frm As New frmSmsPayStep4(intUserKey)
+				Using frm As New frmSmsPayStep4(intUserKey)
 				If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
 					blnTaxTF = frm.fnGetTaxReqTF
                     blnCashTF = Not frm.fnGetTaxReqTF
@@ -166,6 +168,7 @@ Public Class frmSmsPayStep3
                 Else
 					Exit Sub
 				End If
+				End Using
 			End If
 
             '프로젝트키 및 거래키 생성
