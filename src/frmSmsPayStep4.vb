@@ -99,8 +99,9 @@ Public Class frmSmsPayStep4
 
     Private Sub btnCompanyInfoModify_Click(sender As Object, e As EventArgs) Handles btnCompanyInfoModify.Click
         Try
-            Dim frm As New frmConfigCompanyInfo(0)
-            frm.ShowDialog()
+            Using frm As New frmConfigCompanyInfo(0)
+                If frm.ShowDialog() = DialogResult.OK Then update_info()
+            End Using
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Text, ex)
         End Try
