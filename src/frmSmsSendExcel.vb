@@ -104,6 +104,8 @@ Public Class frmSmsSendExcel
         pnlMsgInfo.Enabled = False
         btnOk.Enabled = False
         btnCancel.Enabled = False
+        blnFishingTF = False
+        blnSpamDelayTF = False
 
         If UcMsgBox1.fnSetContents.Length = 0 Then
             FUNC_MSGBOX.ShowMsg("전송할 메시지 내용을 먼저 작성하여 주세요.", MsgBoxStyle.Exclamation)
@@ -575,14 +577,13 @@ Public Class frmSmsSendExcel
     End Sub
 
     ''' <summary>
-    ''' ds is cleared before the file dialog opens. Load errors are matched against both Korean and
+    ''' ds is replaced only once a chosen file loads. Load errors are matched against both Korean and
     ''' English framework messages. A message mentioning a process usually means the file is locked
     ''' by Excel.
     ''' </summary>
     Private Sub btnLoad_Click(sender As Object, e As EventArgs) Handles btnLoad.Click
         Try
             OpenFileDialog1.Filter = "Excel file (*.xls;*.xlsx)|*.xls;*.xlsx|All files (*.*)|*.*"
-            ds = New DataSet
             If OpenFileDialog1.ShowDialog() = DialogResult.OK Then
                 ds = RcExcel.fnGetExcelDataSet(OpenFileDialog1.FileName, True)
                 cboExcelSheet.Items.Clear()
