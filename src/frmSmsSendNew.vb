@@ -732,9 +732,10 @@ Public Class frmSmsSendNew
         End Try
 
         Try
-            ' The balance is reloaded here, but the shortage decision uses clNoMoney, which
-            ' sbContentsPriceCal sets from the balance and cost at its last run.
+            ' The balance is reloaded here and the cost recalculated, so clNoMoney, which
+            ' sbContentsPriceCal sets, reflects the current balance.
             sbMessagePrice()
+            Call sbContentsPriceCal()
             If clNoMoney.Visible Then
                 dlg = FUNC_MSGBOX.ShowMsg("현재 현금성 잔액 " & RcUserLib.fnFormatComma(CStr(intSmsMoney)) & "원으로 선택한 회원에게 메시지를 모두 전송할 수 없습니다." & vbCrLf & "지금 전송을 취소하고 충전하시겠습니까?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question)
                 ' Yes opens recharge and stops the send. No sends anyway.
@@ -972,6 +973,7 @@ Public Class frmSmsSendNew
         Dim intReceiverNumber As Integer = 0
         Dim intResult As Integer = 0
         Dim intRes As Integer = 0
+        Dim intRes2 As Integer = 0
 
         Try
             ' Date and time come from separate pickers and are joined with the seconds set to
@@ -1027,6 +1029,8 @@ Public Class frmSmsSendNew
                     For Each lvi As ListViewItem In lvSmsMember.CheckedItems
                         If RcCode.fnCtype(lvi.Tag).fnCodeExists("MemberKey") Then
                             intMemberKey = RcCode.fnCtype(lvi.Tag).fnCodeRow("MemberKey")
+                        Else
+                            intMemberKey = 0
                         End If
                         strName = lvi.SubItems(chMemberName.Index).Text
 
@@ -1050,9 +1054,11 @@ Public Class frmSmsSendNew
                         ' A number already sent to earlier in this run is blanked, so a shared
                         ' number receives one message. Option 3 only falls back to the second
                         ' number when the first is empty.
+                        intRes = 0
                         If (intReceiverNumber = 0 Or intReceiverNumber = 2 Or intReceiverNumber = 3) Then
                             If dicSaveMsgCheck.Contains(strMobile1) Then
                                 strMobile1 = ""
+                                intRes = -5
                             End If
                         End If
 
@@ -1060,6 +1066,7 @@ Public Class frmSmsSendNew
                             If strMobile2.Length > 0 Then
                                 If dicSaveMsgCheck.Contains(strMobile2) Then
                                     strMobile2 = ""
+                                    intRes = -5
                                 End If
                             End If
                         End If
@@ -1118,7 +1125,7 @@ Public Class frmSmsSendNew
                             ' Options 0, 2 and 3 send to the first number. Options 1 and 2 send to
                             ' the second number, and option 3 does so only when the first is
                             ' empty.
-                            If intReceiverNumber = 0 Or intReceiverNumber = 2 Or intReceiverNumber = 3 Then
+                            If (intReceiverNumber = 0 Or intReceiverNumber = 2 Or intReceiverNumber = 3) And strMobile1.Length > 0 Then
                                 If UcMsgBox1.fnSetMsgDiv Then
                                     intRes = FUNC_SMS.fnSmsSend(strMobile1, strSenderNumber, strContents, intMemberKey, strName, dtReserve, strFileName, False, False)
                                 Else
@@ -1131,19 +1138,20 @@ Public Class frmSmsSendNew
                             If (intReceiverNumber = 1 Or intReceiverNumber = 2 Or (intReceiverNumber = 3 And strMobile1.Length = 0)) Then
                                 If strMobile2.Length > 0 Then
                                     If UcMsgBox1.fnSetMsgDiv Then
-                                        intRes = FUNC_SMS.fnSmsSend(strMobile2, strSenderNumber, strContents, intMemberKey, strName, dtReserve, strFileName, False, False)
+                                        intRes2 = FUNC_SMS.fnSmsSend(strMobile2, strSenderNumber, strContents, intMemberKey, strName, dtReserve, strFileName, False, False)
                                     Else
-                                        intRes = FUNC_SMS.fnTalkSend(strMobile2, strSenderNumber, strContents, intMemberKey, strName, dtReserve,
+                                        intRes2 = FUNC_SMS.fnTalkSend(strMobile2, strSenderNumber, strContents, intMemberKey, strName, dtReserve,
                                                                      UcMsgBox1.fnGetKakaoButtonName, UcMsgBox1.fnGetKakaoButtonUrl, UcMsgBox1.fnGetKakaoTempCode, chkAdverTF.Checked, False,
                                                                      UcMsgBox1.fnGetKakaoImageUrl, UcMsgBox1.fnGetKakaoImageLink)
                                     End If
                                     dicSaveMsgCheck.Add(strMobile2)
+                                    If intRes <= 0 Then intRes = intRes2
                                 End If
                             End If
 
-                            ' intRes holds the last send result made, so when both numbers are
-                            ' sent the second result decides how the row is counted. Codes -2 and
-                            ' -4 both count as changed numbers.
+                            ' intRes holds this row's send result. When both numbers are sent, the
+                            ' row counts as sent if either succeeded, otherwise the second result
+                            ' decides. Codes -2 and -4 both count as changed numbers.
                             If intRes > 0 Then
                                 lvi.Checked = False
                                 intSendCount += 1
@@ -1170,7 +1178,7 @@ Public Class frmSmsSendNew
                             ' 10, rows after the 100th success go 10 minutes later and rows after
                             ' the 200th go 20 minutes later.
                             If chkDelayTF.Checked Then
-                                If intSendCount > 0 And intSendCount Mod intDelayCount = 0 Then
+                                If intRes > 0 And intSendCount > 0 And intSendCount Mod intDelayCount = 0 Then
                                     dtReserve = dtReserve.AddMinutes(intDelayMinute)
                                 End If
                             End If

@@ -895,6 +895,47 @@ Public Class MessageTests
             sms.ParentForm.Dispose()
         End Using
     End Sub
+    ' Issue 93: 1번, 2번 모두 전송 from the member window, the first number sent and the second (too
+    ' short) refused: the member counts as sent and is unchecked, so a second press sends nothing again.
+    <Fact>
+    Public Sub SmsToBothNumbersCountsAsSentWhenTheFirstGoesOut()
+        Session.SignIn()
+        Dim strOldReceiver As String = Global.RenriLia.My.MySettings.Default.SMS_RECEIVER_NUMBER
+        Try
+            Using answers As New Answers()
+                OpenMessages(answers, "0232345678").ParentForm.Dispose()
+                Dim add As New frmMemberAddNew()
+                add.Show()
+                Dialogs.Pump(300)
+                add.txtMemberName.Text = strTag & " 두번호"
+                add.txtMobile1.Text = "01066630031"
+                add.txtMobile2.Text = "12345"
+                Dialogs.Click(add.btnOk)
+                Dialogs.Pump(200)
+                Dim info As New frmMemberInfo(add.fnGetMemberKey())
+                add.Dispose()
+                info.Show()
+                Dialogs.Pump(500)
+                Dim blnChecked As Boolean = True
+                answers.Reply("충전하시겠습니까", DialogResult.No)
+                answers.When(Of frmSmsSendNew)(Sub(f) f.BeginInvoke(Sub()
+                                                                        ReserveTests.SelectText(f.cboReceiver, "1번, 2번 모두 전송")
+                                                                        f.chkAdverTF.Checked = False
+                                                                        f.UcMsgBox1.txtContents.Text = strTag & " 두 번호"
+                                                                        Dialogs.Click(f.btnOk)
+                                                                        blnChecked = f.lvSmsMember.Items(0).Checked
+                                                                        f.DialogResult = DialogResult.Cancel
+                                                                    End Sub))
+                Dialogs.Click(info.btnSmsSend)
+                Dialogs.Pump(500)
+                Assert.Contains(answers.Seen, Function(s) s.StartsWith("frmSmsSendResult") AndAlso s.Contains("전송 성공 1"))
+                Assert.False(blnChecked)
+                info.Dispose()
+            End Using
+        Finally
+            Global.RenriLia.My.MySettings.Default.SMS_RECEIVER_NUMBER = strOldReceiver
+        End Try
+    End Sub
     ' Issue 57: the send tab's recipients chosen by 회원 상태 (만기 회원) hold only the expired member.
     <Fact>
     Public Sub RecipientsByStatusHoldOnlyThatStatus()
