@@ -143,6 +143,7 @@ Public Class frmSmsSendNoMember
     End Sub
 
     Private Function fnFormValidCheck() As Boolean
+        blnFishingTF = False
         ' Every "Return False" below leaves these controls disabled. The caller must re-enable
         ' them, as btnOk_Click does on failure and in its Finally block.
         Me.pnlMain.Enabled = False
@@ -214,6 +215,8 @@ Public Class frmSmsSendNoMember
 
                 intSmsMoney = fnGetSmsMoney("SmsMoney")
             Catch ex As Exception
+                fnErrorReport(Text, ex)
+                Return False
             End Try
 
             ' Spam keyword checks run only when no Kakao template code is set, which includes
@@ -422,7 +425,7 @@ Public Class frmSmsSendNoMember
                         intInvalidCellphoneCount += 1
                     ElseIf intSendResult = -2 Then
                         ' 수신대상 휴대폰 번호가 유효하지 않음
-                        intDuplicateCount += 1
+                        intInvalidCellphoneCount += 1
                     ElseIf intSendResult = -3 Then
                         ' 수신대상 휴대폰번호 통신사 확인되지 않음
                         intNoTargetDirectorCount += 1
