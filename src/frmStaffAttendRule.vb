@@ -198,13 +198,14 @@ Public Class frmStaffAttendRule
 
     Private Sub btnGetOtherStaff_Click(sender As Object, e As EventArgs) Handles btnGetOtherStaff.Click
         Try
-            Dim sfrmStaff As New frmStaffSearch("")
+            Using sfrmStaff As New frmStaffSearch("")
             If sfrmStaff.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Call ShowMsg(sfrmStaff.fnGetLoginName() & " 직원의 근무시간 설정을 가져옵니다.", MsgBoxStyle.Information)
                 ' This only fills the controls. intLoginKey is unchanged, so pressing OK saves the
                 ' copied times for this employee, and nothing is written until then.
                 Call UpdateInfo_AttendRule(sfrmStaff.fnGetLoginKey())
             End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Text, ex)
         End Try
