@@ -89,7 +89,7 @@ Public Class frmStaffFileAdd
             ShowMsg("문서 제목을 입력하여 주세요.", MsgBoxStyle.Exclamation)
             txtDocTitle.Focus()
             Return False
-        ElseIf intFileKey = 0 AndAlso blnNewAttachTF = False Then
+        ElseIf intFileKey = 0 AndAlso txtDocFileName.Text.Length = 0 Then
             ShowMsg("첨부 문서를 등록하여 주세요.", MsgBoxStyle.Exclamation)
             btnFileOpen.Focus()
             Return False
@@ -244,6 +244,13 @@ Public Class frmStaffFileAdd
                     strResult = cli.UploadFile(CStr(txtDocFileName.Tag), FtpWorkDir & "board/" & CStr(VARS_LOGIN_USER_KEY Mod 10) & "/" & CStr(VARS_LOGIN_USER_KEY) & "/s_" & CStr(intFileKey) & strFileExt & ".crm", FtpRemoteExists.Overwrite, True, FluentFTP.FtpVerify.None, progress)
 
                     If strResult = FtpStatus.Success Then
+                        If Me.intFileKey > 0 AndAlso strOldFileExt <> strFileExt Then
+                            Try
+                                cli.DeleteFile(FtpWorkDir & "board/" & CStr(VARS_LOGIN_USER_KEY Mod 10) & "/" & CStr(VARS_LOGIN_USER_KEY) & "/s_" & CStr(intFileKey) & strOldFileExt & ".crm")
+                            Catch ex As Exception
+                                '에러 무시
+                            End Try
+                        End If
                         If Me.intFileKey = 0 Then
                             fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "파일 등록", intLoginKey, 0, 0, 0, False)
                             ShowMsg("파일 등록이 완료되었습니다.", MsgBoxStyle.Information)
