@@ -141,7 +141,12 @@ Public Class frmStaffMemberGroupPermit
                         New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                         New SqlClient.SqlParameter("@GroupKey", CInt(li.Tag))
                     ))
+                    If nResult <= 0 Then Exit For
                 Next
+                If nResult <= 0 Then
+                    ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation Or MsgBoxStyle.OkOnly)
+                    Exit Try
+                End If
                 Call FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_UPDATE, "회원 그룹 권한 변경", 0, 0, 0, 0, False)
                 ShowMsg("회원 그룹 권한이 변경되었습니다.", MsgBoxStyle.Information Or MsgBoxStyle.OkOnly)
 
