@@ -67,9 +67,9 @@ Public Class frmTalkDetail
                                 Dim objJson As Newtonsoft.Json.Linq.JObject = Newtonsoft.Json.Linq.JObject.Parse(strButtonInfo)
                                 strName = objJson.Value(Of String)("name")
                                 strUrl = objJson.Value(Of String)("url_mobile")
-                                ' A missing "url_mobile" or "name" key gives Nothing, so .Length
-                                ' throws into the inner Catch and the button stays disabled.
-                                If strUrl.Length = 0 Then
+                                ' A missing "url_mobile" key falls back to "url_pc". A missing "name" key
+                                ' gives Nothing, so .Length throws into the inner Catch and the button stays disabled.
+                                If String.IsNullOrEmpty(strUrl) Then
                                     strUrl = objJson.Value(Of String)("url_pc")
                                 End If
                                 If strName.Length > 0 And strUrl.Length > 0 Then
