@@ -41,7 +41,7 @@ Public Class frmUserRegisterStep4
                         txtPlan2Price.Text = RiverControl.RcUserLib.fnFormatComma(row.Item("PayPrice")) & "원/월"
                         btnPlan2.Text = row.Item("PriceName") & " 선택"
                         btnPlan2.Tag = row.Item("PriceKey")
-
+                        lvPricceTable2.Items.Clear()
                         lvPricceTable2.Items.Add("알림톡", 0).SubItems.Add(row.Item("talk").ToString & "원")
                         lvPricceTable2.Items.Add("친구톡", 0).SubItems.Add(row.Item("talkF").ToString & "원")
                         lvPricceTable2.Items.Add("SMS", 0).SubItems.Add(row.Item("sms").ToString & "원")
