@@ -157,6 +157,7 @@ Public Class frmUserTransferReq
             If intTransKey > 0 Then
                 FUNC_MSGBOX.ShowMsg("멋진 아이디입니다. 이제 양수인 본인 확인을 통하여 양수인 정보를 등록하여 주세요.", MsgBoxStyle.Information)
                 txtUserId.Enabled = False
+                btnUserIdNotChange.Enabled = False
                 btnDupliCheck.Enabled = False
                 btnNewUserAuth.Enabled = True
                 intAuthErrorCnt = 0
@@ -179,7 +180,9 @@ Public Class frmUserTransferReq
                                            New SqlClient.SqlParameter("@NewUserId", "")))
         If intTransKey > 0 Then
             FUNC_MSGBOX.ShowMsg("현재 아이디를 변경하지 않습니다.", MsgBoxStyle.Information)
+            txtUserId.Text = ""
             txtUserId.Enabled = False
+            btnUserIdNotChange.Enabled = False
             btnDupliCheck.Enabled = False
             btnNewUserAuth.Enabled = True
             intAuthErrorCnt = 0
@@ -241,6 +244,7 @@ Public Class frmUserTransferReq
                     FUNC_MSGBOX.ShowMsg("본인 확인이 완료되지 않았습니다. 양수인 본인 확인을 완료하여 주세요.", MsgBoxStyle.Exclamation)
                 End If
             End If
+            frm.Dispose()
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
