@@ -92,6 +92,8 @@ Public Class frmVitaHomeGalleryAdd
                 ' the upload has run.
                 If blnNewAttachTF Then
                     sbDocUpdate(intResult)
+                    ' The row is saved even when the upload does not finish, so the next save updates it.
+                    If DialogResult <> DialogResult.OK Then intGalleryKey = intResult
                 Else
                     If intGalleryKey = 0 Then
                         FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_UPDATE, "[설정] 갤러리 사진 등록", 0, 0, 0, 0, False)
