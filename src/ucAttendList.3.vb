@@ -35,8 +35,8 @@ Partial Public Class ucAttendList
         If Me.DesignMode = True Then Exit Sub
 
         ' The stored value is a tab page Name written by SelectedIndexChanged. Renaming a tab page
-        ' stops an old saved value from matching, and an empty value keeps the designer's tab.
-        If My.Settings.DEFAULT_TAB_ATTEND.Length > 0 Then
+        ' stops an old saved value from matching; such a value, or an empty one, keeps the designer's tab.
+        If My.Settings.DEFAULT_TAB_ATTEND.Length > 0 AndAlso Me.TabControl1.TabPages.ContainsKey(My.Settings.DEFAULT_TAB_ATTEND) Then
             Me.TabControl1.SelectTab(My.Settings.DEFAULT_TAB_ATTEND)
         End If
 
