@@ -54,10 +54,10 @@ Partial Public Class ucAttendList
 
                 For Each dr As DataRow In rows
                     intWork += 1
-                    intWorkRate = intWork / dt.Rows.Count * 100
+                    intWorkRate = intWork / rows.Length * 100
                     ' Progress is reported only on the last row or when the whole percent changes.
                     ' For example, with 250 rows, row 5 reaches 2%.
-                    If intWork = dt.Rows.Count Or Math.Floor(intWorkRate) <> ProgressBar1.Value Then
+                    If intWork = rows.Length Or Math.Floor(intWorkRate) <> ProgressBar1.Value Then
                         BackgroundWorker1.ReportProgress(CInt(intWorkRate))
                     End If
 
