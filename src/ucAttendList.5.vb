@@ -92,6 +92,8 @@ Partial Public Class ucAttendList
                         Case 1
                             lvi.SubItems.Add(VARS_ATTEND.VARS_ATTEND_OUT_NAME, Color.OrangeRed, Color.LightYellow, Font)
                             intOut += 1
+                        Case Else
+                            lvi.SubItems.Add("").BackColor = Color.LightYellow
                     End Select
 
                     Select Case dr("AttendMethod").ToString.ToUpper

@@ -1005,4 +1005,43 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
+    ' Issue 93: a coupon use (neither entry nor exit) keeps its pass and use under 이용권 and 사용
+    ' in 출입 내역; and 출석 체크 cancelled in its window reports nothing done.
+    <Fact>
+    Public Sub CouponUseKeepsItsColumnsAndCancelledCheckInReportsNothing()
+        Session.SignIn()
+        Using dialogs As New Dialogs(DialogResult.Cancel)
+            Dim strTag As String = "CK" & Guid.NewGuid().ToString("N").Substring(0, 6)
+            Dim intKey As Integer = fnAddMember(strTag & " 쿠폰", "")
+            Dim intPay As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PaymentKey", 0),
+                                       New SqlParameter("@MemberKey", intKey), New SqlParameter("@ProductName", "10회권"), New SqlParameter("@ProductType", 2),
+                                       New SqlParameter("@RemainCount", 10), New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1))))
+            Dim use As New frmMemberCouponUseAdd(intKey, intPay)
+            use.Show()
+            Dialogs.Pump(500)
+            Dialogs.Click(use.btnOk)
+            use.Dispose()
+
+            Dim main As New frmMainMdi5()
+            main.Show()
+            Dialogs.Pump(1500)
+            Dim attend As ucAttendList = fnOpenMenu(Of ucAttendList)(main, main.btnAttend)
+            attend.TabControl1.SelectedTab = attend.tabAttendList
+            attend.txtMemberSearch1.Text = strTag
+            Dialogs.Click(attend.btnMemberSearch1)
+            Dialogs.Pump(1500)
+            Assert.Equal({"10회권/1회"}, attend.lvAttendList.Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(11).Text & "/" & i.SubItems(12).Text))
+
+            attend.TabControl1.SelectedTab = attend.tabDailyAttend
+            attend.txtMemberSearchDay.Text = strTag
+            Dialogs.Click(attend.btnMemberSearchDay)
+            Dialogs.Pump(1500)
+            attend.lvAttendDay.Items(0).Checked = True
+            dialogs.Seen.Clear()
+            Dialogs.Click(attend.btnAttendCheck)
+            Dialogs.Pump(500)
+            Assert.DoesNotContain(dialogs.Seen, Function(s) s.Contains("완료"))
+            main.Dispose()
+        End Using
+    End Sub
 End Class
