@@ -56,10 +56,10 @@ Partial Public Class ucAttendList
                 Dim drList As DataRow() = dt.Select(strfilter, VARS.VARS_DEFAULT_SORT)
                 For Each dr As DataRow In drList
                     intWork += 1
-                    ' The percentage is taken against all returned rows, not the filtered list. A
+                    ' The percentage is taken against the filtered list. A
                     ' report goes out on the last row or when the whole percent changes.
-                    intWorkRate = intWork / dt.Rows.Count * 100
-                    If intWork = dt.Rows.Count Or Math.Floor(intWorkRate) <> ProgressBar1.Value Then BackgroundWorker1.ReportProgress(intWorkRate)
+                    intWorkRate = intWork / drList.Length * 100
+                    If intWork = drList.Length Or Math.Floor(intWorkRate) <> ProgressBar1.Value Then BackgroundWorker1.ReportProgress(intWorkRate)
 
                     ' 출석회수 
                     intAttendCount = 0
