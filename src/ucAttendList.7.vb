@@ -288,7 +288,7 @@ Partial Public Class ucAttendList
         End If
 
         Try
-            Dim frmMemberAttendAllCheck As New frmMemberAttendAddAll
+            Using frmMemberAttendAllCheck As New frmMemberAttendAddAll
             Dim dtAttendDate As Date
 
             If frmMemberAttendAllCheck.ShowDialog = DialogResult.OK Then
@@ -320,10 +320,11 @@ Partial Public Class ucAttendList
                     FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "출입 등록", RcCode.fnCtype(LvItem.Tag).fnCode("MemberKey"), 0, 0, 0, False)
 
                 Next
-            End If
 
-            FUNC_MSGBOX.ShowMsg("일괄 출입 체크가 완료되었습니다.", MsgBoxStyle.Information)
-            update_list()
+                FUNC_MSGBOX.ShowMsg("일괄 출입 체크가 완료되었습니다.", MsgBoxStyle.Information)
+                update_list()
+            End If
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
