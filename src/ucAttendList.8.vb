@@ -197,7 +197,7 @@ Partial Public Class ucAttendList
         strWhere = strWhere.Trim.TrimEnd("/")
 
         ' The footer shows the row count with a unit, e.g. 12 rows print as "12명".
-        Dim ui As New RcPrintV2(Me.lvAttendNonMember, "비회원출입현황", Me.dtpAttendDate1.fnGetPrintDate, strWhere,
+        Dim ui As New RcPrintV2(Me.lvAttendNonMember, "비회원출입현황", Me.dtpNonMemberDate.fnGetPrintDate, strWhere,
                                 "", lvAttendNonMember.Items.Count & "명", VARS.VARS_LOGIN_COMPANY_TITLE, True)
 
         Call ui.sbPrintDocument()
@@ -363,10 +363,12 @@ Partial Public Class ucAttendList
         End If
 
         Try
-            ' Rows without a MemberKey code leave intMemberKey at the previous selection's value,
-            ' so popup and SMS still act on that member.
+            ' Rows without a MemberKey code clear intMemberKey, so popup and SMS act on no
+            ' member.
             If fnCtype(Me.lvAttendBoard.SelectedItems(0).Tag).fnCodeExists("MemberKey") Then
                 intMemberKey = fnCtype(Me.lvAttendBoard.SelectedItems(0).Tag).fnCodeRow("MemberKey")
+            Else
+                intMemberKey = 0
             End If
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
