@@ -88,6 +88,7 @@ Public Class ucAttendMember
                     End With
 
                     i += 1
+                    intMemberCount = i
                     If i = 800 Then Exit For
                 Next
             End If
@@ -145,6 +146,7 @@ Public Class ucAttendMember
                     End With
 
                     i += 1
+                    intHomeCount = i
                     If i = 800 Then Exit For
                 Next
             End If
