@@ -63,7 +63,7 @@ Public Class ucComment
     ''' The sender is always the tile, whichever label was double-clicked.
     ''' </summary>
     Private Sub ucComment_DoubleClick(sender As Object, e As EventArgs) Handles txtRegDate.DoubleClick _
-        , txtCommentContents.DoubleClick, txtUserNickName.DoubleClick, MyBase.DoubleClick
+        , txtCommentContents.DoubleClick, txtUserNickName.DoubleClick, txtUserIcon.DoubleClick, MyBase.DoubleClick
 
         RaiseEvent evDoubleClick(Me, e)
     End Sub
