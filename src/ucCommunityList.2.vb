@@ -211,9 +211,10 @@ Partial Public Class ucCommunityList
                             End If
                             lv.ImageIndex = 7
                             intCheckOUT += 1
-                        ' Types -1 and -2 add one subitem here, while types 0 and 1 add two, so
-                        ' the temperature on these rows sits one column further left.
+                        ' Types -1 and -2 add two empty subitems here, as types 0 and 1 add two, so
+                        ' the temperature on these rows stays in its own column.
                         Case -2, -1
+                            lv.SubItems.Add("")
                             lv.SubItems.Add("")
                     End Select
 
