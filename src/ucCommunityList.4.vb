@@ -46,6 +46,7 @@ Partial Public Class ucCommunityList
     Private Sub btnBizLogConfirm_Click(sender As Object, e As EventArgs) Handles btnBizLogConfirm.Click
         ' A log must be marked read before it can be approved. Both flags come from the selected
         ' row's tag, not from intBizLogKey.
+        If lvBizLog.SelectedItems.Count = 0 Then FUNC_MSGBOX.ShowMsg("승인할 업무일지를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation) : Exit Sub
         If Not CBool(fnCtype(lvBizLog.SelectedItems(0).Tag).fnCodeRow("ReadTF")) Then FUNC_MSGBOX.ShowMsg("아직 읽지 않은 업무일지입니다. 먼저 읽음으로 변경해주세요.", MsgBoxStyle.Exclamation) : Exit Sub
         If CBool(fnCtype(lvBizLog.SelectedItems(0).Tag).fnCodeRow("ConfirmTF")) Then FUNC_MSGBOX.ShowMsg("이미 승인된 업무일지입니다.", MsgBoxStyle.Exclamation) : Exit Sub
 
