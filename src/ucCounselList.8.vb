@@ -301,6 +301,10 @@ Partial Public Class ucCounselList
     Private Sub btnMonthlyRemove_Click(sender As Object, e As EventArgs) Handles btnMonthlyRemove.Click
         ' Needs a selected row, because element (0) of SelectedItems is read. The AttachImage code
         ' of that row is passed on so the removal can deal with the attached image.
+        If lvCounselMonthly.SelectedItems.Count = 0 Then
+            FUNC_MSGBOX.ShowMsg("삭제할 상담 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
+            Return
+        End If
         Dim strImageCode As String = RiverControl.RcCode.fnCtype(lvCounselMonthly.SelectedItems(0).Tag).fnCode("AttachImage").ToString
         sbMemberCounselRemove(strImageCode)
     End Sub
@@ -420,6 +424,10 @@ Partial Public Class ucCounselList
     Private Sub btnQuesListRemove_Click(sender As Object, e As EventArgs) Handles btnQuesListRemove.Click
         ' Same rule as the monthly remove: a row must be selected, and its AttachImage code goes
         ' to the removal.
+        If lvCounselMemberQues.SelectedItems.Count = 0 Then
+            FUNC_MSGBOX.ShowMsg("삭제할 상담 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
+            Return
+        End If
         Dim strImageCode As String = RiverControl.RcCode.fnCtype(lvCounselMemberQues.SelectedItems(0).Tag).fnCode("AttachImage").ToString
         sbMemberCounselRemove(strImageCode)
     End Sub
@@ -515,6 +523,10 @@ Partial Public Class ucCounselList
     Private Sub btnQuesRemove_Click(sender As Object, e As EventArgs) Handles btnQuesRemove.Click
         ' Same rule as the monthly remove: a row must be selected, and its AttachImage code goes
         ' to the removal.
+        If lvCounselQuesMember.SelectedItems.Count = 0 Then
+            FUNC_MSGBOX.ShowMsg("삭제할 상담 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
+            Return
+        End If
         Dim strImageCode As String = RiverControl.RcCode.fnCtype(lvCounselQuesMember.SelectedItems(0).Tag).fnCode("AttachImage").ToString
         sbMemberCounselRemove(strImageCode)
     End Sub
