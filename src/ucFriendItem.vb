@@ -41,8 +41,10 @@ Public Class ucFriendItem
                     ' default icon below applies.
                     If (blnPhotoTF = True) Then
                         If (System.IO.File.Exists(strFileName) = True) Then
-                            ' FromFile keeps the file open while the image is in use.
-                            picMemberPhoto.Image = System.Drawing.Image.FromFile(strFileName)
+                            ' The image is copied so the file is not held open while it is in use.
+                            Using imgFile As System.Drawing.Image = System.Drawing.Image.FromFile(strFileName)
+                                picMemberPhoto.Image = New System.Drawing.Bitmap(imgFile)
+                            End Using
                         End If
 
                     End If
