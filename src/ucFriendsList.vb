@@ -35,7 +35,12 @@ Public Class ucFriendsList
                 New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New System.Data.SqlClient.SqlParameter("@MemberKey", intMemberKey)})
 
+            Dim oldItems(pnlMemberFriends.Controls.Count - 1) As Control
+            pnlMemberFriends.Controls.CopyTo(oldItems, 0)
             pnlMemberFriends.Controls.Clear()
+            For Each oldItem As Control In oldItems
+                oldItem.Dispose()
+            Next
 
             Dim intRowCount As Integer = 0
             If dt.Rows.Count > 0 Then
