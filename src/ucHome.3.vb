@@ -183,10 +183,9 @@ Partial Public Class ucHome
 
                             ' The entry is placed in the shown year using only the month and day
                             ' of EventDate. An EventDate of 29 February in a non-leap shown year
-                            ' makes this constructor throw, and the Catch below then drops the
-                            ' remaining birthdays.
-                            .DateStart = New DateTime(dtpCalendar.Year, CType(dr("EventDate"), Date).Month, CType(dr("EventDate"), Date).Day)
-                            .DateEnd = New DateTime(dtpCalendar.Year, CType(dr("EventDate"), Date).Month, CType(dr("EventDate"), Date).Day)
+                            ' is placed on 28 February.
+                            .DateStart = New DateTime(dtpCalendar.Year, CType(dr("EventDate"), Date).Month, Math.Min(CType(dr("EventDate"), Date).Day, DateTime.DaysInMonth(dtpCalendar.Year, CType(dr("EventDate"), Date).Month)))
+                            .DateEnd = New DateTime(dtpCalendar.Year, CType(dr("EventDate"), Date).Month, Math.Min(CType(dr("EventDate"), Date).Day, DateTime.DaysInMonth(dtpCalendar.Year, CType(dr("EventDate"), Date).Month)))
 
                             .Subject = memberName & " 생일"
                             .Contents = memberInfo
@@ -336,7 +335,7 @@ Partial Public Class ucHome
                             End Select
 
 
-                            .Contents = VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNAME & ": " & fnGetName(CType(dr("MemberKey"), Integer), CType(dr("MemberName"), String)) & vbNewLine _
+                            .Contents = VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNAME & ": " & If(dr("MemberName").ToString.Length > 0, fnGetName(CType(dr("MemberKey"), Integer), CType(dr("MemberName"), String)), "(모름)") & vbNewLine _
                                             & VARS_CUSTOMNAME.CUSTOM_NAME_NICKNAME & ": " & dr("NickName").ToString() & vbNewLine _
                                             & VARS_CUSTOMNAME.CUSTOM_NAME_MOBILE1 & ": " & RcUserLib.fnFormatPhoneNumber(dr("Mobile1").ToString(), VARS_MENUUSE.VARS_MOBILE_MASK_INFO_TF) & vbNewLine _
                                             & "──────────────────────" & vbNewLine _

@@ -129,6 +129,48 @@ Public Class HomeStatusTests
         End Using
     End Sub
 
+    ' Issue 93: the home calendar's member view (F) shows, in a February without a 29th, the
+    ' birthday of a member born on 29 February, on the 28th.
+    <Fact>
+    Public Sub HomeMemberCalendarShowsALeapDayBirthdayInAYearWithout()
+        Session.SignIn()
+        Dim strName As String = "윤일-" & strTag
+        Using New Dialogs()
+            Dim add As New frmMemberAddNew()
+            add.Show()
+            Dialogs.Pump(300)
+            add.txtMemberName.Text = strName
+            GetType(Form).GetMethod("OnActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(add, {EventArgs.Empty})
+            ReserveTests.SelectText(add.cboBirthMonth, "2월")
+            add.txtBirthDay.Text = "29"
+            Dialogs.Click(add.btnOk)
+            Dialogs.Pump(200)
+            add.Dispose()
+        End Using
+        Dim cfg = Global.RenriLia.My.MySettings.Default
+        Dim strDefaultWas As String = cfg.CONFIG_HOME_DEFAULT
+        cfg.CONFIG_HOME_DEFAULT = "F"
+        Try
+            Dim dtpFeb As Date = New Date(Today.Year, 2, 28)
+            While dtpFeb < New Date(Today.Year, Today.Month, 1) OrElse Date.IsLeapYear(dtpFeb.Year)
+                dtpFeb = New Date(dtpFeb.Year + 1, 2, 28)
+            End While
+            Dim home As New ucHome()
+            Using New Dialogs()
+                Dim frm As Form = Host(home)
+                WaitFor(home.BackgroundWorker1)
+                For i As Integer = 1 To (dtpFeb.Year - Today.Year) * 12 + 2 - Today.Month
+                    Dialogs.Click(home.btnNextMonth)
+                    WaitFor(home.BackgroundWorker1)
+                Next
+                Assert.Contains(strName & " 생일@" & dtpFeb.ToString("yyyy-MM-dd 00:00"), ReserveTests.fnSubjects(home.UcCalendar1.getCalendar.Appointments))
+                frm.Dispose()
+            End Using
+        Finally
+            cfg.CONFIG_HOME_DEFAULT = strDefaultWas
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SalesStatisticsCountAndSumAProductsSalesOfTheMonth()
         Session.SignIn()
