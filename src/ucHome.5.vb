@@ -472,6 +472,8 @@ Partial Public Class ucHome
         End Try
     End Sub
 
+    Private fntLabel As Font
+
     Private Sub TableLayoutPanel1_SizeChanged(sender As Object, e As EventArgs) Handles TableLayoutPanel1.SizeChanged
         sbListSizeChanged()
     End Sub
@@ -507,6 +509,8 @@ Partial Public Class ucHome
             lblPayment.Font = fntReg
             lblNewMember.Font = fntReg
             lblUseInfo.Font = fntReg
+            If fntLabel IsNot Nothing Then fntLabel.Dispose()
+            fntLabel = fntReg
         Else
             Dim fntReg = New Font(lblCounsel.Font.Name, 14, FontStyle.Bold)
             lblCounsel.Font = fntReg
@@ -515,6 +519,8 @@ Partial Public Class ucHome
             lblPayment.Font = fntReg
             lblNewMember.Font = fntReg
             lblUseInfo.Font = fntReg
+            If fntLabel IsNot Nothing Then fntLabel.Dispose()
+            fntLabel = fntReg
         End If
 
     End Sub
