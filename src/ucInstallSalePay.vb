@@ -26,6 +26,7 @@ Public Class ucInstallSalePay
     ''' filtering.
     ''' </summary>
     Private FORM_LOAD_COMPLETE_TF As Boolean = False
+    Private blnReloadPending As Boolean = False
 
     Private Sub ucInstallSalePay_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Call sbInitCustomName() '환경설정 정보
@@ -70,6 +71,10 @@ Public Class ucInstallSalePay
             pnlSales.Visible = False
             ' This drops every existing room control along with any session held in it, so a
             ' rebuild loses unsettled usage.
+            selectRoom = Nothing
+            Do While pnlSales.Controls.Count > 0
+                pnlSales.Controls(0).Dispose()
+            Loop
             pnlSales.Controls.Clear()
 
 
@@ -112,9 +117,10 @@ Public Class ucInstallSalePay
 
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF = False Then Exit Sub
-        ' A call made while a load is running does not start a new load. It only requests
-        ' cancellation and returns.
+        ' A call made while a load is running does not start a new load. It requests
+        ' cancellation and schedules one reload for when the running load completes.
         If BackgroundWorker1.IsBusy = True Then
+            blnReloadPending = True
             BackgroundWorker1.CancelAsync()
             Exit Sub
         End If
@@ -131,7 +137,7 @@ Public Class ucInstallSalePay
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Call UpdateList_InstallSale()
+        Me.Invoke(New MethodInvoker(AddressOf UpdateList_InstallSale))
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
@@ -143,6 +149,10 @@ Public Class ucInstallSalePay
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If blnReloadPending = True Then
+            blnReloadPending = False
+            Call update_list()
+        End If
     End Sub
 
     Private Sub UpdateList_InstallSale()
@@ -706,7 +716,7 @@ Public Class ucInstallSalePay
             Dim frm As frmInstallSaleProductSelect
 
 
-            dt = DBCONN.fnGetExecProcSelect(0,
+            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0,
                                                 "CS_MEMBER_PAYMENT_SELECT_SERVICE",
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@MemberKey", intMemberKey),
