@@ -224,7 +224,11 @@ Public Class ucMemberAdd
             End If
 
         Catch ex As Exception
-            intResult = -99
+            If intResult > 0 Then
+                intMemberKey = intResult
+            Else
+                intResult = -99
+            End If
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally
             pnlMemberInfo.Enabled = True
@@ -232,7 +236,7 @@ Public Class ucMemberAdd
         End Try
 
         ' Callers get the new member key when it is positive, -3 when the member limit is reached,
-        ' -99 when an exception was caught here, and any other value of zero or less for other
+        ' -99 when an exception was caught here before a key was returned, and any other value of zero or less for other
         ' failures.
         Return intResult
     End Function
@@ -255,10 +259,11 @@ Public Class ucMemberAdd
             If intDupliCount > 0 Then
 
                 Try
-                    Dim frm As frmMemberDupliCheck = New frmMemberDupliCheck("", txtMobile1.Text.Replace("-", ""))
-                    ' DuplicateMobile fires only when the dialog closes with OK. It carries the
-                    ' key of the member picked there.
-                    If frm.ShowDialog() = DialogResult.OK Then RaiseEvent DuplicateMobile(frm.fnGetMemberKey())
+                    Using frm As frmMemberDupliCheck = New frmMemberDupliCheck("", txtMobile1.Text.Replace("-", ""))
+                        ' DuplicateMobile fires only when the dialog closes with OK. It carries the
+                        ' key of the member picked there.
+                        If frm.ShowDialog() = DialogResult.OK Then RaiseEvent DuplicateMobile(frm.fnGetMemberKey())
+                    End Using
                 Catch ex As Exception
                     FUNC_COMMON.fnErrorReport(Me.Text, ex)
                 End Try
