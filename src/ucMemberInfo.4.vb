@@ -182,14 +182,16 @@ Partial Public Class ucMemberInfo
 
         Try
 
-            Dim frm As frmMemberRemove = New frmMemberRemove(intMemberKey)
+            Using frm As frmMemberRemove = New frmMemberRemove(intMemberKey)
 
-            If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' Cleared before reloading, so nothing afterwards points at the deleted member.
-                intMemberKey = 0
-                update_list()
-                UcMemberInfoDetail1.fnSetMemberKey(0)
-            End If
+                If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+                    ' Cleared before reloading, so nothing afterwards points at the deleted member.
+                    intMemberKey = 0
+                    update_list()
+                    UcMemberInfoDetail1.fnSetMemberKey(0)
+                End If
+
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
@@ -309,13 +311,15 @@ Partial Public Class ucMemberInfo
     Private Sub sbListColumnModify()
         Try
 
-            Dim frmColumnModify As frmListColumnModify = New frmListColumnModify()
+            Using frmColumnModify As frmListColumnModify = New frmListColumnModify()
 
-            If frmColumnModify.ShowDialog = Windows.Forms.DialogResult.OK Then
+                If frmColumnModify.ShowDialog = Windows.Forms.DialogResult.OK Then
 
-                Call fnSetListViewColumnItem()
+                    Call fnSetListViewColumnItem()
 
-            End If
+                End If
+
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
