@@ -121,7 +121,7 @@ Partial Public Class ucMemberInfoDetail
             mnuLogisAdd.Visible = True
             mnuPayLine.Visible = True
         Else
-            mnuLogisAdd.Visible = True
+            mnuLogisAdd.Visible = False
             mnuPayLine.Visible = False
         End If
         mnuKsCatCancel.Visible = False
