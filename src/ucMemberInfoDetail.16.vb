@@ -112,6 +112,8 @@ Partial Public Class ucMemberInfoDetail
     End Sub
 
     Private Sub sbMemberLogisModify()
+        intMemberDataKey = 0
+        lvMemberLogis_SelectedIndexChanged(Nothing, Nothing)
         If intMemberDataKey = 0 Then
             ShowMsg("수정할 배송 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -126,6 +128,8 @@ Partial Public Class ucMemberInfoDetail
     End Sub
 
     Private Sub btnLogisRemove_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMemberLogisRemove.Click
+        intMemberDataKey = 0
+        lvMemberLogis_SelectedIndexChanged(Nothing, Nothing)
         If intMemberDataKey = 0 Then
             ShowMsg("삭제할 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -243,6 +247,8 @@ Partial Public Class ucMemberInfoDetail
     End Sub
 
     Private Sub sbMemberCallModify()
+        intMemberDataKey = 0
+        lvMemberCall_SelectedIndexChanged(Nothing, Nothing)
         If intMemberDataKey = 0 Then
             ShowMsg("수정할 통화 목록을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -302,6 +308,8 @@ Partial Public Class ucMemberInfoDetail
     End Sub
 
     Private Sub btnMemberFileModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMemberFileModify.Click
+        intMemberDataKey = 0
+        lvMemberInfoFile_SelectedIndexChanged(Nothing, Nothing)
         If intMemberDataKey = 0 Then
             ShowMsg("수정할 문서를 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
@@ -384,7 +392,7 @@ Partial Public Class ucMemberInfoDetail
         ' panels hide, and at 1102 or wider each comes back only if its feature is enabled.
         If My.Settings.CONFIG_MEMBERINFO_VIEW_MODE = "A" Then
             If pnlBase.Width < 1102 Then
-                If pnlMemberTagMain.Visible = True Then
+                If pnlMemberTagMain.Visible = True Or pnlMemberFriendMain.Visible = True Then
                     pnlMemberTagMain.Visible = False
                     pnlMemberFriendMain.Visible = False
                 End If
