@@ -11,6 +11,10 @@ Partial Public Class ucMemberInfoDetail
     Inherits System.Windows.Forms.UserControl
 
     Private Sub BackgroundWorker2_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker2.DoWork
+        If Me.InvokeRequired Then
+            Me.Invoke(New DoWorkEventHandler(AddressOf BackgroundWorker2_DoWork), sender, e)
+            Return
+        End If
         Try
             Cursor = Cursors.WaitCursor
 
@@ -302,6 +306,10 @@ Partial Public Class ucMemberInfoDetail
     End Sub
 
     Private Sub BackgroundWorker3_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker3.DoWork
+        If Me.InvokeRequired Then
+            Me.Invoke(New DoWorkEventHandler(AddressOf BackgroundWorker3_DoWork), sender, e)
+            Return
+        End If
         Try
             dtMemberSub = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_CARD_SELECT", _
                         {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey)})
