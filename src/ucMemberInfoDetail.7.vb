@@ -9,6 +9,12 @@ Partial Public Class ucMemberInfoDetail
             dtMemberTag = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_TAG_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey))
 
             ' Clearing first keeps repeated calls from stacking duplicate tag labels.
+            For i As Integer = pnlMemberTags.Controls.Count - 1 To 0 Step -1
+                Dim oldCtl As Control = pnlMemberTags.Controls(i)
+                Dim oldFont As Font = oldCtl.Font
+                oldCtl.Dispose()
+                If oldFont IsNot pnlMemberTags.Font Then oldFont.Dispose()
+            Next
             pnlMemberTags.Controls.Clear()
 
             Dim lbl As Label
