@@ -207,12 +207,13 @@ Partial Public Class ucMemberList
 
         Else
             Try
-                Dim frmRemove As New frmMemberRemove(intMemberKey)
-                If frmRemove.ShowDialog() = DialogResult.OK Then
-                    ' The key is cleared so that later actions do not target the removed member.
-                    intMemberKey = 0
-                    update_list()
-                End If
+                Using frmRemove As New frmMemberRemove(intMemberKey)
+                    If frmRemove.ShowDialog() = DialogResult.OK Then
+                        ' The key is cleared so that later actions do not target the removed member.
+                        intMemberKey = 0
+                        update_list()
+                    End If
+                End Using
 
             Catch ex As Exception
                 fnErrorReport(Me.Text, ex)
