@@ -362,11 +362,11 @@ Partial Public Class ucMemberList
             ' This is the dialog instance passed to RunWorkerAsync, so its control values are read
             ' once per member while the loop runs.
             Dim main_od As frmMemberModifyAll = e.Argument
-            For Each item As ListViewItem In lvMemberListModify.CheckedItems
+            For Each item As ListViewItem In CType(Me.Invoke(New Func(Of ListViewItem())(Function() lvMemberListModify.CheckedItems.Cast(Of ListViewItem)().ToArray())), ListViewItem())
                 ' Each member gets one procedure call carrying every field. The paired TF flag
                 ' beside each value tells the procedure whether that field should change, so
                 ' unchecked fields are still sent.
-                fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_ALL", {
+                Dim prm As SqlParameter() = CType(Me.Invoke(New Func(Of SqlParameter())(Function() New SqlParameter() {
                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), '수정자
                            New SqlParameter("@MemberKey", CInt(RcCode.fnCtype(item.Tag).fnCodeRow("MemberKey"))), '회원고유키
                            New SqlParameter("@MemberGroupTF", main_od.chkMemberGroupTF.Checked), '회원그룹 수정여부
@@ -401,7 +401,8 @@ Partial Public Class ucMemberList
                            New SqlParameter("@RegReasonKey", CInt(RcCode.fnGetComboValue(main_od.cboRegReason))), '등록사유
                            New SqlParameter("@AdverChannelTF", main_od.chkAdverChannelTF.Checked), '유입경로여부
                            New SqlParameter("@AdverChannelKey", CInt(RcCode.fnGetComboValue(main_od.cboAdverChannel))) '유입경로
-                           })
+                           })), SqlParameter())
+                fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_ALL", prm)
 
                 intWork += 1 '작업횟수 +1
                 intWorkRate = (intWork / intWorkMax) * 100 '작업률 %로 환산
@@ -508,7 +509,7 @@ Partial Public Class ucMemberList
                 lv = lvMemberListPrivacy
             End If
 
-            For Each item As ListViewItem In lv.CheckedItems
+            For Each item As ListViewItem In CType(Me.Invoke(New Func(Of ListViewItem())(Function() lv.CheckedItems.Cast(Of ListViewItem)().ToArray())), ListViewItem())
                 '테스트 계정 제외
                 If VARS_LOGIN_TEST_MODE_TF = True And CInt(RcCode.fnCtype(item.Tag).fnCodeRow("MemberKey")) = 1 Then Continue For
                 ' Only removals that return True are counted. A skipped test account or a failed
@@ -654,6 +655,8 @@ Partial Public Class ucMemberList
                     Next
                 Catch ex As Exception
                     fnErrorReport(Me.Text, ex)
+                    update_list() '리스트 업데이트
+                    Return
                 End Try
                 '작업 로그
                 fnAddWorking(WORK_RUN, "회원 일괄 연장", 0, 0, 0, 0, False)
