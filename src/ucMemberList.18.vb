@@ -384,7 +384,7 @@ Partial Public Class ucMemberList
             Dim frmMemberPhotoList As New frmMemberPhotoList(intMemberKey)
             frmMemberPhotoList.ShowDialog()
         Catch ex As Exception
-
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
     End Sub
 #End Region
@@ -485,6 +485,14 @@ Partial Public Class ucMemberList
         End Try
     End Sub
 
+    Private Function fnGetCheckedPrivacyItems() As List(Of ListViewItem)
+        Dim lstItems As New List(Of ListViewItem)
+        For Each lvItem As ListViewItem In lvMemberListPrivacy.CheckedItems
+            lstItems.Add(lvItem)
+        Next
+        Return lstItems
+    End Function
+
     ' 수신동의 요청문자 발송
     Private Sub BackgroundWorker5_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker5.DoWork
         Try
@@ -495,6 +503,7 @@ Partial Public Class ucMemberList
             Dim strMsg As String = ""
             Dim strParam As String = ""
             Dim strLink As String = ""
+            Dim intReqMemberKey As Integer = 0
 
             Dim strSenderNum As String = RcCode.fnCtype(frmMemberPriavcyRequest.cboSender.SelectedItem).fnCode("SenderNumber").ToString
             Dim blnKakaoMsgCheck = frmMemberPriavcyRequest.chkAuthMethod.Checked
@@ -507,16 +516,17 @@ Partial Public Class ucMemberList
                 strMsg = "저희 서비스를 선택해 주셔서 감사합니다." & vbCrLf & vbCrLf & "회원 가입 진행을 위하여 아래의 이용약관을 확인 후 동의하여 주시기 바랍니다."
             End If
 
-            For Each lvItem As ListViewItem In lvMemberListPrivacy.CheckedItems
-                ' This reassigns the screen-level intMemberKey for every member. When the loop
-                ' ends it holds the last processed member, not the row the user had selected.
-                intMemberKey = CInt(RcCode.fnCtype(lvItem.Tag).fnCodeRow("MemberKey"))
+            Dim lstChecked As List(Of ListViewItem) = CType(Me.Invoke(New Func(Of List(Of ListViewItem))(AddressOf fnGetCheckedPrivacyItems)), List(Of ListViewItem))
+            For Each lvItem As ListViewItem In lstChecked
+                ' The member key is kept in a local variable, so the screen-level intMemberKey
+                ' keeps the row the user had selected.
+                intReqMemberKey = CInt(RcCode.fnCtype(lvItem.Tag).fnCodeRow("MemberKey"))
                 strMemberName = CStr(RcCode.fnCtype(lvItem.Tag).fnCodeRow("MemberName"))
                 strMemberMobile = CStr(RcCode.fnCtype(lvItem.Tag).fnCodeRow("Mobile1"))
 
                 ' The user key and member key go into the link only in the encrypted form built on
                 ' the next line.
-                strParam = String.Format("U={0}&M={1}", VARS_LOGIN_USER_KEY, intMemberKey)
+                strParam = String.Format("U={0}&M={1}", VARS_LOGIN_USER_KEY, intReqMemberKey)
 
                 strLink = String.Format("https://consent.example/agree/?q={0}", RcUserLib.fnGetEncryptAES(strParam, "csid"))
 
@@ -528,10 +538,10 @@ Partial Public Class ucMemberList
                     ' The send result is ignored. A failed send does not stop the loop, and
                     ' intWork still counts that member, so the logged count is attempts, not
                     ' deliveries.
-                    If fnSmsSend(strMemberMobile, strSenderNum, strSendMsg, intMemberKey, strMemberName, Now(), "", True) > 0 Then
+                    If fnSmsSend(strMemberMobile, strSenderNum, strSendMsg, intReqMemberKey, strMemberName, Now(), "", True) > 0 Then
                     End If
                 Else
-                    fnTalkSend(strMemberMobile, strSenderNum, strMsg, intMemberKey, strMemberName, Now(), "약관 동의", strLink, "VC46", False, True, "", "")
+                    fnTalkSend(strMemberMobile, strSenderNum, strMsg, intReqMemberKey, strMemberName, Now(), "약관 동의", strLink, "VC46", False, True, "", "")
                 End If
 
                 intWork += 1
