@@ -135,9 +135,7 @@ Partial Public Class ucMemberList
         chMemberPointModify.Width = IIf(bPoint.ToString, 80, 0)
 
         btnMemberPoint.Visible = bPoint.ToString
-        ' The info-add permission below assigns Enabled again, and that later value is the one
-        ' kept.
-        btnMemberPointInit.Enabled = bPoint.ToString
+        btnMemberPointInit.Visible = bPoint.ToString
 
         '-- 문서
         ''''''''''''''''''''''''''''''''''''''''''''
