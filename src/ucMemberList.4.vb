@@ -395,7 +395,7 @@ Partial Public Class ucMemberList
             chMemberGroupTag.Text = CUSTOM_NAME_MEMBERGROUP
 
             '문자태그 - 첫번째 휴대전화번호
-            chMobile1Rent.Text = CUSTOM_NAME_MOBILE1
+            chMobile1Tag.Text = CUSTOM_NAME_MOBILE1
 
             '개인정보동의 - 회원번호
             chMemberNoPrivacy.Text = CUSTOM_NAME_MEMBERNO
