@@ -80,6 +80,8 @@ Partial Public Class ucOnlineList
 
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
 
+        ' The lists are filled on the UI thread, as they touch its controls.
+        Invoke(New MethodInvoker(Sub()
         Try
 
             ' New-data icons are refreshed before the list of the current tab, on every load.
@@ -100,6 +102,7 @@ Partial Public Class ucOnlineList
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Text, ex)
         End Try
+                                 End Sub))
 
     End Sub
 
