@@ -278,7 +278,10 @@ Partial Public Class ucOnlineList
                                                   New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                   New SqlParameter("@AlbumKey", intDataKey)
                                                   )
-            ' Controls.Clear removes the old tiles without disposing them.
+            ' The old tiles and captions are disposed before the pane is cleared.
+            For i As Integer = pnlPhotoList.Controls.Count - 1 To 0 Step -1
+                pnlPhotoList.Controls(i).Dispose()
+            Next
             pnlPhotoList.Controls.Clear()
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
