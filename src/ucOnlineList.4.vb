@@ -198,7 +198,8 @@ Partial Public Class ucOnlineList
     End Sub
     Private Sub btnNoticeRemove_Click(sender As Object, e As EventArgs) Handles btnNoticeRemove.Click
 
-        If intDataKey = 0 Then
+        Dim intNoticeKey As Integer = lvNotice.fnSelectKey("NoticeKey")
+        If intNoticeKey = 0 Then
             ShowMsg("삭제할 공지사항을 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
@@ -216,7 +217,7 @@ Partial Public Class ucOnlineList
             ' anything else shows the generic error.
             If CInt(fnGetExecProcScalar(0, "CS_APP_NOTICE_DELETE",
                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
-                            New SqlParameter("@NoticeKey", intDataKey))) > 0 Then
+                            New SqlParameter("@NoticeKey", intNoticeKey))) > 0 Then
 
                 ' Cleared before the refresh so a second modify or remove needs a new selection.
                 intDataKey = 0
