@@ -239,6 +239,8 @@ Partial Public Class ucOnlineList
                 Dim frm As New frmAppMemberSenderSelect
                 If frm.ShowDialog = DialogResult.OK Then
                     strPhoneNumber = frm.fnGetSenderNumber()
+                Else
+                    Exit Sub
                 End If
                 ' Each selected entry is sent on its own. Only sends that succeed are counted, and
                 ' the summary and refresh happen only when at least one succeeded.
