@@ -441,12 +441,13 @@ Partial Public Class ucPaymentList
 
         Try
 
-            Dim frmSub As New frmAccountAdd(blnInOutTF)
+            Using frmSub As New frmAccountAdd(blnInOutTF)
             ' The list is reloaded only when the dialog closes with OK. A cancel leaves it as it
             ' was.
             If frmSub.ShowDialog() = DialogResult.OK Then
                 update_list()
             End If
+            End Using
 
 
         Catch ex As Exception
@@ -485,10 +486,11 @@ Partial Public Class ucPaymentList
             ' needs the info-add permission. Value 3 edits a stock entry. Any other value does
             ' nothing.
             If intDealDiv = 1 Then
-                Dim frmSub As New frmAccountAdd(intAccountKey)
+                Using frmSub As New frmAccountAdd(intAccountKey)
                 If frmSub.ShowDialog() = DialogResult.OK Then
                     update_list()
                 End If
+                End Using
 
             ElseIf intDealDiv = 2 Then
 
