@@ -274,11 +274,12 @@ Partial Public Class ucPaymentList
             End If
         Catch ex As Exception
             fnErrorReport(Text, ex)
+            Exit Sub
         Finally
             lvTax.EndUpdate()
             Me.Cursor = Cursors.Default
         End Try
-        ' This runs after Finally, so the export happens even when an error was reported above.
+        ' This runs after Finally, and only when no error was reported above.
         ' With no matching rows, the file holds only the five blank rows.
         RcExcel.fnExcelOutputNonCSV(lvTax, "일반회계_홈택스용", True, True, True)
     End Sub
