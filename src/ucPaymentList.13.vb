@@ -361,11 +361,11 @@ Partial Public Class ucPaymentList
                 Const intExcelColumnCount As Integer = 14
 
                 ' The count check comes before the header check, so the name comparisons on
-                ' indexes 0–13 do not go out of range.
+                ' indexes 0–14 do not go out of range.
                 If dsExcel.Tables(0).Rows.Count = 0 Then
                     FUNC_MSGBOX.ShowMsg("선택한 엑셀 파일에 입력 가능한 데이터가 없습니다.", MsgBoxStyle.Exclamation)
                     Exit Sub
-                ElseIf dsExcel.Tables(0).Columns.Count < intExcelColumnCount Then
+                ElseIf dsExcel.Tables(0).Columns.Count <= intExcelColumnCount Then
                     FUNC_MSGBOX.ShowMsg("입력 가능한 지정된 엑셀 파일이 아닙니다. 지정된 양식을 이용해주세요." & vbNewLine & _
                                         "(송장 등록 엑셀 다운를 클릭하여, 지정 양식을 다운받을 수 있습니다.)", MsgBoxStyle.Exclamation)
                     Exit Sub
