@@ -14,7 +14,7 @@ Partial Public Class ucPaymentList
     Private Sub btnLogisLogisAdd_Click(sender As Object, e As EventArgs) Handles btnLogisLogisAdd.Click
         ' intPaymentKey is an Integer, so comparing it with Nothing is the same as comparing it
         ' with 0. A key of 0 means no row has been picked yet.
-        If intPaymentKey = Nothing Then
+        If intPaymentKey = Nothing OrElse lvLogisExcel.SelectedItems.Count = 0 Then
             ShowMsg("발송할 판매 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
