@@ -11,6 +11,8 @@ Partial Public Class ucPaymentList
 
 	Public WithEvents btnLogisLogisAdd As RiverControl.RiverButtonTop
 
+	Private blnReloadPending As Boolean = False
+
 	''' <summary>
 	''' The flag is set only after all three init steps. SelectTab in sbInitPermit fires
 	''' SelectedIndexChanged, and update_list ignores that call while the flag is False. The list
@@ -290,9 +292,10 @@ Partial Public Class ucPaymentList
 
 	Private Sub update_list()
 		If FORM_LOAD_COMPLETE_TF = True Then
-			' A call while the worker is running only asks it to cancel and returns. It does not
-			' start another load, so the newly chosen tab is loaded on the next call.
+			' A call while the worker is running asks it to cancel and returns. Another load then
+			' starts when that run completes, so the newly chosen tab is loaded.
 			If BackgroundWorker1.IsBusy = True Then
+				blnReloadPending = True
 				BackgroundWorker1.CancelAsync()
 			Else
 				' Progress counters and the display are reset before each run so a new load starts
@@ -357,6 +360,11 @@ Partial Public Class ucPaymentList
 	Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
 		' The panel is hidden whether the run finished, was cancelled or failed.
 		pnlProgress.Visible = False
+
+		If blnReloadPending = True Then
+			blnReloadPending = False
+			update_list()
+		End If
 	End Sub
 
 	Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
