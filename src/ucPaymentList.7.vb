@@ -101,6 +101,8 @@ Partial Public Class ucPaymentList
                                 Case Else
                                     .SubItems.Add(dr("status"))
                             End Select
+                        Else
+                            .SubItems.Add(dr("status").ToString)
                         End If
 
                         '거래완료건만...
