@@ -313,10 +313,13 @@ Partial Public Class ucPaymentList
                 Next
             End If
 
-            ' This summary sums PayPrice, not UnPayPrice, and takes only the user, member group
-            ' and CashCreditTF filters.
+            ' This summary sums PayPrice, not UnPayPrice, and takes the same filters as the list
+            ' above.
             dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PRODUCT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),                                       '사업자키
+                                                New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
+                                                New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
+                                                New SqlClient.SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY),                                               '로그인 유저 키
                                                 New SqlClient.SqlParameter("@UserName", RcCode.fnGetComboTextValue(cboUserNameCashCredit)),
                                                 New SqlClient.SqlParameter("@MemberGroupKey", RcCode.fnGetComboValue(cboMemberGroupCashCredit)),                    '회원그룹키
                                                 New SqlClient.SqlParameter("@CashCreditTF", 1))

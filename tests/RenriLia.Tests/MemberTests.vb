@@ -1419,7 +1419,8 @@ Public Class MemberTests
                     DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intKey),
                                                New SqlClient.SqlParameter("@ProductName", strTag & " " & intKey), New SqlClient.SqlParameter("@PayCount", 1),
-                                               New SqlClient.SqlParameter("@PayPrice", 1000), New SqlClient.SqlParameter("@SellDate", Now))
+                                               New SqlClient.SqlParameter("@PayPrice", 1000), New SqlClient.SqlParameter("@SellDate", Now),
+                                               New SqlClient.SqlParameter("@CashCreditTF", True))
                 Next
                 Session.fnLogin(strTag.ToLowerInvariant(), "pw" & strTag.ToLowerInvariant()).Dispose()
                 Dim host As New Form With {.Width = 1300, .Height = 800}
@@ -1436,6 +1437,14 @@ Public Class MemberTests
                 Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
                 Dim cells As List(Of String) = list.lvPaymentPaymentList.Items.Cast(Of ListViewItem)().SelectMany(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text)).ToList()
                 Assert.Equal({strTag & " " & keys(1), strTag & " -1"}, {keys(0), keys(1), -1}.Select(Function(k) strTag & " " & k).Where(Function(t) cells.Contains(t)).ToArray())
+                ' The 외상 tab's product summary keeps to her members as its list does.
+                list.TabControl1.SelectedTab = list.tabCashCredit
+                sw.Restart()
+                Do
+                    Dialogs.Pump(200)
+                Loop While list.BackgroundWorker1.IsBusy AndAlso sw.ElapsedMilliseconds < 10000
+                Dim names As List(Of String) = list.lvPaymentCashCreditStatus.Items.Cast(Of ListViewItem)().Select(Function(r) r.Text).ToList()
+                Assert.Equal({strTag & " " & keys(1), strTag & " -1"}, {keys(0), keys(1), -1}.Select(Function(k) strTag & " " & k).Where(Function(t) names.Contains(t)).ToArray())
                 host.Dispose()
             End Using
         Finally
