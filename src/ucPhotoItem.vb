@@ -47,6 +47,7 @@ Public Class ucPhotoItem
             '### 이미지를 설정한다.
             Dim bImage As Image = RiverControl.RcUserLib.fnGetUrlImage(Trim(fnFilesUrl("http://photos.example/Service/RenriLia/") & "member/" + CStr(VARS.VARS_LOGIN_USER_KEY) + "/History/p_" + CStr(intPhotoKey) + ".jpg"))
 
+            Me.Invoke(Sub()
             If bImage IsNot Nothing Then
 
                 Dim iW As Integer = bImage.Size.Width
@@ -80,10 +81,11 @@ Public Class ucPhotoItem
             End If
 
             lblRegDate.Text = RiverControl.RcUserLib.fnFormatDate(dtpRegDate)
+            End Sub)
 
         Catch ex As Exception
 
-            picMemberPhoto.Image = Nothing
+            Me.Invoke(Sub() picMemberPhoto.Image = Nothing)
             FUNC_COMMON.fnErrorReport(Text, ex)
 
         End Try
