@@ -193,7 +193,7 @@ Public Class ucProductItem
             ' Kept before the dialog can change the option, so PriceUpdate carries both the old
             ' and the new option name.
             Dim strOldOption = strOptionName
-            Dim frmNewPay As New frmMemberPaymentProductCountModify(intProductKey, strProductName, strOptionName, intProductCount, intProductPrice, intProductSale, intProductUnCollect)
+            Using frmNewPay As New frmMemberPaymentProductCountModify(intProductKey, strProductName, strOptionName, intProductCount, intProductPrice, intProductSale, intProductUnCollect)
             ' On cancel no field changes and no event is raised.
             If frmNewPay.ShowDialog() <> DialogResult.OK Then Exit Sub
 
@@ -210,6 +210,7 @@ Public Class ucProductItem
             ' Point and option count are passed on unchanged, since the dialog does not return
             ' them.
             RaiseEvent PriceUpdate(intProductKey, drItem, strProductName, strOldOption, strOptionName, intProductCount, intProductPrice, intProductSale, intProductUnCollect, intProductPoint, intOptionCount) '금액 재계산 이벤트 호출
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
@@ -373,13 +374,14 @@ Public Class ucProductItem
         End If
 
         Try
-            Dim frmAdd As New frmProductAdd(intProductKey)
+            Using frmAdd As New frmProductAdd(intProductKey)
             ' On cancel ProductModified is not raised. This tile's own fields are not refreshed
             ' here either way.
             If frmAdd.ShowDialog() <> DialogResult.OK Then Exit Sub
 
             '수정 완료시 이벤트 처리할 수 있도록 처리
             RaiseEvent ProductModified()
+            End Using
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
