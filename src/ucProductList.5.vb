@@ -110,14 +110,13 @@ Partial Public Class ucProductList
                         ' its own count and price total.
                         If CBool(dr("StockDiv")) Then
                             .Text = "입고" : .ForeColor = Color.DodgerBlue
-                            ' Each row's PriceSum is divided by 1000 and added to a Long, so the
-                            ' total is rounded at every addition. For example, two rows of 1,400
-                            ' give 1 and then 2, while 2,800 / 1000 would give 3. The status
-                            ' totals are therefore approximate thousands.
-                            intStockInCount += 1 : lngStockInPriceSum += dr("PriceSum") / 1000
+                            ' Each row's PriceSum is added in full, and the total is divided by
+                            ' 1000 only when shown. For example, two rows of 1,400 give 2,800,
+                            ' shown as 3. The status totals are rounded thousands.
+                            intStockInCount += 1 : lngStockInPriceSum += dr("PriceSum")
                         Else
                             .Text = "출고" : .ForeColor = Color.OrangeRed
-                            intStockOutCount += 1 : lngStockOutPriceSum += dr("PriceSum") / 1000
+                            intStockOutCount += 1 : lngStockOutPriceSum += dr("PriceSum")
                         End If
                         .SubItems.Add(RcUserLib.fnFormatDate(dr("StockDate").ToString))
                         .SubItems.Add(dr("AgentTitle").ToString)
@@ -173,9 +172,9 @@ Partial Public Class ucProductList
             ' Receipt count and total come from the loop above. They count only the rows returned
             ' by this search.
             stStock.fnSetText2("입고 " & RcUserLib.fnFormatComma(intStockInCount) & "건")
-            stStock.fnSetText3("합계 " & RcUserLib.fnFormatComma(lngStockInPriceSum) & "천원")
+            stStock.fnSetText3("합계 " & RcUserLib.fnFormatComma(CLng(lngStockInPriceSum / 1000)) & "천원")
             stStock.fnSetText4("출고 " & RcUserLib.fnFormatComma(intStockOutCount) & "건")
-            stStock.fnSetText5("합계 " & RcUserLib.fnFormatComma(lngStockOutPriceSum) & "천원")
+            stStock.fnSetText5("합계 " & RcUserLib.fnFormatComma(CLng(lngStockOutPriceSum / 1000)) & "천원")
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)

@@ -357,6 +357,22 @@ Public Class ProductStaffTests
         Reload(info.TabControl1, info.tabStockReal, info.BackgroundWorker1)
         Assert.Equal({"정기실사"}, info.lvStockReal.Items.Cast(Of ListViewItem)().Select(Function(li) li.SubItems(li.SubItems.Count - 1).Text).ToArray())
         info.Dispose()
+
+        ' Issue 93: the 입고 total in thousands is rounded once, not per row: two 입고 of 1,400 show 3천원.
+        Dim strC As String = "빗-" & strTag
+        WithDialog(Of frmProductAdd)(seen,
+            Sub(f)
+                f.txtProductName.Text = strC
+                f.txtProductPrice.SetMoneyValue = 3000
+                f.txtProductPriceIn.SetMoneyValue = 1400
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAdd))
+        StockFromList(list, seen, strC, True, 1)
+        StockFromList(list, seen, strC, True, 1)
+        list.txtStockKeyword.Text = strC
+        Assert.Equal(2, StockRows(list).Count)
+        Assert.Contains("입고 2건   |   합계 3천원", list.stStock.Text)
         main.Dispose()
     End Sub
 
