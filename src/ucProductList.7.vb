@@ -454,6 +454,7 @@ Partial Public Class ucProductList
 
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
+            Exit Sub
         Finally
             Me.lvTax.EndUpdate()
             Me.Cursor = Cursors.Default
