@@ -37,6 +37,7 @@ Partial Public Class ucProductList
                         End If
                     Next
                 Catch ex As Exception
+                    FUNC_COMMON.fnErrorReport(Text, ex)
                 End Try
             Else
                 ' With no settings row, split print is turned off and the other options keep the
