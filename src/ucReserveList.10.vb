@@ -92,6 +92,8 @@ Partial Public Class ucReserveList
                             Case "취소"
                                 .SubItems.Add("취소").ForeColor = Color.OrangeRed
                                 inCancelCount += 1
+                            Case Else
+                                .SubItems.Add(dr("ReserveStatus").ToString)
                         End Select
 
                         .SubItems.Add(dr("MemberNo").ToString)
