@@ -28,8 +28,9 @@ Partial Public Class ucReserveList
 
         ' The password check comes after the final Yes/No, and only Cancel stops it. No
         ' reservation is removed until both steps pass.
-        Dim ff As New frmUserPwdConfirm()
-        If ff.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        Using ff As New frmUserPwdConfirm()
+            If ff.ShowDialog = Windows.Forms.DialogResult.Cancel Then Exit Sub
+        End Using
 
         Dim intCount As Integer = 0
         For Each lvItm As ListViewItem In lvReserveMemberList.CheckedItems
@@ -261,8 +262,9 @@ Partial Public Class ucReserveList
     ''' </summary>
     Private Sub btnReserveWeekClose_Click(sender As Object, e As System.EventArgs) Handles btnReserveWeekClose.Click, btnReserveUserClose.Click, btnReserveRoomClose.Click
         Try
-            Dim ff As New frmReserveCloseList()
-            ff.ShowDialog()
+            Using ff As New frmReserveCloseList()
+                ff.ShowDialog()
+            End Using
             ' The list is reloaded whatever the dialog returns, since weekly closures change all
             ' three schedules. The week, user and room close buttons all share this handler.
             Call update_list()
