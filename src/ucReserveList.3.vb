@@ -5,6 +5,8 @@ Imports Microsoft.VisualBasic
 Partial Public Class ucReserveList
     Inherits uc00UserControl
 
+    Private bolRefreshPending As Boolean = False
+
     Private Sub ucReserveList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         sbInitCustomName()
@@ -308,9 +310,10 @@ Partial Public Class ucReserveList
     ''' </summary>
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF = True Then
-            ' A call while a refresh is running only requests cancellation and does not queue
-            ' another run, so the caller must refresh again afterwards.
+            ' A call while a refresh is running requests cancellation and queues one more run,
+            ' which starts when the current run completes.
             If (BackgroundWorker1.IsBusy) Then
+                bolRefreshPending = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ' Counters and the progress text start from zero on every run.
@@ -368,6 +371,11 @@ Partial Public Class ucReserveList
 
         ' Runs after a finished, cancelled or failed run alike, so the panel never stays up.
         pnlProgress.Visible = False
+
+        If bolRefreshPending Then
+            bolRefreshPending = False
+            update_list()
+        End If
 
     End Sub
 
