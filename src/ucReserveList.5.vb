@@ -86,6 +86,9 @@ Partial Public Class ucReserveList
                                 .SubItems.Add("취소").ForeColor = Color.OrangeRed
                                 nCntCancel += 1
 
+                            Case Else
+                                .SubItems.Add(dr("ReserveStatus").ToString)
+
                         End Select
 
                         .SubItems.Add(dr("MemberNo").ToString)
