@@ -133,7 +133,7 @@ Partial Public Class ucReserveList
                                 appointment.Subject = CDate(row("ReserveDate")).ToString(VARS_RESERVE.VARS_RESERVE_24HOUR_FORMAT) & " " & row("NickName").ToString() & " " & row("ReserveTypeName").ToString()
                         End Select
 
-                        appointment.Contents = VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNAME & ": " & FUNC_MEMBER.fnGetName(CInt(row("MemberKey")), CStr(row("MemberName"))) & vbCrLf &
+                        appointment.Contents = VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNAME & ": " & If(row("MemberName").ToString().Length > 0, FUNC_MEMBER.fnGetName(CInt(row("MemberKey")), CStr(row("MemberName"))), "(모름)") & vbCrLf &
                             VARS_CUSTOMNAME.CUSTOM_NAME_NICKNAME & ": " & row("NickName").ToString() & vbCrLf &
                             VARS_CUSTOMNAME.CUSTOM_NAME_MOBILE1 & ": " & RiverControl.RcUserLib.fnFormatPhoneNumber(row("Mobile1").ToString(), VARS_MENUUSE.VARS_MOBILE_MASK_INFO_TF) & vbCrLf &
                             "──────────────────────" & vbCrLf &
