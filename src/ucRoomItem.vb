@@ -381,15 +381,15 @@ Public Class ucRoomItem
 
         ' The limit is in minutes when blnLimitMinuteTF is set and in hours otherwise. Example: 2
         ' hours gives 120, and at 110 used, 110 + 10 is not below 120, so the label turns
-        ' OrangeRed. With intRemainTime 0 the test never passes.
+        ' OrangeRed. With intRemainTime 0 there is no limit, so the label stays Black.
         If blnLimitMinuteTF Then
-            If fnGetUseMinute + 10 < intRemainTime Then '사용시간이 10분 이상 남았을 때 
+            If intRemainTime = 0 OrElse fnGetUseMinute + 10 < intRemainTime Then '사용시간이 10분 이상 남았을 때 
                 txtPeriodTime.ForeColor = Color.Black
             Else '10분 이내로 남았을때 빨갛게 변하면서 경고
                 txtPeriodTime.ForeColor = Color.OrangeRed
             End If
         Else
-            If fnGetUseMinute + 10 < (intRemainTime * 60) Then '사용시간이 10분 이상 남았을 때 
+            If intRemainTime = 0 OrElse fnGetUseMinute + 10 < (intRemainTime * 60) Then '사용시간이 10분 이상 남았을 때 
                 txtPeriodTime.ForeColor = Color.Black
             Else '10분 이내로 남았을때 빨갛게 변하면서 경고
                 txtPeriodTime.ForeColor = Color.OrangeRed
