@@ -137,8 +137,21 @@ Public Class ucSideMemberInfo
         Else
             btnMemberInfo.Visible = False
 
+            strMemberNo = ""
+            strMemberName = ""
+            strCallName = ""
+            strNickName = ""
+            strMemberMobile = ""
+            strMemberFax = ""
+            strMemberEmail = ""
+            strMemberAddr = ""
+            intMemberPoint = 0
+            strCompanyTitle = ""
+            strCompanyNum = ""
+
             txtMemberNo.Text = ""
             txtMemberName.Text = VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER
+            txtMemberName.ForeColor = Color.Black
             txtCallName.Text = ""
             txtNickName.Text = ""
             txtMemberGroup.Text = ""
@@ -229,6 +242,7 @@ Public Class ucSideMemberInfo
                     ' CR is stripped first so that CRLF and bare LF both end up as CRLF, which the
                     ' multiline box needs to break lines.
                     txtMemberMemo.Text = drMember("EtcMemo").ToString.Replace(vbCr, "").Replace(vbLf, vbCrLf)
+                    txtMemberMemo.Enabled = True
 
                     strMemberEmail = drMember("Email").ToString
                     strMemberAddr = drMember("MemberAddr").ToString
@@ -241,8 +255,14 @@ Public Class ucSideMemberInfo
                 intMemberKey = -2
                 strMemberNo = ""
                 strMemberName = ""
+                strCallName = ""
                 strNickName = ""
                 strMemberMobile = ""
+                strMemberFax = ""
+                strMemberEmail = ""
+                strMemberAddr = ""
+                strCompanyTitle = ""
+                strCompanyNum = ""
 
                 txtMemberNo.Text = ""
                 txtMemberName.Text = "삭제된 회원"
