@@ -147,7 +147,8 @@ Partial Public Class ucSms
 
 
                 '문자전송 시작
-                If intSenderType = 0 Or intSenderType = 2 Or intSenderType = 3 Then
+                intRtn = 0
+                If (intSenderType = 0 Or intSenderType = 2 Or intSenderType = 3) And strMobile1.Length > 0 Then
                     If UcMsgBox1.fnSetMsgDiv Then
                         intRtn = fnSmsSend(strMobile1, strSendNumber, strMsgText, intSendIdx, strMemberName, dtReserve, strMmsImageFile, False)
                     Else
@@ -192,7 +193,7 @@ Partial Public Class ucSms
                 ' out. With 100 and 10, successes 1–100 go at T and later ones at T+10.
                 ' intDelayCount must be nonzero here, because Integer Mod by zero throws.
                 If chkDelayTF.Checked Then
-                    If intResult > 0 And intResult Mod intDelayCount = 0 Then
+                    If intRtn > 0 And intResult Mod intDelayCount = 0 Then
                         dtReserve = dtReserve.AddMinutes(intDelayMinute)
                     End If
                 End If
