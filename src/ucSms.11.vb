@@ -367,6 +367,7 @@ Partial Public Class ucSms
                 player.controls.play()
             End If
         Catch ex As Exception
+            fnErrorReport(Me.Text, ex)
 
         End Try
 
@@ -516,7 +517,7 @@ Partial Public Class ucSms
                                 ShowMsg("유효기간이 만료되어 서버에 파일이 존재하지 않습니다.", MsgBoxStyle.Exclamation)
                             End If
                         Else
-                            System.Diagnostics.Process.Start(strTargetFileNameStart)
+                            If strTargetFileNameStart.Equals(strFullFile) Then System.Diagnostics.Process.Start(strTargetFileNameStart)
                         End If
 
                     Next
