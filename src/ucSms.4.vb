@@ -156,6 +156,8 @@ Partial Public Class ucSms
                             .SubItems.Add(dr("SaleRate") & "%")
                         ElseIf CInt(dr("SalePrice")) > 0 Then
                             .SubItems.Add(RcUserLib.fnFormatComma(dr("SalePrice")) & "원")
+                        Else
+                            .SubItems.Add("")
                         End If
                         .SubItems.Add(RcUserLib.fnFormatDate(dr("LimitDate")))
                     End With
