@@ -633,7 +633,7 @@ Partial Class ucSms
         Me.chartCall.PaletteCustomColors = New System.Drawing.Color() {System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(60, Byte), Integer), CType(CType(179, Byte), Integer), CType(CType(113, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(70, Byte), Integer), CType(CType(130, Byte), Integer), CType(CType(180, Byte), Integer)), System.Drawing.Color.FromArgb(CType(CType(196, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(160, Byte), Integer), CType(CType(122, Byte), Integer))}
         Series35.ChartArea = "ChartArea1"
         Series35.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.StackedColumn
-        Series35.Legend = "Legend1"
+        Series35.Legend = ""
         Series35.Name = "Series1"
         Series36.ChartArea = "ChartArea1"
         Series36.ChartType = System.Windows.Forms.DataVisualization.Charting.SeriesChartType.StackedColumn
