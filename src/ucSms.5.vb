@@ -188,9 +188,9 @@ Partial Public Class ucSms
 
             statusSms.fnSetText1("검색 " & RcUserLib.fnFormatComma(dt.Rows.Count) & "건")
             statusSms.fnSetText2("예약 " & RcUserLib.fnFormatComma(intReserve) & "건")
-            statusSms.fnSetText2("전송 " & RcUserLib.fnFormatComma(intSending) & "건")
-            statusSms.fnSetText3("성공 " & RcUserLib.fnFormatComma(intSuccess) & "건")
-            statusSms.fnSetText4("실패 " & RcUserLib.fnFormatComma(intFail) & "건")
+            statusSms.fnSetText3("전송 " & RcUserLib.fnFormatComma(intSending) & "건")
+            statusSms.fnSetText4("성공 " & RcUserLib.fnFormatComma(intSuccess) & "건")
+            statusSms.fnSetText5("실패 " & RcUserLib.fnFormatComma(intFail) & "건")
 
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
@@ -311,9 +311,9 @@ Partial Public Class ucSms
 
             statusTalk.fnSetText1("검색 " & RcUserLib.fnFormatComma(dt.Rows.Count) & "건")
             statusTalk.fnSetText2("예약 " & RcUserLib.fnFormatComma(intReserve) & "건")
-            statusTalk.fnSetText2("전송 " & RcUserLib.fnFormatComma(intSending) & "건")
-            statusTalk.fnSetText3("성공 " & RcUserLib.fnFormatComma(intSuccess) & "건")
-            statusTalk.fnSetText4("실패 " & RcUserLib.fnFormatComma(intFail) & "건")
+            statusTalk.fnSetText3("전송 " & RcUserLib.fnFormatComma(intSending) & "건")
+            statusTalk.fnSetText4("성공 " & RcUserLib.fnFormatComma(intSuccess) & "건")
+            statusTalk.fnSetText5("실패 " & RcUserLib.fnFormatComma(intFail) & "건")
 
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
