@@ -329,7 +329,7 @@ Partial Public Class ucSms
 
             dtRecord.Columns.Add("RcvDiv") ' i = 수신 | o = 발신
             dtRecord.Columns.Add("PhoneNumber") ' 특정번호
-            dtRecord.Columns.Add("StartDate")
+            dtRecord.Columns.Add("StartDate", GetType(DateTime))
             dtRecord.Columns.Add("EndDate")
             dtRecord.Columns.Add("RcvNumber") ' 대표번호
             dtRecord.Columns.Add("MemberKey")
