@@ -78,7 +78,11 @@ Partial Public Class ucSms
 
                         ' Average minutes per call: CallTime / 60 / CallCount, e.g. 600 / 60 / 4 =
                         ' 2.5. Math.Round rounds halves to even, so this shows 2, not 3.
-                        intrefund = Math.Round(dr("CallTime") / 60 / dr("CallCount"))
+                        If dr("CallCount") = 0 Then
+                            intrefund = 0
+                        Else
+                            intrefund = Math.Round(dr("CallTime") / 60 / dr("CallCount"))
+                        End If
 
                         If intrefund = 0 Then
                             .SubItems.Add("")
@@ -233,7 +237,7 @@ Partial Public Class ucSms
     Private Sub btnSaveMessage_Click(sender As Object, e As EventArgs) Handles btnSavedMessage.Click
 
         Try
-            Dim msg As New frmSavedMessageList
+            Using msg As New frmSavedMessageList
 
             If msg.ShowDialog = DialogResult.OK Then
 
@@ -253,6 +257,7 @@ Partial Public Class ucSms
                     End If
                 End If
             End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
