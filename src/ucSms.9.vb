@@ -125,7 +125,8 @@ Partial Public Class ucSms
             End If
 
         Catch ex As Exception
-
+            FUNC_COMMON.fnErrorReport(Me.Text, ex)
+            Exit Sub
         End Try
 
         Try
@@ -150,8 +151,8 @@ Partial Public Class ucSms
 
         Try
             If UcMsgBox1.fnSetMsgDiv Then
-                ' Switching to advertising here happens after the marketing-consent pass above, so
-                ' that pass does not run for this send. The night-time rule below does apply.
+                ' Switching to advertising here restarts the send, so the marketing-consent pass
+                ' above runs for it. The night-time rule below does apply.
                 If lvSmsMember.CheckedItems.Count > 1 And chkAdverTF.Checked = False Then
                     Dim f As New RiverControl.frmSmsNotice(My.Resources.vitamin_icon)
 
@@ -159,9 +160,12 @@ Partial Public Class ucSms
                         dr = FUNC_MSGBOX.ShowMsg("광고 메시지를 체크하면 간편하게, 정보통신망법을 준수하여 메시지를 보낼 수 있습니다." & vbNewLine &
                                                  "광고 메시지로 전송하시겠습니까? (별도 비용이 발생하지 않으나, 34바이트가 추가되어 LMS로 전송될 수 있습니다.)", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
 
-                        ' Yes turns the message into an advertisement and continues. Anything else
-                        ' stops the send.
-                        If dr = DialogResult.Yes Then chkAdverTF.Checked = True Else Exit Sub
+                        ' Yes turns the message into an advertisement and restarts the send. Anything
+                        ' else stops the send.
+                        If dr <> DialogResult.Yes Then Exit Sub
+                        chkAdverTF.Checked = True
+                        btnSmsSend_Click(sender, e)
+                        Exit Sub
 
 
                     End If

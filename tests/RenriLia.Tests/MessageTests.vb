@@ -993,6 +993,47 @@ Public Class MessageTests
         End Using
     End Sub
 
+    ' Issue 93: an SMS to several members turned into an ad from the notice's question leaves out
+    ' the member who refused ads (reserved for 10:00 tomorrow, as ads go out by day).
+    <Fact>
+    Public Sub SmsTurnedIntoAnAdLeavesOutTheMemberWhoRefusedAds()
+        Session.SignIn()
+        Using answers As New Answers()
+            AddMember(strTag & " 동의", "01066614014")
+            Dim frm As New frmMemberAddNew()
+            frm.Show()
+            Dialogs.Pump(300)
+            frm.txtMemberName.Text = strTag & " 거부"
+            frm.txtMobile1.Text = "01066614015"
+            frm.chkMarketingTF.Checked = False
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+            Dim sms As ucSms = OpenMessages(answers, "0232345678")
+            ' The list's 광고 수신 choice: those who agreed to ads and those who refused them.
+            sms.cboMarketingTF.SelectedIndex = 0
+            WaitList(sms)
+            FindMembers(sms)
+            Assert.Equal(2, sms.lvSmsMember.Items.Count)
+            For Each lvi As ListViewItem In sms.lvSmsMember.Items
+                lvi.Checked = True
+            Next
+            sms.chkAdverTF.Checked = False
+            sms.chkReserveTF.Checked = True
+            sms.dtpReserveDate.Value = Today.AddDays(1)
+            sms.dtpReserveTime.Value = Today.AddHours(10)
+            sms.UcMsgBox1.txtContents.Text = strTag & " 봄맞이 할인 안내"
+            answers.Reply("충전하시겠습니까", DialogResult.No)
+            answers.When(Of RiverControl.frmSmsNotice)(Sub(f) f.DialogResult = DialogResult.Cancel)
+            answers.Reply("광고 메시지로 전송하시겠습니까", DialogResult.Yes)
+            Dialogs.Click(sms.btnSmsSend)
+            Dialogs.Pump(500)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("광고를 수신 거부한 회원이 1명"))
+            Assert.Contains(answers.Seen, Function(s) s.StartsWith("frmSmsSendResult") AndAlso s.Contains("전송 성공 1"))
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
+
     ' Issue 72: 통화 목록 keeps the received call of a member removed afterwards, with no name
     ' (통화 통계 counts it too).
     <Fact>
