@@ -68,7 +68,8 @@ Partial Class ucStaffList
                                         cntOut = cntOut + 1
                                     ' These types are listed but counted in neither total. They
                                     ' keep image 0 from Items.Add.
-                                    Case -1, -2
+                                    Case Else
+                                        .SubItems.Add("")
                                         .SubItems.Add("")
                                 End Select
 
