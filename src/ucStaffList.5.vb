@@ -523,12 +523,13 @@ Partial Public Class ucStaffList
         End If
         ' Modifying needs both a staff member and an attendance row; either key being 0 stops here
         ' with a message.
-        If intMemberDataKey = 0 Then
+        Dim intAttendKey As Integer = lvStaffAttend.fnSelectKey("AttendKey")
+        If intAttendKey = 0 Then
             FUNC_MSGBOX.ShowMsg("수정할 근대 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         Else
             Try
-                Dim frmChildObj As New frmStaffAttendAdd(intLoginKey, intMemberDataKey)
+                Dim frmChildObj As New frmStaffAttendAdd(intLoginKey, intAttendKey)
 
                 Dim DialogResult As DialogResult = frmChildObj.ShowDialog()
 
@@ -549,7 +550,8 @@ Partial Public Class ucStaffList
             FUNC_MSGBOX.ShowMsg("직원을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         End If
-        If intMemberDataKey = 0 Then
+        Dim intAttendKey As Integer = lvStaffAttend.fnSelectKey("AttendKey")
+        If intAttendKey = 0 Then
             FUNC_MSGBOX.ShowMsg("삭제할 근태 내역을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Exit Sub
         Else
@@ -562,7 +564,7 @@ Partial Public Class ucStaffList
                     iResult = DBCONN.fnGetExecProcScalar(0, _
                                                         "CS_LOGINUSER_ATTEND_DELETE", _
                                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
-                                                        New SqlClient.SqlParameter("@AttendKey", intMemberDataKey))
+                                                        New SqlClient.SqlParameter("@AttendKey", intAttendKey))
                     If iResult > 0 Then
                         ' Cleared so that the removed row can't be acted on again before a new
                         ' selection.
