@@ -203,8 +203,8 @@ Partial Public Class ucStatusMember
             End If
 
             stStatusPaymentSecede.fnClear()
-            ' The count is the number of returned rows.
-            stStatusPaymentSecede.fnSetText1("회원 " + RcUserLib.fnFormatComma(dt.Rows.Count) + "명")
+            ' The count is the number of distinct members among the returned rows.
+            stStatusPaymentSecede.fnSetText1("회원 " + RcUserLib.fnFormatComma(dt.DefaultView.ToTable(True, "MemberKey").Rows.Count) + "명")
             stStatusPaymentSecede.fnSetText2("합계 " + RcUserLib.fnFormatComma(TotalPrice) + "원")
 
         Catch ex As Exception
