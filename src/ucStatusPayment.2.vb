@@ -43,6 +43,7 @@ Partial Public Class ucStatusPayment
     Private intPaymentKey As Integer
     Private intAccountKey As Integer
     Private intLogisKey As Integer
+    Private blnReloadPending As Boolean
 
     ''' <summary>
     ''' This flag is False until the Load handler finishes. It is the guard that keeps update_list
@@ -124,10 +125,11 @@ Partial Public Class ucStatusPayment
 
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF Then
-            ' While a load is running, a call only requests cancellation and returns without
-            ' starting a new load. Calling RunWorkerAsync on a busy BackgroundWorker would throw
-            ' InvalidOperationException.
+            ' While a load is running, a call requests cancellation and marks a reload, which
+            ' starts when the running load completes. Calling RunWorkerAsync on a busy
+            ' BackgroundWorker would throw InvalidOperationException.
             If BackgroundWorker1.IsBusy Then
+                blnReloadPending = True
                 BackgroundWorker1.CancelAsync()
                 Exit Sub
             End If
@@ -186,6 +188,10 @@ Partial Public Class ucStatusPayment
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If blnReloadPending Then
+            blnReloadPending = False
+            Call update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles TabControl1.SelectedIndexChanged
