@@ -154,20 +154,23 @@ Partial Public Class ucStatusPayment
 
     Private Sub btnAccountDetail_Click(sender As Object, e As EventArgs) Handles btnAccountDetail.Click
         ' The detail dialog opens for the day currently selected on the calendar.
-        Dim frmStatusPaymentDetail As New frmStatusPaymentDetail(UcCalendar1.getCalendar.DateSelected)
-        frmStatusPaymentDetail.ShowDialog()
+        Using frmStatusPaymentDetail As New frmStatusPaymentDetail(UcCalendar1.getCalendar.DateSelected)
+            frmStatusPaymentDetail.ShowDialog()
+        End Using
     End Sub
 
     Private Sub UcCalendar1_PlanAdd(sender As Object, e As RiverSchedule.Events.AppointmentCreateEventArgs) Handles UcCalendar1.PlanAdd
         ' Adding or editing a calendar entry does not create an appointment. It opens the payment
         ' detail for that day instead.
-        Dim frmStatusPaymentDetail As New frmStatusPaymentDetail(e.Date.Value)
-        frmStatusPaymentDetail.ShowDialog()
+        Using frmStatusPaymentDetail As New frmStatusPaymentDetail(e.Date.Value)
+            frmStatusPaymentDetail.ShowDialog()
+        End Using
     End Sub
 
     Private Sub UcCalendar1_PlanEdit(sender As Object, e As RiverSchedule.Events.AppointmentEditEventArgs) Handles UcCalendar1.PlanEdit
-        Dim frmStatusPaymentDetail As New frmStatusPaymentDetail(e.Appointment.DateStart)
-        frmStatusPaymentDetail.ShowDialog()
+        Using frmStatusPaymentDetail As New frmStatusPaymentDetail(e.Appointment.DateStart)
+            frmStatusPaymentDetail.ShowDialog()
+        End Using
     End Sub
 
     Private Sub btnPaymentExcel_Click(sender As Object, e As EventArgs) Handles btnPaymentExcel.Click
