@@ -7,6 +7,7 @@ Public Class ucStatusPaymentForShop
     Public dtPayYear As DataTable
     Dim intShopKey As Integer = 0
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
+    Dim REFRESH_PENDING_TF As Boolean = False
 #End Region
 
     Private Sub ucStatusPaymentForShop_Load(sender As Object, e As EventArgs) Handles Me.Load
@@ -47,8 +48,9 @@ Public Class ucStatusPaymentForShop
         If FORM_LOAD_COMPLETE_TF = False Then Return
 
         ' RunWorkerAsync throws while the worker is busy, so a running load is asked to cancel
-        ' instead.
+        ' instead and the request is kept to run again once it completes.
         If BackgroundWorker1.IsBusy Then
+            REFRESH_PENDING_TF = True
             BackgroundWorker1.CancelAsync()
 
         Else
@@ -65,10 +67,18 @@ Public Class ucStatusPaymentForShop
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
 
         Try
-            If TabControl1.SelectedTab.Name = tabPayment.Name Then
-                Call UpdateList_Daily()
-
+            If BackgroundWorker1.CancellationPending Then
+                e.Cancel = True
+                Return
             End If
+
+            ' Controls belong to the UI thread, so the list is filled there.
+            Me.Invoke(New MethodInvoker(Sub()
+                                            If TabControl1.SelectedTab.Name = tabPayment.Name Then
+                                                Call UpdateList_Daily()
+
+                                            End If
+                                        End Sub))
 
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
@@ -89,6 +99,10 @@ Public Class ucStatusPaymentForShop
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
 
+        If REFRESH_PENDING_TF Then
+            REFRESH_PENDING_TF = False
+            Call update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
