@@ -10,6 +10,7 @@ Partial Public Class ucStatusReserve
     Public WithEvents Panel9 As System.Windows.Forms.Panel
     Public WithEvents Panel10 As System.Windows.Forms.Panel
     Public WithEvents btnCancelReasonRefresh As RiverControl.RiverButtonTop
+    Private blnRefreshPending As Boolean = False
 
     Private Sub ucStatusReserve_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         '=====================================================================
@@ -166,8 +167,8 @@ Partial Public Class ucStatusReserve
 
         '이미처리중이면 Refresh 한다.
         If BackgroundWorker1.IsBusy Then
-            ' This only asks the running worker to stop and starts no new run, so a refresh asked
-            ' for while a load is still running is not queued.
+            ' This asks the running worker to stop and marks a new run to start once it completes.
+            blnRefreshPending = True
             BackgroundWorker1.CancelAsync()
         Else
             ' The counters and rate text are reset only when a new run starts, so a cancel request
@@ -225,6 +226,11 @@ Partial Public Class ucStatusReserve
 
         ' This hides the panel whether the run finished, was cancelled or failed.
         pnlProgress.Visible = False
+
+        If blnRefreshPending Then
+            blnRefreshPending = False
+            update_list()
+        End If
 
     End Sub
 
