@@ -1479,7 +1479,7 @@ Partial Class ucStatusReserve
         Series22.BorderWidth = 2
         Series22.ChartArea = "ChartArea1"
         Series22.Font = New System.Drawing.Font("맑은 고딕", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Series22.Legend = "Legend1"
+        Series22.Legend = ""
         Series22.MarkerSize = 8
         Series22.Name = "Series1"
         Series22.YValueType = System.Windows.Forms.DataVisualization.Charting.ChartValueType.UInt32
