@@ -190,12 +190,13 @@ Partial Public Class frmStaffAdd
 
     '주소검색
     Private Sub btnZipSearch_Click(sender As Object, e As EventArgs) Handles btnZipSearch.Click
-        Dim frmZip As New frmZipApi(Icon)
+        Using frmZip As New frmZipApi(Icon)
 
         If frmZip.ShowDialog = DialogResult.OK Then
             txtStaffZip.Text = frmZip.strZip
             txtStaffAddr.Text = frmZip.strAddress
         End If
+        End Using
 
     End Sub
 
