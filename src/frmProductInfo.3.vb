@@ -138,17 +138,16 @@ Partial Public Class frmProductInfo
     End Sub
 
     Private Sub sbProductStockModify()
-        ' This edits the entry held in intMemberDataKey, which is the current selection and not
-        ' necessarily a row of this list.
-        If FUNC_STOCK.fnAccountStockModify(intMemberDataKey) Then
+        ' This edits the entry selected in this list.
+        If FUNC_STOCK.fnAccountStockModify(CInt(lvProductStock.fnSelectKey("StockKey"))) Then
             update_info_detail()
         End If
     End Sub
 
     Private Sub btnProductStockRemove_Click(sender As Object, e As EventArgs) Handles btnProductStockRemove.Click
-        ' Removal also works on intMemberDataKey. The header and the list reload only when the
-        ' removal returns True.
-        If FUNC_STOCK.fnAccountStockRemove(intMemberDataKey, True) Then
+        ' Removal also works on the row selected in this list. The header and the list reload only
+        ' when the removal returns True.
+        If FUNC_STOCK.fnAccountStockRemove(CInt(lvProductStock.fnSelectKey("StockKey")), True) Then
             update_info()
             update_info_detail()
         End If
@@ -454,6 +453,7 @@ Partial Public Class frmProductInfo
     End Sub
 
     Private Sub sbStockListModify()
+        intMemberDataKey = CInt(lvStockList.fnSelectKey("TranKey"))
         ' An unset Integer equals Nothing, which is 0. So a key or transaction type of 0 counts as
         ' no selection.
         If intMemberDataKey = Nothing Or intTranDiv = Nothing Then
