@@ -268,12 +268,12 @@ Public Class frmMemberGalleryAdd
                         Dim intResizeHeight As Integer = 600
 
                         Dim Original As System.Drawing.Image = System.Drawing.Image.FromFile(itm.Tag.ToString)
-                        ' Landscape images are scaled to 900 wide, others to 600 high, keeping the
-                        ' aspect ratio. 1800x1200 gives 900x600; 1200x1600 gives
+                        ' Images wider than 900:600 are scaled to 900 wide, others to 600 high,
+                        ' keeping the aspect ratio. 1800x1200 gives 900x600; 1200x1600 gives
                         ' floor(600*1200/1600) = 450 by 600. Images within 900x600 keep their
                         ' size.
                         If Original.Width > 900 Or Original.Height > 600 Then
-                            If Original.Width > Original.Height Then
+                            If CLng(Original.Width) * 600 > CLng(Original.Height) * 900 Then
                                 intResizeWidth = 900
                                 intResizeHeight = CInt(Math.Floor(900 * Original.Height / Original.Width))
                             Else
