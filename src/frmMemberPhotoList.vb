@@ -245,7 +245,7 @@ Public Class frmMemberPhotoList
 
                     ''리사이즈 설정
                     If img.Width > 900 Or img.Height > 600 Then
-                        If img.Width > img.Height Then
+                        If CLng(img.Width) * 600 > CLng(img.Height) * 900 Then
                             dstWidth = 900
                             dstHeight = Int((900 * img.Height) / img.Width)
                         Else
