@@ -110,6 +110,7 @@ Public Class frmProductBrandList
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                 New SqlParameter("@BrandKey", intBrandKey) _
                 )
+            intBrandKey = 0
             UpdateList_Brand()
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
