@@ -106,6 +106,7 @@ Public Class frmProductStdList
             DBCONN.fnGetExecProcScalar(SV_MAIN, "CS_USER_STD_DELETE",
                                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlParameter("@StdKey", intStdKey))
+            intStdKey = 0
 
             UpdateList_Std()
         Catch ex As Exception
