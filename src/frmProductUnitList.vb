@@ -49,11 +49,12 @@ Public Class frmProductUnitList
 
     Private Sub btnUnitAdd_Click(sender As Object, e As EventArgs) Handles btnUnitAdd.Click
         Try
-            Dim frmF2 As frmProductUnitAdd = New frmProductUnitAdd()
+            Using frmF2 As frmProductUnitAdd = New frmProductUnitAdd()
 
-            If frmF2.ShowDialog() = DialogResult.OK Then
-                UpdateList_Unit()
-            End If
+                If frmF2.ShowDialog() = DialogResult.OK Then
+                    UpdateList_Unit()
+                End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
@@ -77,11 +78,12 @@ Public Class frmProductUnitList
         End If
 
         Try
-            Dim frmF2 As frmProductUnitAdd = New frmProductUnitAdd(intUnitKey)
+            Using frmF2 As frmProductUnitAdd = New frmProductUnitAdd(intUnitKey)
 
-            If frmF2.ShowDialog() = DialogResult.OK Then
-                UpdateList_Unit()
-            End If
+                If frmF2.ShowDialog() = DialogResult.OK Then
+                    UpdateList_Unit()
+                End If
+            End Using
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)
         End Try
