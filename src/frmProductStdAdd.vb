@@ -60,6 +60,7 @@ Public Class frmProductStdAdd
         If Me.txtStdName.Text.Trim().Length = 0 Then
             ' An empty name or a name of spaces alone is rejected.
             Call ShowMsg("규격명을 입력하여 주세요.", MsgBoxStyle.Exclamation)
+            pnlMain.Enabled = True
             txtStdName.Focus()
             Return False
         End If
