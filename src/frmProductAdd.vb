@@ -175,6 +175,7 @@ Public Class frmProductAdd
 
         If txtProductName.Text.Length = 0 Then
             ShowMsg("상품명을 입력하여 주세요.", MsgBoxStyle.Exclamation)
+            pnlMain.Enabled = True
             txtProductName.Focus()
             Return False
         ElseIf CInt(txtProductPrice.GetMoneyValue) = 0 Then
