@@ -78,6 +78,7 @@ Public Class frmProductAddSet
 		pnlMain.Enabled = False : btnOk.Enabled = False : btnCancel.Enabled = False
 		If txtProductName.Text.Length = 0 Then
 			ShowMsg("상품명을 입력하여 주세요.", MsgBoxStyle.Exclamation)
+			pnlMain.Enabled = True
 			txtProductName.Focus()
 			Return False
 		End If
