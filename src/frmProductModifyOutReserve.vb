@@ -92,6 +92,7 @@ Public Class frmProductModifyOutReserve
 
         If txtOutProductName.Text.Length = 0 Then
             Call ShowMsg("예약시 표시할 상품명을 입력하여 주세요.", MsgBoxStyle.Exclamation)
+            pnlMain.Enabled = True
             txtOutProductName.Focus()
             Return False
         End If
