@@ -62,8 +62,8 @@ Public Class frmProductBrandAdd
 
     ''' <summary>
     ''' Disables the panel and both buttons before checking, so every caller must re-enable them.
-    ''' btnOk_Click does this on failure here and in its Finally otherwise. Only an empty string is
-    ''' rejected; spaces count as input.
+    ''' btnOk_Click does this on failure here and in its Finally otherwise. An empty name or a name of
+    ''' spaces alone is rejected.
     ''' </summary>
     Private Function fnFormValidCheck() As Boolean
 
@@ -71,7 +71,7 @@ Public Class frmProductBrandAdd
         btnOk.Enabled = False
         btnCancel.Enabled = False
 
-        If txtBrandName.Text.Length = 0 Then
+        If txtBrandName.Text.Trim().Length = 0 Then
             ShowMsg("브랜드를 입력하여 주세요.", MsgBoxStyle.Exclamation)
             pnlMain.Enabled = True
             txtBrandName.Focus()
