@@ -57,8 +57,9 @@ Public Class frmProductUnitAdd
         btnOk.Enabled = False
         btnCancel.Enabled = False
 
-        ' Only an empty entry is rejected. The designer caps the length at 20 characters.
-        If txtUnitName.Text.Length = 0 Then
+        ' An empty entry or one of spaces alone is rejected. The designer caps the length at 20
+        ' characters.
+        If txtUnitName.Text.Trim().Length = 0 Then
             FUNC_MSGBOX.ShowMsg("단위를 입력하여 주세요.", MsgBoxStyle.Exclamation)
             pnlMain.Enabled = True
             txtUnitName.Focus()
