@@ -124,6 +124,7 @@ Public Class frmStaffFileAdd
             If intReturnFileKey > 0 Then
                 If blnNewAttachTF Then
                     sbDocUpdate(intReturnFileKey)
+                    If Me.DialogResult <> Windows.Forms.DialogResult.OK Then intFileKey = intReturnFileKey
                 Else
                     If intFileKey = 0 Then
                         fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "직원 파일 등록", 0, 0, 0, 0, False)
