@@ -39,8 +39,8 @@ Public Class frmSmsSendNew
     Private intDelayMinute As Integer = 0
 
     ''' <summary>
-    ''' Both flags are set only inside fnFormValidCheck, and nothing in this class clears them. Once
-    ''' set, every later send from the same form instance keeps the extra delay.
+    ''' Both flags are set only inside fnFormValidCheck, which clears them first, so each send
+    ''' decides its own delay.
     ''' </summary>
     Private blnFishingTF As Boolean = False
     Private blnSpamDelayTF As Boolean = False
@@ -623,6 +623,8 @@ Public Class frmSmsSendNew
         TabControl2.Enabled = False
         btnOk.Enabled = False
         btnCancel.Enabled = False
+        blnFishingTF = False
+        blnSpamDelayTF = False
 
         If UcMsgBox1.fnSetContents.Length = 0 Then
             Call FUNC_MSGBOX.ShowMsg("전송할 메시지 내용을 먼저 작성하여 주세요.", MsgBoxStyle.Exclamation)
