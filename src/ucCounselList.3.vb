@@ -44,7 +44,7 @@ Partial Public Class ucCounselList
 
         ' An empty setting leaves the tab chosen in the designer. Otherwise the stored value is
         ' passed to SelectTab as a tab page name.
-        If My.Settings.DEFAULT_TAB_COUNSEL.Length > 0 Then
+        If My.Settings.DEFAULT_TAB_COUNSEL.Length > 0 AndAlso Me.TabControl1.TabPages.ContainsKey(My.Settings.DEFAULT_TAB_COUNSEL) Then
             Me.TabControl1.SelectTab(My.Settings.DEFAULT_TAB_COUNSEL)
         End If
 
