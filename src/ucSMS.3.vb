@@ -80,7 +80,7 @@ Partial Public Class ucSms
 
             ' The saved default tab is selected before the first fill in load, so that fill
             ' targets this tab.
-            If My.Settings.DEFAULT_TAB_MSG.Length > 0 Then
+            If My.Settings.DEFAULT_TAB_MSG.Length > 0 AndAlso TabControl1.TabPages.ContainsKey(My.Settings.DEFAULT_TAB_MSG) Then
                 TabControl1.SelectTab(My.Settings.DEFAULT_TAB_MSG)
             End If
 
