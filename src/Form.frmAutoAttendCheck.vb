@@ -199,6 +199,8 @@ Public Class frmAutoAttendCheck
                                 .SubItems.Add(VARS_ATTEND.VARS_ATTEND_OUT_NAME).ForeColor = Color.OrangeRed
                                 .ImageIndex = 7
                                 intAttendOut += 1
+                            Case Else
+                                .SubItems.Add("")
                         End Select
 
                         ' Rounds to one decimal with CInt, which rounds halves to even. For
