@@ -50,7 +50,9 @@ Partial Public Class ucOnlineList
         If intDataKey > 0 Then
             UpdateList_Album_Photo()
         Else
-            pnlPhotoList.Controls.Clear()
+            For i As Integer = pnlPhotoList.Controls.Count - 1 To 0 Step -1
+                pnlPhotoList.Controls(i).Dispose()
+            Next
         End If
     End Sub
 
