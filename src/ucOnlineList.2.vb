@@ -14,6 +14,8 @@ Partial Public Class ucOnlineList
     Public WithEvents btnNorlaLioAppMsgSend As RiverControl.RiverButtonTop
     Public WithEvents Label9 As System.Windows.Forms.Label
 
+    Private blnReloadPending As Boolean = False
+
 #Region "폼로드"
 
     Private Sub ucOnlineList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -49,10 +51,10 @@ Partial Public Class ucOnlineList
 
         If FORM_LOAD_COMPLETE_TF = False Then Exit Sub
 
-        ' A refresh requested while a load is running is dropped, not queued: the running job only
-        ' gets a cancel request and this call exits, so the caller has to ask again to get the
-        ' newly selected tab.
+        ' A refresh requested while a load is running cancels that load, and another load then
+        ' starts when it completes, so the newly selected tab is loaded.
         If BackgroundWorker1.IsBusy Then
+            blnReloadPending = True
             BackgroundWorker1.CancelAsync()
             Exit Sub
         End If
@@ -115,6 +117,11 @@ Partial Public Class ucOnlineList
         ' Always runs, because DoWork catches its own exceptions and the panel must not stay on
         ' top.
         pnlProgress.Visible = False
+
+        If blnReloadPending = True Then
+            blnReloadPending = False
+            update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
