@@ -3,6 +3,7 @@ Imports System.Windows.Forms
 
 Partial Public Class ucMemberList : Inherits uc00UserControl
 
+    Private blnReloadPending As Boolean = False
 
     ''' <summary>
     ''' 멤버정보 조회
@@ -24,9 +25,9 @@ Partial Public Class ucMemberList : Inherits uc00UserControl
         If FORM_LOAD_COMPLETE_TF = False Then Exit Sub
         ''백그라운드 작업중 다시 클릭할 경우 작업취소
         If BackgroundWorker1.IsBusy Then
-            ' A second click while loading only requests cancellation and exits. The selected tab
-            ' is not reloaded until the list is triggered again, and RunWorkerAsync on a busy
-            ' worker would throw.
+            ' A second click while loading requests cancellation and exits, as RunWorkerAsync on
+            ' a busy worker would throw. The selected tab is loaded when that run completes.
+            blnReloadPending = True
             BackgroundWorker1.CancelAsync()
             Exit Sub
         End If
@@ -98,6 +99,11 @@ Partial Public Class ucMemberList : Inherits uc00UserControl
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ''작업완료
         pnlProgress.Visible = False
+
+        If blnReloadPending = True Then
+            blnReloadPending = False
+            update_list()
+        End If
     End Sub
 
     ''' <summary>
