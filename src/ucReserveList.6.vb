@@ -92,6 +92,8 @@ Partial Public Class ucReserveList
                             Case "취소"
                                 .SubItems.Add("취소").ForeColor = System.Drawing.Color.OrangeRed
                                 intListItem_cancel += 1
+                            Case Else
+                                .SubItems.Add(dr.Item("ReserveStatus").ToString)
                         End Select
 
                         .SubItems.Add(dr.Item("MemberNo").ToString)
