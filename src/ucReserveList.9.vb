@@ -83,6 +83,8 @@ Partial Public Class ucReserveList
                                     .SubItems.Add("부도", Color.Gold, Color.Black, .Font)
                                 Case "취소"
                                     .SubItems.Add("취소").ForeColor = Color.OrangeRed
+                                Case Else
+                                    .SubItems.Add(dr.Item("ReserveStatus").ToString)
 
                             End Select
                             '[01]환자번호
