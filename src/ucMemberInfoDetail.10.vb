@@ -94,6 +94,8 @@ Partial Public Class ucMemberInfoDetail
                         Case "취소"
                             lvItem.SubItems.Add("취소").ForeColor = Color.OrangeRed
                             intCancel += 1
+                        Case Else
+                            lvItem.SubItems.Add(rowData("ReserveStatus").ToString)
                     End Select
 
                     '예약룸명
