@@ -109,7 +109,7 @@ Partial Public Class ucReserveList
             End If
 
             schedule.Subject = strStatus
-            schedule.Contents = VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNAME & ": " & FUNC_MEMBER.fnGetName(dr.Item("MemberKey"), dr.Item("MemberName")) & vbCrLf _
+            schedule.Contents = VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNAME & ": " & If(dr.Item("MemberName").ToString.Length > 0, FUNC_MEMBER.fnGetName(dr.Item("MemberKey"), dr.Item("MemberName")), "(모름)") & vbCrLf _
                                 & VARS_CUSTOMNAME.CUSTOM_NAME_NICKNAME & ": " & dr.Item("NickName").ToString & vbCrLf _
                                 & VARS_CUSTOMNAME.CUSTOM_NAME_MOBILE1 & ": " & RcUserLib.fnFormatPhoneNumber(dr.Item("Mobile1").ToString, VARS_MENUUSE.VARS_MOBILE_MASK_INFO_TF) & vbCrLf _
                                 & "──────────────────────" & vbCrLf _
@@ -283,7 +283,7 @@ Partial Public Class ucReserveList
             End If
             'Caption
             schedule.Subject = strStatus
-            schedule.Contents = VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNAME & ": " & FUNC_MEMBER.fnGetName(dr.Item("MemberKey"), dr.Item("MemberName")) & vbCrLf _
+            schedule.Contents = VARS_CUSTOMNAME.CUSTOM_NAME_MEMBERNAME & ": " & If(dr.Item("MemberName").ToString.Length > 0, FUNC_MEMBER.fnGetName(dr.Item("MemberKey"), dr.Item("MemberName")), "(모름)") & vbCrLf _
                                 & VARS_CUSTOMNAME.CUSTOM_NAME_NICKNAME & ": " & dr.Item("NickName").ToString & vbCrLf _
                                 & VARS_CUSTOMNAME.CUSTOM_NAME_MOBILE1 & ": " & RcUserLib.fnFormatPhoneNumber(dr.Item("Mobile1").ToString, VARS_MENUUSE.VARS_MOBILE_MASK_INFO_TF) & vbCrLf _
                                 & "──────────────────────" & vbCrLf _
