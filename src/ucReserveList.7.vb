@@ -99,8 +99,7 @@ Partial Public Class ucReserveList
                             appt.IconImage = imgReserve.Images(1)
                         End If
 
-                        ' An empty member name shows "(모름)" in the subject only; Contents below
-                        ' still goes through fnGetName.
+                        ' An empty member name shows "(모름)".
                         If r("MemberName").ToString.Length > 0 Then
                             UserInfo = UserInfo & fnGetName(r("MemberKey"), r("MemberName"))
                         Else
@@ -108,7 +107,7 @@ Partial Public Class ucReserveList
                         End If
 
                         appt.Subject = UserInfo
-                        appt.Contents = CUSTOM_NAME_MEMBERNAME & ": " & fnGetName(r("MemberKey"), r("MemberName")) & vbCrLf &
+                        appt.Contents = CUSTOM_NAME_MEMBERNAME & ": " & If(r("MemberName").ToString.Length > 0, fnGetName(r("MemberKey"), r("MemberName")), "(모름)") & vbCrLf &
                                         CUSTOM_NAME_NICKNAME & ": " & r("NickName").ToString & vbCrLf &
                                         CUSTOM_NAME_MOBILE1 & ": " & RiverControl.RcUserLib.fnFormatPhoneNumber(r("Mobile1").ToString, VARS_MOBILE_MASK_INFO_TF) & vbCrLf &
                                         "──────────────────────" & vbCrLf &
