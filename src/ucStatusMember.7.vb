@@ -158,8 +158,8 @@ Partial Public Class ucStatusMember
             End If
 
             Me.stStatusPaymentRe.fnClear()
-            ' This counts returned rows, not distinct members.
-            Me.stStatusPaymentRe.fnSetText1("회원 " & RcUserLib.fnFormatComma(CStr(dt.Rows.Count)) & "명")
+            ' The count is the number of distinct members among the returned rows.
+            Me.stStatusPaymentRe.fnSetText1("회원 " & RcUserLib.fnFormatComma(CStr(dt.DefaultView.ToTable(True, "MemberKey").Rows.Count)) & "명")
             Me.stStatusPaymentRe.fnSetText2("합계 " & RcUserLib.fnFormatComma(CStr(lngTotalPrice)) & "원")
 
         Catch ex As Exception
