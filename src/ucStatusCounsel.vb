@@ -6,6 +6,7 @@ Public Class ucStatusCounsel
     ''' update_list ignore those calls until Load has finished.
     ''' </summary>
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
+    Dim blnReloadPending As Boolean = False
     Private Sub ucReserveList_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         sbInitCustomName()
 
@@ -104,13 +105,13 @@ Public Class ucStatusCounsel
 
     End Sub
     ''' <summary>
-    ''' While a load is running, a new request does not queue another run; it only signals
-    ''' cancellation, so the change that triggered it shows only after the next refresh. Before Load
-    ''' finishes, every request is dropped.
+    ''' While a load is running, a new request signals cancellation and marks a reload, which
+    ''' starts when the running load completes. Before Load finishes, every request is dropped.
     ''' </summary>
     Private Sub update_list()
         If Not FORM_LOAD_COMPLETE_TF Then Return
         If BackgroundWorker1.IsBusy() Then
+            blnReloadPending = True
             BackgroundWorker1.CancelAsync()
         Else
             ' UpdateList_Daily keeps adding to intWork across rows. Without this reset, the next
@@ -153,6 +154,10 @@ Public Class ucStatusCounsel
         ' This runs after every run, whether it succeeded, failed or was cancelled, so the panel
         ' never stays up.
         Me.pnlProgress.Visible = False
+        If blnReloadPending Then
+            blnReloadPending = False
+            update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
