@@ -96,9 +96,9 @@ Partial Public Class ucStatusMember
         If FORM_LOAD_COMPLETE_TF Then
 
             If BackgroundWorker1.IsBusy = True Then
-                ' While a load is running this only requests cancellation and starts nothing new,
-                ' so the list for the newly chosen tab or date loads only when update_list is
-                ' called again after the worker finishes.
+                ' While a load is running this requests cancellation and marks a reload, which
+                ' starts when the running load completes.
+                blnReloadPending = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ' intWork is counted up row by row inside the UpdateList methods and never reset
@@ -176,6 +176,10 @@ Partial Public Class ucStatusMember
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If blnReloadPending Then
+            blnReloadPending = False
+            update_list()
+        End If
     End Sub
 
 

@@ -104,4 +104,5 @@ Partial Public Class ucStatusMember
     ''' check made before then reads False.
     ''' </summary>
     Dim FORM_LOAD_COMPLETE_TF As Boolean
+    Dim blnReloadPending As Boolean
 End Class
