@@ -317,10 +317,10 @@ Partial Public Class ucSms
         ' Calls made before load finishes are ignored, which keeps designer and early events from
         ' starting a fill.
         If FORM_LOAD_COMPLETE_TF Then
-            ' When a fill is already running this only asks it to cancel and starts nothing, so
-            ' this call leaves the list unrefreshed; a later call is needed once the worker has
-            ' finished.
+            ' When a fill is already running this asks it to cancel and marks a reload, which
+            ' starts when the running fill completes.
             If BackgroundWorker1.IsBusy Then
+                blnReloadPending = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ' The counters and progress text are reset before each run so a new fill starts
@@ -389,6 +389,10 @@ Partial Public Class ucSms
         ' The panel is hidden on every completion, whether the work finished, failed or was
         ' cancelled.
         pnlProgress.Visible = False
+        If blnReloadPending Then
+            blnReloadPending = False
+            update_list()
+        End If
     End Sub
 
 #End Region

@@ -31,6 +31,7 @@ Partial Public Class ucSms
     Dim frmSearchDetail As frmMemberSearchOptions = New frmMemberSearchOptions()
 
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
+    Dim blnReloadPending As Boolean = False
     Dim dtMember As DataTable = New DataTable()
 
     Dim strTargetFileNameStart As String = ""
