@@ -21,6 +21,8 @@ Partial Public Class ucSms
             Exit Sub
         End If
 
+        blnFishingTF = False
+        blnSpamDelayTF = False
         Dim dr As DialogResult
 
         Try
