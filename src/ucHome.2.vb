@@ -169,9 +169,10 @@ Partial Public Class ucHome
 
 #Region "ListGrid : UpdateList_Month 월 달력"
     Private Sub UpdateList_MonthPay()
-        ' A request while the worker is busy only asks it to cancel and returns. No second load is
-        ' queued, so this call does not reload the calendar.
+        ' A request while the worker is busy asks it to cancel and returns. Another load then
+        ' starts when that run completes, so the calendar shows the month asked for last.
         If BackgroundWorker1.IsBusy() Then
+            blnReloadPending = True
             BackgroundWorker1.CancelAsync()
             Exit Sub
         End If
@@ -202,6 +203,10 @@ Partial Public Class ucHome
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If blnReloadPending Then
+            blnReloadPending = False
+            UpdateList_MonthPay()
+        End If
     End Sub
 
     Private Sub UpdateList_Month()

@@ -66,6 +66,7 @@ Partial Public Class ucHome
     Private intListNewMemberDay As Integer = 3  '신규회원
 
     Private FORM_LOAD_COMPLETE_TF As Boolean = False
+    Private blnReloadPending As Boolean = False
 
     ''' <summary>
     ''' Every WithEvents control above stays Nothing until InitializeComponent assigns it, so the
