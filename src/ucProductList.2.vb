@@ -8,6 +8,7 @@ Partial Public Class ucProductList
     Private intAgentKey As Integer = 0
     Private intStockKey As Integer = 0
     Private FORM_LOAD_COMPLETE_TF As Boolean = False
+    Private blnReloadPending As Boolean = False
 
     Public Sub New()
         InitializeComponent()

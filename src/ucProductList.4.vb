@@ -54,10 +54,10 @@ Partial Public Class ucProductList
             Exit Sub
         End If
 
-        ' A refresh that arrives while a background load runs only requests cancellation and
-        ' returns. It does not start a new load, so the list must be refreshed again once the
-        ' worker has finished.
+        ' A refresh that arrives while a background load runs requests cancellation and returns.
+        ' Another load then starts when that run completes.
         If BackgroundWorker1.IsBusy = True Then
+            blnReloadPending = True
             '백그라운드가 작동 중이면 취소
             BackgroundWorker1.CancelAsync()
             Exit Sub
@@ -119,6 +119,11 @@ Partial Public Class ucProductList
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         ' The panel is hidden whether the run finished, was cancelled or failed.
         pnlProgress.Visible = False
+
+        If blnReloadPending = True Then
+            blnReloadPending = False
+            update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
