@@ -303,13 +303,21 @@ Partial Public Class frmAgentInfo
     End Sub
     Private Sub update_info_detail()
         If FORM_LOAD_COMPLETE_TF AndAlso intAgentKey <> 0 Then
-            ' A busy worker is only asked to cancel. No new load starts on this call, so the tab
-            ' that was just chosen loads on a later call.
+            ' A busy worker is asked to cancel. Another load then starts when that run completes,
+            ' so the tab that was just chosen is loaded.
             If BackgroundWorker1.IsBusy Then
+                blnReloadPending = True
                 BackgroundWorker1.CancelAsync()
             Else
                 BackgroundWorker1.RunWorkerAsync()
             End If
+        End If
+    End Sub
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' A window closed meanwhile loads nothing again.
+        If blnReloadPending AndAlso Not IsDisposed Then
+            blnReloadPending = False
+            update_info_detail()
         End If
     End Sub
     ''' <summary>

@@ -689,6 +689,7 @@ Partial Public Class frmAgentInfo : Inherits RenriLia.frm00ShowDialog
     Dim strXmlFileName As String = VARS.VARS_PATH & "\Xml\FormSize.xml"
 
     Dim FORM_LOAD_COMPLETE_TF As Boolean = False
+    Dim blnReloadPending As Boolean = False
 
     ''' <summary>
     ''' InitializeComponent must run before anything that reads a control or a handler that fires
