@@ -300,10 +300,10 @@ Partial Public Class frmProductInfo
                 ElseIf TabControl1.SelectedTab.Name = tabMemberGraph.Name Then
                     update_member_graph()
                 Else
-                    ' While a load is still running, this call only asks the worker to cancel and
-                    ' starts nothing, so the newly selected tab is loaded only by a later call
-                    ' made once the worker is idle.
+                    ' While a load is still running, this call asks the worker to cancel. Another
+                    ' load then starts when that run completes, so the newly selected tab is loaded.
                     If BackgroundWorker1.IsBusy Then
+                        blnReloadPending = True
                         BackgroundWorker1.CancelAsync()
                     Else
                         BackgroundWorker1.RunWorkerAsync()
@@ -327,6 +327,14 @@ Partial Public Class frmProductInfo
             Case tabMemberPayment.Name
                 UpdateList_Member_Payment()
         End Select
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' A window closed meanwhile loads nothing again.
+        If blnReloadPending AndAlso Not IsDisposed Then
+            blnReloadPending = False
+            update_info_detail()
+        End If
     End Sub
 
     Private Sub update_stock_list()

@@ -65,6 +65,7 @@ Partial Public Class frmProductInfo
     ''' Starts False on every new instance, including while InitializeComponent runs.
     ''' </summary>
     Private FORM_LOAD_COMPLETE_TF As Boolean = False
+    Private blnReloadPending As Boolean = False
 
     ''' <summary>
     ''' The implicit base constructor and the field initializers above run first.
