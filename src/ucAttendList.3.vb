@@ -177,9 +177,10 @@ Partial Public Class ucAttendList
     '---------------------------------------------------------------------------
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF = True Then
-            ' A call while busy only asks the worker to cancel. It does not queue a new run, so
-            ' another call is needed after completion to load again.
+            ' A call while busy asks the worker to cancel. Another load then starts when that run
+            ' completes.
             If BackgroundWorker1.IsBusy() Then
+                blnReloadPending = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ' Counters and the rate text are reset before starting, so the panel does not show
@@ -236,12 +237,16 @@ Partial Public Class ucAttendList
         Me.txtRate.Text = ProgressBar1.Value.ToString()
     End Sub
     ''' <summary>
-    ''' Raised after a normal finish, a cancellation, or a caught error. In every case it only hides
-    ''' the progress panel.
+    ''' Raised after a normal finish, a cancellation, or a caught error. In every case it hides the
+    ''' progress panel, and it starts the load asked for while this one ran.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         '   백그라운드 작업 종료시점
         pnlProgress.Visible = False
+        If blnReloadPending = True Then
+            blnReloadPending = False
+            update_list()
+        End If
 
     End Sub
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged

@@ -120,5 +120,6 @@ Partial Public Class ucAttendList
     ''' False for the whole time before that assignment runs.
     ''' </summary>
     Private FORM_LOAD_COMPLETE_TF As Boolean
+    Private blnReloadPending As Boolean
 
 End Class
