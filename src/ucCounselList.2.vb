@@ -18,6 +18,7 @@ Partial Public Class ucCounselList
  Private strReserveText As String = ""
 
  Private FORM_LOAD_COMPLETE_TF As Boolean = False
+ Private blnReloadPending As Boolean = False
 
  ''' <summary>
  ''' Set when the control is constructed, ten minutes before that moment.

@@ -135,10 +135,10 @@ Partial Public Class ucCounselList
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF Then
 
-            ' While a load is running, a new request only asks it to cancel and does not queue
-            ' another load, so the list is not refreshed by this call; the caller has to ask again
-            ' once the worker has finished.
+            ' While a load is running, a new request asks it to cancel. Another load then starts
+            ' when that run completes.
             If BackgroundWorker1.IsBusy Then
+                blnReloadPending = True
                 Call BackgroundWorker1.CancelAsync()
 
             Else
@@ -212,6 +212,10 @@ Partial Public Class ucCounselList
         ' The panel is hidden however the run ended. Errors inside DoWork are reported there and
         ' do not reach this handler.
         pnlProgress.Visible = False ' UI 다시 살림.
+        If blnReloadPending Then
+            blnReloadPending = False
+            update_list()
+        End If
 
     End Sub
 
