@@ -140,11 +140,13 @@ Partial Public Class ucCommunityList
 
     ''' <summary>
     ''' Loads the selected tab through BackgroundWorker1, as the other list controls do. Calls made
-    ''' before Load has finished are ignored; one made while a load runs only asks it to stop.
+    ''' before Load has finished are ignored; one made while a load runs asks it to stop, and
+    ''' another load starts when that run completes.
     ''' </summary>
     Private Sub update_list()
         If FORM_LOAD_COMPLETE_TF Then
             If BackgroundWorker1.IsBusy Then
+                blnReloadPending = True
                 BackgroundWorker1.CancelAsync()
             Else
                 ' The UpdateList methods count intWork up without resetting it.
@@ -185,6 +187,8 @@ Partial Public Class ucCommunityList
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         End Try
+        ' Calls the load made itself (the category list it fills fires its own events) ask for no reload.
+        blnReloadPending = False
                                  End Sub))
     End Sub
 
@@ -195,6 +199,10 @@ Partial Public Class ucCommunityList
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         pnlProgress.Visible = False
+        If blnReloadPending Then
+            blnReloadPending = False
+            update_list()
+        End If
     End Sub
 
     Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged

@@ -48,6 +48,7 @@ Partial Public Class ucCommunityList
     ''' This starts False for every new instance of the control.
     ''' </summary>
     Private FORM_LOAD_COMPLETE_TF As Boolean
+    Private blnReloadPending As Boolean
     ''' <summary>
     ''' Date is a value type, so this starts at Date.MinValue rather than Nothing. Any comparison
     ''' against a real timestamp finds it earlier until it is assigned, and assigning Nothing sets
