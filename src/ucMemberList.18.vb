@@ -485,14 +485,6 @@ Partial Public Class ucMemberList
         End Try
     End Sub
 
-    Private Function fnGetCheckedPrivacyItems() As List(Of ListViewItem)
-        Dim lstItems As New List(Of ListViewItem)
-        For Each lvItem As ListViewItem In lvMemberListPrivacy.CheckedItems
-            lstItems.Add(lvItem)
-        Next
-        Return lstItems
-    End Function
-
     ' 수신동의 요청문자 발송
     Private Sub BackgroundWorker5_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker5.DoWork
         Try
@@ -516,8 +508,7 @@ Partial Public Class ucMemberList
                 strMsg = "저희 서비스를 선택해 주셔서 감사합니다." & vbCrLf & vbCrLf & "회원 가입 진행을 위하여 아래의 이용약관을 확인 후 동의하여 주시기 바랍니다."
             End If
 
-            Dim lstChecked As List(Of ListViewItem) = CType(Me.Invoke(New Func(Of List(Of ListViewItem))(AddressOf fnGetCheckedPrivacyItems)), List(Of ListViewItem))
-            For Each lvItem As ListViewItem In lstChecked
+            For Each lvItem As ListViewItem In CType(Me.Invoke(New Func(Of ListViewItem())(Function() lvMemberListPrivacy.CheckedItems.Cast(Of ListViewItem)().ToArray())), ListViewItem())
                 ' The member key is kept in a local variable, so the screen-level intMemberKey
                 ' keeps the row the user had selected.
                 intReqMemberKey = CInt(RcCode.fnCtype(lvItem.Tag).fnCodeRow("MemberKey"))
