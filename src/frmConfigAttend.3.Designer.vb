@@ -1,4 +1,0 @@
-Partial Class frmConfigAttend
-    Inherits RenriLia.frm00ShowDialog
-
-End Class
