@@ -1,5 +1,5 @@
 ' Stand-in for LG U+'s caller-ID device library (the LGUBaseOpenApi COM object), written from its
-' callers in src/ (frmMainMdi5; ucCounselList.3 imports this namespace). There is no device or
+' callers in src/ (frmMainMdi5; ucCounselList.LoadAndPermissions imports this namespace). There is no device or
 ' LG U+ service here: every method answers as a device that is not connected.
 
 Namespace Global.Interop.LGUBASEOPENAPILib

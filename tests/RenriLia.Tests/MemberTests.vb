@@ -1660,7 +1660,7 @@ Public Class MemberTests
             Dialogs.Click(delay.btnOk)
             Dialogs.Pump(200)
             delay.Dispose()
-            ' The call 회원 변경 makes once the new member is picked (src/ucPaymentList.12.vb).
+            ' The call 회원 변경 makes once the new member is picked (src/ucPaymentList.PaymentBankingInstallInnoPayTabs.vb).
             DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_MEMBER", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@PaymentKey", intPayment), New SqlClient.SqlParameter("@OldMemberKey", intFrom),
                                        New SqlClient.SqlParameter("@MemberKey", intTo))
