@@ -473,7 +473,7 @@ Partial Public Class frmMainMdi5
         End If
     End Sub
 
-    Private Sub lblCompanyCissoid_Click(sender As Object, e As EventArgs) Handles lblCompanyZalsanix.Click
+    Private Sub lblCompanyZalsanix_Click(sender As Object, e As EventArgs) Handles lblCompanyZalsanix.Click
         Call RcUserLib.fnShowWebPage("https://www.service.example")
     End Sub
 #End Region
