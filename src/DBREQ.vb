@@ -71,8 +71,8 @@ Module DBREQ
             Dim sm As Stream
             Dim pstr As String = strParam
 
-            Dim donor As ASCIIEncoding = New ASCIIEncoding()
-            Dim bytes As Byte() = donor.GetBytes(pstr)
+            Dim ascii As ASCIIEncoding = New ASCIIEncoding()
+            Dim bytes As Byte() = ascii.GetBytes(pstr)
             rq.ContentLength = bytes.Length
 
             Dim rstr As Stream = rq.GetRequestStream()
