@@ -100,7 +100,7 @@ Partial Public Class ucMemberList
             lvMemberListRent.BeginUpdate()
             lvMemberListRent.Items.Clear()
 
-            Dim intGarbage As Integer
+            Dim intRemainDays As Integer
             intWorkMax = dt.Rows.Count
             ' The check only runs above 2,000 rows. Option 0 asks first, option 1 caps without
             ' asking, and any other value shows every row.
@@ -175,13 +175,13 @@ Partial Public Class ucMemberList
                         ' the time of day is ignored. For example, today at 23:00 with a limit of
                         ' tomorrow at 01:00 gives 1. Expiry today gives 0, and past dates give
                         ' negative numbers.
-                        intGarbage = DateDiff(DateInterval.Day, CDate(Now.ToString("yyyy-MM-dd")), CDate(CDate(dw("LimitDate")).ToString("yyyy-MM-dd")))
+                        intRemainDays = DateDiff(DateInterval.Day, CDate(Now.ToString("yyyy-MM-dd")), CDate(CDate(dw("LimitDate")).ToString("yyyy-MM-dd")))
                         ' Only days still left are blue. Zero, meaning it expires today, is shown
                         ' in red along with overdue rows.
-                        If intGarbage > 0 Then
-                            .SubItems.Add(intGarbage.ToString).ForeColor = Color.DodgerBlue   '남은일수
+                        If intRemainDays > 0 Then
+                            .SubItems.Add(intRemainDays.ToString).ForeColor = Color.DodgerBlue   '남은일수
                         Else
-                            .SubItems.Add(intGarbage.ToString).ForeColor = Color.OrangeRed   '남은일수
+                            .SubItems.Add(intRemainDays.ToString).ForeColor = Color.OrangeRed   '남은일수
                         End If
                         .SubItems.Add(dw("UserName").ToString)    '담당상담사
 
