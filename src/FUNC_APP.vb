@@ -42,13 +42,13 @@ Module FUNC_APP
         End Try
     End Function
 
-    Public Function fnAppNoticeCommentAdd(intStoryKey As Integer, strCommentText As String) As Boolean
+    Public Function fnAppNoticeCommentAdd(intNoticeKey As Integer, strCommentText As String) As Boolean
         fnAppNoticeCommentAdd = False
 
         Try
             fnGetExecProcScalar(0, "CS_APP_NOTICE_COMMENT_INSERT",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                               New SqlParameter("@NoticeKey", intStoryKey),
+                               New SqlParameter("@NoticeKey", intNoticeKey),
                                New SqlParameter("@CommentMemberKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@MemberName", VARS_LOGIN_USER_NAME),
                                New SqlParameter("@CommentText", strCommentText))
@@ -61,13 +61,13 @@ Module FUNC_APP
     ''' <summary>
     ''' Both the notice key and the comment key are sent to the procedure.
     ''' </summary>
-    Public Function fnAppNoticeCommentRemove(intStoryKey As Integer, intCommentKey As Integer) As Boolean
+    Public Function fnAppNoticeCommentRemove(intNoticeKey As Integer, intCommentKey As Integer) As Boolean
         fnAppNoticeCommentRemove = False
 
         Try
             fnGetExecProcScalar(0, "CS_APP_NOTICE_COMMENT_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                               New SqlParameter("@NoticeKey", intStoryKey),
+                               New SqlParameter("@NoticeKey", intNoticeKey),
                                New SqlParameter("@CommentKey", intCommentKey))
 
             fnAppNoticeCommentRemove = True
