@@ -135,7 +135,7 @@ Public Class frmMemberCouponUseAdd
 
         Dim blnAccountView As Boolean = VARS_MENUUSE.VARS_MENU_ACCOUNT_TF
         Dim blnNonMemberUse As Boolean = VARS_MENUUSE.VARS_USE_NONMEMBER_TF
-        Dim blnSMEmbalmUse As Boolean = VARS_CID.VAR_CID_OPEN
+        Dim blnCidOpen As Boolean = VARS_CID.VAR_CID_OPEN
 
         Dim kakaoSenderKeyLength As Integer = VARS.VARS_KAKAO_SENDER_KEY.Length
         Dim TestMode As Boolean = VARS.VARS_LOGIN_TEST_MODE_TF
