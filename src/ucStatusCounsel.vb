@@ -166,22 +166,22 @@ Public Class ucStatusCounsel
     Private Sub UpdateList_Daily()
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim sSiryId = ""
+            Dim strProc = ""
             ' Keys 0 to 3 select the daily, monthly, hourly or weekday procedure. Their rows are
             ' labelled with 일, 월, 시 or the weekday name below.
             Select Case Me.cboStatusDiv.fnGetSelectedKey()
                 Case 0
-                    sSiryId = "CS_MEMBER_COUNSEL_SELECT_STATUS_DAY"
+                    strProc = "CS_MEMBER_COUNSEL_SELECT_STATUS_DAY"
                 Case 1
-                    sSiryId = "CS_MEMBER_COUNSEL_SELECT_STATUS_MONTHLY"
+                    strProc = "CS_MEMBER_COUNSEL_SELECT_STATUS_MONTHLY"
                 Case 2
-                    sSiryId = "CS_MEMBER_COUNSEL_SELECT_STATUS_HOUR"
+                    strProc = "CS_MEMBER_COUNSEL_SELECT_STATUS_HOUR"
                 Case 3
-                    sSiryId = "CS_MEMBER_COUNSEL_SELECT_STATUS_WEEKLY"
+                    strProc = "CS_MEMBER_COUNSEL_SELECT_STATUS_WEEKLY"
             End Select
             ' Division and staff filters are sent as combo text. The range comes from
             ' dtpBookingDaily, whose view mode follows cboStatusDiv.
-            dt = DBCONN.fnGetExecProcSelect(0, sSiryId,
+            dt = DBCONN.fnGetExecProcSelect(0, strProc,
                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                New SqlClient.SqlParameter("@CounselDivName", RcCode.fnGetComboTextValue(Me.cboCounselDivDaily)),
                New SqlClient.SqlParameter("@CounselUserName", RcCode.fnGetComboTextValue(Me.cboCounselUserDaily)),
