@@ -446,8 +446,8 @@ Public Class ucMsgBox
                     If FUNC_MSGBOX.ShowMsg("카카오톡 메시지을 위해서 카카오톡채널 아이디를 먼저 등록하여야 합니다. 지금 등록하시겠습니까?",
                                            MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = Windows.Forms.DialogResult.Yes Then
                         Try
-                            Dim twinKakao As New frmConfigMessage("F")
-                            twinKakao.ShowDialog()
+                            Dim frmMessageConfig As New frmConfigMessage("F")
+                            frmMessageConfig.ShowDialog()
 
                             If VARS_KAKAO_SENDER_KEY.Length = 0 Then
                                 ' If the channel is still not registered, the switch is flipped
