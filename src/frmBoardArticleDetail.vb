@@ -261,13 +261,13 @@ Public Class frmBoardArticleDetail
         If intFontSize <= 18 Then
             intFontSize += 1
         End If
-        txtArticleContents.Font = New Font(txtArticleContents.Font.Name, CInt(intFontSize))
+        txtArticleContents.Font = New Font(txtArticleContents.Font.Name, intFontSize)
     End Sub
 
     Private Sub btnNoticeSmall_Click(sender As Object, e As EventArgs) Handles btnNoticeSmall.Click
         If intFontSize >= 8 Then
             intFontSize -= 1
         End If
-        txtArticleContents.Font = New Font(txtArticleContents.Font.Name, CInt(intFontSize))
+        txtArticleContents.Font = New Font(txtArticleContents.Font.Name, intFontSize)
     End Sub
 End Class
