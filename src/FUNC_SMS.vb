@@ -56,8 +56,7 @@ Module FUNC_SMS
 
             Dim dctPushData As New Dictionary(Of String, String)
             dctPushData.Add("msgType", "userinfo")
-            ' 15 matches the @ProjectKey sent in fnSpamSupposedMsgAdd.
-            dctPushData.Add("projectKey", (15).ToString)
+            dctPushData.Add("projectKey", VARS.VARS_PROJECT_KEY.ToString)
             dctPushData.Add("userKey", VARS.VARS_LOGIN_USER_KEY.ToString)
             dctPushData.Add("etcKey", "0")
             Dim strPushRes As String = RiverControl.RcSms.fnPushSendAdmin("01000000001", "보이스피싱 의심", strMsgText, dctPushData)
@@ -241,7 +240,7 @@ Module FUNC_SMS
         Try
             'CS_SPAM_MESSAGE_INSERT : 스팸 베이스에 등록
             DBCONN.fnGetExecProcScalar(DBCONN.SV_CSID, "CO_CALROFEN..CS_SPAM_MESSAGE_INSERT",
-                New SqlClient.SqlParameter("@ProjectKey", 15),
+                New SqlClient.SqlParameter("@ProjectKey", VARS.VARS_PROJECT_KEY),
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@MsgDiv", strMsgDiv),
                 New SqlClient.SqlParameter("@MsgText", strMessage),

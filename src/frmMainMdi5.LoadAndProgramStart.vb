@@ -399,7 +399,7 @@ Partial Public Class frmMainMdi5
     ''' </summary>
     Private Sub sbCallRandomFormAd()
         Try
-            Dim frmAds As New RiverControl.frmPopupBanner(15, VARS_LOGIN_USER_KEY, Me.Icon)
+            Dim frmAds As New RiverControl.frmPopupBanner(VARS.VARS_PROJECT_KEY, VARS_LOGIN_USER_KEY, Me.Icon)
 
             '버너 수량을 확인한다.
             If frmAds.fnGetFormAd() > 0 Then
