@@ -481,34 +481,34 @@ Public Class KsNetPrint
                             fnKsNetReq = intKsCatKey.ToString & ":" & strResultCreditComFull
                         Else
                             If strResultError = "7979" Then
-                                ShowMsg("결제실패: 아직 승인처리가 되지 않은 카드사입니다. 가맹점 승인 후 해당 카드사 결제가 가능합니다.", 48)
+                                ShowMsg("결제실패: 아직 승인처리가 되지 않은 카드사입니다. 가맹점 승인 후 해당 카드사 결제가 가능합니다.", MsgBoxStyle.Exclamation)
                             ElseIf strResultError = "8326" Then
-                                ShowMsg("결제실패: 신용카드 사용한도 초과로 결제를 진행할 수 없습니다.", 48)
+                                ShowMsg("결제실패: 신용카드 사용한도 초과로 결제를 진행할 수 없습니다.", MsgBoxStyle.Exclamation)
                             ElseIf strResultError = "8373" Then
-                                ShowMsg("결제실패: 체크카드 잔액이 부족하여 결제를 진행할 수 없습니다.", 48)
+                                ShowMsg("결제실패: 체크카드 잔액이 부족하여 결제를 진행할 수 없습니다.", MsgBoxStyle.Exclamation)
                             ElseIf strResultError = "8375" Then
                                 ' Code 8375 means a settled transaction when the request is a card
                                 ' cancel, and an unregistered terminal otherwise.
                                 If strCode.ToUpper = "B1" Then
-                                    ShowMsg("취소실패: 입금처리가 완료된 거래의 임의 취소를 할 수 없습니다. 해당 카드로사로 문의하여 주시기 바랍니다.", 48)
+                                    ShowMsg("취소실패: 입금처리가 완료된 거래의 임의 취소를 할 수 없습니다. 해당 카드로사로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
                                 Else
-                                    ShowMsg("결제실패: 등록되지 않은 카드 단말기입니다. 대리점으로 문의하여 주시기 바랍니다.", 48)
+                                    ShowMsg("결제실패: 등록되지 않은 카드 단말기입니다. 대리점으로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
                                 End If
                             ElseIf strResultError = "8418" Then
-                                ShowMsg("결제실패: 사용할 수 없는 카드입니다.", 48)
+                                ShowMsg("결제실패: 사용할 수 없는 카드입니다.", MsgBoxStyle.Exclamation)
                             Else
-                                ShowMsg("결제실패: " & strResultErrorMsg, 48)
+                                ShowMsg("결제실패: " & strResultErrorMsg, MsgBoxStyle.Exclamation)
                             End If
                         End If
                     Else
-                        ShowMsg("결제실패: DB 입력을 할 수 없습니다.", 48)
+                        ShowMsg("결제실패: DB 입력을 할 수 없습니다.", MsgBoxStyle.Exclamation)
                     End If
                 Else
                     ' 0 means the terminal service did not answer. -10054 is the Winsock
                     ' connection-reset code, and port 27015 gets its own message about a conflict
                     ' with other installed software.
                     If resLength = 0 Then
-                        ShowMsg("KSCAT 서비스가 시작되지 않았습니다.", 48)
+                        ShowMsg("KSCAT 서비스가 시작되지 않았습니다.", MsgBoxStyle.Exclamation)
                     ElseIf resLength = -10054 Then
                         If PORT = 27015 Then
                             ShowMsg("iTunes 등의 애플社 프로그램이 설치된 경우 통신을 할 수 없습니다." & vbCrLf &
@@ -522,7 +522,7 @@ Public Class KsNetPrint
                             strResultErrorMsg = "알 수 없는 오류 (result = " & resLength & ")"
                         End If
 
-                        ShowMsg("결제실패: " & strResultErrorMsg, 48)
+                        ShowMsg("결제실패: " & strResultErrorMsg, MsgBoxStyle.Exclamation)
                     End If
 
                     Return ""
@@ -541,7 +541,7 @@ Public Class KsNetPrint
             ' A missing native library is recognized only by its file name appearing in the
             ' exception message.
             If InStr(ex.Message, "ksnetcomm.dll") > 0 Then
-                ShowMsg("결제실패: KSNET 모듈이 설치되지 않았습니다. 비타민CRM을 재설치하여 주시기 바랍니다.", 48)
+                ShowMsg("결제실패: KSNET 모듈이 설치되지 않았습니다. 비타민CRM을 재설치하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
             Else
                 fnErrorReport("FUNC_KSNET:fnKsNetReq", ex)
             End If
@@ -964,7 +964,7 @@ Public Class KsNetPrint
                         End If
                     Next
                 Else
-                    ShowMsg("단말기 포트를 열지 못하였습니다.", 48)
+                    ShowMsg("단말기 포트를 열지 못하였습니다.", MsgBoxStyle.Exclamation)
                     Return False
                 End If
 
@@ -976,7 +976,7 @@ Public Class KsNetPrint
                 CATAsyncClose()
             End Try
         Else
-            ShowMsg("단말기 통신 정보를 가져오지 못하였습니다.", 48)
+            ShowMsg("단말기 통신 정보를 가져오지 못하였습니다.", MsgBoxStyle.Exclamation)
             Return False
         End If
 
