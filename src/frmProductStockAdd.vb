@@ -281,11 +281,11 @@ Public Class frmProductStockAdd
 
             Me.Cursor = Cursors.WaitCursor '대기 커서
 
-            Dim strStockCardSave As String = ""
+            Dim strPayBank As String = ""
 
             ' Non-card payments always send 1 as @CreditInstall; only "카드" takes the chosen
             ' instalment key.
-            Dim intStockToolKey As Integer = 1
+            Dim intCreditInstall As Integer = 1
             ' A new entry computes it from the stock count read when the form loaded, not re-read
             ' at save time; an edit keeps the entry's own figure, as update_info shows it.
             Dim intStockResult As Integer = 0 '거래 후 재고
@@ -300,17 +300,17 @@ Public Class frmProductStockAdd
             If RcCode.fnGetComboValue(cboPayMethod) = "무통장" Then
                 '무통장
                 If RcCode.fnGetComboValue(cboBank) > 0 Then
-                    strStockCardSave = RcCode.fnCtype(cboBank.SelectedItem).fnCode(2) '은행명
+                    strPayBank = RcCode.fnCtype(cboBank.SelectedItem).fnCode(2) '은행명
                 End If
 
             ElseIf RcCode.fnGetComboValue(cboPayMethod) = "카드" Then
 
-                strStockCardSave = RcCode.fnGetComboTextValue(cboBank) '카드사
-                intStockToolKey = cboCreditInstall.fnGetSelectedKey '할부
+                strPayBank = RcCode.fnGetComboTextValue(cboBank) '카드사
+                intCreditInstall = cboCreditInstall.fnGetSelectedKey '할부
 
             Else
 
-                strStockCardSave = ""
+                strPayBank = ""
 
             End If
 
@@ -337,8 +337,8 @@ Public Class frmProductStockAdd
                                             New SqlClient.SqlParameter("@StockDate", dtStockDate),
                                             New SqlClient.SqlParameter("@PayTF", chkPayTF.Checked),
                                             New SqlClient.SqlParameter("@PayMethod", cboPayMethod.Text),
-                                            New SqlClient.SqlParameter("@PayBank", strStockCardSave),
-                                            New SqlClient.SqlParameter("@CreditInstall", intStockToolKey),
+                                            New SqlClient.SqlParameter("@PayBank", strPayBank),
+                                            New SqlClient.SqlParameter("@CreditInstall", intCreditInstall),
                                             New SqlClient.SqlParameter("@PayDate", dtPayDate),
                                             New SqlClient.SqlParameter("@EtcMemo", txtEtcMemo.Text),
                                             New SqlClient.SqlParameter("@CashTF", chkCashTF.Checked),
