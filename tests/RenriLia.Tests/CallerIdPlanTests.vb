@@ -1,11 +1,11 @@
-' Caller ID and the usage plan (issue 23): incoming calls raised on the KT and LG U+ device
+' Caller ID and the usage plan: incoming calls raised on the KT and LG U+ device
 ' stand-ins show the program's caller popup (the member's, or the unknown caller's) and are
 ' stored in the call records; extending the usage period, changing the plan and raising the member
 ' limit go the paid way and end not paid (the billing stand-in answers unpaid), the plan and the
-' period unchanged (issues 28, 38), and the period window refuses no period; a non-member sale from the non-member
+' period unchanged, and the period window refuses no period; a non-member sale from the non-member
 ' menu shows in the non-member sales list. The service settings' card terminal sign-up (sole
 ' trader and corporation), receipt paper once the terminal is reviewed, and the sender number
-' papers from the message settings (issue 9).
+' papers from the message settings.
 Imports System.Data.SqlClient
 Imports System.IO
 
@@ -184,7 +184,7 @@ Public Class CallerIdPlanTests
                                          End Sub
     End Sub
 
-    ' Issue 28: the window shows the account's plan and its fee (the service's plan list), so a
+    ' The window shows the account's plan and its fee (the service's plan list), so a
     ' month's extension goes the paid way; it ends unpaid and the period stays as it was.
     <Fact>
     Public Sub UsagePeriodExtensionEndsNotPaid()
@@ -358,7 +358,7 @@ Public Class CallerIdPlanTests
 
             ' My Page's payment list offers the open request again: the result window gets its
             ' payer and price, and the program still finds it unpaid. The list names each kind
-            ' (issue 38) and leaves out a request the service cancelled (its own call here).
+            ' and leaves out a request the service cancelled (its own call here).
             DBCONN.fnGetExecProcScalar(1, "CO_CALROFEN..CS_PAY_INSERT",
                                        New SqlParameter("@ProjectKey", 15),
                                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
@@ -743,7 +743,7 @@ Public Class CallerIdPlanTests
         End Try
     End Sub
 
-    ' Issue 38: the plan change lists the service's plans and the member limit its tiers; each
+    ' The plan change lists the service's plans and the member limit its tiers; each
     ' refuses OK with none chosen, then goes the paid way and ends unpaid, the plan and the period
     ' as they were.
     <Fact>
@@ -855,7 +855,7 @@ Public Class CallerIdPlanTests
         End Try
     End Sub
 
-    ' Issue 37: the message screen's call list narrows by its dates, its keyword and its staff member:
+    ' The message screen's call list narrows by its dates, its keyword and its staff member:
     ' of a number's call today, its call of months ago (stored by the test's own call), another
     ' number's call today and one a staff member took, the number typed finds today's alone, the
     ' staff member chosen the one they took; the call statistics count today's three by day.
@@ -1058,7 +1058,7 @@ Public Class CallerIdPlanTests
             driver.Dispose()
         End Try
     End Sub
-    ' Issue 53: a weekly plan of four (its repeat window), the second edited with 향후 일정 (it and
+    ' A weekly plan of four (its repeat window), the second edited with 향후 일정 (it and
     ' the later ones take the new title, each on its own day; the first keeps its own), then the
     ' third deleted from the plan list with 향후 일정 (the third and fourth go).
     <Fact>
@@ -1130,7 +1130,7 @@ Public Class CallerIdPlanTests
         Assert.DoesNotContain(dt.Rows.Cast(Of DataRow)(), Function(r) r("Phone").ToString() = strMember)
     End Sub
 
-    ' Issue 54: 회사일정 opens on this month: a plan of another day of the month (stored as the plan
+    ' 회사일정 opens on this month: a plan of another day of the month (stored as the plan
     ' window stores it) is on its month calendar from the start.
     <Fact>
     Public Sub CompanyPlansOpenOnTheMonthsPlans()
@@ -1154,7 +1154,7 @@ Public Class CallerIdPlanTests
         End Using
     End Sub
 
-    ' Issue 68: a missed call, stored as the main window stores the device's missed calls, is listed
+    ' A missed call, stored as the main window stores the device's missed calls, is listed
     ' as 수신 and 부재, and the call list's footer counts it under 부재.
     <Fact>
     Public Sub MissedCallCountsAsMissed()
