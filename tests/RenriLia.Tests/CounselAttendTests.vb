@@ -1,4 +1,4 @@
-' Counselling and attendance (issue 16): a counsel with a reply found in the counsel list; members
+' Counselling and attendance: a counsel with a reply found in the counsel list; members
 ' checked in by hand and through the automatic check-in window, seen in the attendance list.
 Imports System.Data.SqlClient
 
@@ -101,7 +101,7 @@ Public Class CounselAttendTests
                                        New SqlParameter("@ProductName", "1개월권"), New SqlParameter("@ProductType", 1),
                                        New SqlParameter("@SellDate", Now), New SqlParameter("@LimitDate", Now.AddMonths(1)))
 
-            ' Issue 46: 다솜 too is checked in by hand, so her card reads an exit, then "already".
+            ' 다솜 too is checked in by hand, so her card reads an exit, then "already".
             For Each intKey As Integer In {intKeyA, intKeyB, intKeyC}
                 Dim add As New frmMemberAttendAdd(intKey, 0, Now)
                 add.Show()
@@ -179,7 +179,7 @@ Public Class CounselAttendTests
             reply.Dispose()
         End Using
     End Sub
-    ' Issue 91: a reply saved from the multiline box (CRLF breaks) opens again with the same breaks,
+    ' A reply saved from the multiline box (CRLF breaks) opens again with the same breaks,
     ' and saving it again stores it unchanged (no CR is added at each break).
     <Fact>
     Public Sub ReplyWithLineBreaksOpensAndSavesUnchanged()
@@ -213,7 +213,7 @@ Public Class CounselAttendTests
             Assert.Equal(strSolution, row("CounselSolution").ToString())
         End Using
     End Sub
-    ' Issue 34: card check-in from the main window's tools menu (its own window, the handlers the
+    ' Card check-in from the main window's tools menu (its own window, the handlers the
     ' main window joins): a member's card checks in and the main window opens the member; an unknown
     ' card is refused. Neither ends the program.
     <Fact>
@@ -244,7 +244,7 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
-    ' Issue 34: the counsel list reads its dates and status (a counsel of today in another status,
+    ' The counsel list reads its dates and status (a counsel of today in another status,
     ' and a range of yesterday, are left out), and a row of 상담중 현황 is picked with its member.
     <Fact>
     Public Sub CounselListFiltersAndInProgressRowClick()
@@ -288,7 +288,7 @@ Public Class CounselAttendTests
         End Using
     End Sub
 
-    ' Issue 36: a non-member's counsel, from the main window's non-member menu, is saved, and it
+    ' A non-member's counsel, from the main window's non-member menu, is saved, and it
     ' and a non-member's booking show the display name set in 비회원 표시명 변경, and are found by it
     ' in 상담 현황's and 목록 보기's 검색.
     <Fact>
@@ -359,7 +359,7 @@ Public Class CounselAttendTests
         lb.SelectedIndex = Enumerable.Range(0, lb.Items.Count).First(Function(i) CInt(RiverControl.RcCode.fnCtype(lb.Items(i)).fnCode(0)) = intValue)
     End Sub
 
-    ' Issue 34: the side panel's 출석 lists today's members who are in, once each (one checked in
+    ' The side panel's 출석 lists today's members who are in, once each (one checked in
     ' twice), and 다녀감 those who left (one let out from the panel's own menu); a member checked in
     ' yesterday is in neither.
     <Fact>
@@ -396,7 +396,7 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
-    ' Issue 53: the card check-in of a member holding two visit passes records the entry on the one
+    ' The card check-in of a member holding two visit passes records the entry on the one
     ' that ends first (Checkin.vb), takes a visit off it and shows it; the second scan is the exit.
     <Fact>
     Public Sub CardCheckInWithTwoPassesTakesTheOneEndingFirst()
@@ -426,7 +426,7 @@ Public Class CounselAttendTests
         End Using
     End Sub
 
-    ' Issue 54: 출입 등록 offers the member's passes alone, not the goods they bought (both as the
+    ' 출입 등록 offers the member's passes alone, not the goods they bought (both as the
     ' sale windows record them).
     <Fact>
     Public Sub CheckInWindowOffersPassesAndNoGoods()
@@ -447,7 +447,7 @@ Public Class CounselAttendTests
             Assert.Equal({"회원권 선택", "[기간] 1개월권 (~" & Today.AddMonths(1).ToString("yyyy-MM-dd") & ")"}, offered)
         End Using
     End Sub
-    ' Issue 50: a check-in by hand on a 10-visit pass takes a visit off the pass; 출입 내역 shows the
+    ' A check-in by hand on a 10-visit pass takes a visit off the pass; 출입 내역 shows the
     ' member's group and age range and the pass's name and use; 쿠폰 사용 lists that use alone, not
     ' the exit without a pass.
     <Fact>
@@ -498,7 +498,7 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
-    ' Issue 50: a counsel marked 완료 from 상담중 현황 leaves that list and the home's 상담중 목록;
+    ' A counsel marked 완료 from 상담중 현황 leaves that list and the home's 상담중 목록;
     ' one still in progress stays on both.
     <Fact>
     Public Sub FinishedCounselLeavesTheInProgressLists()
@@ -534,7 +534,7 @@ Public Class CounselAttendTests
         End Using
     End Sub
 
-    ' Issue 50: 출석부's 만기 회원 lists the member marked ended, and 등록 회원 the other.
+    ' 출석부's 만기 회원 lists the member marked ended, and 등록 회원 the other.
     <Fact>
     Public Sub AttendanceRegisterNarrowsToEndedOrRegisteredMembers()
         Session.SignIn()
@@ -564,7 +564,7 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
-    ' Issue 58: the card window's member box shows the member's group and point balance.
+    ' The card window's member box shows the member's group and point balance.
     <Fact>
     Public Sub CardWindowShowsTheMembersGroupAndPoints()
         Session.SignIn()
@@ -589,7 +589,7 @@ Public Class CounselAttendTests
             auto.Close()
         End Using
     End Sub
-    ' Issue 58: 쿠폰 사용 lists a card entry on a visit pass, with the member's group and age range,
+    ' 쿠폰 사용 lists a card entry on a visit pass, with the member's group and age range,
     ' and not its exit, which carries the pass but takes nothing off it.
     <Fact>
     Public Sub CouponUseListsTheEntryAndNotItsExit()
@@ -626,7 +626,7 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
-    ' Issue 63: 그룹 chosen on 출입 내역 lists only the check-ins of the members in that group.
+    ' 그룹 chosen on 출입 내역 lists only the check-ins of the members in that group.
     <Fact>
     Public Sub GroupChosenNarrowsTheAttendList()
         Session.SignIn()
@@ -655,7 +655,7 @@ Public Class CounselAttendTests
         End Using
     End Sub
 
-    ' Issue 64: a second hand check-in of the same member, time and type is refused; one row stays.
+    ' A second hand check-in of the same member, time and type is refused; one row stays.
     <Fact>
     Public Sub DuplicateHandCheckInIsRefused()
         Session.SignIn()
@@ -686,7 +686,7 @@ Public Class CounselAttendTests
         End Using
     End Sub
 
-    ' Issue 64: after a 10회권 refunded with 회원권 종료, the card window tells 만기회원 and shows the
+    ' After a 10회권 refunded with 회원권 종료, the card window tells 만기회원 and shows the
     ' pass (0 visits left, its own end date), not the refund row.
     <Fact>
     Public Sub CardWindowShowsThePassNotItsRefund()
@@ -716,7 +716,7 @@ Public Class CounselAttendTests
         End Using
     End Sub
 
-    ' Issue 68: 출입 수정 of an entry that took two visits off a 10회권, its memo alone changed, keeps
+    ' 출입 수정 of an entry that took two visits off a 10회권, its memo alone changed, keeps
     ' the entry on the pass with its use, and the pass its visits left.
     <Fact>
     Public Sub EditedCheckInKeepsItsPass()
@@ -947,7 +947,7 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
-    ' Issue 81: 회원 정보's 출입 tab counts the check-ins it lists, not the rows the 포인트 tab loaded.
+    ' 회원 정보's 출입 tab counts the check-ins it lists, not the rows the 포인트 tab loaded.
     <Fact>
     Public Sub MemberAttendTabCountsItsCheckIns()
         Session.SignIn()
@@ -1005,7 +1005,7 @@ Public Class CounselAttendTests
             main.Dispose()
         End Using
     End Sub
-    ' Issue 93: a coupon use (neither entry nor exit) keeps its pass and use under 이용권 and 사용
+    ' A coupon use (neither entry nor exit) keeps its pass and use under 이용권 and 사용
     ' in 출입 내역; and 출석 체크 cancelled in its window reports nothing done.
     <Fact>
     Public Sub CouponUseKeepsItsColumnsAndCancelledCheckInReportsNothing()
