@@ -1,6 +1,6 @@
-' Home screen and statistics (issue 19): the home screen lists the members registered today and
+' Home screen and statistics: the home screen lists the members registered today and
 ' leaves today's sales out of yesterday's income; the sales statistics count and sum a product's
-' sales over the period chosen, and chart them. Issue 32: the statistics tabs, the attendance
+' sales over the period chosen, and chart them. The statistics tabs, the attendance
 ' register and the staff board read the rows of their period and kind only.
 Imports System.Windows.Forms.DataVisualization.Charting
 
@@ -129,7 +129,7 @@ Public Class HomeStatusTests
         End Using
     End Sub
 
-    ' Issue 93: the home calendar's member view (F) shows, in a February without a 29th, the
+    ' The home calendar's member view (F) shows, in a February without a 29th, the
     ' birthday of a member born on 29 February, on the 28th.
     <Fact>
     Public Sub HomeMemberCalendarShowsALeapDayBirthdayInAYearWithout()
@@ -687,7 +687,7 @@ Public Class HomeStatusTests
         End Using
     End Sub
 
-    ' Issue 54: 상품별 판매 under a product group lists that group's products alone.
+    ' 상품별 판매 under a product group lists that group's products alone.
     <Fact>
     Public Sub ProductSalesUnderAGroupListItsProductsAlone()
         Session.SignIn()
@@ -722,7 +722,7 @@ Public Class HomeStatusTests
         End Using
     End Sub
 
-    ' Issue 54: 날씨별 판매 groups the period's sales by the day's weather as the stand-in's weather
+    ' 날씨별 판매 groups the period's sales by the day's weather as the stand-in's weather
     ' table holds it (the service's feed can't be had: written into its data folder before the
     ' stand-in reads it), counting the days and averaging a day's sales; the temperatures by
     ' 5-degree bands the same way. Sales stored as the sale window stores them.
@@ -761,7 +761,7 @@ Public Class HomeStatusTests
             frm.Dispose()
         End Using
     End Sub
-    ' Issue 50: the booking statistics' daily chart has a point for every day of the month, so a
+    ' The booking statistics' daily chart has a point for every day of the month, so a
     ' booking of the 3rd and one of the 5th cancelled sit on their own days, the cancel on the 5th.
     <Fact>
     Public Sub BookingChartPutsEachPointOnItsOwnDay()
@@ -789,7 +789,7 @@ Public Class HomeStatusTests
         End Using
     End Sub
 
-    ' Issue 68: 만기 회원권 lists the pass that runs out this month, not its refund.
+    ' 만기 회원권 lists the pass that runs out this month, not its refund.
     <Fact>
     Public Sub ExpiringPassesLeaveRefundsOut()
         Session.SignIn()
@@ -814,7 +814,7 @@ Public Class HomeStatusTests
         frm.Dispose()
     End Sub
 
-    ' Issue 73: 상품별 판매's 출력 prints the chart from its preview's print button (the first of its
+    ' 상품별 판매's 출력 prints the chart from its preview's print button (the first of its
     ' tool bar): the page reaches the printer, its legend naming the product sold and its axis
     ' reaching 12월 within the page.
     <Fact>
