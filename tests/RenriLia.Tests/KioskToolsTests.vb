@@ -1,4 +1,4 @@
-' Kiosk and tools menu (issues 22, 29, 41): a pass sold through 회원권(W) (its receipt printed) and the check-in kiosk by phone
+' Kiosk and tools menu: a pass sold through 회원권(W) (its receipt printed) and the check-in kiosk by phone
 ' number taking a visit off it (entry, exit, a third refused; a member without a pass and a number
 ' that matches no member refused) and its membership choice, the member panel's sales count and
 ' sum, the kiosk booking's member found by mobile, a products' bulk edit of one field, the kiosk
@@ -981,7 +981,7 @@ Public Class KioskToolsTests
         End Try
     End Sub
 
-    ' Issue 91: a 13-digit retail barcode (an odd digit count, which the symbology's digit pairs
+    ' A 13-digit retail barcode (an odd digit count, which the symbology's digit pairs
     ' don't take as it is) is drawn in its box too.
     <Fact>
     Public Sub ProductFormDrawsAThirteenDigitBarcode()
@@ -1232,7 +1232,7 @@ Public Class KioskToolsTests
             pick.Dispose()
         End Using
     End Sub
-    ' Issue 53: with the kiosk's PIN on (출입 설정), a member's number with a wrong PIN is refused as
+    ' With the kiosk's PIN on (출입 설정), a member's number with a wrong PIN is refused as
     ' a number that matches no member; with the right one the kiosk asks which of the two visit
     ' passes, and shows the one chosen with a visit taken off (not the other).
     <Fact>
@@ -1283,7 +1283,7 @@ Public Class KioskToolsTests
         End Using
     End Sub
     ''' <summary>
-    ''' Issue 52: 상품 → 재고 관리 → 출력 shows the stock list in a print preview whose print button
+    ''' 상품 → 재고 관리 → 출력 shows the stock list in a print preview whose print button
     ''' (the first of its tool bar) prints it: the printed page holds the product's name.
     ''' </summary>
     <Fact>
