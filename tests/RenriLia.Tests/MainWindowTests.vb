@@ -193,7 +193,7 @@ Public Class MainWindowTests
         End Using
     End Sub
 
-    ' Issue 33: the customer centre from the top bar lists the service's boards, takes a question
+    ' The customer centre from the top bar lists the service's boards, takes a question
     ' on the chosen one, lists it there (not on another board, nor for another keyword) and reads
     ' it back.
     <Fact>
@@ -246,7 +246,7 @@ Public Class MainWindowTests
         main.Dispose()
     End Sub
 
-    ' Issue 33: a new user's question whether to take the tutorial offers 예, and 예 starts it.
+    ' A new user's question whether to take the tutorial offers 예, and 예 starts it.
     <Fact>
     Public Sub TutorialQuestionAnsweredYesStartsTheTutorial()
         Session.SignIn()
@@ -269,7 +269,7 @@ Public Class MainWindowTests
         main.Dispose()
     End Sub
 
-    ' Issue 33: a message of a long line and a line break (the demo question) shows every line in
+    ' A message of a long line and a line break (the demo question) shows every line in
     ' its box, wrapped within the box's width.
     <Fact>
     Public Sub MessageBoxShowsEveryLineOfItsText()
@@ -289,7 +289,7 @@ Public Class MainWindowTests
         login.Dispose()
     End Sub
 
-    ' Issue 58: from the second sign-in the main window asks to hide the menus not used in the last
+    ' From the second sign-in the main window asks to hide the menus not used in the last
     ' 30 days, not naming 상담 (a counsel stored today); 예 hides them, and the next sign-in reads
     ' them hidden (a new start of the program begins with every menu shown) and 상담 shown.
     <Fact>
