@@ -1,4 +1,4 @@
-' Issue 13 (members): register, find, change, note and remove members through the program's own
+' Members: register, find, change, note and remove members through the program's own
 ' windows, against the server stand-in, reading each step back from the member list.
 <Collection("Program")>
 Public Class MemberTests
@@ -168,7 +168,7 @@ Public Class MemberTests
         Return strFile
     End Function
 
-    ' Issue 91: name masking 1 (a substitute name for each member) gives a name for a non-member's
+    ' Name masking 1 (a substitute name for each member) gives a name for a non-member's
     ' key -1, and with no substitute names stored (as the stand-in has none), the name as given.
     <Fact>
     Public Sub MaskedNameOfANonMemberIsGiven()
@@ -191,7 +191,7 @@ Public Class MemberTests
         End Try
     End Sub
 
-    ' Issue 13/22: members imported from an Excel file laid out as the member list's own Excel
+    ' Members imported from an Excel file laid out as the member list's own Excel
     ' button writes it (its headings, the mobile under 휴대폰1): each lands in its own column, a row
     ' without a name is listed as failed with its reason, and a file with no 이름 column is refused.
     <Fact>
@@ -255,7 +255,7 @@ Public Class MemberTests
         End Try
     End Sub
 
-    ' Issue 13: what the member window keeps apart from the member shows in the list's company and
+    ' What the member window keeps apart from the member shows in the list's company and
     ' privacy tabs: a company saved with the member, and consent as undecided (미정) until a consent
     ' record is saved in the consent window, then as its status.
     <Fact>
@@ -303,7 +303,7 @@ Public Class MemberTests
             host.Dispose()
         End Using
     End Sub
-    ' Issue 31: a new photo through the photo window's own button and its file picker: resized,
+    ' A new photo through the photo window's own button and its file picker: resized,
     ' uploaded over FTP as the member's picture and as the photo's own copy, and listed.
     <Fact>
     Public Sub NewPhotoUploadsAndIsListed()
@@ -351,7 +351,7 @@ Public Class MemberTests
             Assert.Single(IO.Directory.GetFiles(IO.Path.Combine(strDir, "History"), "p_*.jpg"))
             Assert.Equal(1, frm.pnlPhotoList.Controls.Count)
             Assert.Equal("1건의 사진이 등록됨", frm.txtPhotoCount.Text)
-            ' Issue 42: read back over HTTP, it shows in its history tile and in the member screen's
+            ' Read back over HTTP, it shows in its history tile and in the member screen's
             ' photo box.
             Dim swTile As Stopwatch = Stopwatch.StartNew()
             Do
@@ -392,7 +392,7 @@ Public Class MemberTests
         point.Dispose()
     End Sub
 
-    ' Issue 42: the member screen's 포인트 tab lists the member's history: 1,500 earned (expiring in a
+    ' The member screen's 포인트 tab lists the member's history: 1,500 earned (expiring in a
     ' year, with the balance after it) and 300 used.
     <Fact>
     Public Sub PointTabListsEarnedAndUsedPoints()
@@ -412,7 +412,7 @@ Public Class MemberTests
         End Using
     End Sub
 
-    ' Issue 91: the point window, opened for a new entry on a member with 1,500 points, shows
+    ' The point window, opened for a new entry on a member with 1,500 points, shows
     ' the total after it (1,500 before any amount is typed), not 0.
     <Fact>
     Public Sub PointWindowShowsTheMembersTotalOnOpening()
@@ -428,7 +428,7 @@ Public Class MemberTests
         End Using
     End Sub
 
-    ' Issue 31: an edit of a member with point history keeps the balance (the window shows it
+    ' An edit of a member with point history keeps the balance (the window shows it
     ' read-only and sends it back with the rest).
     <Fact>
     Public Sub EditOfAMemberWithPointsKeepsTheBalance()
@@ -457,7 +457,7 @@ Public Class MemberTests
         End Using
     End Sub
 
-    ' Issue 31: a bulk edit of two members with the company name and 기타1 ticked changes those
+    ' A bulk edit of two members with the company name and 기타1 ticked changes those
     ' (the company name where the company tab reads it) and keeps the rest: gender, group, 기타2,
     ' points. The edit tab shows the group and the points with their history.
     <Fact>
@@ -531,7 +531,7 @@ Public Class MemberTests
             host.Dispose()
         End Using
     End Sub
-    ' Issue 37: the member list's memo tab lists the memos of its dates (this month at first), by
+    ' The member list's memo tab lists the memos of its dates (this month at first), by
     ' the date the memo window gives them; a memo dated last month is left out.
     <Fact>
     Public Sub MemoTabListsTheMemosOfItsDates()
@@ -561,7 +561,7 @@ Public Class MemberTests
             host.Dispose()
         End Using
     End Sub
-    ' Issue 31: after sign-in has saved the settings (as start and sign-in do), the member popup
+    ' After sign-in has saved the settings (as start and sign-in do), the member popup
     ' still lays its detail tabs under the member's details (the default 세로 배치), within the
     ' window, instead of beside the 1016-px panel.
     <Fact>
@@ -585,7 +585,7 @@ Public Class MemberTests
         VARS.VARS_PATH = strOldPath
         IO.Directory.Delete(strFolder, True)
     End Sub
-    ' Issue 53: 자동 (the member number numbered) fills one more than the account's greatest member
+    ' 자동 (the member number numbered) fills one more than the account's greatest member
     ' number.
     <Fact>
     Public Sub AutoMemberNumberIsTheNextOne()
@@ -609,7 +609,7 @@ Public Class MemberTests
             auto.Dispose()
         End Using
     End Sub
-    ' Issue 53: the All tab reads the member's latest sale (마지막 판매, 판매금액, 판매일자) and latest
+    ' The All tab reads the member's latest sale (마지막 판매, 판매금액, 판매일자) and latest
     ' check-in (오늘출입, 마지막출입).
     <Fact>
     Public Sub MemberListReadsTheLastSaleAndCheckIn()
@@ -640,7 +640,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 53: a locker is saved as the member's own (saved again, still one), and one that another
+    ' A locker is saved as the member's own (saved again, still one), and one that another
     ' member holds is refused with the window's message; 사물함 현황 lists it once.
     <Fact>
     Public Sub TakenLockerIsRefused()
@@ -676,7 +676,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 53: a member removed with 판매 ticked takes the sale along: the sales list no longer
+    ' A member removed with 판매 ticked takes the sale along: the sales list no longer
     ' lists it.
     <Fact>
     Public Sub MemberRemovedWithSalesTicksRemovesTheSale()
@@ -715,7 +715,7 @@ Public Class MemberTests
         Assert.Equal(0, fnRows())
         host.Dispose()
     End Sub
-    ' Issue 52: 회원 조회 → 회원 앨범 shows a member's registered photo in its tile: the frame art
+    ' 회원 조회 → 회원 앨범 shows a member's registered photo in its tile: the frame art
     ' laid over the photo lets its pixels through.
     <Fact>
     Public Sub AlbumTileShowsItsPhoto()
@@ -752,7 +752,7 @@ Public Class MemberTests
         End Using
         host.Dispose()
     End Sub
-    ' Issue 57: 회원 정보's list shows the 부서 saved with the member (its company details).
+    ' 회원 정보's list shows the 부서 saved with the member (its company details).
     <Fact>
     Public Sub MemberInfoListShowsTheMembersDepartment()
         Session.SignIn()
@@ -779,7 +779,7 @@ Public Class MemberTests
         Assert.Equal(strTag & " 영업부", info.lvMember.Items.Cast(Of ListViewItem)().Single().SubItems(info.chJobPart.Index).Text)
         host.Dispose()
     End Sub
-    ' Issue 57: 회원 조회's 회원 상태 narrows the list: 만기 회원 lists only the member saved as 만기.
+    ' 회원 조회's 회원 상태 narrows the list: 만기 회원 lists only the member saved as 만기.
     <Fact>
     Public Sub ExpiredStatusListsOnlyTheExpiredMember()
         Session.SignIn()
@@ -807,7 +807,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 57: a tag chosen on 회원 조회 lists only the members that hold it.
+    ' A tag chosen on 회원 조회 lists only the members that hold it.
     <Fact>
     Public Sub TagNarrowsTheMemberList()
         Session.SignIn()
@@ -842,7 +842,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 57: a staff member without 모든 회원 조회, signed in, finds only the members whose
+    ' A staff member without 모든 회원 조회, signed in, finds only the members whose
     ' 담당자 she is.
     <Fact>
     Public Sub StaffWithoutAllMembersSeesOnlyHerMembers()
@@ -910,7 +910,7 @@ Public Class MemberTests
         frm.Dispose()
     End Sub
 
-    ' Issue 57: 회원 조회 → 기념일 lists, for the month chosen, the member whose birthday falls in it
+    ' 회원 조회 → 기념일 lists, for the month chosen, the member whose birthday falls in it
     ' (from the birthday saved with the member) and not a member born in another month.
     <Fact>
     Public Sub AnniversaryTabListsTheMonthsBirthday()
@@ -938,7 +938,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 57: 상세 검색's 생일 range (this year's March) lists the member whose birthday falls in
+    ' 상세 검색's 생일 range (this year's March) lists the member whose birthday falls in
     ' it, whatever year she was born, and not a member born in July.
     <Fact>
     Public Sub BirthdayRangeNarrowsTheDetailSearch()
@@ -969,7 +969,7 @@ Public Class MemberTests
         Assert.Equal({strTag & " 가"}, rows.Select(Function(r) r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text).First(Function(t) t.StartsWith(strTag))).ToArray())
         host.Dispose()
     End Sub
-    ' Issue 59: 회원 조회 scrolled to the right (to read 마지막 판매) and searched again lists its
+    ' 회원 조회 scrolled to the right (to read 마지막 판매) and searched again lists its
     ' rows, time after time; the reload used to hang the program.
     <Fact>
     Public Sub MemberListReloadsAfterScrollingRight()
@@ -999,7 +999,7 @@ Public Class MemberTests
         Next
         host.Dispose()
     End Sub
-    ' Issue 63: 회원 연기 lists, for the keyword typed, a 연기 of a member's month pass with the
+    ' 회원 연기 lists, for the keyword typed, a 연기 of a member's month pass with the
     ' member's name and the pass (as its 구분, name and end, which the 연기 moved).
     <Fact>
     Public Sub DelayListShowsTheMembersNameAndPass()
@@ -1038,7 +1038,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 63: 회원 태그 lists the tag a member holds in its 회원 태그 column.
+    ' 회원 태그 lists the tag a member holds in its 회원 태그 column.
     <Fact>
     Public Sub TagTabShowsTheMembersTag()
         Session.SignIn()
@@ -1070,7 +1070,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 63: 회원 태그 offers 성별 as 기간 does (the list copied onto itself first stays).
+    ' 회원 태그 offers 성별 as 기간 does (the list copied onto itself first stays).
     <Fact>
     Public Sub TagTabOffersGender()
         Session.SignIn()
@@ -1085,7 +1085,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 63: 담당자 chosen on 전체 회원 조회 lists only the members whose 담당자 she is.
+    ' 담당자 chosen on 전체 회원 조회 lists only the members whose 담당자 she is.
     <Fact>
     Public Sub StaffChosenNarrowsTheMemberList()
         Session.SignIn()
@@ -1126,7 +1126,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 63: 그룹 chosen on 회원 메모 lists only the memos of the members in that group.
+    ' 그룹 chosen on 회원 메모 lists only the memos of the members in that group.
     <Fact>
     Public Sub GroupChosenNarrowsTheMemoTab()
         Session.SignIn()
@@ -1171,7 +1171,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 65: 전체 회원 조회's toolbar 태그 opens the tag window of the member selected, and 일괄
+    ' 전체 회원 조회's toolbar 태그 opens the tag window of the member selected, and 일괄
     ' 수정's 태그 수정 the bulk tag window for the members ticked.
     <Fact>
     Public Sub TagButtonsOpenTheTagWindows()
@@ -1210,7 +1210,7 @@ Public Class MemberTests
         host.Dispose()
     End Sub
 
-    ' Issue 65: the 문서 tab's refresh button lists a document added since it loaded, and a range
+    ' The 문서 tab's refresh button lists a document added since it loaded, and a range
     ' chosen in its date box reloads it for that range.
     <Fact>
     Public Sub DocumentTabReloadsForTheChosenRange()
@@ -1273,7 +1273,7 @@ Public Class MemberTests
     End Sub
 
     ' 일괄 수정's 일괄 연장 moves the end of each ticked member's pass by the days given; 회원 연기
-    ' lists a row for each, naming the pass and its new end (issue 68).
+    ' lists a row for each, naming the pass and its new end.
     <Fact>
     Public Sub BulkExtensionMovesEachTickedMembersPass()
         Session.SignIn()
@@ -1373,7 +1373,7 @@ Public Class MemberTests
         Return {intOther, intHers}
     End Function
 
-    ' Issue 68: a staff member without 모든 회원 조회 sees on 회원 메모 only her members' memos.
+    ' A staff member without 모든 회원 조회 sees on 회원 메모 only her members' memos.
     <Fact>
     Public Sub StaffWithoutAllMembersSeesOnlyHerMembersMemos()
         Session.SignIn()
@@ -1407,7 +1407,7 @@ Public Class MemberTests
         End Try
     End Sub
 
-    ' Issue 68: on 판매 현황 she sees her member's sale and the non-member's (key -1), not the other's.
+    ' On 판매 현황 she sees her member's sale and the non-member's (key -1), not the other's.
     <Fact>
     Public Sub StaffWithoutAllMembersSeesHerMembersAndNonMemberSales()
         Session.SignIn()
@@ -1454,7 +1454,7 @@ Public Class MemberTests
         End Try
     End Sub
 
-    ' Issue 72: a member removed takes her 연기 rows along, as she takes her check-ins: 회원 연기
+    ' A member removed takes her 연기 rows along, as she takes her check-ins: 회원 연기
     ' lists none for her.
     <Fact>
     Public Sub RemovedMemberLeavesNoDelayRow()
@@ -1566,7 +1566,7 @@ Public Class MemberTests
             Assert.Equal(3, CInt(dt.Rows(0)("BirthMonth")))
         End Using
     End Sub
-    ' Issue 76: the All tab's latest sale and check-in go by their own date and time: a sale dated
+    ' The All tab's latest sale and check-in go by their own date and time: a sale dated
     ' back (판매 일자) and a check-in at an earlier 임의 시간, each written last, are not the latest.
     <Fact>
     Public Sub MemberListLatestSaleGoesByItsOwnDate()
