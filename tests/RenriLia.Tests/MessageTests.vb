@@ -1,11 +1,11 @@
-' Messages (issue 17): an SMS to two members from the message screen, read back from its sent list
-' (issue 28: its sender registered from the message settings, the send tab laid out as designed);
+' Messages: an SMS to two members from the message screen, read back from its sent list
+' (its sender registered from the message settings, the send tab laid out as designed);
 ' an empty text refused; a saved message added and reused; an e-mail by real SMTP to a catcher on
-' 127.0.0.1, named in the program's mail settings. Issue 10: a Kakao notification-talk template
+' 127.0.0.1, named in the program's mail settings. A Kakao notification-talk template
 ' asked for from the message settings (its checks; the gateway, which can't be had, refuses it and
-' nothing is stored); a link button set on the message box and sent with a friend talk. Issue 28:
-' the automatic message kinds listed by group, one changed and kept for this account alone; the
-' notification talks' kinds by group. Issue 44: {이름} filled per recipient, short by the program's
+' nothing is stored); a link button set on the message box and sent with a friend talk.
+' The automatic message kinds listed by group, one changed and kept for this account alone; the
+' notification talks' kinds by group. {이름} filled per recipient, short by the program's
 ' byte count; an auto message's send time kept; a coupon's counts; a fax page in the FTP folder and
 ' its list; the blacklist's duplicate; the first-call message. A reserved SMS cancelled from the
 ' sent list (a sent one refused); the box's ad flag left off by a sender registered after 광고 was
@@ -385,7 +385,7 @@ Public Class MessageTests
         End Using
     End Sub
 
-    ' Issue 28: the automatic messages' kinds are the service's list (data/VITAMIN_AUTOSMS), each
+    ' The automatic messages' kinds are the service's list (data/VITAMIN_AUTOSMS), each
     ' shown with the account's own setting of it.
     <Fact>
     Public Sub AutoMessageKindsAreListedByGroupAndAKindChangedIsKept()
@@ -692,7 +692,7 @@ Public Class MessageTests
         End Using
     End Sub
 
-    ' Issue 44: a coupon from the message screen's coupon tab to two members: its message counts
+    ' A coupon from the message screen's coupon tab to two members: its message counts
     ' the two sends, and the coupon list the numbers given (인원) and used (사용).
     <Fact>
     Public Sub CouponToTwoMembersIsCountedInItsMessageAndTheList()
@@ -729,7 +729,7 @@ Public Class MessageTests
         End Using
     End Sub
 
-    ' Issue 44: a printed page faxed (the fax window as a member's printout opens it, with the file):
+    ' A printed page faxed (the fax window as a member's printout opens it, with the file):
     ' the page lands inside the FTP folder, where the fax list's attachment (TR_DOCNAME, under the
     ' fax set's base) names it; reserved for tomorrow, the list shows it in progress, and cancelled
     ' once cancelled.
@@ -779,7 +779,7 @@ Public Class MessageTests
         End Using
     End Sub
 
-    ' Issue 44: the blacklist takes a number once; the same number again is refused with the add
+    ' The blacklist takes a number once; the same number again is refused with the add
     ' window's own words and listed once.
     <Fact>
     Public Sub BlacklistRefusesANumberListedAlready()
@@ -804,7 +804,7 @@ Public Class MessageTests
         End Using
     End Sub
 
-    ' Issue 44: the first-call message (첫통화 문자, on in the service settings as sign-in reads
+    ' The first-call message (첫통화 문자, on in the service settings as sign-in reads
     ' them: the test's own values) goes to a number on its first call, not on its next.
     <Fact>
     Public Sub FirstCallMessageGoesOutOnTheNumbersFirstCallAlone()
@@ -853,7 +853,7 @@ Public Class MessageTests
         End Using
     End Sub
 
-    ' Issue 54: 문자 on a row of the e-mail list (a mail stored by the test's own call, as the e-mail
+    ' 문자 on a row of the e-mail list (a mail stored by the test's own call, as the e-mail
     ' window stores one) lists its member with name and mobile, and the SMS goes to that mobile.
     <Fact>
     Public Sub SmsFromAnEmailRowReachesItsMember()
@@ -895,7 +895,7 @@ Public Class MessageTests
             sms.ParentForm.Dispose()
         End Using
     End Sub
-    ' Issue 93: 1번, 2번 모두 전송 from the member window, the first number sent and the second (too
+    ' 1번, 2번 모두 전송 from the member window, the first number sent and the second (too
     ' short) refused: the member counts as sent and is unchecked, so a second press sends nothing again.
     <Fact>
     Public Sub SmsToBothNumbersCountsAsSentWhenTheFirstGoesOut()
@@ -936,7 +936,7 @@ Public Class MessageTests
             Global.RenriLia.My.MySettings.Default.SMS_RECEIVER_NUMBER = strOldReceiver
         End Try
     End Sub
-    ' Issue 57: the send tab's recipients chosen by 회원 상태 (만기 회원) hold only the expired member.
+    ' The send tab's recipients chosen by 회원 상태 (만기 회원) hold only the expired member.
     <Fact>
     Public Sub RecipientsByStatusHoldOnlyThatStatus()
         Session.SignIn()
@@ -966,7 +966,7 @@ Public Class MessageTests
             host.Dispose()
         End Using
     End Sub
-    ' Issue 59: the result window of an SMS sent from the 메시지 tab reads the amount the screen
+    ' The result window of an SMS sent from the 메시지 tab reads the amount the screen
     ' priced it at (the plan's 14원 an SMS), not 0원.
     <Fact>
     Public Sub SentSmsResultReadsItsPrice()
@@ -993,7 +993,7 @@ Public Class MessageTests
         End Using
     End Sub
 
-    ' Issue 93: an SMS to several members turned into an ad from the notice's question leaves out
+    ' An SMS to several members turned into an ad from the notice's question leaves out
     ' the member who refused ads (reserved for 10:00 tomorrow, as ads go out by day).
     <Fact>
     Public Sub SmsTurnedIntoAnAdLeavesOutTheMemberWhoRefusedAds()
@@ -1034,7 +1034,7 @@ Public Class MessageTests
         End Using
     End Sub
 
-    ' Issue 72: 통화 목록 keeps the received call of a member removed afterwards, with no name
+    ' 통화 목록 keeps the received call of a member removed afterwards, with no name
     ' (통화 통계 counts it too).
     <Fact>
     Public Sub CallListKeepsTheCallOfARemovedMember()
@@ -1151,7 +1151,7 @@ Public Class MessageTests
         End Using
     End Sub
 
-    ' Issue 84: with 문자 현황 filled, the tabs switched in quick succession (통화 목록, 문자 현황,
+    ' With 문자 현황 filled, the tabs switched in quick succession (통화 목록, 문자 현황,
     ' 이메일 현황, ...) while the screen redraws the list leave 문자 현황, shown last, with its texts
     ' and write no error report (an exception an event leaves is reported as Main reports it).
     <Fact>
