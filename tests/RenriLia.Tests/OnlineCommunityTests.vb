@@ -1,4 +1,4 @@
-' Issue 20 (online members, member app, community and boards): board articles (one with an
+' Online members, member app, community and boards: board articles (one with an
 ' attachment over FTP, uploaded and downloaded again), a comment, a private memo in a group, an
 ' online notice, an album and a home page gallery photo (both uploaded over FTP), through the program's own windows against the server stand-in and a local FTP
 ' server (Debian's vsftpd, run here on a free port of 127.0.0.1 in a temp folder).
@@ -393,7 +393,7 @@ Public Class OnlineCommunityTests
                          dialogs.Seen.Skip(1).Select(Function(s) s.Substring(s.IndexOf(":"c) + 2).Trim()))
         End Using
     End Sub
-    ' Issue 53: 내 글만 보기 leaves a staff member's post out of the owner's board list; unticked, the
+    ' 내 글만 보기 leaves a staff member's post out of the owner's board list; unticked, the
     ' list shows it under the staff member's own name.
     <Fact>
     Public Sub MyArticlesOnlyLeavesOutAnothersPost()
@@ -448,7 +448,7 @@ Public Class OnlineCommunityTests
         Assert.Equal({strTag & " " & ServerFixture.UserId & "|김대표"}, fnRows().ToArray())
         host.Dispose()
     End Sub
-    ' Issue 50: an album's uploaded photo is read back into its frame when the album is opened.
+    ' An album's uploaded photo is read back into its frame when the album is opened.
     <Fact>
     Public Sub AlbumOpenedShowsItsUploadedPhoto()
         Session.SignIn()
