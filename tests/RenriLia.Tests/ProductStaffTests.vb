@@ -1,4 +1,4 @@
-' Products, stock and staff (issue 18): two products added from the product list (one refused
+' Products, stock and staff: two products added from the product list (one refused
 ' without a name, one with a name taken), the first's reservation window (예약 설정) on its own name
 ' and price and reopened with what it saved; stock received from a supplier raises the count and a
 ' member sale lowers it; two staff members added, an attendance recorded, a holiday entered and
@@ -125,7 +125,7 @@ Public Class ProductStaffTests
             Dialogs.Click(frmEmpty.btnOk)
             Dialogs.Pump(200)
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("상품명을 입력하여 주세요"))
-            ' The first product's name again: refused as taken (issue 45).
+            ' The first product's name again: refused as taken.
             frmEmpty.txtProductName.Text = strA
             frmEmpty.txtProductPrice.SetMoneyValue = 1000
             Dialogs.Click(frmEmpty.btnOk)
@@ -232,7 +232,7 @@ Public Class ProductStaffTests
     End Sub
 
     ''' <summary>
-    ''' The stock job (issue 30): 20 in at 8,000 and 5 out of one product, 3 in of another, 10 in of
+    ''' The stock job: 20 in at 8,000 and 5 out of one product, 3 in of another, 10 in of
     ''' the first dated 40 days back. 입출고 현황 lists this week's rows with their supplier, product
     ''' and current stock, narrowed by type and keyword; a memo changed keeps the entry's stock after;
     ''' the old entry removed with its stock restored takes its 10 off; the product's own list shows
@@ -358,7 +358,7 @@ Public Class ProductStaffTests
         Assert.Equal({"정기실사"}, info.lvStockReal.Items.Cast(Of ListViewItem)().Select(Function(li) li.SubItems(li.SubItems.Count - 1).Text).ToArray())
         info.Dispose()
 
-        ' Issue 93: the 입고 total in thousands is rounded once, not per row: two 입고 of 1,400 show 3천원.
+        ' The 입고 total in thousands is rounded once, not per row: two 입고 of 1,400 show 3천원.
         Dim strC As String = "빗-" & strTag
         WithDialog(Of frmProductAdd)(seen,
             Sub(f)
@@ -414,7 +414,7 @@ Public Class ProductStaffTests
     End Sub
 
     ''' <summary>
-    ''' BaroERP (issue 30): signed in with an ID and password, the service isn't reached; the window
+    ''' BaroERP: signed in with an ID and password, the service isn't reached; the window
     ''' ends in its own message with no accounts, its processing panel gone, so it can be closed.
     ''' </summary>
     <Fact>
@@ -443,7 +443,7 @@ Public Class ProductStaffTests
     End Sub
 
     ''' <summary>
-    ''' 통장 내역 (issue 37 for the banking procedures): three entries, one dated 40 days back. This
+    ''' 통장 내역: three entries, one dated 40 days back. This
     ''' month's list leaves that one out, shows the bank's name, narrows by keyword, and the bank
     ''' total counts and sums this month's two (30,000 in and 500,000 out).
     ''' </summary>
@@ -504,7 +504,7 @@ Public Class ProductStaffTests
     End Sub
 
     ''' <summary>
-    ''' 통장 거래 등록 (issue 91): an amount typed as 입금, the switch then turned to 출금 and the
+    ''' 통장 거래 등록: an amount typed as 입금, the switch then turned to 출금 and the
     ''' 출금 amount typed, is stored as that 출금 alone.
     ''' </summary>
     <Fact>
@@ -681,7 +681,7 @@ Public Class ProductStaffTests
             Sub() Dialogs.Click(list.btnStaffAttend))
         Dialogs.Pump(500)
         Assert.Contains(Rows(list.lvStaffAttend), Function(r) r.Contains("정상 출근-" & strTag))
-        ' Issue 54: on first view the tab shows the list its switch (목록) names, not the calendar.
+        ' On first view the tab shows the list its switch (목록) names, not the calendar.
         Assert.True(list.lvStaffAttend.Visible AndAlso Not list.calStaffAttend.Visible, "the attendance tab shows its calendar under 목록")
 
         ' A holiday the owner enters from the staff list (a request until accepted), then accepted on the holiday tab.
@@ -705,7 +705,7 @@ Public Class ProductStaffTests
             Dialogs.Click(list.btnStaffHolidayAccept)
             Dialogs.Pump(500)
         End Using
-        ' Issue 52: right after that reload nothing is selected: 승인 and 반려 ask for a row and
+        ' Right after that reload nothing is selected: 승인 and 반려 ask for a row and
         ' write no error report.
         Dim lngReports As Long = MainWindowTests.fnReportLength()
         Using dialogs As New Dialogs()
@@ -728,7 +728,7 @@ Public Class ProductStaffTests
             Assert.Contains(dialogs.Seen, Function(s) s.Contains("신청 상태에서만 승인을 할 수 있습니다"))
         End Using
 
-        ' Issue 45: the holiday window counts the accepted day as used; the pay window (급여 지급)
+        ' The holiday window counts the accepted day as used; the pay window (급여 지급)
         ' opens with both, and a base pay typed into a row gives its totals.
         Row(list.lvStaff, strA).Selected = True
         Dialogs.Pump(300)
@@ -836,7 +836,7 @@ Public Class ProductStaffTests
         End Using
         Assert.Equal(ServerFixture.UserKey, VARS.VARS_LOGIN_USER_KEY)
         Assert.Equal(intP, VARS.VARS_LOGIN_LOGINUSER_KEY)
-        ' Issue 53: shown and stored under the staff member's own name, not the owner's.
+        ' Shown and stored under the staff member's own name, not the owner's.
         Assert.Equal(strIdP, VARS.VARS_LOGIN_USER_NAME)
         Assert.False(VARS_MENUUSE.VARS_ADMIN_PERMIT_TF)
         Assert.True(VARS_MENUUSE.VARS_MENU_PRODUCT_TF)
@@ -937,7 +937,7 @@ Public Class ProductStaffTests
             Next
         End Using
     End Sub
-    ''' <summary>Issue 53: 직원 → 회원 관리's 판매 chart counts this month's sale by the staff member picked in the sale's method window, with its sum in thousands (전체 금액(천원), issue 58).</summary>
+    ''' <summary>직원 → 회원 관리's 판매 chart counts this month's sale by the staff member picked in the sale's method window, with its sum in thousands (전체 금액(천원)).</summary>
     <Fact>
     Public Sub StaffChartCountsTheirSale()
         Session.SignIn()
@@ -1009,7 +1009,7 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
-    ' Issue 54: 홈택스용 엑셀 on the stock tab (출고내역, the shop the supplier) holds the product's
+    ' 홈택스용 엑셀 on the stock tab (출고내역, the shop the supplier) holds the product's
     ' sale (출고) and not its purchase (입고).
     <Fact>
     Public Sub TaxExportHoldsASaleAndNotAPurchase()
@@ -1036,7 +1036,7 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
-    ' Issue 60: 상품 정보 (opened from the stock tab) lists on 재고 변동 the product's 입고 and 출고
+    ' 상품 정보 (opened from the stock tab) lists on 재고 변동 the product's 입고 and 출고
     ' with their counts and the stock after each, and not another product's 입고.
     <Fact>
     Public Sub StockHistoryListsTheProductsOwnMovements()
@@ -1068,7 +1068,7 @@ Public Class ProductStaffTests
         info.Dispose()
         main.Dispose()
     End Sub
-    ' Issue 65: 입출고 현황's 계산서 발행 marks the selected entry's 계산서 as 발행.
+    ' 입출고 현황's 계산서 발행 marks the selected entry's 계산서 as 발행.
     <Fact>
     Public Sub StockTaxIssueMarksTheSelectedEntry()
         Session.SignIn()
@@ -1091,7 +1091,7 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
-    ' Issue 64: 재고 변동 (and its chart) lists beside a product's 입고 of 3 its 재고 실사 to 5 and a
+    ' 재고 변동 (and its chart) lists beside a product's 입고 of 3 its 재고 실사 to 5 and a
     ' member sale taking one off, in date order, the stock after each ending at 현재고 (4); the 실사
     ' row's 수정 opens that count, and its memo changed there leaves the count's change as it was.
     <Fact>
@@ -1172,7 +1172,7 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
-    ' Issue 64: 중복 확인 refuses an id that another staff member signs in with, and so does the save.
+    ' 중복 확인 refuses an id that another staff member signs in with, and so does the save.
     <Fact>
     Public Sub StaffIdTakenByAnotherStaffMemberIsRefused()
         Session.SignIn()
@@ -1249,7 +1249,7 @@ Public Class ProductStaffTests
         Return info
     End Function
 
-    ' Issue 69: 거래처 정보's 품목 거래 tab lists the supplier's two 입고 when chosen, 수정 opens
+    ' 거래처 정보's 품목 거래 tab lists the supplier's two 입고 when chosen, 수정 opens
     ' the selected one, and Enter in its keyword box lists the rows that hold the keyword.
     <Fact>
     Public Sub AgentInfoStockTabListsItsEntriesAndEditsOne()
@@ -1278,7 +1278,7 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
-    ' Issue 68: 거래처 정보's status counts the supplier's two 입고 (95,000원) as 매입, the unpaid one
+    ' 거래처 정보's status counts the supplier's two 입고 (95,000원) as 매입, the unpaid one
     ' (45,000원) as 미지급, as its 미수 / 미지급 tab lists it.
     <Fact>
     Public Sub AgentStatusCountsItsStockIn()
