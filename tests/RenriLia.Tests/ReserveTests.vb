@@ -1,4 +1,4 @@
-' Issue 15 (reservations and calendar): set up a room and a type, book members, see them on the
+' Reservations and calendar: set up a room and a type, book members, see them on the
 ' day and month views, move and cancel one, and add a plan, through the program's own windows
 ' against the server stand-in.
 <Collection("Program")>
@@ -103,7 +103,7 @@ Public Class ReserveTests
         Dim strTag As String = "RT" & Guid.NewGuid().ToString("N").Substring(0, 6)
         Using ans As New Answers()
             ' A room and a type, through the reservation settings' own Add dialogs.
-            ' Each is added twice (issue 46): the second of the same name is refused, its dialog cancelled.
+            ' Each is added twice: the second of the same name is refused, its dialog cancelled.
             ans.Fill(GetType(frmConfigReserveTypeAdd)) = Sub(f)
                                                              CType(f, frmConfigReserveTypeAdd).txtReserveTypeName.Text = strTag & " 커트"
                                                              Dialogs.Click(CType(f, frmConfigReserveTypeAdd).btnOk)
@@ -523,7 +523,7 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
-    ' Issue 34: the reservation screen's day list and hourly table, with bookings on the day and the
+    ' The reservation screen's day list and hourly table, with bookings on the day and the
     ' days around it: the list holds the day's bookings only, the table a row per booked hour with
     ' its booked and cancelled counts (the one cancelled at 10:30 counts in the 10 o'clock row); a
     ' row is picked.
@@ -605,7 +605,7 @@ Public Class ReserveTests
         End Using
     End Sub
 
-    ' Issue 34: a booking's request, memo and product text come back into the booking window when it
+    ' A booking's request, memo and product text come back into the booking window when it
     ' is opened to edit (they came back as "0").
     <Fact>
     Public Sub EditedBookingKeepsItsTexts()
@@ -629,7 +629,7 @@ Public Class ReserveTests
         End Using
     End Sub
 
-    ' Issue 34: a plan added by double-clicking a day of the home calendar (its default add, a plan)
+    ' A plan added by double-clicking a day of the home calendar (its default add, a plan)
     ' is that day's plan, and the month's plans are that month's alone (a plan of the next month
     ' left out).
     <Fact>
@@ -673,7 +673,7 @@ Public Class ReserveTests
             cfg.CONFIG_HOME_DEFAULT = strDefaultWas
         End Try
     End Sub
-    ' Issue 53: a weekly booking of four, its third edited with 모든 일정 (all four take the new memo
+    ' A weekly booking of four, its third edited with 모든 일정 (all four take the new memo
     ' and move an hour later, each on its own day), then removed with 모든 일정 (none is left).
     <Fact>
     Public Sub RepeatedBookingEditAndRemoveReachAllOfItsGroup()
@@ -707,7 +707,7 @@ Public Class ReserveTests
             Assert.Empty(fnSaved())
         End Using
     End Sub
-    ' Issue 53: 요청 예약 lists the requests made from outside (as the web booking page stores them,
+    ' 요청 예약 lists the requests made from outside (as the web booking page stores them,
     ' OutTF), not a booking made here; a non-member's request reads the non-member's display name
     ' and no gender (not 여).
     <Fact>
@@ -746,7 +746,7 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
-    ' Issue 85: 예약 → 목록 보기 lists the bookings in order of their date, not as they were written
+    ' 예약 → 목록 보기 lists the bookings in order of their date, not as they were written
     ' (the next day's booking made first).
     <Fact>
     Public Sub ReserveListIsInOrderOfDate()
@@ -847,7 +847,7 @@ Public Class ReserveTests
             frmStatus.Dispose()
         End Using
     End Sub
-    ' Issue 73: 예약 → 주간 현황 → 출력 shows the week in a print preview whose print button (the first
+    ' 예약 → 주간 현황 → 출력 shows the week in a print preview whose print button (the first
     ' of its tool bar) prints it: the printed page holds its title, where the preview shows it.
     <Fact>
     Public Sub WeekPrintPrintsFromItsPreview()
@@ -906,7 +906,7 @@ Public Class ReserveTests
             host.Dispose()
         End Using
     End Sub
-    ' Issue 76: with 종료 시간 사용 on, a weekly booking of four (10:00-11:00), its second edited to
+    ' With 종료 시간 사용 on, a weekly booking of four (10:00-11:00), its second edited to
     ' 12:00-13:00 with 향후 일정: each later booking starts at 12:00 and ends at 13:00 on its own day.
     <Fact>
     Public Sub RepeatedBookingEditOfLaterOnesMovesTheirEnds()
