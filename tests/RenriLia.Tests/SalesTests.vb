@@ -1,4 +1,4 @@
-' Sales and payments (issue 14): a member buys two products in cash, one with a discount; the sale
+' Sales and payments: a member buys two products in cash, one with a discount; the sale
 ' shows in the member's history and in the payment list; the rental is returned and the other
 ' refunded; a sale with no product is refused.
 Imports RiverControl
@@ -634,13 +634,13 @@ Public Class SalesTests
         Assert.Equal("3,000", strPoint)
         Assert.Contains(seen, Function(s) s.Contains("환불 처리가 완료되었습니다"))
         Assert.Equal(10000, fnPoints())
-        ' Issue 58: the refund's points count no second time in 판매 현황's 포인트 line.
+        ' The refund's points count no second time in 판매 현황's 포인트 line.
         Reload(list)
         Assert.Contains("포인트|1|3,000", Rows(list.lvPaymentPaymentStatus))
         list.ParentForm.Dispose()
     End Sub
 
-    ' Issue 54: a member's coupon (stored by the test's own calls, as the coupon send stores it) is
+    ' A member's coupon (stored by the test's own calls, as the coupon send stores it) is
     ' found for another member only with 다른 회원 쿠폰 사용 가능 ticked; used in the member's sale
     ' (the sale window of 회원 → 판매), it is counted as used and refused the next time.
     <Fact>
@@ -715,7 +715,7 @@ Public Class SalesTests
         frm.Dispose()
     End Sub
 
-    ' Issue 60: a set (its two parts 1 each, stored through the set and part windows) is a tile of
+    ' A set (its two parts 1 each, stored through the set and part windows) is a tile of
     ' the sale window with 세트 ticked and none with it unticked; sold, it stores its parts as sale rows.
     <Fact>
     Public Sub SetSoldFromTheSaleWindowStoresItsParts()
@@ -760,7 +760,7 @@ Public Class SalesTests
         Assert.Equal({strA, strB}, dt.Rows.Cast(Of DataRow)().Select(Function(r) r("ProductName").ToString()).OrderBy(Function(n) n.StartsWith("린스")).ToArray())
     End Sub
 
-    ' Issue 60: a product marked 인기 상품 gives the sale window its 인기 상품 group, which lists it
+    ' A product marked 인기 상품 gives the sale window its 인기 상품 group, which lists it
     ' and not a product that isn't marked.
     <Fact>
     Public Sub FavouriteProductIsListedUnderItsGroup()
@@ -785,7 +785,7 @@ Public Class SalesTests
         sale.Dispose()
     End Sub
 
-    ' Issue 58: a 10회권 refunded whole with 회원권 종료 (ticked as the window opens) ends: 출입 등록
+    ' A 10회권 refunded whole with 회원권 종료 (ticked as the window opens) ends: 출입 등록
     ' offers it as 만기됨 and offers no refund row, and the card reader takes no visit from it.
     <Fact>
     Public Sub RefundWithPassEndEndsThePassAndOffersNoRefundRow()
@@ -822,7 +822,7 @@ Public Class SalesTests
         Assert.Equal(-1, CInt(dtCard.Rows(0)("AttendType")))
     End Sub
 
-    ' Issue 58: 청구 현황's 일괄 수정 of two bills with 수납자 ticked pays both (they leave the list)
+    ' 청구 현황's 일괄 수정 of two bills with 수납자 ticked pays both (they leave the list)
     ' and keeps their 납부 일자, which was not ticked.
     <Fact>
     Public Sub BulkEditPaysTwoBillsAndKeepsAnUntickedField()
@@ -893,7 +893,7 @@ Public Class SalesTests
         Assert.Contains("|×|발행|×", Rows(list.lvPaymentAccount).Single())
     End Sub
 
-    ' Issue 68: a member sale of a product sold with 재고 자동 차감, deleted from the member window,
+    ' A member sale of a product sold with 재고 자동 차감, deleted from the member window,
     ' gives its stock back.
     <Fact>
     Public Sub DeletedSaleGivesItsStockBack()
@@ -938,7 +938,7 @@ Public Class SalesTests
         Assert.Equal(18, fnStock(objProduct))
     End Sub
 
-    ' Issue 72: an entry of 일반 회계 opens from 거래 내역's 수정 in 수입지출 등록, its edit is saved
+    ' An entry of 일반 회계 opens from 거래 내역's 수정 in 수입지출 등록, its edit is saved
     ' on the entry, and 삭제 asks and deletes it.
     <Fact>
     Public Sub AccountEntryIsEditedAndDeletedFromTheList()
@@ -970,7 +970,7 @@ Public Class SalesTests
         list.ParentForm.Dispose()
     End Sub
 
-    ' Issue 72: 거래 내역's 계산서 발행 on a 입고 row and on a sale marks each row's 세금계산서 as 발행.
+    ' 거래 내역's 계산서 발행 on a 입고 row and on a sale marks each row's 세금계산서 as 발행.
     <Fact>
     Public Sub AccountTaxIssueMarksTheSelectedStockAndSaleRows()
         Session.SignIn()
@@ -1019,7 +1019,7 @@ Public Class SalesTests
         Assert.Equal("거래처-" & strTag, strOpened)
         list.ParentForm.Dispose()
     End Sub
-    ' Issue 76: 거래 내역 lists an entry, a sale and a 입고 written in that order by their dates, and
+    ' 거래 내역 lists an entry, a sale and a 입고 written in that order by their dates, and
     ' its 잔액 runs down that order.
     <Fact>
     Public Sub AccountListRunsItsBalanceByDate()
@@ -1175,7 +1175,7 @@ Public Class SalesTests
                                                                New SqlClient.SqlParameter("@AllGroupTF", True), New SqlClient.SqlParameter("@PaymentKey", intPayment)).Rows(0)("ProductPriceIn")))
         End Using
     End Sub
-    ' Issue 80: 거래 내역 shows a non-member's sale under the non-member's display name as 거래처.
+    ' 거래 내역 shows a non-member's sale under the non-member's display name as 거래처.
     <Fact>
     Public Sub AccountListNamesTheNonMemberOfASale()
         Session.SignIn()
@@ -1199,7 +1199,7 @@ Public Class SalesTests
         Assert.Contains(Rows(list.lvPaymentUnPay), Function(r) r.StartsWith("|" & VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER & "|") AndAlso r.Contains("|미납-" & strTag & "|1|0|4,000|6,000|"))
         list.ParentForm.Dispose()
     End Sub
-    ' Issue 85: 거래 내역's search finds a non-member's sale by the name its 거래처 shows.
+    ' 거래 내역's search finds a non-member's sale by the name its 거래처 shows.
     <Fact>
     Public Sub AccountSearchFindsANonMembersSaleByItsName()
         Session.SignIn()
@@ -1279,7 +1279,7 @@ Public Class SalesTests
         Assert.Equal("", strName & strMobile)
         list.ParentForm.Dispose()
     End Sub
-    ' Issue 85: 배송 현황 names a non-member's delivery by the non-member's display name, not "(모름)".
+    ' 배송 현황 names a non-member's delivery by the non-member's display name, not "(모름)".
     <Fact>
     Public Sub DeliveryListNamesTheNonMemberOfASale()
         Session.SignIn()
@@ -1291,7 +1291,7 @@ Public Class SalesTests
         Assert.Equal(VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, list.lvPaymentLogis.Items.Cast(Of ListViewItem)().Single().SubItems(1).Text)
         list.ParentForm.Dispose()
     End Sub
-    ' Issue 85: 판매 누계 shows the non-member's row's 성별 as 모름, not 여.
+    ' 판매 누계 shows the non-member's row's 성별 as 모름, not 여.
     <Fact>
     Public Sub YearTotalShowsTheNonMembersGenderUnknown()
         Session.SignIn()
@@ -1300,7 +1300,7 @@ Public Class SalesTests
         Assert.Equal("모름", list.lvPaymentMemberTotal.Items.Cast(Of ListViewItem)().First(Function(li) RcCode.fnCtype(li.Tag).fnCode("MemberKey") = "-1").SubItems(4).Text)
         list.ParentForm.Dispose()
     End Sub
-    ' Issue 88: 판매 누계's 찾기 lists the keyword's member only.
+    ' 판매 누계's 찾기 lists the keyword's member only.
     <Fact>
     Public Sub YearTotalSearchButtonListsTheKeywordsMemberOnly()
         Session.SignIn()
