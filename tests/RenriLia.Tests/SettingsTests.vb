@@ -1,4 +1,4 @@
-' Issue 21 (settings): the settings windows read the account's settings from the server stand-in
+' Settings: the settings windows read the account's settings from the server stand-in
 ' and write them back, and the program follows them.
 <Collection("Program")>
 Public Class SettingsTests
@@ -341,8 +341,8 @@ Public Class SettingsTests
         again.Dispose()
     End Sub
 
-    ' Issue 38: the top bar's 설정 menu opens each settings window, those that no other line opens
-    ' among them, without an error. Issue 47: 매장 정보 변경 opens on the shop that the first-run
+    ' The top bar's 설정 menu opens each settings window, those that no other line opens
+    ' among them, without an error. 매장 정보 변경 opens on the shop that the first-run
     ' wizard named; the two windows with no code of their own are off the menu.
     <Fact>
     Public Sub TopBarSettingsMenuOpensEachSettingsWindow()
@@ -390,7 +390,7 @@ Public Class SettingsTests
         main.Dispose()
     End Sub
 
-    ' Issue 37: the shop's closures list those that meet the year asked (one running over the new
+    ' The shop's closures list those that meet the year asked (one running over the new
     ' year included), not a closure of another year.
     <Fact>
     Public Sub ClosuresListedForTheYearAsked()
@@ -420,7 +420,7 @@ Public Class SettingsTests
         list.Dispose()
     End Sub
 
-    ' Issue 91: the card terminal's barcode kind is saved from its own switch, not from the
+    ' The card terminal's barcode kind is saved from its own switch, not from the
     ' e-receipt's, and reads back as saved.
     <Fact>
     Public Sub TerminalBarcodeKindIsSavedFromItsOwnSwitch()
@@ -446,7 +446,7 @@ Public Class SettingsTests
         receipt.Dispose()
     End Sub
 
-    ' Issue 38: a product label's layout, made from the settings, takes a field from the service's
+    ' A product label's layout, made from the settings, takes a field from the service's
     ' list of product fields, lists it, and closes without an error.
     <Fact>
     Public Sub ProductLabelLayoutTakesAProductField()
@@ -458,7 +458,7 @@ Public Class SettingsTests
         Dim receipt As New frmConfigReceipt()
         receipt.Show()
         Dialogs.Pump(500)
-        ' A print form and a label, each listed with its own kind only (issue 47).
+        ' A print form and a label, each listed with its own kind only.
         sbSelect(receipt.lvConfig, "B")
         sbAnswering(seen, Function(f) If(TypeOf f Is frmConfigFormAdd, Sub()
                                                                           DirectCast(f, frmConfigFormAdd).txtFormName.Text = strTag & " 회원카드"
@@ -540,7 +540,7 @@ Public Class SettingsTests
         Assert.True(KioskToolsTests.fnInk(pages(0), 0.61, 0.19, 0.86, 0.197) > 50, "no seller e-mail")
     End Sub
 
-    ' Issue 54: 출입 설정 saved with no exit label announces exits as 퇴장 (the sign-in's own
+    ' 출입 설정 saved with no exit label announces exits as 퇴장 (the sign-in's own
     ' default), not as 입장.
     <Fact>
     Public Sub AttendSettingsWithNoExitLabelFallBackToTheExitWord()
@@ -557,7 +557,7 @@ Public Class SettingsTests
         End Using
         Assert.Equal("퇴장", VARS_ATTEND.VARS_ATTEND_OUT_NAME)
     End Sub
-    ' Issue 50: a second 연령 of a name already taken is refused with the window's own message, and
+    ' A second 연령 of a name already taken is refused with the window's own message, and
     ' the name is stored once.
     <Fact>
     Public Sub TakenAgeRangeNameIsRefused()
@@ -646,7 +646,7 @@ Public Class SettingsTests
             Next
         End Using
     End Sub
-    ' Issue 91: a staff login without admin rights gets no staff menu entries, and the staff
+    ' A staff login without admin rights gets no staff menu entries, and the staff
     ' settings still open instead of failing on the empty menu.
     <Fact>
     Public Sub StaffSettingsOpenForAStaffLoginWithoutAdminRights()
@@ -848,7 +848,7 @@ Public Class SettingsTests
         frm.Dispose()
     End Sub
 
-    ' Issue 85: 예약 시간 설정 lists a day's times in order of time: 10:00, then 09:00, added for 월
+    ' 예약 시간 설정 lists a day's times in order of time: 10:00, then 09:00, added for 월
     ' read 09:00 above 10:00.
     <Fact>
     Public Sub ReserveTimesAreListedInOrderOfTime()
