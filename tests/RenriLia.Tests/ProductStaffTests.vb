@@ -232,7 +232,7 @@ Public Class ProductStaffTests
     End Sub
 
     ''' <summary>
-    ''' The stock job: 20 in at 8,000 and 5 out of one product, 3 in of another, 10 in of
+    ''' Stock in and out: 20 in at 8,000 and 5 out of one product, 3 in of another, 10 in of
     ''' the first dated 40 days back. 입출고 현황 lists this week's rows with their supplier, product
     ''' and current stock, narrowed by type and keyword; a memo changed keeps the entry's stock after;
     ''' the old entry removed with its stock restored takes its 10 off; the product's own list shows
