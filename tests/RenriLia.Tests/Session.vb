@@ -11,7 +11,7 @@ Public Module Session
         Return login
     End Function
 
-    ''' <summary>Signs in as the tests' account unless it already is; jobs' tests start here.</summary>
+    ''' <summary>Signs in as the tests' account unless it already is; the tests start here.</summary>
     Public Sub SignIn()
         If VARS.VARS_LOGIN_USER_KEY = ServerFixture.UserKey Then Return
         Using New Dialogs()
