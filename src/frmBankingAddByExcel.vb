@@ -179,7 +179,7 @@ Public Class frmBankingAddByExcel
             Dim strPriceIn As String = ""
             Dim strPriceOut As String = ""
             Dim strPriceBalance As String = ""
-            Dim strBakingShop As String = ""
+            Dim strBankingShop As String = ""
             Dim strBankingMemo As String = ""
             For Each row As DataRow In ds.Tables(0).Rows
                 iCnt = iCnt + 1
@@ -199,7 +199,7 @@ Public Class frmBankingAddByExcel
                 strPriceIn = ""
                 strPriceOut = ""
                 strPriceBalance = ""
-                strBakingShop = ""
+                strBankingShop = ""
                 strBankingMemo = ""
                 Try
                     ' Line feeds become spaces, so a date and time stacked in one cell read as a
@@ -225,7 +225,7 @@ Public Class frmBankingAddByExcel
                         strPriceBalance = row.Item(intColumnIndex(6)).ToString.Trim.Replace(",", "").Replace("원", "")
                     End If
                     If intColumnIndex(7) > -1 Then
-                        strBakingShop = row.Item(intColumnIndex(7)).ToString.Trim.Replace(vbLf, "")
+                        strBankingShop = row.Item(intColumnIndex(7)).ToString.Trim.Replace(vbLf, "")
                     End If
                     If intColumnIndex(8) > -1 Then
                         strBankingMemo = row.Item(intColumnIndex(8)).ToString.Trim.Replace(vbLf, "")
@@ -253,7 +253,7 @@ Public Class frmBankingAddByExcel
                                                              New SqlParameter("@PriceIn", strPriceIn),
                                                              New SqlParameter("@PriceOut", strPriceOut),
                                                              New SqlParameter("@PriceBalance", strPriceBalance),
-                                                             New SqlParameter("@BankingShop", strBakingShop),
+                                                             New SqlParameter("@BankingShop", strBankingShop),
                                                              New SqlParameter("@BankingMemo", strBankingMemo),
                                                              New SqlParameter("@EtcMemo", ""),
                                                              New SqlParameter("@ByExcelTF", True)
