@@ -32,7 +32,7 @@ Module FUNC_APP
         fnAppNoticeRemove = False
 
         Try
-            fnGetExecProcScalar(0, "CS_APP_NOTICE_DELETE",
+            fnGetExecProcScalar(SV_MAIN, "CS_APP_NOTICE_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@NoticeKey", intNoticeKey))
 
@@ -46,7 +46,7 @@ Module FUNC_APP
         fnAppNoticeCommentAdd = False
 
         Try
-            fnGetExecProcScalar(0, "CS_APP_NOTICE_COMMENT_INSERT",
+            fnGetExecProcScalar(SV_MAIN, "CS_APP_NOTICE_COMMENT_INSERT",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@NoticeKey", intNoticeKey),
                                New SqlParameter("@CommentMemberKey", VARS.VARS_LOGIN_USER_KEY),
@@ -65,7 +65,7 @@ Module FUNC_APP
         fnAppNoticeCommentRemove = False
 
         Try
-            fnGetExecProcScalar(0, "CS_APP_NOTICE_COMMENT_DELETE",
+            fnGetExecProcScalar(SV_MAIN, "CS_APP_NOTICE_COMMENT_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@NoticeKey", intNoticeKey),
                                New SqlParameter("@CommentKey", intCommentKey))
@@ -80,7 +80,7 @@ Module FUNC_APP
         fnAppBoardRemove = False
 
         Try
-            fnGetExecProcScalar(0, "CS_APP_BOARD_DELETE",
+            fnGetExecProcScalar(SV_MAIN, "CS_APP_BOARD_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@BoardKey", intBoardKey))
 
@@ -98,7 +98,7 @@ Module FUNC_APP
 
         Try
             ' Same parameters as the notice comment insert, keyed by board instead of notice.
-            fnGetExecProcScalar(0, "CS_APP_BOARD_COMMENT_INSERT",
+            fnGetExecProcScalar(SV_MAIN, "CS_APP_BOARD_COMMENT_INSERT",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@BoardKey", intBoardKey),
                                New SqlParameter("@CommentMemberKey", VARS.VARS_LOGIN_USER_KEY),
@@ -118,7 +118,7 @@ Module FUNC_APP
 
         Try
             ' Board key and comment key are both sent, as for notice comments.
-            fnGetExecProcScalar(0, "CS_APP_BOARD_COMMENT_DELETE",
+            fnGetExecProcScalar(SV_MAIN, "CS_APP_BOARD_COMMENT_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@BoardKey", intBoardKey),
                                New SqlParameter("@CommentKey", intCommentKey))

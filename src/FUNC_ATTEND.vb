@@ -91,7 +91,7 @@ Module FUNC_ATTEND
         fnMemberAttendRemove = False
 
         Try
-            fnGetExecProcScalar(0, "CS_MEMBER_ATTEND_DELETE",
+            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_ATTEND_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@AttendKey", intMemberAttendKey),
                                New SqlParameter("@TableYear", intTableYear))
@@ -136,7 +136,7 @@ Module FUNC_ATTEND
         fnNonMemberAttendRemove = False
 
         Try
-            fnGetExecProcScalar(0, "CS_NONMEMBER_ATTEND_DELETE",
+            fnGetExecProcScalar(SV_MAIN, "CS_NONMEMBER_ATTEND_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@AttendKey", intMemberAttendKey))
 

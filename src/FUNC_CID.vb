@@ -8,7 +8,7 @@ Module FUNC_CID
     Public Sub fnCidLogin(strCidUserDiv As String, strCidUserId As String, strCidLoginResult As String)
         Dim intResult As Integer
         Try
-            intResult = CInt(fnGetExecProcScalar(0, "CS_USER_CID_UPDATE_LOGIN",
+            intResult = CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_CID_UPDATE_LOGIN",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@CidDiv", strCidUserDiv),
                                             New SqlParameter("@CidId", strCidUserId),
@@ -23,7 +23,7 @@ Module FUNC_CID
     Public Sub fnCidLogout()
         Dim intResult As Integer
         Try
-            intResult = CInt(fnGetExecProcScalar(0, "CS_USER_CID_UPDATE_LOGOUT",
+            intResult = CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_CID_UPDATE_LOGOUT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)))
         Catch ex As Exception
             fnErrorReport("FUNC_CID:fnCidLogout", ex)
@@ -39,7 +39,7 @@ Module FUNC_CID
 
         Dim dt As New DataTable
         Try
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_CALL_INSERT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_CALL_INSERT",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@MemberKey", intMemberKey),
                                      New SqlParameter("@ReceiveTF", ReceiveTF),
@@ -82,7 +82,7 @@ Module FUNC_CID
 
         Dim dt As New DataTable
         Try
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_CALL_INSERT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_CALL_INSERT",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@SmsTF", True),
                                      New SqlParameter("@PhoneNumber", strPhoneNumber.Replace("-", "")),
@@ -108,7 +108,7 @@ Module FUNC_CID
         If VAR_CID_START_CALL_TF = False Then
             VAR_CID_START_CALL_TF = True
             VAR_CID_START_TIME = Now
-            fnGetExecProcScalar(0, "CS_MEMBER_CALL_UPDATE_USER",
+            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_CALL_UPDATE_USER",
                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                New SqlParameter("@CallKey", VAR_CID_CALL_KEY),
                                New SqlParameter("@RcvUserName", VARS_LOGIN_USER_NAME))
@@ -128,13 +128,13 @@ Module FUNC_CID
                 ' The value is whole seconds, e.g. a call from 14:00:00 to 14:02:30 sends 150.
                 Dim intCallTimeMinute As Integer = CInt(DateDiff(DateInterval.Second, VAR_CID_START_TIME, Now))
 
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_CALL_UPDATE_TIME",
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_CALL_UPDATE_TIME",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@CallKey", VAR_CID_CALL_KEY),
                                      New SqlParameter("@CallTimeMinute", intCallTimeMinute))
             Else
                 ' fnPhoneStart was never reached for this call, so it is recorded as missed.
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_CALL_UPDATE_MISS",
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_CALL_UPDATE_MISS",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@CallKey", VAR_CID_CALL_KEY))
             End If

@@ -161,7 +161,7 @@ Module FUNC_COMBO
 
             ' If this call throws, only the Catch and Finally blocks run. The header is never
             ' added, and the combo ends disabled unless it already held items.
-            dt = DBCONN.fnGetExecProcSelect(0, strProc, arrParam)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, strProc, arrParam)
 
             cboTarget.BeginUpdate()
             blnBeginUpdateTF = True

@@ -54,7 +54,7 @@ Module FUNC_COMMON
     ''' </summary>
     Sub fnSetEventSmsEmailAgree()
         Try
-            Dim dtUserCID As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_CID_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
+            Dim dtUserCID As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_CID_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
             If dtUserCID.Rows.Count > 0 Then
                 For Each drRow As DataRow In dtUserCID.Rows
                     If Not drRow("SmsEventTF") Then
@@ -76,7 +76,7 @@ Module FUNC_COMMON
     Sub sbSetEventSmsUpdate(ByVal blnSmsEventTF As Boolean)
         Try
             ' Stores the chosen flag and then writes a work-log entry that says agree or refuse.
-            DBCONN.fnGetExecProcSelect(0, "CS_USER_CID_UPDATE_EVENTSMS", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_CID_UPDATE_EVENTSMS", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                           New SqlClient.SqlParameter("@SmsEventTF", blnSmsEventTF)})
             FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_UPDATE, "[설정] 광고성 메시지 수신 " & IIf(blnSmsEventTF, "동의", "거부"), 0, 0, 0, 0, False)
         Catch ex As Exception
@@ -88,7 +88,7 @@ Module FUNC_COMMON
     ''' </summary>
     Sub sbSetCheckUserDiv()
         Try
-            Dim dtUserCID As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
+            Dim dtUserCID As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
             Dim intUserDivKey As Integer = 0
             If dtUserCID.Rows.Count > 0 Then
                 For Each drRow As DataRow In dtUserCID.Rows
@@ -113,7 +113,7 @@ Module FUNC_COMMON
     End Sub
     Sub sbSetCheckUserArea()
         Try
-            Dim dtUserCID As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
+            Dim dtUserCID As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
             If dtUserCID.Rows.Count > 0 Then
                 For Each drRow As DataRow In dtUserCID.Rows
                     ' A UserAddrIdx of 0 or -1 triggers the area prompt. Errors from the dialog
@@ -139,7 +139,7 @@ Module FUNC_COMMON
     Function sbSetCheckUseMenuPurpose() As Boolean
         Dim blnResult As Boolean = False
         Try
-            Dim dtPurpose As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_MENUUSE_PURPOSE", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
+            Dim dtPurpose As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MENUUSE_PURPOSE", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
             Dim intUseLogis As Integer = 0
             Dim intUseReserve As Integer = 0
             Dim intUseCounsel As Integer = 0
@@ -174,7 +174,7 @@ Module FUNC_COMMON
                 If FUNC_MSGBOX.ShowMsg("최근 사용한적 없는 [" & strMessage & "] 메뉴를 숨김하시겠습니까? 불필요한 메뉴를 숨김으로 더욱 쾌적하게 비타민CRM을 이용할 수 있습니다.", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = DialogResult.Yes Then
                     ' The unchanged flags are written back, so the menus that were 0 are stored as
                     ' hidden. The globals below are set only after a successful update.
-                    If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_MENUUSE_PURPOSE_UPDATE", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                    If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_MENUUSE_PURPOSE_UPDATE", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                              New SqlClient.SqlParameter("@UseLogis", intUseLogis),
                                                                                              New SqlClient.SqlParameter("@UseReserve", intUseReserve),
                                                                                              New SqlClient.SqlParameter("@UseCounsel", intUseCounsel),
@@ -200,7 +200,7 @@ Module FUNC_COMMON
     Function sbSetCheckVitaHome() As Boolean
         Dim blnResult As Boolean = False
         Try
-            Dim dtHome As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_CFG_HOME_SELECT_LIST", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
+            Dim dtHome As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_HOME_SELECT_LIST", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
             If dtHome.Rows.Count > 0 Then
                 For Each drRow As DataRow In dtHome.Rows
                     If CBool(drRow("OutReserveTF")) = True And CBool(drRow("VitaHomeTF")) = False And CInt(drRow("HomeVersion")) = 1 Then

@@ -11,7 +11,7 @@ Module FUNC_COUNSEL
     Sub sbCheckNewCounsel()
         If Not VARS_COUNSEL.VARS_COUNSEL_RESERVE_POPUP_TF Then Exit Sub
         Try
-            dtCounselToday = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_RESERVECOUNSEL", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dtCounselToday = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_RESERVECOUNSEL", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                          New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                                                                          New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
                                                                                          New SqlClient.SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY),
@@ -126,7 +126,7 @@ Module FUNC_COUNSEL
     Function fnMemberCounselComplete(ByVal intMemberCounselKey As Integer, ByVal strCounselStatus As String) As Boolean
         Dim blnResult As Boolean = False
         Try
-            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_COUNSEL_UPDATE_COMPLETE", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_UPDATE_COMPLETE", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                New SqlClient.SqlParameter("@CounselKey", intMemberCounselKey),
                                New SqlClient.SqlParameter("@CounselStatus", strCounselStatus)})
             blnResult = True
@@ -156,7 +156,7 @@ Module FUNC_COUNSEL
 
                 End Try
             End If
-            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_COUNSEL_DELETE", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_DELETE", {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                        New SqlClient.SqlParameter("@CounselKey", intMemberCounselKey)})
             blnResult = True
         Catch ex As Exception

@@ -57,7 +57,7 @@ Module FUNC_COUPON
 
                         ' The coupon row is created once, before any number is issued, and every
                         ' member number links to this key. A result of 0 or less sends nothing.
-                        Dim intCouponKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_COUPON_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
+                        Dim intCouponKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_COUPON_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                                                     , New SqlClient.SqlParameter("@CouponKey", 0) _
                                                                                     , New SqlClient.SqlParameter("@CouponTitle", frmCouponAdd.txtCouponTitle.Text) _
                                                                                     , New SqlClient.SqlParameter("@CouponDesc", strCouponDesc) _
@@ -148,7 +148,7 @@ Module FUNC_COUPON
             strSmsMessage = strSmsMessage.Replace("{쿠폰번호}", strCouponNumber)
 
             ' The number row is saved before sending, so a failed insert sends nothing.
-            Dim intCouponNumberKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_COUPON_NUMBER_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
+            Dim intCouponNumberKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_COUPON_NUMBER_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                                                , New SqlClient.SqlParameter("@CouponKey", intCouponKey) _
                                                                                , New SqlClient.SqlParameter("@CouponNumber", strCouponNumber) _
                                                                                , New SqlClient.SqlParameter("@MemberKey", intMemberKey))

@@ -75,7 +75,7 @@ Module FUNC_FILE
                 End Try
             End If
 
-            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_FILE_DELETE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_FILE_DELETE",
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@FileKey", intMemberFileKey))
 
@@ -110,7 +110,7 @@ Module FUNC_FILE
                 End Try
             End If
 
-            DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_FILE_DELETE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_FILE_DELETE",
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@FileKey", intStaffFileKey))
 

@@ -90,7 +90,7 @@ Module FUNC_LOGIN
     ''' </summary>
     Public Sub sbLoginUserConfigProductCount()
         Try
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_TYPE",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT_TYPE",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -123,13 +123,13 @@ Module FUNC_LOGIN
 
             ' The result is discarded. This procedure is called only for what it does on the
             ' server.
-            DBCONN.fnGetExecProcSelect(0, "CS_USER_UPDATE_AUTO_WHITE",
+            DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_UPDATE_AUTO_WHITE",
                                        {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                        )
 
             FUNC_SMS.fnRefreshLimitDate()
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_EMAIL_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_EMAIL_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -153,7 +153,7 @@ Module FUNC_LOGIN
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_KAKAO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_KAKAO_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -162,7 +162,7 @@ Module FUNC_LOGIN
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_KSCAT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_KSCAT_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -192,7 +192,7 @@ Module FUNC_LOGIN
 
             ' This is queried with the head account's key. Branding (logos, program name) comes
             ' from the head account, while the second call below uses the logged-in account's key.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_CID_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_CID_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_HEADUSER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -225,7 +225,7 @@ Module FUNC_LOGIN
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_CID_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_CID_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -277,7 +277,7 @@ Module FUNC_LOGIN
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_BAROERP_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_BAROERP_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -295,7 +295,7 @@ Module FUNC_LOGIN
                 VARS_BAROERP.VAR_BAROERP_PWD = ""
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RECORDON_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RECORDON_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -344,7 +344,7 @@ Module FUNC_LOGIN
 
             ' These fields are not reset in init. Without a row they keep whatever they held
             ' before.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_POINT_CFG_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_POINT_CFG_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -357,7 +357,7 @@ Module FUNC_LOGIN
             End If
 
             ' The push flags are not reset in init. Without a row they keep their earlier values.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOPUSH_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOPUSH_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -374,7 +374,7 @@ Module FUNC_LOGIN
 
             ' The menus covered by init default to visible when there is no row. Tag, friend,
             ' NorlaLio, message, staff, biz and plan flags are not reset there.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_MENUUSE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MENUUSE_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -403,7 +403,7 @@ Module FUNC_LOGIN
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_CUSTOMNAME_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_CUSTOMNAME_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -544,7 +544,7 @@ Module FUNC_LOGIN
 
             ' The non-member label is taken from the name of the account's non-member record. If
             ' none is stored, it falls back to "비회원".
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_NONMEMBER",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_NONMEMBER",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -558,7 +558,7 @@ Module FUNC_LOGIN
                 VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER = "비회원"
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -597,7 +597,7 @@ Module FUNC_LOGIN
                 VARS_RESERVE.VARS_RESERVE_BIZ_HOUR_END = 23
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COUNSEL_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COUNSEL_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -610,7 +610,7 @@ Module FUNC_LOGIN
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then
@@ -623,7 +623,7 @@ Module FUNC_LOGIN
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SERVERSET_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SERVERSET_SELECT",
                                            {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)}
                                            )
             If dt.Rows.Count > 0 Then

@@ -26,7 +26,7 @@ Module FUNC_LOGIS
         fnMemberLogisRemove = False
 
         Try
-            fnGetExecProcScalar(0, "CS_MEMBER_LOGIS_DELETE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LogisKey", intLogisKey))
+            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_LOGIS_DELETE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LogisKey", intLogisKey))
             ' Reached only if the delete procedure raised no exception.
             fnMemberLogisRemove = True
 
@@ -72,7 +72,7 @@ Module FUNC_LOGIS
                         ' The inner Try reports a failed status update with the record key and
                         ' still lets f.Dispose below run.
                         Try
-                            fnGetExecProcScalar(0, "CS_MEMBER_LOGIS_UPDATE_AUTO_DELIVERY", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LogisKey", intLogisKey))
+                            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_LOGIS_UPDATE_AUTO_DELIVERY", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@LogisKey", intLogisKey))
 
                             ShowMsg("배송 정보가 변경되었습니다.", MsgBoxStyle.Information)
 

@@ -48,7 +48,7 @@ Module FUNC_MEMBER
         Try
             ' Errors are reported rather than thrown, so a failed call returns 0 and looks like an
             ' empty member list.
-            intCount = fnGetExecProcScalar(0, _
+            intCount = fnGetExecProcScalar(SV_MAIN, _
                                             "CS_MEMBER_SELECT_LIST_COUNT", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
         Catch ex As Exception
@@ -67,7 +67,7 @@ Module FUNC_MEMBER
         Try
             ' The date sent is today's month and day from the local clock, as solar values.
             ' Nothing is returned if the call fails.
-            dtRtn = fnGetExecProcSelect(0, _
+            dtRtn = fnGetExecProcSelect(SV_MAIN, _
                                             "CS_MEMBER_ANNIDAY_SELECT", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF), _
@@ -92,7 +92,7 @@ Module FUNC_MEMBER
         Try
             ' The day window comes from the CONFIG_END_MEMBER_DAYGAP setting. Nothing is returned
             ' if the call fails.
-            dtRtn = fnGetExecProcSelect(0, _
+            dtRtn = fnGetExecProcSelect(SV_MAIN, _
                                             "CS_MEMBER_SELECT_COUNT_END", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlParameter("@DayGap", My.Settings.CONFIG_END_MEMBER_DAYGAP))
@@ -294,7 +294,7 @@ Module FUNC_MEMBER
             ' No key check or confirmation happens here, so the caller must pass a real member and
             ' have confirmed the delete. The three flags decide whether sales, reservations and
             ' counsels are deleted with it.
-            fnGetExecProcScalar(0, _
+            fnGetExecProcScalar(SV_MAIN, _
                                 "CS_MEMBER_DELETE", _
                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                 New SqlParameter("@MemberKey", intMemberKey), _
@@ -551,7 +551,7 @@ Module FUNC_MEMBER
     Public Function fnMemberPaymentRemove(ByVal intMemberKey As Integer, ByVal intMemberPaymentKey As Integer) As Boolean
         Dim blnRtn As Boolean = False
         Try
-            fnGetExecProcScalar(0, _
+            fnGetExecProcScalar(SV_MAIN, _
                                 "CS_MEMBER_PAYMENT_DELETE", _
                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                 New SqlParameter("@PaymentKey", intMemberPaymentKey))
@@ -680,7 +680,7 @@ Module FUNC_MEMBER
         End If
 
         Try
-            Dim intRtn As Integer = fnGetExecProcScalar(0, _
+            Dim intRtn As Integer = fnGetExecProcScalar(SV_MAIN, _
                                                         "CS_MEMBER_PAYMENT_DELAY_DELETE", _
                                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                         New SqlParameter("@DelayKey", intDelayKey))
@@ -1007,7 +1007,7 @@ Module FUNC_MEMBER
         Try
             ' The update goes through the select helper, and its result is ignored. Failures are
             ' reported with the member key, not thrown.
-            fnGetExecProcSelect(0, _
+            fnGetExecProcSelect(SV_MAIN, _
                      "CS_MEMBER_ETCINFO_UPDATE_PHOTO", _
                      New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                      New SqlParameter("@MemberKey", MemberKey), _

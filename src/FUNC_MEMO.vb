@@ -99,7 +99,7 @@ Module FUNC_MEMO
             Dim strparam(1) As SqlClient.SqlParameter
             strparam(0) = New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)
             strparam(1) = New SqlClient.SqlParameter("@MemberMemoKey", intMemoKey)
-            fnGetExecProcScalar(0, "CS_MEMBER_MEMO_REMOVE", strparam)
+            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_MEMO_REMOVE", strparam)
 
             ' True only means the procedure call did not throw. Its returned scalar is ignored.
             blnResult = True

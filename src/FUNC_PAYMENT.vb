@@ -40,17 +40,17 @@ Module FUNC_PAYMENT
                 ' When several keys are given, the lookup uses the terminal key first, then the
                 ' transaction key, then Moid.
                 If intKsCatKey > 0 Then
-                    dtPayInfo = fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_KSCAT_SELECT",
+                    dtPayInfo = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_PAYMENT_KSCAT_SELECT",
                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                     New SqlParameter("@KsCatKey", intKsCatKey)
                     )
                 ElseIf intTransactionKey > 0 Then
-                    dtPayInfo = fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_TRANSACTION_SELECT",
+                    dtPayInfo = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_PAYMENT_TRANSACTION_SELECT",
                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                     New SqlParameter("@TransactionKey", intTransactionKey)
                     )
                 Else
-                    dtPayInfo = fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_INNOPAY_SELECT",
+                    dtPayInfo = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_PAYMENT_INNOPAY_SELECT",
                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                     New SqlParameter("@Moid", strMoid)
                     )

@@ -51,7 +51,7 @@ Module FUNC_POINT
             End If
 
             Dim DT_MEMBER_POINT_DELETE As DataTable
-            DT_MEMBER_POINT_DELETE = fnGetExecProcSelect(0, "CS_MEMBER_POINT_DELETE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            DT_MEMBER_POINT_DELETE = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_POINT_DELETE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                   New SqlClient.SqlParameter("@PointKey", intMemberPointKey),
                                                                                   New SqlClient.SqlParameter("@PointModifyTF", blnModify))
 
@@ -90,7 +90,7 @@ Module FUNC_POINT
         Try
             ' Resets the member's points with no confirmation here. The work log is written only
             ' after the call returns without throwing.
-            fnGetExecProcScalar(0, "CS_MEMBER_POINT_UPDATE_INIT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_POINT_UPDATE_INIT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                   New SqlClient.SqlParameter("@MemberKey", intMemberKey))
             blnResult = True
             fnAddWorking(WORK_RUN, "회원 포인트 초기화", intMemberKey)

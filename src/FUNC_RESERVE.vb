@@ -25,7 +25,7 @@ Module FUNC_RESERVE
                 ' Replaces dtReserveToday with today's reservations in the literal status "예약중",
                 ' which must match the stored status text exactly. The window runs from 00:00:00
                 ' to 23:59:59 of the local date taken from Now.
-                dtReserveToday = fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                dtReserveToday = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_RESERVE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                              New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                                              New SqlClient.SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
                                                                              New SqlClient.SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY),
@@ -46,7 +46,7 @@ Module FUNC_RESERVE
         Try
             Dim dtCheck As New DataTable
 
-            dtCheck = fnGetExecProcSelect(0, "CS_USER_RESERVE_SELECT_OUTRESERVE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dtCheck = fnGetExecProcSelect(SV_MAIN, "CS_USER_RESERVE_SELECT_OUTRESERVE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             If dtCheck.Rows.Count > 0 Then
                 For Each dr As DataRow In dtCheck.Rows
                     ' Every row with OutReserveTF false asks the question again, so several such
@@ -128,7 +128,7 @@ Module FUNC_RESERVE
 
         Try
 
-            Dim intResult As Integer = fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_UPDATE_FIX", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            Dim intResult As Integer = fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_RESERVE_UPDATE_FIX", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                             New SqlClient.SqlParameter("@ReserveKey", intMemberReserveKey))
             ' 1 means confirmed. -1 means the reservation was not in the requested state. Any
             ' other value returns False with no message.
@@ -165,7 +165,7 @@ Module FUNC_RESERVE
         Dim blnResult As Boolean = False
 
         Try
-            fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_UPDATE_CANCEL", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_RESERVE_UPDATE_CANCEL", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                       New SqlClient.SqlParameter("@ReserveKey", intMemberReserveKey),
                                                                       New SqlClient.SqlParameter("@CancelReasonText", strCancelReasonText))
             ' True only means the call did not throw. The procedure's return value is not read.
@@ -181,7 +181,7 @@ Module FUNC_RESERVE
         Dim blnResult As Boolean = False
 
         Try
-            fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_UPDATE_NOSHOW", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_RESERVE_UPDATE_NOSHOW", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                       New SqlClient.SqlParameter("@ReserveKey", intMemberReserveKey),
                                                                       New SqlClient.SqlParameter("@CancelReasonText", strCancelReasonText))
             ' As with cancel, True only means the call did not throw. The reason text goes in
@@ -209,7 +209,7 @@ Module FUNC_RESERVE
                     Exit Function
                 End If
             End If
-            fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_DELETE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_RESERVE_DELETE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                New SqlClient.SqlParameter("@ReserveGroupKey", intReserveGroupKey),
                                                                New SqlClient.SqlParameter("@ReserveKey", intMemberReserveKey),
                                                                New SqlClient.SqlParameter("@GroupModifyType", intModifyType))

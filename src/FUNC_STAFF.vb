@@ -13,7 +13,7 @@ Module FUNC_STAFF
             ' The query window covers today only, from 00:00:00 to 23:59:59 local time.
             Dim dtmStart As New DateTime(Now.Year, Now.Month, Now.Day, 0, 0, 0)
             Dim dtmEnd As New DateTime(Now.Year, Now.Month, Now.Day, 23, 59, 59)
-            Dim dtAttend As DataTable = fnGetExecProcSelect(0, "CS_LOGINUSER_ATTEND_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY), New SqlParameter("@StartDate", dtmStart), New SqlParameter("@EndDate", dtmEnd))
+            Dim dtAttend As DataTable = fnGetExecProcSelect(SV_MAIN, "CS_LOGINUSER_ATTEND_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY), New SqlParameter("@StartDate", dtmStart), New SqlParameter("@EndDate", dtmEnd))
             Dim blnCheck As Boolean = True
             If dtAttend.Rows.Count > 0 Then
                 For Each drAttend As DataRow In dtAttend.Rows
@@ -39,7 +39,7 @@ Module FUNC_STAFF
         Try
             Dim dtmStart As New DateTime(Now.Year, Now.Month, Now.Day, 0, 0, 0)
             Dim dtmEnd As New DateTime(Now.Year, Now.Month, Now.Day, 23, 59, 59)
-            Dim dtAttend As DataTable = fnGetExecProcSelect(0, "CS_LOGINUSER_ATTEND_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY), New SqlParameter("@StartDate", dtmStart), New SqlParameter("@EndDate", dtmEnd))
+            Dim dtAttend As DataTable = fnGetExecProcSelect(SV_MAIN, "CS_LOGINUSER_ATTEND_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY), New SqlParameter("@StartDate", dtmStart), New SqlParameter("@EndDate", dtmEnd))
             Dim blnCheck As Boolean = True
             If dtAttend.Rows.Count > 0 Then
                 For Each drAttend As DataRow In dtAttend.Rows

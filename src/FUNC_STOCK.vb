@@ -91,7 +91,7 @@ Module FUNC_STOCK
 		End If
 
 		Try
-			Dim ExecNonInteger As Integer = fnGetExecProcScalar(0, "CS_ACCOUNT_STOCK_DELETE",
+			Dim ExecNonInteger As Integer = fnGetExecProcScalar(SV_MAIN, "CS_ACCOUNT_STOCK_DELETE",
 									New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
 									New SqlClient.SqlParameter("@StockKey", intStockKey),
 									New SqlClient.SqlParameter("@RestoreTF", blnRestoreTF))
@@ -185,7 +185,7 @@ Module FUNC_STOCK
 		End If
 
 		Try
-			Dim ExecNonInteger As Integer = fnGetExecProcScalar(0, "CS_ACCOUNT_REALSTOCK_DELETE",
+			Dim ExecNonInteger As Integer = fnGetExecProcScalar(SV_MAIN, "CS_ACCOUNT_REALSTOCK_DELETE",
 														New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
 														New SqlClient.SqlParameter("@RealStockKey", intRealStockKey))
 

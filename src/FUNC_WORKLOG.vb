@@ -21,7 +21,7 @@ Module FUNC_WORKLOG
 
 			' The scalar result is ignored, so True only means the call did not throw. @AdminTF is
 			' set whenever VARS_ADMIN_TF is, whatever blnAdminTF says.
-			fnGetExecProcScalar(0, "CS_USER_WORKLOG_INSERT",
+			fnGetExecProcScalar(SV_MAIN, "CS_USER_WORKLOG_INSERT",
 										New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
 										New SqlClient.SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY),
 										New SqlClient.SqlParameter("@WorkDiv", WorkDiv),

@@ -450,7 +450,7 @@ Public Class KsNetPrint
                     ' A row is written for every reply with data, declines included, so that each
                     ' attempt is recorded. A non-positive key means the insert failed, and no
                     ' success is reported.
-                    intKsCatKey = fnGetExecProcScalar(0, "CS_KSCAT_INSERT",
+                    intKsCatKey = fnGetExecProcScalar(SV_MAIN, "CS_KSCAT_INSERT",
                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                             New SqlParameter("@MemberKey", intMemberKey),
                             New SqlParameter("@KsCode", strCode),
@@ -558,7 +558,7 @@ Public Class KsNetPrint
         fnKsNetCancel = False
 
         Try
-            If fnGetExecProcScalar(0, "CS_KSCAT_UPDATE_CANCEL",
+            If fnGetExecProcScalar(SV_MAIN, "CS_KSCAT_UPDATE_CANCEL",
                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                             New SqlParameter("@CancelKsCatKey", intCancelKsCatKey),
                             New SqlParameter("@KsCatKey", intKsCatKey),
@@ -860,7 +860,7 @@ Public Class KsNetPrint
                                                 ' The coupon record is created first and its number
                                                 ' second. Nothing is printed unless the number
                                                 ' insert returns a positive value.
-                                                Dim intCouponKey As Integer = fnGetExecProcScalar(0, "CS_COUPON_INSERT",
+                                                Dim intCouponKey As Integer = fnGetExecProcScalar(SV_MAIN, "CS_COUPON_INSERT",
                                                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                         New SqlParameter("@CouponKey", 0),
                                                         New SqlParameter("@CouponTitle", "영수증 쿠폰"),
@@ -875,7 +875,7 @@ Public Class KsNetPrint
 
                                                 Dim strCouponNumber As String = fnGetRandomString(6, True)
 
-                                                If fnGetExecProcScalar(0, "CS_COUPON_NUMBER_INSERT",
+                                                If fnGetExecProcScalar(SV_MAIN, "CS_COUPON_NUMBER_INSERT",
                                                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                         New SqlParameter("@CouponKey", intCouponKey),
                                                         New SqlParameter("@CouponNumber", strCouponNumber),
@@ -1076,7 +1076,7 @@ Public Class KsNetPrint
     ''' </summary>
     Public Sub fnInitRePrintInfo(ByVal KsCatKey As Integer)
         Try
-            Dim tblMain As DataTable = fnGetExecProcSelect(0, "CS_KSCAT_SELECT",
+            Dim tblMain As DataTable = fnGetExecProcSelect(SV_MAIN, "CS_KSCAT_SELECT",
                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                         New SqlParameter("@KsCatKey", KsCatKey))
 
@@ -1176,7 +1176,7 @@ Public Class KsNetPrint
     Public Function fnGetKsNetCount() As Integer
         fnGetKsNetCount = 0
         Try
-            fnGetKsNetCount = fnGetExecProcScalar(0, "CS_KSCAT_SELECT_COUNT",
+            fnGetKsNetCount = fnGetExecProcScalar(SV_MAIN, "CS_KSCAT_SELECT_COUNT",
                       New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
         Catch ex As Exception
             fnErrorReport("FUNC_KSNET:fnGetKsNetCount", ex)
@@ -1185,7 +1185,7 @@ Public Class KsNetPrint
 
     Private Sub sbUpdateInfo_PrintConfig()
         Try
-            Dim tblMain As DataTable = fnGetExecProcSelect(0, "CS_USER_PRINT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            Dim tblMain As DataTable = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRINT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If tblMain.Rows.Count > 0 Then
                 For Each drRow As DataRow In tblMain.Rows
@@ -1217,7 +1217,7 @@ Public Class KsNetPrint
 
     Private Sub sbUpdateInfo_Company()
         Try
-            Dim tblMain As DataTable = fnGetExecProcSelect(0, "CS_USER_KSCAT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            Dim tblMain As DataTable = fnGetExecProcSelect(SV_MAIN, "CS_USER_KSCAT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If tblMain.Rows.Count > 0 Then
                 For Each drRow As DataRow In tblMain.Rows
@@ -1247,7 +1247,7 @@ Public Class KsNetPrint
 
     Private Sub sbUpdateInfo_Member()
         Try
-            Dim tblMain As DataTable = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+            Dim tblMain As DataTable = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                         New SqlParameter("@MemberKey", intMemberKey))
 

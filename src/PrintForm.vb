@@ -57,7 +57,7 @@ Public Class PrintForm
         Try
             ' Every query is scoped to the logged-in user. If several form rows come back, the
             ' last one wins.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@Formkey", intFormKey))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@Formkey", intFormKey))
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
                     intFormDiv = dr("FormDiv")
@@ -68,28 +68,28 @@ Public Class PrintForm
                 Next
             End If
 
-            dtItem = DBCONN.fnGetExecProcSelect(0, "CS_FORM_ITEM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@FormKey", intFormKey))
+            dtItem = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_ITEM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@FormKey", intFormKey))
 
             ' Each detail table is loaded only for a positive key.
             If MemberKey > 0 Then
-                dtMember = DBCONN.fnGetExecProcSelect(0, "CS_FORM_MEMBERITEM_SELECT_MEMBER", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intMemberKey))
+                dtMember = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_MEMBERITEM_SELECT_MEMBER", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MemberKey", intMemberKey))
             End If
 
             If PaymentKey > 0 Then
-                dtPayment = DBCONN.fnGetExecProcSelect(0, "CS_FORM_MEMBERITEM_SELECT_PAYMENT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", intPaymentKey))
+                dtPayment = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_MEMBERITEM_SELECT_PAYMENT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PaymentKey", intPaymentKey))
             End If
 
             If CounselKey > 0 Then
-                dtCounsel = DBCONN.fnGetExecProcSelect(0, "CS_FORM_MEMBERITEM_SELECT_COUNSEL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@CounselKey", intCounselKey))
-                dtCounselAnswer = DBCONN.fnGetExecProcSelect(0, "CS_FORM_MEMBERITEM_SELECT_COUNSEL_ANSWER", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@CounselKey", intCounselKey))
+                dtCounsel = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_MEMBERITEM_SELECT_COUNSEL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@CounselKey", intCounselKey))
+                dtCounselAnswer = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_MEMBERITEM_SELECT_COUNSEL_ANSWER", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@CounselKey", intCounselKey))
             End If
 
             If ReserveKey > 0 Then
-                dtReserve = DBCONN.fnGetExecProcSelect(0, "CS_FORM_MEMBERITEM_SELECT_RESERVE", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ReserveKey", intReserveKey))
+                dtReserve = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_MEMBERITEM_SELECT_RESERVE", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ReserveKey", intReserveKey))
             End If
 
             If ProductKey > 0 Then
-                dtProduct = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ProductKey", intProductKey))
+                dtProduct = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ProductKey", intProductKey))
             End If
 
         Catch ex As Exception

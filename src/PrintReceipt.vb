@@ -242,7 +242,7 @@ Public Class PrintReceipt
 
     Private Sub sbUpdateInfo_PrintConfig()
         Try
-            Dim dtLp As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRINT_SELECT",
+            Dim dtLp As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRINT_SELECT",
                      New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dtLp.Rows.Count > 0 Then
@@ -318,7 +318,7 @@ Public Class PrintReceipt
     ''' </summary>
     Private Sub sbUpdateInfo_Company()
         Try
-            Dim dtLp As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_COMPANYINFO_SELECT",
+            Dim dtLp As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COMPANYINFO_SELECT",
                                                                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dtLp.Rows.Count > 0 Then
@@ -343,7 +343,7 @@ Public Class PrintReceipt
     ''' </summary>
     Private Sub sbUpdateInfo_Member()
         Try
-            Dim dtLp As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", {
+            Dim dtLp As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", {
                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@MemberKey", intMemberKey)})
 
@@ -357,7 +357,7 @@ Public Class PrintReceipt
             End If
 
             ' With several services returned, the last row's membership is the one printed.
-            dtLp = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SERVICE", {
+            dtLp = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_SERVICE", {
                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                         New SqlClient.SqlParameter("@AllServiceViewTF", True)})
@@ -949,7 +949,7 @@ Public Class PrintReceipt
                         ' The coupon is written to the database while the page is being drawn, so
                         ' every render of this page issues and stores a new coupon.
                         Try
-                            Dim intCouponKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_COUPON_INSERT", {
+                            Dim intCouponKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_COUPON_INSERT", {
                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlClient.SqlParameter("@CouponKey", 0),
                     New SqlClient.SqlParameter("@CouponTitle", "영수증 쿠폰"),
@@ -965,7 +965,7 @@ Public Class PrintReceipt
                             ' The 6-character number is sent with the member key, which ties the
                             ' coupon to that member.
                             Dim sCouponNumber As String = RiverControl.RcUserLib.fnGetRandomString(6, True)
-                            Dim intCafeCouponKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_COUPON_NUMBER_INSERT", {
+                            Dim intCafeCouponKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_COUPON_NUMBER_INSERT", {
                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlClient.SqlParameter("@CouponKey", intCouponKey),
                     New SqlClient.SqlParameter("@CouponNumber", sCouponNumber),

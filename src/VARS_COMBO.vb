@@ -25,7 +25,7 @@ Module VARS_COMBO
         Try
             ' This has its own Try, so a failure here is reported without stopping the other lists
             ' in fnInitDataSet, and it can be called alone to reload sender numbers.
-            dtSenderNum = DBCONN.fnGetExecProcSelect(0, "CS_USER_SENDERNUM_SELECT_COMBO", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dtSenderNum = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SENDERNUM_SELECT_COMBO", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport("VARS_COMBO:fnInitDataSetSender", ex)
         End Try
@@ -39,51 +39,51 @@ Module VARS_COMBO
             fnInitDataSetSender()
 
             ' 지점콤보
-            dtShop = DBCONN.fnGetExecProcSelect(0, "CS_USER_SHOPINFO_SELECT",
+            dtShop = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SHOPINFO_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@RemoveTF", -1))
 
             ' 수신번호 콤보
-            dtCallName = DBCONN.fnGetExecProcSelect(0, "CS_DEF_CALLNAME_SELECT")
+            dtCallName = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_DEF_CALLNAME_SELECT")
 
             ' 회원그룹 콤보
-            dtMemberGroup = DBCONN.fnGetExecProcSelect(0, "CS_USER_GROUP_SELECT_COMBO",
+            dtMemberGroup = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_GROUP_SELECT_COMBO",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
                                             New SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY))
 
-            dtMemberTag = DBCONN.fnGetExecProcSelect(0, "CS_USER_TAG_SELECT",
+            dtMemberTag = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_TAG_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             ' 담당자리스트 콤보
-            dtUserNameAll = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT_COMBO",
+            dtUserNameAll = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_SELECT_COMBO",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             ' 담당자리스트 콤보
-            dtUserName = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT_COMBO",
+            dtUserName = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_SELECT_COMBO",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY))
 
             ' 유입경로 콤보
-            dtRegReason = DBCONN.fnGetExecProcSelect(0, "CS_USER_REGREASON_SELECT",
+            dtRegReason = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_REGREASON_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             ' 홍보채널 콤보
-            dtAdverChannel = DBCONN.fnGetExecProcSelect(0, "CS_USER_ADVERCHANNEL_SELECT",
+            dtAdverChannel = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ADVERCHANNEL_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             ' 연령대 콤보
-            dtAgeRange = DBCONN.fnGetExecProcSelect(0, "CS_CFG_AGERANGE_SELECT",
+            dtAgeRange = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_AGERANGE_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             ' 제품그룹 콤보
-            dtProductGroup = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_GROUP_SELECT",
+            dtProductGroup = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_GROUP_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
-            dtReserveType = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVETYPE_SELECT",
+            dtReserveType = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVETYPE_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
-            dtReserveRoom = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVEROOM_SELECT",
+            dtReserveRoom = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVEROOM_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
         Catch ex As Exception
             Call FUNC_COMMON.fnErrorReport("VARS_COMBO:fnInitDataSet", ex)

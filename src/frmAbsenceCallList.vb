@@ -27,7 +27,7 @@ Public Class frmAbsenceCallList
             Me.Cursor = Cursors.WaitCursor
 
             'MEMBER_CALL-----------------------------------------------------------
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_CALL_SELECT_ABSENCE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_CALL_SELECT_ABSENCE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                          New SqlClient.SqlParameter("@CallKey", intCallKey))
 
             lvSmsCallList.BeginUpdate()

@@ -53,7 +53,7 @@ Public Class frmAccountAdd
             Me.Cursor = Cursors.WaitCursor
 
             'account div
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ACCOUNTDIV_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ACCOUNTDIV_SELECT",
                                             {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlClient.SqlParameter("@AccountDivType", rdoAccountType.Checked)})
 
@@ -71,7 +71,7 @@ Public Class frmAccountAdd
             cboAccountDiv.SelectedIndex = 0
 
             'agent
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AGENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AGENT_SELECT",
                                             {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlClient.SqlParameter("@AgentType", rdoAccountType.Checked)})
 
@@ -95,7 +95,7 @@ Public Class frmAccountAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_SELECT",
                                             {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlClient.SqlParameter("@AccountKey", intAccountKey)})
 
@@ -197,7 +197,7 @@ Public Class frmAccountAdd
 
             ' One procedure serves both insert and update: @AccountKey 0 adds a new entry, and any
             ' other value edits that entry. Only a scalar result above 0 counts as success.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_INSERT",
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_ACCOUNT_INSERT",
                                                    {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                     New SqlClient.SqlParameter("@AccountKey", intAccountKey),
                                                     New SqlClient.SqlParameter("@AccountDiv", rdoAccountType.Checked),

@@ -34,7 +34,7 @@ Public Class frmAgentAdd
             Dim sqlParams As New List(Of SqlParameter)
             sqlParams.Add(New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             sqlParams.Add(New SqlParameter("@AgentKey", intAgentKey))
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AGENT_SELECT", sqlParams.ToArray)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AGENT_SELECT", sqlParams.ToArray)
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
                     Select Case CInt(dr.Item("AgentType"))
@@ -141,7 +141,7 @@ Public Class frmAgentAdd
             sqlParams.Add(New SqlParameter("@eSeroEmail", txteSeroEmail.fnSetEmailAddress))
             sqlParams.Add(New SqlParameter("@EtcMemo", txtEtcMemo.Text))
 
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_AGENT_INSERT", sqlParams.ToArray)
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AGENT_INSERT", sqlParams.ToArray)
 
             If intAgentKey = 0 Then
                 fnAddWorking(WORK_INSERT, "[설정] 거래처 등록(" & txtAgentTitle.Text & ")", 0, 0, 0, 0, False)

@@ -239,7 +239,7 @@ Public Class frmAgentAddByExcel
                     ' Rows without a 거래처 value are not sent to the database; they are only counted
                     ' in iEmpty.
                     If strAgentTitle.Length > 0 Then
-                        iOkCount = DBCONN.fnGetExecProcScalar(0, "CS_USER_AGENT_INSERT", _
+                        iOkCount = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AGENT_INSERT", _
                                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                        New SqlClient.SqlParameter("@AgentKey", 0), _
                                                        New SqlClient.SqlParameter("@AgentType", strAgentType), _

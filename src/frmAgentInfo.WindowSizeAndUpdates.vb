@@ -217,7 +217,7 @@ Partial Public Class frmAgentInfo
                 Try
                     Me.Cursor = Cursors.WaitCursor
 
-                    dtAgent = DBCONN.fnGetExecProcSelect(0, "CS_USER_AGENT_SELECT", New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New System.Data.SqlClient.SqlParameter("@AgentKey", intAgentKey)})
+                    dtAgent = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AGENT_SELECT", New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New System.Data.SqlClient.SqlParameter("@AgentKey", intAgentKey)})
                     If dtAgent.Rows.Count > 0 Then
                         ' Every returned row overwrites the same boxes, so only the last row is
                         ' shown.
@@ -270,7 +270,7 @@ Partial Public Class frmAgentInfo
 
                     ' This runs after the key may have been set to -2 above, so a deleted partner
                     ' is queried with -2.
-                    dtAgent = DBCONN.fnGetExecProcSelect(0, "CS_USER_AGENT_SELECT_STATUS", New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New System.Data.SqlClient.SqlParameter("@AgentKey", intAgentKey)})
+                    dtAgent = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AGENT_SELECT_STATUS", New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New System.Data.SqlClient.SqlParameter("@AgentKey", intAgentKey)})
                     If dtAgent.Rows.Count > 0 Then
                         For Each dr As DataRow In dtAgent.Rows
                             txtTranCountIn.Text = RcUserLib.fnFormatComma(dr("TranCountIn").ToString()) & "건"
@@ -338,7 +338,7 @@ Partial Public Class frmAgentInfo
     Private Sub update_product()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_STOCK_SELECT_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_STOCK_SELECT_LIST",
                                             New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                       New System.Data.SqlClient.SqlParameter("@AgentKey", intAgentKey),
                                                                                       New System.Data.SqlClient.SqlParameter("@ProductGroupKey", RcCode.fnGetComboValue(cboProductGroup)),
@@ -404,7 +404,7 @@ Partial Public Class frmAgentInfo
     Private Sub update_stock()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_STOCK_SELECT_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_STOCK_SELECT_LIST",
                                             New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                       New System.Data.SqlClient.SqlParameter("@AgentKey", intAgentKey),
                                                                                       New System.Data.SqlClient.SqlParameter("@StockDiv", cboStockDiv.fnGetSelectedKey()),
@@ -490,7 +490,7 @@ Partial Public Class frmAgentInfo
             Me.Cursor = Cursors.WaitCursor
             ' The division, stock and PayTF arguments are fixed values. Only the agent and the
             ' keyword change with the screen.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_SELECT_LIST_V5",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_SELECT_LIST_V5",
                                             New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                       New System.Data.SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                                                       New System.Data.SqlClient.SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),

@@ -20,7 +20,7 @@ Public Class frmAgentSearch
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                         "CS_USER_AGENT_SELECT",
                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlClient.SqlParameter("@AgentType", intAgentType),

@@ -37,7 +37,7 @@ Public Class frmAgentStockAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AGENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AGENT_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AgentKey", intAgentKey))
 
@@ -73,7 +73,7 @@ Public Class frmAgentStockAdd
 
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT_DETAIL",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ProductKey", intSearchProductKey))
 
@@ -327,7 +327,7 @@ Public Class frmAgentStockAdd
                 ' Each row is a separate call. Rows saved before an exception stay saved, and the
                 ' loop stops there. @PriceSum gets net plus VAT, so 19,800 + 2,200 sends 22,000. A
                 ' scalar of 0 or less counts as a failed row.
-                If CInt(DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_STOCK_INSERT",
+                If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_ACCOUNT_STOCK_INSERT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@StockKey", 0),
                                                 New SqlClient.SqlParameter("@StockDiv", rsStockDiv.Checked), '입출 구분

@@ -101,7 +101,7 @@ Public Class frmAgentStockProductAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                             "CS_USER_PRODUCT_STOCK_SELECT_LIST",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@ProductGroupKey", RcCode.fnGetComboValue(cboProductGroup)),

@@ -34,7 +34,7 @@ Public Class frmAppMemberInfo
             Me.Cursor = Cursors.WaitCursor
 
             Dim Param() As SqlClient.SqlParameter = {New SqlClient.SqlParameter("@AppMemberKey", intAppMemberKey)}
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_MEMBER_SELECT", Param)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_MEMBER_SELECT", Param)
 
             Dim strMobileNumber As String = ""
 
@@ -99,7 +99,7 @@ Public Class frmAppMemberInfo
                 Dim Param() As SqlClient.SqlParameter = {New SqlClient.SqlParameter("@AppMemberKey", intAppMemberKey),
                                                          New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                          New SqlClient.SqlParameter("@MemberKey", intMemberKey)}
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_MEMBER_JOINMEMBER_SELECT", Param)
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_MEMBER_JOINMEMBER_SELECT", Param)
                 If dt.Rows.Count > 0 Then
                     For Each dr As DataRow In dt.Rows
                         '고객과의 관계
@@ -154,7 +154,7 @@ Public Class frmAppMemberInfo
                                                      New SqlClient.SqlParameter("@Relation", txtRelation.Text)}
             ' Only a scalar above 0 counts as a saved relation. Anything else shows the generic
             ' error.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_APP_MEMBER_JOINMEMBER_UPDATE_RELATION", Param)) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_MEMBER_JOINMEMBER_UPDATE_RELATION", Param)) > 0 Then
                 Call FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_UPDATE, "앱회원 관계명 변경", 0, 0, 0, 0, False)
                 ShowMsg("관계명이 변경되었습니다.", MsgBoxStyle.Information)
             Else

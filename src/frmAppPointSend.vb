@@ -39,7 +39,7 @@ Public Class frmAppPointSend
         ' 0 points. If there are several rows, the last one wins.
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_POINT_CFG_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_POINT_CFG_SELECT",
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then

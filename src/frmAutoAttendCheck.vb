@@ -105,7 +105,7 @@ Public Class frmAutoAttendCheck
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ATTEND_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ATTEND_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
@@ -153,7 +153,7 @@ Public Class frmAutoAttendCheck
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -240,7 +240,7 @@ Public Class frmAutoAttendCheck
 
 
             Dim dt1 As New DataTable
-            dt1 = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_INFO",
+            dt1 = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_INFO",
                                              {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                               New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                               New SqlClient.SqlParameter("@PaymentKey ", intPaymentKey)})
@@ -327,7 +327,7 @@ Public Class frmAutoAttendCheck
             Me.Cursor = Cursors.WaitCursor
 
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_INSERT_CARD",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_INSERT_CARD",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@CardNumber", strMessage),
                                             New SqlClient.SqlParameter("@AttendMethod", "CARD"))

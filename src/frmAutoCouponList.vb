@@ -15,7 +15,7 @@ Public Class frmAutoCouponList
     Private Sub update_autocoupon()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOCOUPON_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOCOUPON_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvAutoCoupon.BeginUpdate()

@@ -56,7 +56,7 @@ Public Class frmAutoProductReturn
 
             Cursor = Cursors.WaitCursor
 
-            dt = dbconn.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_RETURN", _
+            dt = dbconn.fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_RETURN", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlParameter("@BarCode", strBarCode) _
                                             )
@@ -128,7 +128,7 @@ Public Class frmAutoProductReturn
 
             ' Only a result above 0 counts as a return; otherwise the message and the list stay as
             ' they were.
-            If CInt(dbconn.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_RETURN_INSERT", _
+            If CInt(dbconn.fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_PAYMENT_RETURN_INSERT", _
                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                         New SqlParameter("@PaymentKey", intMemberPaymentKey), _
                                         New SqlParameter("@ReturnTF", True), _
@@ -149,7 +149,7 @@ Public Class frmAutoProductReturn
                 lvMemberRentList.Items.Clear()
                 If intMemberKey > 0 Then
                     ' This replaces dt, the table the search loaded.
-                    dt = dbconn.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_WITHRENT", _
+                    dt = dbconn.fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_LIST_WITHRENT", _
                                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                         New SqlParameter("@MemberKey", intMemberKey) _
                                                         )

@@ -29,7 +29,7 @@ Public Class frmBankingAdd
             Me.Cursor = Cursors.WaitCursor
             ' The account list depends on the switch, so it is rebuilt and reset to the "0"
             ' placeholder every time the transaction type changes.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ACCOUNTDIV_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ACCOUNTDIV_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AccountDivType", rdoAccountType.Checked)
                                             )
@@ -54,7 +54,7 @@ Public Class frmBankingAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BANKING_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BANKING_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@BankingKey", intBankingKey)
                                             )
@@ -137,7 +137,7 @@ Public Class frmBankingAdd
             ' is saved as 14:05:00.
             Dim dateAcTime As Date = New Date(dtpBankingDate.Value.Year, dtpBankingDate.Value.Month, dtpBankingDate.Value.Day, dtpBankingTime.Value.Hour, dtpBankingTime.Value.Minute, 0)
             '입출처리
-            intResult = CInt(DBCONN.fnGetExecProcScalar(0, "CS_BANKING_INSERT",
+            intResult = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BANKING_INSERT",
                                                New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                New SqlClient.SqlParameter("@BankingKey", intBankingKey),
                                                New SqlClient.SqlParameter("@AccountDivKey", cboAccountDiv.fnGetSelectedKey()),

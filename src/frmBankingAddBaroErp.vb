@@ -98,7 +98,7 @@ Public Class frmBankingAddBaroErp
                 ' stay, and no counts are shown.
                 LastDate = RcUserLib.fnFormatDate(item(strColumnDate)) & " " & RcUserLib.fnFormatTime(item(strColumnTime).ToString)
 
-                intReturn = DBCONN.fnGetExecProcScalar(0, "CS_BANKING_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                intReturn = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BANKING_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                 New SqlClient.SqlParameter("@BankingKey", 0),
                                                                 New SqlClient.SqlParameter("@AccountDivKey", 0),
                                                                 New SqlClient.SqlParameter("@BankKey", cboBankingBankIn.fnGetSelectedKey()),

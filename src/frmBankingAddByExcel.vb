@@ -242,7 +242,7 @@ Public Class frmBankingAddByExcel
                 Try
                     ' A row is inserted only when it has both a date-time and a detail.
                     If strBankingDateTime.Length > 0 And strBankingDetail.Length > 0 Then
-                        iResultCnt = CInt(DBCONN.fnGetExecProcScalar(0, "CS_BANKING_INSERT",
+                        iResultCnt = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BANKING_INSERT",
                                                              New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                              New SqlParameter("@BankingKey", 0),
                                                              New SqlParameter("@AccountDivKey", -1),

@@ -30,7 +30,7 @@ Public Class frmBankingModifyAccount
 
             Dim Params As SqlParameter() = {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AccountDivType", blnAccountType)}
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ACCOUNTDIV_SELECT", Params)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ACCOUNTDIV_SELECT", Params)
             cboAccountDiv.Items.Clear()
             ' The placeholder has key "0", which fnFormValidCheck rejects, so the user must pick a
             ' real category.
@@ -55,7 +55,7 @@ Public Class frmBankingModifyAccount
 
             Dim Params As SqlParameter() = {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@BankingKey", intBankingKey)}
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BANKING_SELECT", Params)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BANKING_SELECT", Params)
             If dt.Rows.Count > 0 Then
                 ' If several rows come back, the last row sets the labels and the type. With no
                 ' rows, the labels stay empty and the type stays withdrawal.
@@ -132,7 +132,7 @@ Public Class frmBankingModifyAccount
                                             New SqlParameter("@AccountDivKey", cboAccountDiv.fnGetSelectedKey()),
                                             New SqlParameter("@ApplyRange", intApplyRange),
                                             New SqlParameter("@UpdateOldTF", chkUpdateOldTF.Checked)}
-            ResultKey = CInt(DBCONN.fnGetExecProcScalar(0, "CS_BANKING_UPDATE_ACCOUNT", Params))
+            ResultKey = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BANKING_UPDATE_ACCOUNT", Params))
 
             ' Only a positive result counts as success. Otherwise the dialog stays open with an
             ' error message.

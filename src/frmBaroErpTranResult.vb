@@ -113,7 +113,7 @@ Public Class frmBaroErpTranResult
                     If row.Item("prcss_fnsh_yn").ToString.ToUpper = "Y" AndAlso blnCompleted = False Then
                         blnCompleted = True
                         Timer1.Stop()
-                        DBCONN.fnGetExecProcScalar(0, "CS_KB_TRAN_UPDATE_STATUS", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@TranKey", TranKey),
+                        DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_KB_TRAN_UPDATE_STATUS", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@TranKey", TranKey),
                                New SqlClient.SqlParameter("@TranStatus", "완료")})
                         FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "대량 이체", 0, 0, 0, 0, False)
                         FUNC_MSGBOX.ShowMsg("대량이체가 완료되었습니다.", MsgBoxStyle.Information)

@@ -238,7 +238,7 @@ Public Class frmBaroErpTransfer
 
             ' @BankValidTF is always 1 here, so the list holds only customers the procedure treats
             ' as having valid bank details.
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_BANKINFO_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_BANKINFO_SELECT",
                                      {
                                          New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                          New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
@@ -364,7 +364,7 @@ Public Class frmBaroErpTransfer
 
             ' The batch header is written first. Its returned key ties every row below to one
             ' batch, and nothing is queued or sent unless the key is positive.
-            TranKey = fnGetExecProcScalar(0, "CS_KB_TRAN_INSERT",
+            TranKey = fnGetExecProcScalar(SV_MAIN, "CS_KB_TRAN_INSERT",
                 {
                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                     New SqlClient.SqlParameter("@TranTitle", "비타민CRM 대량이체")
@@ -394,7 +394,7 @@ Public Class frmBaroErpTransfer
                             ' TranKey, in that order, one pair per row.
                             erp.fnAddTran(vRow.Cells("BankCode").Value, vRow.Cells("AccountNumber").Value, tranPrice, bankOwner, txtRemark.Text, tranMemo, "")
 
-                            fnGetExecProcScalar(0, "CS_KB_TRAN_TRANNO_INSERT",
+                            fnGetExecProcScalar(SV_MAIN, "CS_KB_TRAN_TRANNO_INSERT",
                                 {
                                     New SqlClient.SqlParameter("@TranKey", TranKey),
                                     New SqlClient.SqlParameter("@BankCode", vRow.Cells("BankCode").Value),

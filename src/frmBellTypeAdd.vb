@@ -36,7 +36,7 @@ Public Class frmBellTypeAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_TIME_BELLTYPE_SELECT", New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_TIME_BELLTYPE_SELECT", New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                                                                                     New System.Data.SqlClient.SqlParameter("@BellTypeKey", intBellTypeKey)})
 
             If dt.Rows.Count > 0 Then
@@ -90,7 +90,7 @@ Public Class frmBellTypeAdd
 
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_TIME_BELLTYPE_INSERT", New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TIME_BELLTYPE_INSERT", New System.Data.SqlClient.SqlParameter() {New System.Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                                                                                                             New System.Data.SqlClient.SqlParameter("@BellTypeKey", intBellTypeKey), _
                                                                                                                                             New System.Data.SqlClient.SqlParameter("@BellName", txtBellName.Text), _
                                                                                                                                             New System.Data.SqlClient.SqlParameter("@BellFilePath", txtBellFilePath.Text)})

@@ -16,7 +16,7 @@ Public Class frmBellTypeList
     Private Sub update_list()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_TIME_BELLTYPE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_TIME_BELLTYPE_SELECT",
                                          New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             lvBellType.BeginUpdate()
             lvBellType.Items.Clear()
@@ -99,7 +99,7 @@ Public Class frmBellTypeList
         End If
 
         Try
-            Dim rtn As Integer = DBCONN.fnGetExecProcScalar(0, "CS_TIME_BELLTYPE_DELETE",
+            Dim rtn As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TIME_BELLTYPE_DELETE",
                                          New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                          New SqlParameter("@BellTypeKey", intBellTypeKey))
             ' 1 means deleted and -1 means an alert still uses this sound. Any other result

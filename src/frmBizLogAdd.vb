@@ -35,7 +35,7 @@ Public Class frmBizLogAdd
     Private Sub UpdateList_BizLog()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                             "CS_BIZLOG_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@BizLogKey", intBizLogKey),
@@ -105,7 +105,7 @@ Public Class frmBizLogAdd
     Private Sub update_template()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                             "CS_CFG_TEMPLATE_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                             )
@@ -163,7 +163,7 @@ Public Class frmBizLogAdd
             Me.Cursor = Cursors.WaitCursor
 
             ' A BizLogKey of 0 asks for a new entry. Any positive scalar result counts as success.
-            Dim intSearchCount As Integer = DBCONN.fnGetExecProcScalar(0,
+            Dim intSearchCount As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN,
                                                          "CS_BIZLOG_INSERT",
                                                          New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                          New SqlParameter("@BizLogKey", intBizLogKey),
@@ -207,7 +207,7 @@ Public Class frmBizLogAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intSearchCount As Integer = DBCONN.fnGetExecProcScalar(0,
+            Dim intSearchCount As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN,
                                                          "CS_BIZLOG_UPDATE_STATUS",
                                                          New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                          New SqlParameter("@BizLogKey", intBizLogKey),

@@ -24,7 +24,7 @@ Public Class frmBlackAdd
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BLACKLIST_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BLACKLIST_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@BlackKey", intBlackKey))
 
@@ -95,7 +95,7 @@ Public Class frmBlackAdd
 
             ' The same procedure both inserts and updates. A BlackKey of 0 inserts, and a positive
             ' key updates that entry.
-            Dim RtnBlackKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_BLACKLIST_INSERT",
+            Dim RtnBlackKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BLACKLIST_INSERT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@BlackKey", intBlackKey),
                                             New SqlClient.SqlParameter("@BlackNumber", txtBlackNumber.Text),

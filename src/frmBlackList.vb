@@ -18,7 +18,7 @@ Public Class frmBlackList
         Try
             Me.Cursor = Cursors.WaitCursor
             ' The keyword is sent exactly as typed, including empty.
-            Me.dt = DBCONN.fnGetExecProcSelect(0, "CS_BLACKLIST_SELECT", _
+            Me.dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BLACKLIST_SELECT", _
                                                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                New SqlClient.SqlParameter("@SearchKeyword", Me.txtKeyword.Text))
 
@@ -109,7 +109,7 @@ Public Class frmBlackList
         End If
 
         Try
-            Dim iRet As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_BLACKLIST_DELETE", _
+            Dim iRet As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BLACKLIST_DELETE", _
                                                          New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                          New SqlClient.SqlParameter("@BlackKey", Me.intBlackKey)))
             ' The list reloads only when the procedure returns 1; any other result leaves it as it

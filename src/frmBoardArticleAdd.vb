@@ -39,7 +39,7 @@ Public Class frmBoardArticleAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                          "CS_BOARD_ARTICLE_SELECT",
                          New SqlParameter() {
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
@@ -113,7 +113,7 @@ Public Class frmBoardArticleAdd
             ' A positive result is the saved article's key and becomes the remote file key in
             ' sbDocUpdate. -2 and -99 get their own messages. Any other value shows nothing and
             ' leaves the dialog open.
-            RowAffected = DBCONN.fnGetExecProcScalar(0,
+            RowAffected = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN,
                                                      "CS_BOARD_ARTICLE_INSERT",     ' Stored Procedure
                                                      New SqlParameter() {           ' Parameter
                                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),

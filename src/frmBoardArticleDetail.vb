@@ -28,7 +28,7 @@ Public Class frmBoardArticleDetail
             Cursor = Cursors.WaitCursor
             Dim iLoginKey As Integer
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BOARD_ARTICLE_SELECT_READ",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BOARD_ARTICLE_SELECT_READ",
                                  New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlClient.SqlParameter("@ArticleKey", intBoardArticleKey),
                                  New SqlClient.SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY)
@@ -58,7 +58,7 @@ Public Class frmBoardArticleDetail
                     Next
                 End If
             End With
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BOARD_ARTICLE_COMMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BOARD_ARTICLE_COMMENT_SELECT",
                                  New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlClient.SqlParameter("@ArticleKey", intBoardArticleKey)
                                  )
@@ -200,7 +200,7 @@ Public Class frmBoardArticleDetail
 
             Dim result As Integer = 0
 
-            result = DBCONN.fnGetExecProcScalar(0, "CS_BOARD_ARTICLE_COMMENT_INSERT",
+            result = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BOARD_ARTICLE_COMMENT_INSERT",
                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                 New SqlClient.SqlParameter("@ArticleKey", intBoardArticleKey),
                                 New SqlClient.SqlParameter("@CommentContents", txtCommentText.Text),
@@ -238,7 +238,7 @@ Public Class frmBoardArticleDetail
                 Exit Sub
             End If
 
-            Dim result As Integer = DBCONN.fnGetExecProcScalar(0, "CS_BOARD_ARTICLE_COMMENT_DELETE",
+            Dim result As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BOARD_ARTICLE_COMMENT_DELETE",
                                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                 New SqlClient.SqlParameter("@ArticleKey", intBoardArticleKey),
                                                                 New SqlClient.SqlParameter("@CommentKey", iCommentKey),

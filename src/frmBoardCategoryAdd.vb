@@ -36,7 +36,7 @@ Public Class frmBoardCategoryAdd
                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@CategoryKey", intCategoryKey)}
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BOARD_CATEGORY_SELECT", cmdParams)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BOARD_CATEGORY_SELECT", cmdParams)
 
             If dt.Rows.Count > 0 Then
                 ' If several rows return, the last row's values remain.
@@ -90,7 +90,7 @@ Public Class frmBoardCategoryAdd
             ' The same procedure inserts when CategoryKey is 0 and updates otherwise. A positive
             ' result means saved, -1 means the name is already taken, and any other value is
             ' reported as a general error.
-            Dim intQryResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_BOARD_CATEGORY_INSERT", cmdParams))
+            Dim intQryResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BOARD_CATEGORY_INSERT", cmdParams))
             If intQryResult > 0 Then
                 If intCategoryKey = 0 Then
                     Call fnAddWorking(WORK_INSERT, "[설정] 게시판 등록(" & txtCategoryName.Text & ")", 0, 0, 0, 0, False)

@@ -17,7 +17,7 @@ Public Class frmBoardCategoryList
     Private Sub UpdateList_BoardCategory()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BOARD_CATEGORY_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BOARD_CATEGORY_SELECT", _
                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             lvBoardCategory.BeginUpdate()
@@ -96,7 +96,7 @@ Public Class frmBoardCategoryList
 
         Dim intResult As Integer
         Try
-            intResult = CInt(DBCONN.fnGetExecProcScalar(0, "CS_BOARD_CATEGORY_DELETE", _
+            intResult = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BOARD_CATEGORY_DELETE", _
                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                 New SqlClient.SqlParameter("@CategoryKey", intCategoryKey)))
 
@@ -127,7 +127,7 @@ Public Class frmBoardCategoryList
 
             If lvBoardCategory.SelectedItems(0).Index > 0 Then
                 intKey2 = CInt(RiverControl.RcCode.fnCtype(lvBoardCategory.Items(lvBoardCategory.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("CategoryKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_BOARD_CATEGORY_UPDATE_SWAP", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BOARD_CATEGORY_UPDATE_SWAP", _
                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                     New SqlClient.SqlParameter("@Key1", intKey1), _
                     New SqlClient.SqlParameter("@Key2", intKey2))
@@ -155,7 +155,7 @@ Public Class frmBoardCategoryList
             ' it is.
             If lvBoardCategory.SelectedItems(0).Index < lvBoardCategory.Items.Count - 1 Then
                 intKey2 = CInt(RiverControl.RcCode.fnCtype(lvBoardCategory.Items(lvBoardCategory.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("CategoryKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_BOARD_CATEGORY_UPDATE_SWAP", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BOARD_CATEGORY_UPDATE_SWAP", _
                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                     New SqlClient.SqlParameter("@Key1", intKey1), _
                     New SqlClient.SqlParameter("@Key2", intKey2))

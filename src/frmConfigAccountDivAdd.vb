@@ -46,7 +46,7 @@ Public Class frmConfigAccountDivAdd
 
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ACCOUNTDIV_SELECT", New SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ACCOUNTDIV_SELECT", New SqlParameter() {
                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                             New SqlParameter("@AccountDivKey", intAccountDivKey)
                             }
@@ -109,7 +109,7 @@ Public Class frmConfigAccountDivAdd
 
             Cursor = Cursors.WaitCursor
 
-            Dim intRetrunValue As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_ACCOUNTDIV_INSERT", New SqlParameter() {
+            Dim intRetrunValue As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_ACCOUNTDIV_INSERT", New SqlParameter() {
                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                 New SqlParameter("@AccountDivKey", intAccountDivKey),
                                 New SqlParameter("@AccountDivType", rdoAccountType.Checked),

@@ -17,7 +17,7 @@ Public Class frmConfigAdverChannelAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, _
                                           "CS_USER_ADVERCHANNEL_SELECT", _
                                            New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                            New SqlParameter("@AdverChannelKey", intAdverChannelKey))
@@ -66,7 +66,7 @@ Public Class frmConfigAdverChannelAdd
 
             Dim intResult As Integer
 
-            intResult = CInt(DBCONN.fnGetExecProcScalar(0, _
+            intResult = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, _
                                                  "CS_USER_ADVERCHANNEL_INSERT", _
                                                  New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                  New SqlParameter("@AdverChannelKey", intAdverChannelKey), _

@@ -13,7 +13,7 @@ Public Class frmConfigAgeRangeAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_CFG_AGERANGE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_AGERANGE_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AgeRangeKey", intAgeRangeKey)
                                             )
@@ -58,7 +58,7 @@ Public Class frmConfigAgeRangeAdd
             Try
                 Me.Cursor = Cursors.WaitCursor
                 Dim intRtnKey As Integer
-                intRtnKey = CInt(DBCONN.fnGetExecProcScalar(0, "CS_CFG_AGERANGE_INSERT",
+                intRtnKey = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_AGERANGE_INSERT",
                                                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                         New SqlParameter("@AgeRangeKey", intAgeRangeKey),
                                                         New SqlParameter("@AgeRangeName", txtAgeRangeName.Text),

@@ -99,7 +99,7 @@ Public Class frmConfigAgreement
 
             ' A column that fails to convert ends the whole load in the catch, including the
             ' custom consent read below; fields not yet set keep their earlier values.
-            Me.dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_POINT_AGREEMENT_SELECT", New SqlParameter() _
+            Me.dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_POINT_AGREEMENT_SELECT", New SqlParameter() _
                                                       {
                                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)
                                                       })
@@ -122,7 +122,7 @@ Public Class frmConfigAgreement
             End If
 
             ' This reuses dt, so the agreement rows are no longer held after this call.
-            Me.dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_POINT_EXTRAAGREE_SELECT", New SqlParameter() _
+            Me.dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_POINT_EXTRAAGREE_SELECT", New SqlParameter() _
                                                        {
                                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)
                                                        })
@@ -150,7 +150,7 @@ Public Class frmConfigAgreement
 
             ' The custom consent text is saved only when this call returns 1; if only the second
             ' call fails, this first save is already done.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_APP_POINT_AGREEMENT_INSERT", New SqlParameter() _
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_POINT_AGREEMENT_INSERT", New SqlParameter() _
                                                       {
                                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                            New SqlParameter("@UseDefaultTF", Me.chkUseDefaultTF.Checked),
@@ -162,7 +162,7 @@ Public Class frmConfigAgreement
                                                            New SqlParameter("@PrivacyPeriod", Me.txtPrivacyPeriod.Text),
                                                            New SqlParameter("@UpdateDate", Me.dtpUpdateDate.Value)
                                                       })) = 1 Then
-                If CInt(DBCONN.fnGetExecProcScalar(0, "CS_APP_POINT_EXTRAAGREE_INSERT", New SqlParameter() _
+                If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_POINT_EXTRAAGREE_INSERT", New SqlParameter() _
                                                       {
                                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                            New SqlParameter("@UseExtraTF", Me.chkUseExtraTF.Checked),

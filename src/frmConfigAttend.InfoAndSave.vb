@@ -30,7 +30,7 @@ Partial Public Class frmConfigAttend
 
             ' Every load query reuses dt, so each result replaces the previous one before its rows
             ' are read.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ATTEND_SELECT", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ATTEND_SELECT", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             Dim strVoiceIn As String = ""
             Dim strVoiceOut As String = ""
             Dim strVoiceOver As String = ""
@@ -106,7 +106,7 @@ Partial Public Class frmConfigAttend
 
             ' Kiosk values load independently of the attend row. If either query returns no rows,
             ' its controls keep their designer defaults.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_KIOSK_SELECT", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_KIOSK_SELECT", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
                     txtKioskTitle.Text = dr("KioskTitle").ToString
@@ -136,7 +136,7 @@ Partial Public Class frmConfigAttend
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_ATTEND_CFG_SELECT", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_ATTEND_CFG_SELECT", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
                     txtAppNoticeText.Text = dr("AppNoticeText").ToString
@@ -167,7 +167,7 @@ Partial Public Class frmConfigAttend
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_VISITPURPOSE_SELECT", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_VISITPURPOSE_SELECT", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             lvVisitPurpose.BeginUpdate()
             lvVisitPurpose.Items.Clear()
             If dt.Rows.Count > 0 Then
@@ -357,7 +357,7 @@ Partial Public Class frmConfigAttend
             ' The kiosk and app updates run only when this procedure returns a positive scalar.
             ' Their own return values are ignored, so a failure there still reaches the success
             ' message below.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_ATTEND_UPDATE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_ATTEND_UPDATE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@AttendInName", txtAttendInName.Text),
                                                 New SqlParameter("@AttendOutName", txtAttendOutName.Text),
                                                 New SqlParameter("@AttendEndMemberTF", chkAttendEndMemberTF.Checked),
@@ -375,7 +375,7 @@ Partial Public Class frmConfigAttend
                                                 New SqlParameter("@VoiceSelectMemberTF", chkVoiceSelectMemberTF.Checked),
                                                 New SqlParameter("@VoiceSelectProgramTF", chkVoiceSelectProgramTF.Checked),
                                                 New SqlParameter("@VoiceSelectTempTF", chkVoiceSelectTempTF.Checked)})) > 0 Then
-                Call DBCONN.fnGetExecProcScalar(0, "CS_USER_KIOSK_UPDATE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_KIOSK_UPDATE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@KioskTitle", txtKioskTitle.Text),
                                                 New SqlParameter("@OneLineNotice", txtOneLineNotice.Text),
                                                 New SqlParameter("@KeypadAuthType", cboKeypadAuthType.fnGetSelectedKey),
@@ -390,7 +390,7 @@ Partial Public Class frmConfigAttend
                                                 New SqlParameter("@ShowAttendTF", chkShowAttendTF.Checked),
                                                 New SqlParameter("@CheckBodyTemp", chkCheckBodyTemp.Checked),
                                                 New SqlParameter("@CheckCovid19", chkCheckCovid19.Checked)})
-                Call DBCONN.fnGetExecProcScalar(0, "CS_APP_ATTEND_CFG_UPDATE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_ATTEND_CFG_UPDATE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@AppNoticeText", txtAppNoticeText.Text),
                                                 New SqlParameter("@AppLogo", txtAppLogo.Text)})
 

@@ -479,7 +479,7 @@ Partial Public Class frmConfigAttend
             Dim sp2 As New SqlParameter("@VisitKey", intKey)
             ' The procedure's scalar result must be greater than zero to count as a delete;
             ' anything else is reported as an error and the list is left as it is.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_VISITPURPOSE_DELETE", sp1, sp2)) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_VISITPURPOSE_DELETE", sp1, sp2)) > 0 Then
                 ' Cleared before the reload, so later actions need a fresh selection instead of
                 ' reusing the deleted key.
                 intKey = 0
@@ -513,7 +513,7 @@ Partial Public Class frmConfigAttend
                 Dim sp3 As New SqlParameter("@Key2", intKey2)
                 ' The procedure swaps the stored order of the two keys; the list is then reloaded
                 ' to show the new order.
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_VISITPURPOSE_UPDATE_SWAP", sp1, sp2, sp3)
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_VISITPURPOSE_UPDATE_SWAP", sp1, sp2, sp3)
                 update_visit()
             End If
         Catch ex As Exception
@@ -536,7 +536,7 @@ Partial Public Class frmConfigAttend
                 Dim sp1 As New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                 Dim sp2 As New SqlParameter("@Key1", intKey)
                 Dim sp3 As New SqlParameter("@Key2", intKey2)
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_VISITPURPOSE_UPDATE_SWAP", sp1, sp2, sp3)
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_VISITPURPOSE_UPDATE_SWAP", sp1, sp2, sp3)
                 update_visit()
             End If
         Catch ex As Exception

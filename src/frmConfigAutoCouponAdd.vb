@@ -36,7 +36,7 @@ Public Class frmConfigAutoCouponAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOCOUPON_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOCOUPON_SELECT",
                                               New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                               New SqlClient.SqlParameter("@AutoCouponKey", intAutoCouponKey))
 
@@ -193,7 +193,7 @@ Public Class frmConfigAutoCouponAdd
 
             ' One procedure does both insert and update: key 0 inserts. A positive result means
             ' success, -1 a duplicate coupon, anything else an error.
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOCOUPON_INSERT",
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOCOUPON_INSERT",
                                                                          New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                          New SqlClient.SqlParameter("@AutoCouponKey", intAutoCouponKey),
                                                                          New SqlClient.SqlParameter("@AutoCouponTitle", txtAutoCouponTitle.Text),

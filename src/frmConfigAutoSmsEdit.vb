@@ -94,7 +94,7 @@ Public Class frmConfigAutoSmsEdit
             pa(0) = New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
             pa(1) = New SqlParameter("@SmsType", intSmsType)
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOSMS_SELECT", pa)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOSMS_SELECT", pa)
 
             ' With no rows, the controls keep their designer defaults and both flags stay False.
             ' With several rows, the last one wins.
@@ -330,7 +330,7 @@ Public Class frmConfigAutoSmsEdit
             pa(8) = New SqlParameter("@MmsImage", txtMmsImage.Text)
             pa(9) = New SqlParameter("@ReserveUrlTF", chkReserveUrlTF.Checked)
 
-            intRtn = DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOSMS_INSERT", pa)
+            intRtn = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOSMS_INSERT", pa)
 
             ' If the attachment changed, either picked or removed, sbDocUpdate finishes the save.
             ' Otherwise the database write alone completes it here, with the worklog entry,

@@ -44,7 +44,7 @@ Public Class frmConfigAutoTalkEdit
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOTALK_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_SELECT",
             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
             New SqlClient.SqlParameter("@TalkType", intTalkType)
             )
@@ -137,7 +137,7 @@ Public Class frmConfigAutoTalkEdit
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOTALK_INSERT",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_INSERT",
             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
             New SqlClient.SqlParameter("@TalkType", intTalkType),
             New SqlClient.SqlParameter("@UseTF", chkUseTF.Checked),

@@ -25,7 +25,7 @@ Public Class frmConfigBankAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_BANK_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_BANK_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@BankKey", intBankKey))
 
@@ -82,7 +82,7 @@ Public Class frmConfigBankAdd
 
             ' The same procedure both inserts and updates: a @BankKey of 0 adds a new entry, any
             ' other value edits that one.
-            intScope = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_BANK_INSERT",
+            intScope = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_BANK_INSERT",
                                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                        New SqlClient.SqlParameter("@BankKey", intBankKey),
                                                        New SqlClient.SqlParameter("@BankCreditTF", rdoBankCredit.Checked),

@@ -23,7 +23,7 @@ Partial Public Class frmConfigBasic
                 intNextKey = RiverControl.RcCode.fnCtype(lvAccountDiv.Items(lvAccountDiv.SelectedItems(0).Index + 1).Tag).fnCodeRow("AccountDivKey")
                 ' The two rows' keys are swapped in the database, so the list is reloaded to show
                 ' the new order.
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_ACCOUNTDIV_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@Key1", intKey), New SqlParameter("@Key2", intNextKey))
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_ACCOUNTDIV_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@Key1", intKey), New SqlParameter("@Key2", intNextKey))
 
                 update_accountdiv()
             End If
@@ -101,7 +101,7 @@ Partial Public Class frmConfigBasic
             Cursor = Cursors.WaitCursor
             ' The deletion is logged and reported only after the procedure call returns without an
             ' exception.
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_BANK_DELETE", _
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_BANK_DELETE", _
                                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                        New SqlParameter("@BankKey", intKey))
             ' Cleared so that edit or delete cannot act on the deleted key after the list reloads.
@@ -128,7 +128,7 @@ Partial Public Class frmConfigBasic
             ' The first row has no row above it, so nothing changes.
             If lvBank.SelectedItems(0).Index > 0 Then
                 intNextKey = RiverControl.RcCode.fnCtype(lvBank.Items(lvBank.SelectedItems(0).Index - 1).Tag).fnCodeRow("BankKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_BANK_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@Key1", intKey), New SqlParameter("@Key2", intNextKey))
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_BANK_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@Key1", intKey), New SqlParameter("@Key2", intNextKey))
 
                 update_bank()
             End If
@@ -149,7 +149,7 @@ Partial Public Class frmConfigBasic
             Dim intNextKey As Integer = 0
             If lvBank.SelectedItems(0).Index < lvBank.Items.Count - 1 Then
                 intNextKey = RiverControl.RcCode.fnCtype(lvBank.Items(lvBank.SelectedItems(0).Index + 1).Tag).fnCodeRow("BankKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_BANK_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@Key1", intKey), New SqlParameter("@Key2", intNextKey))
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_BANK_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@Key1", intKey), New SqlParameter("@Key2", intNextKey))
 
                 update_bank()
             End If

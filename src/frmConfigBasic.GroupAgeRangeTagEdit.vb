@@ -9,7 +9,7 @@ Partial Public Class frmConfigBasic
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_BANK_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_BANK_SELECT",
                                             {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
 
             Dim lvw As ListViewItem
@@ -148,7 +148,7 @@ Partial Public Class frmConfigBasic
 
                     ' The procedure's scalar result must be above 0 for the delete to count. Any
                     ' other value shows the general error message, and no log entry is written.
-                    If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_DELETE",
+                    If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_GROUP_DELETE",
                                                   {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                    New SqlParameter("@GroupKey", intKey)})) > 0 Then
                         ' The deleted key no longer exists. Clearing it makes every key-based
@@ -187,7 +187,7 @@ Partial Public Class frmConfigBasic
                 ' procedure.
                 If lvGroup.SelectedItems(0).Index > 0 Then
                     Key2 = CInt(RcCode.fnCtype(lvGroup.Items(lvGroup.SelectedItems(0).Index - 1).Tag).fnCodeRow("GroupKey"))
-                    DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_UPDATE_SWAP",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_GROUP_UPDATE_SWAP",
                                                {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@Key1", CInt(RcCode.fnCtype(lvGroup.SelectedItems(0).Tag).fnCodeRow("GroupKey"))),
                                                 New SqlParameter("@Key2", Key2)})
@@ -212,7 +212,7 @@ Partial Public Class frmConfigBasic
                 ' index 3 does nothing, and index 2 swaps with index 3.
                 If lvGroup.SelectedItems(0).Index < lvGroup.Items.Count - 1 Then
                     Key2 = CInt(RcCode.fnCtype(lvGroup.Items(lvGroup.SelectedItems(0).Index + 1).Tag).fnCodeRow("GroupKey"))
-                    DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_UPDATE_SWAP",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_GROUP_UPDATE_SWAP",
                                                {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@Key1", CInt(RcCode.fnCtype(lvGroup.SelectedItems(0).Tag).fnCodeRow("GroupKey"))),
                                                 New SqlParameter("@Key2", Key2)})
@@ -291,7 +291,7 @@ Partial Public Class frmConfigBasic
 
                     ' As with groups, only a result above 0 counts as deleted. It then clears
                     ' intKey, writes the log entry and reloads.
-                    If CInt(DBCONN.fnGetExecProcScalar(0, "CS_CFG_AGERANGE_DELETE",
+                    If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_AGERANGE_DELETE",
                                                   {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                    New SqlParameter("@AgeRangeKey", intKey)})) > 0 Then
                         intKey = 0
@@ -320,7 +320,7 @@ Partial Public Class frmConfigBasic
                     ' The neighbour's key is read from the RcCode stored in its Tag, under
                     ' AgeRangeKey. Each list reads its own key column this way.
                     Key2 = CInt(RcCode.fnCtype(lvAgeRange.Items(lvAgeRange.SelectedItems(0).Index - 1).Tag).fnCodeRow("AgeRangeKey"))
-                    DBCONN.fnGetExecProcScalar(0, "CS_CFG_AGERANGE_UPDATE_SWAP",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_AGERANGE_UPDATE_SWAP",
                                                {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@Key1", intKey),
                                                 New SqlParameter("@Key2", Key2)})
@@ -344,7 +344,7 @@ Partial Public Class frmConfigBasic
                 ' with no message.
                 If lvAgeRange.SelectedItems(0).Index < lvAgeRange.Items.Count - 1 Then
                     Key2 = CInt(RcCode.fnCtype(lvAgeRange.Items(lvAgeRange.SelectedItems(0).Index + 1).Tag).fnCodeRow("AgeRangeKey"))
-                    DBCONN.fnGetExecProcScalar(0, "CS_CFG_AGERANGE_UPDATE_SWAP",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_AGERANGE_UPDATE_SWAP",
                                                {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@Key1", intKey),
                                                 New SqlParameter("@Key2", Key2)})
@@ -421,7 +421,7 @@ Partial Public Class frmConfigBasic
 
                     ' Tags follow the group delete rules: the result must be above 0, then the key
                     ' is cleared and the action is logged before the reload.
-                    If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_TAG_DELETE",
+                    If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_TAG_DELETE",
                                                   {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                    New SqlParameter("@TagKey", intKey)})) > 0 Then
                         intKey = 0
@@ -450,7 +450,7 @@ Partial Public Class frmConfigBasic
                     ' Up swaps the selected tag with the tag directly above it. The stored order
                     ' comes from the swap procedure, and the list only shows it after update_tag.
                     Key2 = CInt(RcCode.fnCtype(lvTag.Items(lvTag.SelectedItems(0).Index - 1).Tag).fnCodeRow("TagKey"))
-                    DBCONN.fnGetExecProcScalar(0, "CS_USER_TAG_UPDATE_SWAP",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_TAG_UPDATE_SWAP",
                                                {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@Key1", intKey),
                                                 New SqlParameter("@Key2", Key2)})
@@ -472,7 +472,7 @@ Partial Public Class frmConfigBasic
 
                 If lvTag.SelectedItems(0).Index < lvTag.Items.Count - 1 Then
                     Key2 = CInt(RcCode.fnCtype(lvTag.Items(lvTag.SelectedItems(0).Index + 1).Tag).fnCodeRow("TagKey"))
-                    DBCONN.fnGetExecProcScalar(0, "CS_USER_TAG_UPDATE_SWAP",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_TAG_UPDATE_SWAP",
                                                {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@Key1", intKey),
                                                 New SqlParameter("@Key2", Key2)})

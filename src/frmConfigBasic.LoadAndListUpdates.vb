@@ -111,7 +111,7 @@ Partial Public Class frmConfigBasic
 
             ' The result is stored in the shared VARS_COMBO table, so other code reading
             ' dtMemberGroup sees this reloaded list.
-            VARS_COMBO.dtMemberGroup = DBCONN.fnGetExecProcSelect(0, "CS_USER_GROUP_SELECT",
+            VARS_COMBO.dtMemberGroup = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_GROUP_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             ' BeginUpdate suspends repainting while items are rebuilt. EndUpdate in Finally
@@ -165,7 +165,7 @@ Partial Public Class frmConfigBasic
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            VARS_COMBO.dtAgeRange = DBCONN.fnGetExecProcSelect(0, "CS_CFG_AGERANGE_SELECT",
+            VARS_COMBO.dtAgeRange = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_AGERANGE_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvAgeRange.BeginUpdate()
@@ -205,7 +205,7 @@ Partial Public Class frmConfigBasic
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_TAG_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_TAG_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
             VARS_COMBO.dtMemberTag = dt
 
@@ -255,7 +255,7 @@ Partial Public Class frmConfigBasic
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            VARS_COMBO.dtRegReason = DBCONN.fnGetExecProcSelect(0, "CS_USER_REGREASON_SELECT",
+            VARS_COMBO.dtRegReason = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_REGREASON_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvRegReason.BeginUpdate()
@@ -295,7 +295,7 @@ Partial Public Class frmConfigBasic
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            VARS_COMBO.dtAdverChannel = DBCONN.fnGetExecProcSelect(0, "CS_USER_ADVERCHANNEL_SELECT",
+            VARS_COMBO.dtAdverChannel = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ADVERCHANNEL_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvAdverChannel.BeginUpdate()
@@ -336,7 +336,7 @@ Partial Public Class frmConfigBasic
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOCOUPON_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOCOUPON_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvAutoCoupon.BeginUpdate()
@@ -407,7 +407,7 @@ Partial Public Class frmConfigBasic
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ACCOUNTDIV_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ACCOUNTDIV_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvAccountDiv.BeginUpdate()

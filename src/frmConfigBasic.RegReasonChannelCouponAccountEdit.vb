@@ -69,7 +69,7 @@ Partial Public Class frmConfigBasic
             Try
                 Me.Cursor = Cursors.WaitCursor
 
-                Dim intReturn As Integer = CInt(fnGetExecProcScalar(0, "CS_USER_REGREASON_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                Dim intReturn As Integer = CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_REGREASON_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                                                 , New SqlParameter("@RegReasonKey", intKey)))
                 ' A positive result counts as success. Zero or less shows the generic error,
                 ' writes no log entry and keeps the selection.
@@ -115,7 +115,7 @@ Partial Public Class frmConfigBasic
 
                     ' The swap result is not read. The reload afterwards shows whatever order the
                     ' database now holds.
-                    fnGetExecProcScalar(0, "CS_USER_REGREASON_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                    fnGetExecProcScalar(SV_MAIN, "CS_USER_REGREASON_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                           , New SqlParameter("@Key1", intKey) _
                                                                           , New SqlParameter("@Key2", intSubKey))
 
@@ -141,7 +141,7 @@ Partial Public Class frmConfigBasic
                 If lvRegReason.SelectedItems(0).Index < lvRegReason.Items.Count - 1 Then
                     intSubKey = CInt(RiverControl.RcCode.fnCtype(lvRegReason.Items(lvRegReason.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("RegReasonKey"))
 
-                    fnGetExecProcScalar(0, "CS_USER_REGREASON_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                    fnGetExecProcScalar(SV_MAIN, "CS_USER_REGREASON_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                           , New SqlParameter("@Key1", intKey) _
                                                                           , New SqlParameter("@Key2", intSubKey))
 
@@ -230,7 +230,7 @@ Partial Public Class frmConfigBasic
             Try
                 Me.Cursor = Cursors.WaitCursor
 
-                Dim intReturn As Integer = CInt(fnGetExecProcScalar(0, "CS_USER_ADVERCHANNEL_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                Dim intReturn As Integer = CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_ADVERCHANNEL_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                                                    , New SqlParameter("@AdverChannelKey", intKey)))
                 If intReturn > 0 Then
                     ' Cleared for the same reason as in the registration-purpose delete: the old
@@ -264,7 +264,7 @@ Partial Public Class frmConfigBasic
                 If Not lvAdverChannel.SelectedItems(0).Index = 0 Then
                     intSubKey = CInt(RiverControl.RcCode.fnCtype(lvAdverChannel.Items(lvAdverChannel.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("AdverChannelKey"))
 
-                    fnGetExecProcScalar(0, "CS_USER_ADVERCHANNEL_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                    fnGetExecProcScalar(SV_MAIN, "CS_USER_ADVERCHANNEL_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                              , New SqlParameter("@Key1", intKey) _
                                                                              , New SqlParameter("@Key2", intSubKey))
 
@@ -288,7 +288,7 @@ Partial Public Class frmConfigBasic
                 If lvAdverChannel.SelectedItems(0).Index < lvAdverChannel.Items.Count - 1 Then
                     intSubKey = CInt(RiverControl.RcCode.fnCtype(lvAdverChannel.Items(lvAdverChannel.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("AdverChannelKey"))
 
-                    fnGetExecProcScalar(0, "CS_USER_ADVERCHANNEL_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                    fnGetExecProcScalar(SV_MAIN, "CS_USER_ADVERCHANNEL_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                              , New SqlParameter("@Key1", intKey) _
                                                                              , New SqlParameter("@Key2", intSubKey))
 
@@ -359,7 +359,7 @@ Partial Public Class frmConfigBasic
             Try
                 Me.Cursor = Cursors.WaitCursor
 
-                Dim intReturn As Integer = CInt(fnGetExecProcScalar(0, "CS_USER_AUTOCOUPON_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                Dim intReturn As Integer = CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOCOUPON_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                                                  , New SqlParameter("@AutoCouponKey", intKey)))
                 ' Only a positive result is treated as a completed delete.
                 If intReturn > 0 Then
@@ -392,7 +392,7 @@ Partial Public Class frmConfigBasic
                     ' AutoCouponKey column.
                     intSubKey = CInt(RiverControl.RcCode.fnCtype(lvAutoCoupon.Items(lvAutoCoupon.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("AutoCouponKey"))
 
-                    fnGetExecProcScalar(0, "CS_USER_AUTOCOUPON_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                    fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOCOUPON_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                            , New SqlParameter("@Key1", intKey) _
                                                                            , New SqlParameter("@Key2", intSubKey))
 
@@ -415,7 +415,7 @@ Partial Public Class frmConfigBasic
                 If lvAutoCoupon.SelectedItems(0).Index < lvAutoCoupon.Items.Count - 1 Then
                     intSubKey = CInt(RiverControl.RcCode.fnCtype(lvAutoCoupon.Items(lvAutoCoupon.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("AutoCouponKey"))
 
-                    fnGetExecProcScalar(0, "CS_USER_AUTOCOUPON_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                    fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOCOUPON_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                            , New SqlParameter("@Key1", intKey) _
                                                                            , New SqlParameter("@Key2", intSubKey))
 
@@ -483,7 +483,7 @@ Partial Public Class frmConfigBasic
                 Me.Cursor = Cursors.WaitCursor
 
                 ' Only a positive result is treated as a completed delete.
-                Dim intReturn As Integer = CInt(fnGetExecProcScalar(0, "CS_USER_ACCOUNTDIV_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                Dim intReturn As Integer = CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_ACCOUNTDIV_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                   , New SqlParameter("@AccountDivKey", intKey)))
                 If intReturn > 0 Then
                     intKey = 0
@@ -516,7 +516,7 @@ Partial Public Class frmConfigBasic
                     ' from the row above.
                     intSubKey = CInt(RiverControl.RcCode.fnCtype(lvAccountDiv.Items(lvAccountDiv.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("AccountDivKey"))
 
-                    fnGetExecProcScalar(0, "CS_USER_ACCOUNTDIV_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
+                    fnGetExecProcScalar(SV_MAIN, "CS_USER_ACCOUNTDIV_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                                                            , New SqlParameter("@Key1", intKey) _
                                                                            , New SqlParameter("@Key2", intSubKey))
 

@@ -65,7 +65,7 @@ Partial Public Class frmConfigCounsel
 
             ' A scalar above 0 means the procedure removed the row; anything else is shown as a
             ' program error.
-            If CInt(fnGetExecProcScalar(0, "CS_USER_COUNSELCHART_DELETE",
+            If CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_COUNSELCHART_DELETE",
                                       New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@CounselChartKey", intKey)
                                           )) > 0 Then
@@ -100,7 +100,7 @@ Partial Public Class frmConfigCounsel
                 ' is read from its row Tag.
                 intKey2 = CInt(RcCode.fnCtype(lvCounselChart.Items(lvCounselChart.SelectedItems(0).Index - 1).Tag).fnCodeRow("CounselChartKey"))
 
-                fnGetExecProcScalar(0, "CS_USER_COUNSELCHART_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_COUNSELCHART_UPDATE_SWAP",
                                  New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlParameter("@Key1", intKey),
                                  New SqlParameter("@Key2", intKey2)
@@ -129,7 +129,7 @@ Partial Public Class frmConfigCounsel
             If lvCounselChart.SelectedItems(0).Index < lvCounselChart.Items.Count - 1 Then
                 intKey2 = CInt(RcCode.fnCtype(lvCounselChart.Items(lvCounselChart.SelectedItems(0).Index + 1).Tag).fnCodeRow("CounselChartKey"))
 
-                fnGetExecProcScalar(0, "CS_USER_COUNSELCHART_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_COUNSELCHART_UPDATE_SWAP",
                                  New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlParameter("@Key1", intKey),
                                  New SqlParameter("@Key2", intKey2)
@@ -233,7 +233,7 @@ Partial Public Class frmConfigCounsel
             If lvQues.SelectedItems(0).Index > 0 Then
                 intKey2 = CInt(RcCode.fnCtype(lvQues.Items(lvQues.SelectedItems(0).Index - 1).Tag).fnCodeRow("QuesKey"))
 
-                fnGetExecProcScalar(0, "CS_USER_QUES_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_QUES_UPDATE_SWAP",
                                  New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlParameter("@Key1", intQuesKey),
                                  New SqlParameter("@Key2", intKey2)
@@ -260,7 +260,7 @@ Partial Public Class frmConfigCounsel
             If lvQues.SelectedItems(0).Index < lvQues.Items.Count - 1 Then
                 intKey2 = CInt(RcCode.fnCtype(lvQues.Items(lvQues.SelectedItems(0).Index + 1).Tag).fnCodeRow("QuesKey"))
 
-                fnGetExecProcScalar(0, "CS_USER_QUES_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_QUES_UPDATE_SWAP",
                                  New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlParameter("@Key1", intQuesKey),
                                  New SqlParameter("@Key2", intKey2)
@@ -375,7 +375,7 @@ Partial Public Class frmConfigCounsel
 
                 ' The question key goes with the two answer keys because answer order only has
                 ' meaning within one question.
-                fnGetExecProcScalar(0, "CS_USER_QUES_ANSWER_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_QUES_ANSWER_UPDATE_SWAP",
                                  New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlParameter("@QuesKey", intQuesKey),
                                  New SqlParameter("@Key1", intAnswerKey),
@@ -407,7 +407,7 @@ Partial Public Class frmConfigCounsel
             If lvQuesAnswer.SelectedItems(0).Index < lvQuesAnswer.Items.Count - 1 Then
                 intKey2 = CInt(RcCode.fnCtype(lvQuesAnswer.Items(lvQuesAnswer.SelectedItems(0).Index + 1).Tag).fnCodeRow("AnswerKey"))
 
-                fnGetExecProcScalar(0, "CS_USER_QUES_ANSWER_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_QUES_ANSWER_UPDATE_SWAP",
                                  New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                  New SqlParameter("@QuesKey", intQuesKey),
                                  New SqlParameter("@Key1", intAnswerKey),

@@ -80,7 +80,7 @@ Partial Public Class frmConfigCounsel
             chkCounselAutoCompleteTF.Checked = My.Settings.CONFIG_COUNSEL_AUTO_COMPLETE_TF
             chkMemRegNotifyAlarmTF.Checked = My.Settings.CONFIG_COUNSEL_NOTIFY_ALARM_TF
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COUNSEL_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COUNSEL_SELECT", _
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             ' Each row overwrites the same controls, so if several rows come back the last one
@@ -145,7 +145,7 @@ Partial Public Class frmConfigCounsel
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COUNSELDIV_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COUNSELDIV_SELECT", _
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvCounselDiv.BeginUpdate()
@@ -183,7 +183,7 @@ Partial Public Class frmConfigCounsel
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COUNSELCHART_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COUNSELCHART_SELECT", _
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvCounselChart.BeginUpdate()
@@ -217,7 +217,7 @@ Partial Public Class frmConfigCounsel
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_QUES_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_QUES_SELECT", _
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@UseTF", -1))
 
@@ -279,7 +279,7 @@ Partial Public Class frmConfigCounsel
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_QUES_ANSWER_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_QUES_ANSWER_SELECT", _
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@QuesKey", intQuesKey),
                                        New SqlClient.SqlParameter("@UseTF", -1))
@@ -329,7 +329,7 @@ Partial Public Class frmConfigCounsel
             My.Settings.Save()
 
             ' One call sends the options from every panel, including panels that are not visible.
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_COUNSEL_UPDATE", _
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_COUNSEL_UPDATE", _
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@CounselReserveTF", chkCounselReserveTF.Checked),
                                        New SqlClient.SqlParameter("@CounselReserveDay", txtCounselReserveDay.GetMoneyValueInt),
@@ -441,7 +441,7 @@ Partial Public Class frmConfigCounsel
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_COUNSELDIV_DELETE", _
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_COUNSELDIV_DELETE", _
                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@CounselDivKey", intKey))
 
@@ -483,7 +483,7 @@ Partial Public Class frmConfigCounsel
                 intSwapKey = RcCode.fnCtype(lvCounselDiv.Items(lvCounselDiv.SelectedItems(0).Index - 1).Tag).fnCodeRow("CounselDivKey")
 
                 ' The procedure's return value is not checked; the list is reloaded either way.
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_COUNSELDIV_UPDATE_SWAP", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_COUNSELDIV_UPDATE_SWAP", _
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intKey),
                                            New SqlClient.SqlParameter("@Key2", intSwapKey))
@@ -511,7 +511,7 @@ Partial Public Class frmConfigCounsel
             If lvCounselDiv.SelectedItems(0).Index < lvCounselDiv.Items.Count - 1 Then
                 intSwapKey = RcCode.fnCtype(lvCounselDiv.Items(lvCounselDiv.SelectedItems(0).Index + 1).Tag).fnCodeRow("CounselDivKey")
 
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_COUNSELDIV_UPDATE_SWAP", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_COUNSELDIV_UPDATE_SWAP", _
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intKey),
                                            New SqlClient.SqlParameter("@Key2", intSwapKey))

@@ -35,7 +35,7 @@ Public Class frmConfigCounselChartAdd
             Me.Cursor = Cursors.WaitCursor
 
             'DB에 CounselChart 관련 정보가 존재하면 해당 정보 불러오기
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COUNSELCHART_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COUNSELCHART_SELECT",
                                             New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New System.Data.SqlClient.SqlParameter("@CounselChartKey", intCounselChartKey))
 
@@ -92,7 +92,7 @@ Public Class frmConfigCounselChartAdd
             Me.Cursor = Cursors.WaitCursor
 
             'CounselChart 정보 저장하기
-            intResult = DBCONN.fnGetExecProcScalar(0, "CS_USER_COUNSELCHART_INSERT",
+            intResult = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_COUNSELCHART_INSERT",
                                                    New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                    New System.Data.SqlClient.SqlParameter("@CounselChartKey", intCounselChartKey),
                                                    New System.Data.SqlClient.SqlParameter("@ChartName", txtChartName.Text),

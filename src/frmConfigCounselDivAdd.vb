@@ -29,7 +29,7 @@ Public Class frmConfigCounselDivAdd : Inherits frm00ShowDialog
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COUNSELDIV_SELECT", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COUNSELDIV_SELECT", New SqlClient.SqlParameter() {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@CounselDivKey", intCounselDivKey)
                                             })
@@ -75,7 +75,7 @@ Public Class frmConfigCounselDivAdd : Inherits frm00ShowDialog
 
             ' The same procedure both inserts and updates, chosen by @CounselDivKey: 0 inserts a
             ' new category.
-            Dim intRes As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_COUNSELDIV_INSERT", New SqlClient.SqlParameter() {
+            Dim intRes As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_COUNSELDIV_INSERT", New SqlClient.SqlParameter() {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@CounselDivKey", intCounselDivKey),
                                             New SqlClient.SqlParameter("@CounselDivName", txtCounselDivName.Text),

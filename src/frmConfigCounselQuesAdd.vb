@@ -31,7 +31,7 @@ Public Class frmConfigCounselQuesAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_QUES_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_QUES_SELECT",
                                                 New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New System.Data.SqlClient.SqlParameter("@QuesKey", intQuesKey),
                                                 New System.Data.SqlClient.SqlParameter("@UseTF", -1))
@@ -83,7 +83,7 @@ Public Class frmConfigCounselQuesAdd
             Me.Cursor = Cursors.WaitCursor
             ' Insert and update share this call and differ only in intQuesKey. A result above zero
             ' means success, -1 means a duplicate, and anything else is an error.
-            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_QUES_INSERT",
+            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_QUES_INSERT",
                                                 New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New System.Data.SqlClient.SqlParameter("@QuesKey", intQuesKey),
                                                 New System.Data.SqlClient.SqlParameter("@QuesTitle", txtQuesTitle.Text),

@@ -30,7 +30,7 @@ Public Class frmConfigCounselQuesAnswerAdd
             objCmds(1) = New SqlClient.SqlParameter("@QuesKey", Me.intQuesKey)
             objCmds(2) = New SqlClient.SqlParameter("@AnswerKey", Me.intAnswerKey)
             objCmds(3) = New SqlClient.SqlParameter("@UseTF", -1)
-            Me.dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_QUES_ANSWER_SELECT", objCmds)
+            Me.dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_QUES_ANSWER_SELECT", objCmds)
 
             If dt.Rows.Count > 0 Then
                 ' If several rows come back, the last row's values are the ones left in the
@@ -93,7 +93,7 @@ Public Class frmConfigCounselQuesAnswerAdd
             objCmds(4) = New SqlClient.SqlParameter("@UseTF", Me.chkUseTF.Checked)
             ' The procedure's scalar result means: above 0 saved, -1 duplicate, anything else an
             ' error.
-            intReturn = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_QUES_ANSWER_INSERT", objCmds))
+            intReturn = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_QUES_ANSWER_INSERT", objCmds))
 
             If intReturn > 0 Then           '정상적으로 insert or update 완료됨
                 ' Insert versus update is decided by the key passed in, not by the returned value.

@@ -65,7 +65,7 @@ Public Class frmConfigFormAdd
             Me.Cursor = Cursors.WaitCursor
 
             '01. select로 해당 폼을 읽는다.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_SELECT", {
                                                    New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                    New SqlParameter("@Formkey", intFormKey),
                                                    New SqlParameter("@FormDiv", 0)
@@ -224,7 +224,7 @@ Public Class frmConfigFormAdd
             If chkReserveTF.Checked Then intFormType = 3
 
             '01. insert/update로 해당 폼을 생성/수정한다.
-            intResultFormkey = CType(DBCONN.fnGetExecProcScalar(0, "CS_FORM_INSERT", {
+            intResultFormkey = CType(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_FORM_INSERT", {
                                                    New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                    New SqlParameter("@FormKey", intFormKey),
                                                    New SqlParameter("@FormDiv", intFormDiv),

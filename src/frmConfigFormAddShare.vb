@@ -40,7 +40,7 @@ Public Class frmConfigFormAddShare
             Me.Cursor = Cursors.WaitCursor
 
             ' Only shares of the current kind are returned, filtered by intFormDiv.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_SELECT_SHARE", New SqlClient.SqlParameter("@FormDiv", intFormDiv))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_SELECT_SHARE", New SqlClient.SqlParameter("@FormDiv", intFormDiv))
 
             Me.lvForm.BeginUpdate()
             Me.lvForm.Items.Clear()
@@ -129,7 +129,7 @@ Public Class frmConfigFormAddShare
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intRtn As Integer = DBCONN.fnGetExecProcScalar(0, "CS_FORM_INSERT_SHARE",
+            Dim intRtn As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_FORM_INSERT_SHARE",
                                                                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                New SqlClient.SqlParameter("@ShareUserKey", Me.intUserKey),
                                                                New SqlClient.SqlParameter("@ShareFormKey", Me.intFormKey))

@@ -113,7 +113,7 @@ Public Class frmConfigFormReceipt
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_FORM_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_FORM_SELECT",
                                      New SqlParameter("@UserKey", intUserKey),
                                      New SqlParameter("@Formkey", intFormKey),
                                      New SqlParameter("@FormDiv", 0))
@@ -177,7 +177,7 @@ Public Class frmConfigFormReceipt
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_FORM_ITEM_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_FORM_ITEM_SELECT",
                                      New SqlParameter("@UserKey", intUserKey),
                                      New SqlParameter("@FormKey", intFormKey))
 
@@ -525,7 +525,7 @@ Public Class frmConfigFormReceipt
                 ' the next save.
                 If CInt(row.fnCode("EditTF")) = 1 Then
 
-                    If CInt(fnGetExecProcScalar(0, "CS_FORM_ITEM_UPDATE_POSTION",
+                    If CInt(fnGetExecProcScalar(SV_MAIN, "CS_FORM_ITEM_UPDATE_POSTION",
                                                 New SqlParameter("@UserKey", intUserKey),
                                                 New SqlParameter("@FormKey", intFormKey),
                                                 New SqlParameter("@ItemKey", row.fnCode("ItemKey")),
@@ -609,7 +609,7 @@ Public Class frmConfigFormReceipt
 
                 Me.Cursor = Cursors.WaitCursor
 
-                If CInt(fnGetExecProcScalar(0, "CS_FORM_ITEM_DELETE",
+                If CInt(fnGetExecProcScalar(SV_MAIN, "CS_FORM_ITEM_DELETE",
                                             New SqlParameter("@UserKey", intUserKey),
                                             New SqlParameter("@FormKey", intFormKey),
                                             New SqlParameter("@ItemKey", intKey))) > 0 Then
@@ -938,7 +938,7 @@ Public Class frmConfigFormReceipt
 
                 ' Swaps the order of this item and its neighbour by key, then reloads so the
                 ' numbering and preview follow.
-                fnGetExecProcScalar(0, "CS_FORM_ITEM_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_FORM_ITEM_UPDATE_SWAP",
                                         New SqlParameter("@UserKey", intUserKey),
                                         New SqlParameter("@FormKey", intFormKey),
                                         New SqlParameter("@Key1", intKey),
@@ -969,7 +969,7 @@ Public Class frmConfigFormReceipt
             If lvFormItem.SelectedItems(0).Index < lvFormItem.Items.Count - 1 Then
                 nextItemKey = RcCode.fnCtype(lvFormItem.Items(lvFormItem.SelectedItems(0).Index + 1).Tag).fnCodeRow("ItemKey")
 
-                fnGetExecProcScalar(0, "CS_FORM_ITEM_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_FORM_ITEM_UPDATE_SWAP",
                                         New SqlParameter("@UserKey", intUserKey),
                                         New SqlParameter("@FormKey", intFormKey),
                                         New SqlParameter("@Key1", intKey),

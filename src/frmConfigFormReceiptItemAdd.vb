@@ -181,7 +181,7 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
             Dim arParam(0) As SqlClient.SqlParameter
             ' The form type selects which member fields are listed.
             arParam(0) = New SqlClient.SqlParameter("@DataDiv", intFormType)
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_MEMBERITEM_SELECT", arParam)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_MEMBERITEM_SELECT", arParam)
             cboMemberItemKey.BeginUpdate()
             cboMemberItemKey.Items.Clear()
             If (dt.Rows.Count > 0) Then
@@ -202,7 +202,7 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
             Me.Cursor = Cursors.WaitCursor
             ' A bound of -1 gives a zero-length array: the procedure takes no parameters.
             Dim arParam(-1) As SqlClient.SqlParameter
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_PRODUCTITEM_SELECT", arParam)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_PRODUCTITEM_SELECT", arParam)
             cboProductItemKey.BeginUpdate()
             cboProductItemKey.Items.Clear()
             If (dt.Rows.Count > 0) Then
@@ -223,7 +223,7 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
             Me.Cursor = Cursors.WaitCursor
             Dim arParam(0) As SqlClient.SqlParameter
             arParam(0) = New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_QUES_SELECT", arParam)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_QUES_SELECT", arParam)
             cboCounselAnswerKey.BeginUpdate()
             cboCounselAnswerKey.Items.Clear()
             If (dt.Rows.Count > 0) Then
@@ -369,7 +369,7 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
             arParam(24) = New SqlClient.SqlParameter("@TextVAlign", cboTextVAlign.fnGetSelectedKey)
             arParam(25) = New SqlClient.SqlParameter("@PaddingTF", chkPaddingTF.Checked)
             arParam(26) = New SqlClient.SqlParameter("@UseTF", chkUseTF.Checked)
-            intResult = DBCONN.fnGetExecProcScalar(0, "CS_FORM_ITEM_INSERT", arParam)
+            intResult = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_FORM_ITEM_INSERT", arParam)
             ' The image is stored in a second call keyed by the item key returned above. Its
             ' result then replaces intResult, so btnOk_Click reports the image call's outcome.
             If (intResult > 0 AndAlso blnNewItemImageTF = True) Then
@@ -381,7 +381,7 @@ Public Class frmConfigFormReceiptItemAdd : Inherits frm00ShowDialog
                 Using imgItem As System.Drawing.Image = System.Drawing.Image.FromFile(txtItemImage.Tag.ToString)
                     arParamImage(3) = New SqlClient.SqlParameter("@ItemImage", RiverControl.RcUserLib.fnConvertImageToDBByte(imgItem))
                 End Using
-                intResult = DBCONN.fnGetExecProcScalar(0, "CS_FORM_ITEM_IMAGE_INSERT", arParamImage)
+                intResult = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_FORM_ITEM_IMAGE_INSERT", arParamImage)
             End If
         Catch ex As Exception
             ' Keep the saved item's key so that a retry updates the same item.

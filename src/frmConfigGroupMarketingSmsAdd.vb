@@ -49,7 +49,7 @@ Public Class frmConfigGroupMarketingSmsAdd
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_GROUP_MARKETING_SMS_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_GROUP_MARKETING_SMS_SELECT",
                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlClient.SqlParameter("@GroupKey", intGroupKey),
                                         New SqlClient.SqlParameter("@MarketingKey", intMarketingSmsKey))
@@ -161,7 +161,7 @@ Public Class frmConfigGroupMarketingSmsAdd
 
             ' The result key is positive on success, -2 for a duplicate send date, and anything
             ' else is treated as a failure.
-            Dim ResultKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_GROUP_MARKETING_SMS_INSERT",
+            Dim ResultKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_GROUP_MARKETING_SMS_INSERT",
                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlClient.SqlParameter("@GroupKey", intGroupKey),
                                         New SqlClient.SqlParameter("@MarketingKey", intMarketingSmsKey),

@@ -36,7 +36,7 @@ Public Class frmConfigLoginUserAdd
     Private Sub update_info()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", intLoginKey)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", intLoginKey)})
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
                     ' CStr needs a non-null name, while ToString turns DBNull in the other text
@@ -88,7 +88,7 @@ Public Class frmConfigLoginUserAdd
             ' NameModifyTF is sent true only when the checkbox was both enabled and ticked.
             Cursor = Cursors.WaitCursor
             ' 로그인 사용자 정보 등록처리
-            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_LOGINUSER_INSERT_2", New SqlParameter() {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_INSERT_2", New SqlParameter() {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                                                             New SqlParameter("@LoginKey", intLoginKey),
                                                                                                                             New SqlParameter("@LoginName", txtLoginName.Text),
                                                                                                                             New SqlParameter("@LoginMobile", txtLoginMobile.Text),

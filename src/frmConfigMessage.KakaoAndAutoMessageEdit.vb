@@ -10,7 +10,7 @@ Partial Public Class frmConfigMessage
             Try
                 ' The procedure returns 1 on success. Any other value shows the generic error and
                 ' the form is not refreshed.
-                If CInt(fnGetExecProcScalar(0, "CS_USER_KAKAO_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))) = 1 Then
+                If CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_KAKAO_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))) = 1 Then
                     fnAddWorking(WORK_DELETE, "[설정] 카카오채널 아이디 삭제", 0, 0, 0, 0, False)
                     ShowMsg("카카오채널 아이디가 삭제되었습니다.", MsgBoxStyle.Information)
                     update_kakao()
@@ -84,7 +84,7 @@ Partial Public Class frmConfigMessage
 
                 ' Any positive count counts as success here, unlike the template and channel
                 ' deletes, which require exactly 1.
-                If CInt(fnGetExecProcScalar(0, "CS_USER_AUTOTALK_IMAGE_DELETE",
+                If CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOTALK_IMAGE_DELETE",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ImageKey", intKey))) > 0 Then
                     ' Reset before the reload so the removed image's key is not reused by Modify,
@@ -119,7 +119,7 @@ Partial Public Class frmConfigMessage
             ' index 3 swaps with the item at index 2.
             If lvKakaoImage.SelectedItems.Item(0).Index > 0 Then
                 nSpare = CInt(RcCode.fnCtype(lvKakaoImage.Items(lvKakaoImage.SelectedItems.Item(0).Index - 1).Tag).fnCodeRow("ImageKey"))
-                fnGetExecProcScalar(0, "CS_USER_AUTOTALK_IMAGE_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOTALK_IMAGE_UPDATE_SWAP",
                                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@Key1", intKey),
                                     New SqlParameter("@Key2", nSpare))
@@ -144,7 +144,7 @@ Partial Public Class frmConfigMessage
             ' move down.
             If lvKakaoImage.SelectedItems.Item(0).Index < lvKakaoImage.Items.Count - 1 Then
                 nSpare = CInt(RcCode.fnCtype(lvKakaoImage.Items(lvKakaoImage.SelectedItems.Item(0).Index + 1).Tag).fnCodeRow("ImageKey"))
-                fnGetExecProcScalar(0, "CS_USER_AUTOTALK_IMAGE_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOTALK_IMAGE_UPDATE_SWAP",
                                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@Key1", intKey),
                                     New SqlParameter("@Key2", nSpare))
@@ -280,7 +280,7 @@ Partial Public Class frmConfigMessage
                     If RcKakao.fnKakaoTemplateDelete(strKakaoSenderKey, strTempCode) Then
                         ' The procedure must return exactly 1. Any other value shows the generic
                         ' error, and the list and key stay as they were.
-                        If CInt(fnGetExecProcScalar(0, "CS_USER_AUTOTALK_TEMPLATE_DELETE",
+                        If CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOTALK_TEMPLATE_DELETE",
                                                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                     New SqlParameter("@TempKey", intKakaoTempKey))) = 1 Then
                             ' Cleared so that further template actions need a fresh selection
@@ -318,7 +318,7 @@ Partial Public Class frmConfigMessage
                 ' The neighbour's TempKey is read from its Tag row, not from intKakaoTempKey. Only
                 ' the selected item's key is held in a field.
                 nSpare = CInt(RcCode.fnCtype(lvKakaoTemplate.Items(lvKakaoTemplate.SelectedItems.Item(0).Index - 1).Tag).fnCodeRow("TempKey"))
-                fnGetExecProcScalar(0, "CS_USER_AUTOTALK_TEMPLATE_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOTALK_TEMPLATE_UPDATE_SWAP",
                                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@Key1", intKakaoTempKey),
                                     New SqlParameter("@Key2", nSpare))
@@ -341,7 +341,7 @@ Partial Public Class frmConfigMessage
             Dim nSpare As Integer = 0
             If lvKakaoTemplate.SelectedItems.Item(0).Index < lvKakaoTemplate.Items.Count - 1 Then
                 nSpare = CInt(RcCode.fnCtype(lvKakaoTemplate.Items(lvKakaoTemplate.SelectedItems.Item(0).Index + 1).Tag).fnCodeRow("TempKey"))
-                fnGetExecProcScalar(0, "CS_USER_AUTOTALK_TEMPLATE_UPDATE_SWAP",
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOTALK_TEMPLATE_UPDATE_SWAP",
                                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@Key1", intKakaoTempKey),
                                     New SqlParameter("@Key2", nSpare))

@@ -193,10 +193,10 @@ Partial Public Class frmConfigMessage
 
             ' This reloads the shared sender-number combo data as well, so other screens see
             ' additions and removals made here.
-            VARS_COMBO.dtSenderNum = DBCONN.fnGetExecProcSelect(0, "CS_USER_SENDERNUM_SELECT_COMBO", {
+            VARS_COMBO.dtSenderNum = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SENDERNUM_SELECT_COMBO", {
                                                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SENDERNUM_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SENDERNUM_SELECT", {
                                                  New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                  New SqlClient.SqlParameter("@BlockTF", -1),
                                                  New SqlClient.SqlParameter("@UseTF", -1)})
@@ -297,7 +297,7 @@ Partial Public Class frmConfigMessage
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_KAKAO_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_KAKAO_SELECT", {
                                                  New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
 
             If dt.Rows.Count > 0 Then

@@ -7,7 +7,7 @@ Partial Public Class frmConfigMessage
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOTALK_IMAGE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_IMAGE_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvKakaoImage.BeginUpdate()
@@ -46,7 +46,7 @@ Partial Public Class frmConfigMessage
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOTALK_TEMPLATE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_TEMPLATE_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvKakaoTemplate.BeginUpdate()
@@ -103,7 +103,7 @@ Partial Public Class frmConfigMessage
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOSMS_SELECT", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOSMS_SELECT", New SqlClient.SqlParameter() {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MsgGroupKey", cboSmsMsgGroup.fnGetSelectedKey)})
 
@@ -149,7 +149,7 @@ Partial Public Class frmConfigMessage
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOTALK_SELECT", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_SELECT", New SqlClient.SqlParameter() {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MsgGroupKey", cboTalkMsgGroup.fnGetSelectedKey)})
 
@@ -463,7 +463,7 @@ Partial Public Class frmConfigMessage
                 ShowMsg("차단된 번호는 삭제할 수 없습니다.", MsgBoxStyle.Exclamation)
                 Exit Sub
             Else
-                intRtn = DBCONN.fnGetExecProcScalar(0, "CS_USER_SENDERNUM_DELETE", New SqlClient.SqlParameter() {
+                intRtn = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_SENDERNUM_DELETE", New SqlClient.SqlParameter() {
                                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                         New SqlClient.SqlParameter("@SenderKey", intSenderKey)})
 

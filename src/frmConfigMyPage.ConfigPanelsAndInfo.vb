@@ -91,7 +91,7 @@ Partial Public Class frmConfigMyPage
 
             ' Each query loops over its rows, so when more than one row comes back the last row's
             ' values stay on screen.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -228,7 +228,7 @@ Partial Public Class frmConfigMyPage
             End If
 
             '자동푸시 설정
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOPUSH_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOPUSH_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -243,7 +243,7 @@ Partial Public Class frmConfigMyPage
             End If
 
             '프리미엄 리포트
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PREMIUM_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PREMIUM_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -268,7 +268,7 @@ Partial Public Class frmConfigMyPage
             cboEndMemberDayGap.fnSetKey("") = My.Settings.CONFIG_END_MEMBER_DAYGAP
 
             '보안설정
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SECURITY_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SECURITY_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -288,7 +288,7 @@ Partial Public Class frmConfigMyPage
             Me.Cursor = Cursors.WaitCursor
             ' RemoveTF -1 fetches shops including removed ones. The full table is kept in
             ' VARS_COMBO.dtShop, and removed shops are only skipped when the list is filled.
-            VARS_COMBO.dtShop = DBCONN.fnGetExecProcSelect(0, "CS_USER_SHOPINFO_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@RemoveTF", -1))
+            VARS_COMBO.dtShop = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SHOPINFO_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@RemoveTF", -1))
 
             ' Each BeginUpdate needs its EndUpdate in Finally, so the list repaints even when the
             ' load fails.

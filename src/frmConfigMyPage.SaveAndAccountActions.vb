@@ -12,7 +12,7 @@ Partial Public Class frmConfigMyPage
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COMPANYINFO_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COMPANYINFO_SELECT", {
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
             })
 
@@ -226,7 +226,7 @@ Partial Public Class frmConfigMyPage
             Me.Cursor = Cursors.WaitCursor
             ' The other updates run only when this call returns a positive value. Their own
             ' results are not checked, so one of them can fail after the user info is saved.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_UPDATE_USERINFO", {
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_UPDATE_USERINFO", {
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlParameter("@UserName", txtUserName.Text),
                 New SqlParameter("@UserTel", txtUserTel.Text.Replace("-", "")),
@@ -236,7 +236,7 @@ Partial Public Class frmConfigMyPage
                 New SqlParameter("@UserDivKey", CInt(RiverControl.RcCode.fnGetComboValue(cboUserDiv))),
                 New SqlParameter("@UserAddrIdx", cboAddrIdx.fnGetSelectedKey)
             })) > 0 Then
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOPUSH_UPDATE", {
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOPUSH_UPDATE", {
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlParameter("@PushLoginTF", CInt(RiverControl.RcCode.fnGetComboValue(cboPushLoginTF))),
                     New SqlParameter("@PushNewMemTF", CInt(RiverControl.RcCode.fnGetComboValue(cboPushNewMemTF))),
@@ -246,14 +246,14 @@ Partial Public Class frmConfigMyPage
                     New SqlParameter("@PushNewAttendTF", CInt(RiverControl.RcCode.fnGetComboValue(cboPushNewAttendTF))),
                     New SqlParameter("@PushNewDelayTF", CInt(RiverControl.RcCode.fnGetComboValue(cboPushNewDelayTF)))
                 })
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_PREMIUM_UPDATE_REPORT", {
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PREMIUM_UPDATE_REPORT", {
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlParameter("@PremiumReportTF", chkPremiumReportTF.Checked),
                     New SqlParameter("@Report1TF", chkPremiumReport1.Checked),
                     New SqlParameter("@Report2TF", chkPremiumReport2.Checked),
                     New SqlParameter("@Report3TF", chkPremiumReport3.Checked)
                 })
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_SECURITY_UPDATE", {
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_SECURITY_UPDATE", {
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlParameter("@UnknownIpMobileTF", chkUnknownIpMobileTF.Checked)
                 })
@@ -432,7 +432,7 @@ Partial Public Class frmConfigMyPage
             ' This runs after both branches. sbDocUpdate reports its own errors, and a failed
             ' upload exits above, so only an uploaded file name is stored. A cancelled
             ' file dialog also reaches here and stores the still-empty name.
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_COMPANYINFO_UPDATE_IMAGE", {
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_COMPANYINFO_UPDATE_IMAGE", {
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlParameter("@DojangImage", txtDojangImage.Text)
             })

@@ -22,7 +22,7 @@ Partial Public Class frmConfigMyPage
         Try
             Me.Cursor = Cursors.WaitCursor
             '삭제
-            If (CInt(fnGetExecProcScalar(0, "CS_USER_SHOPINFO_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@ShopKey", intKey))) > 0) Then
+            If (CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_SHOPINFO_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@ShopKey", intKey))) > 0) Then
                 ' The key is cleared before the list reloads, so the deleted shop's key is not
                 ' kept.
                 intKey = 0
@@ -51,7 +51,7 @@ Partial Public Class frmConfigMyPage
                 '위에 매장의 키
                 intKey2 = RcCode.fnCtype(lvShop.Items(lvShop.SelectedItems(0).Index - 1).Tag).fnCodeRow("ShopKey")
                 '순서 변경 쿼리
-                fnGetExecProcScalar(0, "CS_USER_SHOPINFO_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_SHOPINFO_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlParameter("@Key1", intKey), New SqlParameter("@Key2", intKey2))
                 update_shop()
             End If
@@ -74,7 +74,7 @@ Partial Public Class frmConfigMyPage
                 '아래 매장의 키
                 intKey2 = RcCode.fnCtype(lvShop.Items(lvShop.SelectedItems(0).Index + 1).Tag).fnCodeRow("ShopKey")
                 '순서 변경 쿼리
-                fnGetExecProcScalar(0, "CS_USER_SHOPINFO_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                fnGetExecProcScalar(SV_MAIN, "CS_USER_SHOPINFO_UPDATE_SWAP", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlParameter("@Key1", intKey), New SqlParameter("@Key2", intKey2))
                 update_shop()
             End If
@@ -297,7 +297,7 @@ Partial Public Class frmConfigMyPage
             ' If loading the seller details fails, the error is reported here and the document
             ' still prints without seller details.
             Try
-                dt = DBCONN.fnGetExecProcSelect(1, "PJ_PublicServiceDB..USP_BRINETEC_INFO_SELECT")
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_CSID, "PJ_PublicServiceDB..USP_BRINETEC_INFO_SELECT")
                 If dt.Rows.Count > 0 Then
                     For Each dr As DataRow In dt.Rows
                         tran.SellerNum = CStr(dr("BrinetecNum"))

@@ -21,7 +21,7 @@ Public Class frmConfigPointAppRewardAdd
     Private Sub update_info()
         Try
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_POINT_REWARD_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_POINT_REWARD_SELECT", {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@RewardKey", intRewardKey)
                                           })
@@ -86,7 +86,7 @@ Public Class frmConfigPointAppRewardAdd
         Try
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             Dim intRslt As Integer = 0
-            intRslt = DBCONN.fnGetExecProcScalar(0, "CS_APP_POINT_REWARD_INSERT", {
+            intRslt = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_POINT_REWARD_INSERT", {
                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                   New SqlClient.SqlParameter("@RewardKey", intRewardKey),
                   New SqlClient.SqlParameter("@MemberPoint", txtMemberPoint.GetMoneyValueInt),

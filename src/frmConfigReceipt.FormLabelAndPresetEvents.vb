@@ -193,7 +193,7 @@ Partial Public Class frmConfigReceipt
 
                 ' The scalar is read as the number of deleted rows. Zero is treated as a failure
                 ' and the key is kept.
-                Dim intRowCount As Integer = fnGetExecProcScalar(0, "CS_FROM_DELETE", sqlParameter)
+                Dim intRowCount As Integer = fnGetExecProcScalar(SV_MAIN, "CS_FROM_DELETE", sqlParameter)
 
                 If intRowCount > 0 Then
                     ' The deleted key no longer exists, so it is cleared before the list is
@@ -251,7 +251,7 @@ Partial Public Class frmConfigReceipt
 
                 ' The procedure exchanges the order of the two keys. The list is then reloaded so
                 ' displayed order matches stored order.
-                fnGetExecProcScalar(0, "CS_FORM_UPDATE_SWAP", sqlParameter)
+                fnGetExecProcScalar(SV_MAIN, "CS_FORM_UPDATE_SWAP", sqlParameter)
                 update_form()
             End If
         Catch ex As Exception
@@ -281,7 +281,7 @@ Partial Public Class frmConfigReceipt
                 sqlParameter(1) = New SqlClient.SqlParameter("@Key1", intKey)
                 sqlParameter(2) = New SqlClient.SqlParameter("@Key2", intTmpKey)
 
-                fnGetExecProcScalar(0, "CS_FORM_UPDATE_SWAP", sqlParameter)
+                fnGetExecProcScalar(SV_MAIN, "CS_FORM_UPDATE_SWAP", sqlParameter)
                 update_form()
             End If
         Catch ex As Exception
@@ -386,7 +386,7 @@ Partial Public Class frmConfigReceipt
                 sqlParameter(1) = New SqlClient.SqlParameter("@FormKey", intKey)
 
                 ' Labels are deleted through the same procedure as forms, keyed by FormKey.
-                Dim intRowCount As Integer = fnGetExecProcScalar(0, "CS_FROM_DELETE", sqlParameter)
+                Dim intRowCount As Integer = fnGetExecProcScalar(SV_MAIN, "CS_FROM_DELETE", sqlParameter)
 
                 If intRowCount > 0 Then
                     intKey = 0
@@ -438,7 +438,7 @@ Partial Public Class frmConfigReceipt
                 sqlParameter(1) = New SqlClient.SqlParameter("@Key1", intKey)
                 sqlParameter(2) = New SqlClient.SqlParameter("@Key2", intTmpKey)
 
-                fnGetExecProcScalar(0, "CS_FORM_UPDATE_SWAP", sqlParameter)
+                fnGetExecProcScalar(SV_MAIN, "CS_FORM_UPDATE_SWAP", sqlParameter)
                 update_label()
             End If
         Catch ex As Exception
@@ -467,7 +467,7 @@ Partial Public Class frmConfigReceipt
                 sqlParameter(1) = New SqlClient.SqlParameter("@Key1", intKey)
                 sqlParameter(2) = New SqlClient.SqlParameter("@Key2", intTmpKey)
 
-                fnGetExecProcScalar(0, "CS_FORM_UPDATE_SWAP", sqlParameter)
+                fnGetExecProcScalar(SV_MAIN, "CS_FORM_UPDATE_SWAP", sqlParameter)
                 update_label()
             End If
         Catch ex As Exception

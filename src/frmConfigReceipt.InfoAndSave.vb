@@ -16,7 +16,7 @@ Partial Public Class frmConfigReceipt
             Me.Cursor = Cursors.WaitCursor
             '----- </커서변경> -----
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ERECEIPT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ERECEIPT_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             ' With more than one row, each pass overwrites the same controls, so the last row is
             ' what shows. The same holds for the other three groups.
@@ -55,7 +55,7 @@ Partial Public Class frmConfigReceipt
             End If
 
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_KSCAT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_KSCAT_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             If dt.Rows.Count > 0 Then
                 For Each r As DataRow In dt.Rows
@@ -80,7 +80,7 @@ Partial Public Class frmConfigReceipt
                 txtKsPrintReceiptMent.Text = "* 감사합니다 *"
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRINT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRINT_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             If dt.Rows.Count > 0 Then
                 For Each r As DataRow In dt.Rows
@@ -128,7 +128,7 @@ Partial Public Class frmConfigReceipt
                 chkReceiptViewPointTF.Checked = True
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRINT_TRANRECEIPT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRINT_TRANRECEIPT_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             If dt.Rows.Count > 0 Then
                 For Each r As DataRow In dt.Rows
@@ -174,7 +174,7 @@ Partial Public Class frmConfigReceipt
             Me.Cursor = Cursors.WaitCursor
             '----- </커서변경> -----
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@FormDiv", 1))
 
@@ -239,7 +239,7 @@ Partial Public Class frmConfigReceipt
             Me.Cursor = Cursors.WaitCursor
             '----- </커서변경> -----
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@FormDiv", 2))
 
@@ -367,7 +367,7 @@ Partial Public Class frmConfigReceipt
             Me.Cursor = Cursors.WaitCursor
             '----- </커서변경> -----
 
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_ERECEIPT_UPDATE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_ERECEIPT_UPDATE",
                                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                        New SqlParameter("@eReceiptTitle", txteReceiptTitle.Text),
                                        New SqlParameter("@eReceiptGreeting", txteReceiptGreeting.Text),
@@ -382,7 +382,7 @@ Partial Public Class frmConfigReceipt
                                        New SqlParameter("@eReceiptBarCodeType", IIf(rseReceiptBarCodeType.Checked = True, 1, 2)))
 
             '출력 설정
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_PRINT_UPDATE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRINT_UPDATE",
                                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                        New SqlParameter("@ReceiptPrinter", cboPrintReceiptPrinter.Text),
                                        New SqlParameter("@ReceiptTitle", txtPrintReceiptTitle.Text),
@@ -401,7 +401,7 @@ Partial Public Class frmConfigReceipt
                                        New SqlParameter("@CouponMinPayPrice", txtMinPayPrice.GetMoneyValue),
                                        New SqlParameter("@CouponMaxSalePrice", txtMaxSalePrice.GetMoneyValue))
 
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_PRINT_TRANRECEIPT_UPDATE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRINT_TRANRECEIPT_UPDATE",
                                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                        New SqlParameter("@TranReceiptPreset", intTranReceiptPreset),
                                        New SqlParameter("@TranReceiptTitle", txtPrintTitle.Text),
@@ -416,7 +416,7 @@ Partial Public Class frmConfigReceipt
                                        New SqlParameter("@DefaultEtcMemo", txtEtcMemo.Text),
                                        New SqlParameter("@WatermarkImage", txtTranWatermarkImage.Text))
 
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_KSCAT_UPDATE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_KSCAT_UPDATE",
                                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                        New SqlParameter("@KsPrintRefundMent", txtKsPrintRefundMent.Text),
                                        New SqlParameter("@KsPrintReceiptMent", txtKsPrintReceiptMent.Text),

@@ -45,7 +45,7 @@ Public Class frmConfigRegReasonAdd
 
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_REGREASON_SELECT", New SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_REGREASON_SELECT", New SqlParameter() {
                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                             New SqlParameter("@RegReasonKey", intRegReasonKey)
                             }
@@ -106,7 +106,7 @@ Public Class frmConfigRegReasonAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            Dim intRetrunValue As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_REGREASON_INSERT", New SqlParameter() {
+            Dim intRetrunValue As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_REGREASON_INSERT", New SqlParameter() {
                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                 New SqlParameter("@RegReasonKey", intRegReasonKey),
                                 New SqlParameter("@RegReason", txtRegReason.Text),

@@ -226,7 +226,7 @@ Partial Public Class frmConfigReserve
         If FUNC_MSGBOX.ShowMsg("선택한 " & strObject & " 삭제하시겠습니까?" & vbCrLf & "(마지막 확인 질문입니다.)", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = DialogResult.No Then Exit Sub
         Try
             Me.Cursor = Cursors.WaitCursor
-            If CInt(DBCONN.fnGetExecProcScalar(0, strProcName,
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, strProcName,
                                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                New SqlParameter(strKeyParam, intKey))) > 0 Then
                 intKey = 0
@@ -253,7 +253,7 @@ Partial Public Class frmConfigReserve
             Dim intIndex As Integer = lv.SelectedItems(0).Index + intStep
             If intIndex >= 0 AndAlso intIndex < lv.Items.Count Then
                 Dim intKey2 As Integer = CInt(RcCode.fnCtype(lv.Items(intIndex).Tag).fnCodeRow(strKeyColumn))
-                DBCONN.fnGetExecProcScalar(0, strProcName,
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, strProcName,
                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlParameter("@Key1", intKey),
                                            New SqlParameter("@Key2", intKey2))

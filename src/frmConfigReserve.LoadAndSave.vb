@@ -234,7 +234,7 @@ Partial Public Class frmConfigReserve
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_OUTRESERVE_SELECT_LIST", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OUTRESERVE_SELECT_LIST", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             lvProduct.BeginUpdate()
             lvProduct.Items.Clear()
@@ -300,7 +300,7 @@ Partial Public Class frmConfigReserve
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVE_UPDATE",
+            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVE_UPDATE",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ReserveCalendarView", cboReserveCalendarView.fnGetSelectedKey),
                                             New SqlParameter("@BizHourStart", cboBizHourStart.fnGetSelectedKey),
@@ -312,7 +312,7 @@ Partial Public Class frmConfigReserve
                                             New SqlParameter("@ReservePrePushTF", chkReservePrePushTF.Checked)))
 
             If intResult > 0 Then
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVE_UPDATE_OUTRESERVE",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVE_UPDATE_OUTRESERVE",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@OutReserveTF", chkOutReserveTF.Checked),
                                             New SqlParameter("@CompleteMent", txtCompleteMent.Text),
@@ -353,11 +353,11 @@ Partial Public Class frmConfigReserve
                                             New SqlParameter("@SmsReserveCancelSender", fnGetSenderNumber(cboSmsReserveCancelSender)),
                                             New SqlParameter("@SmsReserveCancelType", cboSmsReserveCancelType.fnGetSelectedKey))
 
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVE_AGREEMENT_UPDATE",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVE_AGREEMENT_UPDATE",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ReserveAgreement", txtReserveAgreement.Text))
 
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVEMEMBER_UPDATE",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVEMEMBER_UPDATE",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@MobileAuthTF", chkMobileAuthTF.Checked),
                                             New SqlParameter("@AuthSender", fnGetSenderNumber(cboAuthSender)),
@@ -378,7 +378,7 @@ Partial Public Class frmConfigReserve
                                             New SqlParameter("@NickNameUpdateTF", chkNickNameUpdateTF.Checked),
                                             New SqlParameter("@AddrUpdateTF", chkAddrUpdateTF.Checked))
 
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVECONFIRM_UPDATE",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVECONFIRM_UPDATE",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ConfirmMent", txtConfirmMent.Text),
                                             New SqlParameter("@ConfirmStatusTF", chkConfirmStatusTF.Checked),
@@ -392,7 +392,7 @@ Partial Public Class frmConfigReserve
                                             New SqlParameter("@ConfirmCancelTodayTF", chkConfirmCancelTodayTF.Checked),
                                             New SqlParameter("@ConfirmAutoCloseTF", chkConfirmAutoCloseTF.Checked))
 
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_KIOSK_RESERVE_UPDATE",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_KIOSK_RESERVE_UPDATE",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ReserveCompanyTitle", txtReserveCompanyTitle.Text),
                                             New SqlParameter("@ReserveOneLineNotice", txtReserveOneLineNotice.Text),

@@ -16,7 +16,7 @@ Partial Public Class frmConfigReserve
 
             ' dt is a shared field reused by every query below, so each call replaces the previous
             ' result set.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_KIOSK_RESERVE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_KIOSK_RESERVE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 ' If the procedure returns several rows, each pass overwrites the same controls
@@ -68,7 +68,7 @@ Partial Public Class frmConfigReserve
             Me.chkReserveKioskTaskBar.Checked = My.Settings.CONFIG_KIOSK_TASKBAR_VIEW_RESERVE
             Me.chkReserveKioskTopMost.Checked = My.Settings.CONFIG_KIOSK_TOPMOST_RESERVE
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             ' This and the later sections have no Else. With no row, their controls keep their
             ' designer or earlier values.
@@ -85,7 +85,7 @@ Partial Public Class frmConfigReserve
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_SELECT_OUTRESERVE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_SELECT_OUTRESERVE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each DRO As DataRow In dt.Rows
@@ -139,7 +139,7 @@ Partial Public Class frmConfigReserve
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_AGREEMENT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_AGREEMENT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each DRO As DataRow In dt.Rows
@@ -147,7 +147,7 @@ Partial Public Class frmConfigReserve
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVEMEMBER_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVEMEMBER_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each DRO As DataRow In dt.Rows
@@ -175,7 +175,7 @@ Partial Public Class frmConfigReserve
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVECONFIRM_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVECONFIRM_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each DRO As DataRow In dt.Rows
@@ -214,7 +214,7 @@ Partial Public Class frmConfigReserve
 
             ' The result is kept in the dtReserveType field, so the table stays available to the
             ' form after this method returns.
-            dtReserveType = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVETYPE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dtReserveType = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVETYPE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             ' BeginUpdate comes before Clear so the list repaints once. EndUpdate sits in Finally
             ' so painting resumes even when a row fails.
@@ -270,7 +270,7 @@ Partial Public Class frmConfigReserve
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dtReserveRoom = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVEROOM_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dtReserveRoom = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVEROOM_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             lvReserveRoom.BeginUpdate()
             Me.lvReserveRoom.Items.Clear()
@@ -308,7 +308,7 @@ Partial Public Class frmConfigReserve
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_CFG_CANCELREASON_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_CANCELREASON_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             lvCancelReason.BeginUpdate()
             Me.lvCancelReason.Items.Clear()

@@ -27,7 +27,7 @@ Public Class frmConfigReserveCancelReasonAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_CFG_CANCELREASON_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_CANCELREASON_SELECT",
                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                     New SqlClient.SqlParameter("@CancelReasonKey", intCancelReasonKey)
                 )
@@ -85,7 +85,7 @@ Public Class frmConfigReserveCancelReasonAdd
 
             ' One procedure both inserts and updates. A positive result means saved, -1 means the
             ' name already exists, and anything else is shown as a general error.
-            intExecProc = CInt(DBCONN.fnGetExecProcScalar(0, "CS_CFG_CANCELREASON_INSERT",
+            intExecProc = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_CANCELREASON_INSERT",
                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                     New SqlClient.SqlParameter("@CancelReasonKey", intCancelReasonKey),
                     New SqlClient.SqlParameter("@CancelReasonName", txtCancelReasonName.Text),

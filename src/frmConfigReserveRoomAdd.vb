@@ -27,7 +27,7 @@ Public Class frmConfigReserveRoomAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVEROOM_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVEROOM_SELECT",
                                         {
                                           New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlClient.SqlParameter("@ReserveRoomKey", intReserveRoomKey)
@@ -85,7 +85,7 @@ Public Class frmConfigReserveRoomAdd
 
             ' One procedure both inserts (key 0) and updates. A positive result is success, -1
             ' means the name already exists, and anything else is a failure.
-            Dim result As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVEROOM_INSERT",
+            Dim result As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVEROOM_INSERT",
                                        {
                                           New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlClient.SqlParameter("@ReserveRoomKey", intReserveRoomKey),

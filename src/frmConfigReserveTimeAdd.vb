@@ -15,7 +15,7 @@ Public Class frmConfigReserveTimeAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_TIME_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_TIME_SELECT", _
                                            {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                           , New SqlParameter("@ReserveTimeKey", intReserveTimeKey)})
 
@@ -83,7 +83,7 @@ Public Class frmConfigReserveTimeAdd
 
             ' One procedure serves both insert and edit, with ReserveTimeKey 0 meaning a new
             ' entry. The time goes out as text such as "14:05".
-            Dim intRes As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVE_TIME_INSERT", _
+            Dim intRes As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVE_TIME_INSERT", _
                                                               {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                              , New SqlParameter("@ReserveTimeKey", intReserveTimeKey) _
                                                              , New SqlParameter("@ReserveTime", dtpReserveTime.Value.ToString("HH:mm")) _

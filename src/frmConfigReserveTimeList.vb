@@ -35,7 +35,7 @@ Public Class frmConfigReserveTimeList
             lvSat.Items.Clear()
 
             '불러올 데이타 선언
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_TIME_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_TIME_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -159,7 +159,7 @@ Public Class frmConfigReserveTimeList
         End If
         Try
 
-            Dim iResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVE_TIME_DELETE",
+            Dim iResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVE_TIME_DELETE",
                                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                 New SqlParameter("@ReserveTimeKey", intReserveTimeKey)
             ))

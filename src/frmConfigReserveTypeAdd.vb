@@ -27,7 +27,7 @@ Public Class frmConfigReserveTypeAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVETYPE_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVETYPE_SELECT", _
                                             {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                              New SqlClient.SqlParameter("@ReserveTypeKey", intReserveTypeKey)})
 
@@ -84,7 +84,7 @@ Public Class frmConfigReserveTypeAdd
             ' One procedure saves both new and edited types, with key 0 meaning insert. It returns
             ' a positive key on success, -1 when the name already exists, and anything else counts
             ' as failure.
-            Dim intReturnKey As Int32 = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVETYPE_INSERT", _
+            Dim intReturnKey As Int32 = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVETYPE_INSERT", _
                                                                    {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                                                     New SqlClient.SqlParameter("@ReserveTypeKey", intReserveTypeKey), _
                                                                     New SqlClient.SqlParameter("@ReserveTypeName", txtReserveTypeName.Text), _

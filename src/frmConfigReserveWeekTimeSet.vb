@@ -81,7 +81,7 @@ Public Class frmConfigReserveWeekTimeSet
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_WEEKTIME_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_WEEKTIME_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
 
@@ -162,7 +162,7 @@ Public Class frmConfigReserveWeekTimeSet
 
             ' All seven day strings are always sent, including empty ones for days that are not
             ' required.
-            intResult = DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVE_WEEKTIME_UPDATE",
+            intResult = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVE_WEEKTIME_UPDATE",
                                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                    New SqlClient.SqlParameter("@ReserveTimeSun", strReserveTimeSun),
                                                    New SqlClient.SqlParameter("@ReserveTimeMon", strReserveTimeMon),

@@ -57,7 +57,7 @@ Public Class frmConfigSavedMessageAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOSMS_SAVED_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MessageKey", intMessageKey))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOSMS_SAVED_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@MessageKey", intMessageKey))
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
                     txtContents.Text = dr.Item("MessageText").ToString()
@@ -117,7 +117,7 @@ Public Class frmConfigSavedMessageAdd
 
             ' A message key of 0 makes this a new message; otherwise the existing one is updated.
             ' The returned key names the server image file, and 0 or less is treated as failure.
-            Dim intFileKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOSMS_SAVED_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            Dim intFileKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOSMS_SAVED_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                    New SqlClient.SqlParameter("@MessageKey", intMessageKey),
                                                                    New SqlClient.SqlParameter("@MessageText", txtContents.Text),
                                                                    New SqlClient.SqlParameter("@SenderNumber", strSenderNumber),

@@ -31,7 +31,7 @@ Public Class frmConfigSenderNumDocAdd
     Private Sub update_info()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SENDERNUM_SELECT", New SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SENDERNUM_SELECT", New SqlParameter() {
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@SenderKey", intSenderKey),
                                             New SqlParameter("@UseTF", -1)})
@@ -158,7 +158,7 @@ Public Class frmConfigSenderNumDocAdd
             Cursor = Cursors.WaitCursor
             ' Files are uploaded as each one is picked. This call only marks the number as
             ' submitted, and a result above 0 counts as success.
-            intResult = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_SENDERNUM_UPDATE_VALID", New SqlParameter() {
+            intResult = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_SENDERNUM_UPDATE_VALID", New SqlParameter() {
                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                 New SqlParameter("@SenderKey", intSenderKey)
                                 }))

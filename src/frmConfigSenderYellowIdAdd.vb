@@ -56,7 +56,7 @@ Public Class frmConfigSenderYellowIdAdd
         Try
             Cursor = Cursors.WaitCursor
             strSenderKey = ""
-            Me.dt = DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_KAKAOCHANNEL_SELECT",
+            Me.dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_CSID, "CO_CALROFEN..CS_KAKAOCHANNEL_SELECT",
                                                     New SqlClient.SqlParameter("@ChannelId", txtYellowId.Text))
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -173,7 +173,7 @@ Public Class frmConfigSenderYellowIdAdd
             If strSenderKey.Length > 0 Then
                 Dim bOk As Boolean = RcKakao.fnKakaoRegisterGroup(strSenderKey)
                 If bOk Then
-                    Dim _rtv As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_KAKAO_INSERT",
+                    Dim _rtv As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_KAKAO_INSERT",
                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                             , New SqlClient.SqlParameter("@YellowId", txtYellowId.Text) _
                             , New SqlClient.SqlParameter("@SenderKey", strSenderKey)

@@ -113,7 +113,7 @@ Partial Public Class frmConfigService
             If cboUnRegSmsNumber.fnGetSelectedKey > 0 Then
                 strSenderNumber = RcCode.fnCtype(cboUnRegSmsNumber.SelectedItem).fnCode("SenderNumber").ToString
             End If
-            fnGetExecProcScalar(0, "CS_USER_UPDATE_CID",
+            fnGetExecProcScalar(SV_MAIN, "CS_USER_UPDATE_CID",
              New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
              New SqlClient.SqlParameter("@CidDiv", cboCidDiv.fnGetSelectedCode),
              New SqlClient.SqlParameter("@CidId", txtCidId.Text),
@@ -123,20 +123,20 @@ Partial Public Class frmConfigService
              New SqlClient.SqlParameter("@UnRegSmsMessage", txtUnRegSmsMessage.Text),
              New SqlClient.SqlParameter("@MissCallPushTF", chkMissCallPushTF.Checked)
             )
-            fnGetExecProcScalar(0, "CS_USER_KSCAT_UPDATE_VATEMAIL",
+            fnGetExecProcScalar(SV_MAIN, "CS_USER_KSCAT_UPDATE_VATEMAIL",
              New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
              New SqlClient.SqlParameter("@KsVatEmail", txtKsVatEmail.Text)
             )
 
             ' The ERP ID and password are stored encrypted. VAR_BAROERP_ID/PWD below keep the
             ' plain text for this session.
-            fnGetExecProcScalar(0, "CS_USER_BAROERP_INSERT",
+            fnGetExecProcScalar(SV_MAIN, "CS_USER_BAROERP_INSERT",
              New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
              New SqlClient.SqlParameter("@BaroErpId", RcUserLib.fnGetEncryptAES(txtBaroErpId.Text, "vcrm")),
              New SqlClient.SqlParameter("@BaroErpPwd", RcUserLib.fnGetEncryptAES(txtBaroErpPwd.Text, "vcrm"))
             )
 
-            fnGetExecProcScalar(0, "CS_USER_RECORDON_UPDATE",
+            fnGetExecProcScalar(SV_MAIN, "CS_USER_RECORDON_UPDATE",
              New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
              New SqlClient.SqlParameter("@RecordOnPath", txtRecordOnPath.Text)
             )
@@ -179,7 +179,7 @@ Partial Public Class frmConfigService
             End If
             ' The mail password is encrypted with a different key than the ERP fields. Whatever
             ' decrypts it must use the same key.
-            fnGetExecProcScalar(0, "CS_USER_EMAIL_INSERT",
+            fnGetExecProcScalar(SV_MAIN, "CS_USER_EMAIL_INSERT",
              New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
              New SqlClient.SqlParameter("@EmailServerName", strserver_name),
              New SqlClient.SqlParameter("@EmailServerUrl", strserver_url),

@@ -9,7 +9,7 @@ Partial Public Class frmConfigService
 
             '현재 사용자 단문 및 장애등 결과 처리
             dt = DBCONN.fnGetExecProcSelect(
-                0,
+                DBCONN.SV_MAIN,
                 "CS_USER_CID_SELECT",
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
             )
@@ -71,7 +71,7 @@ Partial Public Class frmConfigService
 
             'BAROERP 계정 확인
             dt = DBCONN.fnGetExecProcSelect(
-                0,
+                DBCONN.SV_MAIN,
                 "CS_USER_BAROERP_SELECT",
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
             )
@@ -90,7 +90,7 @@ Partial Public Class frmConfigService
 
             '녹취정보 확인
             dt = DBCONN.fnGetExecProcSelect(
-                0,
+                DBCONN.SV_MAIN,
                 "CS_USER_RECORDON_SELECT",
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
             )
@@ -116,7 +116,7 @@ Partial Public Class frmConfigService
 
             'KSNET 설정
             dt = DBCONN.fnGetExecProcSelect(
-                0,
+                DBCONN.SV_MAIN,
                 "CS_USER_KSCAT_SELECT",
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
             )
@@ -238,7 +238,7 @@ Partial Public Class frmConfigService
 
             'EMAIL 확인
             dt = DBCONN.fnGetExecProcSelect(
-                0,
+                DBCONN.SV_MAIN,
                 "CS_USER_EMAIL_SELECT",
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
             )

@@ -104,7 +104,7 @@ Public Class frmConfigStaff
         Try
             Me.Cursor = Cursors.WaitCursor
             ' dt is shared by all five loaders, and each call replaces its contents.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_LOGINGROUP_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGROUP_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             ' Paired with EndUpdate in the Finally block so the list repaints even when the query
@@ -141,7 +141,7 @@ Public Class frmConfigStaff
     Private Sub update_grade()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_LOGINGRADE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGRADE_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvGrade.BeginUpdate()
@@ -171,7 +171,7 @@ Public Class frmConfigStaff
     Private Sub update_position()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_LOGINPOSITION_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINPOSITION_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvPosition.BeginUpdate()
@@ -201,7 +201,7 @@ Public Class frmConfigStaff
     Private Sub update_worktype()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_WORKTYPE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_WORKTYPE_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvWorkType.BeginUpdate()
@@ -231,7 +231,7 @@ Public Class frmConfigStaff
     Private Sub update_payitem()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAYITEM_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAYITEM_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvPayItem.BeginUpdate()
@@ -321,7 +321,7 @@ Public Class frmConfigStaff
             Dim intValue As Integer
             ' Only a result above 0 counts as a successful delete. Any other value leaves intKey
             ' and the list unchanged and shows the generic error message.
-            intValue = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINGROUP_DELETE",
+            intValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGROUP_DELETE",
                                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlClient.SqlParameter("@LoginGroupKey", intKey))
             If intValue > 0 Then
@@ -355,7 +355,7 @@ Public Class frmConfigStaff
                 ' selection at index 3 is swapped with the row at index 2. The row order on screen
                 ' is the only source of the neighbour, and the swap result is not checked.
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvGroup.Items(lvGroup.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("LoginGroupKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINGROUP_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGROUP_UPDATE_SWAP",
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intKey),
                                            New SqlClient.SqlParameter("@Key2", intSelectedKey))
@@ -380,7 +380,7 @@ Public Class frmConfigStaff
             If lvGroup.SelectedItems(0).Index < lvGroup.Items.Count - 1 Then
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvGroup.Items(lvGroup.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("LoginGroupKey")
 
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINGROUP_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGROUP_UPDATE_SWAP",
                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                        New SqlClient.SqlParameter("@Key1", intKey),
                        New SqlClient.SqlParameter("@Key2", intSelectedKey))
@@ -432,7 +432,7 @@ Public Class frmConfigStaff
             Me.Cursor = Cursors.WaitCursor
 
             Dim intValue As Integer
-            intValue = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINGRADE_DELETE",
+            intValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGRADE_DELETE",
                                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlClient.SqlParameter("@LoginGradeKey", intKey))
             If intValue > 0 Then
@@ -457,7 +457,7 @@ Public Class frmConfigStaff
             Dim intSelectedKey As Integer = 0
             If lvGrade.SelectedItems(0).Index > 0 Then
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvGrade.Items(lvGrade.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("LoginGradeKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINGRADE_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGRADE_UPDATE_SWAP",
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intKey),
                                            New SqlClient.SqlParameter("@Key2", intSelectedKey))
@@ -478,7 +478,7 @@ Public Class frmConfigStaff
             If lvGrade.SelectedItems(0).Index < lvGrade.Items.Count - 1 Then
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvGrade.Items(lvGrade.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("LoginGradeKey")
 
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINGRADE_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGRADE_UPDATE_SWAP",
                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                        New SqlClient.SqlParameter("@Key1", intKey),
                        New SqlClient.SqlParameter("@Key2", intSelectedKey))
@@ -529,7 +529,7 @@ Public Class frmConfigStaff
             Me.Cursor = Cursors.WaitCursor
 
             Dim intValue As Integer
-            intValue = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINPosition_DELETE",
+            intValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINPosition_DELETE",
                                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlClient.SqlParameter("@LoginPositionKey", intKey))
             If intValue > 0 Then
@@ -554,7 +554,7 @@ Public Class frmConfigStaff
             Dim intSelectedKey As Integer = 0
             If lvPosition.SelectedItems(0).Index > 0 Then
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvPosition.Items(lvPosition.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("LoginPositionKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINPOSITION_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINPOSITION_UPDATE_SWAP",
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intKey),
                                            New SqlClient.SqlParameter("@Key2", intSelectedKey))
@@ -575,7 +575,7 @@ Public Class frmConfigStaff
             If lvPosition.SelectedItems(0).Index < lvPosition.Items.Count - 1 Then
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvPosition.Items(lvPosition.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("LoginPositionKey")
 
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINPOSITION_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINPOSITION_UPDATE_SWAP",
                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                        New SqlClient.SqlParameter("@Key1", intKey),
                        New SqlClient.SqlParameter("@Key2", intSelectedKey))
@@ -627,7 +627,7 @@ Public Class frmConfigStaff
             Me.Cursor = Cursors.WaitCursor
 
             Dim intValue As Integer
-            intValue = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_WORKTYPE_DELETE",
+            intValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_WORKTYPE_DELETE",
                                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlClient.SqlParameter("@WorkTypeKey", intKey))
             If intValue > 0 Then
@@ -653,7 +653,7 @@ Public Class frmConfigStaff
             Dim intSelectedKey As Integer = 0
             If lvWorkType.SelectedItems(0).Index > 0 Then
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvWorkType.Items(lvWorkType.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("WorkTypeKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_WORKTYPE_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_WORKTYPE_UPDATE_SWAP",
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intKey),
                                            New SqlClient.SqlParameter("@Key2", intSelectedKey))
@@ -675,7 +675,7 @@ Public Class frmConfigStaff
             If lvWorkType.SelectedItems(0).Index < lvWorkType.Items.Count - 1 Then
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvWorkType.Items(lvWorkType.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("WorkTypeKey")
 
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_WORKTYPE_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_WORKTYPE_UPDATE_SWAP",
                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                        New SqlClient.SqlParameter("@Key1", intKey),
                        New SqlClient.SqlParameter("@Key2", intSelectedKey))
@@ -728,7 +728,7 @@ Public Class frmConfigStaff
             Me.Cursor = Cursors.WaitCursor
 
             Dim intValue As Integer
-            intValue = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_PAYITEM_DELETE",
+            intValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_PAYITEM_DELETE",
                                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlClient.SqlParameter("@PayItemKey", intKey))
             If intValue > 0 Then
@@ -756,7 +756,7 @@ Public Class frmConfigStaff
                 ' Key2 is the row just above the selection in display order, as in the department
                 ' list.
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvPayItem.Items(lvPayItem.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("PayItemKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_PAYITEM_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_PAYITEM_UPDATE_SWAP",
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intKey),
                                            New SqlClient.SqlParameter("@Key2", intSelectedKey))
@@ -780,7 +780,7 @@ Public Class frmConfigStaff
                 ' list.
                 intSelectedKey = RiverControl.RcCode.fnCtype(lvPayItem.Items(lvPayItem.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("PayItemKey")
 
-                DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_PAYITEM_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_PAYITEM_UPDATE_SWAP",
                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                        New SqlClient.SqlParameter("@Key1", intKey),
                        New SqlClient.SqlParameter("@Key2", intSelectedKey))

@@ -12,7 +12,7 @@ Partial Public Class frmConfigSystem
 
             ' dt is a shared field that every query in this class overwrites, so it only holds the
             ' most recent result.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_CID_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_CID_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             If dt.Rows.Count > 0 Then
                 ' Each select here is expected to return one row. If several come back, the last
                 ' row's values win.
@@ -47,7 +47,7 @@ Partial Public Class frmConfigSystem
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_CFG_HOME_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_HOME_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             If dt.Rows.Count > 0 Then
                 For Each art As DataRow In dt.Rows
                     chkVitaHomeTF.Checked = art("VitaHomeTF")
@@ -59,7 +59,7 @@ Partial Public Class frmConfigSystem
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_SELECT_OUTRESERVE", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_SELECT_OUTRESERVE", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             If dt.Rows.Count > 0 Then
                 For Each art As DataRow In dt.Rows
                     chkOutReserveTF.Checked = art("OutReserveTF")
@@ -81,7 +81,7 @@ Partial Public Class frmConfigSystem
                 chkOutReserveTF.Checked = True
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_MENUUSE_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MENUUSE_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             If dt.Rows.Count > 0 Then
                 For Each art As DataRow In dt.Rows
                     chkUseCompanyTF.Checked = art("UseCompanyTF")
@@ -110,7 +110,7 @@ Partial Public Class frmConfigSystem
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_CUSTOMNAME_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_CUSTOMNAME_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             If dt.Rows.Count > 0 Then
                 For Each art As DataRow In dt.Rows
                     txtMemberNo.Text = art("MemberNo").ToString
@@ -137,7 +137,7 @@ Partial Public Class frmConfigSystem
 
 
             '키오스크 > 자동결제
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_KIOSK_PAYMENT_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_KIOSK_PAYMENT_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             If dt.Rows.Count > 0 Then
                 For Each art As DataRow In dt.Rows
                     txtKioskTitle.Text = art("KioskTitle").ToString
@@ -201,7 +201,7 @@ Partial Public Class frmConfigSystem
     Private Sub update_gallery()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_CFG_HOME_GALLERY_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_HOME_GALLERY_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             lvGallery.BeginUpdate()
             lvGallery.Items.Clear()
             If dt.Rows.Count > 0 Then
@@ -246,7 +246,7 @@ Partial Public Class frmConfigSystem
     Private Sub update_loginuser()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             lvLoginUser.BeginUpdate()
             lvLoginUser.Items.Clear()
             If dt.Rows.Count > 0 Then
@@ -295,10 +295,10 @@ Partial Public Class frmConfigSystem
             ' dtUserNameAll lists every login user. dtUserName is filtered by the all-member and
             ' all-group permissions and by the current login. Both caches must be reloaded after
             ' login users change.
-            VARS_COMBO.dtUserNameAll = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT_COMBO", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
+            VARS_COMBO.dtUserNameAll = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_SELECT_COMBO", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)})
             ' The two queries run separately. If this one fails, dtUserNameAll is already
             ' refreshed while dtUserName still holds the old list.
-            VARS_COMBO.dtUserName = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT_COMBO", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF), New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF), New SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY)})
+            VARS_COMBO.dtUserName = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_SELECT_COMBO", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF), New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF), New SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY)})
 
         Catch ex As Exception
             fnErrorReport(Me.Text, ex)

@@ -95,7 +95,7 @@ Partial Public Class frmConfigSystem
             myparam(1) = New SqlClient.SqlParameter("@LoginKey", SqlDbType.Int) : myparam(1).Value = intKey
             ' A scalar greater than 0 counts as success. intKey is reset before the reload so the
             ' deleted row's key is not reused.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_LOGINUSER_DELETE", myparam)) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_DELETE", myparam)) > 0 Then
                 intKey = 0
 
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_DELETE, "[설정] 담당자 삭제", 0, 0, 0, 0, False)
@@ -137,7 +137,7 @@ Partial Public Class frmConfigSystem
                 myparam(0) = New SqlClient.SqlParameter("@UserKey", SqlDbType.Int) : myparam(0).Value = VARS_LOGIN_USER_KEY
                 myparam(1) = New SqlClient.SqlParameter("@Key1", SqlDbType.Int) : myparam(1).Value = intKey
                 myparam(2) = New SqlClient.SqlParameter("@Key2", SqlDbType.Int) : myparam(2).Value = intLastKey
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_LOGINUSER_UPDATE_SWAP", myparam)
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_UPDATE_SWAP", myparam)
 
                 update_loginuser()
                 update_loginuser_modify()
@@ -172,7 +172,7 @@ Partial Public Class frmConfigSystem
                 myparam(0) = New SqlClient.SqlParameter("@UserKey", SqlDbType.Int) : myparam(0).Value = VARS_LOGIN_USER_KEY
                 myparam(1) = New SqlClient.SqlParameter("@Key1", SqlDbType.Int) : myparam(1).Value = intKey
                 myparam(2) = New SqlClient.SqlParameter("@Key2", SqlDbType.Int) : myparam(2).Value = intLastKey
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_LOGINUSER_UPDATE_SWAP", myparam)
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_UPDATE_SWAP", myparam)
 
                 update_loginuser()
                 update_loginuser_modify()
@@ -314,7 +314,7 @@ Partial Public Class frmConfigSystem
             ' The parameter type is inferred from the String value. An empty string clears the
             ' stored logo.
             myparam(1) = New SqlClient.SqlParameter("@LoginLogoImage", strLoginLogoFile)
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_LOGO_UPDATE", myparam)) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LOGO_UPDATE", myparam)) > 0 Then
                 blnRtn = True
             Else
                 FUNC_MSGBOX.ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)
@@ -418,7 +418,7 @@ Partial Public Class frmConfigSystem
             myparam(0) = New SqlClient.SqlParameter("@UserKey", SqlDbType.Int) : myparam(0).Value = VARS_LOGIN_HEADUSER_KEY
             myparam(1) = New SqlClient.SqlParameter("@MainLogoImage", strMainLogoFile)
 
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_LOGOMAIN_UPDATE", myparam)) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LOGOMAIN_UPDATE", myparam)) > 0 Then
                 blnRtn = True
             Else
                 FUNC_MSGBOX.ShowMsg("프로그램 오류가 발생하였습니다. 같은 오류가 계속되면 고객센터로 문의하여 주시기 바랍니다.", MsgBoxStyle.Exclamation)

@@ -115,7 +115,7 @@ Partial Public Class frmConfigSystem
             Me.Cursor = Cursors.WaitCursor
 
             '환경 설정 기본 업데이트
-            Call DBCONN.fnGetExecProcScalar(0, "CS_USER_UPDATE_CONFIG", _
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_UPDATE_CONFIG", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlParameter("@ProgramName", txtProgramName.Text), _
                                             New SqlParameter("@DefaultSort", cboDefaultSort.fnGetSelectedCode), _
@@ -130,7 +130,7 @@ Partial Public Class frmConfigSystem
 
 
             '홈페이지 설정 업데이트
-            Call DBCONN.fnGetExecProcScalar(0, "CS_CFG_HOME_UPDATE", _
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_HOME_UPDATE", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlParameter("@VitaHomeTF", chkVitaHomeTF.Checked), _
                                             New SqlParameter("@OutReserveUrl", txtOutReserveUrl.Text), _
@@ -142,7 +142,7 @@ Partial Public Class frmConfigSystem
 
             '설정 메뉴 사용 업데이트
 
-            Call DBCONN.fnGetExecProcScalar(0, "CS_USER_MENUUSE_UPDATE", _
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_MENUUSE_UPDATE", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlParameter("@UseCompanyTF", chkUseCompanyTF.Checked), _
                                             New SqlParameter("@UsePhotoTF", chkUsePhotoTF.Checked), _
@@ -171,7 +171,7 @@ Partial Public Class frmConfigSystem
 
 
             '직접입력 설정 업데이트
-            Call DBCONN.fnGetExecProcScalar(0, "CS_USER_CUSTOMNAME_UPDATE", _
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_CUSTOMNAME_UPDATE", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                            New SqlParameter("@MemberNo", txtMemberNo.Text), _
                                            New SqlParameter("@MemberName", txtMemberName.Text), _
@@ -195,7 +195,7 @@ Partial Public Class frmConfigSystem
                                            )
 
             '키오스크 설정 업데이트
-            Call DBCONN.fnGetExecProcScalar(0, "CS_USER_KIOSK_PAYMENT_UPDATE", _
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_KIOSK_PAYMENT_UPDATE", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlParameter("@KioskTitle", txtKioskTitle.Text), _
                                             New SqlParameter("@OneLineNotice", txtOneLineNotice.Text), _
@@ -259,7 +259,7 @@ Partial Public Class frmConfigSystem
             ' The procedure returns zero when the address is free for this user. Any other value
             ' means it is taken or not allowed. A non-numeric or null result fails the cast and is
             ' reported by the handler below.
-            If CShort(CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVE_SELECT_URL_DUPLICHECK", _
+            If CShort(CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVE_SELECT_URL_DUPLICHECK", _
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                 New SqlParameter("@OutReserveUrl", txtOutReserveUrl.Text)))) = 0 Then
                 Call FUNC_MSGBOX.ShowMsg("멋진 URL입니다. 사용하셔도 좋습니다.", MsgBoxStyle.Information)
@@ -400,7 +400,7 @@ Partial Public Class frmConfigSystem
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intRvScd As Integer = CType(DBCONN.fnGetExecProcScalar(0, "CS_CFG_HOME_GALLERY_DELETE", _
+            Dim intRvScd As Integer = CType(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_HOME_GALLERY_DELETE", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlParameter("@GalleryKey", intKey)), Integer)
             ' The remote file is removed only after the database reports a deleted row. Any FTP
@@ -451,7 +451,7 @@ Partial Public Class frmConfigSystem
             ' nothing.
             If lvGallery.SelectedItems(0).Index > 0 Then
                 intChangeKey = RiverControl.RcCode.fnCtype(lvGallery.Items.Item(lvGallery.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("GalleryKey")
-                Call DBCONN.fnGetExecProcScalar(0, "CS_CFG_HOME_GALLERY_UPDATE_SWAP", _
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_HOME_GALLERY_UPDATE_SWAP", _
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                 New SqlParameter("@Key1", intKey), _
                                                 New SqlParameter("@Key2", intChangeKey))
@@ -476,7 +476,7 @@ Partial Public Class frmConfigSystem
             ' Moving down needs a photo below. On the last item the click does nothing.
             If lvGallery.SelectedItems(0).Index < lvGallery.Items.Count - 1 Then
                 intChangeKey = RiverControl.RcCode.fnCtype(lvGallery.Items.Item(lvGallery.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("GalleryKey")
-                Call DBCONN.fnGetExecProcScalar(0, "CS_CFG_HOME_GALLERY_UPDATE_SWAP", _
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_HOME_GALLERY_UPDATE_SWAP", _
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                 New SqlParameter("@Key1", intKey), _
                                                 New SqlParameter("@Key2", intChangeKey))

@@ -20,7 +20,7 @@ Public Class frmConfigTalkImageAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_USER_AUTOTALK_IMAGE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_AUTOTALK_IMAGE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                     New SqlParameter("@ImageKey", intImageKey))
 
             If dt.Rows.Count > 0 Then
@@ -125,7 +125,7 @@ Public Class frmConfigTalkImageAdd
 
             ' The same procedure serves new and edited records, keyed by ImageKey. A result of 0
             ' leaves the dialog open with no message.
-            If CInt(fnGetExecProcScalar(0, "CS_USER_AUTOTALK_IMAGE_INSERT",
+            If CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_AUTOTALK_IMAGE_INSERT",
                                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                         New SqlParameter("@ImageKey", intImageKey),
                                         New SqlParameter("@ImageTitle", txtImageTitle.Text),

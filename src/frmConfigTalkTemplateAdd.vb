@@ -59,7 +59,7 @@ Public Class frmConfigTalkTemplateAdd
                 Exit Sub
             End If
 
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOTALK_TEMPLATE_INSERT",
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_TEMPLATE_INSERT",
                                                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                New SqlClient.SqlParameter("@SenderKey", strSenderKey),
                                                New SqlClient.SqlParameter("@TempCode", strTempCode),

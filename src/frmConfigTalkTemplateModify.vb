@@ -29,7 +29,7 @@ Public Class frmConfigTalkTemplateModify
     Private Sub update_kakao_template()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOTALK_TEMPLATE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TempKey", intTempKey))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_TEMPLATE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TempKey", intTempKey))
             ' Each returned row overwrites the same fields, so with several rows the last one
             ' wins.
             If dt.Rows.Count > 0 Then
@@ -158,7 +158,7 @@ Public Class frmConfigTalkTemplateModify
                         End If
                     End If
                     '코멘트 업데이트
-                    DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOTALK_TEMPLATE_COMMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TempKey", intTempKey), New SqlClient.SqlParameter("@TempStatus", StatusCode), New SqlClient.SqlParameter("@CommentId", strCommentId), New SqlClient.SqlParameter("@CommentUserName", strCommentUserName), New SqlClient.SqlParameter("@CommentStatus", strCommentStatus), New SqlClient.SqlParameter("@CommentContents", strCommentContents), New SqlClient.SqlParameter("@CreateDate", strCommentCreateDate))
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_TEMPLATE_COMMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TempKey", intTempKey), New SqlClient.SqlParameter("@TempStatus", StatusCode), New SqlClient.SqlParameter("@CommentId", strCommentId), New SqlClient.SqlParameter("@CommentUserName", strCommentUserName), New SqlClient.SqlParameter("@CommentStatus", strCommentStatus), New SqlClient.SqlParameter("@CommentContents", strCommentContents), New SqlClient.SqlParameter("@CreateDate", strCommentCreateDate))
                 End If
             End If
         Catch ex As Exception
@@ -234,7 +234,7 @@ Public Class frmConfigTalkTemplateModify
                 txtButtonLink.Text = ""
             End If
             ' A result of zero or less shows the generic error and keeps the dialog open.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOTALK_TEMPLATE_UPDATE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TempKey", intTempKey), New SqlClient.SqlParameter("@TempMessage", txtTempMessage.Text), New SqlClient.SqlParameter("@ButtonName", txtButtonName.Text), New SqlClient.SqlParameter("@ButtonLink", txtButtonLink.Text), New SqlClient.SqlParameter("@HiddenTF", chkHiddenTF.Checked))) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_TEMPLATE_UPDATE", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TempKey", intTempKey), New SqlClient.SqlParameter("@TempMessage", txtTempMessage.Text), New SqlClient.SqlParameter("@ButtonName", txtButtonName.Text), New SqlClient.SqlParameter("@ButtonLink", txtButtonLink.Text), New SqlClient.SqlParameter("@HiddenTF", chkHiddenTF.Checked))) > 0 Then
                 If blnTempModifyTF Then
                     ' The code and name come from the loaded row, not from the form.
                     If RcKakao.fnKakaoTemplateUpdate(strSenderKey, strTempCode, strTempName, txtTempMessage.Text, txtButtonName.Text, txtButtonLink.Text) = True Then

@@ -19,7 +19,7 @@ Public Class frmConfigVisitPurposeAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_VISITPURPOSE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_VISITPURPOSE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                               New SqlClient.SqlParameter("@VisitKey", intVisitPurposeKey))
             If dt.Rows.Count > 0 Then
                 ' If several rows come back, the last row's title stays in the box.
@@ -62,7 +62,7 @@ Public Class frmConfigVisitPurposeAdd
 
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim ResultValue As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_VISITPURPOSE_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            Dim ResultValue As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_VISITPURPOSE_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                                       New SqlClient.SqlParameter("@VisitKey", intVisitPurposeKey),
                                                                                                       New SqlClient.SqlParameter("@VisitTitle", txtVisitTitle.Text))
             ' Result codes: above 0 saved, -1 duplicate name, anything else failure. Only success

@@ -52,7 +52,7 @@ Public Class frmCouponAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_COUPON_SELECT", New SqlParameter() _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_COUPON_SELECT", New SqlParameter() _
                                                             {
                                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                 New SqlParameter("@CouponKey", intCouponKey)
@@ -167,7 +167,7 @@ Public Class frmCouponAdd
 
             ' Only the title, expiry and memo are sent, the same fields left enabled in
             ' update_coupon.
-            intCouponKey = DBCONN.fnGetExecProcScalar(0, "CS_COUPON_INSERT", New SqlParameter() _
+            intCouponKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_COUPON_INSERT", New SqlParameter() _
                 {
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlParameter("@CouponKey", intCouponKey),

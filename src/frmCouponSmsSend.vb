@@ -31,7 +31,7 @@ Public Class frmCouponSmsSend
             rdoNumberType.Enabled = False
             rdoNumberType8.Enabled = False
             Try
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_COUPON_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_COUPON_SELECT",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@CouponKey", intCouponKey))
                 If dt.Rows.Count > 0 Then txtSmsMessage.Text = dt.Rows(0)("SmsMessage").ToString
@@ -63,7 +63,7 @@ Public Class frmCouponSmsSend
     ''' </summary>
     Private Function sbCouponResend() As Boolean
         Try
-            Dim dtNumber As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_COUPON_NUMBER_SELECT",
+            Dim dtNumber As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_COUPON_NUMBER_SELECT",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@CouponKey", intCouponKey))
             If dtNumber.Rows.Count = 0 Then

@@ -31,7 +31,7 @@ Public Class frmCustomerBoardDetail
             Me.Cursor = Cursors.WaitCursor
 
 
-            dt = DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_BOARD_ARTICLE_SELECT_READ",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_CSID, "CO_CALROFEN..CS_BOARD_ARTICLE_SELECT_READ",
                                New SqlParameter("@ArticleKey", intBoardArticleKey),
                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                New SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY))
@@ -127,7 +127,7 @@ Public Class frmCustomerBoardDetail
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_BOARD_ARTICLE_COMMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_CSID, "CO_CALROFEN..CS_BOARD_ARTICLE_COMMENT_SELECT",
                                New SqlParameter("@ArticleKey", intBoardArticleKey))
             Dim intCommentLoginKey As Integer = 0
             Dim intCommentHeight As Integer = 0
@@ -229,7 +229,7 @@ Public Class frmCustomerBoardDetail
             Me.Cursor = Cursors.WaitCursor
 
             Dim intRec As Integer = 0
-            intRec = CInt(DBCONN.fnGetExecProcScalar(1, "CO_CALROFEN..CS_BOARD_ARTICLE_UPDATE_COMPLETE",
+            intRec = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_CSID, "CO_CALROFEN..CS_BOARD_ARTICLE_UPDATE_COMPLETE",
                                New SqlParameter("@ArticleKey", intBoardArticleKey),
                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                New SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY)))
@@ -301,7 +301,7 @@ Public Class frmCustomerBoardDetail
             Me.Cursor = Cursors.WaitCursor
 
             Dim intRec As Integer = 0
-            intRec = CInt(DBCONN.fnGetExecProcScalar(1, "CO_CALROFEN..CS_BOARD_ARTICLE_COMMENT_INSERT",
+            intRec = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_CSID, "CO_CALROFEN..CS_BOARD_ARTICLE_COMMENT_INSERT",
                                                 New SqlParameter("@ArticleKey", intBoardArticleKey),
                                                 New SqlParameter("@CommentContents", txtCommentText.Text),
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
@@ -341,7 +341,7 @@ Public Class frmCustomerBoardDetail
             End If
 
             Dim intRec As Integer = 0
-            intRec = CInt(DBCONN.fnGetExecProcScalar(1, "CO_CALROFEN..CS_BOARD_ARTICLE_COMMENT_DELETE",
+            intRec = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_CSID, "CO_CALROFEN..CS_BOARD_ARTICLE_COMMENT_DELETE",
                                                 New SqlParameter("@ArticleKey", intBoardArticleKey),
                                                 New SqlParameter("@CommentKey", CommentKey),
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
@@ -374,7 +374,7 @@ Public Class frmCustomerBoardDetail
     Private Sub sbVote(GoodTF As Boolean)
         Try
             Dim intRec As Integer = 0
-            intRec = CInt(DBCONN.fnGetExecProcScalar(1, "CO_CALROFEN..CS_BOARD_ARTICLE_VOTE_INSERT",
+            intRec = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_CSID, "CO_CALROFEN..CS_BOARD_ARTICLE_VOTE_INSERT",
                                                 New SqlParameter("@ArticleKey", intBoardArticleKey),
                                                 New SqlParameter("@GoodTF", GoodTF),
                                                 New SqlParameter("@BadTF", Not GoodTF),

@@ -22,7 +22,7 @@ Public Class frmEmailDetail
 
 
             ' The logged-in user's key is passed with the e-mail key.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_EMAIL_SELECT", New Data.SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_EMAIL_SELECT", New Data.SqlClient.SqlParameter() {
                                             New Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New Data.SqlClient.SqlParameter("@EmailKey", intEmailKey)
                                             })

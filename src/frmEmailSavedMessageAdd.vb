@@ -35,7 +35,7 @@ Public Class frmEmailSavedMessageAdd
     Private Sub update_info()
         Try
             Cursor = Cursors.WaitCursor
-            dt = fnGetExecProcSelect(0,
+            dt = fnGetExecProcSelect(SV_MAIN,
                                      "CS_EMAIL_SAVED_SELECT",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@MessageKey", intMessageKey))
@@ -103,7 +103,7 @@ Public Class frmEmailSavedMessageAdd
             End If
             ' Only a result above 0 counts as a save. Any other result shows the generic error and
             ' keeps the dialog open.
-            If CInt(fnGetExecProcScalar(0,
+            If CInt(fnGetExecProcScalar(SV_MAIN,
                                    "CS_EMAIL_SAVED_INSERT",
                                    New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                    New SqlParameter("@MessageKey", intMessageKey),

@@ -85,7 +85,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
             Me.Cursor = Cursors.WaitCursor
             ' This reuses the inherited dt, which update_shop also overwrites, so dt holds
             ' whichever query ran last.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_EMAIL_SAVED_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_EMAIL_SAVED_SELECT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
             lvMessage.BeginUpdate()
             lvMessage.Items.Clear()
@@ -208,7 +208,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
         Try
             Me.Cursor = Cursors.WaitCursor
             ' The shop key is fixed at 1. If several rows come back, the last one wins.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SHOPINFO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SHOPINFO_SELECT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@ShopKey", 1))
             If dt.Rows.Count > 0 Then
@@ -390,7 +390,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
                         ' The record is written before sending because its key goes into the
                         ' unsubscribe link and the image address. The stored body is the plain
                         ' text, with the emphasis title on its own first line.
-                        intEmailKey = DBCONN.fnGetExecProcScalar(0, "CS_EMAIL_INSERT",
+                        intEmailKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_EMAIL_INSERT",
                                                                       New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                       New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                                       New SqlClient.SqlParameter("@EmailUserName", strMemberName),
@@ -427,7 +427,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
                         ' Runs after both success and failure, so every inserted record gets a
                         ' final status.
                         Try
-                            DBCONN.fnGetExecProcScalar(0, "CS_EMAIL_UPDATE_SEND",
+                            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_EMAIL_UPDATE_SEND",
                                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                         New SqlClient.SqlParameter("@EmailKey", intEmailKey),
                                                         New SqlClient.SqlParameter("@SuccessTF", strResult.Length = 0),
@@ -617,7 +617,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
             Try
                 ' A result above zero means a row was deleted; only then is it logged and the list
                 ' reloaded.
-                If DBCONN.fnGetExecProcScalar(0, "CS_EMAIL_SAVED_DELETE", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                If DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_EMAIL_SAVED_DELETE", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlClient.SqlParameter("@MessageKey", CInt(RiverControl.RcCode.fnCtype(lvMessage.SelectedItems(0).Tag).fnCodeRow("MessageKey")))) > 0 Then
                     Call FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_UPDATE, "[설정] 이메일 저장 메시지 삭제", 0, 0, 0, 0, False)
                     Call UpdateList_Message()
@@ -638,7 +638,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
             ' above, then the list is reloaded.
             If lvMessage.SelectedItems(0).Index > 0 Then
                 intMessageOrderKey = RiverControl.RcCode.fnCtype(lvMessage.Items(lvMessage.SelectedItems(0).Index - 1).Tag).fnCodeRow("MessageKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_EMAIL_SAVED_UPDATE_SWAP", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_EMAIL_SAVED_UPDATE_SWAP", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlClient.SqlParameter("@Key1", CInt(RiverControl.RcCode.fnCtype(lvMessage.SelectedItems(0).Tag).fnCodeRow("MessageKey"))),
                                         New SqlClient.SqlParameter("@Key2", intMessageOrderKey))
                 Call UpdateList_Message()
@@ -659,7 +659,7 @@ Public Class frmEmailSend : Inherits RenriLia.frm00ShowDialog
             ' The last row cannot move down.
             If lvMessage.SelectedItems(0).Index < lvMessage.Items.Count - 1 Then
                 intMessageOrderKey = RiverControl.RcCode.fnCtype(lvMessage.Items(lvMessage.SelectedItems(0).Index + 1).Tag).fnCodeRow("MessageKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_EMAIL_SAVED_UPDATE_SWAP", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_EMAIL_SAVED_UPDATE_SWAP", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlClient.SqlParameter("@Key1", CInt(RiverControl.RcCode.fnCtype(lvMessage.SelectedItems(0).Tag).fnCodeRow("MessageKey"))),
                                         New SqlClient.SqlParameter("@Key2", intMessageOrderKey))
                 Call UpdateList_Message()

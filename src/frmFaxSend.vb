@@ -186,7 +186,7 @@ Public Class frmFaxSend
             Try
                 Cursor = Cursors.WaitCursor
 
-                Dim intNewFaxIdx As Integer = DBCONN.fnGetExecProcScalar(2, _
+                Dim intNewFaxIdx As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MSG, _
                                                           "CO_SMS_FAX..USP_Fax_Send_FOR_FileName", _
                                                          New SqlClient.SqlParameter("@ProgramCode", "RenriLia"), _
                                                          New SqlClient.SqlParameter("@CompanyKey", Vars.VARS_LOGIN_USER_KEY), _
@@ -288,7 +288,7 @@ Public Class frmFaxSend
 
             ' @FileName here repeats the upload path from sbDocUpdate minus the FTP work folder.
             ' Change both together.
-            Dim ireturn As Integer = DBCONN.fnGetExecProcScalar(0, _
+            Dim ireturn As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, _
                                                                 "CS_SMS_FAX_SEND", _
                                                                 New SqlClient.SqlParameter("@UserKey", Vars.VARS_LOGIN_USER_KEY), _
                                                                 New SqlClient.SqlParameter("@FaxIdx", intFaxIdx), _

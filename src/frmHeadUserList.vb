@@ -52,7 +52,7 @@ Public Class frmHeadUserList
     Private Sub UpdateList_HeadUser()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SELECT_HEADCOMPANY_LIST", { _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SELECT_HEADCOMPANY_LIST", { _
                                     New SqlParameter("@HeadUserKey", VARS_LOGIN_HEADUSER_KEY), _
                                     New SqlParameter("@RemoveTF", 0), _
                                     New SqlParameter("@StatusUse", cboStatusUseTF.fnGetSelectedKey), _
@@ -331,7 +331,7 @@ Public Class frmHeadUserList
             ' partner is the item just above in the list's current order.
             If lvHeadUser.SelectedItems(0).Index > 0 Then
                 swapHeadUserKey = CType(RiverControl.RcCode.fnCtype(lvHeadUser.Items(lvHeadUser.SelectedItems(0).Index - 1).Tag).fnCodeRow("UserKey"), Integer)
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_HEADINFO_UPDATE_SWAP", { _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_HEADINFO_UPDATE_SWAP", { _
                                            New SqlParameter("@Key1", intUserKey), _
                                            New SqlParameter("@Key2", swapHeadUserKey)
                    })
@@ -356,7 +356,7 @@ Public Class frmHeadUserList
             ' The last row has nothing below it, so the click does nothing there.
             If lvHeadUser.SelectedItems(0).Index < lvHeadUser.Items.Count - 1 Then
                 swapHeadUserKey = CType(RiverControl.RcCode.fnCtype(lvHeadUser.Items(lvHeadUser.SelectedItems(0).Index + 1).Tag).fnCodeRow("UserKey"), Integer)
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_HEADINFO_UPDATE_SWAP", { _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_HEADINFO_UPDATE_SWAP", { _
                                            New SqlParameter("@Key1", intUserKey), _
                                            New SqlParameter("@Key2", swapHeadUserKey)
                    })

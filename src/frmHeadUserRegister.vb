@@ -24,7 +24,7 @@ Public Class frmHeadUserRegister
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SELECT_HEADCOMPANY_LIST", New System.Data.SqlClient.SqlParameter() _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SELECT_HEADCOMPANY_LIST", New System.Data.SqlClient.SqlParameter() _
                                             {
                                   New System.Data.SqlClient.SqlParameter("@HeadUserKey", VARS.VARS_LOGIN_HEADUSER_KEY) _
                                 , New System.Data.SqlClient.SqlParameter("@UserKey", intUserKey) _
@@ -85,7 +85,7 @@ Public Class frmHeadUserRegister
 
             Dim intret As Integer = 0
             If intUserKey = 0 Then
-                intret = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_INSERT_HEAD", New System.Data.SqlClient.SqlParameter() _
+                intret = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_INSERT_HEAD", New System.Data.SqlClient.SqlParameter() _
                                                 {
                                               New System.Data.SqlClient.SqlParameter("@HeadUserKey", VARS.VARS_LOGIN_HEADUSER_KEY) _
                                             , New System.Data.SqlClient.SqlParameter("@UserName", txtUserName.Text) _
@@ -99,7 +99,7 @@ Public Class frmHeadUserRegister
                                             , New System.Data.SqlClient.SqlParameter("@StatusUseTF", chkStatusUseTF.Checked) _
                                             }))
             Else
-                intret = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_HEADINFO_UPDATE", New System.Data.SqlClient.SqlParameter() _
+                intret = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_HEADINFO_UPDATE", New System.Data.SqlClient.SqlParameter() _
                                                 {
                                               New System.Data.SqlClient.SqlParameter("@HeadUserKey", VARS.VARS_LOGIN_HEADUSER_KEY) _
                                             , New System.Data.SqlClient.SqlParameter("@UserKey", intUserKey) _
@@ -162,7 +162,7 @@ Public Class frmHeadUserRegister
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_SELECT_DUPLICHECK", New System.Data.SqlClient.SqlParameter() _
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_SELECT_DUPLICHECK", New System.Data.SqlClient.SqlParameter() _
                                    {
                                           New System.Data.SqlClient.SqlParameter("@UserId", txtUserId.Text) _
                                            })) > 0 Then

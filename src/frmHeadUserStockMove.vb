@@ -30,7 +30,7 @@ Public Class frmHeadUserStockMove
             Me.Cursor = Cursors.WaitCursor
 
             '본사하위 전체 리스트
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SELECT_HEADCOMPANY_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SELECT_HEADCOMPANY_LIST",
                                             New SqlClient.SqlParameter("@HeadUserKey", VARS.VARS_LOGIN_HEADUSER_KEY),
                                             New SqlClient.SqlParameter("@RemoveTF", 0))
             With cboStoreUserKey
@@ -110,7 +110,7 @@ Public Class frmHeadUserStockMove
 
             ' RealStockCount is the absolute count after the move, not a delta. For example, if
             ' the sender has 10 and moves 3, it records 7. If the receiver has 5, it records 8.
-            intResult1 = DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_REALSTOCK_INSERT",
+            intResult1 = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_ACCOUNT_REALSTOCK_INSERT",
                             New SqlClient.SqlParameter("@UserKey", intUserKey1),
                             New SqlClient.SqlParameter("@RealStockKey", 0),
                             New SqlClient.SqlParameter("@ProductKey", intProductKey1),
@@ -121,7 +121,7 @@ Public Class frmHeadUserStockMove
             ' The receiving store's row is written only after the sending store's insert returns a
             ' positive result.
             If intResult1 > 0 Then
-                intResult2 = DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_REALSTOCK_INSERT",
+                intResult2 = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_ACCOUNT_REALSTOCK_INSERT",
                             New SqlClient.SqlParameter("@UserKey", intUserKey2),
                             New SqlClient.SqlParameter("@RealStockKey", 0),
                             New SqlClient.SqlParameter("@ProductKey", intProductKey2),

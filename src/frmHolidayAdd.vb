@@ -23,7 +23,7 @@ Public Class frmHolidayAdd
     Private Sub update_holiday()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_HOLIDAY_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_HOLIDAY_SELECT", {
                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlParameter("@HoliKey", intHoliKey)
             })
@@ -106,7 +106,7 @@ Public Class frmHolidayAdd
             End If
 
             ' 휴무일 등록 및 수정
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_HOLIDAY_INSERT", {
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_HOLIDAY_INSERT", {
                                       New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@HoliKey", intHoliKey),
                                       New SqlParameter("@HoliName", txtHoliName.Text),

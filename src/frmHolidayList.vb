@@ -23,7 +23,7 @@ Public Class frmHolidayList
     Private Sub update_holiday()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_HOLIDAY_SELECT", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_HOLIDAY_SELECT", New SqlClient.SqlParameter() {
                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@StartDate", dtpHoliDate.fnGetStartDate),
                                                 New SqlClient.SqlParameter("@EndDate", dtpHoliDate.fnGetEndDate)
@@ -147,7 +147,7 @@ Public Class frmHolidayList
         Try
             ' The list is reloaded only when the procedure returns 1. Any other result leaves the
             ' rows on screen unchanged.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_HOLIDAY_DELETE", New SqlClient.SqlParameter() {
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_HOLIDAY_DELETE", New SqlClient.SqlParameter() {
                                                                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                     New SqlClient.SqlParameter("@HoliKey", intHoliKey)
                                                                     })) = 1 Then

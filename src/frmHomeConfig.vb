@@ -43,7 +43,7 @@ Public Class frmHomeConfig
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_CFG_HOMECONFIG_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_HOMECONFIG_SELECT",
                 {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
 
             If dt.Rows.Count > 0 Then
@@ -86,7 +86,7 @@ Public Class frmHomeConfig
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim rv As Integer = DBCONN.fnGetExecProcScalar(0, "CS_CFG_HOMECONFIG_INSERT",
+            Dim rv As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_HOMECONFIG_INSERT",
                 {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                  New SqlClient.SqlParameter("@CalWeatherTF", chkCalWeatherTF.Checked),
                  New SqlClient.SqlParameter("@CalEndMemberTF", chkCalEndMemberTF.Checked),

@@ -119,11 +119,11 @@ Public Class frmInnoPayCancelReq
                     End If
                     Try
                         If chkPayRefundTF.Checked Then
-                            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_INNOPAY_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@Moid", strMoid))
+                            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INNOPAY_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@Moid", strMoid))
 
                             If dt.Rows.Count > 0 Then
                                 For Each ds As DataRow In dt.Rows
-                                    Dim intMPK As Integer = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_REFUND_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                    Dim intMPK As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_REFUND_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                         New SqlClient.SqlParameter("@PaymentKey", ds("PaymentKey")),
                                                                                        New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                                                        New SqlClient.SqlParameter("@ProductKey", ds("ProductKey")),
@@ -152,7 +152,7 @@ Public Class frmInnoPayCancelReq
                     End Try
 
                     If chkPayRemoveTF.Checked Then
-                        Dim intReturn As Integer = DBCONN.fnGetExecProcScalar(0, "CS_TRANSACTION_DELETE_INNOPAY", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                        Dim intReturn As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TRANSACTION_DELETE_INNOPAY", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                            New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                            New SqlClient.SqlParameter("@InnoPayMoid", inno.moid))
                         If intReturn > 0 Then

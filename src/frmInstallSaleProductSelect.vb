@@ -20,7 +20,7 @@ Public Class frmInstallSaleProductSelect
 
     Private Sub frmInstallSaleProductSelect_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SERVICE",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_SERVICE",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@MemberKey", intMemberKey),
                                             New SqlParameter("@ProductType", 3))

@@ -21,7 +21,7 @@ Public Class frmKakaoImageSelect
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOTALK_IMAGE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@UseTF", 1))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_IMAGE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@UseTF", 1))
             Me.cboImageUrl.BeginUpdate()
             Me.cboImageUrl.Items.Clear()
             ' Index 0 is a placeholder with an empty code, so choosing it clears strImageUrl and

@@ -46,7 +46,7 @@ Public Class frmKakaoTemplateSelect
             Me.Cursor = Cursors.WaitCursor
             ' Percent signs are stripped from the keyword before it goes to the procedure, so a
             ' keyword of only "%" is sent as an empty string.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOTALK_TEMPLATE_SELECT_COM", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOTALK_TEMPLATE_SELECT_COM", _
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                             New SqlClient.SqlParameter("@SearchKeyword", txtSearchKeyword.Text.Replace("%", "")) _
                                             )

@@ -92,7 +92,7 @@ Partial Public Class frmKiosk
                 Case 1, 2
                 Case 3, 4 : strCardNumber = strMemberInputMobile : strMemberInputMobile = ""
             End Select
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_INSERT_CARD", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_INSERT_CARD", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                 New SqlClient.SqlParameter("@MemberInfoKey", MemberKey),
                                                                                 New SqlClient.SqlParameter("@PaymentInfoKey", PaymentKey),
                                                                                 New SqlClient.SqlParameter("@CardNumber", strCardNumber),
@@ -210,7 +210,7 @@ Partial Public Class frmKiosk
     Private Sub sbUpdateBodyTemp()
         Try
             Cursor = Cursors.WaitCursor
-            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_ATTEND_UPDATE_BODYTEMP", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_UPDATE_BODYTEMP", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                New SqlClient.SqlParameter("@AttendKey", intAttendKey),
                                                                                New SqlClient.SqlParameter("@BodyTemp", sngBodyTemp)})
         Catch ex As Exception
@@ -330,7 +330,7 @@ Partial Public Class frmKiosk
 
         Try
             Cursor = Cursors.WaitCursor
-            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_ATTEND_UPDATE_COVID19", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_UPDATE_COVID19", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
             New SqlClient.SqlParameter("@AttendKey", intAttendKey),
             New SqlClient.SqlParameter("@Ask1", chkAsk1Yes.SetOnOff),
             New SqlClient.SqlParameter("@Ask2", chkAsk2Yes.SetOnOff),
@@ -411,7 +411,7 @@ Partial Public Class frmKiosk
             Cursor = Cursors.WaitCursor
 
             Dim dtList As New DataTable
-            dtList = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_INFO", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dtList = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_INFO", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                      New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                                                      New SqlClient.SqlParameter("@PaymentKey ", intPaymentKey)})
             If dtList.Rows.Count > 0 Then
@@ -435,7 +435,7 @@ Partial Public Class frmKiosk
             End If
 
             If VARS_MENUUSE.VARS_USE_LOCKER_TF Then
-                dtList = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_LOCKER_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                dtList = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_LOCKER_SELECT", {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                    New SqlClient.SqlParameter("@MemberKey", intMemberKey)})
                 pnlLockerInfo.Visible = True
                 If dtList.Rows.Count > 0 Then

@@ -15,7 +15,7 @@ Partial Public Class frmKiosk
 
             Dim dt As New DataTable
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT_WEEK",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT_WEEK",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
             ' ---------------------------------------------------------------

@@ -12,7 +12,7 @@ Partial Public Class frmKiosk
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ATTEND_SELECT", New SqlClient.SqlParameter() _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ATTEND_SELECT", New SqlClient.SqlParameter() _
                                                                     {
                                                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                                                     })
@@ -82,7 +82,7 @@ Partial Public Class frmKiosk
 
             ' Display settings are read after the voice settings, so a failure in the first query
             ' skips this one as well.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_KIOSK_SELECT", New SqlClient.SqlParameter() _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_KIOSK_SELECT", New SqlClient.SqlParameter() _
                                                                     {
                                                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                                                     })

@@ -42,7 +42,7 @@ Public Class frmKioskMemberSelect
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT_CARD_DUPLI",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT_CARD_DUPLI",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@PhoneNumber", strSeedMobile))
 

@@ -141,7 +141,7 @@ Public Class frmKioskPayment
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_KIOSK_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_KIOSK_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
             If dt.Rows.Count > 0 Then
                 ' If several rows come back, each one is applied in turn, including the 48 pixel
                 ' shift, and the last row's settings win.

@@ -36,7 +36,7 @@ Public Class frmKioskProductSelect
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SERVICE", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_SERVICE", {
                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                 New SqlClient.SqlParameter("@AllServiceViewTF", True)})

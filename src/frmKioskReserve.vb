@@ -36,7 +36,7 @@ Public Class frmKioskReserve
             Dim frm As New frmKioskMemberSelect(strMobile)
             If frm.ShowDialog() = DialogResult.OK AndAlso frm.fnGetMemberKey > 0 Then
                 intMemberKey = frm.fnGetMemberKey
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@MemberKey", intMemberKey))
                 If dt.Rows.Count > 0 Then txtMemberName.Text = FUNC_MEMBER.fnGetName(intMemberKey, dt.Rows(0)("MemberName").ToString)
@@ -67,7 +67,7 @@ Public Class frmKioskReserve
 
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim intReserveKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_INSERT",
+            Dim intReserveKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_INSERT",
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlParameter("@ReserveKey", 0),
                     New SqlParameter("@ReserveGroupKey", 0),

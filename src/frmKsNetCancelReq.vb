@@ -119,12 +119,12 @@ Public Class frmKsNetCancelReq
                 If blnCancelTF = True AndAlso chkPayRefundTF.Checked = True Then
                     ' Sales are found by the original key, but each refund row is stored with the
                     ' new intKsCatKey.
-                    dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_KSCAT_SELECT",
+                    dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_KSCAT_SELECT",
                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                             New SqlClient.SqlParameter("@KsCatKey", intCancelKsCatKey))
                     If dt.Rows.Count > 0 Then
                         For Each dRow As DataRow In dt.Rows
-                            Dim intRefundPaymentKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_REFUND_INSERT",
+                            Dim intRefundPaymentKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_REFUND_INSERT",
                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                             New SqlClient.SqlParameter("@PaymentKey", dRow("PaymentKey")),
                             New SqlClient.SqlParameter("@MemberKey", intMemberKey),

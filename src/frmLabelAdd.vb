@@ -24,7 +24,7 @@ Public Class frmLabelAdd : Inherits frm00ShowDialog
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_LABEL_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LABEL_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                  New SqlClient.SqlParameter("@LabelKey", intLabelKey))
             If dt.Rows.Count > 0 Then
                 ' Every row is copied into the same fields, so if more than one row comes back,
@@ -119,7 +119,7 @@ Public Class frmLabelAdd : Inherits frm00ShowDialog
             Me.Cursor = Cursors.WaitCursor
             ' The same procedure both inserts and updates. @LabelKey = 0 creates a new label. A
             ' scalar result above zero counts as success.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_LABEL_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LABEL_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                           New SqlClient.SqlParameter("@LabelKey", intLabelKey),
                                                                           New SqlClient.SqlParameter("@LabelName", txtLabelName.Text),
                                                                           New SqlClient.SqlParameter("@LabelWidth", txtLabelWidth.GetMoneyValue),

@@ -19,7 +19,7 @@ Public Class frmLabelList
         Try
 
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_LABEL_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LABEL_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             lvLabel.BeginUpdate()
@@ -98,7 +98,7 @@ Public Class frmLabelList
             Try
                 ' The key is read from the selected row's Tag; a non-zero intLabelKey implies a
                 ' row is selected.
-                Dim ii As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_LABEL_DELETE",
+                Dim ii As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LABEL_DELETE",
                                                                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                     New SqlParameter("@LabelKey", CInt(RcCode.fnCtype(lvLabel.SelectedItems(0).Tag).fnCodeRow("LabelKey")))))
 

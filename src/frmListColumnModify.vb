@@ -21,7 +21,7 @@ Public Class frmListColumnModify
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
 
             '-- 리스트 항목 출력
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_VITAMIN_LISTCOLUMN_USERSET_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}) '버튼목록
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_VITAMIN_LISTCOLUMN_USERSET_SELECT", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}) '버튼목록
 
             lvListColumn.BeginUpdate()
             lvListColumn.Items.Clear()
@@ -121,7 +121,7 @@ Public Class frmListColumnModify
         Try
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
             '-- 리스트 항목 순서 변경
-            DBCONN.fnGetExecProcScalar(0, "CS_VITAMIN_LISTCOLUMN_USERSET_UPDATE_ORDER", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@Idx", Idx), New SqlParameter("@TargetIdx", TargetIdx)})
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_VITAMIN_LISTCOLUMN_USERSET_UPDATE_ORDER", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@Idx", Idx), New SqlParameter("@TargetIdx", TargetIdx)})
             ' True only when the procedure call did not throw. Its scalar result is ignored.
             rtnValue = True
         Catch ex As Exception
@@ -159,7 +159,7 @@ Public Class frmListColumnModify
         Try
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
             '-- 리스트 항목 변경
-            DBCONN.fnGetExecProcScalar(0, "CS_VITAMIN_LISTCOLUMN_USERSET_UPDATE", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@Idx", intIdx)})
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_VITAMIN_LISTCOLUMN_USERSET_UPDATE", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@Idx", intIdx)})
 
             '-- 리로드
             Call UpdateList_ListColumn()
@@ -181,7 +181,7 @@ Public Class frmListColumnModify
         Try
             Me.Cursor = Windows.Forms.Cursors.WaitCursor
             '-- 리스트 항목 변경
-            DBCONN.fnGetExecProcScalar(0, "CS_VITAMIN_LISTCOLUMN_USERSET_UPDATE_WIDTH", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@Idx", intIdx)})
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_VITAMIN_LISTCOLUMN_USERSET_UPDATE_WIDTH", New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@Idx", intIdx)})
 
             '-- 리로드
             Call UpdateList_ListColumn()

@@ -388,7 +388,7 @@ Partial Public Class frmMainMdi5
                                     intCount = intCount + 1
                                     Dim kdCallData As KTPCBizLib.IKTDCallDataEx = varTemp
 
-                                    intTemp = fnGetExecProcScalar(0, "CS_MEMBER_CALL_INSERT_ABSENCE",
+                                    intTemp = fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_CALL_INSERT_ABSENCE",
                                                                   New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                   New SqlParameter("@PhoneNumber", kdCallData.Caller.Replace("-", "")),
                                                                   New SqlParameter("@RcvTelNumber", kdCallData.Callee.Replace("-", "")),

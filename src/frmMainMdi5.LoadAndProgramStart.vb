@@ -352,7 +352,7 @@ Partial Public Class frmMainMdi5
             End If
 
             ' 유효기간 만료 30일 이내 발신번호 체크
-            Dim intExpireCount As Integer = fnGetExecProcScalar(0, "CS_USER_SENDERNUM_SELECT_EXPIRE", _
+            Dim intExpireCount As Integer = fnGetExecProcScalar(SV_MAIN, "CS_USER_SENDERNUM_SELECT_EXPIRE", _
                                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             If intExpireCount > 0 Then
                 If ShowMsg("유효기간 만료 예정인 발신번호가 있습니다. 지금 유효기간을 연장하시겠습니까?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = Windows.Forms.DialogResult.Yes Then
@@ -378,7 +378,7 @@ Partial Public Class frmMainMdi5
 
         If frmAlert.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             Try
-                Dim intResult As Integer = fnGetExecProcScalar(0, "CS_USER_SPAM_UPDATE_RELEASE", _
+                Dim intResult As Integer = fnGetExecProcScalar(SV_MAIN, "CS_USER_SPAM_UPDATE_RELEASE", _
                                                                New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
                 ' The flag is cleared only when the procedure returns 1. Any other result keeps

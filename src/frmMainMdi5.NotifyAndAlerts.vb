@@ -94,7 +94,7 @@ Partial Public Class frmMainMdi5
 
     Private Sub sbSqlInsertNotifyDummy()
         Try
-            fnGetExecProcSelect(3, "CO_NOTIFY..CS_NOTIFY_INSERT_DUMMY", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@ProjectKey", 15), New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
+            fnGetExecProcSelect(SV_NOTIFY, "CO_NOTIFY..CS_NOTIFY_INSERT_DUMMY", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@ProjectKey", 15), New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
         Catch ex As Exception
 
         End Try

@@ -398,7 +398,7 @@ Partial Public Class frmMainMdi5
             Dim intTimeDivKey As Integer = 0
 
             '타임테이블 구분번호
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_TIME_TIMEDIV_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_TIME_TIMEDIV_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ActiveTF", 1))
 
@@ -414,7 +414,7 @@ Partial Public Class frmMainMdi5
 
             If intTimeDivKey > 0 Then
                 '다음 알람시간을 체크한다.
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_TIME_TIMETABLE_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_TIME_TIMETABLE_SELECT",
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@TimeDivKey", intTimeDivKey),
                                                 New SqlParameter("@WeekDate", Now.DayOfWeek))
@@ -496,7 +496,7 @@ Partial Public Class frmMainMdi5
             Me.Cursor = Cursors.WaitCursor
             fnUpdateLog("신규 데이터 확인")
 
-            Dim dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_APPINFO_SELECT_NEWDATA",
+            Dim dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_APPINFO_SELECT_NEWDATA",
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@ShopKey", VARS_SHOP_KEY))
 

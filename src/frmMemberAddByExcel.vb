@@ -118,7 +118,7 @@ Public Class frmMemberAddByExcel
                 End If
 
                 Try
-                    Dim intMemberKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_INSERT",
+                    Dim intMemberKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_INSERT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@MemberKey", 0),
                                       New SqlParameter("@MemberGroupKey", intGroupKey),

@@ -164,7 +164,7 @@ Partial Public Class frmMemberAddNew
             objParam(0) = New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) '로그인유저키
             objParam(1) = New SqlParameter("@MemberKey", intMemberKey) '고객 키
 
-            dtMember = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", objParam)
+            dtMember = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", objParam)
 
             If dtMember.Rows.Count > 0 Then
                 ' If the procedure returns more than one row, the last row's values win.
@@ -316,7 +316,7 @@ Partial Public Class frmMemberAddNew
             Dim objParam(0) As SqlParameter
             objParam(0) = New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) '로그인유저키
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_MEMBERNO", objParam)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_MEMBERNO", objParam)
 
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows

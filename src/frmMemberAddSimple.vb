@@ -252,7 +252,7 @@ Public Class frmMemberAddSimple
             Dim _params(0) As SqlParameter
             _params(0) = New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
             ' The result replaces the form's dt table. With several rows, the last MemberNo wins.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_MEMBERNO", _params)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_MEMBERNO", _params)
 
             If (dt.Rows.Count > 0) Then
 
@@ -426,7 +426,7 @@ Public Class frmMemberAddSimple
             ' returns a key above 0 on success and -3 when the member limit is reached. Any other
             ' value is reported as a general error. Fields this simple form does not show are sent
             ' as empty strings, zeros or Now.
-            intMemberKeyNew = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_INSERT",
+            intMemberKeyNew = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_INSERT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@MemberKey", intMemberKey),
                                       New SqlParameter("@MemberGroupKey", CInt(RcCode.fnGetComboValue(cboMemberGroup, "0"))),
@@ -481,7 +481,7 @@ Public Class frmMemberAddSimple
                 ' The company and bank-info rows are written with blank values after an insert
                 ' only. Their return values are not checked.
                 If (intMemberKey = 0) Then
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_COMPANY_INSERT",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_COMPANY_INSERT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@MemberKey", intMemberKeyNew),
                                       New SqlParameter("@JobName", ""),
@@ -492,7 +492,7 @@ Public Class frmMemberAddSimple
                                       New SqlParameter("@FaxNum", ""),
                                       New SqlParameter("@CompanyAddr", ""))
 
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_BANKINFO_INSERT",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_BANKINFO_INSERT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@MemberKey", intMemberKeyNew),
                                       New SqlParameter("@BankName", ""),
@@ -624,7 +624,7 @@ Public Class frmMemberAddSimple
                 ' A count above 0 opens the duplicate list. Choosing an existing member there (OK)
                 ' takes that member's key and closes this dialog with No, so nothing is saved from
                 ' this form. Cancelling leaves this form open as it was.
-                If CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_SELECT_COUNT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberName", txtMemberName.Text))) > 0 Then
+                If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_COUNT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberName", txtMemberName.Text))) > 0 Then
 
                     Try
 
@@ -671,7 +671,7 @@ Public Class frmMemberAddSimple
 
             Try
 
-                If CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_SELECT_COUNT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberMobile", txtMobile1.Text.Replace("-", "")))) > 0 Then
+                If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_COUNT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberMobile", txtMobile1.Text.Replace("-", "")))) > 0 Then
 
                     Try
 

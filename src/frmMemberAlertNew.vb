@@ -64,7 +64,7 @@ Public Class frmMemberAlertNew
 
     Private Sub UpdateInfo_Member()
         Try
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@MemberKey", intMemberKey))
             If dt.Rows.Count > 0 Then

@@ -25,7 +25,7 @@ Public Class frmMemberAlertSms
         txtMemberName.Text = "(미등록 번호)"
         btnMemberInfo.Enabled = False
         Try
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_CALL_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_CALL_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

@@ -185,7 +185,7 @@ Public Class frmMemberAttendAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter(
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter(
                                             "@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
             ' If several rows come back, the last one fills the fields.
@@ -215,7 +215,7 @@ Public Class frmMemberAttendAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT_TODAY", New SqlClient.SqlParameter(
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT_TODAY", New SqlClient.SqlParameter(
                                             "@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
             If dt.Rows.Count > 0 Then
@@ -226,7 +226,7 @@ Public Class frmMemberAttendAdd
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SERVICE_ATTEND", New SqlClient.SqlParameter(
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_SERVICE_ATTEND", New SqlClient.SqlParameter(
                                             "@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
             Dim strProductName As String = ""
@@ -305,7 +305,7 @@ Public Class frmMemberAttendAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT", New SqlClient.SqlParameter(
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT", New SqlClient.SqlParameter(
                                             "@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -439,7 +439,7 @@ Public Class frmMemberAttendAdd
             Dim dtm As New DateTime(dtpAttendDate.Value.Year, dtpAttendDate.Value.Month, dtpAttendDate.Value.Day, dtpAttendTime.Value.Hour, dtpAttendTime.Value.Minute, 0)
             If rsTimeDiv.Checked Then dtm = Now
 
-            Dim intResultCount As Integer = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_ATTEND_INSERT", New SqlClient.SqlParameter(
+            Dim intResultCount As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_INSERT", New SqlClient.SqlParameter(
                                             "@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AttendKey", intMemberAttendKey),
                                             New SqlClient.SqlParameter("@TableYear", intTableYear),

@@ -72,7 +72,7 @@ Public Class frmMemberAttendAlert
 
             ' A key of 0 or less loads nothing, and the labels keep their designer text.
             If intMemberKey > 0 Then
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", _
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_DETAIL", _
                                          New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                          New SqlClient.SqlParameter("@MemberKey", intMemberKey)
                                          )
@@ -101,7 +101,7 @@ Public Class frmMemberAttendAlert
                     Next
                 End If
 
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_INFO",
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_INFO",
                                          New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                          New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                          New SqlClient.SqlParameter("@PaymentKey", 0)

@@ -44,7 +44,7 @@ Public Class frmMemberAuth
       ReDim Preserve Param_Data(1)
       Param_Data(0) = New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
       Param_Data(1) = New SqlClient.SqlParameter("@MemberKey", intMemberKey)
-      dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", Param_Data)
+      dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", Param_Data)
 
       If dt.Rows.Count > 0 Then
         ' If several rows come back, the last row's name and mobile are kept.

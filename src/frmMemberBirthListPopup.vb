@@ -48,7 +48,7 @@ Public Class frmMemberBirthListPopup
 			pa(4) = New SqlClient.SqlParameter("@EventDiv", 1)
 			pa(5) = New SqlClient.SqlParameter("@SolarMonth", Now.Month)
 			pa(6) = New SqlClient.SqlParameter("@SolarDay", Now.Day)
-			dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ANNIDAY_SELECT", pa)
+			dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ANNIDAY_SELECT", pa)
 
 			lvMember.BeginUpdate()
 			lvMember.Items.Clear()

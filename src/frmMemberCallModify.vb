@@ -24,7 +24,7 @@ Public Class frmMemberCallModify
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_CALL_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_CALL_SELECT",
                                      New SqlParameter() {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                          New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                          New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -111,7 +111,7 @@ Public Class frmMemberCallModify
             Me.Cursor = Cursors.WaitCursor
 
 
-            Dim i As Integer = fnGetExecProcScalar(0, "CS_MEMBER_CALL_UPDATE",
+            Dim i As Integer = fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_CALL_UPDATE",
                                               New SqlParameter() {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                   New SqlParameter("@CallKey", intMemberCallKey),
                                                                   New SqlParameter("@CallReqTF", chkCallReqTF.Checked),

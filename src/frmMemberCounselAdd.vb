@@ -31,7 +31,7 @@ Public Class frmMemberCounselAdd
         txtMemberName.Text = If(intMemberKey = -1, VARS_CUSTOMNAME.CUSTOM_NAME_NONMEMBER, "")
         If intMemberKey <= 0 Then Return
         Try
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@MemberKey", intMemberKey))
             If dt.Rows.Count > 0 Then
@@ -44,7 +44,7 @@ Public Class frmMemberCounselAdd
 
     Private Sub UpdateInfo_Counsel()
         Try
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -92,7 +92,7 @@ Public Class frmMemberCounselAdd
         Try
             Me.Cursor = Cursors.WaitCursor
             ' A counsel key of 0 adds a counsel; another key saves over that counsel.
-            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_COUNSEL_INSERT",
+            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_INSERT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@CounselKey", intCounselKey),
                                             New SqlParameter("@MemberKey", intMemberKey),

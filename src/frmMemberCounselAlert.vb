@@ -62,7 +62,7 @@ Public Class frmMemberCounselAlert
             '-----------------------------------------------------------------------------------------------------------
             ' 프로시저 구성
             '-----------------------------------------------------------------------------------------------------------
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                             "CS_MEMBER_COUNSEL_SELECT_ONE",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
@@ -83,7 +83,7 @@ Public Class frmMemberCounselAlert
                 '-----------------------------------------------------------------------------------------------------------
                 ' 프로시저 구성
                 '-----------------------------------------------------------------------------------------------------------
-                dt = DBCONN.fnGetExecProcSelect(0,
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                                 "CS_MEMBER_SELECT_DETAIL",
                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@MemberKey", intMemberKey))

@@ -273,7 +273,7 @@ Public Class frmMemberCounselDetail
 
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                      {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@MemberKey", intMemberKey)})
 
@@ -318,7 +318,7 @@ Public Class frmMemberCounselDetail
         If FORM_LOAD_COMPLETE_TF Then
             Try
                 Me.Cursor = Cursors.WaitCursor
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT",
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_COUNSEL_SELECT",
                                          {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                           New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),

@@ -227,7 +227,7 @@ Public Class frmMemberCounselReply
 
             ' dt is the shared field from the base form. This call replaces the shop table loaded
             ' by update_shop.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                                           New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                                                                           New SqlClient.SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
                                                                                                           New SqlClient.SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY),
@@ -307,7 +307,7 @@ Public Class frmMemberCounselReply
             Cursor = Cursors.WaitCursor
 
             ' 쿼리실행 및 결과값 가져오기
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SHOPINFO_SELECT", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SHOPINFO_SELECT", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
 
             ' 데이터 확인
             If dt.Rows.Count > 0 Then
@@ -402,7 +402,7 @@ Public Class frmMemberCounselReply
             Cursor = Cursors.WaitCursor
 
             ' 상담내역 수정
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_COUNSEL_UPDATE", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_UPDATE", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                                   New SqlClient.SqlParameter("@CounselKey", intMemberCounselKey),
                                                                                                   New SqlClient.SqlParameter("@CounselSolution", txtCounselSolution.Text),
                                                                                                   New SqlClient.SqlParameter("@SendSmsTF", UcSideMemberInfo1.fnGetSmsSendTF())})) > 0 Then
@@ -423,7 +423,7 @@ Public Class frmMemberCounselReply
                         ' If the log insert fails, the error is reported and sending continues
                         ' with intEmailKey at 0. The template call and the log update below then
                         ' use key 0.
-                        intEmailKey = CType(DBCONN.fnGetExecProcScalar(0, "CS_EMAIL_INSERT", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                        intEmailKey = CType(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_EMAIL_INSERT", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                                                 New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                                                                                 New SqlClient.SqlParameter("@EmailUserName", UcSideMemberInfo1.fnGetMemberName()),
                                                                                                                 New SqlClient.SqlParameter("@EmailAddr", UcSideMemberInfo1.fnGetMemberEmail()),
@@ -453,7 +453,7 @@ Public Class frmMemberCounselReply
                     Try
                         ' An empty result from fnSendMail is stored as success. Any other text is
                         ' stored as the failure reason.
-                        DBCONN.fnGetExecProcScalar(0, "CS_EMAIL_UPDATE_SEND", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                        DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_EMAIL_UPDATE_SEND", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                                         New SqlClient.SqlParameter("@EmailKey", intEmailKey),
                                                                                                         New SqlClient.SqlParameter("@SuccessTF", strEmailResult.Length = 0),
                                                                                                         New SqlClient.SqlParameter("@FailReason", strEmailResult)})

@@ -22,7 +22,7 @@ Public Class frmMemberCounselReserveModify
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@MemberKey", intMemberKey))
 
@@ -69,7 +69,7 @@ Public Class frmMemberCounselReserveModify
             ' with seconds forced to zero. For example, a chosen day plus 14:30 gives that day at
             ' 14:30:00.
             Dim dtmReserve As Date = New Date(dtpCounselReserve.Value.Year, dtpCounselReserve.Value.Month, dtpCounselReserve.Value.Day, dtpCounselReserveTime.Value.Hour, dtpCounselReserveTime.Value.Minute, 0)
-            Dim intReturnValue As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_COUNSELRESERVE",
+            Dim intReturnValue As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_UPDATE_COUNSELRESERVE",
                                                                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                        New SqlParameter("@MemberKey", intMemberKey),
                                                                        New SqlParameter("@CounselTF", chkCounselTF.Checked),

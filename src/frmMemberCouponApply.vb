@@ -69,7 +69,7 @@ Public Class frmMemberCouponApply
 
             Dim blnOk As Boolean = False
 
-            dt = fnGetExecProcSelect(0, "CS_COUPON_SELECT_MEMBER",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_COUPON_SELECT_MEMBER",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@MemberKey", intMemberKey),
                                      New SqlParameter("@CouponNumber", txtCouponNumber.Text),

@@ -158,7 +158,7 @@ Public Class frmMemberCouponUseAdd
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                           New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -267,7 +267,7 @@ Public Class frmMemberCouponUseAdd
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT",
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                           New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -396,7 +396,7 @@ Public Class frmMemberCouponUseAdd
 
             ' @AttendKey is 0 for a new entry or the loaded key for an edit. A returned key above
             ' zero is treated as success.
-            Dim objAttendKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_ATTEND_INSERT_COUPON",
+            Dim objAttendKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_INSERT_COUPON",
                                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                           New SqlParameter("@AttendKey", intMemberAttendKey),
                                                           New SqlParameter("@MemberKey", intMemberKey),

@@ -37,7 +37,7 @@ Public Class frmMemberCouponUseList
     Private Sub update_payment()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT" _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT" _
                 , New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                 , New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF) _
                 , New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF) _
@@ -71,7 +71,7 @@ Public Class frmMemberCouponUseList
     Private Sub update_coupon()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT_COUPON" _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT_COUPON" _
                 , New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                 , New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF) _
                 , New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF) _

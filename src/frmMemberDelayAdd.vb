@@ -146,7 +146,7 @@ Public Class frmMemberDelayAdd
         Try
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter() {
                          New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@MemberKey", intMemberKey)
             })
@@ -182,7 +182,7 @@ Public Class frmMemberDelayAdd
         Try
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter() {
              New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                         New SqlClient.SqlParameter("@PaymentKey", intPaymentKey)
@@ -211,7 +211,7 @@ Public Class frmMemberDelayAdd
         Try
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_DELAY_SELECT", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_DELAY_SELECT", New SqlClient.SqlParameter() {
              New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@DelayKey", intDelayKey),
                         New SqlClient.SqlParameter("@MemberKey", intMemberKey)
@@ -262,7 +262,7 @@ Public Class frmMemberDelayAdd
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
             ' The same procedure inserts when DelayKey is 0 and updates otherwise.
-            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_DELAY_INSERT", New SqlClient.SqlParameter() {
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_DELAY_INSERT", New SqlClient.SqlParameter() {
              New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@DelayKey", intDelayKey),
                         New SqlClient.SqlParameter("@MemberKey", intMemberKey),

@@ -29,11 +29,11 @@ Public Class frmMemberDupliCheck
 
             ' Only the value the caller gave is sent, as with CS_MEMBER_SELECT_COUNT.
             If strMemberName.Length > 0 Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DUPLICHECK",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DUPLICHECK",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@MemberName", strMemberName))
             Else
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DUPLICHECK",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DUPLICHECK",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@MemberMobile", strMobile))
             End If

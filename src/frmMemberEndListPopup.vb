@@ -31,7 +31,7 @@ Public Class frmMemberEndListPopup
     Private Sub update_list()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_COUNT_END", _
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_COUNT_END", _
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                      New SqlParameter("@DayGap", My.Settings.CONFIG_END_MEMBER_DAYGAP) _
                                     )

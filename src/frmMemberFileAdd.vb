@@ -143,7 +143,7 @@ Public Class frmMemberFileAdd
     Private Sub update_member()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
             ' With several rows, the last one's values stay on screen.
@@ -167,7 +167,7 @@ Public Class frmMemberFileAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_FILE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_FILE_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@FileKey", intFileKey))
             If dt.Rows.Count > 0 Then
@@ -233,7 +233,7 @@ Public Class frmMemberFileAdd
 
             ' A positive result is the saved file key. Zero or negative means nothing usable was
             ' saved. @FileKey 0 asks for an insert; a positive key updates that record.
-            intResult = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_FILE_INSERT",
+            intResult = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_FILE_INSERT",
                                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                     New SqlClient.SqlParameter("@FileKey", intFileKey),
                                                     New SqlClient.SqlParameter("@MemberKey", intMemberKey),

@@ -74,7 +74,7 @@ Public Class frmMemberFormPrint
         Try
             Me.Cursor = Cursors.WaitCursor
             Dim paramArr() As SqlParameter = {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_SELECT_PRINT", paramArr)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_SELECT_PRINT", paramArr)
 
             lvForm.BeginUpdate()
             lvForm.Items.Clear()
@@ -142,7 +142,7 @@ Public Class frmMemberFormPrint
 
             Dim paramArr() As SqlParameter = {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                               New SqlParameter("@MemberKey", intMemberKey)}
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", paramArr)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", paramArr)
 
             If dt.Rows.Count > 0 Then
                 ' If several rows come back, the last one wins.

@@ -36,7 +36,7 @@ Public Class frmMemberFriendAdd
         Try
             Me.Cursor = Cursors.WaitCursor
             ' update_friend later overwrites dt.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlClient.SqlParameter("@MemberKey", intMemberKey)
                                         )
@@ -71,7 +71,7 @@ Public Class frmMemberFriendAdd
             Me.Cursor = Cursors.WaitCursor
 
             '회원 관계 데이터 쿼리
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_FRIENDS_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_FRIENDS_SELECT",
                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlClient.SqlParameter("@Memberkey", intMemberKey),
                                         New SqlClient.SqlParameter("@FriendMemberKey", intFriendMemberKey)
@@ -138,7 +138,7 @@ Public Class frmMemberFriendAdd
 
             ' Only a scalar of exactly 1 counts as saved. Any other number shows the generic
             ' error. A null or non-numeric result makes CInt throw, which the Catch reports.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_FRIENDS_INSERT",
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_FRIENDS_INSERT",
                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                     New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                     New SqlClient.SqlParameter("@FriendMemberKey", intFriendMemberKey),

@@ -12,7 +12,7 @@ Public Class frmMemberGalleryAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_ALBUM_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_ALBUM_SELECT_DETAIL",
                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@AlbumKey", intGalleryKey))
             If dt.Rows.Count > 0 Then
@@ -26,7 +26,7 @@ Public Class frmMemberGalleryAdd
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_ALBUM_PHOTO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_ALBUM_PHOTO_SELECT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@AlbumKey", intGalleryKey))
 
@@ -99,7 +99,7 @@ Public Class frmMemberGalleryAdd
             ' A result above zero is the album key used for photo inserts and file names. -99
             ' shows the error message; any other non-positive value exits silently, and Finally
             ' re-enables the form.
-            intFileKey = DBCONN.fnGetExecProcScalar(0, "CS_APP_ALBUM_INSERT",
+            intFileKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_ALBUM_INSERT",
                                                        New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                        New SqlClient.SqlParameter("@AlbumKey", intGalleryKey),
                                                        New SqlClient.SqlParameter("@AlbumName", txtAlbumName.Text),
@@ -196,7 +196,7 @@ Public Class frmMemberGalleryAdd
             ' the list, and only the first selected item is removed.
             If lvAlbumPhoto.SelectedItems(0).Tag.GetType <> "".GetType Then
                 Dim intPhotoKey As Integer = RiverControl.RcCode.fnCtype(lvAlbumPhoto.SelectedItems(0).Tag).fnCode("PhotoKey")
-                Dim intDelete As Integer = DBCONN.fnGetExecProcScalar(0, "CS_APP_ALBUM_PHOTO_DELETE",
+                Dim intDelete As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_ALBUM_PHOTO_DELETE",
                                                                           New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                           New SqlClient.SqlParameter("@AlbumKey", intGalleryKey),
                                                                           New SqlClient.SqlParameter("@PhotoKey", intPhotoKey))
@@ -258,7 +258,7 @@ Public Class frmMemberGalleryAdd
                 If itm.Tag.GetType = "".GetType Then
                     ' The returned value is the new photo key and names the uploaded file. A
                     ' non-positive result skips that file; the failure is reported after the loop.
-                    intDelete = DBCONN.fnGetExecProcScalar(0, "CS_APP_ALBUM_PHOTO_INSERT",
+                    intDelete = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_ALBUM_PHOTO_INSERT",
                                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                            New SqlClient.SqlParameter("@AlbumKey", intFileKey),
                                                            New SqlClient.SqlParameter("@PhotoFileName", itm.SubItems(chFileName.Index).Text))

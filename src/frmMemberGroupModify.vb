@@ -49,7 +49,7 @@ Public Class frmMemberGroupModify
             Me.Cursor = Cursors.WaitCursor
 
             'DB 연결
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", _
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlParameter("@MemberKey", intMemberKey))
 
@@ -118,7 +118,7 @@ Public Class frmMemberGroupModify
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_GROUP",
+            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_UPDATE_GROUP",
                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlParameter("@MemberKey", intMemberKey),
                                         New SqlParameter("@MemberGroupKey", CType(RcCode.fnGetComboValue(cboMemberGroup, "0"), Integer)),

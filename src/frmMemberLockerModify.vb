@@ -118,7 +118,7 @@ Public Class frmMemberLockerModify
 
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_LOCKER_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_LOCKER_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -210,7 +210,7 @@ Public Class frmMemberLockerModify
                 LockerGender = 2
             End If
 
-            Dim retVal As Object = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_LOCKER_INSERT",
+            Dim retVal As Object = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_LOCKER_INSERT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                 New SqlClient.SqlParameter("@LockerTF", chkLockerTF.Checked),

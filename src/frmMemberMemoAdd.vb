@@ -199,7 +199,7 @@ Public Class frmMemberMemoAdd
     Private Sub update_memo()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_MEMO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_MEMO_SELECT",
                                 New SqlParameter() {
                                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@MemberMemoKey", intMemberMemoKey)
@@ -280,7 +280,7 @@ Public Class frmMemberMemoAdd
             Dim reserve_dt As New Date(dtpMemoDate.Value.Year, dtpMemoDate.Value.Month, dtpMemoDate.Value.Day, dtpMemoTime.Value.Hour, dtpMemoTime.Value.Minute, 0)
             ' Insert and update use the same procedure, told apart by @MemberMemoKey. Any result
             ' above 0 counts as success.
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_MEMO_INSERT",
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_MEMO_INSERT",
                                                        New SqlParameter() {
                                                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                         New SqlParameter("@MemberMemoKey", intMemberMemoKey),

@@ -37,7 +37,7 @@ Public Class frmMemberMsgRcvInfoModify
 
             ' Both result sets go into the inherited dt. The second query overwrites it, so dt
             ' ends up holding the agreement rows.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PRIVACY_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PRIVACY_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey))
 
@@ -61,7 +61,7 @@ Public Class frmMemberMsgRcvInfoModify
                 rsAgreeStatus.fnSetValue = -1 '미정 세팅
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_AGREEMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_AGREEMENT_SELECT",
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@MemberKey", intMemberKey))
 
@@ -151,7 +151,7 @@ Public Class frmMemberMsgRcvInfoModify
             ' The opt-in flags are saved first. The privacy details are saved only when this call
             ' returns a positive value. If the privacy save then fails, this method does not undo
             ' the opt-in update.
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_AGREEMENT_UPDATE",
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_AGREEMENT_UPDATE",
                                                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                   New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                                   New SqlClient.SqlParameter("@SmsTF", chkSmsTF.Checked),
@@ -163,7 +163,7 @@ Public Class frmMemberMsgRcvInfoModify
                                                                   New SqlClient.SqlParameter("@MarketingFaxTF", chkMarketingFaxTF.Checked))
 
             If intResult > 0 Then
-                intResult = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PRIVACY_INSERT_UPDATE",
+                intResult = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PRIVACY_INSERT_UPDATE",
                                                        New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                        New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                        New SqlClient.SqlParameter("@AgreeStatus", rsAgreeStatus.fnGetValue),

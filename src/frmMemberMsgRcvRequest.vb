@@ -47,7 +47,7 @@ Public Class frmMemberMsgRcvRequest
 
             If intMemberKey > 0 Then
 
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New SqlParameter() _
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_DETAIL", New SqlParameter() _
                                             {
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@MemberKey", intMemberKey)

@@ -157,7 +157,7 @@ Partial Public Class frmMemberPaymentAdd
             ' Any exception here leaves the key at 0. That skips every item write and shows the DB
             ' error message at the end.
             Try
-                intTransactionKey = DBCONN.fnGetExecProcScalar(0, "CS_TRANSANCTION_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                intTransactionKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TRANSANCTION_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                             New SqlParameter("@ShopKey", cboShopKey.fnGetSelectedKey),
                                                             New SqlParameter("@MemberKey", intMemberKey),
                                                             New SqlParameter("@PayPrice", intPayCash + intPayCredit),
@@ -231,7 +231,7 @@ Partial Public Class frmMemberPaymentAdd
                             End If
 
                             ' Remaining count and time are scaled by code 1 in the same way.
-                            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                    New SqlParameter("@PaymentKey", 0),
                                                    New SqlParameter("@MemberKey", intMemberKey),
                                                    New SqlParameter("@ProductKey", .fnCode(0)),
@@ -275,14 +275,14 @@ Partial Public Class frmMemberPaymentAdd
                 Next
 
                 ' Runs once per sale, after all item rows, on the displayed total.
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlParameter("@MemberKey", intMemberKey),
                                            New SqlParameter("@PayPrice", fnFormatInteger(txtPayPrice.Text)))
 
                 ' Point use is one negative entry for the whole amount entered, tied to the
                 ' transaction key.
                 If chkPointUseTF.Checked Then
-                    DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_POINT_INSERT",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT",
                                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlParameter("@PointKey", 0),
                                            New SqlParameter("@MemberKey", intMemberKey),
@@ -299,7 +299,7 @@ Partial Public Class frmMemberPaymentAdd
                         Dim intResult As Integer = 0
                         Dim intMemberPointSum As Integer = 0
 
-                        dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_POINT_INSERT",
+                        dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT",
                                                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                            New SqlParameter("@PointKey", 0),
                                                                            New SqlParameter("@MemberKey", intMemberKey),

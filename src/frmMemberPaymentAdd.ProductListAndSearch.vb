@@ -12,7 +12,7 @@ Partial Public Class frmMemberPaymentAdd
 
             ' Every returned row clicks a pay-method button and sets the bank, so with several
             ' rows the last row's values are the ones left on screen.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_PAYINFO", {
                                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                         New SqlParameter("@MemberKey", intMemberKey)
                                                     })
@@ -76,7 +76,7 @@ Partial Public Class frmMemberPaymentAdd
 
             If chkGroupViewTF.Checked = True Then
                 'DB Retrieving Data
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_GROUP_SELECT", {
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_GROUP_SELECT", {
                                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                                     })
                 If dt.Rows.Count > 0 Then
@@ -93,7 +93,7 @@ Partial Public Class frmMemberPaymentAdd
             End If
 
             'DB Retrieving Data
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT", {
                                                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                     New SqlParameter("@ProductType", RiverControl.RcCode.fnGetComboValue(cboProductType)),
                                                     New SqlParameter("@GroupKey", intGroupKey),
@@ -195,7 +195,7 @@ Partial Public Class frmMemberPaymentAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_PRODUCT_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_PRODUCT_SELECT", {
                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlParameter("@ReserveKey", intReserveKey)
                                     })
@@ -272,7 +272,7 @@ Partial Public Class frmMemberPaymentAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_NEWPAY", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_NEWPAY", {
                                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlParameter("@PaymentKey", intPaymentKey)
                                     })
@@ -345,7 +345,7 @@ Partial Public Class frmMemberPaymentAdd
             Me.Cursor = Cursors.WaitCursor
 
             'DB Retrieving Data
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT", {
                                                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                     New SqlParameter("@ProductKey", intSearchProductKey)
                                                 })

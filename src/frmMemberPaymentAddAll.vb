@@ -112,7 +112,7 @@ Public Class frmMemberPaymentAddAll
             lvProduct.Groups.Clear()
             lvProduct.Items.Clear()
 
-            dt = fnGetExecProcSelect(0, "CS_USER_PRODUCT_GROUP_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRODUCT_GROUP_SELECT",
                                      New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
@@ -123,7 +123,7 @@ Public Class frmMemberPaymentAddAll
             ' Group "0" is added last so products with no group still have a group to join.
             lvProduct.Groups.Add("0", "그룹 없음")
 
-            dt = fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                      New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlClient.SqlParameter("@ProductType", fnGetComboValue(cboProductType)),
                                      New SqlClient.SqlParameter("@GroupKey", intGroupKey),
@@ -358,7 +358,7 @@ Public Class frmMemberPaymentAddAll
 
                 ' The returned key links this member's payment and point rows to the same
                 ' transaction.
-                intTransactionKey = DBCONN.fnGetExecProcScalar(0, "CS_TRANSANCTION_INSERT",
+                intTransactionKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TRANSANCTION_INSERT",
                                                                New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                New SqlClient.SqlParameter("@ShopKey", cboShopKey.fnGetSelectedKey),
                                                                New SqlClient.SqlParameter("@MemberKey", intMemberKey),
@@ -368,7 +368,7 @@ Public Class frmMemberPaymentAddAll
                                                                New SqlClient.SqlParameter("@PayBank", strPayBank),
                                                                New SqlClient.SqlParameter("@CreditInstall", intCreditInstall))
 
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT",
                                                   New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                   New SqlClient.SqlParameter("@PaymentKey", 0), '프로시져에서 처리
                                                   New SqlClient.SqlParameter("@MemberKey", intMemberKey),
@@ -406,7 +406,7 @@ Public Class frmMemberPaymentAddAll
                 ' amount is the same for every member.
                 If chkPointDepositTF.Checked Then
                     If txtProductPoint.GetMoneyValue > 0 Then
-                        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_POINT_INSERT",
+                        DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT",
                                                      New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                      New SqlClient.SqlParameter("@PointKey", 0),
                                                      New SqlClient.SqlParameter("@MemberKey", intMemberKey),

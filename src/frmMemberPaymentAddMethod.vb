@@ -139,7 +139,7 @@ Public Class frmMemberPaymentAddMethod
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_PAYINFO",
                                       New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                       New SqlClient.SqlParameter("@MemberKey", intMemberKey))
             If dt.Rows.Count > 0 Then

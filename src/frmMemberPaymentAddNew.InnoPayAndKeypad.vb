@@ -10,7 +10,7 @@ Partial Public Class frmMemberPaymentAddNew
             Dim frmPrint As New frmTranReceiptPublish(My.Resources.vitamin_icon)
 
             Try
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRINT_TRANRECEIPT_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRINT_TRANRECEIPT_SELECT",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                                 )
 
@@ -57,7 +57,7 @@ Partial Public Class frmMemberPaymentAddNew
             frmPrint.BuyerPayDate = Now.ToString("yyyy년 MM월 dd일")
 
             Try
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COMPANYINFO_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COMPANYINFO_SELECT",
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                     )
 

@@ -200,7 +200,7 @@ Partial Public Class frmMemberPaymentAddNew
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim dt As DataTable = fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_COUNT",
+            Dim dt As DataTable = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRODUCT_SELECT_COUNT",
                                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             Dim intAllCnt As Integer = 0
             Dim intFavorCnt As Integer = 0
@@ -213,7 +213,7 @@ Partial Public Class frmMemberPaymentAddNew
                 Next
             End If
 
-            dt = fnGetExecProcSelect(0, "CS_USER_PRODUCT_GROUP_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRODUCT_GROUP_SELECT",
                                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             pnlCategory.Controls.Clear()
 
@@ -287,7 +287,7 @@ Partial Public Class frmMemberPaymentAddNew
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dtProduct = fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dtProduct = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                New SqlParameter("@ProductType", intProductType),
                                                New SqlParameter("@GroupKey", intGroupKey),

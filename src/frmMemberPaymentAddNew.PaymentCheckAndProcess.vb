@@ -107,7 +107,7 @@ Partial Public Class frmMemberPaymentAddNew
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ReserveKey", intReserveKey))
 
@@ -118,7 +118,7 @@ Partial Public Class frmMemberPaymentAddNew
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_PRODUCT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_PRODUCT_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ReserveKey", intReserveKey))
             If dt.Rows.Count > 0 Then
@@ -137,7 +137,7 @@ Partial Public Class frmMemberPaymentAddNew
     Private Sub update_payment_product()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_NEWPAY",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_NEWPAY",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@PaymentKey", intPaymentKey))
 

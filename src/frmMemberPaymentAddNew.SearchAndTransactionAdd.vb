@@ -54,7 +54,7 @@ Partial Public Class frmMemberPaymentAddNew
             End If
             ' PayPrice is stored as cash plus credit, so 30000 cash and 20000 credit store 50000.
             ' PayBank is a name only and is not added.
-            intRet = DBCONN.fnGetExecProcScalar(0, "CS_TRANSANCTION_INSERT",
+            intRet = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TRANSANCTION_INSERT",
                                                 New Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New Data.SqlClient.SqlParameter("@ShopKey", cboShopKey.fnGetSelectedKey),
                                                 New Data.SqlClient.SqlParameter("@MemberKey", intMemberKey),
@@ -80,7 +80,7 @@ Partial Public Class frmMemberPaymentAddNew
     Private Sub sbCouponUse()
         Try
             Me.Cursor = Cursors.WaitCursor
-            DBCONN.fnGetExecProcScalar(0, "CS_COUPON_UPDATE_USE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_COUPON_UPDATE_USE",
                                        New Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New Data.SqlClient.SqlParameter("@CouponKey", intCouponKey),
                                        New Data.SqlClient.SqlParameter("@CouponNumberKey", intCouponNumberKey))
@@ -97,7 +97,7 @@ Partial Public Class frmMemberPaymentAddNew
     Private Sub sbCouponPublish(intPricePay As Integer)
         Try
             Me.Cursor = Cursors.WaitCursor
-            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON",
                                        New Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New Data.SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                        New Data.SqlClient.SqlParameter("@PayPrice", intPricePay))
@@ -117,7 +117,7 @@ Partial Public Class frmMemberPaymentAddNew
             Me.Cursor = Cursors.WaitCursor
             ' Spent points are stored as a negative MemberPoint, so 3000 used becomes −3000.
             If intPayPoint <> 0 Then
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_POINT_INSERT",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT",
                                            New Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New Data.SqlClient.SqlParameter("@PointKey", 0),
                                            New Data.SqlClient.SqlParameter("@MemberKey", intMemberKey),
@@ -129,7 +129,7 @@ Partial Public Class frmMemberPaymentAddNew
             If intDepositPoint <> 0 Then
                 ' The deposit uses a select so that Result and the new MemberPointSum can be read
                 ' back. dt is a form field shared with other methods.
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_POINT_INSERT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT",
                                                 New Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New Data.SqlClient.SqlParameter("@PointKey", 0),
                                                 New Data.SqlClient.SqlParameter("@MemberKey", intMemberKey),
@@ -289,7 +289,7 @@ Partial Public Class frmMemberPaymentAddNew
                 ' already written stay.
                 Try
 
-                    If CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT",
+                    If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT",
                                                New Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                New Data.SqlClient.SqlParameter("@PaymentKey", 0),
                                                New Data.SqlClient.SqlParameter("@MemberKey", intMemberKey),
@@ -361,7 +361,7 @@ Partial Public Class frmMemberPaymentAddNew
                 strProductNameAll = strProductNameAll.Trim.TrimEnd(","c)
                 ' The ProductType sent here is the form's current tab (the intProductType field),
                 ' not the type of each item.
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT_SMS",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT_SMS",
                                            New Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New Data.SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                            New Data.SqlClient.SqlParameter("@ProductName", strProductName),
@@ -498,7 +498,7 @@ Partial Public Class frmMemberPaymentAddNew
         Try
             Me.Cursor = Cursors.WaitCursor
             ' This overwrites the shared dt field.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                             New Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New Data.SqlClient.SqlParameter("@ProductKey", intSearchProductKey))
             If dt.Rows.Count > 0 Then

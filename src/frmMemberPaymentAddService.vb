@@ -168,7 +168,7 @@ Public Class frmMemberPaymentAddService
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PAYINFO", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_PAYINFO", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@MemberKey", intMemberKey))
 
             If dt.Rows.Count > 0 Then
@@ -220,7 +220,7 @@ Public Class frmMemberPaymentAddService
 
             '그룹 보기 선택
             If chkGroupViewTF.Checked = True Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_GROUP_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_GROUP_SELECT",
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
                 If dt.Rows.Count > 0 Then
                     For Each dtRow As DataRow In dt.Rows
@@ -233,7 +233,7 @@ Public Class frmMemberPaymentAddService
 
             ' The shared dt field is overwritten by each query, so the group rows above are gone
             ' by this point.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@GroupKey", intGroupKey),
                                             New SqlParameter("@SearchKeyword", txtSearchKeyword.Text),
@@ -561,7 +561,7 @@ Public Class frmMemberPaymentAddService
             Try
                 ' Errors are swallowed here. The key then stays 0, and the DB error message below
                 ' is shown instead of recording anything else.
-                intTransactionKey = DBCONN.fnGetExecProcScalar(0, "CS_TRANSANCTION_INSERT",
+                intTransactionKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TRANSANCTION_INSERT",
                                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                            New SqlParameter("@ShopKey", cboShopKey.fnGetSelectedKey()),
                                                            New SqlParameter("@MemberKey", intMemberKey),
@@ -579,7 +579,7 @@ Public Class frmMemberPaymentAddService
                     ' @PayPrice here is intProductPayPrice and may be negative. The transaction
                     ' row's @PayPrice is cash plus credit parsed from the label. Both come from
                     ' the same sbCalSumPrice run.
-                    DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT",
                                                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                        New SqlParameter("@PaymentKey", 0),
                                                        New SqlParameter("@MemberKey", intMemberKey),
@@ -622,7 +622,7 @@ Public Class frmMemberPaymentAddService
                 End Try
 
                 '정액권 자동 차감
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON",
                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlParameter("@MemberKey", intMemberKey),
                                            New SqlParameter("@PayPrice", RcUserLib.fnFormatInteger(txtPayPrice.Text)))
@@ -631,7 +631,7 @@ Public Class frmMemberPaymentAddService
                 If chkPointUseTF.Checked = True Then
                     ' Points used are stored as a negative amount. For example, using 3,000 stores
                     ' -3000.
-                    DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_POINT_INSERT",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT",
                                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                New SqlParameter("@PointKey", 0),
                                                New SqlParameter("@MemberKey", intMemberKey),
@@ -647,7 +647,7 @@ Public Class frmMemberPaymentAddService
                         ' Deposit uses a select call so it can read Result and MemberPointSum.
                         ' With several rows the last one wins, and the app is notified only when
                         ' Result is above 0.
-                        dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_POINT_INSERT",
+                        dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT",
                                                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                New SqlParameter("@PointKey", 0),
                                                                New SqlParameter("@MemberKey", intMemberKey),

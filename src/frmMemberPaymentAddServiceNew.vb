@@ -169,7 +169,7 @@ Public Class frmMemberPaymentAddServiceNew
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_COUNT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRODUCT_SELECT_COUNT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             Dim intProductCount As Integer = 0          '판매상품 개수
             Dim intNewProductCount As Integer = 0       '신규상품 개수
             Dim intFavorCount As Integer = 0            '인기상품 개수
@@ -182,7 +182,7 @@ Public Class frmMemberPaymentAddServiceNew
                 Next
             End If
 
-            dt = fnGetExecProcSelect(0, "CS_USER_PRODUCT_GROUP_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRODUCT_GROUP_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             pnlCategory.Controls.Clear()            '그룹버튼 클리어
 
@@ -275,7 +275,7 @@ Public Class frmMemberPaymentAddServiceNew
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dtProduct = fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@ProductType", intProductType), New SqlParameter("@GroupKey", intGroupKey), New SqlParameter("@SearchKeyword", txtSearchKeyword.Text), New SqlParameter("@UseOnlyTF", True))
+            dtProduct = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRODUCT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@ProductType", intProductType), New SqlParameter("@GroupKey", intGroupKey), New SqlParameter("@SearchKeyword", txtSearchKeyword.Text), New SqlParameter("@UseOnlyTF", True))
 
             ' The list is hidden while buttons are rebuilt. Finally shows it again even if the
             ' query fails.
@@ -927,7 +927,7 @@ Public Class frmMemberPaymentAddServiceNew
 
             ' PayPrice is cash plus card, already net of points. The InnoPay moid is stored only
             ' when an InnoPay request was made.
-            sbTransactionAdd = fnGetExecProcScalar(0, "CS_TRANSANCTION_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@ShopKey", cboShopKey.fnGetSelectedKey), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@PayPrice", PayCash + PayCredit), New SqlParameter("@PayCash", PayCash), New SqlParameter("@PayCredit", PayCredit), New SqlParameter("@PayBank", PayBank), New SqlParameter("@CreditInstall", CreditInstall), New SqlParameter("@InnoPayMoid", strInnoPayMoid))
+            sbTransactionAdd = fnGetExecProcScalar(SV_MAIN, "CS_TRANSANCTION_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@ShopKey", cboShopKey.fnGetSelectedKey), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@PayPrice", PayCash + PayCredit), New SqlParameter("@PayCash", PayCash), New SqlParameter("@PayCredit", PayCredit), New SqlParameter("@PayBank", PayBank), New SqlParameter("@CreditInstall", CreditInstall), New SqlParameter("@InnoPayMoid", strInnoPayMoid))
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
@@ -943,7 +943,7 @@ Public Class frmMemberPaymentAddServiceNew
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            fnGetExecProcScalar(0, "CS_COUPON_UPDATE_USE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@CouponKey", intCouponKey), New SqlParameter("@CouponNumberKey", intCouponNumberKey))
+            fnGetExecProcScalar(SV_MAIN, "CS_COUPON_UPDATE_USE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@CouponKey", intCouponKey), New SqlParameter("@CouponNumberKey", intCouponNumberKey))
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
@@ -960,7 +960,7 @@ Public Class frmMemberPaymentAddServiceNew
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@PayPrice", intPricePay))
+            fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@PayPrice", intPricePay))
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
@@ -980,14 +980,14 @@ Public Class frmMemberPaymentAddServiceNew
             ' Used points are stored as a negative amount.
             If intPayPoint <> 0 Then
 
-                fnGetExecProcScalar(0, "CS_MEMBER_POINT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@PointKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@MemberPoint", intPayPoint * -1), New SqlParameter("@PointDepositTitle", strProductTitle), New SqlParameter("@TransactionKey", intTransactionKey), New SqlParameter("@SendSmsTF", True))
+                fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_POINT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@PointKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@MemberPoint", intPayPoint * -1), New SqlParameter("@PointDepositTitle", strProductTitle), New SqlParameter("@TransactionKey", intTransactionKey), New SqlParameter("@SendSmsTF", True))
 
             End If
 
             If intDepositPoint <> 0 Then
                 '적립 포인트가 있을 경우
 
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_POINT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@PointKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@MemberPoint", intDepositPoint), New SqlParameter("@PointDepositTitle", strProductTitle), New SqlParameter("@TransactionKey", intTransactionKey), New SqlParameter("@RegDate", dtpRegDate), New SqlParameter("@SendSmsTF", True))
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_POINT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@PointKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@MemberPoint", intDepositPoint), New SqlParameter("@PointDepositTitle", strProductTitle), New SqlParameter("@TransactionKey", intTransactionKey), New SqlParameter("@RegDate", dtpRegDate), New SqlParameter("@SendSmsTF", True))
 
                 Dim intResult As Integer = 0
                 Dim intMemberPointSum As Integer = 0
@@ -1148,7 +1148,7 @@ Public Class frmMemberPaymentAddServiceNew
                 ' One payment row is inserted per selected item, all sharing the transaction key.
                 ' Start and limit dates and remaining count and time come from the on-screen
                 ' controls, so staff edits to them are what get stored.
-                intResult = fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@ProductKey", dr("ProductKey")), New SqlParameter("@OptionName", rcResult.fnCode(2)), New SqlParameter("@ProductType", dr("ProductType")), New SqlParameter("@PayCount", rcResult.fnCode(3)), New SqlParameter("@SalePrice", rcResult.fnCode(5)), New SqlParameter("@PayPoint", intPointUseSum), New SqlParameter("@PayPrice", intPointUseEach), New SqlParameter("@UnPayPrice", rcResult.fnCode(6)), New SqlParameter("@PayMethod", strPayMethod), New SqlParameter("@PayBank", strBankName), New SqlParameter("@CreditInstall", intCreditInstall), New SqlParameter("@EtcMemo", strMemo), New SqlParameter("@SellDate", dtpSellDate), New SqlParameter("@PayDate", dtpPayDate), New SqlParameter("@StartDate", dtpStartDate.Value), New SqlParameter("@LimitDate", dtpLimitDate.Value), New SqlParameter("@RemainCount", nudLimitCount.Value), New SqlParameter("@RemainTime", nudLimitTime.Value), New SqlParameter("@CashReceiptTF", chkCashReceiptTF), New SqlParameter("@TaxReceiptTF", chkTaxReceiptTF), New SqlParameter("@CashCreditTF", chkCashCreditTF), New SqlParameter("@PaymentUserName", strPaymentUserName), New SqlParameter("@CouponKey", intCouponKey), New SqlParameter("@CouponNumberKey", intCouponNumberKey), New SqlParameter("@eReceiptCode", strEReceiptCode), New SqlParameter("@KsCatKey", intKsCatKey), New SqlParameter("@TransactionKey", intTransactionKey))
+                intResult = fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_PAYMENT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@PaymentKey", 0), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@ProductKey", dr("ProductKey")), New SqlParameter("@OptionName", rcResult.fnCode(2)), New SqlParameter("@ProductType", dr("ProductType")), New SqlParameter("@PayCount", rcResult.fnCode(3)), New SqlParameter("@SalePrice", rcResult.fnCode(5)), New SqlParameter("@PayPoint", intPointUseSum), New SqlParameter("@PayPrice", intPointUseEach), New SqlParameter("@UnPayPrice", rcResult.fnCode(6)), New SqlParameter("@PayMethod", strPayMethod), New SqlParameter("@PayBank", strBankName), New SqlParameter("@CreditInstall", intCreditInstall), New SqlParameter("@EtcMemo", strMemo), New SqlParameter("@SellDate", dtpSellDate), New SqlParameter("@PayDate", dtpPayDate), New SqlParameter("@StartDate", dtpStartDate.Value), New SqlParameter("@LimitDate", dtpLimitDate.Value), New SqlParameter("@RemainCount", nudLimitCount.Value), New SqlParameter("@RemainTime", nudLimitTime.Value), New SqlParameter("@CashReceiptTF", chkCashReceiptTF), New SqlParameter("@TaxReceiptTF", chkTaxReceiptTF), New SqlParameter("@CashCreditTF", chkCashCreditTF), New SqlParameter("@PaymentUserName", strPaymentUserName), New SqlParameter("@CouponKey", intCouponKey), New SqlParameter("@CouponNumberKey", intCouponNumberKey), New SqlParameter("@eReceiptCode", strEReceiptCode), New SqlParameter("@KsCatKey", intKsCatKey), New SqlParameter("@TransactionKey", intTransactionKey))
 
             Next
 
@@ -1181,7 +1181,7 @@ Public Class frmMemberPaymentAddServiceNew
                 ' Trim then TrimEnd removes the last ", ". Example: "A, B, " becomes "A, B".
                 strProductNameAll = strProductNameAll.Trim.TrimEnd(",")
 
-                fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT_SMS", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@ProductName", strProductName), New SqlParameter("@ProductNameAll", strProductNameAll), New SqlParameter("@ProductType", intProductType), New SqlParameter("@PayDate", dtpPayDate), New SqlParameter("@PayPrice", intPayPrice), New SqlParameter("@DepositPoint", intDepositPoint), New SqlParameter("@eReceiptCode", eReceiptCode), New SqlParameter("@PaymentKey", intPaymentKey))
+                fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_PAYMENT_INSERT_SMS", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey), New SqlParameter("@ProductName", strProductName), New SqlParameter("@ProductNameAll", strProductNameAll), New SqlParameter("@ProductType", intProductType), New SqlParameter("@PayDate", dtpPayDate), New SqlParameter("@PayPrice", intPayPrice), New SqlParameter("@DepositPoint", intDepositPoint), New SqlParameter("@eReceiptCode", eReceiptCode), New SqlParameter("@PaymentKey", intPaymentKey))
 
             End If
 

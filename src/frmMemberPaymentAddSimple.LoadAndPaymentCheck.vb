@@ -148,7 +148,7 @@ Partial Public Class frmMemberPaymentAddSimple
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                             "CS_MEMBER_PAYMENT_SELECT_PAYINFO",
                                             {
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),

@@ -65,7 +65,7 @@ Partial Public Class frmMemberPaymentAddSimple
 
             Try
                 '거래키 생성
-                intSalesKey = DBCONN.fnGetExecProcScalar(0, "CS_TRANSANCTION_INSERT", _
+                intSalesKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TRANSANCTION_INSERT", _
                                           New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                           New SqlClient.SqlParameter("@ShopKey", cboShopKey.fnGetSelectedKey), _
                                           New SqlClient.SqlParameter("@MemberKey", intMemberKey), _
@@ -83,7 +83,7 @@ Partial Public Class frmMemberPaymentAddSimple
             If intSalesKey > 0 Then
 
                 '입력
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT", _
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                            New SqlClient.SqlParameter("@PaymentKey", 0), _
                                            New SqlClient.SqlParameter("@MemberKey", intMemberKey), _
@@ -120,7 +120,7 @@ Partial Public Class frmMemberPaymentAddSimple
                                            New SqlClient.SqlParameter("@TransactionKey", intSalesKey))
 
                 'CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT_AUTOCOUPON", _
                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                            New SqlClient.SqlParameter("@MemberKey", intMemberKey), _
                                            New SqlClient.SqlParameter("@PayPrice", (RcUserLib.fnFormatInteger(Me.txtPayPrice.Text))))
@@ -129,7 +129,7 @@ Partial Public Class frmMemberPaymentAddSimple
                 If chkPointUseTF.Checked = True Then
                     ' Used points are stored as a negative point entry tied to this transaction.
                     ' For example, using 3,000 points records -3000.
-                    DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_POINT_INSERT", _
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT", _
                                          New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                          New SqlClient.SqlParameter("@PointKey", 0), _
                                          New SqlClient.SqlParameter("@MemberKey", intMemberKey), _
@@ -145,7 +145,7 @@ Partial Public Class frmMemberPaymentAddSimple
                         ' The select variant of the point insert is used here so that Result and
                         ' MemberPointSum can be read back. The deposit happens only when the
                         ' product point is above zero.
-                        Dim dt As Data.DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_POINT_INSERT", _
+                        Dim dt As Data.DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT", _
                                          New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                          New SqlClient.SqlParameter("@PointKey", 0), _
                                          New SqlClient.SqlParameter("@MemberKey", intMemberKey), _

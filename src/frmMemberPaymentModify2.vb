@@ -179,7 +179,7 @@ Public Class frmMemberPaymentModify2
             Me.Cursor = Cursors.WaitCursor
 
             ' 데이터 로드
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT", {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -428,7 +428,7 @@ Public Class frmMemberPaymentModify2
             Me.Cursor = Cursors.WaitCursor
 
             ' 데이터 로드
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT_COUPON", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT_COUPON", {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -479,7 +479,7 @@ Public Class frmMemberPaymentModify2
             Me.Cursor = Cursors.WaitCursor
 
             ' 데이터 로드
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_DELAY_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_DELAY_SELECT", {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                             New SqlClient.SqlParameter("@PaymentKey", intMemberPaymentKey)})
@@ -615,7 +615,7 @@ Public Class frmMemberPaymentModify2
 
             ' Start, limit, count and time are sent for every product type. For type 0 they are
             ' the loaded values in disabled controls.
-            Call DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", {
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT", {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@PaymentKey", intMemberPaymentKey),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey),
@@ -645,7 +645,7 @@ Public Class frmMemberPaymentModify2
 
             ' 샵 정보는 나중에 변경
             If intModifyShopKey <> cboShopKey.fnGetSelectedKey Then
-                Call DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_SHOP", {
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_UPDATE_SHOP", {
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@PaymentKey", intMemberPaymentKey),
                                                 New SqlClient.SqlParameter("@ShopKey", cboShopKey.fnGetSelectedKey)
@@ -679,7 +679,7 @@ Public Class frmMemberPaymentModify2
             If strEReceiptCode.Length = 0 Then
                 ' 8 random characters, stored on the payment before the page is opened.
                 Dim strNewCode As String = RcUserLib.fnGetRandomString(8, False)
-                Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_ERECEIPT", {
+                Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_UPDATE_ERECEIPT", {
                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                     New SqlClient.SqlParameter("@PaymentKey", intMemberPaymentKey),
                                     New SqlClient.SqlParameter("@eReceiptCode", strNewCode)}))

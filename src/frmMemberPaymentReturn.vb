@@ -27,7 +27,7 @@ Public Class frmMemberPaymentReturn
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -95,7 +95,7 @@ Public Class frmMemberPaymentReturn
             Dim dtReturnDateTime As New Date(dtpReturnDate.Value.Year, dtpReturnDate.Value.Month, dtpReturnDate.Value.Day, dtpReturnTime.Value.Hour, dtpReturnTime.Value.Minute, 0)
             ' Any result above zero counts as saved. Zero or less shows the generic error message.
             ' A result that cannot convert to an integer throws into the Catch.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_RETURN_INSERT",
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_RETURN_INSERT",
                                          New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                          New SqlClient.SqlParameter("@PaymentKey", intMemberPaymentKey),
                                          New SqlClient.SqlParameter("@ReturnTF", chkReturnTF.Checked),

@@ -123,7 +123,7 @@ Public Class frmMemberPhotoList
             Me.Cursor = Cursors.WaitCursor
 
             ' dt is shared with UpdateList_Photo, which replaces it.
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                      New SqlClient.SqlParameter("@MemberKey", intMemberKey)})
 
             ' If several rows come back, the last row's values stay on screen.
@@ -157,7 +157,7 @@ Public Class frmMemberPhotoList
             Me.Cursor = Cursors.WaitCursor
 
             ' When the date checkbox is off, @StartDate is DBNull. @EndDate is always sent.
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_PHOTO_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_PHOTO_SELECT",
                                      New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                    New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                                    New SqlClient.SqlParameter("@ImportantTF", blnImportantTF),
@@ -222,7 +222,7 @@ Public Class frmMemberPhotoList
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 ' The new row's key names the History file. A key of 0 or less means no row was
                 ' made, and nothing is resized or uploaded.
-                Dim photoKey As Integer = fnGetExecProcScalar(0, "CS_MEMBER_PHOTO_INSERT",
+                Dim photoKey As Integer = fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_PHOTO_INSERT",
                                            New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                          New SqlClient.SqlParameter("@MemberKey", intMemberKey)})
 
@@ -390,7 +390,7 @@ Public Class frmMemberPhotoList
                 btnImportantTF.Image = My.Resources.star2_off
             End If
 
-            Dim result As Integer = fnGetExecProcScalar(0, "CS_MEMBER_PHOTO_UPDATE_IMPORTANT", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            Dim result As Integer = fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_PHOTO_UPDATE_IMPORTANT", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                  New SqlClient.SqlParameter("@PhotoKey", intPhotoKey),
                                                                  New SqlClient.SqlParameter("@ImportantTF", CBool(btnImportantTF.Tag))})
 
@@ -415,7 +415,7 @@ Public Class frmMemberPhotoList
             Exit Sub
         End If
         Try
-            Dim result As Integer = fnGetExecProcScalar(0, "CS_MEMBER_PHOTO_UPDATE_MEMO", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            Dim result As Integer = fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_PHOTO_UPDATE_MEMO", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                  New SqlClient.SqlParameter("@PhotoKey", intPhotoKey),
                                                                  New SqlClient.SqlParameter("@PhotoMemo", txtPhotoMemo.Text)})
 
@@ -444,7 +444,7 @@ Public Class frmMemberPhotoList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim result As Integer = fnGetExecProcScalar(0, "CS_MEMBER_PHOTO_DELETE", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            Dim result As Integer = fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_PHOTO_DELETE", New SqlClient.SqlParameter() {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                  New SqlClient.SqlParameter("@PhotoKey", intPhotoKey)})
 
             ' The database row is deleted first. The History file is then removed by FTP, and any

@@ -115,7 +115,7 @@ Public Class frmMemberPointAdd
             Cursor = Cursors.WaitCursor
 
             ' The shared dt field is overwritten by every query in this form.
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_DETAIL", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                      New SqlParameter("@MemberKey", intMemberKey))
 
             If dt.Rows.Count > 0 Then
@@ -158,7 +158,7 @@ Public Class frmMemberPointAdd
 
             Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_POINT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_POINT_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                      New SqlParameter("@PointKey", intMemberPointKey))
 
             If dt.Rows.Count > 0 Then
@@ -219,7 +219,7 @@ Public Class frmMemberPointAdd
 
             Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_APP_POINT_CFG_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_APP_POINT_CFG_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
                 For Each dr In dt.Rows
@@ -342,7 +342,7 @@ Public Class frmMemberPointAdd
                 End If
 
                 ' The amount is sent signed: a spend of 500 goes as -500.
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_POINT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_POINT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                          New SqlParameter("@PointKey", intMemberPointKey), _
                                          New SqlParameter("@MemberKey", intMemberKey), _
                                          New SqlParameter("@MemberPoint", IIf(rsPointDiv.Checked = True, txtRegPoint.GetMoneyValue, txtRegPoint.GetMoneyValue * -1)), _

@@ -114,7 +114,7 @@ Public Class frmMemberRefundAdd
             Me.Cursor = Cursors.WaitCursor
 
             ' 상품정보
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                            New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -258,7 +258,7 @@ Public Class frmMemberRefundAdd
 
             ' Date and time come from separate pickers. Seconds are fixed at 0.
             Dim dateRefund As New Date(dtpRefundDate.Value.Year, dtpRefundDate.Value.Month, dtpRefundDate.Value.Day, dtpRefundTime.Value.Hour, dtpRefundTime.Value.Minute, 0)
-            Dim intReturn As Integer = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_REFUND_INSERT",
+            Dim intReturn As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_REFUND_INSERT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@PaymentKey", intMemberPaymentKey),
                                                 New SqlClient.SqlParameter("@MemberKey", intMemberKey),

@@ -36,7 +36,7 @@ Public Class frmMemberRemove
             Me.Cursor = Cursors.WaitCursor
 
             '회원 정보를 가져온다.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", _
                                    New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                    New SqlClient.SqlParameter("@MemberKey", intMemberKey))
 
@@ -91,7 +91,7 @@ Public Class frmMemberRemove
 
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim intWorkLogCount As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_WORKLOG_SELECT_DEL_LOG",
+            Dim intWorkLogCount As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_WORKLOG_SELECT_DEL_LOG",
                                          New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)))
 
             ' Count 3, or any positive multiple of 15 (15, 30, 45…), asks for the password again.

@@ -342,7 +342,7 @@ Partial Public Class frmMemberReserveAdd
                 ' The group key is fetched before any save so that every booking in the run shares
                 ' it.
                 intReserveGroupKey = DBCONN.fnGetExecProcScalar(
-                                                0, "CS_MEMBER_RESERVE_SELECT_GROUPKEY",
+                                                DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_GROUPKEY",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                                )
 

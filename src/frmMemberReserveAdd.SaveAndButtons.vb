@@ -64,7 +64,7 @@ Partial Public Class frmMemberReserveAdd
                 ' @ReserveKey 0 marks a new reservation; the returned scalar is used as the saved
                 ' reservation key, and the price goes out comma-formatted from the product box's
                 ' Tag.
-                intReserveKey = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_INSERT", New SqlClient.SqlParameter() {
+                intReserveKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_INSERT", New SqlClient.SqlParameter() {
                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlClient.SqlParameter("@ReserveKey", intMemberReserveKey),
                     New SqlClient.SqlParameter("@ReserveGroupKey", intReserveGroupKey),
@@ -103,7 +103,7 @@ Partial Public Class frmMemberReserveAdd
                                     Dim dtr As RcCode = RcCode.fnCtype(row.Tag)
                                     ' Code positions used: 0 product key, 2 pay count, 3 product
                                     ' price, 4 sale price, 6 option name.
-                                    DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_RESERVE_PRODUCT_INSERT", New SqlClient.SqlParameter() {
+                                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_PRODUCT_INSERT", New SqlClient.SqlParameter() {
                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                         New SqlClient.SqlParameter("@ReserveKey", intReserveKey),
                                         New SqlClient.SqlParameter("@ReserveGroupKey", intReserveGroupKey),
@@ -308,7 +308,7 @@ Partial Public Class frmMemberReserveAdd
             ' The button's Tag holds the agreement key; 0 or less shows nothing.
             Dim intReserveAgreeKey As Integer = btnShowAgreement.Tag
             If intReserveAgreeKey > 0 Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_AGREEMENT_SELECT", New SqlClient.SqlParameter() {
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_AGREEMENT_SELECT", New SqlClient.SqlParameter() {
                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@ReserveAgreeKey", intReserveAgreeKey)
                         })
@@ -424,7 +424,7 @@ Partial Public Class frmMemberReserveAdd
             dtpEnd = New DateTime(Me.dtpReserveDate.Value.Year, Me.dtpReserveDate.Value.Month, Me.dtpReserveDate.Value.Day, RcCode.fnCtype(lbReserveEndHour.SelectedItem).fnCode(0), RcCode.fnCtype(lbReserveEndMinute.SelectedItem).fnCode(0), 0)
 
             ' Conflicts are looked up by start and end time, room key and staff name text.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT_DUPLICHECK", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_DUPLICHECK", New SqlClient.SqlParameter() {
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

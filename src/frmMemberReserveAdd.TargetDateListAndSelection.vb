@@ -12,7 +12,7 @@ Partial Public Class frmMemberReserveAdd
 
             If Me.Cursor <> Cursors.WaitCursor Then Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                     "CS_MEMBER_RESERVE_SELECT",
                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                     New SqlClient.SqlParameter("@AllMemberTF", True),

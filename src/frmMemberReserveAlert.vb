@@ -26,7 +26,7 @@ Public Class frmMemberReserveAlert
         If My.Settings.CONFIG_RESERVE_NOTIFY_ALARM_TF Then FUNC_COMMON.fnPlayNotifyAlarm()
 
         Try
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ReserveKey", intReserveKey))
             If dt.Rows.Count > 0 Then
@@ -38,7 +38,7 @@ Public Class frmMemberReserveAlert
             End If
 
             If intMemberKey > 0 Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@MemberKey", intMemberKey))
                 If dt.Rows.Count > 0 Then

@@ -17,7 +17,7 @@ Public Class frmMemberReserveCancelReason
             Cursor = Cursors.WaitCursor
 
             Dim sqlprar() As SqlClient.SqlParameter = {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_CFG_CANCELREASON_SELECT", sqlprar)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_CANCELREASON_SELECT", sqlprar)
 
             If dt.Rows.Count > 0 Then
 

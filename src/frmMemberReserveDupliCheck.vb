@@ -20,7 +20,7 @@ Public Class frmMemberReserveDupliCheck
     Private Sub frmMemberReserveDupliCheck_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT_DUPLICHECK",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_DUPLICHECK",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ReserveDate", dtpReserveDate),
                                             New SqlParameter("@ReserveEnd", dtpReserveEnd),

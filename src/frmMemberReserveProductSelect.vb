@@ -136,7 +136,7 @@ Public Class frmMemberReserveProductSelect
             lvProduct.Items.Clear()
 
             If chkGroupViewTF.Checked Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_GROUP_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_GROUP_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
                 If dt.Rows.Count > 0 Then
                     For Each row As DataRow In dt.Rows
                         lvProduct.Groups.Add(row.Item("GroupKey").ToString, row.Item("GroupName").ToString)
@@ -150,7 +150,7 @@ Public Class frmMemberReserveProductSelect
 
             ' @OutReserveTF is 1 when 예약 전용 is checked and -1 otherwise. @UseOnlyTF is always True
             ' here.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ProductType", RiverControl.RcCode.fnGetComboValue(cboProductType)),
                                             New SqlClient.SqlParameter("@GroupKey", intGroupKey),
@@ -243,7 +243,7 @@ Public Class frmMemberReserveProductSelect
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_PRODUCT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ReserveKey", intReserveKey))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_PRODUCT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ReserveKey", intReserveKey))
             lvBuyList.BeginUpdate()
             lvBuyList.Items.Clear()
             If dt.Rows.Count > 0 Then
@@ -286,7 +286,7 @@ Public Class frmMemberReserveProductSelect
 
             ' Only @ProductKey narrows this call. The type, group, keyword and reservation filters
             ' used by update_product are not passed.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ProductKey", intSearchProductKey))
             If dt.Rows.Count > 0 Then

@@ -110,7 +110,7 @@ Public Class frmMemberReserveStatus
             Me.Cursor = Cursors.WaitCursor
 
             '전체 건 수 읽어온다
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SUM",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_SUM",
                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                   , New SqlClient.SqlParameter("@MemberKey", Me.intMemberKey)
                                   )
@@ -156,7 +156,7 @@ Public Class frmMemberReserveStatus
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT_ANALYSIS_BOOKINGTYPE",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_ANALYSIS_BOOKINGTYPE",
                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                   , New SqlClient.SqlParameter("@MemberKey", Me.intMemberKey)
                                   )
@@ -206,7 +206,7 @@ Public Class frmMemberReserveStatus
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT_ANALYSIS_BOOKINGROOM",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_ANALYSIS_BOOKINGROOM",
                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                   , New SqlClient.SqlParameter("@MemberKey", Me.intMemberKey)
                                   )
@@ -242,7 +242,7 @@ Public Class frmMemberReserveStatus
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT_ANALYSIS_BOOKINGTIME",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_ANALYSIS_BOOKINGTIME",
                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                   , New SqlClient.SqlParameter("@MemberKey", Me.intMemberKey)
                                   )

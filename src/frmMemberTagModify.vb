@@ -31,7 +31,7 @@ Public Class frmMemberTagModify
 
 
             If intMemberKey > 0 Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                             New SqlClient.SqlParameter("@MemberKey", intMemberKey)
                         )
@@ -65,7 +65,7 @@ Public Class frmMemberTagModify
 
             ' The tag list is reloaded on every call, so a tag made through btnTagAdd shows up
             ' once this runs again.
-            VARS_COMBO.dtMemberTag = DBCONN.fnGetExecProcSelect(0, "CS_USER_TAG_SELECT",
+            VARS_COMBO.dtMemberTag = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_TAG_SELECT",
                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvTag.BeginUpdate()
@@ -89,7 +89,7 @@ Public Class frmMemberTagModify
             End If
 
             If intMemberKey > 0 Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_TAG_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_TAG_SELECT",
                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                             New SqlClient.SqlParameter("@MemberKey", intMemberKey)
                         )
@@ -140,7 +140,7 @@ Public Class frmMemberTagModify
             If intMemberKey > 0 Then
                 ' Saving replaces the whole set: every tag of the member is deleted first, then
                 ' each checked item is inserted.
-                Dim ExecInt As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_TAG_DELETE",
+                Dim ExecInt As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_TAG_DELETE",
                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                             New SqlClient.SqlParameter("@MemberKey", intMemberKey)
                         ))
@@ -150,7 +150,7 @@ Public Class frmMemberTagModify
                     For Each lvItem As ListViewItem In lvTag.CheckedItems
                         Dim Code As RcCode = RcCode.fnCtype(lvItem.Tag)
 
-                        DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_TAG_INSERT",
+                        DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_TAG_INSERT",
                                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                    New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                    New SqlClient.SqlParameter("@TagKey", Code.fnCode("TagKey")))

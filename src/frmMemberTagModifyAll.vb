@@ -19,7 +19,7 @@ Public Class frmMemberTagModifyAll
             Me.Cursor = Cursors.WaitCursor
 
             ' Overwrites the shared VARS_COMBO.dtMemberTag table with the current user's tags.
-            VARS_COMBO.dtMemberTag = DBCONN.fnGetExecProcSelect(0, "CS_USER_TAG_SELECT",
+            VARS_COMBO.dtMemberTag = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_TAG_SELECT",
                                                                                            New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                                                                            )
 

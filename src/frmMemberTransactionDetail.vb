@@ -13,7 +13,7 @@ Public Class frmMemberTransactionDetail
     Private Sub update_list()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@TransactionKey", intTransactionKey))
             lvReservePay.BeginUpdate()

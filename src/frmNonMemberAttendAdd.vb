@@ -45,7 +45,7 @@ Public Class frmNonMemberAttendAdd
             Cursor = Cursors.WaitCursor
 
             dt = DBCONN.fnGetExecProcSelect(
-                0, "CS_NONMEMBER_ATTEND_SELECT",
+                DBCONN.SV_MAIN, "CS_NONMEMBER_ATTEND_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@AttendKey", intAttendKey)
             )
@@ -167,7 +167,7 @@ Public Class frmNonMemberAttendAdd
             ' The same procedure is called for new and edited entries; intAttendKey 0 is treated
             ' as new below. Only a result above 0 counts as success.
             If CInt(DBCONN.fnGetExecProcScalar(
-                0, "CS_NONMEMBER_ATTEND_INSERT",
+                DBCONN.SV_MAIN, "CS_NONMEMBER_ATTEND_INSERT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@AttendKey", intAttendKey),
                 New SqlClient.SqlParameter("@AttendDate", dtAttendDate),

@@ -40,7 +40,7 @@ Public Class frmNonMemberModify
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim objRtn As Object = fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_NONMEMBER", _
+            Dim objRtn As Object = fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_UPDATE_NONMEMBER", _
                 New Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                 New Data.SqlClient.SqlParameter("@MemberName", Me.txtNewName.Text))
 

@@ -118,7 +118,7 @@ Public Class frmNonMemberPaymentList
 
             ' MemberKey -1 is passed instead of a real member. A sale moved to a member drops out
             ' of this list after a refresh, as the message in sbUpdatePaymentForMember warns.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -357,7 +357,7 @@ Public Class frmNonMemberPaymentList
     ''' </summary>
     Private Sub sbUpdatePaymentForMember(intPayKey As Integer, intMemKey As Integer)
         Try
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_MEMBER" _
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_UPDATE_MEMBER" _
                                               , New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                               , New SqlParameter("@PaymentKey", intPayKey) _
                                               , New SqlParameter("@MemberKey", intMemKey)

@@ -20,7 +20,7 @@ Public Class frmNoticeModify
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_NOTICE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_NOTICE_SELECT",
                 {
                  New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                  }
@@ -79,7 +79,7 @@ Public Class frmNoticeModify
         Try
             Cursor = Cursors.WaitCursor
 
-            Dim CNT As Integer = DBCONN.fnGetExecProcScalar(0, "CS_NOTICE_INSERT",
+            Dim CNT As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_NOTICE_INSERT",
                 {
                  New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                  New SqlParameter("@NoticeText", txtNoticeText.Text),

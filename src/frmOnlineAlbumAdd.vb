@@ -27,7 +27,7 @@ Public Class frmOnlineAlbumAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_ALBUM_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_ALBUM_SELECT_DETAIL",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AlbumKey", Me.intAlbumKey))
 
@@ -40,7 +40,7 @@ Public Class frmOnlineAlbumAdd
                 Next dr
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_ALBUM_PHOTO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_ALBUM_PHOTO_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AlbumKey", Me.intAlbumKey))
 
@@ -114,7 +114,7 @@ Public Class frmOnlineAlbumAdd
 
             ' AlbumKey 0 creates an album, and a positive key updates that album. The result is
             ' the album key to attach photos to, with -99 for a procedure error.
-            intRegKey = DBCONN.fnGetExecProcScalar(0, "CS_APP_ALBUM_INSERT",
+            intRegKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_ALBUM_INSERT",
                                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                    New SqlClient.SqlParameter("@AlbumKey", Me.intAlbumKey),
                                                    New SqlClient.SqlParameter("@AlbumName", Me.txtAlbumName.Text),
@@ -212,7 +212,7 @@ Public Class frmOnlineAlbumAdd
             ' click.
             If Me.lvAlbumPhoto.SelectedItems(0).Tag.GetType <> "".GetType Then
                 Dim intPhotoKey As Integer = CInt(RiverControl.RcCode.fnCtype(Me.lvAlbumPhoto.SelectedItems(0).Tag).fnCode("PhotoKey"))
-                Dim intRegKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_APP_ALBUM_PHOTO_DELETE",
+                Dim intRegKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_ALBUM_PHOTO_DELETE",
                                                                       New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                       New SqlClient.SqlParameter("@AlbumKey", Me.intAlbumKey),
                                                                       New SqlClient.SqlParameter("@PhotoKey", intPhotoKey))
@@ -289,7 +289,7 @@ Public Class frmOnlineAlbumAdd
                         ' The returned PhotoKey names the temp file and the remote file. If it is
                         ' not positive, the photo is skipped and never counted, so the dialog
                         ' stays open.
-                        intInsertID = DBCONN.fnGetExecProcScalar(0, "CS_APP_ALBUM_PHOTO_INSERT",
+                        intInsertID = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_ALBUM_PHOTO_INSERT",
                                                                  New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                  New SqlClient.SqlParameter("@AlbumKey", intFileKey),
                                                                  New SqlClient.SqlParameter("@PhotoFileName", item.SubItems(chFileName.Index).Text))

@@ -23,7 +23,7 @@ Public Class frmOnlineCustomerDetail
 			Dim sqlParams As SqlClient.SqlParameter() = {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
 											New SqlClient.SqlParameter("@CustomerKey", intCustomerKey)}
 
-			dt = fnGetExecProcSelect(0, "CS_APP_CUSTOMER_SELECT_READ", sqlParams) '고객문의 정보 가져오기
+			dt = fnGetExecProcSelect(SV_MAIN, "CS_APP_CUSTOMER_SELECT_READ", sqlParams) '고객문의 정보 가져오기
 
 			If dt.Rows.Count > 0 Then
 				' If several rows come back, the last row's values are the ones left shown.
@@ -80,7 +80,7 @@ Public Class frmOnlineCustomerDetail
 												   New SqlClient.SqlParameter("@ReplyContents", txtReplyContents.Text)}
 			
 
-			Dim intRtn As Integer = fnGetExecProcScalar(0, "CS_APP_CUSTOMER_UPDATE_REPLY", sqlParams)
+			Dim intRtn As Integer = fnGetExecProcScalar(SV_MAIN, "CS_APP_CUSTOMER_UPDATE_REPLY", sqlParams)
 			' Only a result above 0 counts as saved; the push and the work log run only then.
 			If intRtn > 0 Then
 
@@ -89,7 +89,7 @@ Public Class frmOnlineCustomerDetail
 												New SqlClient.SqlParameter("@SenderUserKey", VARS_LOGIN_USER_KEY),
 												New SqlClient.SqlParameter("@MemberKey", 0),
 												New SqlClient.SqlParameter("@PushMsg", txtAppMemberName.Text & "님의 이용 문의 답변이 완료되었습니다.")}
-				fnGetExecProcScalar(0, "CS_APP_MEMBER_PUSHMSG_INSERT", sqlParams)
+				fnGetExecProcScalar(SV_MAIN, "CS_APP_MEMBER_PUSHMSG_INSERT", sqlParams)
 
 
 				'-------------------------------------------------------------

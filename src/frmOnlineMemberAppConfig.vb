@@ -42,7 +42,7 @@ Public Class frmOnlineMemberAppConfig
                                                  }
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, strProc, params)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, strProc, params)
             ' When no row comes back, the controls keep their designer defaults and the default
             ' join method. If several rows come back, the last row's values win.
             If dt.Rows.Count > 0 Then
@@ -179,7 +179,7 @@ Public Class frmOnlineMemberAppConfig
             Cursor = Cursors.WaitCursor
             ' A scalar greater than 0 counts as success. Zero, or Nothing (CInt gives 0), shows
             ' the generic error message and keeps the dialog open.
-            If CInt(DBCONN.fnGetExecProcScalar(0, strProc, params)) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, strProc, params)) > 0 Then
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "회원앱 설정", 0, 0, 0, 0, False)
                 FUNC_MSGBOX.ShowMsg("회원앱 설정이 완료되었습니다.", MsgBoxStyle.Information)
                 ' Setting DialogResult on a form shown with ShowDialog closes it.

@@ -44,7 +44,7 @@ Public Class frmOnlineNoticeAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_NOTICE_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_NOTICE_SELECT", _
                                          New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                          New SqlClient.SqlParameter("@NoticeKey", intNoticeKey))
 
@@ -129,7 +129,7 @@ Public Class frmOnlineNoticeAdd
 
                 '-----------------------------------------------------------------------------------------------------------------------------------
                 '등록 및 수정 실행
-                intNewKey = CInt(DBCONN.fnGetExecProcScalar(0, "CS_APP_NOTICE_INSERT", _
+                intNewKey = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_NOTICE_INSERT", _
                                                            New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                            New SqlClient.SqlParameter("@NoticeKey", intNoticeKey), _
                                                            New SqlClient.SqlParameter("@NoticeTitle", txtNoticeTitle.Text), _
@@ -155,7 +155,7 @@ Public Class frmOnlineNoticeAdd
                             Me.Cursor = Cursors.WaitCursor
 
                             '회원리스트 가져오기
-                            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_MEMBER_JOINMEMBER_SELECT_PUSH", _
+                            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_MEMBER_JOINMEMBER_SELECT_PUSH", _
                                                          New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
                             'PUSH메세지
@@ -166,7 +166,7 @@ Public Class frmOnlineNoticeAdd
                                 For Each dr As DataRow In dt.Rows
                                     ' Each member gets one procedure call, so N members means N
                                     ' round trips. The alert text carries the title as typed.
-                                    DBCONN.fnGetExecProcScalar(0, "CS_APP_MEMBER_PUSHMSG_INSERT", _
+                                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_MEMBER_PUSHMSG_INSERT", _
                                             New SqlClient.SqlParameter("@AppMemberKey", dr("AppMemberKey")), _
                                             New SqlClient.SqlParameter("@SenderUserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlClient.SqlParameter("@MemberKey", 0), _

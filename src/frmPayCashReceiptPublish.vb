@@ -25,7 +25,7 @@ Public Class frmPayCashReceiptPublish
             Me.Cursor = Cursors.WaitCursor
 
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                                   New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -137,7 +137,7 @@ Public Class frmPayCashReceiptPublish
         Try
             Dim intRetValue As Integer = 0
 
-            intRetValue = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_CASHRECEIPT",
+            intRetValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_UPDATE_CASHRECEIPT",
                                                                                       New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                       New SqlClient.SqlParameter("@PaymentKey", intPaymentKey),
                                                                                       New SqlClient.SqlParameter("@KsCatKey", intKsCatKey)

@@ -44,7 +44,7 @@ Public Class frmPayEReceiptPublish
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ERECEIPT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ERECEIPT_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                             )
 
@@ -58,7 +58,7 @@ Public Class frmPayEReceiptPublish
                 Me.txtSmsMessage.Text = "{이름}님께서 요청하신 전자영수증입니다. 감사합니다."
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                              New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                              New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -106,7 +106,7 @@ Public Class frmPayEReceiptPublish
             ' The key stays 0 when no payment row is found or the row has no member. That sale is
             ' treated as a non-member sale and cannot get a receipt.
             If intMemberKey > 0 Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@MemberKey", intMemberKey)
                                                 )
@@ -160,7 +160,7 @@ Public Class frmPayEReceiptPublish
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_ERECEIPT",
+            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_UPDATE_ERECEIPT",
                                                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                    New SqlParameter("@PaymentKey", intPaymentKey),
                                                    New SqlParameter("@eReceiptCode", strEReceiptCode)

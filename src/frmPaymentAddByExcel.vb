@@ -77,7 +77,7 @@ Public Class frmPaymentAddByExcel
         End Try
     End Sub
     Private Function fnFindMemberKey(strMemberNo As String, strMemberName As String, ByRef strErr As String) As Integer
-        Dim dtMember As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_SIMPLE_ALL",
+        Dim dtMember As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_SIMPLE_ALL",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -101,7 +101,7 @@ Public Class frmPaymentAddByExcel
     End Function
 
     Private Function fnFindProduct(strProductName As String) As DataRow
-        Dim dtProduct As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+        Dim dtProduct As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ProductType", -1),
                                             New SqlParameter("@GroupKey", 0),
@@ -161,7 +161,7 @@ Public Class frmPaymentAddByExcel
                         End If
                     End If
 
-                    Dim intTransactionKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_TRANSANCTION_INSERT",
+                    Dim intTransactionKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TRANSANCTION_INSERT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                       New SqlParameter("@MemberKey", intMemberKey),
@@ -171,7 +171,7 @@ Public Class frmPaymentAddByExcel
                                       New SqlParameter("@PayBank", r(9).ToString.Trim),
                                       New SqlParameter("@CreditInstall", 0)))
 
-                    Dim intPaymentKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT",
+                    Dim intPaymentKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_INSERT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@PaymentKey", 0),
                                       New SqlParameter("@MemberKey", intMemberKey),

@@ -45,7 +45,7 @@ Public Class frmPhotoAddReq
             Cursor = Cursors.WaitCursor
 
             ' 데이터취득
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_DETAIL",
                                      New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlClient.SqlParameter("@MemberKey", intMemberKey))
             If dt.Rows.Count > 0 Then
@@ -105,7 +105,7 @@ Public Class frmPhotoAddReq
             Cursor = Cursors.WaitCursor
 
             ' 사진요청Insert
-            If CInt(fnGetExecProcScalar(1, "CO_CALROFEN..CS_PHOTOREQ_INSERT",
+            If CInt(fnGetExecProcScalar(SV_CSID, "CO_CALROFEN..CS_PHOTOREQ_INSERT",
                                       New SqlClient.SqlParameter("@ProjectKey", 15),
                                       New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                       New SqlClient.SqlParameter("@MemberKey", intMemberKey),

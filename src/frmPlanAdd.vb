@@ -64,7 +64,7 @@ Public Class frmPlanAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            DT = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT",
+            DT = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@PlanKey", intPlanKey))
 
@@ -127,7 +127,7 @@ Public Class frmPlanAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            DT = DBCONN.fnGetExecProcSelect(0, "CS_CFG_TEMPLATE_SELECT",
+            DT = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_TEMPLATE_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             If DT.Rows.Count > 0 Then
@@ -137,7 +137,7 @@ Public Class frmPlanAdd
                 Next
             End If
 
-            DT = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT_LAST",
+            DT = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_SELECT_LAST",
                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY))
 
@@ -218,7 +218,7 @@ Public Class frmPlanAdd
             If fLoop.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 ' The group key is fetched once before any save so that every occurrence inserted
                 ' below shares it.
-                intPlanGroupKey = DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_SELECT_GROUPKEY",
+                intPlanGroupKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PLAN_SELECT_GROUPKEY",
                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
                 ' This first save stores the date currently shown. The loop then adds each date
                 ' from the recurrence dialog.
@@ -306,7 +306,7 @@ Public Class frmPlanAdd
             ' carry the time picker's hour and minute.
             Dim dtpRegister As DateTime = New DateTime(dtpPlanDate.Value.Year, dtpPlanDate.Value.Month, dtpPlanDate.Value.Day,
                                                        dtpPlanTime.Value.Hour, dtpPlanTime.Value.Minute, 0)
-            Dim Ret_PlanKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_INSERT",
+            Dim Ret_PlanKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PLAN_INSERT",
                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@PlanKey", intPlanKey),
                 New SqlClient.SqlParameter("@PlanGroupKey", intPlanGroupKey),

@@ -16,7 +16,7 @@ Public Class frmPlanAddMember
     Private Sub UpdateList_Plan()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY),
                                             New SqlParameter("@StartDate", dtpStartDate.Value.ToString("yyyy-MM-dd 00:00:00")),
@@ -58,14 +58,14 @@ Public Class frmPlanAddMember
         Try
             Dim intPlanKey As Integer = CInt(lvPlan.fnSelectKey("PlanKey"))
             ' A plan lists each member once.
-            Dim dtJoin As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_MEMBER_SELECT",
+            Dim dtJoin As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_MEMBER_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@PlanKey", intPlanKey))
             If dtJoin.Select("MemberKey = " & intMemberKey).Length > 0 Then
                 FUNC_MSGBOX.ShowMsg("이미 이 일정에 추가된 회원입니다.", MsgBoxStyle.Exclamation)
                 Exit Sub
             End If
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_MEMBER_INSERT",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PLAN_MEMBER_INSERT",
                                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                        New SqlParameter("@PlanKey", intPlanKey),
                                        New SqlParameter("@MemberKey", intMemberKey))

@@ -54,7 +54,7 @@ Public Class frmPlanAlert
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PlanKey", intPlanKey))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PlanKey", intPlanKey))
             ' If several rows come back, the last one fills the labels.
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -70,7 +70,7 @@ Public Class frmPlanAlert
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_MEMBER_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PlanKey", intPlanKey))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_MEMBER_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PlanKey", intPlanKey))
             Me.lvMemberJoin.BeginUpdate()
             Me.lvMemberJoin.Items.Clear()
 
@@ -135,7 +135,7 @@ Public Class frmPlanAlert
     Private Sub btnReserveDelete_Click(sender As Object, e As EventArgs) Handles btnPlanRemove.Click
         If FUNC_MSGBOX.ShowMsg("이 일정을 삭제하시겠습니까?" & vbNewLine & "(마지막 확인 질문입니다.)", vbYesNo Or vbQuestion) <> DialogResult.No Then
             Try
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_DELETE", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PlanKey", intPlanKey))
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PLAN_DELETE", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@PlanKey", intPlanKey))
                 FUNC_MSGBOX.ShowMsg("일정을 삭제하였습니다.", MsgBoxStyle.Information)
 
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_DELETE, "일정 삭제", 0, 0, 0, 0, False)

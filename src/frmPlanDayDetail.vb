@@ -24,7 +24,7 @@ Public Class frmPlanDayDetail
 
             ' The day is sent as a text range from 00:00:00 to 23:59:59 of dtpPlanDate, so only
             ' the date part of the property matters.
-            dt = fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT", New SqlParameter() _
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_PLAN_SELECT", New SqlParameter() _
                    {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                     , New SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY) _
                     , New SqlParameter("@StartDate", dtpPlanDate.ToString("yyyy-MM-dd 00:00:00")) _
@@ -146,7 +146,7 @@ Public Class frmPlanDayDetail
         End If
 
         Try
-            Call fnGetExecProcScalar(0, "CS_USER_PLAN_DELETE", New SqlParameter() _
+            Call fnGetExecProcScalar(SV_MAIN, "CS_USER_PLAN_DELETE", New SqlParameter() _
                        {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                         , New SqlParameter("@PlanKey", intPlanKey) _
                         })

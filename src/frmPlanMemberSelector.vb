@@ -77,7 +77,7 @@ Public Class frmPlanMemberSelector
             Cursor = Cursors.WaitCursor
 
             ' Any % typed in the keyword is removed before it reaches the procedure.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_SIMPLE_ALL", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_SIMPLE_ALL", _
                                             {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                              New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF), _
                                              New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF), _
@@ -128,7 +128,7 @@ Public Class frmPlanMemberSelector
     Private Sub UpdateList_Join()
         Try
             Cursor = Cursors.WaitCursor
-            dtJoin = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_MEMBER_SELECT", _
+            dtJoin = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_MEMBER_SELECT", _
                                                 {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                  New SqlClient.SqlParameter("@PlanKey", intPlanKey)})
             lvMemberJoin.BeginUpdate()
@@ -199,7 +199,7 @@ Public Class frmPlanMemberSelector
             Cursor = Cursors.WaitCursor
             ' If one insert throws, the loop stops and both lists are left unrefreshed.
             For Each item As ListViewItem In lvMember.SelectedItems
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_MEMBER_INSERT", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PLAN_MEMBER_INSERT", _
                                            {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlClient.SqlParameter("@PlanKey", intPlanKey), _
                                             New SqlClient.SqlParameter("@MemberKey", RiverControl.RcCode.fnCtype(item.Tag).fnCode("MemberKey"))})
@@ -233,7 +233,7 @@ Public Class frmPlanMemberSelector
         Try
             Cursor = Cursors.WaitCursor
             For Each item As ListViewItem In lvMemberJoin.SelectedItems
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_MEMBER_DELETE", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PLAN_MEMBER_DELETE", _
                                            {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlClient.SqlParameter("@PlanKey", intPlanKey), _
                                             New SqlClient.SqlParameter("@MemberKey", RiverControl.RcCode.fnCtype(item.Tag).fnCode("MemberKey"))})

@@ -30,7 +30,7 @@ Public Class frmPrivateMemoAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_MEMO_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MEMO_SELECT", _
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlParameter("@MemoKey", intMemoKey))
 
@@ -83,7 +83,7 @@ Public Class frmPrivateMemoAdd
             Cursor = Cursors.WaitCursor
 
             ' A scalar above 0 counts as success. intMemoKey 0 inserts, above 0 edits that memo.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_MEMO_INSERT", _
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_MEMO_INSERT", _
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                 New SqlParameter("@MemoKey", intMemoKey), _
                                                 New SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY), _

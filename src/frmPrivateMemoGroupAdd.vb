@@ -34,7 +34,7 @@ Public Class frmPrivateMemoGroupAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_MEMOGROUP_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MEMOGROUP_SELECT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@MemoGroupkey", intMemoGroupKey))
 
@@ -93,7 +93,7 @@ Public Class frmPrivateMemoGroupAdd
             ' The same procedure inserts when the key is 0 and renames otherwise. A positive
             ' result means saved and -1 means the name already exists; any other value shows
             ' nothing and leaves the dialog open.
-            Dim intRet As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_MEMOGROUP_INSERT",
+            Dim intRet As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_MEMOGROUP_INSERT",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@MemoGroupKey", intMemoGroupKey),
                 New SqlClient.SqlParameter("@MemoGroupName", txtMemoGroupName.Text)

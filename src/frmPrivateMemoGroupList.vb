@@ -17,7 +17,7 @@ Public Class frmPrivateMemoGroupList
     Private Sub UpdateList_MemoGroup()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_MEMOGROUP_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MEMOGROUP_SELECT", _
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvMemoGroup.BeginUpdate()
@@ -93,7 +93,7 @@ Public Class frmPrivateMemoGroupList
 
         Dim intResult As Integer
         Try
-            intResult = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_MEMOGROUP_DELETE", _
+            intResult = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_MEMOGROUP_DELETE", _
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                 New SqlClient.SqlParameter("@MemoGroupKey", intMemoGroupKey)))
 
@@ -124,7 +124,7 @@ Public Class frmPrivateMemoGroupList
 
             If lvMemoGroup.SelectedItems(0).Index > 0 Then
                 intKey2 = CInt(RiverControl.RcCode.fnCtype(lvMemoGroup.Items(lvMemoGroup.SelectedItems(0).Index - 1).Tag).fnCodeRow.Item("MemoGroupKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_MEMOGROUP_UPDATE_SWAP", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_MEMOGROUP_UPDATE_SWAP", _
                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                     New SqlClient.SqlParameter("@Key1", intKey1), _
                     New SqlClient.SqlParameter("@Key2", intKey2))
@@ -152,7 +152,7 @@ Public Class frmPrivateMemoGroupList
             ' it is.
             If lvMemoGroup.SelectedItems(0).Index < lvMemoGroup.Items.Count - 1 Then
                 intKey2 = CInt(RiverControl.RcCode.fnCtype(lvMemoGroup.Items(lvMemoGroup.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("MemoGroupKey"))
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_MEMOGROUP_UPDATE_SWAP", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_MEMOGROUP_UPDATE_SWAP", _
                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                     New SqlClient.SqlParameter("@Key1", intKey1), _
                     New SqlClient.SqlParameter("@Key2", intKey2))

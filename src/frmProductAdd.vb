@@ -55,7 +55,7 @@ Public Class frmProductAdd
             Me.Cursor = Cursors.WaitCursor
 
             ' Only the last row's values remain if more than one row comes back.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@ProductKey", intProductKey)
                                    )
@@ -138,7 +138,7 @@ Public Class frmProductAdd
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_WEEKDAY_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_WEEKDAY_SELECT",
                                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@ProductKey", intProductKey)
                                    )
@@ -255,7 +255,7 @@ Public Class frmProductAdd
             ' Any other value is reported as a program error. AttendPerWeek is 0 whenever the
             ' switch is disabled or set to no limit. MemberPoint is -1 when the default point
             ' setting is chosen.
-            Dim iProductKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_INSERT",
+            Dim iProductKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_INSERT",
                                                                   New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                   New SqlParameter("@ProductKey", intProductKey),
                                                                   New SqlParameter("@GroupKey", RcCode.fnGetComboValue(cboProductGroup)),
@@ -286,7 +286,7 @@ Public Class frmProductAdd
             If iProductKey > 0 Then
                 ' Weekdays are saved only after the product save succeeds. They use the returned
                 ' key, so a new product also gets its weekday row.
-                Dim iWeekKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_WEEKDAY_INSERT",
+                Dim iWeekKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_WEEKDAY_INSERT",
                                                                          New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                          New SqlParameter("@ProductKey", iProductKey),
                                                                          New SqlParameter("@SunTF", blnSunTF),

@@ -94,7 +94,7 @@ Public Class frmProductAddByExcel
                 End If
 
                 Try
-                    Dim intProductKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_INSERT",
+                    Dim intProductKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_INSERT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@ProductKey", 0),
                                       New SqlParameter("@GroupKey", intGroupKey),

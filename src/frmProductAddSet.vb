@@ -27,7 +27,7 @@ Public Class frmProductAddSet
 		Try
 			Me.Cursor = Cursors.WaitCursor	'대기 커서
 			''★ 상품 기본 정보
-			dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlClient.SqlParameter() {
+			dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT", New SqlClient.SqlParameter() {
 										   New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
 										   New SqlClient.SqlParameter("@ProductKey", intProductKey)
 										   })
@@ -46,7 +46,7 @@ Public Class frmProductAddSet
 				Next
 			End If
 			''★ 세트상품 정보
-			dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SET_SELECT", New SqlClient.SqlParameter() {
+			dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SET_SELECT", New SqlClient.SqlParameter() {
 										   New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
 										   New SqlClient.SqlParameter("@ProductKey", intProductKey)
 										   })
@@ -105,7 +105,7 @@ Public Class frmProductAddSet
 			Me.Cursor = Cursors.WaitCursor	'대기 커서
 			' Key 0 inserts, otherwise updates. The result above 0 means saved, -1 means a
 			' duplicate name, and anything else means a general failure.
-			Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_INSERT", New SqlClient.SqlParameter() {
+			Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_INSERT", New SqlClient.SqlParameter() {
 										   New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
 										   New SqlClient.SqlParameter("@ProductKey", intProductKey),
 										   New SqlClient.SqlParameter("@GroupKey", RiverControl.RcCode.fnGetComboValue(cboProductGroup)),	'상품 그룹 선택

@@ -35,7 +35,7 @@ Public Class frmProductBrandAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_BRAND_SELECT" _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_BRAND_SELECT" _
                             , New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                             , New SqlParameter("@BrandKey", intBrandKey)
                             )
@@ -94,7 +94,7 @@ Public Class frmProductBrandAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim Ret As Integer = CType(DBCONN.fnGetExecProcScalar(0, "CS_USER_BRAND_INSERT" _
+            Dim Ret As Integer = CType(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_BRAND_INSERT" _
                                     , New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                     , New SqlParameter("@BrandKey", intBrandKey) _
                                     , New SqlParameter("@BrandName", txtBrandName.Text)

@@ -15,7 +15,7 @@ Public Class frmProductBrandList
         Try
 
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_BRAND_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_BRAND_SELECT", _
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvBrand.BeginUpdate()
@@ -106,7 +106,7 @@ Public Class frmProductBrandList
 
         Try
             ' The list is reloaded after the delete so that it matches the database.
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_BRAND_DELETE", _
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_BRAND_DELETE", _
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                 New SqlParameter("@BrandKey", intBrandKey) _
                 )
@@ -132,7 +132,7 @@ Public Class frmProductBrandList
                 intBrandKey2 = RcCode.fnCtype(lvBrand.Items(lvBrand.SelectedItems(0).Index - 1).Tag).fnCodeRow("BrandKey")
                 ' Example: selected brand at index 3 swaps with the brand at index 2. The order
                 ' comes back from the database on reload, not from moving list items.
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_BRAND_UPDATE_SWAP", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_BRAND_UPDATE_SWAP", _
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                     New SqlParameter("@Key1", intBrandKey1), _
                     New SqlParameter("@Key2", intBrandKey2) _
@@ -161,7 +161,7 @@ Public Class frmProductBrandList
             ' The last item has nothing below it, so the click does nothing and shows no message.
             If lvBrand.SelectedItems(0).Index < lvBrand.Items.Count - 1 Then
                 intBrandKey2 = RcCode.fnCtype(lvBrand.Items(lvBrand.SelectedItems(0).Index + 1).Tag).fnCodeRow("BrandKey")
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_BRAND_UPDATE_SWAP", _
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_BRAND_UPDATE_SWAP", _
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                     New SqlParameter("@Key1", intBrandKey1), _
                     New SqlParameter("@Key2", intBrandKey2) _

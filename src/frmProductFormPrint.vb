@@ -30,7 +30,7 @@ Public Class frmProductFormPrint
             Dim params() As SqlParameter = {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                             , New SqlParameter("@ProductKey", Me.intProductKey) _
                                             }
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_DETAIL", params)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT_DETAIL", params)
             If dt.Rows.Count > 0 Then
 
                 ' Each row overwrites the labels, so if more than one row comes back, the last row
@@ -57,7 +57,7 @@ Public Class frmProductFormPrint
             Dim params() As SqlParameter = {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                             , New SqlParameter("@FormDiv", 2) _
                                             }
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_FORM_SELECT_PRINT", params)
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_FORM_SELECT_PRINT", params)
 
             cboForm.BeginUpdate()
             cboForm.Items.Clear()

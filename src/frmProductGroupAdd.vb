@@ -27,7 +27,7 @@ Public Class frmProductGroupAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                             "CS_USER_PRODUCT_GROUP_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@GroupKey", intGroupKey))
@@ -76,7 +76,7 @@ Public Class frmProductGroupAdd
 
             ' The same procedure both inserts and renames: GroupKey 0 creates a group, a positive
             ' key renames that group.
-            Dim nResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0,
+            Dim nResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN,
                                                                 "CS_USER_PRODUCT_GROUP_INSERT",
                                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                 New SqlParameter("@GroupKey", intGroupKey),

@@ -234,7 +234,7 @@ Partial Public Class frmProductInfo
             Else
                 Try
                     Cursor = Cursors.WaitCursor
-                    dtMember = fnGetExecProcSelect(0,
+                    dtMember = fnGetExecProcSelect(SV_MAIN,
                                                 "CS_USER_PRODUCT_SELECT_DETAIL",
                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@ProductKey", intProductKey)
@@ -345,7 +345,7 @@ Partial Public Class frmProductInfo
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_STOCK_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_STOCK_SELECT",
                                       {
                                       New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                       New SqlClient.SqlParameter("@ProductKey", intProductKey),

@@ -10,7 +10,7 @@ Partial Public Class frmProductInfo
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_STOCK_SELECT_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_STOCK_SELECT_LIST",
                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlParameter("@ProductKey", intProductKey),
                         New SqlParameter("@StockDiv", cboStockDiv.fnGetSelectedKey),
@@ -163,7 +163,7 @@ Partial Public Class frmProductInfo
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_REALSTOCK_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_REALSTOCK_SELECT",
                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlParameter("@ProductKey", intProductKey),
                         New SqlParameter("@SearchKeyword", txtStockRealKeyword.Text))
@@ -226,7 +226,7 @@ Partial Public Class frmProductInfo
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_STOCK_SELECT_CHART",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_STOCK_SELECT_CHART",
                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlParameter("@ProductKey", intProductKey),
                         New SqlParameter("@StartDate", dtpStockChart.fnGetStartDate),
@@ -273,7 +273,7 @@ Partial Public Class frmProductInfo
             Try
                 Me.Cursor = Cursors.WaitCursor
 
-                dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+                dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -401,7 +401,7 @@ Partial Public Class frmProductInfo
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_PRODUCT_COUNT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_PRODUCT_COUNT",
                         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlParameter("@ProductKey", intProductKey),
                         New SqlParameter("@PayYear", CDate(dtpMemberChart.fnGetStartDate).Year))

@@ -22,7 +22,7 @@ Public Class frmProductModify
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT_DETAIL",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ProductKey", intProductKey))
             ' With no row, the fields keep their designer defaults. With several rows, the last
@@ -83,7 +83,7 @@ Public Class frmProductModify
 
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim intRowCount As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_STOCK_UPDATE",
+            Dim intRowCount As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_STOCK_UPDATE",
                                               New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                               New SqlClient.SqlParameter("@ProductKey", intProductKey),
                                               New SqlClient.SqlParameter("@ProductCode", txtProductCode.Text),

@@ -46,7 +46,7 @@ Public Class frmProductModifyOutReserve
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_OUTRESERVE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@ProductKey", intProductKey))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OUTRESERVE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@ProductKey", intProductKey))
             ' If several rows come back, each one overwrites the fields, so the last row wins.
             If dt.Rows.Count > 0 Then
                 For Each DR As DataRow In dt.Rows
@@ -112,7 +112,7 @@ Public Class frmProductModifyOutReserve
             Me.Cursor = Cursors.WaitCursor
             ' A scalar result above zero counts as saved. Any other value shows the general error
             ' and keeps the dialog open for another try.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OUTRESERVE_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OUTRESERVE_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@ProductKey", intProductKey),
                                           New SqlParameter("@OutProductName", txtOutProductName.Text),
                                           New SqlParameter("@PointIcon", cboPointIcon.fnGetSelectedKey),
@@ -233,7 +233,7 @@ Public Class frmProductModifyOutReserve
                                     ' The image name is recorded only after the upload reports
                                     ' Success. A failed upload leaves the stored name untouched.
                                     ' The scalar result is not checked here.
-                                    If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OUTRESERVE_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                                    If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OUTRESERVE_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                   New SqlParameter("@ProductKey", intProductKey),
                                                                   New SqlParameter("@ProductImageTF", True),
                                                                   New SqlParameter("@OutProductImage", intProductKey & ".jpg"))) > 0 Then
@@ -269,7 +269,7 @@ Public Class frmProductModifyOutReserve
                 Try
                     ' The stored name is cleared before the remote file is deleted. Errors from
                     ' the delete are discarded, so a file already gone shows no message.
-                    If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OUTRESERVE_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                    If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OUTRESERVE_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                   New SqlParameter("@ProductKey", intProductKey),
                                                   New SqlParameter("@ProductImageTF", True),
                                                   New SqlParameter("@OutProductImage", ""))) > 0 Then

@@ -36,7 +36,7 @@ Public Class frmProductOptionAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ProductKey", intProductKey))
             If dt.Rows.Count > 0 Then
@@ -49,7 +49,7 @@ Public Class frmProductOptionAdd
             End If
 
             If intOptionKey > 0 Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_OPTION_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OPTION_SELECT",
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@ProductKey", intProductKey),
                                                 New SqlParameter("@OptionKey", intOptionKey),
@@ -110,7 +110,7 @@ Public Class frmProductOptionAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            Dim intResult As Integer = CType(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OPTION_INSERT",
+            Dim intResult As Integer = CType(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OPTION_INSERT",
                                                                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                         New SqlParameter("@ProductKey", intProductKey),
                                                                         New SqlParameter("@OptionKey", intOptionKey),

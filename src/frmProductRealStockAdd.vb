@@ -34,7 +34,7 @@ Public Class frmProductRealStockAdd
     Private Sub update_product()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_DETAIL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT_DETAIL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                  New SqlParameter("@ProductKey", intProductKey))
             If dt.Rows.Count > 0 Then
                 ' With several rows the last row's values remain.
@@ -59,7 +59,7 @@ Public Class frmProductRealStockAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_REALSTOCK_SELECT_DETAIL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_REALSTOCK_SELECT_DETAIL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                      New SqlParameter("@RealStockKey", intRealStockKey))
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -98,7 +98,7 @@ Public Class frmProductRealStockAdd
         Try
             Me.Cursor = Cursors.WaitCursor
             ' RealStockKey 0 asks for a new record; a nonzero key targets the saved one.
-            Dim CNT As Integer = DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_REALSTOCK_INSERT", _
+            Dim CNT As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_ACCOUNT_REALSTOCK_INSERT", _
             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
             New SqlParameter("@RealStockKey", intRealStockKey), _
             New SqlParameter("@ProductKey", intProductKey), _

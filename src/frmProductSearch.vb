@@ -24,7 +24,7 @@ Public Class frmProductSearch
 
             'list 
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_STOCK_SELECT_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_STOCK_SELECT_LIST",
                                             {
                                              New SqlClient.SqlParameter("@UserKey", Me.intUserKey),
                                              New SqlClient.SqlParameter("@SearchKeyword", Me.txtSearchKeyword.Text)

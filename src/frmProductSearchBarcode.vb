@@ -54,7 +54,7 @@ Public Class frmProductSearchBarcode
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT", _
                                                           New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                           New SqlClient.SqlParameter("@BarCode", strBarCode))
             ' Cleared after the query returns; if it throws, the Catch block clears it so new keys

@@ -24,7 +24,7 @@ Public Class frmProductSetProductAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SET_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SET_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ProductKey", intProductKey),
                                             New SqlParameter("@SetKey", intSetKey))
@@ -64,7 +64,7 @@ Public Class frmProductSetProductAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT",
                                          New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                          New SqlParameter("@UseTF", 1),
                                          New SqlParameter("@ProductType", 0))
@@ -102,7 +102,7 @@ Public Class frmProductSetProductAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_OPTION_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OPTION_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ProductKey", intSetProductKey),
                                             New SqlParameter("@UseOnlyTF", 1))
@@ -168,7 +168,7 @@ Public Class frmProductSetProductAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim return_key As Integer = DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_SET_INSERT",
+            Dim return_key As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SET_INSERT",
                                                                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                    New SqlParameter("@ProductKey", intProductKey),
                                                                    New SqlParameter("@SetKey", intSetKey),

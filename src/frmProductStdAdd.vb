@@ -25,7 +25,7 @@ Public Class frmProductStdAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_STD_SELECT", New SqlParameter() _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_STD_SELECT", New SqlParameter() _
                                                       {
                                                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                        New SqlParameter("@Stdkey", intStdKey)
@@ -81,7 +81,7 @@ Public Class frmProductStdAdd
 
             ' Above 0 means saved, -1 means a duplicate name, and any other value is a general
             ' error.
-            Dim RESULT As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_STD_INSERT", New SqlParameter() _
+            Dim RESULT As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_STD_INSERT", New SqlParameter() _
                                              {
                                               New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                               New SqlParameter("@StdKey", intStdKey),

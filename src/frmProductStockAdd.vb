@@ -81,7 +81,7 @@ Public Class frmProductStockAdd
 
             ' dt is reused by every query in this form; each result is read fully before the next
             ' call overwrites it.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AGENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AGENT_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AgentType", Not rsStockDiv.Checked) '반대로
                                             )
@@ -115,7 +115,7 @@ Public Class frmProductStockAdd
         If Not intProductKey = 0 Then
             Try
                 Me.Cursor = Cursors.WaitCursor '대기 커서
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT_DETAIL",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT_DETAIL",
                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@ProductKey", intProductKey)
                                                 )
@@ -174,7 +174,7 @@ Public Class frmProductStockAdd
         Try
             Me.Cursor = Cursors.WaitCursor '대기 커서
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_STOCK_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_STOCK_SELECT_DETAIL",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@StockKey", intStockKey)
                                             )
@@ -323,7 +323,7 @@ Public Class frmProductStockAdd
             ' @PriceSum is sent as net plus VAT, so the stored total is VAT-inclusive. update_info
             ' subtracts PriceVat again to show the net, e.g. stored 11,000 with VAT 1,000 shows
             ' 10,000.
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_STOCK_INSERT",
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_ACCOUNT_STOCK_INSERT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@StockKey", intStockKey),
                                             New SqlClient.SqlParameter("@StockDiv", rsStockDiv.Checked),

@@ -30,7 +30,7 @@ Public Class frmProductUnitAdd
             Me.Cursor = Cursors.WaitCursor
 
             '세부 정보 가져오기
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_UNIT_SELECT", New System.Data.SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_UNIT_SELECT", New System.Data.SqlClient.SqlParameter() {
                                             New System.Data.SqlClient.SqlParameter("@UserKey", CObj(VARS.VARS_LOGIN_USER_KEY)),
                                             New System.Data.SqlClient.SqlParameter("@Unitkey", CObj(intUnitKey))
                                             })
@@ -82,7 +82,7 @@ Public Class frmProductUnitAdd
             Me.Cursor = Cursors.WaitCursor
 
             '등록/수정
-            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_UNIT_INSERT", New SqlParameter() {
+            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_UNIT_INSERT", New SqlParameter() {
                                                                  New SqlParameter("@UserKey", CObj(VARS.VARS_LOGIN_USER_KEY)),
                                                                  New SqlParameter("@UnitKey", CObj(intUnitKey)),
                                                                  New SqlParameter("@UnitName", CObj(txtUnitName.Text))

@@ -15,7 +15,7 @@ Public Class frmProductUnitList
         Try
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_UNIT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_UNIT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             With lvUnit
                 .BeginUpdate()
@@ -98,7 +98,7 @@ Public Class frmProductUnitList
         If ShowMsg("선택한 단위를를 삭제하시겠습니까?" & vbCrLf & "(마지막 확인 질문입니다.)", vbQuestion + vbYesNo) = DialogResult.No Then Exit Sub
 
         Try
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_UNIT_DELETE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_UNIT_DELETE",
                                        New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@UnitKey", intUnitKey))
             intUnitKey = 0
@@ -126,7 +126,7 @@ Public Class frmProductUnitList
 
                 ' Swaps the selected unit with the one above it. Example: with A, B, C and B
                 ' selected, B and A are swapped, and the reload reselects B by its key.
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_UNIT_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_UNIT_UPDATE_SWAP",
                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intKey1),
                                            New SqlClient.SqlParameter("@Key2", intKey2))
@@ -155,7 +155,7 @@ Public Class frmProductUnitList
 
                 intKey2 = RiverControl.RcCode.fnCtype(Me.lvUnit.Items.Item(Me.lvUnit.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("UnitKey")
 
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_UNIT_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_UNIT_UPDATE_SWAP",
                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intKey1),
                                            New SqlClient.SqlParameter("@Key2", intKey2))

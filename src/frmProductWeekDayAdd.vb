@@ -45,7 +45,7 @@ Public Class frmProductWeekDayAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_WEEKDAY_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_WEEKDAY_SELECT",
                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                 New SqlClient.SqlParameter("@ProductKey", intProductKey))
 

@@ -5,7 +5,7 @@ Public Class frmProgramInfo
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_PROJECT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_CSID, "CO_CALROFEN..CS_PROJECT_SELECT",
                                       New SqlClient.SqlParameter("@ProjectKey", 15))
 
             txtCurrentVersion.Text = Application.ProductVersion

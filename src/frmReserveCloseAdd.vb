@@ -92,7 +92,7 @@ Public Class frmReserveCloseAdd
 
             ' A result above 0 means saved and -1 means a duplicate. Anything else is an error.
             ' The dialog closes with OK only on success.
-            procCount = DBCONN.fnGetExecProcScalar(0, "CS_USER_RESERVE_CLOSE_INSERT", params)
+            procCount = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_RESERVE_CLOSE_INSERT", params)
 
             If procCount > 0 Then
                 Call FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_INSERT, "예약 불가 시간 등록", 0, 0, 0, 0, False)

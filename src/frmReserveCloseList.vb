@@ -24,7 +24,7 @@ Public Class frmReserveCloseList
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_USER_RESERVE_CLOSE_SELECT", New SqlParameter() _
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_RESERVE_CLOSE_SELECT", New SqlParameter() _
                                      {
                                       New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                       , New SqlParameter("@StartDate", dtpCloseDate.fnGetStartDate) _
@@ -157,7 +157,7 @@ Public Class frmReserveCloseList
 
             ' A scalar result above 0 counts as a deletion. Zero or less shows the generic error
             ' message and keeps the list as it is.
-            If CInt(fnGetExecProcScalar(0, "CS_USER_RESERVE_CLOSE_DELETE", New SqlParameter() _
+            If CInt(fnGetExecProcScalar(SV_MAIN, "CS_USER_RESERVE_CLOSE_DELETE", New SqlParameter() _
                                         {
                                          New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                                         , New SqlParameter("@CloseKey", intCloseKey)

@@ -47,7 +47,7 @@ Public Class frmRfCardModify
             Me.Cursor = Cursors.WaitCursor
 
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_CARD_SELECT", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_CARD_SELECT", New SqlClient.SqlParameter() {
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@MemberKey", intMemberKey)})
 
@@ -140,7 +140,7 @@ Public Class frmRfCardModify
 
             Me.Cursor = Cursors.WaitCursor
 
-            Dim value As Object = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_CARD_INSERT", New SqlClient.SqlParameter() {
+            Dim value As Object = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_CARD_INSERT", New SqlClient.SqlParameter() {
                                         New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), '등록자(본인)
                                         New SqlClient.SqlParameter("@MemberKey", intMemberKey), '회원번호
                                         New SqlClient.SqlParameter("@CardNumber", txtNewCard.Text.Trim.Replace(" ", "")), '카드번호

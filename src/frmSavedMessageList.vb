@@ -35,7 +35,7 @@ Public Class frmSavedMessageList
     Private Sub UpdateList_Message()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AUTOSMS_SAVED_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AUTOSMS_SAVED_SELECT",
                 new SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@SearchKeyword", txtSearchKeyword.Text.Replace("%", "")))
 
@@ -140,7 +140,7 @@ Public Class frmSavedMessageList
             ' Any answer other than No goes ahead with the delete.
             If FUNC_MSGBOX.ShowMsg("선택한 메시지를 삭제하시겠습니까?" & vbCrLf & "(마지막 확인 질문입니다.)", MsgBoxStyle.Question + MsgBoxStyle.YesNo) <> Windows.Forms.DialogResult.No Then
                 Try
-                    DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOSMS_SAVED_DELETE",
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOSMS_SAVED_DELETE",
                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                     New SqlClient.SqlParameter("@MessageKey", CType(RiverControl.RcCode.fnCtype(lvMessage.SelectedItems(0).Tag).fnCodeRow.Item("MessageKey"), Integer)))
                     ' Clearing the remembered key keeps the refresh from trying to reselect the
@@ -172,7 +172,7 @@ Public Class frmSavedMessageList
 
                 ' The stored order of the selected message and the one above it is exchanged, then
                 ' the list is reloaded in the new order.
-                Call DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOSMS_SAVED_UPDATE_SWAP",
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOSMS_SAVED_UPDATE_SWAP",
                         New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@Key1", CType(RiverControl.RcCode.fnCtype(lvMessage.SelectedItems(0).Tag).fnCodeRow.Item("MessageKey"), Integer)),
                         New SqlClient.SqlParameter("@Key2", intMessageKeyUp))
@@ -202,7 +202,7 @@ Public Class frmSavedMessageList
 
                 intMessageKeyDown = CType(RiverControl.RcCode.fnCtype(lvMessage.Items(lvMessage.SelectedItems(0).Index + 1).Tag).fnCodeRow.Item("MessageKey"), Integer)
 
-                Call DBCONN.fnGetExecProcScalar(0, "CS_USER_AUTOSMS_SAVED_UPDATE_SWAP",
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AUTOSMS_SAVED_UPDATE_SWAP",
                         New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@Key1", CType(RiverControl.RcCode.fnCtype(lvMessage.SelectedItems(0).Tag).fnCodeRow.Item("MessageKey"), Integer)),
                         New SqlClient.SqlParameter("@Key2", intMessageKeyDown))

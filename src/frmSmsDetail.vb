@@ -16,7 +16,7 @@ Public Class frmSmsDetail
     Private Sub frmSmsDetail_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(2, "CO_SMS..SP_TRAN_SEL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MSG, "CO_SMS..SP_TRAN_SEL",
                                             New SqlParameter("@ProgramCode", "Vitamin"),
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@Idx", intSendIdx),

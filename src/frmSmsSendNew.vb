@@ -227,7 +227,7 @@ Public Class frmSmsSendNew
 
             Try
                 Cursor = Cursors.WaitCursor
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New System.Data.SqlClient.SqlParameter() {
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_DETAIL", New System.Data.SqlClient.SqlParameter() {
                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                     New SqlClient.SqlParameter("@MemberKey", intMemberKey)
                 })

@@ -23,7 +23,7 @@ Partial Public Class frmStaffAdd
                 strPwd = RcUserLib.fnGetMD5("ho" & txtLoginPwd.Text & "use")
             End If
 
-            Dim intBizKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_INSERT",
+            Dim intBizKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_INSERT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                                             New SqlClient.SqlParameter("@StaffCode", txtStaffCode.Text),
@@ -167,7 +167,7 @@ Partial Public Class frmStaffAdd
 
             Cursor = Cursors.WaitCursor
 
-            Dim intCnt As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_SELECT_DUPLICHECK", New SqlClient.SqlParameter("@UserId", txtLoginId.Text)))
+            Dim intCnt As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_SELECT_DUPLICHECK", New SqlClient.SqlParameter("@UserId", txtLoginId.Text)))
 
             If intCnt > 0 Then
                 ShowMsg("아쉽지만 누군가 사용중인 아이디입니다.", MsgBoxStyle.Exclamation)

@@ -86,7 +86,7 @@ Partial Public Class frmStaffAdd
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_LOGINUSER_SELECT_DETAIL", New Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New Data.SqlClient.SqlParameter("@LoginKey", intLoginKey))
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_LOGINUSER_SELECT_DETAIL", New Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New Data.SqlClient.SqlParameter("@LoginKey", intLoginKey))
 
 
             If dt.Rows.Count > 0 Then

@@ -40,7 +40,7 @@ Public Class frmStaffAttendAdd
             Me.Cursor = Cursors.WaitCursor
 
             '회원 정보 불러오기
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_SELECT_DETAIL", New System.Data.SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_SELECT_DETAIL", New System.Data.SqlClient.SqlParameter() {
                                            New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New System.Data.SqlClient.SqlParameter("@LoginKey", intLoginKey)
                                            })
@@ -75,7 +75,7 @@ Public Class frmStaffAttendAdd
             Me.Cursor = Cursors.WaitCursor
 
             '근태 자세한 정보 불러오기
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_ATTEND_SELECT", New System.Data.SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_ATTEND_SELECT", New System.Data.SqlClient.SqlParameter() {
                                            New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New System.Data.SqlClient.SqlParameter("@LoginKey", intLoginKey),
                                            New System.Data.SqlClient.SqlParameter("@AttendKey", intAttendKey)
@@ -196,7 +196,7 @@ Public Class frmStaffAttendAdd
                 intAttendTimeFlag = Now()
             End If
 
-            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_ATTEND_INSERT", New System.Data.SqlClient.SqlParameter() {
+            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_ATTEND_INSERT", New System.Data.SqlClient.SqlParameter() {
                                           New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                           New System.Data.SqlClient.SqlParameter("@AttendKey", intAttendKey),
                                           New System.Data.SqlClient.SqlParameter("@LoginKey", intLoginKey),

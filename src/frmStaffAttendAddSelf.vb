@@ -70,7 +70,7 @@ Public Class frmStaffAttendAddSelf : Inherits frm00ShowDialog
         Try
             Cursor = Cursors.WaitCursor
             ' @Ask1 to @Ask3 send only the Yes box, so No and unanswered both arrive as false.
-            Dim intAttendKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_ATTEND_INSERT_LOGIN",
+            Dim intAttendKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_ATTEND_INSERT_LOGIN",
                                                                      New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                      New SqlClient.SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY),
                                                                      New SqlClient.SqlParameter("@AttendType", intAttendType),

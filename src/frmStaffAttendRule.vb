@@ -34,7 +34,7 @@ Public Class frmStaffAttendRule
     Private Sub update_staff()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_SELECT_DETAIL",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@LoginKey", intLoginKey)
                                             )
@@ -58,7 +58,7 @@ Public Class frmStaffAttendRule
     Private Sub UpdateInfo_AttendRule(intLoginKeyDirect As Integer)
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_ATTENDRULE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_ATTENDRULE_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@LoginKey", intLoginKeyDirect)
                                             )
@@ -142,7 +142,7 @@ Public Class frmStaffAttendRule
             Cursor = Cursors.WaitCursor
             ' Only a scalar result greater than zero counts as success. Zero, a negative value, or
             ' an exception leaves the dialog open.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_ATTENDRULE_INSERT",
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_ATTENDRULE_INSERT",
                                                   New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                   New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                                                   New SqlClient.SqlParameter("@PcLoginTF", chkPcLoginTF.Checked),

@@ -36,7 +36,7 @@ Public Class frmStaffFileAdd
     Private Sub update_staff()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@LoginKey", intLoginKey))
 
             If dt.Rows.Count > 0 Then
@@ -58,7 +58,7 @@ Public Class frmStaffFileAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_FILE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_FILE_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@FileKey", intFileKey))
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -111,7 +111,7 @@ Public Class frmStaffFileAdd
 
             Dim intReturnFileKey As Integer = 0
             ' @FileKey is 0 for a new document and the edited key otherwise.
-            intReturnFileKey = CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_FILE_INSERT",
+            intReturnFileKey = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_FILE_INSERT",
                                                           New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                           New SqlClient.SqlParameter("@FileKey", intFileKey),
                                                           New SqlClient.SqlParameter("@LoginKey", intLoginKey),

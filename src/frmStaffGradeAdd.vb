@@ -37,7 +37,7 @@ Public Class frmStaffGradeAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_LOGINGRADE_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGRADE_SELECT", _
                         {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                          , New SqlClient.SqlParameter("@LoginGradeKey", intLoginGradeKey) _
                         })
@@ -90,7 +90,7 @@ Public Class frmStaffGradeAdd
 
             Dim RtnValue As Integer
             ' One procedure serves both add and edit, and a key of 0 asks for an insert.
-            RtnValue = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINGRADE_INSERT", _
+            RtnValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGRADE_INSERT", _
                                                   {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                   , New SqlClient.SqlParameter("@LoginGradeKey", intLoginGradeKey) _
                                                   , New SqlClient.SqlParameter("@LoginGradeName", txtLoginGradeName.Text) _

@@ -41,7 +41,7 @@ Public Class frmStaffGroupAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_LOGINGROUP_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGROUP_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                 New SqlClient.SqlParameter("@LoginGroupKey", intLoginGroupKey))
             If dt.Rows.Count > 0 Then
                 ' With several rows the last one's name remains, and with none the box stays
@@ -91,7 +91,7 @@ Public Class frmStaffGroupAdd
             Dim resultValue As Integer
 
             'Return값이 -1이면 중복
-            resultValue = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINGROUP_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            resultValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINGROUP_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                          New SqlClient.SqlParameter("@LoginGroupKey", intLoginGroupKey),
                                                                                          New SqlClient.SqlParameter("@LoginGroupName", txtLoginGroupName.Text))
 

@@ -37,7 +37,7 @@ Public Class frmStaffHolidayAdd
 
             ' dt is shared with update_attend, which overwrites it; with several rows, the last
             ' row's values stay on screen.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_SELECT_DETAIL", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_SELECT_DETAIL", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                              New SqlParameter("@LoginKey", intLoginKey))
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -75,7 +75,7 @@ Public Class frmStaffHolidayAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_HOLIDAY_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_HOLIDAY_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                          New SqlParameter("@LoginKey", intLoginKey),
                                                                          New SqlParameter("@HolidayKey", intHolidayKey))
 
@@ -154,7 +154,7 @@ Public Class frmStaffHolidayAdd
             If chkHolidayDiv8.Checked = True Then iHolidayDiv = 8
 
 
-            rtnVal = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_HOLIDAY_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            rtnVal = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_HOLIDAY_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                        New SqlParameter("@HolidayKey", intHolidayKey),
                                                                        New SqlParameter("@LoginKey", intLoginKey),
                                                                        New SqlParameter("@HolidayDiv", iHolidayDiv),

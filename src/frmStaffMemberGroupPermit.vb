@@ -27,7 +27,7 @@ Public Class frmStaffMemberGroupPermit
     Private Sub update_staff()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_SELECT_DETAIL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_SELECT_DETAIL",
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@LoginKey", intLoginKey))
             If dt.Rows.Count > 0 Then
@@ -52,7 +52,7 @@ Public Class frmStaffMemberGroupPermit
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            VARS_COMBO.dtMemberGroup = DBCONN.fnGetExecProcSelect(0, "CS_USER_GROUP_SELECT",
+            VARS_COMBO.dtMemberGroup = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_GROUP_SELECT",
                                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvGroup.BeginUpdate()
@@ -77,7 +77,7 @@ Public Class frmStaffMemberGroupPermit
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_GROUPPERMIT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_GROUPPERMIT_SELECT",
                                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                     New SqlClient.SqlParameter("@LoginKey", intLoginKey))
             If dt.Rows.Count > 0 Then
@@ -126,7 +126,7 @@ Public Class frmStaffMemberGroupPermit
 
         Try
             Me.Cursor = Cursors.WaitCursor
-            Dim nResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_LOGINUSER_UPDATE_ALLGROUP",
+            Dim nResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_UPDATE_ALLGROUP",
                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                                    New SqlClient.SqlParameter("@AllGroupShowTF", chkAllGroupShowTF.Checked)
@@ -136,7 +136,7 @@ Public Class frmStaffMemberGroupPermit
             ' checks.
             If nResult > 0 Then
                 For Each li As ListViewItem In lvGroup.CheckedItems
-                    nResult = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_LOGINUSER_GROUPPERMIT_INSERT",
+                    nResult = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_GROUPPERMIT_INSERT",
                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                         New SqlClient.SqlParameter("@GroupKey", CInt(li.Tag))

@@ -265,7 +265,7 @@ Public Class frmStaffPayAdd
                 ' Pay item columns (type 1) are named by their PayItemKey. That name is how
                 ' UpdateList_Staff_Pay and btnOk_Click find an item's cell. If this load fails,
                 ' the error is reported and the grid is built without these columns.
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAYITEM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PayItemType", 1))
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAYITEM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PayItemType", 1))
                 If dt.Rows.Count > 0 Then
                     For Each r As DataRow In dt.Rows()
                         grdStaff = New DataGridViewTextBoxColumn()
@@ -312,7 +312,7 @@ Public Class frmStaffPayAdd
 
                 ' Deduction columns (type 2) follow the same naming rule as pay items. They are
                 ' placed after the pay total column.
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAYITEM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PayItemType", 2))
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAYITEM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@PayItemType", 2))
                 If dt.Rows.Count > 0 Then
                     For Each r As DataRow In dt.Rows()
                         grdStaff = New DataGridViewTextBoxColumn()
@@ -385,7 +385,7 @@ Public Class frmStaffPayAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_SELECT_PAY",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_SELECT_PAY",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                                             New SqlClient.SqlParameter("@LoginGroupKey", cboLoginGroupKey.fnGetSelectedKey()),
@@ -418,7 +418,7 @@ Public Class frmStaffPayAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAY_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAY_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                                             New SqlClient.SqlParameter("@PayKey", intPayKey))
@@ -441,7 +441,7 @@ Public Class frmStaffPayAdd
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAY_PAYITEM_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAY_PAYITEM_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                                             New SqlClient.SqlParameter("@PayKey", intPayKey))
@@ -533,7 +533,7 @@ Public Class frmStaffPayAdd
             ' shares TranKey. Only created when the session is ready at click time. Otherwise
             ' TranKey stays 0 and no transfer is queued.
             If erp.BaroErpReady Then
-                TranKey = DBCONN.fnGetExecProcScalar(0, "CS_KB_TRAN_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                TranKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_KB_TRAN_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                  New SqlClient.SqlParameter("@TranTitle", "비타민CRM 급여이체"))
             End If
 
@@ -563,7 +563,7 @@ Public Class frmStaffPayAdd
 
                         ' @PayKey is 0 for a new entry and the existing key in edit mode. A
                         ' returned key of 0 or less skips this row's item rows and its transfer.
-                        Dim intNewPayKey As Integer = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_PAY_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                        Dim intNewPayKey As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_PAY_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                                     New SqlClient.SqlParameter("@LoginKey", intLoginuserKey),
                                                                                                     New SqlClient.SqlParameter("@PayKey", intPayKey),
                                                                                                     New SqlClient.SqlParameter("@PayDate", dtpPayDate.Value),
@@ -590,7 +590,7 @@ Public Class frmStaffPayAdd
                                     ' Only items with an amount above 0 are stored. Zero and
                                     ' negative amounts leave no item row.
                                     If intPayItemPrice > 0 Then
-                                        DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_PAY_PAYITEM_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                                        DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_PAY_PAYITEM_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                                     New SqlClient.SqlParameter("@LoginKey", intLoginuserKey),
                                                                                                     New SqlClient.SqlParameter("@PayKey", intNewPayKey),
                                                                                                     New SqlClient.SqlParameter("@PayItemKey", intPayItemKey),
@@ -615,7 +615,7 @@ Public Class frmStaffPayAdd
                                           row.Cells("EtcMemo").Value,
                                           "")
 
-                                DBCONN.fnGetExecProcScalar(0, "CS_KB_TRAN_TRANNO_INSERT", New SqlClient.SqlParameter("@TranKey", TranKey),
+                                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_KB_TRAN_TRANNO_INSERT", New SqlClient.SqlParameter("@TranKey", TranKey),
                                                                                                 New SqlClient.SqlParameter("@BankCode", row.Cells("BankCode").Value),
                                                                                                 New SqlClient.SqlParameter("@AccountNumber", row.Cells("AccountNumber").Value),
                                                                                                 New SqlClient.SqlParameter("@BankOwner", row.Cells("LoginName").Value),

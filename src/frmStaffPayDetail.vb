@@ -24,7 +24,7 @@ Public Class frmStaffPayDetail
         Try
 
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAY_SELECT", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAY_SELECT", New SqlClient.SqlParameter() {
                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                 New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                                 New SqlClient.SqlParameter("@PayKey", intPayKey)
@@ -47,7 +47,7 @@ Public Class frmStaffPayDetail
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAY_PAYITEM_SELECT", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAY_PAYITEM_SELECT", New SqlClient.SqlParameter() {
                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                 New SqlClient.SqlParameter("@LoginKey", intLoginKey),
                                 New SqlClient.SqlParameter("@PayKey", intPayKey)

@@ -41,7 +41,7 @@ Public Class frmStaffPayItemAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAYITEM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAYITEM_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                 New SqlClient.SqlParameter("@PayItemKey", intPayItemKey))
             If dt.Rows.Count > 0 Then
                 For Each dr As DataRow In dt.Rows
@@ -93,7 +93,7 @@ Public Class frmStaffPayItemAdd
             Dim resultValue As Integer
 
             'Return값이 -1이면 중복
-            resultValue = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_PAYITEM_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            resultValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_PAYITEM_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                          New SqlClient.SqlParameter("@PayItemKey", intPayItemKey),
                                                                                          New SqlClient.SqlParameter("@PayItemType", IIf(chkPayItemType.Checked = True, 1, 2)),
                                                                                          New SqlClient.SqlParameter("@PayItemName", txtPayItemName.Text))

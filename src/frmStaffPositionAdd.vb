@@ -38,7 +38,7 @@ Public Class frmStaffPositionAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_LOGINPOSITION_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINPOSITION_SELECT", _
                         {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                          , New SqlClient.SqlParameter("@LoginPositionKey", intLoginPositionKey) _
                         })
@@ -91,7 +91,7 @@ Public Class frmStaffPositionAdd
 
             Dim RtnValue As Integer
             ' One procedure serves both add and edit, and a key of 0 asks for an insert.
-            RtnValue = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_LOGINPOSITION_INSERT", _
+            RtnValue = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_LOGINPOSITION_INSERT", _
                                                   {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                   , New SqlClient.SqlParameter("@LoginPositionKey", intLoginPositionKey) _
                                                   , New SqlClient.SqlParameter("@LoginPositionName", txtLoginPositionName.Text) _

@@ -51,7 +51,7 @@ Public Class frmStaffSalaryAdd
 
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                              "CS_LOGINUSER_SELECT_DETAIL",
                                               New Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                               New Data.SqlClient.SqlParameter("@LoginKey", intLoginKey))
@@ -77,7 +77,7 @@ Public Class frmStaffSalaryAdd
     Private Sub update_salary()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                             "CS_LOGINUSER_SALARY_SELECT",
                                             New Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New Data.SqlClient.SqlParameter("@LoginKey", intLoginKey),
@@ -131,7 +131,7 @@ Public Class frmStaffSalaryAdd
         Try
             Me.Cursor = Cursors.WaitCursor
             ' The same procedure handles insert and update. A SalaryKey of 0 asks for a new row.
-            Dim rtnInt As Integer = CInt(DBCONN.fnGetExecProcScalar(0,
+            Dim rtnInt As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN,
                                                     "CS_LOGINUSER_SALARY_INSERT",
                                                     New Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                     New Data.SqlClient.SqlParameter("@SalaryKey", intSalaryKey),

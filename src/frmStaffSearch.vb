@@ -27,7 +27,7 @@ Public Class frmStaffSearch
     Private Sub UpdateList_Staff()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             lvStaff.BeginUpdate()
             lvStaff.Items.Clear()

@@ -33,7 +33,7 @@ Public Class frmStaffWorkTypeAdd
         Try
             Me.Cursor = Cursors.WaitCursor
             ' 조회
-            Me.dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_WORKTYPE_SELECT", _
+            Me.dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_WORKTYPE_SELECT", _
                                                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                New SqlClient.SqlParameter("@WorkTypeKey", intWorkTypeKey) _
                                                )
@@ -79,7 +79,7 @@ Public Class frmStaffWorkTypeAdd
             Dim intResult As Integer
             ' The procedure returns a positive value when saved, -1 for a duplicate name, and
             ' anything else for a failure.
-            intResult = CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_WORKTYPE_INSERT", _
+            intResult = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_WORKTYPE_INSERT", _
                                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                    New SqlClient.SqlParameter("@WorkTypeKey", intWorkTypeKey), _
                                                    New SqlClient.SqlParameter("@WorkTypeName", txtWorkTypeName.Text) _

@@ -16,7 +16,7 @@ Public Class frmTalkDetail
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(2, "CO_SMS..SP_TALK_SEL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MSG, "CO_SMS..SP_TALK_SEL",
                 New SqlClient.SqlParameter("@ProgramCode", "Vitamin"),
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@TalkIdx", intTalkIdx),

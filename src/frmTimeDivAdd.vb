@@ -34,7 +34,7 @@ Public Class frmTimeDivAdd
     Private Sub update_info()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_TIME_TIMEDIV_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_TIME_TIMEDIV_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@TimeDivKey", Me.intTimeDivKey))
 
@@ -83,7 +83,7 @@ Public Class frmTimeDivAdd
             Try
                 Me.Cursor = Cursors.WaitCursor
 
-                Dim Res As Integer = DBCONN.fnGetExecProcScalar(0, "CS_TIME_TIMEDIV_INSERT",
+                Dim Res As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TIME_TIMEDIV_INSERT",
                                               New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                               New SqlClient.SqlParameter("@TimeDivKey", Me.intTimeDivKey),
                                               New SqlClient.SqlParameter("@TimeDivName", Me.txtTimeDivName.Text))

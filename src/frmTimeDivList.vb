@@ -21,7 +21,7 @@ Public Class frmTimeDivList
     Private Sub update_list()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_TIME_TIMEDIV_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_TIME_TIMEDIV_SELECT", _
                  New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             With lvTimeDiv
@@ -116,7 +116,7 @@ Public Class frmTimeDivList
 
         '삭제 프로세스
         Try
-            DBCONN.fnGetExecProcScalar(0, "CS_TIME_TIMEDIV_DELETE", _
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TIME_TIMEDIV_DELETE", _
                                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                        New SqlParameter("@TimeDivKey", CInt(RcCode.fnCtype(lvTimeDiv.SelectedItems(0).Tag).fnCodeRow.Item("TimeDivKey"))))
             '목록 재 출력
@@ -135,7 +135,7 @@ Public Class frmTimeDivList
 
         '활성화 프로세스
         Try
-            DBCONN.fnGetExecProcScalar(0, "CS_TIME_TIMEDIV_UPDATE_ACTIVE", _
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TIME_TIMEDIV_UPDATE_ACTIVE", _
                                        New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                        New SqlParameter("@TimeDivKey", CInt(RcCode.fnCtype(lvTimeDiv.SelectedItems(0).Tag).fnCodeRow.Item("TimeDivKey"))))
             '목록 재 출력

@@ -37,7 +37,7 @@ Public Class frmTimeTableAdd
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_TIME_TIMETABLE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_TIME_TIMETABLE_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@TimeTableKey", intTimeTableKey))
 
@@ -96,7 +96,7 @@ Public Class frmTimeTableAdd
             ' by time of day alone; e.g. 2017-10-17 09:30:45 is sent as 2000-01-01 09:30:00.
             Dim datChimeTime As New Date(2000, 1, 1, Me.dtpChimeTime.Value.Hour, Me.dtpChimeTime.Value.Minute, 0)
 
-            Dim returnValue As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_TIME_TIMETABLE_INSERT",
+            Dim returnValue As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TIME_TIMETABLE_INSERT",
                                                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                New SqlParameter("@TimeTableKey", intTimeTableKey),
                                                                New SqlParameter("@TimeDivKey", intTimeDivKey),

@@ -21,7 +21,7 @@ Public Class frmUnMemberCallList
     Private Sub UpdateList_Call()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_CALL_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_CALL_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@PhoneNumber", strPhoneNumber))
             lvCall.BeginUpdate()

@@ -39,7 +39,7 @@ Public Class frmUserAreaSelect
 
             ' Any exception here, including a failed CInt on the combo value, is reported and
             ' leaves the dialog open.
-            Dim intResult = DBCONN.fnGetExecProcScalar(0, "CS_USER_UPDATE_USERAREA", _
+            Dim intResult = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_UPDATE_USERAREA", _
                                                                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                                     New SqlParameter("@UserAddrIdx", CInt(RiverControl.RcCode.fnGetComboValue(cboUserArea))))
 

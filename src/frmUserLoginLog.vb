@@ -32,7 +32,7 @@ Public Class frmUserLoginLog
         End If
       End If
 
-      dt = fnGetExecProcSelect(0, "CS_USER_LOG_LOGIN_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@WorkLoginKey", lngWorkLoginKey), New SqlClient.SqlParameter("@StartDate", dtpWorkDate.fnGetStartDate()), New SqlClient.SqlParameter("@EndDate", dtpWorkDate.fnGetEndDate()), New SqlClient.SqlParameter("@SearchKeyword", txtSearchKeyword.Text.Replace("%", "")))
+      dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_LOG_LOGIN_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@WorkLoginKey", lngWorkLoginKey), New SqlClient.SqlParameter("@StartDate", dtpWorkDate.fnGetStartDate()), New SqlClient.SqlParameter("@EndDate", dtpWorkDate.fnGetEndDate()), New SqlClient.SqlParameter("@SearchKeyword", txtSearchKeyword.Text.Replace("%", "")))
 
       lvWorkLog.BeginUpdate()
       lvWorkLog.Items.Clear()

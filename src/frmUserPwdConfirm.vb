@@ -43,7 +43,7 @@ Public Class frmUserPwdConfirm
             paramList(2) = New SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY)
             paramList(3) = New SqlParameter("@UserPwd", RiverControl.RcUserLib.fnGetMD5("ho" & Me.txtOldPwd.Text & "use"))
 
-            cntUser = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_SELECT_PWD_CONFIRM", paramList))
+            cntUser = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_SELECT_PWD_CONFIRM", paramList))
 
             If cntUser > 0 Then
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_RUN, "비밀번호 확인", 0, 0, 0, 0, False)

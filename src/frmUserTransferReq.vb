@@ -14,7 +14,7 @@ Public Class frmUserTransferReq
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SELECT", _
                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_HEADUSER_KEY))
             If dt.Rows.Count > 0 Then
                 For Each row As System.Data.DataRow In dt.Rows
@@ -38,7 +38,7 @@ Public Class frmUserTransferReq
                 btnSendAuthNum.Enabled = False
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_TRANSFER_SELECT_RECENT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_TRANSFER_SELECT_RECENT", _
                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_HEADUSER_KEY))
             If dt.Rows.Count > 0 Then
                 For Each row As System.Data.DataRow In dt.Rows
@@ -279,7 +279,7 @@ Public Class frmUserTransferReq
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_TRANSFER_UPDATE_RUN", _
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_TRANSFER_UPDATE_RUN", _
                                                  New SqlClient.SqlParameter("@TransKey", intTransKey))) > 0 Then
 
                 Call FUNC_WORKLOG.fnAddWorking(WORK_RUN, "명의 변경 완료", 0, 0, 0, 0, False)

@@ -51,7 +51,7 @@ Public Class frmUserWorkLog
                 End If
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_WORKLOG_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_WORKLOG_SELECT", _
                                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@WorkLoginKey", intSearchUserKey),
                                     New SqlParameter("@ReserveKey", intReserveKey),

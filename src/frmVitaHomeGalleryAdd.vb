@@ -21,7 +21,7 @@ Public Class frmVitaHomeGalleryAdd
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_CFG_HOME_GALLERY_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@GalleryKey", intGalleryKey))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_CFG_HOME_GALLERY_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@GalleryKey", intGalleryKey))
             If dt.Rows.Count > 0 Then
                 For Each row As DataRow In dt.Rows
                     txtGalleryTitle.Text = row("GalleryTitle").ToString
@@ -81,7 +81,7 @@ Public Class frmVitaHomeGalleryAdd
 
             ' A positive result is the gallery key, which is also needed to build the remote file
             ' name for a new row.
-            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_CFG_HOME_GALLERY_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@GalleryKey", intGalleryKey),
+            Dim intResult As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_CFG_HOME_GALLERY_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@GalleryKey", intGalleryKey),
                                                           New SqlClient.SqlParameter("@GalleryTitle", txtGalleryTitle.Text),
                                                           New SqlClient.SqlParameter("@GalleryContents", txtGalleryContents.Text),
                                                           New SqlClient.SqlParameter("@GalleryFileName", txtGalleryFileName.Text),

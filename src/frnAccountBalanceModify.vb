@@ -7,7 +7,7 @@ Public Class frnAccountBalanceModify
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_BALANCE_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_BALANCE_SELECT", {
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)}
             )
 
@@ -52,7 +52,7 @@ Public Class frnAccountBalanceModify
 
             ' Only a scalar result above zero counts as success. A Nothing result becomes 0 and
             ' shows the error message.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_ACCOUNT_BALANCE_INSERT", {
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_ACCOUNT_BALANCE_INSERT", {
                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlClient.SqlParameter("@BalanceKey", 1),
                 New SqlClient.SqlParameter("@BalanceDate", dtpBalanceDate.Value),

@@ -16,7 +16,7 @@ Partial Public Class ucAttendList
 
             ' Only the start date of the term control is used, split into year, month and day, so
             ' a range picked there still shows a single day.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT", New SqlParameter() _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT", New SqlParameter() _
                                             {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                              New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

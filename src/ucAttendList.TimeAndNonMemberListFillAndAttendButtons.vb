@@ -14,7 +14,7 @@ Partial Public Class ucAttendList
             Me.Cursor = Cursors.WaitCursor
 
             ' Percent signs are stripped from the keyword before it reaches the procedure.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT_COUPON", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT_COUPON", {
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlParameter("@MemberKey", btnTimeSearchMember.Tag),
                     New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -114,7 +114,7 @@ Partial Public Class ucAttendList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_NONMEMBER_ATTEND_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_NONMEMBER_ATTEND_SELECT", {
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlParameter("@StartDate", dtpNonMemberDate.fnGetStartDate),
                     New SqlParameter("@EndDate", dtpNonMemberDate.fnGetEndDate),
@@ -303,7 +303,7 @@ Partial Public Class ucAttendList
                 ' One insert and one work-log entry per checked member. All of them share the same
                 ' time, type, note and SMS choice.
                 For Each LvItem As ListViewItem In lvAttendDay.CheckedItems
-                    DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_ATTEND_INSERT", {
+                    DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_INSERT", {
                        New SqlParameter("@UserKey", SqlDbType.Int) With {.Value = VARS.VARS_LOGIN_USER_KEY},
                        New SqlParameter("@AttendKey", SqlDbType.Int) With {.Value = 0},
                        New SqlParameter("@MemberKey", SqlDbType.Int) With {.Value = RcCode.fnCtype(LvItem.Tag).fnCode("MemberKey")},

@@ -109,7 +109,7 @@ Public Class ucCalendar
             holidayList.Add(New RiverSchedule.Data.Holiday(New Date(dtpDate.Year, 10, 9), "한글날", New SolidBrush(Color.OrangeRed)))
             holidayList.Add(New RiverSchedule.Data.Holiday(New Date(dtpDate.Year, 12, 25), "크리스마스", New SolidBrush(Color.OrangeRed)))
 
-            dtHoliday = fnGetExecProcSelect(1, "CO_CALROFEN..CS_HOLIDAY_SELECT", New SqlClient.SqlParameter("@RegYear", dtpDate.Year))
+            dtHoliday = fnGetExecProcSelect(SV_CSID, "CO_CALROFEN..CS_HOLIDAY_SELECT", New SqlClient.SqlParameter("@RegYear", dtpDate.Year))
 
             If dtHoliday.Rows.Count > 0 Then
                 For Each drRow As DataRow In dtHoliday.Rows
@@ -134,7 +134,7 @@ Public Class ucCalendar
 
             ' This reuses dtHoliday, so only the user's days off remain in it afterwards. The
             ' range runs from January 1 to December 31 of dtpDate's year.
-            dtHoliday = fnGetExecProcSelect(0,
+            dtHoliday = fnGetExecProcSelect(SV_MAIN,
                                             "CS_USER_HOLIDAY_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@StartDate", CDate(dtpDate.ToString("yyyy-01-01"))),

@@ -23,7 +23,7 @@ Partial Public Class ucCommunityList
 
             ' Every UpdateList method assigns dt, so each one must finish reading its rows before
             ' another runs.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BIZLOG_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BIZLOG_SELECT",
                                              New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                              New SqlParameter("@ReadLoginKey", VARS_LOGIN_LOGINUSER_KEY),
                                              New SqlParameter("@AdminPermitTF", VARS_ADMIN_PERMIT_TF),
@@ -127,7 +127,7 @@ Partial Public Class ucCommunityList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_ATTEND_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_ATTEND_SELECT",
                                              New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                              New SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY),
                                              New SqlParameter("@StartDate", dtpAttendDate.fnGetStartDate),
@@ -269,7 +269,7 @@ Partial Public Class ucCommunityList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_HOLIDAY_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_HOLIDAY_SELECT",
                                              New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                              New SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY),
                                              New SqlParameter("@StartDate", dtpHolidayDate.fnGetStartDate),
@@ -366,7 +366,7 @@ Partial Public Class ucCommunityList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAY_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAY_SELECT",
                                              New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                              New SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY),
                                              New SqlParameter("@StartDate", dtpStaffPay.fnGetStartDate),
@@ -417,7 +417,7 @@ Partial Public Class ucCommunityList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BOARD_CATEGORY_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BOARD_CATEGORY_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
 

@@ -8,7 +8,7 @@ Partial Public Class ucCommunityList
     Private Sub UpdateList_BoardArticle()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BOARD_ARTICLE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BOARD_ARTICLE_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@CategoryKey", intCategoryKey),
                                             New SqlClient.SqlParameter("@MyArticleTF", chkMyArticleTF.Checked),
@@ -86,7 +86,7 @@ Partial Public Class ucCommunityList
         Try
             Me.Cursor = Cursors.WaitCursor
             ' Only active time divisions are read.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_TIME_TIMEDIV_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_TIME_TIMEDIV_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ActiveTF", 1))
             If dt.Rows.Count > 0 Then
@@ -134,7 +134,7 @@ Partial Public Class ucCommunityList
             ' The timetable is queried only when a division key is known. Otherwise the seven day
             ' lists stay empty.
             If intTimeDivKey > 0 Then
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_TIME_TIMETABLE_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_TIME_TIMETABLE_SELECT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@TimeDivKey", intTimeDivKey))
                 If dt.Rows.Count > 0 Then
@@ -196,7 +196,7 @@ Partial Public Class ucCommunityList
     Private Sub UpdateList_Memo()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_MEMO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MEMO_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY),
                                             New SqlClient.SqlParameter("@MemoGroupKey", RiverControl.RcCode.fnGetComboValue(cboMemoGroup)),
@@ -253,7 +253,7 @@ Partial Public Class ucCommunityList
         Dim sc As RiverSchedule.Data.AppointmentList
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY),
                                             New SqlClient.SqlParameter("@StartDate", dtpPlanDate.fnGetStartDate()),
@@ -381,7 +381,7 @@ Partial Public Class ucCommunityList
     ''' </summary>
     Private Sub update_notice()
         Try
-            Dim dtNotice As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_NOTICE_SELECT",
+            Dim dtNotice As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_NOTICE_SELECT",
                                                                    New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             txtNoticeText.Text = ""
             For Each dr As DataRow In dtNotice.Rows
@@ -538,7 +538,7 @@ Partial Public Class ucCommunityList
                 End If
             End If
 
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_DELETE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PLAN_DELETE",
                                        New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@PlanGroupKey", intPlanGroupKey),
                                        New SqlClient.SqlParameter("@PlanKey", intPlanKey),

@@ -21,7 +21,7 @@ Partial Public Class ucCommunityList
         Try
             ' The stored procedure's scalar result is discarded. Success is taken to mean no
             ' exception was thrown.
-            fnGetExecProcScalar(0, "CS_USER_MEMO_DELETE", _
+            fnGetExecProcScalar(SV_MAIN, "CS_USER_MEMO_DELETE", _
                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                 New SqlClient.SqlParameter("@MemoKey", intMemoKey) _
                                 )

@@ -28,7 +28,7 @@ Partial Public Class ucCommunityList
         Try
             ' The scalar result is not read. Any call that does not throw is followed by the work
             ' log entry and a list reload.
-            Call DBCONN.fnGetExecProcScalar(0, "CS_BIZLOG_DELETE",
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BIZLOG_DELETE",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@BizLogKey", intBizLogKey),
                                             New SqlClient.SqlParameter("@LogKey", VARS_LOGIN_LOGINUSER_KEY))
@@ -56,7 +56,7 @@ Partial Public Class ucCommunityList
         Try
             ' The wait cursor is restored in Finally, so it also resets after an error.
             Cursor = Cursors.WaitCursor
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_BIZLOG_UPDATE_STATUS",
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BIZLOG_UPDATE_STATUS",
                                                                   New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                   New SqlClient.SqlParameter("@BizLogKey", intBizLogKey),
                                                                   New SqlClient.SqlParameter("@ConfirmTF", 1))
@@ -150,7 +150,7 @@ Partial Public Class ucCommunityList
         Try
             ' Cancelling updates the status text instead of deleting the row, so the request stays
             ' in the list.
-            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_HOLIDAY_UPDATE_STATUS",
+            Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_HOLIDAY_UPDATE_STATUS",
                                                                   New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                   New SqlClient.SqlParameter("@HolidayKey", intHolidayKey),
                                                                   New SqlClient.SqlParameter("@HolidayStatus", "취소"))
@@ -274,7 +274,7 @@ Partial Public Class ucCommunityList
             If VARS_LOGIN_LOGINUSER_KEY <> 0 And VARS_LOGIN_LOGINUSER_KEY <> intLoginKey Then
                 ShowMsg("작성자 또는 관리자만 삭제할 수 있습니다.", vbExclamation)
             Else
-                Dim intResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_BOARD_ARTICLE_DELETE",
+                Dim intResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BOARD_ARTICLE_DELETE",
                                                                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                     New SqlClient.SqlParameter("@ArticleKey", intBoardArticleKey),
                                                                     New SqlClient.SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY))
@@ -395,7 +395,7 @@ Partial Public Class ucCommunityList
                    "(마지막 확인 질문입니다.)", vbQuestion + vbYesNo) = vbNo Then Exit Sub
 
         Try
-            Call DBCONN.fnGetExecProcScalar(0, "CS_TIME_TIMETABLE_DELETE",
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TIME_TIMETABLE_DELETE",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@TimeTableKey", intTimeTableKey))
 
@@ -414,7 +414,7 @@ Partial Public Class ucCommunityList
         Try
             ' This removes every timetable entry under the current time division, not just the
             ' selected one.
-            Call DBCONN.fnGetExecProcScalar(0, "CS_TIME_TIMETABLE_DELETE_INIT",
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_TIME_TIMETABLE_DELETE_INIT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@TimeDivKey", intTimeDivKey))
 

@@ -19,7 +19,7 @@ Partial Public Class ucCounselList
         Try
             Me.Cursor = Cursors.WaitCursor
             ' dt is not local, so this load replaces whatever the other list loaders left in it.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_COUNSEL", New SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_COUNSEL", New SqlParameter() {
                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                 New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -169,7 +169,7 @@ Partial Public Class ucCounselList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT_QUES", New SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT_QUES", New SqlParameter() {
                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                 New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -319,7 +319,7 @@ Partial Public Class ucCounselList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_QUES_ANSWER_SELECT_MEMBER", New SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_QUES_ANSWER_SELECT_MEMBER", New SqlParameter() {
                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                         New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                         New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),

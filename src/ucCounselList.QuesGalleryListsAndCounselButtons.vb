@@ -37,7 +37,7 @@ Partial Public Class ucCounselList
         Try
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_COUNSEL_SELECT",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                      New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -145,7 +145,7 @@ Partial Public Class ucCounselList
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
 
             ' The gallery sends fixed flag values instead of reading the list's filter controls.
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_COUNSEL_SELECT",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                      New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),

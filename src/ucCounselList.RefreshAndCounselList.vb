@@ -248,7 +248,7 @@ Partial Public Class ucCounselList
                     Cursor = Cursors.WaitCursor
 
                     objParam(0) = New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
-                    objDt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_APPINFO_SELECT_NEWDATA", objParam)
+                    objDt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_APPINFO_SELECT_NEWDATA", objParam)
 
                     ' With no rows, the icons keep their previous state. With several rows, the
                     ' last row decides both icons.
@@ -293,7 +293,7 @@ Partial Public Class ucCounselList
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT",
                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                         New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

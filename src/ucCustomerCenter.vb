@@ -14,7 +14,7 @@ Public Class ucCustomerCenter
     Private Sub UpdateList_Article()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(1, "CO_CALROFEN..CS_BOARD_ARTICLE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_CSID, "CO_CALROFEN..CS_BOARD_ARTICLE_SELECT",
                                             New SqlParameter("@BoardDivKey", CInt(Val(RiverControl.RcCode.fnGetComboValue(cboBoardDiv, "0")))),
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY),
@@ -52,7 +52,7 @@ Public Class ucCustomerCenter
             Return
         End If
         Try
-            If CInt(DBCONN.fnGetExecProcScalar(1, "CO_CALROFEN..CS_BOARD_ARTICLE_INSERT",
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_CSID, "CO_CALROFEN..CS_BOARD_ARTICLE_INSERT",
                                                New SqlParameter("@BoardDivKey", CInt(Val(RiverControl.RcCode.fnGetComboValue(cboBoardDiv, "0")))),
                                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                New SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY),

@@ -31,7 +31,7 @@ Public Class ucFriendsList
     Private Sub update_friends()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_FRIENDS_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_FRIENDS_SELECT", {
                 New System.Data.SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New System.Data.SqlClient.SqlParameter("@MemberKey", intMemberKey)})
 
@@ -155,7 +155,7 @@ Public Class ucFriendsList
             }
 
             ' The scalar result is ignored; the list is simply rebuilt.
-            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_FRIENDS_DELETE", param)
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_FRIENDS_DELETE", param)
             update_friends()
 
         Catch ex As Exception

@@ -18,7 +18,7 @@ Partial Public Class ucHome
             ' The end bound is the last day of the shown month at 23:59:59, found by going to the
             ' first of the next month and stepping back one day. For a date in a leap-year
             ' February this gives the 29th at 23:59:59.
-            dt = fnGetExecProcSelect(0,
+            dt = fnGetExecProcSelect(SV_MAIN,
                                      "CS_MEMBER_COUNSEL_SELECT",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
@@ -105,7 +105,7 @@ Partial Public Class ucHome
         Dim dt As DataTable ' the worker's own: the lists read the control's dt on the screen's thread meanwhile
         Try
             lblCalendar.Text = String.Format(" {0} 출입 현황", dtpCalendar.ToString("yyyy년 MM월"))
-            dt = fnGetExecProcSelect(0,
+            dt = fnGetExecProcSelect(SV_MAIN,
                                      "CS_MEMBER_ATTEND_SELECT_PAYCAL",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@RegYear", dtpCalendar.Year),
@@ -160,7 +160,7 @@ Partial Public Class ucHome
         Dim dt As DataTable ' the worker's own: the lists read the control's dt on the screen's thread meanwhile
         Try
             lblCalendar.Text = String.Format(" {0} 회사 일정", dtpCalendar.ToString("yyyy년 MM월"))
-            dt = fnGetExecProcSelect(0,
+            dt = fnGetExecProcSelect(SV_MAIN,
                                      "CS_USER_PLAN_SELECT",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@LoginKey", VARS_LOGIN_LOGINUSER_KEY),
@@ -282,7 +282,7 @@ Partial Public Class ucHome
         Try
 
             Cursor = Cursors.WaitCursor
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_NEW",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_LIST_NEW",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                      New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -322,7 +322,7 @@ Partial Public Class ucHome
             Cursor = Cursors.WaitCursor
             ' The window starts at the current time, so earlier reservations today are excluded.
             ' It ends intListReserveDay days after dtpYes.
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_RESERVE_SELECT",
                                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                      New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -361,7 +361,7 @@ Partial Public Class ucHome
             Cursor = Cursors.WaitCursor
             ' Uses connection index 1 and a procedure in another database, covering the last six
             ' months of notices.
-            dt = fnGetExecProcSelect(1, "CO_CALROFEN..CS_NOTICE_SELECT",
+            dt = fnGetExecProcSelect(SV_CSID, "CO_CALROFEN..CS_NOTICE_SELECT",
                                      New SqlParameter("@ProgramCode", "RenriLia"),
                                      New SqlParameter("@StartDate", Now.AddMonths(-6)),
                                      New SqlParameter("@EndDate", Now))

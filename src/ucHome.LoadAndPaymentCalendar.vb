@@ -124,7 +124,7 @@ Partial Public Class ucHome
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = fnGetExecProcSelect(0, "CS_CFG_HOMECONFIG_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_CFG_HOMECONFIG_SELECT",
                                       {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)})
 
             ' With several rows the last one wins. With no rows the settings keep their defaults,
@@ -257,7 +257,7 @@ Partial Public Class ucHome
 
         Try
             If blnCalWeatherTF Then
-                Dim dtWeather As DataTable = fnGetExecProcSelect(1, "CO_CALROFEN..CS_WEATHER_SELECT",
+                Dim dtWeather As DataTable = fnGetExecProcSelect(SV_CSID, "CO_CALROFEN..CS_WEATHER_SELECT",
                                                 {New SqlParameter("@RegYear", dtpCalendar.Year),
                                                  New SqlParameter("@RegMonth", dtpCalendar.Month)})
 
@@ -311,7 +311,7 @@ Partial Public Class ucHome
             ' The label follows the month being shown, not the current date set at load.
             lblCalendar.Text = String.Format(" {0} 정산 달력", dtpCalendar.ToString("yyyy년 MM월"))
 
-            dt = fnGetExecProcSelect(0, "CS_ACCOUNT_SELECT_LIST_PAYCAL",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_ACCOUNT_SELECT_LIST_PAYCAL",
                                            {New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),

@@ -32,7 +32,7 @@ Partial Public Class ucHome
                 ' The range runs from the first to the last day of the shown month. The last day
                 ' is the first of next month minus one day, so February ends on the 28th or 29th
                 ' as the year requires.
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_WITHSERVICE" _
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_SELECT_LIST_WITHSERVICE" _
                                              , New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                              , New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF) _
                                              , New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF) _
@@ -121,7 +121,7 @@ Partial Public Class ucHome
             End If
 
             If blnCalBirthMemberTF Then
-                dt = fnGetExecProcSelect(0, "CS_MEMBER_ANNIDAY_SELECT" _
+                dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_ANNIDAY_SELECT" _
                                              , New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                              , New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF) _
                                              , New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF) _
@@ -221,7 +221,7 @@ Partial Public Class ucHome
 
             lblCalendar.Text = String.Format(" {0} 예약 현황", dtpCalendar.ToString("yyyy년 MM월"))
 
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT" _
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_RESERVE_SELECT" _
                                          , New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                          , New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF) _
                                          , New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF) _

@@ -18,7 +18,7 @@ Partial Public Class ucHome
 
                 ' The window runs from dtpYes to one minute before the same time next day. With
                 ' dtpYes at midnight, that is 00:00 to 23:59 of that day.
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_LIST",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_LIST",
                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -71,7 +71,7 @@ Partial Public Class ucHome
             Try
                 Cursor = Cursors.WaitCursor
 
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT",
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                                 New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

@@ -66,7 +66,7 @@ Public Class ucInstallSalePay
             Me.Cursor = Cursors.WaitCursor
 
             ' Only rooms registered for the logged-in user are loaded.
-            dtReserveRoom = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVEROOM_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dtReserveRoom = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVEROOM_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             pnlSales.Visible = False
             ' This drops every existing room control along with any session held in it, so a
@@ -159,7 +159,7 @@ Public Class ucInstallSalePay
         Try
             Me.Cursor = Cursors.WaitCursor
             '실행
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_INSTALLSALE_SELECT_RECENT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_INSTALLSALE_SELECT_RECENT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY)
                                             )
 
@@ -716,7 +716,7 @@ Public Class ucInstallSalePay
             Dim frm As frmInstallSaleProductSelect
 
 
-            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(0,
+            Dim dt As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                                 "CS_MEMBER_PAYMENT_SELECT_SERVICE",
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@MemberKey", intMemberKey),

@@ -35,7 +35,7 @@ Public Class ucMainTopNew
         lblCompanyTitle.Text = VARS_LOGIN_COMPANY_TITLE
         Try
             cmsHeadUser.Items.Clear()
-            Dim dtHeadUser As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_USER_SELECT_HEADCOMPANY_LIST", {
+            Dim dtHeadUser As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_SELECT_HEADCOMPANY_LIST", {
                                     New SqlParameter("@HeadUserKey", VARS_LOGIN_HEADUSER_KEY),
                                     New SqlParameter("@RemoveTF", 0),
                                     New SqlParameter("@StatusUse", 1),

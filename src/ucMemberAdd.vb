@@ -85,7 +85,7 @@ Public Class ucMemberAdd
 
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_MEMBERNO",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_MEMBERNO",
                    New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             ' Each row overwrites the text box, so with several rows the last one wins.
@@ -127,7 +127,7 @@ Public Class ucMemberAdd
 
             ' The mobile number is sent without hyphens, so "010-1234-5678" becomes "01012345678".
             ' Memo line breaks go from CRLF to LF. Each combo passes "0" as its fallback value.
-            intResult = DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_INSERT",
+            intResult = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_INSERT",
                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                     New SqlParameter("@MemberKey", intMemberKey),
                     New SqlParameter("@MemberGroupKey", CInt(RiverControl.RcCode.fnGetComboValue(cboMemberGroup, "0"))),
@@ -184,7 +184,7 @@ Public Class ucMemberAdd
             If intResult > 0 Then
 
                 '기본 테이블
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_COMPANY_INSERT",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_COMPANY_INSERT",
                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                        New SqlParameter("@MemberKey", intResult),
                        New SqlParameter("@JobName", ""),
@@ -196,7 +196,7 @@ Public Class ucMemberAdd
                        New SqlParameter("@CompanyAddr", "")
                )
 
-                DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_BANKINFO_INSERT",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_BANKINFO_INSERT",
                        New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                        New SqlParameter("@MemberKey", intResult),
                        New SqlParameter("@BankName", ""),
@@ -251,7 +251,7 @@ Public Class ucMemberAdd
 
             ' The count uses the same hyphen-free form that the insert stores, so both sides
             ' compare digits only.
-            Dim intDupliCount As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_SELECT_COUNT",
+            Dim intDupliCount As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_COUNT",
                                     New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@MemberMobile", txtMobile1.Text.Replace("-", ""))
                                 ))

@@ -332,7 +332,7 @@ Partial Public Class ucMemberInfo
             Me.Cursor = Cursors.WaitCursor
 
             Dim intColumnCount As Integer = 0
-            Dim dtListColumn As DataTable = DBCONN.fnGetExecProcSelect(0, "CS_VITAMIN_LISTCOLUMN_USERSET_SELECT", New SqlClient.SqlParameter() _
+            Dim dtListColumn As DataTable = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_VITAMIN_LISTCOLUMN_USERSET_SELECT", New SqlClient.SqlParameter() _
                                                                          {
                                                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                                                             }

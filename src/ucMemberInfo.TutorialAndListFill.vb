@@ -126,7 +126,7 @@ Partial Public Class ucMemberInfo
 
             ' Each date range is sent only while its checkbox is ticked. Otherwise both ends go as
             ' DBNull. IIf evaluates both arms, so the pickers are read even when unchecked.
-            dt = DBCONN.fnGetExecProcSelect(0, strSQL_PROC,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, strSQL_PROC,
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

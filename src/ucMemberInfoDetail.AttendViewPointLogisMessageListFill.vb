@@ -221,7 +221,7 @@ Partial Public Class ucMemberInfoDetail
 
             ' dtData is shared by the point, delivery and message loaders. Each one overwrites it
             ' and reads its row count right after filling it.
-            dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_POINT_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_POINT_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                              New SqlParameter("@MemberKey", intMemberKey),
                                                                              New SqlParameter("@StartDate", IIf(chkMemberInfoPoint.Checked = True, dtpMemberInfoPoint.fnGetStartDate, DBNull.Value)),
                                                                              New SqlParameter("@EndDate", dtpMemberInfoPoint.fnGetEndDate))
@@ -312,7 +312,7 @@ Partial Public Class ucMemberInfoDetail
 
             Me.Cursor = Cursors.WaitCursor
 
-            dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_LOGIS_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_LOGIS_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                              New SqlParameter("@MemberKey", intMemberKey),
                                                                              New SqlParameter("@StartDate", IIf(chkMemberInfoLogis.Checked = True, dtpMemberInfoLogis.fnGetStartDate, DBNull.Value)),
                                                                              New SqlParameter("@EndDate", dtpMemberInfoLogis.fnGetEndDate))
@@ -370,7 +370,7 @@ Partial Public Class ucMemberInfoDetail
 
             ' Connection index 2 and a procedure in another database are used here, unlike the
             ' point and delivery queries, which use index 0.
-            dtData = DBCONN.fnGetExecProcSelect(2, "CO_SMS..SP_MSG_SEL", New SqlParameter("@ProgramCode", "Vitamin"),
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MSG, "CO_SMS..SP_MSG_SEL", New SqlParameter("@ProgramCode", "Vitamin"),
                                                                          New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                          New SqlParameter("@MemberKey", intMemberKey),
                                                                          New SqlParameter("@SendDate", CDate(dtpMemberInfoTalk.fnGetStartDate).ToString("yyyyMM")),

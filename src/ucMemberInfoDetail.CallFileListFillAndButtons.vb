@@ -19,7 +19,7 @@ Partial Public Class ucMemberInfoDetail
 
             ' dtData is a shared field. This call and the document list both overwrite it, so it
             ' only holds the last list loaded.
-            dtData = dbconn.fnGetExecProcSelect(0, "CS_MEMBER_CALL_SELECT",
+            dtData = dbconn.fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_CALL_SELECT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                                 New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -159,7 +159,7 @@ Partial Public Class ucMemberInfoDetail
 
             Me.Cursor = Cursors.WaitCursor
 
-            dtData = dbconn.fnGetExecProcSelect(0, "CS_MEMBER_FILE_SELECT",
+            dtData = dbconn.fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_FILE_SELECT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                 New SqlClient.SqlParameter("@SearchKeyword", txtMemberFileKeyword.Text))
@@ -602,7 +602,7 @@ Partial Public Class ucMemberInfoDetail
 
             ' CrLf is stored as Lf. Only a return value of 1 counts as saved. Any other value
             ' leaves the modified flag set, so the user can retry.
-            If CInt(dbconn.fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_MEMO",
+            If CInt(dbconn.fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_UPDATE_MEMO",
                                           New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                           New SqlClient.SqlParameter("@EtcMemo", txtMemberMemo.Text.Replace(vbCrLf, vbLf)))) = 1 Then

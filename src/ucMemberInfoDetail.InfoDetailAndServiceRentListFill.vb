@@ -6,7 +6,7 @@ Partial Public Class ucMemberInfoDetail
     Private Sub update_info_tag()
 
         Try
-            dtMemberTag = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_TAG_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey))
+            dtMemberTag = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_TAG_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey))
 
             ' Clearing first keeps repeated calls from stacking duplicate tag labels.
             For i As Integer = pnlMemberTags.Controls.Count - 1 To 0 Step -1
@@ -88,7 +88,7 @@ Partial Public Class ucMemberInfoDetail
             ' Totals are queried only while the panel is visible. Otherwise the text boxes keep
             ' their earlier values.
             If pnlSummaryInfo.Visible Then
-                dtMemberSub = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SUM", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey))
+                dtMemberSub = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_SUM", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey))
                 If dtMemberSub.Rows.Count > 0 Then
                     ' Each row overwrites the same boxes, so with several rows the last one wins.
                     For Each dr As DataRow In dtMemberSub.Rows
@@ -307,7 +307,7 @@ Partial Public Class ucMemberInfoDetail
         Try
             Cursor = Cursors.WaitCursor
 
-            dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_WITHSERVICE",
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_WITHSERVICE",
                                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -430,7 +430,7 @@ Partial Public Class ucMemberInfoDetail
         Try
             Cursor = Cursors.WaitCursor
 
-            dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),

@@ -18,7 +18,7 @@ Partial Public Class ucMemberInfoDetail
         Try
             Cursor = Cursors.WaitCursor
 
-            dtMember = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", _
+            dtMember = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", _
                         {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey)})
 
             Dim strMsgRcvInfo As String = ""
@@ -311,7 +311,7 @@ Partial Public Class ucMemberInfoDetail
             Return
         End If
         Try
-            dtMemberSub = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_CARD_SELECT", _
+            dtMemberSub = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_CARD_SELECT", _
                         {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey)})
             If dtMemberSub.Rows.Count > 0 Then
                 For Each row As DataRow In dtMemberSub.Rows
@@ -327,7 +327,7 @@ Partial Public Class ucMemberInfoDetail
                 Next
             End If
 
-            dtMemberSub = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_MEMBER_SELECT_MEMBER_RECENT", _
+            dtMemberSub = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_MEMBER_SELECT_MEMBER_RECENT", _
                         {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey)})
             If dtMemberSub.Rows.Count > 0 Then
                 For Each row As DataRow In dtMemberSub.Rows
@@ -358,7 +358,7 @@ Partial Public Class ucMemberInfoDetail
 
             ' The locker is queried only when the locker feature is on.
             If VARS_MENUUSE.VARS_USE_LOCKER_TF = True Then
-                dtMemberSub = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_LOCKER_SELECT", _
+                dtMemberSub = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_LOCKER_SELECT", _
                                             {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey)})
                 If dtMemberSub.Rows.Count > 0 Then
                     For Each row As DataRow In dtMemberSub.Rows

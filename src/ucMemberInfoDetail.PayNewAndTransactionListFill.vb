@@ -20,7 +20,7 @@ Partial Public Class ucMemberInfoDetail
 
                 ' When the date check box is off, @StartDate is DBNull, so only the end date
                 ' bounds the query. Only this list passes @ProductType.
-                dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+                dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                     New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                                     New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -190,7 +190,7 @@ Partial Public Class ucMemberInfoDetail
             Try
                 Me.Cursor = Cursors.WaitCursor
 
-                dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+                dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                     New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                                     New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

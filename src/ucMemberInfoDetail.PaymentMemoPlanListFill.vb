@@ -13,7 +13,7 @@ Partial Public Class ucMemberInfoDetail
             Me.Cursor = Cursors.WaitCursor
             ' When the checkbox is off, only @StartDate becomes DBNull and @EndDate is still sent.
             ' IIf evaluates both arguments, so fnGetStartDate is called either way.
-            dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                              New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                                                                              New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
                                                                                              New SqlClient.SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY),
@@ -254,7 +254,7 @@ Partial Public Class ucMemberInfoDetail
         If FORM_LOAD_COMPLETE_TF = False Then Exit Sub
         Try
             Me.Cursor = Cursors.WaitCursor
-            dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_MEMO_SELECT_VIEW",
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_MEMO_SELECT_VIEW",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                 New SqlClient.SqlParameter("@SearchKeyword", txtMemberMemoKeyword.Text),
@@ -312,7 +312,7 @@ Partial Public Class ucMemberInfoDetail
         If FORM_LOAD_COMPLETE_TF = False Then Exit Sub
         Try
             Me.Cursor = Cursors.WaitCursor
-            dtData = DBCONN.fnGetExecProcSelect(0, "CS_USER_PLAN_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PLAN_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                                                         New SqlClient.SqlParameter("@MemberKey", intMemberKey),
                                                                                         New SqlClient.SqlParameter("@StartDate", dtpMemberPlanDate.fnGetStartDate),
                                                                                         New SqlClient.SqlParameter("@EndDate", dtpMemberPlanDate.fnGetEndDate))

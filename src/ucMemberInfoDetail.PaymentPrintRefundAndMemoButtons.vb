@@ -27,7 +27,7 @@ Partial Public Class ucMemberInfoDetail
             Try
                 ' Any failure loading the receipt preset is ignored, and the receipt opens with
                 ' the form's defaults.
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRINT_TRANRECEIPT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRINT_TRANRECEIPT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
                 If dt.Rows.Count > 0 Then
                     For Each dr As DataRow In dt.Rows
                         frmTran.fnSetDocumentType(dr("TranReceiptPreset"))
@@ -74,7 +74,7 @@ Partial Public Class ucMemberInfoDetail
             Try
                 ' A failure here is reported, but the receipt still opens with blank seller
                 ' fields.
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COMPANYINFO_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COMPANYINFO_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
                 If dt.Rows.Count > 0 Then
                     For Each dr As DataRow In dt.Rows
                         frmTran.SellerNum = dr("BusinessNum").ToString
@@ -112,7 +112,7 @@ Partial Public Class ucMemberInfoDetail
             Dim cTranItemNonVat As TranItem
 
             Try
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_TRANSACTION_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TransactionKey", intTransactionKey))
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_TRANSACTION_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@TransactionKey", intTransactionKey))
                 If dt.Rows.Count > 0 Then
                     ' Above 15 rows, each row is folded into at most two summary lines, one taxed
                     ' and one tax-free, instead of one line per row.

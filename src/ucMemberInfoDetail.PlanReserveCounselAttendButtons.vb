@@ -169,7 +169,7 @@ Partial Public Class ucMemberInfoDetail
         Try
             ' The scalar result is ignored. An exception jumps to the error report and skips the
             ' log entry, the refresh and the plan check.
-            DBCONN.fnGetExecProcScalar(0, "CS_USER_PLAN_DELETE",
+            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PLAN_DELETE",
                                        New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                        New SqlClient.SqlParameter("@PlanKey", intMemberDataKey),
                                        New SqlClient.SqlParameter("@MemberKey", intMemberKey))

@@ -17,7 +17,7 @@ Partial Public Class ucMemberInfoDetail
             Me.Cursor = Cursors.WaitCursor
             ' When the period box is unchecked, a null start date is sent but the end date is
             ' always sent. IIf evaluates both branches, so the start date getter runs either way.
-            dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", _
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT", _
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                 New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF), _
                                                 New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF), _
@@ -173,7 +173,7 @@ Partial Public Class ucMemberInfoDetail
             Me.Cursor = Cursors.WaitCursor
             ' dtData is shared with the reservation list. After this call it holds counselling
             ' rows.
-            dtData = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT", _
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT", _
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                 New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF), _
                                                 New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF), _
@@ -301,7 +301,7 @@ Partial Public Class ucMemberInfoDetail
             ' The year comes from the start date and the month from the end date. For a range from
             ' month 12 of one year to month 1 of the next, this sends the earlier year with month
             ' 1. Both values are 0 when the box is unchecked.
-            dtAttend = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ATTEND_SELECT", _
+            dtAttend = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ATTEND_SELECT", _
                                                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                 New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF), _
                                                 New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF), _

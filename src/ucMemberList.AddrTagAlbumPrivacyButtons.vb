@@ -47,7 +47,7 @@ Partial Public Class ucMemberList
                     Try
                         ' Each member gets its own procedure call. An exception for one member is
                         ' swallowed so the rest are still processed. That member is not counted.
-                        dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_POINT_INSERT",
+                        dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_POINT_INSERT",
                                                      New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                      New SqlParameter("@PointKey", 0),
                                                      New SqlParameter("@MemberKey", CInt(RcCode.fnCtype(lvItem.Tag).fnCodeRow("MemberKey"))),

@@ -12,7 +12,7 @@ Partial Public Class ucMemberList
             Me.Cursor = Cursors.WaitCursor
             ' Every "%" is removed from the keyword before it is sent, so "50%off" is searched as
             ' "50off".
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PHOTO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PHOTO_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -78,7 +78,7 @@ Partial Public Class ucMemberList
         Try
             Me.Cursor = Cursors.WaitCursor
             ' The keyword has "%" removed here as well, the same as in the photo view.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_ALBUM",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_ALBUM",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

@@ -8,7 +8,7 @@ Partial Public Class ucMemberList
     Private Sub UpdateList_Bank()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_BANKINFO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_BANKINFO_SELECT",
                                             {New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                              , New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF) _
                                              , New SqlClient.SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF) _

@@ -20,7 +20,7 @@ Partial Public Class ucMemberList
 
                 ' An exception here ends the whole loop. Members already sent stay updated, the
                 ' rest are skipped, and the work log entry below is not written.
-                DBCONN.fnGetExecProcScalar(0,
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN,
                     "CS_MEMBER_UPDATE_ALL_PRIVACY",
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                     New SqlParameter("@MemberKey", CInt(RiverControl.RcCode.fnCtype(OneItem.Tag).fnCodeRow("MemberKey"))),

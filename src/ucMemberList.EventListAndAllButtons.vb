@@ -13,7 +13,7 @@ Partial Public Class ucMemberList
 
             Dim cRow As DataRow
             ' Percent signs are removed from the keyword before it is sent as a parameter.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_ANNIDAY_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_ANNIDAY_SELECT", _
                                               New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                               New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF), _
                                               New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF), _

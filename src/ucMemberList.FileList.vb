@@ -11,7 +11,7 @@ Partial Public Class ucMemberList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, _
                                             "CS_MEMBER_FILE_SELECT_LIST", _
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                                 New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF), _

@@ -9,7 +9,7 @@ Partial Public Class ucMemberList
         Try
             Me.Cursor = Cursors.WaitCursor
             ' The memo-only flag is sent as 1 or -1, never 0.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_MEMO_SELECT_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_MEMO_SELECT_LIST",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

@@ -15,7 +15,7 @@ Partial Public Class ucMemberList
 
             ' IIf evaluates both branches, so each date picker's start and end are read even when
             ' its box is unchecked. Only the checked ones are sent, and the rest go as DBNull.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_DETAIL", New SqlParameter() _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_DETAIL", New SqlParameter() _
                                             {
                                              New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                              , New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF) _

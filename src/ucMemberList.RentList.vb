@@ -16,7 +16,7 @@ Partial Public Class ucMemberList
 
             ' The flags limit the list to products that are in use and that are rental products,
             ' within the chosen product group.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                         New SqlClient.SqlParameter("@GroupKey", cboProductGroupTerm.fnGetSelectedKey),
                                                                         New SqlClient.SqlParameter("@UseOnlyTF", True),
                                                                         New SqlClient.SqlParameter("@RentOnlyTF", True))
@@ -78,7 +78,7 @@ Partial Public Class ucMemberList
 
             ' When the switch is on, the date range filters expiry dates; otherwise it filters
             ' sale dates. The pair that is not used is sent as DBNull.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_WITHRENT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_WITHRENT",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

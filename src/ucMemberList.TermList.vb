@@ -21,7 +21,7 @@ Partial Public Class ucMemberList
             ' Only one of the two date pairs is ever set. With chkRegDateTF off both pairs are
             ' null; with it on, rsTermDiv picks the service range over the sale range. The limit
             ' range is set on its own by chkTermDiv.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_WITHSERVICE",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_WITHSERVICE",
                                            {
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),

@@ -12,7 +12,7 @@ Partial Public Class ucMemberList
         Try
             Me.Cursor = Cursors.WaitCursor
 #Region " MAKE DATATABLE "
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT", New SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT", New SqlParameter() {
                                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                         New SqlParameter("@GroupKey", cboProductGroupTerm.fnGetSelectedKey),
                                         New SqlParameter("@UseOnlyTF", True),

@@ -402,7 +402,7 @@ Partial Public Class ucMemberList
                            New SqlParameter("@AdverChannelTF", main_od.chkAdverChannelTF.Checked), '유입경로여부
                            New SqlParameter("@AdverChannelKey", CInt(RcCode.fnGetComboValue(main_od.cboAdverChannel))) '유입경로
                            })), SqlParameter())
-                fnGetExecProcScalar(0, "CS_MEMBER_UPDATE_ALL", prm)
+                fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_UPDATE_ALL", prm)
 
                 intWork += 1 '작업횟수 +1
                 intWorkRate = (intWork / intWorkMax) * 100 '작업률 %로 환산
@@ -582,14 +582,14 @@ Partial Public Class ucMemberList
                             ' "ADD" inserts the tag. Any other type deletes it.
                             If frmMemberTagModifyAll.strTagModifyType = "ADD" Then
                                 '태그 입력
-                                fnGetExecProcScalar(0, "CS_MEMBER_TAG_INSERT", {
+                                fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_TAG_INSERT", {
                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), '수정자
                                New SqlParameter("@MemberKey", CInt(RcCode.fnCtype(item.Tag).fnCodeRow("MemberKey"))), '회원고유키
                                New SqlParameter("@TagKey", CInt(RcCode.fnCtype(ap.Tag).fnCode("TagKey"))) '태그키
                                })
                             Else
                                 '태그 삭제
-                                fnGetExecProcScalar(0, "CS_MEMBER_TAG_DELETE", {
+                                fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_TAG_DELETE", {
                                New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), '수정자
                                New SqlParameter("@MemberKey", CInt(RcCode.fnCtype(item.Tag).fnCodeRow("MemberKey"))), '회원고유키
                                New SqlParameter("@TagKey", CInt(RcCode.fnCtype(ap.Tag).fnCode("TagKey"))) '태그키
@@ -645,7 +645,7 @@ Partial Public Class ucMemberList
                 Try
                     For Each item As ListViewItem In Me.lvMemberListModify.CheckedItems
                         'SP 실행(연장 입력) :
-                        fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_DELAY_INSERT_ALL", {
+                        fnGetExecProcScalar(SV_MAIN, "CS_MEMBER_PAYMENT_DELAY_INSERT_ALL", {
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), '입력자고유키
                                                 New SqlParameter("@MemberKey", CInt(RcCode.fnCtype(item.Tag).fnCodeRow("MemberKey"))), '회원고유키
                                                 New SqlParameter("@DelayName", frmMemberDelayAddAll.txtDelayName.Text), '연장명

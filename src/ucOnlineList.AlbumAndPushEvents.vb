@@ -20,7 +20,7 @@ Partial Public Class ucOnlineList
             If frm.ShowDialog = DialogResult.OK Then
                 ' The result codes are: above 0 means the push was queued, -1 means the member
                 ' cannot receive pushes, and any other value is reported as a program error.
-                Dim r As Integer = DBCONN.fnGetExecProcScalar(0, "CS_APP_MEMBER_PUSHMSG_INSERT",
+                Dim r As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_MEMBER_PUSHMSG_INSERT",
                                                        New SqlParameter("@AppMemberKey", intAppMemberKey),
                                                        New SqlParameter("@SenderUserKey", VARS_LOGIN_USER_KEY),
                                                        New SqlParameter("@MemberKey", intMemberKey),
@@ -120,7 +120,7 @@ Partial Public Class ucOnlineList
 
                 ' Photo keys are read before the album row is deleted, because the file names
                 ' cannot be rebuilt once the row is gone.
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_ALBUM_PHOTO_SELECT",
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_ALBUM_PHOTO_SELECT",
                                                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@AlbumKey", intDataKey))
                 ' Mod binds tighter than &, so files are bucketed by the user key's last digit.
@@ -146,7 +146,7 @@ Partial Public Class ucOnlineList
                     End If
 
                 End Using
-                Dim sqlResult As Integer = DBCONN.fnGetExecProcScalar(0, "CS_APP_ALBUM_DELETE",
+                Dim sqlResult As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_ALBUM_DELETE",
                                                                       New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                       New SqlParameter("@AlbumKey", intDataKey))
                 ' Only a positive result counts as a completed delete. Any other value keeps the

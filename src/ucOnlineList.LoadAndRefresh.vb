@@ -136,7 +136,7 @@ Partial Public Class ucOnlineList
 
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_SELECT", _
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
             If dt.Rows.Count > 0 Then
@@ -195,7 +195,7 @@ Partial Public Class ucOnlineList
                 Try
                     Cursor = Cursors.WaitCursor
 
-                    dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_APPINFO_SELECT_NEWDATA", _
+                    dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_APPINFO_SELECT_NEWDATA", _
                                                     New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
 
                     If dt.Rows.Count > 0 Then
@@ -235,7 +235,7 @@ Partial Public Class ucOnlineList
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_NOTICE_SELECT", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_NOTICE_SELECT", _
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                             New SqlClient.SqlParameter("@RegYear", CDate(dtpNoticeDate.fnGetStartDate).Year), _
                                             New SqlClient.SqlParameter("@SearchKeyword", txtNoticeKeyword.Text))

@@ -22,7 +22,7 @@ Partial Public Class ucOnlineList
         Try
 
             Me.Cursor = Cursors.WaitCursor
-            dt = fnGetExecProcSelect(0, "CS_APP_MEMBER_PUSHMSG_SELECT",
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_APP_MEMBER_PUSHMSG_SELECT",
                      New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                      New SqlParameter("@AppMemberKey", 0),
                      New SqlParameter("@MemberKey", btnPushSearchMember.Tag),
@@ -215,7 +215,7 @@ Partial Public Class ucOnlineList
 
             ' The procedure returns a count. Only a count above 0 is treated as success, and
             ' anything else shows the generic error.
-            If CInt(fnGetExecProcScalar(0, "CS_APP_NOTICE_DELETE",
+            If CInt(fnGetExecProcScalar(SV_MAIN, "CS_APP_NOTICE_DELETE",
                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                             New SqlParameter("@NoticeKey", intNoticeKey))) > 0 Then
 
@@ -420,7 +420,7 @@ Partial Public Class ucOnlineList
 
             Me.Cursor = Cursors.WaitCursor
 
-            If CInt(fnGetExecProcScalar(0, "CS_APP_CUSTOMER_DELETE",
+            If CInt(fnGetExecProcScalar(SV_MAIN, "CS_APP_CUSTOMER_DELETE",
                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                             New SqlParameter("@CustomerKey", intDataKey))) > 0 Then
 
@@ -569,7 +569,7 @@ Partial Public Class ucOnlineList
             Me.Cursor = Cursors.WaitCursor
 
             '//1, 회원 수정
-            If CInt(fnGetExecProcScalar(0, "CS_APP_MEMBER_JOINMEMBER_UPDATE_STATUS",
+            If CInt(fnGetExecProcScalar(SV_MAIN, "CS_APP_MEMBER_JOINMEMBER_UPDATE_STATUS",
                                    New SqlParameter("@AppMemberKey", intAppMemberKey),
                                    New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                    New SqlParameter("@MemberKey", intMemberKey),
@@ -593,7 +593,7 @@ Partial Public Class ucOnlineList
 
                 ' The result of the push insert is not checked. Example text: "홍길동님께서 요청하신 [김철수]
                 ' <strMemPopName> 등록이 승인되었습니다."
-                fnGetExecProcScalar(0, "CS_APP_MEMBER_PUSHMSG_INSERT",
+                fnGetExecProcScalar(SV_MAIN, "CS_APP_MEMBER_PUSHMSG_INSERT",
                                        New SqlParameter("@AppMemberKey", intAppMemberKey),
                                        New SqlParameter("@SenderUserKey", VARS_LOGIN_USER_KEY),
                                        New SqlParameter("@MemberKey", intMemberKey),
@@ -647,7 +647,7 @@ Partial Public Class ucOnlineList
             Me.Cursor = Cursors.WaitCursor
 
             '//1, 회원 삭제
-            If CInt(fnGetExecProcScalar(0, "CS_APP_MEMBER_JOINMEMBER_UPDATE_DELETE",
+            If CInt(fnGetExecProcScalar(SV_MAIN, "CS_APP_MEMBER_JOINMEMBER_UPDATE_DELETE",
                                    New SqlParameter("@AppMemberKey", intAppMemberKey),
                                    New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                    New SqlParameter("@MemberKey", intMemberKey))) > 0 Then

@@ -13,7 +13,7 @@ Partial Public Class ucOnlineList
         Try
             Me.Cursor = Cursors.WaitCursor
             ' dt is a field shared by every loader, so each call replaces the last result.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_NOTICE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@NoticeKey", intDataKey))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_NOTICE_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlParameter("@NoticeKey", intDataKey))
             If dt.Rows.Count > 0 Then
                 ' If more than one row comes back, the last row's values are the ones left shown.
                 For Each dr As DataRow In dt.Rows
@@ -77,7 +77,7 @@ Partial Public Class ucOnlineList
     Private Sub UpdateList_Customer()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_CUSTOMER_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_CUSTOMER_SELECT",
                                                   New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                   New SqlParameter("@StartDate", dtpCustomerDate.fnGetStartDate),
                                                   New SqlParameter("@EndDate", dtpCustomerDate.fnGetEndDate),
@@ -159,7 +159,7 @@ Partial Public Class ucOnlineList
     Private Sub UpdateList_MemberReq()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_MEMBER_JOINMEMBER_SELECT_REQUEST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_MEMBER_JOINMEMBER_SELECT_REQUEST",
                                                   New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                   New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                   New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -233,7 +233,7 @@ Partial Public Class ucOnlineList
     Private Sub UpdateList_Album()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_ALBUM_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_ALBUM_SELECT",
                                                   New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                   New SqlParameter("@StartDate", dtpAlbumDate.fnGetStartDate),
                                                   New SqlParameter("@EndDate", dtpAlbumDate.fnGetEndDate),
@@ -274,7 +274,7 @@ Partial Public Class ucOnlineList
     Private Sub UpdateList_Album_Photo()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_APP_ALBUM_PHOTO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_APP_ALBUM_PHOTO_SELECT",
                                                   New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                   New SqlParameter("@AlbumKey", intDataKey)
                                                   )

@@ -19,7 +19,7 @@ Partial Public Class ucPaymentList
                 '회계
                 If ShowMsg("선택한 내역을 삭제하시겠습니까?" & vbCrLf & "(마지막 확인 질문입니다.)", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = DialogResult.No Then Exit Sub
                 '회계 내역 삭제
-                fnGetExecProcScalar(0, "CS_ACCOUNT_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                fnGetExecProcScalar(SV_MAIN, "CS_ACCOUNT_DELETE", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                           New SqlParameter("@AccountKey", intAccountKey))
                 '작업로그
                 fnAddWorking(WORK_DELETE, "일반 회계 내역 삭제", 0, 0, 0, 0, False)
@@ -99,7 +99,7 @@ Partial Public Class ucPaymentList
                        " 계속하시겠습니까?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = DialogResult.No Then Exit Sub
 
             '회계처리
-            fnGetExecProcScalar(0, "CS_ACCOUNT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            fnGetExecProcScalar(SV_MAIN, "CS_ACCOUNT_INSERT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                         New SqlParameter("@AccountKey", 0),
                                                         New SqlParameter("@AccountDiv", True),
                                                         New SqlParameter("@AccountDivKey", 0),
@@ -143,7 +143,7 @@ Partial Public Class ucPaymentList
             Me.Cursor = Cursors.WaitCursor
 
             '회사정보
-            dt = fnGetExecProcSelect(0, "CS_USER_COMPANYINFO_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_USER_COMPANYINFO_SELECT", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             Dim strTaxBizName As String = ""        '공급자 사업자 상호
             Dim strTaxOwnerName As String = ""      '공급자 대표명
             Dim strTaxBizNum As String = ""         '공급자 사업자 번호
@@ -166,7 +166,7 @@ Partial Public Class ucPaymentList
             End If
 
             '거래내역
-            dt = fnGetExecProcSelect(0, "CS_ACCOUNT_SELECT_LIST_V5", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_ACCOUNT_SELECT_LIST_V5", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                      New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
                                      New SqlParameter("@LoginUserKey", VARS_LOGIN_LOGINUSER_KEY),
@@ -297,7 +297,7 @@ Partial Public Class ucPaymentList
                 If lv.Tag.GetType.ToString <> "System.String" Then
                     ' There is one call per row. If one fails, the rows before it stay updated,
                     ' the loop stops and update_list is skipped.
-                    fnGetExecProcSelect(0, "CS_ACCOUNT_UPDATE_TAX", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+                    fnGetExecProcSelect(SV_MAIN, "CS_ACCOUNT_UPDATE_TAX", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                         New SqlParameter("@AccountKey", CInt(RcCode.fnCtype(lv.Tag).fnCode("AccountKey"))),
                                         New SqlParameter("@DealDiv", CInt(RcCode.fnCtype(lv.Tag).fnCode("DealDiv")))
                                         )

@@ -174,7 +174,7 @@ Partial Public Class ucPaymentList
                         ' transaction spans the batch. The dialog's TF checkboxes tell the
                         ' procedure which fields to apply.
                         For Each checkItem As ListViewItem In lvPaymentCashCredit.CheckedItems
-                            DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_ALL", {
+                            DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_UPDATE_ALL", {
                                            New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlParameter("@MemberKey", CInt(RcCode.fnCtype(checkItem.Tag).fnCodeRow("MemberKey"))),
                                            New SqlParameter("@PaymentKey", CInt(RcCode.fnCtype(checkItem.Tag).fnCodeRow("PaymentKey"))),
@@ -452,7 +452,7 @@ Partial Public Class ucPaymentList
                             ' Each row is inserted by its own call. A scalar above 0 counts as a
                             ' success, and anything else counts as a failure. Rows already
                             ' inserted stay inserted if a later row throws.
-                            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_LOGIS_INSERT_EXCEL", {
+                            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_LOGIS_INSERT_EXCEL", {
                                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                     New SqlParameter("@LoginKey", VARS.VARS_LOGIN_LOGINUSER_KEY),
                                     New SqlParameter("@PaymentKey", CInt(controlKey)),

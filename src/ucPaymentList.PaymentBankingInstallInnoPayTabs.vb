@@ -21,7 +21,7 @@ Partial Public Class ucPaymentList
                     ' The old member key goes along with the new one. A result of zero or less
                     ' leaves the log, the message and the list untouched, and nothing tells the
                     ' user.
-                    If CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_UPDATE_MEMBER",
+                    If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_UPDATE_MEMBER",
                                               New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                               New SqlClient.SqlParameter("@PaymentKey", intPaymentKey),
                                               New SqlClient.SqlParameter("@OldMemberKey", intMemberKey),
@@ -298,7 +298,7 @@ Partial Public Class ucPaymentList
 
             ' The procedure's scalar result is converted to Integer. Anything not above 0 is
             ' treated as a failed delete.
-            Dim intExecSQL As Integer = DBCONN.fnGetExecProcScalar(0, "CS_BANKING_DELETE",
+            Dim intExecSQL As Integer = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_BANKING_DELETE",
                                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                             New SqlClient.SqlParameter("@BankingKey", intBankingKey))
 

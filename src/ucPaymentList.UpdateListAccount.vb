@@ -11,7 +11,7 @@ Partial Public Class ucPaymentList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_SELECT_SUM",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_SELECT_SUM",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@StartDate", dtpAccountDate.fnGetStartDate)
                                             )
@@ -31,7 +31,7 @@ Partial Public Class ucPaymentList
             ' The rsAccountDateDiv switch picks which date pair gets the period: Sell dates when
             ' checked, Pay dates otherwise, with the other pair sent as DBNull. DealDiv is 2 or 0
             ' and StockDiv 3 or 0, following the two check boxes.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_SELECT_LIST_V5",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_SELECT_LIST_V5",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -256,7 +256,7 @@ Partial Public Class ucPaymentList
             End If
 
             '계정별 통계
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_SELECT_LIST_ACCOUNTDIV",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_SELECT_LIST_ACCOUNTDIV",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -303,7 +303,7 @@ Partial Public Class ucPaymentList
 
 
             '거래처별
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_SELECT_LIST_AGENTDIV",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_SELECT_LIST_AGENTDIV",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

@@ -13,7 +13,7 @@ Partial Public Class ucPaymentList
             ' All three banking queries get the same seven filter values, so the list and both
             ' total sections cover the same rows. A filter added to one call must be added to the
             ' other two.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BANKING_SELECT_LIST" _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BANKING_SELECT_LIST" _
                   , New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                   , New SqlParameter("@AccountDiv", cboBankingAccountDiv.fnGetSelectedKey) _
                   , New SqlParameter("@BankKey", cboBankingBank.fnGetSelectedKey) _
@@ -94,7 +94,7 @@ Partial Public Class ucPaymentList
             End If
 
             '은행거래 조회 _ 계좌그룹별 집계
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BANKING_SELECT_LIST_ACCOUNTDIV" _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BANKING_SELECT_LIST_ACCOUNTDIV" _
                   , New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                   , New SqlParameter("@AccountDiv", cboBankingAccountDiv.fnGetSelectedKey) _
                   , New SqlParameter("@BankKey", cboBankingBank.fnGetSelectedKey) _
@@ -132,7 +132,7 @@ Partial Public Class ucPaymentList
             End If
 
             '은행거래 조회 _ 은행별 집계
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_BANKING_SELECT_LIST_BANK" _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_BANKING_SELECT_LIST_BANK" _
                     , New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                     , New SqlParameter("@AccountDiv", cboBankingAccountDiv.fnGetSelectedKey) _
                     , New SqlParameter("@BankKey", cboBankingBank.fnGetSelectedKey) _
@@ -203,7 +203,7 @@ Partial Public Class ucPaymentList
         Try
             cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_INSTALLSALE_SELECT" _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_INSTALLSALE_SELECT" _
                   , New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY) _
                   , New SqlParameter("@RoomKey", cboInstallRoomKey.fnGetSelectedKey) _
                   , New SqlParameter("@StartDate", dtpInstallDate.fnGetStartDate) _

@@ -11,7 +11,7 @@ Partial Public Class ucPaymentList
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, _
                                                   "CS_KSCAT_SELECT_LIST", _
                                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                   New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF), _
@@ -239,7 +239,7 @@ Partial Public Class ucPaymentList
 
             ' Only the year of the start date is used. The rest of the date range does not narrow
             ' the query.
-            dt = DBCONN.fnGetExecProcSelect(0, _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, _
                                                   "CS_MEMBER_PAYMENT_SELECT_TOTAL", _
                                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                   New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF), _

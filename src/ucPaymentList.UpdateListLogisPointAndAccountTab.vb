@@ -13,7 +13,7 @@ Partial Public Class ucPaymentList
 
             ' Exactly one date pair is filtered. With the switch on, sell dates are sent and pay
             ' dates are DBNull; with it off, the reverse.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                         New SqlParameter() {
                                                   New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -162,7 +162,7 @@ Partial Public Class ucPaymentList
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_LOGIS_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_LOGIS_SELECT",
                                         New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                                   New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -253,7 +253,7 @@ Partial Public Class ucPaymentList
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_POINT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_POINT_SELECT",
                                         New SqlParameter() {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                   New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                                   New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

@@ -46,7 +46,7 @@ Partial Public Class ucPaymentList
             ' The date radio decides which pair of dates is filtered. When rsPaymentDateDiv is
             ' checked the range applies to the sell date and the pay dates go as DBNull, and the
             ' reverse when it is unchecked.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT",
                                             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                                     New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -414,7 +414,7 @@ Partial Public Class ucPaymentList
 
             ' Second query for the per-product rows. Unlike the list query, it passes no user
             ' name, bank or keyword.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_PRODUCT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_PRODUCT",
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                         New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),

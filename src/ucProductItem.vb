@@ -318,7 +318,7 @@ Public Class ucProductItem
         Else
             Try
                 Me.Cursor = Cursors.WaitCursor
-                Dim dtItemSet = fnGetExecProcSelect(0, "CS_USER_PRODUCT_SET_SELECT_NEWPAY",
+                Dim dtItemSet = fnGetExecProcSelect(SV_MAIN, "CS_USER_PRODUCT_SET_SELECT_NEWPAY",
                                                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                     New SqlClient.SqlParameter("@ProductKey", intProductKey))
                 If dtItemSet.Rows.Count > 0 Then

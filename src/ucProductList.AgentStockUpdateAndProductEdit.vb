@@ -11,7 +11,7 @@ Partial Public Class ucProductList
             Me.Cursor = Cursors.WaitCursor
 
             ' Each loader overwrites dt, so it holds only the most recently read list.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AGENT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AGENT_SELECT",
                                      New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlClient.SqlParameter("@AgentType", cboAgentType.fnGetSelectedKey),
                                      New SqlClient.SqlParameter("@SearchKeyword", txtAgentKeyword.Text))
@@ -77,7 +77,7 @@ Partial Public Class ucProductList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_STOCK_SELECT_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_STOCK_SELECT_LIST",
                                      New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlClient.SqlParameter("@StockDiv", cboStockDiv.fnGetSelectedKey),
                                      New SqlClient.SqlParameter("@StartDate", dtpStockDate.fnGetStartDate),
@@ -191,7 +191,7 @@ Partial Public Class ucProductList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_STOCK_SELECT_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_STOCK_SELECT_LIST",
                                      New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                      New SqlClient.SqlParameter("@ProductGroupKey", RcCode.fnGetComboValue(cboModifyAllProductGroup)),
                                      New SqlClient.SqlParameter("@AgentKey", RcCode.fnGetComboValue(cboModifyAllAgent)),
@@ -381,7 +381,7 @@ Partial Public Class ucProductList
 
                 Dim intReturn As Integer
 
-                intReturn = DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_GROUP_DELETE",
+                intReturn = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_GROUP_DELETE",
                                                        New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                        New SqlClient.SqlParameter("@GroupKey", intGroupKey))
                 ' A positive return means the group was deleted. The key is cleared before
@@ -422,7 +422,7 @@ Partial Public Class ucProductList
                 ' nothing is sent.
                 intWorkKey = RcCode.fnCtype(lvProductGroup.Items(lvProductGroup.SelectedItems(0).Index - 1).Tag).fnCode(0)
 
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_GROUP_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_GROUP_UPDATE_SWAP",
                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intGroupKey),
                                            New SqlClient.SqlParameter("@Key2", intWorkKey))
@@ -450,7 +450,7 @@ Partial Public Class ucProductList
                 ' is sent.
                 intWorkKey = RcCode.fnCtype(lvProductGroup.Items(lvProductGroup.SelectedItems(0).Index + 1).Tag).fnCode(0)
 
-                DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_GROUP_UPDATE_SWAP",
+                DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_GROUP_UPDATE_SWAP",
                                            New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                            New SqlClient.SqlParameter("@Key1", intGroupKey),
                                            New SqlClient.SqlParameter("@Key2", intWorkKey))

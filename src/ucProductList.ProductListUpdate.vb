@@ -142,7 +142,7 @@ Partial Public Class ucProductList
         Try
             Cursor = Cursors.WaitCursor
 
-            dtProductGroup = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_GROUP_SELECT",
+            dtProductGroup = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_GROUP_SELECT",
             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             lvProductGroup.BeginUpdate()
@@ -217,7 +217,7 @@ Partial Public Class ucProductList
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SELECT",
             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
             New SqlClient.SqlParameter("@UseTF", cboUseTF.fnGetSelectedKey()),
             New SqlClient.SqlParameter("@ProductType", cboProductType.fnGetSelectedKey()),
@@ -434,7 +434,7 @@ Partial Public Class ucProductList
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_OPTION_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OPTION_SELECT",
             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
             New SqlClient.SqlParameter("@ProductKey", intProductKey),
             New SqlClient.SqlParameter("@UseOnlyTF", 0))
@@ -506,7 +506,7 @@ Partial Public Class ucProductList
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_SET_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SET_SELECT",
             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
             New SqlClient.SqlParameter("@ProductKey", intProductKey))
 
@@ -550,7 +550,7 @@ Partial Public Class ucProductList
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRODUCT_STOCK_SELECT_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRODUCT_STOCK_SELECT_LIST",
             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
             New SqlClient.SqlParameter("@ProductGroupKey", RiverControl.RcCode.fnGetComboValue(cboProductStockProductGroup)),
             New SqlClient.SqlParameter("@AgentKey", RiverControl.RcCode.fnGetComboValue(cboProductStockAgent)),

@@ -61,7 +61,7 @@ Partial Public Class ucProductList
 
             ' The procedure's scalar result decides the outcome. Only a value above 0 counts as a
             ' deletion; 0 or less shows the generic error and keeps the selection.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_DELETE",
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_DELETE",
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@ProductKey", intProductKey))) > 0 Then
 
@@ -99,7 +99,7 @@ Partial Public Class ucProductList
         Try
             ' The procedure's result is not checked. The list is reloaded whatever the procedure
             ' did.
-            Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_UPDATE_ORDERTOP",
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_UPDATE_ORDERTOP",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@Key", intProductKey))
 
@@ -121,7 +121,7 @@ Partial Public Class ucProductList
         End If
 
         Try
-            Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_UPDATE_ORDERBOTTOM",
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_UPDATE_ORDERBOTTOM",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@Key", intProductKey))
 
@@ -152,7 +152,7 @@ Partial Public Class ucProductList
                 ' ProductKey.
                 intKey2 = CInt(RcCode.fnCtype(Me.lvProduct.Items(Me.lvProduct.SelectedItems(0).Index - 1).Tag).fnCodeRow("ProductKey"))
 
-                Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_UPDATE_SWAP",
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_UPDATE_SWAP",
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@Key1", intProductKey),
                                           New SqlParameter("@Key2", intKey2))
@@ -184,7 +184,7 @@ Partial Public Class ucProductList
             If lvProduct.SelectedItems(0).Index < Me.lvProduct.Items.Count - 1 Then
                 intKey2 = CInt(RcCode.fnCtype(Me.lvProduct.Items(Me.lvProduct.SelectedItems(0).Index + 1).Tag).fnCodeRow("ProductKey"))
 
-                Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_UPDATE_SWAP",
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_UPDATE_SWAP",
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@Key1", intProductKey),
                                           New SqlParameter("@Key2", intKey2))
@@ -395,7 +395,7 @@ Partial Public Class ucProductList
             If intProductType <> 99 Then
                 ' The option is deleted in the scope of its product. Both keys are sent, and only
                 ' a result above 0 counts as success.
-                If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OPTION_DELETE",
+                If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OPTION_DELETE",
                                               New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                               New SqlParameter("@ProductKey", intProductKey),
                                               New SqlParameter("@OptionKey", intOptionKey))) > 0 Then
@@ -416,7 +416,7 @@ Partial Public Class ucProductList
 
             Else
                 ' Set components use a separate procedure. The SetKey travels in intOptionKey.
-                If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_SET_DELETE",
+                If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SET_DELETE",
                                               New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                               New SqlParameter("@ProductKey", intProductKey),
                                               New SqlParameter("@SetKey", intOptionKey))) > 0 Then
@@ -455,7 +455,7 @@ Partial Public Class ucProductList
             ' Ordinary products reorder options and type 99 reorders set components. Each branch
             ' reloads its own list.
             If intProductType <> 99 Then
-                Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OPTION_UPDATE_ORDERTOP",
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OPTION_UPDATE_ORDERTOP",
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@ProductKey", intProductKey),
                                           New SqlParameter("@Key", intOptionKey))
@@ -464,7 +464,7 @@ Partial Public Class ucProductList
                 update_product_option()
 
             Else
-                Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_SET_UPDATE_ORDERTOP",
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SET_UPDATE_ORDERTOP",
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@ProductKey", intProductKey),
                                           New SqlParameter("@Key", intOptionKey))
@@ -490,7 +490,7 @@ Partial Public Class ucProductList
 
         Try
             If intProductType <> 99 Then
-                Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OPTION_UPDATE_ORDERBOTTOM",
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OPTION_UPDATE_ORDERBOTTOM",
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@ProductKey", intProductKey),
                                           New SqlParameter("@Key", intOptionKey))
@@ -499,7 +499,7 @@ Partial Public Class ucProductList
                 update_product_option()
 
             Else
-                Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_SET_UPDATE_ORDERBOTTOM",
+                Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SET_UPDATE_ORDERBOTTOM",
                                           New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                           New SqlParameter("@ProductKey", intProductKey),
                                           New SqlParameter("@Key", intOptionKey))
@@ -532,7 +532,7 @@ Partial Public Class ucProductList
                 If intProductType <> 99 Then
                     intKey2 = CInt(RcCode.fnCtype(Me.lvOption.Items(Me.lvOption.SelectedItems(0).Index - 1).Tag).fnCodeRow("OptionKey"))
 
-                    Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OPTION_UPDATE_SWAP",
+                    Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OPTION_UPDATE_SWAP",
                                               New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                               New SqlParameter("@ProductKey", intProductKey),
                                               New SqlParameter("@Key1", intOptionKey),
@@ -543,7 +543,7 @@ Partial Public Class ucProductList
                 Else
                     intKey2 = CInt(RcCode.fnCtype(Me.lvOption.Items(Me.lvOption.SelectedItems(0).Index - 1).Tag).fnCodeRow("SetKey"))
 
-                    Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_SET_UPDATE_SWAP",
+                    Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SET_UPDATE_SWAP",
                                               New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                               New SqlParameter("@ProductKey", intProductKey),
                                               New SqlParameter("@Key1", intOptionKey),
@@ -579,7 +579,7 @@ Partial Public Class ucProductList
                 If intProductType <> 99 Then
                     intKey2 = CInt(RcCode.fnCtype(Me.lvOption.Items(Me.lvOption.SelectedItems(0).Index + 1).Tag).fnCodeRow("OptionKey"))
 
-                    Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_OPTION_UPDATE_SWAP",
+                    Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_OPTION_UPDATE_SWAP",
                                               New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                               New SqlParameter("@ProductKey", intProductKey),
                                               New SqlParameter("@Key1", intOptionKey),
@@ -590,7 +590,7 @@ Partial Public Class ucProductList
                 Else
                     intKey2 = CInt(RcCode.fnCtype(Me.lvOption.Items(Me.lvOption.SelectedItems(0).Index + 1).Tag).fnCodeRow("SetKey"))
 
-                    Call DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_SET_UPDATE_SWAP",
+                    Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_SET_UPDATE_SWAP",
                                               New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                               New SqlParameter("@ProductKey", intProductKey),
                                               New SqlParameter("@Key1", intOptionKey),

@@ -163,7 +163,7 @@ Partial Public Class ucProductList
 
         Try
             ' The scalar result is not used; success is assumed when no exception is raised.
-            Call DBCONN.fnGetExecProcScalar(0, "CS_USER_AGENT_DELETE",
+            Call DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_AGENT_DELETE",
                                      New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                      New SqlClient.SqlParameter("@AgentKey", intAgentKey)
                                      )
@@ -315,7 +315,7 @@ Partial Public Class ucProductList
             Dim strBusinessType As String = ""
             Dim strBusinessItem As String = ""
             Dim strESeroEmail As String = ""
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COMPANYINFO_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COMPANYINFO_SELECT",
                                                      New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
                                                      )
             ' If several company rows come back, the last row's values win; if none come back,
@@ -334,7 +334,7 @@ Partial Public Class ucProductList
 
             ' Rows use the same date range and keyword as the movement list, with StockDiv 0 (출고) and
             ' CashTF and TaxTF both 0.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_STOCK_SELECT_LIST",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_STOCK_SELECT_LIST",
                                                      New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                      New SqlClient.SqlParameter("@StockDiv", 0),
                                                      New SqlClient.SqlParameter("@CashTF", 0),
@@ -477,7 +477,7 @@ Partial Public Class ucProductList
 
                     ' Each selected row is updated with its own call, and there is no confirmation
                     ' prompt; the list is refreshed once after the loop.
-                    DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_STOCK_UPDATE_TAX",
+                    DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_STOCK_UPDATE_TAX",
                                              New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlClient.SqlParameter("@StockKey", CInt(RiverControl.RcCode.fnCtype(lvItem.Tag).fnCode("StockKey")))
                                              )

@@ -14,7 +14,7 @@ Partial Public Class ucProductList
             Dim tranPrint As New RiverControl.frmTranReceiptPublish(My.Resources.vitamin_icon)
 
             ' dt is reused for each query below, so each block reads only its own call's result.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_PRINT_TRANRECEIPT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_PRINT_TRANRECEIPT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
             If dt.Rows.Count > 0 Then
                 Try
                     ' If more than one settings row comes back, the last row's values win.
@@ -51,7 +51,7 @@ Partial Public Class ucProductList
             Try
                 ' With intAgentKey 0, or no matching row, the buyer fields stay empty. The name,
                 ' mobile and fax passed to the fax form are then empty too.
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_AGENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@AgentKey", intAgentKey))
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_AGENT_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@AgentKey", intAgentKey))
                 If dt.Rows.Count > 0 Then
                     For Each dr As DataRow In dt.Rows
                         tranPrint.BuyerNum = dr("BusinessNum").ToString
@@ -75,7 +75,7 @@ Partial Public Class ucProductList
             End Try
 
             Try
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_COMPANYINFO_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_COMPANYINFO_SELECT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
                 If dt.Rows.Count > 0 Then
                     For Each dr As DataRow In dt.Rows
                         tranPrint.SellerNum = dr("BusinessNum").ToString
@@ -194,7 +194,7 @@ Partial Public Class ucProductList
                     For Each lvi As ListViewItem In lvModifyAll.CheckedItems
                         ' Each checked product is updated by a separate call. Every value goes
                         ' with its checkbox flag, so the procedure gets both for each field.
-                        DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_UPDATE_ALL",
+                        DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_UPDATE_ALL",
                                                     New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                     New SqlClient.SqlParameter("@ProductKey", CInt(RiverControl.RcCode.fnCtype(lvi.Tag).fnCodeRow("ProductKey"))),
                                                     New SqlClient.SqlParameter("@ProductGroupTF", modifyAll.chkProductGroupTF.Checked),
@@ -253,7 +253,7 @@ Partial Public Class ucProductList
             For Each lvi As ListViewItem In lvModifyAll.CheckedItems
                 ' Only rows for which the procedure returns more than 0 are counted and unchecked,
                 ' so rows that were not deleted stay checked.
-                If CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_DELETE",
+                If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_USER_PRODUCT_DELETE",
                                                    New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                    New SqlClient.SqlParameter("@ProductKey", CInt(RiverControl.RcCode.fnCtype(lvi.Tag).fnCodeRow("ProductKey"))))) > 0 Then
                     lvi.Checked = False

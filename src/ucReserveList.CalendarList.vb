@@ -17,7 +17,7 @@ Partial Public Class ucReserveList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT", New SqlParameter() {
                 New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                 New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                 New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),

@@ -17,7 +17,7 @@ Partial Public Class ucReserveList
 
             ' The bounds span the whole day, from yyyy-MM-dd 00:00:00 to yyyy-MM-dd 23:59:59.
             ' Status is passed empty, and rows are filtered by status below instead.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT", {
                 New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                 New SqlParameter("@ShopKey", VARS_SHOP_KEY),
                 New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),

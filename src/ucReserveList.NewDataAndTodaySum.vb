@@ -19,7 +19,7 @@ Partial Public Class ucReserveList
             Try
                 Me.Cursor = Cursors.WaitCursor
 
-                dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_APPINFO_SELECT_NEWDATA", _
+                dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_APPINFO_SELECT_NEWDATA", _
                                          New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
                 If dt.Rows.Count > 0 Then
@@ -60,7 +60,7 @@ Partial Public Class ucReserveList
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT_TODAY", _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_TODAY", _
                                      New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                      New SqlClient.SqlParameter("@ShopKey", VARS_SHOP_KEY), _
                                      New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF), _

@@ -19,7 +19,7 @@ Partial Public Class ucReserveList
             Me.Cursor = Cursors.WaitCursor
             ' The window is relative to the moment of the call, from one day back to six months
             ' ahead, so repeated refreshes shift both ends.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

@@ -12,7 +12,7 @@ Partial Public Class ucReserveList
             Me.Cursor = Cursors.WaitCursor
 
             'DB에서 데이터 가져오기
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT",
                    New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                    New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                    New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),

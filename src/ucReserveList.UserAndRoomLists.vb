@@ -19,7 +19,7 @@ Partial Public Class ucReserveList
     Try
       Me.Cursor = Cursors.WaitCursor
 
-      dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT",
+      dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                       New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -157,7 +157,7 @@ Partial Public Class ucReserveList
 
       ' CloseType 1 selects blocked times for staff; the room view passes 0. Tag is an empty
       ' string instead of a DataRow, which is what sets these blocks apart from bookings.
-      dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_CLOSE_SELECT",
+      dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_CLOSE_SELECT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@CloseType", 1),
                                       New SqlParameter("@StartDate", dtpReserveDateUser.fnGetStartDate),
@@ -211,7 +211,7 @@ Partial Public Class ucReserveList
     Try
       Me.Cursor = Cursors.WaitCursor
 
-      dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT",
+      dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                       New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -326,7 +326,7 @@ Partial Public Class ucReserveList
       End If
 
       ' CloseType 0 selects blocked times for rooms; the staff view passes 1.
-      dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_CLOSE_SELECT",
+      dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_CLOSE_SELECT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@CloseType", 0),
                                       New SqlParameter("@StartDate", dtpReserveDateRoom.fnGetStartDate),

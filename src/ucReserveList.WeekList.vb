@@ -16,7 +16,7 @@ Partial Public Class ucReserveList
             Me.Cursor = Cursors.WaitCursor
 
             '예약
-            Dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT",
+            Dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ShopKey", VARS_SHOP_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -151,7 +151,7 @@ Partial Public Class ucReserveList
                 Next
 
                 '예약 불가
-                Dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_RESERVE_CLOSE_SELECT",
+                Dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_RESERVE_CLOSE_SELECT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@CloseType", 2),
                                                 New SqlClient.SqlParameter("@StartDate", dtpWeekDate.fnGetStartDate),

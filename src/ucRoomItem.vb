@@ -258,7 +258,7 @@ Public Class ucRoomItem
 
             ' When isEnd is set, the stored minutes run to dtpEndDate, otherwise to the current
             ' minute. This call also rewrites the labels.
-            sbDbInsert = CInt(DBCONN.fnGetExecProcScalar(0, "CS_INSTALLSALE_INSERT", _
+            sbDbInsert = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_INSTALLSALE_INSERT", _
                                                     New System.Data.SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                     New System.Data.SqlClient.SqlParameter("@InstallSaleKey", 0), _
                                                     New System.Data.SqlClient.SqlParameter("@MemberKey", intMemberKey), _

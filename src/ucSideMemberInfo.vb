@@ -198,7 +198,7 @@ Public Class ucSideMemberInfo
             ' Reset in Finally so a failed query still restores the cursor.
             Me.Cursor = Cursors.WaitCursor
 
-            dtMember = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
+            dtMember = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                                               , New SqlClient.SqlParameter("@MemberKey", intMemberKey))
 
             If dtMember.Rows.Count > 0 Then
@@ -288,7 +288,7 @@ Public Class ucSideMemberInfo
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SUM", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_SUM", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                                              , New SqlClient.SqlParameter("@MemberKey", intMemberKey))
 
             ' With no row, the payment labels keep their earlier text.
@@ -309,7 +309,7 @@ Public Class ucSideMemberInfo
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SUM", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_SUM", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                                              , New SqlClient.SqlParameter("@MemberKey", intMemberKey))
 
             Dim tempRate As Single = 0.0
@@ -353,7 +353,7 @@ Public Class ucSideMemberInfo
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_SUM", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_SUM", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                                              , New SqlClient.SqlParameter("@MemberKey", intMemberKey))
 
             If dt.Rows.Count > 0 Then

@@ -46,7 +46,7 @@ Partial Public Class ucSms
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intFaxReceiveCount As Integer = fnGetExecProcScalar(0, "CS_SMS_FAX_UPDATE_CANCEL",
+            Dim intFaxReceiveCount As Integer = fnGetExecProcScalar(SV_MAIN, "CS_SMS_FAX_UPDATE_CANCEL",
                                                                     New SqlClient.SqlParameter("@UserKey",
                                                                                                VARS_LOGIN_USER_KEY),
                                                                     New SqlClient.SqlParameter("@FaxIdx",

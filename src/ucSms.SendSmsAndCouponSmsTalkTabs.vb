@@ -422,7 +422,7 @@ sbFinal:
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            Dim intResult As Integer = fnGetExecProcScalar(0, "CS_SMS_UPDATE_CANCEL", {
+            Dim intResult As Integer = fnGetExecProcScalar(SV_MAIN, "CS_SMS_UPDATE_CANCEL", {
                                                            New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                            New SqlParameter("@SmsIdx", intSmsIdx)})
             ' Only a return of exactly 1 counts as cancelled.

@@ -50,7 +50,7 @@ Partial Public Class ucSms
 
             ' The procedure must return 1 for a cancel to count. Any other value, or an exception
             ' reported inside this function, returns False, and the caller's loop goes on.
-            Dim ReturnValue As Integer = fnGetExecProcScalar(0, "CS_TALK_UPDATE_CANCEL", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            Dim ReturnValue As Integer = fnGetExecProcScalar(SV_MAIN, "CS_TALK_UPDATE_CANCEL", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                                          New SqlClient.SqlParameter("@TalkIdx", intSmsIdx))
             If ReturnValue = 1 Then
                 fnTalkCancel = True
@@ -101,7 +101,7 @@ Partial Public Class ucSms
             Me.Cursor = Cursors.WaitCursor
             ' SendDate is the start date of the talk search as six digits, year then month
             ' (yyyyMM).
-            fnGetExecProcScalar(0, "CO_SMS..SP_TALK_UPD_SMS_REPEAT", New SqlClient.SqlParameter("@ProgramCode", "VITAMIN"),
+            fnGetExecProcScalar(SV_MAIN, "CO_SMS..SP_TALK_UPD_SMS_REPEAT", New SqlClient.SqlParameter("@ProgramCode", "VITAMIN"),
                                                                      New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                      New SqlClient.SqlParameter("@TalkIdx", idx),
                                                                      New SqlClient.SqlParameter("@SendDate", CDate(dtpTalkDate.fnGetStartDate).ToString("yyyyMM")))

@@ -11,7 +11,7 @@ Partial Public Class ucSms
 
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                             "CS_MEMBER_CALL_SELECT",
                                             {
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
@@ -280,7 +280,7 @@ Partial Public Class ucSms
             ' dtMember must be loaded before UpdateList_Record runs with chkMemberMatchTF checked,
             ' because that path calls dtMember.Select. If this query fails, dtMember keeps
             ' whatever it held before.
-            dtMember = DBCONN.fnGetExecProcSelect(0,
+            dtMember = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN,
                                             "CS_MEMBER_SELECT_LIST_FAST",
                                             {
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
@@ -582,7 +582,7 @@ Partial Public Class ucSms
 
             ' Connection index 2 is used here, and the procedure is addressed with a
             ' database-qualified name, unlike the calls in the other lists.
-            dt = DBCONN.fnGetExecProcSelect(2,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MSG,
                                             "CO_SMS_FAX..USP_Fax_SELECT_FOR_List",
                                             {
                                                 New SqlClient.SqlParameter("@ProgramCode", "RenriLia"),

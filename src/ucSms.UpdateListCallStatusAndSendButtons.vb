@@ -20,7 +20,7 @@ Partial Public Class ucSms
         Try
 
             Me.Cursor = Cursors.WaitCursor
-            dt = fnGetExecProcSelect(0, "CS_MEMBER_CALL_SELECT_STATUS", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
+            dt = fnGetExecProcSelect(SV_MAIN, "CS_MEMBER_CALL_SELECT_STATUS", New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                        New SqlParameter("@StartDate", dtpCallStatusDate.fnGetStartDate),
                                                        New SqlParameter("@EndDate", dtpCallStatusDate.fnGetEndDate))
 

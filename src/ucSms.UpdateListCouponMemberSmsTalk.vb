@@ -12,7 +12,7 @@ Partial Public Class ucSms
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_COUPON_NUMBER_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_COUPON_NUMBER_SELECT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                                         , New SqlClient.SqlParameter("@CouponKey", intCouponKey))
 
             lvSmsCouponMember.BeginUpdate()
@@ -79,7 +79,7 @@ Partial Public Class ucSms
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(2, "CO_SMS..SP_TRAN_SEL", New SqlClient.SqlParameter("@ProgramCode", "Vitamin") _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MSG, "CO_SMS..SP_TRAN_SEL", New SqlClient.SqlParameter("@ProgramCode", "Vitamin") _
                                                         , New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                         , New SqlClient.SqlParameter("@MemberKey", btnSmsSearchMember.Tag) _
                                                         , New SqlClient.SqlParameter("@SendDay", IIf(rsShowDivTF.Checked, CDate(dtpSendDate.fnGetStartDate).Day, 0)) _
@@ -210,7 +210,7 @@ Partial Public Class ucSms
         Try
             Me.Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(2, "CO_SMS..SP_TALK_SEL", New SqlClient.SqlParameter("@ProgramCode", "Vitamin") _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MSG, "CO_SMS..SP_TALK_SEL", New SqlClient.SqlParameter("@ProgramCode", "Vitamin") _
                                                         , New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY) _
                                                         , New SqlClient.SqlParameter("@MemberKey", btnTalkSearchMember.Tag) _
                                                         , New SqlClient.SqlParameter("@SendDay", IIf(rsTalkShowDivTF.Checked, CDate(dtpTalkDate.fnGetStartDate).Day, 0)) _

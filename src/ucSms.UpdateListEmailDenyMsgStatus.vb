@@ -7,7 +7,7 @@ Partial Public Class ucSms
             Cursor = Cursors.WaitCursor
             ' dt is a shared field that all three list loaders overwrite, so it only holds the
             ' result of the most recent query.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_EMAIL_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_EMAIL_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                            New SqlParameter("@StartDate", dtpEmailDate.fnGetStartDate),
                                            New SqlParameter("@EndDate", dtpEmailDate.fnGetEndDate),
                                            New SqlParameter("@SearchKeyword", txtEmailKeyword.Text))
@@ -94,7 +94,7 @@ Partial Public Class ucSms
     Private Sub UpdateList_Deny()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_080DENY_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_080DENY_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
                                             New SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY),
@@ -157,7 +157,7 @@ Partial Public Class ucSms
     Private Sub UpdateList_MsgStatus()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_MESSAGESTATUS_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MESSAGESTATUS_SELECT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@RegYear", CDate(dtpMsgStatusDate.fnGetStartDate).Year),
                                             New SqlParameter("@RegMonth", CDate(dtpMsgStatusDate.fnGetStartDate).Month),
                                             New SqlParameter("@SenderKey", cboMsgStatusSender.fnGetSelectedKey))

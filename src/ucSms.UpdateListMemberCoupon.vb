@@ -14,7 +14,7 @@ Partial Public Class ucSms
     Private Sub UpdateList_Member()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_DETAIL", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_DETAIL", {
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                             New SqlClient.SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -128,7 +128,7 @@ Partial Public Class ucSms
     Private Sub UpdateList_Coupon()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_COUPON_SELECT", {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_COUPON_SELECT", {
                                           New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                           New SqlClient.SqlParameter("@StartDate", dtpCouponDate.fnGetStartDate),
                                           New SqlClient.SqlParameter("@EndDate", dtpCouponDate.fnGetEndDate)

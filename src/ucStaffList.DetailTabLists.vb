@@ -19,7 +19,7 @@ Partial Class ucStaffList
                 ' cursor showing.
                 Cursor = Cursors.WaitCursor
 
-                dtData = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_ATTEND_SELECT", {
+                dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_ATTEND_SELECT", {
                                                 DBCONN.fnSetParam("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 DBCONN.fnSetParam("@LoginKey", intLoginKey),
                                                 DBCONN.fnSetParam("@StartDate", dtpAttendDate.fnGetStartDate),
@@ -179,7 +179,7 @@ Partial Class ucStaffList
             Try
                 Cursor = Cursors.WaitCursor
 
-                dtData = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_HOLIDAY_SELECT", {
+                dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_HOLIDAY_SELECT", {
                                                 DBCONN.fnSetParam("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 DBCONN.fnSetParam("@LoginKey", intLoginKey),
                                                 DBCONN.fnSetParam("@StartDate", dtpStaffHoliday.fnGetStartDate),
@@ -255,7 +255,7 @@ Partial Class ucStaffList
             Try
                 Cursor = Cursors.WaitCursor
 
-                dtData = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_PAY_SELECT", {
+                dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_PAY_SELECT", {
                                                 DBCONN.fnSetParam("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 DBCONN.fnSetParam("@LoginKey", intLoginKey),
                                                 DBCONN.fnSetParam("@StartDate", dtpStaffPay.fnGetStartDate),
@@ -299,7 +299,7 @@ Partial Class ucStaffList
             Try
                 Cursor = Cursors.WaitCursor
 
-                dtData = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_SALARY_SELECT", {
+                dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_SALARY_SELECT", {
                                                 DBCONN.fnSetParam("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 DBCONN.fnSetParam("@LoginKey", intLoginKey)})
 
@@ -352,7 +352,7 @@ Partial Class ucStaffList
             Try
                 Cursor = Cursors.WaitCursor
 
-                dtData = DBCONN.fnGetExecProcSelect(0, "CS_LOGINUSER_FILE_SELECT", {
+                dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_LOGINUSER_FILE_SELECT", {
                                                 DBCONN.fnSetParam("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 DBCONN.fnSetParam("@LoginKey", intLoginKey),
                                                 DBCONN.fnSetParam("@SearchKeyword", txtMemberFileKeyword.Text)})

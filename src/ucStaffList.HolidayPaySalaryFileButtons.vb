@@ -39,7 +39,7 @@ Partial Public Class ucStaffList
             ' @UserKey takes the logged-in user while intLoginKey is the selected staff member. A
             ' scalar of 0 or less shows the generic error. A value CInt cannot convert throws and
             ' goes to fnErrorReport, and no work log entry is written.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_HOLIDAY_UPDATE_STATUS", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@HolidayKey", intMemberDataKey), New SqlParameter("@HolidayStatus", "승인")})) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_HOLIDAY_UPDATE_STATUS", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@HolidayKey", intMemberDataKey), New SqlParameter("@HolidayStatus", "승인")})) > 0 Then
                 '-- 작업 로그 입력
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_UPDATE, "직원 휴가 승인", 0, 0, 0, 0)
                 update_info_detail()
@@ -77,7 +77,7 @@ Partial Public Class ucStaffList
         '-- 쿼리 실행
         Try
             ' Same procedure as approval; only the @HolidayStatus value differs.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_HOLIDAY_UPDATE_STATUS", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@HolidayKey", intMemberDataKey), New SqlParameter("@HolidayStatus", "반려")})) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_HOLIDAY_UPDATE_STATUS", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@HolidayKey", intMemberDataKey), New SqlParameter("@HolidayStatus", "반려")})) > 0 Then
                 '-- 작업 로그 입력
                 FUNC_WORKLOG.fnAddWorking(FUNC_WORKLOG.WORK_UPDATE, "직원 휴가 반려", 0, 0, 0, 0)
                 update_info_detail()
@@ -148,7 +148,7 @@ Partial Public Class ucStaffList
         '-- 쿼리 실행
         Try
             ' Unlike the status update, the delete also passes the staff key as @LoginKey.
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_HOLIDAY_DELETE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", intLoginKey), New SqlParameter("@HolidayKey", intMemberDataKey)})) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_HOLIDAY_DELETE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", intLoginKey), New SqlParameter("@HolidayKey", intMemberDataKey)})) > 0 Then
                 ' The deleted row no longer exists, so the key is cleared before reloading. Later
                 ' actions then ask for a new selection.
                 intMemberDataKey = 0
@@ -246,7 +246,7 @@ Partial Public Class ucStaffList
 
         '-- 쿼리 실행
         Try
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_PAY_DELETE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", intLoginKey), New SqlParameter("@PayKey", intMemberDataKey)})) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_PAY_DELETE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", intLoginKey), New SqlParameter("@PayKey", intMemberDataKey)})) > 0 Then
                 ' The pay row is gone after the delete, so the key is cleared before the reload.
                 intMemberDataKey = 0
 
@@ -331,7 +331,7 @@ Partial Public Class ucStaffList
 
         '-- 쿼리 실행
         Try
-            If CInt(DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_SALARY_DELETE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", intLoginKey), New SqlParameter("@SalaryKey", intMemberDataKey)})) > 0 Then
+            If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_LOGINUSER_SALARY_DELETE", {New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@LoginKey", intLoginKey), New SqlParameter("@SalaryKey", intMemberDataKey)})) > 0 Then
                 ' The contract row is gone after the delete, so the key is cleared before the
                 ' reload.
                 intMemberDataKey = 0

@@ -94,7 +94,7 @@ Partial Public Class ucStaffList
 
             ' The same procedure is called twice. Here it gets only @UserKey and fills
             ' dtUserNameAll. The second call passes the scope flags and fills dtUserName.
-            VARS_COMBO.dtUserNameAll = DBCONN.fnGetExecProcSelect(0, "CS_USER_LOGINUSER_SELECT_COMBO", params)
+            VARS_COMBO.dtUserNameAll = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_LOGINUSER_SELECT_COMBO", params)
 
             ReDim params(3)
             params(0) = New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
@@ -103,7 +103,7 @@ Partial Public Class ucStaffList
             params(3) = New SqlClient.SqlParameter("@LoginUserKey", VARS.VARS_LOGIN_LOGINUSER_KEY)
 
             strProcName = "CS_USER_LOGINUSER_SELECT_COMBO"
-            VARS_COMBO.dtUserName = DBCONN.fnGetExecProcSelect(0, strProcName, params)
+            VARS_COMBO.dtUserName = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, strProcName, params)
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)
         Finally
@@ -132,7 +132,7 @@ Partial Public Class ucStaffList
             params(5) = New SqlClient.SqlParameter("@SearchKeywordName", Me.txtSearchKeywordName.Text.Replace("%", ""))
             params(6) = New SqlClient.SqlParameter("@SearchKeywordAll", Me.txtSearchKeywordAll.Text.Replace("%", ""))
 
-            dtStaff = DBCONN.fnGetExecProcSelect(0, strProcName, params)
+            dtStaff = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, strProcName, params)
 
             ' Resets paging so that update_listview in RunWorkerCompleted starts from the first
             ' row of the new result.
@@ -398,7 +398,7 @@ Partial Public Class ucStaffList
             ReDim params(1)
             params(0) = New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY)
             params(1) = New SqlClient.SqlParameter("@LoginKey", intLoginKey)
-            dtData = DBCONN.fnGetExecProcSelect(0, strProcName, params)
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, strProcName, params)
 
             If dtData.Rows.Count > 0 Then
                 ' If more than one row comes back, the last row's values are the ones left on
@@ -544,7 +544,7 @@ Partial Public Class ucStaffList
             params(2) = New SqlClient.SqlParameter("@ChartDiv", cboStatusDiv.fnGetSelectedKey)
             params(3) = New SqlClient.SqlParameter("@StartDate", dtpMemberDate.fnGetStartDate)
             params(4) = New SqlClient.SqlParameter("@EndDate", dtpMemberDate.fnGetEndDate)
-            dtData = DBCONN.fnGetExecProcSelect(0, strProcName, params)
+            dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, strProcName, params)
 
             ' EndInit sits in Finally, so the chart always leaves init mode, even when the query
             ' fails.

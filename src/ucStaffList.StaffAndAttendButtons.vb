@@ -16,7 +16,7 @@ Partial Public Class ucStaffList
 
                 ' Percent signs are removed from the keyword before it is sent. The call is scoped
                 ' to the logged-in user key.
-                dtData = DBCONN.fnGetExecProcSelect(0, _
+                dtData = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, _
                                                    "CS_USER_WORKLOG_SELECT", _
                                                    New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                    New SqlClient.SqlParameter("@WorkLoginKey", intLoginKey), _
@@ -218,7 +218,7 @@ Partial Public Class ucStaffList
 
                     Dim iResult As Integer
 
-                    iResult = DBCONN.fnGetExecProcScalar(0, _
+                    iResult = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, _
                                                         "CS_USER_LOGINUSER_DELETE", _
                                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                         New SqlClient.SqlParameter("@LoginKey", intLoginKey))
@@ -561,7 +561,7 @@ Partial Public Class ucStaffList
                 Try
                     Dim iResult As Integer
 
-                    iResult = DBCONN.fnGetExecProcScalar(0, _
+                    iResult = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, _
                                                         "CS_LOGINUSER_ATTEND_DELETE", _
                                                         New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), _
                                                         New SqlClient.SqlParameter("@AttendKey", intAttendKey))

@@ -181,7 +181,7 @@ Public Class ucStatusCounsel
             End Select
             ' Division and staff filters are sent as combo text. The range comes from
             ' dtpBookingDaily, whose view mode follows cboStatusDiv.
-            dt = DBCONN.fnGetExecProcSelect(0, strProc,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, strProc,
                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                New SqlClient.SqlParameter("@CounselDivName", RcCode.fnGetComboTextValue(Me.cboCounselDivDaily)),
                New SqlClient.SqlParameter("@CounselUserName", RcCode.fnGetComboTextValue(Me.cboCounselUserDaily)),
@@ -293,7 +293,7 @@ Public Class ucStatusCounsel
 
             ' This rate query gets only the date range. The division and staff combos do not
             ' affect the repeat-consultation box.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT_STATUS_RATE",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT_STATUS_RATE",
                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                New SqlClient.SqlParameter("@StartDate", Me.dtpBookingDaily.fnGetStartDate()),
                New SqlClient.SqlParameter("@EndDate", Me.dtpBookingDaily.fnGetEndDate())
@@ -322,7 +322,7 @@ Public Class ucStatusCounsel
     Private Sub UpdateList_CounselStatusDiv()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT_STATUS_DIV",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT_STATUS_DIV",
                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -397,7 +397,7 @@ Public Class ucStatusCounsel
     Private Sub UpdateList_CounselStatusMethod()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT_STATUS_METHOD",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT_STATUS_METHOD",
                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),
@@ -465,7 +465,7 @@ Public Class ucStatusCounsel
             ' The query receives fnGetSelectedText, but rows are sorted into slots by comparing
             ' against fnGetComboTextValue. A row lands in a slot only when its name equals that
             ' value.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_COUNSEL_SELECT_STATUS_USER",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_COUNSEL_SELECT_STATUS_USER",
                New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
                New SqlClient.SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

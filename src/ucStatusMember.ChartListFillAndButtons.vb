@@ -15,7 +15,7 @@ Partial Public Class ucStatusMember
 
             ' Only the year of the picker's start date is sent, so the list always covers a whole
             ' registration year.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_MEMBERSTATUS_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_MEMBERSTATUS_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@RegYear", CDate(dtpMonthlyDate.fnGetStartDate).Year))
 
@@ -114,7 +114,7 @@ Partial Public Class ucStatusMember
 
             ' No date is sent, so this list does not change with dtpRegReason; only
             ' UpdateList_RegReason_Chart uses that year.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_REGREASON_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_REGREASON_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             lvStatusRegReason.BeginUpdate()
@@ -151,7 +151,7 @@ Partial Public Class ucStatusMember
 
             ' Besides the year, the access flags and the logged-in user key are passed, so the
             ' counts follow the same member scope as the gender and age charts.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_REGREASON_SELECT_STATUS",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_REGREASON_SELECT_STATUS",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -187,7 +187,7 @@ Partial Public Class ucStatusMember
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ADVERCHANNEL_SELECT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ADVERCHANNEL_SELECT",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY))
 
             lvStatusAdverChannel.BeginUpdate()
@@ -221,7 +221,7 @@ Partial Public Class ucStatusMember
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_USER_ADVERCHANNEL_SELECT_STATUS",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_USER_ADVERCHANNEL_SELECT_STATUS",
                                             New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                             New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -255,7 +255,7 @@ Partial Public Class ucStatusMember
         Try
             Cursor = Cursors.WaitCursor
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DISTRIBUTION_GENDER",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DISTRIBUTION_GENDER",
                                                    New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                    New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                    New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),
@@ -294,7 +294,7 @@ Partial Public Class ucStatusMember
 
             ' This query overwrites dt, so all gender rows have to be added to Chart1 before this
             ' call.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DISTRIBUTION_AGE",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DISTRIBUTION_AGE",
                                                    New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                    New SqlParameter("@AllMemberTF", VARS_ALL_MEMBER_TF),
                                                    New SqlParameter("@AllGroupTF", VARS_ALL_GROUP_TF),

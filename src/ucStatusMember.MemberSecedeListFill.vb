@@ -13,7 +13,7 @@ Partial Public Class ucStatusMember
 
             ' Only the year and month of the start date are sent, so any day in the month gives
             ' the same list.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_LIST_SECEDE3",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_LIST_SECEDE3",
         New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
         New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
         New SqlParameter("@AllGroupTF", VARS_MENUUSE.VARS_ALL_GROUP_TF),

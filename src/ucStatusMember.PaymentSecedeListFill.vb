@@ -20,7 +20,7 @@ Partial Public Class ucStatusMember
             ' Only the year and month of the start date are sent, so any day within the month
             ' gives the same result.
             dt = DBCONN.fnGetExecProcSelect(
-                0,
+                DBCONN.SV_MAIN,
                 "CS_MEMBER_SELECT_LIST_SECEDE4",
                 {
                     New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),

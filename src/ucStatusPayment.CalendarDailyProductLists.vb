@@ -13,7 +13,7 @@ Partial Public Class ucStatusPayment
     Private Sub UpdateList_PayCalendar()
         Try
             Me.Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_ACCOUNT_SELECT_LIST_PAYCAL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_ACCOUNT_SELECT_LIST_PAYCAL",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ShopKey", VARS_SHOP_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -146,7 +146,7 @@ Partial Public Class ucStatusPayment
                 Case 3
                     ProName = "CS_MEMBER_PAYMENT_SELECT_STATUS_WEEKLY"
             End Select
-            dt = DBCONN.fnGetExecProcSelect(0, ProName,
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, ProName,
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ShopKey", VARS_SHOP_KEY),
                                             New SqlClient.SqlParameter("@UserName", RcCode.fnGetComboTextValue(cboUserNameDaily)),
@@ -286,7 +286,7 @@ Partial Public Class ucStatusPayment
 
             ' The visit rate query takes only the shop and the date range, not the user, group or
             ' product filters above, and it reuses dt.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_STATUS_RATE",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_STATUS_RATE",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ShopKey", VARS_SHOP_KEY),
                                             New SqlClient.SqlParameter("@StartDate", dtpPayDaily.fnGetStartDate),
@@ -319,7 +319,7 @@ Partial Public Class ucStatusPayment
             Me.Cursor = Cursors.WaitCursor
 
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_PRODUCT",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_PRODUCT",
                                             New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ShopKey", VARS_SHOP_KEY),
                                             New SqlClient.SqlParameter("@ProductGroupKey", cboProductGroup.fnGetSelectedKey),

@@ -18,7 +18,7 @@ Partial Public Class ucStatusPayment
 
             ' Only the year of the picker's start date is sent. The end date is not used, so a
             ' range that crosses a year boundary shows the start year only.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_GROUP",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_GROUP",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -194,7 +194,7 @@ Partial Public Class ucStatusPayment
             Me.Cursor = Cursors.WaitCursor
 
             ' @PayUserTF receives the opposite of the switch state.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_USER",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_USER",
                                             New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                             New SqlClient.SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                             New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -387,7 +387,7 @@ Partial Public Class ucStatusPayment
             ' ==================================================================
             '   Weather Graph
             ' ==================================================================
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_WEATHER",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_WEATHER",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                                 New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -418,7 +418,7 @@ Partial Public Class ucStatusPayment
             ' ==================================================================
             '   Temp(High) Graph
             ' ==================================================================
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_TEMPHIGH",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_TEMPHIGH",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                                 New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -449,7 +449,7 @@ Partial Public Class ucStatusPayment
             ' ==================================================================
             '   Temp(Low) Graph
             ' ==================================================================
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_TEMPLOW",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_TEMPLOW",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                                 New SqlClient.SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                                 New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),

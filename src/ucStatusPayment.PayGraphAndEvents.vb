@@ -32,7 +32,7 @@ Partial Public Class ucStatusPayment
             ' and the same date range. Changing a filter here without changing it in the others
             ' makes the charts disagree. Each call replaces dt, so each loop sees only its own
             ' result.
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_GENDER",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_GENDER",
             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
             New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                 New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -62,7 +62,7 @@ Partial Public Class ucStatusPayment
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_AGE",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_AGE",
             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
             New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                 New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -77,7 +77,7 @@ Partial Public Class ucStatusPayment
                 Next
             End If
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_REASON",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_REASON",
             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
             New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                 New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -102,7 +102,7 @@ Partial Public Class ucStatusPayment
             End If
 
 
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_PAYMENT_SELECT_GRAPH_ADVERCHANNEL",
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_PAYMENT_SELECT_GRAPH_ADVERCHANNEL",
             New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
             New SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                 New SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),

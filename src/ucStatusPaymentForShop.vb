@@ -114,7 +114,7 @@ Public Class ucStatusPaymentForShop
             Cursor = Cursors.WaitCursor
 
             ' Only the year of the range's start date is sent.
-            dtPayYear = fnGetExecProcSelect(0, "CS_USER_SHOP_SELECT_STATUS_PAY_YEAR",
+            dtPayYear = fnGetExecProcSelect(SV_MAIN, "CS_USER_SHOP_SELECT_STATUS_PAY_YEAR",
                                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                         New SqlParameter("@RegYear", CDate(dtpPayDaily.fnGetStartDate).Year)
                                         )
@@ -142,7 +142,7 @@ Public Class ucStatusPaymentForShop
             End If
 
 
-            dtPay = fnGetExecProcSelect(0, "CS_USER_SHOP_SELECT_STATUS_PAY",
+            dtPay = fnGetExecProcSelect(SV_MAIN, "CS_USER_SHOP_SELECT_STATUS_PAY",
                                         New SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                         New SqlParameter("@RegYear", CDate(dtpPayDaily.fnGetStartDate).Year)
                                         )

@@ -36,7 +36,7 @@ Partial Public Class ucStatusReserve
             End Select
 
 
-            dt = DBCONN.fnGetExecProcSelect(0, strProcName, New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, strProcName, New SqlClient.SqlParameter() {
                                              New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlClient.SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                              New SqlClient.SqlParameter("@ReserveTypeKey", cboReserveType.fnGetSelectedKey),
@@ -200,7 +200,7 @@ Partial Public Class ucStatusReserve
             End If
 
             '방문율
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT_STATUS_RATE", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_STATUS_RATE", New SqlClient.SqlParameter() {
                                              New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlClient.SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                              New SqlClient.SqlParameter("@StartDate", Me.dtpBookingDaily.fnGetStartDate),
@@ -237,7 +237,7 @@ Partial Public Class ucStatusReserve
             Me.Cursor = Cursors.WaitCursor
 
             '12개월 누적 신규 예약건수
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT_STATUS_TYPE", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_STATUS_TYPE", New SqlClient.SqlParameter() {
                                              New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlClient.SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                              New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),
@@ -370,7 +370,7 @@ Partial Public Class ucStatusReserve
             Me.Cursor = Cursors.WaitCursor
 
             '12개월 누적 신규 예약건수
-            dt = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_RESERVE_SELECT_STATUS_ROOM", New SqlClient.SqlParameter() {
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_RESERVE_SELECT_STATUS_ROOM", New SqlClient.SqlParameter() {
                                              New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                              New SqlClient.SqlParameter("@ShopKey", VARS.VARS_SHOP_KEY),
                                              New SqlClient.SqlParameter("@AllMemberTF", VARS_MENUUSE.VARS_ALL_MEMBER_TF),

@@ -11,7 +11,7 @@ Partial Public Class ucStatusReserve
             ' Only the year of the start date is sent, so the chart always spans January to
             ' December of that year whatever end date is picked. The result goes into the shared
             ' dt field, which UpdateList_CancelReason also overwrites.
-            dt = DBCONN.fnGetExecProcSelect(0, _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, _
                                             "CS_MEMBER_RESERVE_SELECT_STATUS_USER", New SqlClient.SqlParameter() _
                                             {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                              New SqlClient.SqlParameter("@ShopKey", VARS_SHOP_KEY), _
@@ -139,7 +139,7 @@ Partial Public Class ucStatusReserve
     Private Sub UpdateList_CancelReason()
         Try
             Cursor = Cursors.WaitCursor
-            dt = DBCONN.fnGetExecProcSelect(0, _
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, _
                                             "CS_MEMBER_RESERVE_SELECT_STATUS_CANCELREASON", New SqlClient.SqlParameter() _
                                             {New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY), _
                                              New SqlClient.SqlParameter("@ShopKey", VARS_SHOP_KEY), _
