@@ -65,6 +65,9 @@ Public Class frmConfigTalkTemplateModify
                         Case Else
 
                     End Select
+                    ' The stored comment is shown before the live refresh, so a fresh comment from
+                    ' it replaces the stored one.
+                    txtCommentContents.Text = d("CommentContents").ToString
                     ' COM and REJ are not queried again. Any other state is refreshed from the
                     ' service before the edit check below, so a live REJ still unlocks editing.
                     If d("TempStatus").ToString = "COM" Or d("TempStatus").ToString = "REJ" Then
@@ -83,9 +86,6 @@ Public Class frmConfigTalkTemplateModify
                         txtButtonName.Enabled = False
                         txtButtonLink.Enabled = False
                     End If
-                    ' This runs after the live refresh, so the stored comment replaces any comment
-                    ' shown by it.
-                    txtCommentContents.Text = d("CommentContents").ToString
                 Next
             End If
         Catch ex As Exception
