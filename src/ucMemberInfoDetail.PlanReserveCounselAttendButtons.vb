@@ -509,7 +509,7 @@ Partial Public Class ucMemberInfoDetail
     End Sub
 
     Private Sub mnuMemberCounselRemove_Click(sender As Object, e As EventArgs) Handles mnuMemberCounselRemove.Click
-        If intMemberDataKey = 0 Then
+        If intMemberDataKey = 0 Or lvMemberInfoCounsel.SelectedItems.Count = 0 Then
             FUNC_MSGBOX.ShowMsg("삭제할 상담을 먼저 선택하여 주세요.", MsgBoxStyle.Exclamation)
             Return
         End If
