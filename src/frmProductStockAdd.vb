@@ -130,16 +130,18 @@ Public Class frmProductStockAdd
                         txtProductUnit.Text = dr("UnitName").ToString '단위
                         txtProductBrand.Text = dr("BrandName").ToString '브랜드
 
-                        intProductPriceIn = dr("ProductPriceIn") '매입가
-                        intProductPrice = dr("ProductPrice") '판매가
+                        If intStockKey = 0 Then
+                            intProductPriceIn = dr("ProductPriceIn") '매입가
+                            intProductPrice = dr("ProductPrice") '판매가
+                        End If
                         intStockCount = dr("StockCount") '재고
                         intStableCount = dr("StableCount") '안정재고
 
                         txtStockCount.Text = RcUserLib.fnFormatComma(intStockCount)
                         txtStableCount.Text = RcUserLib.fnFormatComma(intStableCount)
 
-                        txtProductPriceIn.Text = RcUserLib.fnFormatComma(intProductPriceIn)
-                        txtProductPrice.Text = RcUserLib.fnFormatComma(intProductPrice)
+                        txtProductPriceIn.Text = RcUserLib.fnFormatComma(dr("ProductPriceIn"))
+                        txtProductPrice.Text = RcUserLib.fnFormatComma(dr("ProductPrice"))
 
                         ' Only new transactions take the tax flag, default agent and unit price
                         ' from the product. Edits keep the stored values.

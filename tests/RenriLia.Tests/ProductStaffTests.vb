@@ -376,6 +376,59 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' A 입고 of 2 at a price typed in (7,000, the product's being 8,000), reopened: its tax switch
+    ''' turned off and on again keeps the entry's own price, 14,000 with VAT 1,273.
+    ''' </summary>
+    <Fact>
+    Public Sub StockEntryReopenedKeepsItsOwnPrice()
+        Session.SignIn()
+        Dim strP As String = "샴푸-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucProductList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucProductList)(main, main.btnProduct)
+        End Using
+        WithDialog(Of frmProductAdd)(seen,
+            Sub(f)
+                f.txtProductName.Text = strP
+                f.txtProductPrice.SetMoneyValue = 15000
+                f.txtProductPriceIn.SetMoneyValue = 8000
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductAdd))
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Dialogs.Click(list.btnProductStockRefresh)
+        Reload(list.TabControl1, list.tabProductStock, list.BackgroundWorker1)
+        Row(list.lvProductStock, strP).Selected = True
+        Dialogs.Pump(100)
+        WithDialog(Of frmProductStockAdd)(seen,
+            Sub(f)
+                f.chkTaxFreeTF.Checked = True
+                f.chkPriceInputTF.Checked = True
+                f.txtProductCount.Text = "2"
+                f.txtPriceOne.SetMoneyValue = 7000
+                Dialogs.Click(f.btnOk)
+            End Sub,
+            Sub() Dialogs.Click(list.btnProductStockStockIn))
+        StockRow(list, strP, "2").Selected = True
+        Dialogs.Pump(100)
+        Dim prices As String() = Nothing
+        WithDialog(Of frmProductStockAdd)(seen,
+            Sub(f)
+                f.chkTaxFreeTF.Checked = False
+                f.chkTaxFreeTF.Checked = True
+                prices = {f.txtPriceOne.Text, f.txtPriceSum.Text, f.txtPriceVat.Text}
+                f.DialogResult = DialogResult.Cancel
+            End Sub,
+            Sub() Dialogs.Click(list.btnStockModify))
+        Assert.Equal({"7,000", "12,727", "1,273"}, prices)
+        main.Dispose()
+    End Sub
+
     ''' <summary>The product group list counts each group's products (2 and 1).</summary>
     <Fact>
     Public Sub ProductGroupsCountTheirProducts()
