@@ -11,6 +11,11 @@ Public Class frmMemberAddSimple
     ''' </summary>
     Private intMemberKey As Integer = 0
     Private strSeedPhone As String = ""
+    ''' <summary>
+    ''' The member loaded in edit mode, whose stored values are sent back for the fields this form
+    ''' does not show. Nothing for a new registration.
+    ''' </summary>
+    Private drMember As DataRow = Nothing
 
     ''' <summary>
     ''' 0 means no follow-up, 1 a sale, 2 a reservation and 3 a consultation, matching the captions
@@ -165,6 +170,7 @@ Public Class frmMemberAddSimple
                 ' This comes after the permission lines above so that edit mode always disables
                 ' the follow-up menu, whatever the info-add permission allows.
                 btnOkAfterMenu.Enabled = False
+                Call UpdateInfo_MemberInfo()
 
             Else
 
@@ -271,6 +277,59 @@ Public Class frmMemberAddSimple
         End Try
 
     End Sub
+
+    Private Sub UpdateInfo_MemberInfo()
+
+        Try
+            Me.Cursor = Cursors.WaitCursor
+
+            dt = DBCONN.fnGetExecProcSelect(DBCONN.SV_MAIN, "CS_MEMBER_SELECT_DETAIL", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlParameter("@MemberKey", intMemberKey))
+
+            For Each rs As DataRow In dt.Rows
+
+                drMember = rs
+                txtMemberNo.Text = rs("MemberNo").ToString
+                txtMemberName.Text = rs("MemberName").ToString
+                txtCallName.Text = rs("CallName").ToString
+                txtNickName.Text = rs("NickName").ToString
+                rsGender.fnSetValue = rs("Gender").ToString
+                cboMemberGroup.fnSetKey("") = CStr(rs("MemberGroupKey"))
+                cboAgeRange.fnSetKey("") = CStr(rs("AgeRange"))
+                cboUserName.Text = rs("UserName").ToString
+                cboRegReason.fnSetKey("") = CStr(rs("RegReasonKey"))
+                cboAdverChannel.fnSetKey("") = CStr(rs("AdverChannelKey"))
+                txtMobile1.Text = RcUserLib.fnFormatPhoneNumber(rs("Mobile1").ToString)
+                txtCardNumber.Text = rs("CardNumber").ToString
+                txtKioskPwd.Text = rs("KioskPwd").ToString
+                txtMemberAddr.Text = rs("MemberAddr").ToString
+                txtEtcInfo1.Text = rs("EtcInfo1").ToString
+                txtEtcInfo2.Text = rs("EtcInfo2").ToString
+                chkSmsTF.Checked = CBool(rs("SmsTF"))
+                chkPushTF.Checked = CBool(rs("PushTF"))
+                chkMarketingTF.Checked = CBool(rs("MarketingTF"))
+                chkEmailTF.Checked = CBool(rs("EmailTF"))
+                txtMemberMemo.Text = rs("EtcMemo").ToString.Replace(vbCr, "").Replace(vbLf, vbCrLf)
+
+            Next
+
+        Catch ex As Exception
+            Call FUNC_COMMON.fnErrorReport(Me.Text, ex)
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' A field this form does not show: the loaded member's stored value in edit mode, else the
+    ''' given value.
+    ''' </summary>
+    Private Function fnStoredValue(strColumn As String, objValue As Object) As Object
+
+        If (drMember Is Nothing) Then Return objValue
+        Return drMember(strColumn)
+
+    End Function
 #End Region
 
 #Region "Control"
@@ -425,7 +484,7 @@ Public Class frmMemberAddSimple
             ' The same procedure inserts when @MemberKey is 0 and updates when it is above 0. It
             ' returns a key above 0 on success and -3 when the member limit is reached. Any other
             ' value is reported as a general error. Fields this simple form does not show are sent
-            ' as empty strings, zeros or Now.
+            ' as empty strings, zeros or Now for a new member, and as stored for a loaded one.
             intMemberKeyNew = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_MEMBER_INSERT",
                                       New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                       New SqlParameter("@MemberKey", intMemberKey),
@@ -438,36 +497,36 @@ Public Class frmMemberAddSimple
                                       New SqlParameter("@Gender", rsGender.fnGetValue),
                                       New SqlParameter("@AgeRange", CInt(RcCode.fnGetComboValue(cboAgeRange, "0"))),
                                       New SqlParameter("@Mobile1", txtMobile1.Text.Replace("-", "")),
-                                      New SqlParameter("@Mobile2", ""),
-                                      New SqlParameter("@TelNum", ""),
-                                      New SqlParameter("@FaxNum", ""),
-                                      New SqlParameter("@TelMemo", ""),
+                                      New SqlParameter("@Mobile2", fnStoredValue("Mobile2", "")),
+                                      New SqlParameter("@TelNum", fnStoredValue("TelNum", "")),
+                                      New SqlParameter("@FaxNum", fnStoredValue("FaxNum", "")),
+                                      New SqlParameter("@TelMemo", fnStoredValue("TelMemo", "")),
                                       New SqlParameter("@CardNumber", txtCardNumber.Text),
                                       New SqlParameter("@KioskPwd", txtKioskPwd.Text),
                                       New SqlParameter("@PostRevDiv", True),
                                       New SqlParameter("@MemberAddr", txtMemberAddr.Text),
-                                      New SqlParameter("@MemberZip", ""),
-                                      New SqlParameter("@Email", ""),
-                                      New SqlParameter("@Homepage", ""),
+                                      New SqlParameter("@MemberZip", fnStoredValue("MemberZip", "")),
+                                      New SqlParameter("@Email", fnStoredValue("Email", "")),
+                                      New SqlParameter("@Homepage", fnStoredValue("Homepage", "")),
                                       New SqlParameter("@RegReasonKey", CInt(RcCode.fnGetComboValue(cboRegReason, "0"))),
                                       New SqlParameter("@AdverChannelKey", CInt(RcCode.fnGetComboValue(cboAdverChannel, "0"))),
-                                      New SqlParameter("@BirthYear", 0),
-                                      New SqlParameter("@BirthMonth", 0),
-                                      New SqlParameter("@BirthDay", 0),
-                                      New SqlParameter("@WeddingYear", 0),
-                                      New SqlParameter("@WeddingMonth", 0),
-                                      New SqlParameter("@WeddingDay", 0),
+                                      New SqlParameter("@BirthYear", fnStoredValue("BirthYear", 0)),
+                                      New SqlParameter("@BirthMonth", fnStoredValue("BirthMonth", 0)),
+                                      New SqlParameter("@BirthDay", fnStoredValue("BirthDay", 0)),
+                                      New SqlParameter("@WeddingYear", fnStoredValue("WeddingYear", 0)),
+                                      New SqlParameter("@WeddingMonth", fnStoredValue("WeddingMonth", 0)),
+                                      New SqlParameter("@WeddingDay", fnStoredValue("WeddingDay", 0)),
                                       New SqlParameter("@AnniName", ""),
                                       New SqlParameter("@AnniYear", 0),
                                       New SqlParameter("@AnniMonth", 0),
                                       New SqlParameter("@AnniDay", 0),
-                                      New SqlParameter("@CounselTF", False),
-                                      New SqlParameter("@CounselReserve", Now),
-                                      New SqlParameter("@CarName", ""),
-                                      New SqlParameter("@CarNumber", ""),
-                                      New SqlParameter("@RegDate", Now),
-                                      New SqlParameter("@EndTF", False),
-                                      New SqlParameter("@EndDate", Now),
+                                      New SqlParameter("@CounselTF", fnStoredValue("CounselTF", False)),
+                                      New SqlParameter("@CounselReserve", fnStoredValue("CounselReserve", Now)),
+                                      New SqlParameter("@CarName", fnStoredValue("CarName", "")),
+                                      New SqlParameter("@CarNumber", fnStoredValue("CarNumber", "")),
+                                      New SqlParameter("@RegDate", fnStoredValue("RegDate", Now)),
+                                      New SqlParameter("@EndTF", fnStoredValue("EndTF", False)),
+                                      New SqlParameter("@EndDate", fnStoredValue("EndDate", Now)),
                                       New SqlParameter("@EtcInfo1", txtEtcInfo1.Text),
                                       New SqlParameter("@EtcInfo2", txtEtcInfo2.Text),
                                       New SqlParameter("@SmsTF", chkSmsTF.Checked),

@@ -457,6 +457,44 @@ Public Class MemberTests
         End Using
     End Sub
 
+    ' The simple window opened for a stored member shows it and, saved with 기타1 changed, keeps
+    ' the rest: its name and mobile, and what the window doesn't show (e-mail, birth year,
+    ' registration date).
+    <Fact>
+    Public Sub SimpleEditOfAMemberKeepsWhatItDoesNotChange()
+        Session.SignIn()
+        Dim strTag As String = "MS" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            Dim intKey As Integer = fnAdd(strTag, "01055507008")
+            Dim frm As New frmMemberAddNew(intKey, "")
+            frm.Show()
+            Dialogs.Pump(1000)
+            frm.txtEmail.Text = "ms@example.com"
+            frm.txtBirthYear.SetMoneyValue = "1990"
+            frm.dtpRegDate.Value = New Date(2020, 1, 2)
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(200)
+            frm.Dispose()
+            Dim simple As New frmMemberAddSimple(intKey)
+            simple.Show()
+            Dialogs.Pump(500)
+            Assert.Equal(strTag, simple.txtMemberName.Text)
+            simple.txtEtcInfo1.Text = "기타 변경"
+            Dialogs.Click(simple.btnOk)
+            Dialogs.Pump(200)
+            Assert.Equal(DialogResult.OK, simple.DialogResult)
+            simple.Dispose()
+            Dim dr As DataRow = DBCONN.fnGetExecProcSelect(0, "CS_MEMBER_SELECT_DETAIL", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                                            New SqlClient.SqlParameter("@MemberKey", intKey)).Rows(0)
+            Assert.Equal("기타 변경", dr("EtcInfo1").ToString())
+            Assert.Equal(strTag, dr("MemberName").ToString())
+            Assert.Equal("01055507008", dr("Mobile1").ToString())
+            Assert.Equal("ms@example.com", dr("Email").ToString())
+            Assert.Equal(1990, CInt(dr("BirthYear")))
+            Assert.Equal(New Date(2020, 1, 2), CDate(dr("RegDate")).Date)
+        End Using
+    End Sub
+
     ' A bulk edit of two members with the company name and 기타1 ticked changes those
     ' (the company name where the company tab reads it) and keeps the rest: gender, group, 기타2,
     ' points. The edit tab shows the group and the points with their history.
