@@ -134,14 +134,14 @@ Public Class frmAgentStockAdd
 
                                 '거래 합계
                                 lngPriceSum = intPriceOne * intProductCount
-                                ' When the flag is true, one tenth of the gross is split out as
-                                ' VAT and the rest is kept as the net. For example, 11,000 × 2 =
-                                ' 22,000 gives VAT 2,200 and net 19,800. Dividing by 10 gives a
-                                ' Double, which becomes a Long rounding halves to even (100.5 →
-                                ' 100, 101.5 → 102). The product is computed in Integer, so a
+                                ' When the flag is true, the gross includes VAT and one eleventh
+                                ' of it is split out as VAT, the rest kept as the net. For example,
+                                ' 11,000 × 2 = 22,000 gives VAT 2,000 and net 20,000. Dividing by
+                                ' 11 gives a Double, which is rounded on assignment to the Long
+                                ' (1,000 gives VAT 91). The product is computed in Integer, so a
                                 ' total above 2,147,483,647 throws before the row changes.
                                 If boolTaxFree Then
-                                    lngPriceVat = lngPriceSum / 10
+                                    lngPriceVat = lngPriceSum / 11
                                     lngPriceSum = lngPriceSum - lngPriceVat
                                 Else
                                     lngPriceVat = 0
@@ -171,7 +171,7 @@ Public Class frmAgentStockAdd
                             lngPriceSum = intPriceOne
                             ' A new row starts at one unit, so its gross equals the unit price.
                             If boolTaxFree Then
-                                lngPriceVat = lngPriceSum / 10
+                                lngPriceVat = lngPriceSum / 11
                                 lngPriceSum = lngPriceSum - lngPriceVat
                             End If
 
@@ -325,7 +325,7 @@ Public Class frmAgentStockAdd
                 EtcMemo = CStr(CodeCtrl.fnCode(7))
 
                 ' Each row is a separate call. Rows saved before an exception stay saved, and the
-                ' loop stops there. @PriceSum gets net plus VAT, so 19,800 + 2,200 sends 22,000. A
+                ' loop stops there. @PriceSum gets net plus VAT, so 20,000 + 2,000 sends 22,000. A
                 ' scalar of 0 or less counts as a failed row.
                 If CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_ACCOUNT_STOCK_INSERT",
                                                 New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),

@@ -429,6 +429,43 @@ Public Class ProductStaffTests
         main.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' A taxed product of 11,000 scanned twice into a supplier's 입고 window: one row of 2 whose
+    ''' 22,000 is split as the product's own stock window splits it, 20,000 and VAT 2,000.
+    ''' </summary>
+    <Fact>
+    Public Sub AgentStockScannedTwiceSplitsItsVat()
+        Session.SignIn()
+        Dim strCode As String = "88" & New Random().Next(100000, 999999).ToString()
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_PRODUCT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY), New SqlClient.SqlParameter("@ProductKey", 0),
+                                   New SqlClient.SqlParameter("@ProductName", "스캔품목-" & strTag), New SqlClient.SqlParameter("@ProductPrice", 11000),
+                                   New SqlClient.SqlParameter("@ProductPriceIn", 11000), New SqlClient.SqlParameter("@TaxFreeTF", True),
+                                   New SqlClient.SqlParameter("@BarCode", strCode), New SqlClient.SqlParameter("@UseTF", True))
+        Dim intAgentKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_USER_AGENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlClient.SqlParameter("@AgentKey", 0), New SqlClient.SqlParameter("@AgentTitle", "스캔상사-" & strTag), New SqlClient.SqlParameter("@AgentType", 0)))
+        Dim onKeyPress As Reflection.MethodInfo = GetType(Control).GetMethod("OnKeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim frm As New frmAgentStockAdd(intAgentKey)
+        frm.Show()
+        Dialogs.Pump(300)
+        ' The scan window stays open for more scans; it is closed once both are typed.
+        Using tmr As New Timer With {.Interval = 100}
+            AddHandler tmr.Tick, Sub()
+                                     Dim scan As frmProductSearchBarcode = Application.OpenForms.OfType(Of frmProductSearchBarcode)().FirstOrDefault(Function(f) f.Visible)
+                                     If scan Is Nothing Then Exit Sub
+                                     tmr.Stop()
+                                     For Each c As Char In strCode & vbCr & strCode & vbCr
+                                         onKeyPress.Invoke(scan, {New KeyPressEventArgs(c)})
+                                     Next
+                                     scan.DialogResult = DialogResult.Cancel
+                                 End Sub
+            tmr.Start()
+            Dialogs.Click(frm.btnBarCode)
+        End Using
+        Dim li As ListViewItem = frm.lvProductStock.Items.Cast(Of ListViewItem)().Single()
+        Assert.Equal({"2", "20,000", "2,000"}, {frm.chCount, frm.chPriceSum, frm.chPriceVat}.Select(Function(ch) li.SubItems(ch.Index).Text).ToArray())
+        frm.Dispose()
+    End Sub
+
     ''' <summary>The product group list counts each group's products (2 and 1).</summary>
     <Fact>
     Public Sub ProductGroupsCountTheirProducts()
