@@ -316,7 +316,9 @@ Partial Public Class frmProductInfo
     Private Sub BackgroundWorker1_DoWork(sender As Object, e As DoWorkEventArgs) Handles BackgroundWorker1.DoWork
 
         ' The worker picks the list from whichever tab is selected when it runs. The two graph
-        ' tabs never get here because update_info_detail draws them directly.
+        ' tabs never get here because update_info_detail draws them directly. Controls belong to
+        ' the UI thread, so the list is filled there.
+        Me.Invoke(New MethodInvoker(Sub()
         Select Case TabControl1.SelectedTab.Name
             Case tabStockList.Name
                 update_stock_list()
@@ -327,6 +329,7 @@ Partial Public Class frmProductInfo
             Case tabMemberPayment.Name
                 UpdateList_Member_Payment()
         End Select
+                                    End Sub))
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted

@@ -1152,8 +1152,18 @@ Public Class ProductStaffTests
         Dim before As List(Of frmProductInfo) = Application.OpenForms.OfType(Of frmProductInfo)().ToList()
         Dialogs.Click(list.btnProductStockProductDetail)
         Dim info As frmProductInfo = Application.OpenForms.OfType(Of frmProductInfo)().Except(before).Single()
-        Reload(info.TabControl1, info.TabControl1.SelectedTab, info.BackgroundWorker1)
-        Reload(info.TabControl1, info.tabStockList, info.BackgroundWorker1)
+        ' The lists are filled on the window's own thread: touched from the loader's thread, a
+        ' control throws (and an error is reported) while the framework checks for it.
+        Dim lngReports As Long = MainWindowTests.fnReportLength()
+        Dim blnCheck As Boolean = Control.CheckForIllegalCrossThreadCalls
+        Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            Reload(info.TabControl1, info.TabControl1.SelectedTab, info.BackgroundWorker1)
+            Reload(info.TabControl1, info.tabStockList, info.BackgroundWorker1)
+        Finally
+            Control.CheckForIllegalCrossThreadCalls = blnCheck
+        End Try
+        Assert.Equal("", MainWindowTests.fnReportsSince(lngReports))
         Assert.Equal({"거래처|20|20", "거래처|-5|15"}, Rows(info.lvStockList).Select(Function(r) String.Join("|", r.Split("|"c)(2), r.Split("|"c)(4), r.Split("|"c)(5))).ToArray())
         info.Dispose()
         main.Dispose()
