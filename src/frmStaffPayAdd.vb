@@ -532,6 +532,7 @@ Public Class frmStaffPayAdd
             ' One batch header per save, created before any row so every transfer in this save
             ' shares TranKey. Only created when the session is ready at click time. Otherwise
             ' TranKey stays 0 and no transfer is queued.
+            TranKey = 0
             If erp.BaroErpReady Then
                 TranKey = DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_KB_TRAN_INSERT", New SqlClient.SqlParameter("@UserKey", VARS_LOGIN_USER_KEY),
                                                                  New SqlClient.SqlParameter("@TranTitle", "비타민CRM 급여이체"))

@@ -1552,6 +1552,47 @@ Public Class ProductStaffTests
         pay.Dispose()
     End Sub
 
+    ' 직원 → 급여: a save with BaroERP signed in opens a transfer batch, which the service can't
+    ' send; signed out again, the next save queues no transfer and is a plain payment.
+    <Fact>
+    Public Sub StaffPaySavedAfterBaroErpSignOutIsAPlainPayment()
+        Session.SignIn()
+        Dim strName As String = "이체급-" & strTag
+        DBCONN.fnGetExecProcScalar(0, "CS_LOGINUSER_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlClient.SqlParameter("@LoginKey", 0), New SqlClient.SqlParameter("@LoginName", strName),
+                                   New SqlClient.SqlParameter("@BankCode", "004"), New SqlClient.SqlParameter("@AccountNumber", "123-45-6789"))
+        Dim seen As New List(Of String)
+        Dim pay As New frmStaffPayAdd()
+        pay.Show()
+        Dialogs.Pump(500)
+        pay.txtLoginName.Text = strName
+        Dialogs.Click(pay.btnKeywordSearch)
+        Dialogs.Pump(300)
+        pay.DataGrid1.Rows.Cast(Of DataGridViewRow)().Single().Cells("SalaryBase").Value = 2000000
+        WithDialog(Of RiverControl.frmBaroErpLogin)(seen,
+            Sub(f)
+                Dim fields As List(Of TextBox) = f.Controls.OfType(Of TextBox)().ToList()
+                fields(0).Text = "baro-id"
+                fields(1).Text = "baro-pw"
+                DirectCast(f.AcceptButton, Button).PerformClick()
+            End Sub,
+            Sub() Dialogs.Click(pay.btnBaroErpLogin))
+        Using dialogs As New Dialogs()
+            Dialogs.Click(pay.btnOk)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("금융 서비스에 연결할 수 없습니다"))
+            Assert.True(pay.TranKey > 0)
+            Assert.Equal(DialogResult.None, pay.DialogResult)
+            Dialogs.Click(pay.btnBaroErpLogin)
+            Dialogs.Click(pay.btnOk)
+            Dialogs.Pump(300)
+            Assert.Contains(dialogs.Seen, Function(s) s.Contains("급여 지급이 등록되었습니다"))
+        End Using
+        Assert.Equal(0, pay.TranKey)
+        Assert.Equal(DialogResult.OK, pay.DialogResult)
+        pay.Dispose()
+    End Sub
+
     ' 상품 관리: a product given a 판매 옵션 shows "+1" in the list's 옵션 column.
     <Fact>
     Public Sub ProductWithAnOptionShowsItsCount()

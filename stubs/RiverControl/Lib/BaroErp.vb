@@ -32,7 +32,7 @@ Namespace RiverControl
             _strDatabase = strDatabase
         End Sub
 
-        ''' <summary>True once sbInit was given an ID and password (the library's parts are in place; nothing is signed in).</summary>
+        ''' <summary>True once sbInit was given an ID and password, until close (the library's parts are in place; nothing is signed in).</summary>
         Public ReadOnly Property BaroErpReady As Boolean
             Get
                 Return _blnReady
@@ -52,6 +52,7 @@ Namespace RiverControl
         End Sub
 
         Public Sub close()
+            _blnReady = False
             _lstTran.Clear()
         End Sub
 
