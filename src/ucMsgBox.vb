@@ -451,9 +451,11 @@ Public Class ucMsgBox
 
                             If VARS_KAKAO_SENDER_KEY.Length = 0 Then
                                 ' If the channel is still not registered, the switch is flipped
-                                ' back to text sending. The Return skips the talk-mode setup
-                                ' below.
+                                ' back to text sending. Once it is, this handler runs again for
+                                ' the talk-mode setup below; the Return skips the rest of this run.
                                 rsMessageDiv.Checked = True
+                            Else
+                                rsMessageDiv_CheckedChanged()
                             End If
                         Catch ex As Exception
 

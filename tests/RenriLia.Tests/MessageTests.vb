@@ -692,6 +692,31 @@ Public Class MessageTests
         End Using
     End Sub
 
+    ' The box's switch turned to talk with no channel: the settings it offers register one, and
+    ' the box then stands in talk mode, its talk buttons enabled.
+    <Fact>
+    Public Sub TalkChannelRegisteredFromTheBoxLeavesItInTalkMode()
+        Session.SignIn()
+        Using answers As New Answers()
+            Dim sms As ucSms = OpenMessages(answers, "0712345678")
+            Assert.Equal("", VARS.VARS_KAKAO_SENDER_KEY)
+            ' The channel registered in the settings, as the program holds it once read (Kakao's
+            ' registration can't be had here): the test's own call.
+            answers.When(Of frmConfigMessage)(Sub(f) f.BeginInvoke(Sub()
+                                                                       VARS.VARS_KAKAO_SENDER_KEY = StoreChannel()
+                                                                       f.Close()
+                                                                   End Sub))
+            Dim box As ucMsgBox = sms.UcMsgBox1
+            box.rsMessageDiv.Checked = False
+            Dialogs.Pump(500)
+            Assert.Contains(answers.Seen, Function(s) s.Contains("카카오톡채널 아이디를 먼저 등록"))
+            Assert.False(box.rsMessageDiv.Checked)
+            Assert.True(box.btnAttachLinkButton.Enabled AndAlso box.btnKakaoTemplateSelect.Enabled AndAlso box.btnKakaoEmoticon.Enabled)
+            Assert.Equal(Drawing.Color.FromArgb(186, 206, 224), box.pnlContents.BackColor)
+            sms.ParentForm.Dispose()
+        End Using
+    End Sub
+
     ' A coupon from the message screen's coupon tab to two members: its message counts
     ' the two sends, and the coupon list the numbers given (인원) and used (사용).
     <Fact>
