@@ -25,18 +25,16 @@ Module FUNC_APP
     End Function
 
     ''' <summary>
-    ''' Removal helpers return True once the procedure runs without throwing; its scalar result is
-    ''' not read, so a delete that matched nothing still returns True.
+    ''' Removal helpers return True only when the procedure answers a count of removed rows above
+    ''' 0. The data layer reports a failed call itself and answers nothing, which counts as 0.
     ''' </summary>
     Public Function fnAppNoticeRemove(intNoticeKey As Integer) As Boolean
         fnAppNoticeRemove = False
 
         Try
-            fnGetExecProcScalar(SV_MAIN, "CS_APP_NOTICE_DELETE",
+            fnAppNoticeRemove = CInt(fnGetExecProcScalar(SV_MAIN, "CS_APP_NOTICE_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                               New SqlParameter("@NoticeKey", intNoticeKey))
-
-            fnAppNoticeRemove = True
+                               New SqlParameter("@NoticeKey", intNoticeKey))) > 0
         Catch ex As Exception
             fnErrorReport("FUNC_ACALIFE:fnAppNoticeRemove", ex)
         End Try
@@ -65,12 +63,10 @@ Module FUNC_APP
         fnAppNoticeCommentRemove = False
 
         Try
-            fnGetExecProcScalar(SV_MAIN, "CS_APP_NOTICE_COMMENT_DELETE",
+            fnAppNoticeCommentRemove = CInt(fnGetExecProcScalar(SV_MAIN, "CS_APP_NOTICE_COMMENT_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@NoticeKey", intNoticeKey),
-                               New SqlParameter("@CommentKey", intCommentKey))
-
-            fnAppNoticeCommentRemove = True
+                               New SqlParameter("@CommentKey", intCommentKey))) > 0
         Catch ex As Exception
             fnErrorReport("FUNC_ACALIFE:fnAppNoticeCommentRemove", ex)
         End Try
@@ -80,11 +76,9 @@ Module FUNC_APP
         fnAppBoardRemove = False
 
         Try
-            fnGetExecProcScalar(SV_MAIN, "CS_APP_BOARD_DELETE",
+            fnAppBoardRemove = CInt(fnGetExecProcScalar(SV_MAIN, "CS_APP_BOARD_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
-                               New SqlParameter("@BoardKey", intBoardKey))
-
-            fnAppBoardRemove = True
+                               New SqlParameter("@BoardKey", intBoardKey))) > 0
         Catch ex As Exception
             fnErrorReport("FUNC_ACALIFE:fnAppBoardRemove", ex)
         End Try
@@ -118,12 +112,10 @@ Module FUNC_APP
 
         Try
             ' Board key and comment key are both sent, as for notice comments.
-            fnGetExecProcScalar(SV_MAIN, "CS_APP_BOARD_COMMENT_DELETE",
+            fnAppBoardCommentRemove = CInt(fnGetExecProcScalar(SV_MAIN, "CS_APP_BOARD_COMMENT_DELETE",
                                New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
                                New SqlParameter("@BoardKey", intBoardKey),
-                               New SqlParameter("@CommentKey", intCommentKey))
-
-            fnAppBoardCommentRemove = True
+                               New SqlParameter("@CommentKey", intCommentKey))) > 0
         Catch ex As Exception
             fnErrorReport("FUNC_ACALIFE:fnAppBoardCommentRemove", ex)
         End Try

@@ -393,6 +393,18 @@ Public Class OnlineCommunityTests
                          dialogs.Seen.Skip(1).Select(Function(s) s.Substring(s.IndexOf(":"c) + 2).Trim()))
         End Using
     End Sub
+    ' The app's notice removal answers True for the notice it removes, and False once it is gone
+    ' (removed already, say from another window): nothing was removed.
+    <Fact>
+    Public Sub AppNoticeRemovalTellsWhetherItRemovedOne()
+        Session.SignIn()
+        Dim intNoticeKey As Integer = CInt(DBCONN.fnGetExecProcScalar(DBCONN.SV_MAIN, "CS_APP_NOTICE_INSERT",
+                                           New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                           New SqlClient.SqlParameter("@NoticeKey", 0),
+                                           New SqlClient.SqlParameter("@NoticeTitle", "휴무 안내")))
+        Assert.True(FUNC_APP.fnAppNoticeRemove(intNoticeKey))
+        Assert.False(FUNC_APP.fnAppNoticeRemove(intNoticeKey))
+    End Sub
     ' 내 글만 보기 leaves a staff member's post out of the owner's board list; unticked, the
     ' list shows it under the staff member's own name.
     <Fact>
