@@ -338,6 +338,8 @@ Partial Public Class frmConfigMessage
 
                 pnlTalkTemplateAddTF.Enabled = False
             End If
+            ' The message boxes read the channel from here, as sign-in left it.
+            VARS.VARS_KAKAO_SENDER_KEY = strKakaoSenderKey
 
         Catch ex As Exception
             FUNC_COMMON.fnErrorReport(Me.Text, ex)

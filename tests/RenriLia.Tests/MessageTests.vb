@@ -700,10 +700,12 @@ Public Class MessageTests
         Using answers As New Answers()
             Dim sms As ucSms = OpenMessages(answers, "0712345678")
             Assert.Equal("", VARS.VARS_KAKAO_SENDER_KEY)
-            ' The channel registered in the settings, as the program holds it once read (Kakao's
-            ' registration can't be had here): the test's own call.
+            ' The channel registered through the settings' 추가 (Kakao's registration can't be had
+            ' here: the test's own call stores the channel and closes the registration with OK).
+            answers.When(Of frmConfigSenderYellowIdAdd)(Sub(f) f.BeginInvoke(Sub() f.DialogResult = DialogResult.OK))
             answers.When(Of frmConfigMessage)(Sub(f) f.BeginInvoke(Sub()
-                                                                       VARS.VARS_KAKAO_SENDER_KEY = StoreChannel()
+                                                                       StoreChannel()
+                                                                       Dialogs.Click(f.btnSenderIdAdd)
                                                                        f.Close()
                                                                    End Sub))
             Dim box As ucMsgBox = sms.UcMsgBox1
