@@ -661,11 +661,12 @@ Partial Public Class ucSms
 
                     Dim strTranSuccess As String = dr("Rlst").ToString.Trim
 
-                    ' For a Rlst of "-" or "0", the state text and its colour are shown. Any other
-                    ' result shows the result text and colour. Both colours are stored as ARGB
-                    ' integers.
+                    ' For a Rlst of "-" or "0", the state text and its colour are shown, and the fax
+                    ' counts as waiting. Any other result shows the result text and colour. Both
+                    ' colours are stored as ARGB integers.
                     If strTranSuccess = "-" OrElse strTranSuccess = "0" Then
 
+                        intWait += 1
                         lvItem.SubItems.Add(dr("StateText").ToString).ForeColor = Color.FromArgb(dr("StatusColor"))
 
                     Else

@@ -880,6 +880,34 @@ Public Class MessageTests
         End Using
     End Sub
 
+    ' A fax the service has not answered a result for (its Rlst "-") is counted in the fax list's
+    ' status line as 대기, not left at 0.
+    <Fact>
+    Public Sub FaxWithNoResultYetIsCountedAsWaiting()
+        Session.SignIn()
+        Dim intFax As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CO_SMS_FAX..USP_Fax_Send_FOR_FileName",
+                                                                New SqlClient.SqlParameter("@UserIdx", VARS.VARS_LOGIN_USER_KEY),
+                                                                New SqlClient.SqlParameter("@MemberIdx", 0),
+                                                                New SqlClient.SqlParameter("@MemberName", strTag)))
+        DBCONN.fnGetExecProcScalar(0, "CS_SMS_FAX_SEND",
+                                   New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlClient.SqlParameter("@FaxIdx", intFax),
+                                   New SqlClient.SqlParameter("@FaxNumber", "0212349997"),
+                                   New SqlClient.SqlParameter("@FaxTitle", strTag & " 대기 팩스"),
+                                   New SqlClient.SqlParameter("@SendDate", Now.AddMinutes(-1)))
+        Dim host As New Form With {.Width = 1400, .Height = 900}
+        Dim sms As New ucSms With {.Dock = DockStyle.Fill}
+        host.Controls.Add(sms)
+        host.Show()
+        Dialogs.Pump(500)
+        WaitList(sms)
+        sms.TabControl1.SelectedTab = sms.tabFaxList
+        WaitList(sms)
+        Assert.Contains("검색 1건", sms.statusFax.Text)
+        Assert.Contains("대기 1건", sms.statusFax.Text)
+        host.Dispose()
+    End Sub
+
     ' 문자 on a row of the e-mail list (a mail stored by the test's own call, as the e-mail
     ' window stores one) lists its member with name and mobile, and the SMS goes to that mobile.
     <Fact>
