@@ -252,7 +252,7 @@ Public Class ucMsgBox
                 Return
             End If
             pnlMmsImage.Visible = True
-            picMmsImage.Image = tempImage
+            picMmsImage.Image = New Bitmap(tempImage)
             strm.Close()
             blnSavedImageTF = False
             txtMmsFileName.Text = OpenFileDialog1.SafeFileName
