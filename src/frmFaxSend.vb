@@ -118,7 +118,7 @@ Public Class frmFaxSend
         Try
             If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim ImageStream As System.IO.Stream = OpenFileDialog1.OpenFile
-                picMmsImage.Image = Image.FromStream(ImageStream)
+                picMmsImage.Image = New Bitmap(Image.FromStream(ImageStream))
                 ImageStream.Close()
 
                 strFileName = OpenFileDialog1.FileName
