@@ -284,8 +284,8 @@ Partial Public Class ucStaffList
             ' Loads the next page once the top visible row passes the loaded count minus an
             ' estimate of the visible rows, taken as the list height divided by 12 pixels per row.
             ' For example, a height of 480 gives 40 rows, so with 200 rows loaded the next page
-            ' loads once TopItem.Index exceeds 160.
-            If Me.lvStaff.TopItem.Index > Me.lvStaff.Items.Count - CInt(Me.lvStaff.Size.Height / 12) Then
+            ' loads once TopItem.Index exceeds 160. A list emptied for a reload has no top item.
+            If Me.lvStaff.TopItem IsNot Nothing AndAlso Me.lvStaff.TopItem.Index > Me.lvStaff.Items.Count - CInt(Me.lvStaff.Size.Height / 12) Then
                 Me.update_listview()
             End If
         End If

@@ -1027,6 +1027,32 @@ Public Class ProductStaffTests
             Next
         End Using
     End Sub
+    ' A wheel over the staff list while 새로고침 reloads it (emptied, its rows still to come)
+    ' raises no error, and the list then shows the staff member.
+    <Fact>
+    Public Sub StaffListTakesAWheelWhileItReloads()
+        Session.SignIn()
+        Dim strName As String = "휠직원-" & strTag
+        Dim seen As New List(Of String)
+        Dim main As New frmMainMdi5()
+        Dim list As ucStaffList
+        Using New Dialogs()
+            main.Show()
+            Dialogs.Pump(1000)
+            list = OpenMenu(Of ucStaffList)(main, main.btnStaff)
+        End Using
+        WaitList(list)
+        AddStaffFromList(list, seen, strName)
+        WaitList(list)
+        Dialogs.Click(list.btnRefresh)
+        ' Meanwhile the loader has its rows and waits for the window to empty the list; the wheel comes next.
+        Threading.Thread.Sleep(1500)
+        Dim wheel As IAsyncResult = list.BeginInvoke(Sub() GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.lvStaff, {New MouseEventArgs(MouseButtons.None, 0, 10, 10, -120)}))
+        WaitList(list)
+        list.EndInvoke(wheel)
+        Assert.Contains(Rows(list.lvStaff), Function(r) r.Contains(strName))
+        main.Dispose()
+    End Sub
     ''' <summary>직원 → 회원 관리's 판매 chart counts this month's sale by the staff member picked in the sale's method window, with its sum in thousands (전체 금액(천원)).</summary>
     <Fact>
     Public Sub StaffChartCountsTheirSale()
