@@ -116,6 +116,8 @@ Partial Public Class ucStaffList
         Dim strProcName As String
         Dim params() As SqlClient.SqlParameter
 
+        ' The filters and the cursor belong to the UI thread, so the query runs there.
+        Me.Invoke(New MethodInvoker(Sub()
         Try
             Me.Cursor = Cursors.WaitCursor
 
@@ -143,6 +145,7 @@ Partial Public Class ucStaffList
         Finally
             Me.Cursor = Cursors.Default
         End Try
+                                    End Sub))
     End Sub
 #End Region
 

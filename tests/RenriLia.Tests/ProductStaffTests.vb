@@ -1028,7 +1028,9 @@ Public Class ProductStaffTests
         End Using
     End Sub
     ' A wheel over the staff list while 새로고침 reloads it (emptied, its rows still to come)
-    ' raises no error, and the list then shows the staff member.
+    ' raises no error, and the list then shows the staff member. The reload reads the filters and
+    ' sets the cursor on the window's own thread: from the loader's, a control throws (and an
+    ' error is reported) while the framework checks for it.
     <Fact>
     Public Sub StaffListTakesAWheelWhileItReloads()
         Session.SignIn()
@@ -1044,12 +1046,20 @@ Public Class ProductStaffTests
         WaitList(list)
         AddStaffFromList(list, seen, strName)
         WaitList(list)
-        Dialogs.Click(list.btnRefresh)
-        ' Meanwhile the loader has its rows and waits for the window to empty the list; the wheel comes next.
-        Threading.Thread.Sleep(1500)
-        Dim wheel As IAsyncResult = list.BeginInvoke(Sub() GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.lvStaff, {New MouseEventArgs(MouseButtons.None, 0, 10, 10, -120)}))
-        WaitList(list)
-        list.EndInvoke(wheel)
+        Dim lngReports As Long = MainWindowTests.fnReportLength()
+        Dim blnCheck As Boolean = Control.CheckForIllegalCrossThreadCalls
+        Control.CheckForIllegalCrossThreadCalls = True
+        Try
+            Dialogs.Click(list.btnRefresh)
+            ' Meanwhile the loader waits for the window to run the query and empty the list; the wheel comes next.
+            Threading.Thread.Sleep(1500)
+            Dim wheel As IAsyncResult = list.BeginInvoke(Sub() GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(list.lvStaff, {New MouseEventArgs(MouseButtons.None, 0, 10, 10, -120)}))
+            WaitList(list)
+            list.EndInvoke(wheel)
+        Finally
+            Control.CheckForIllegalCrossThreadCalls = blnCheck
+        End Try
+        Assert.Equal("", MainWindowTests.fnReportsSince(lngReports))
         Assert.Contains(Rows(list.lvStaff), Function(r) r.Contains(strName))
         main.Dispose()
     End Sub
