@@ -436,9 +436,9 @@ Partial Public Class ucMemberInfo
 
     Private Sub sbLoadMoreList()
         ' dt holds every matching member; the next page loads once the top visible row nears the
-        ' end of the rows loaded so far.
+        ' end of the rows loaded so far. A list emptied for a reload has no top item.
         If Me.lvMember.Items.Count < dt.Rows.Count Then
-            If Me.lvMember.TopItem.Index > Me.lvMember.Items.Count - CInt(Me.lvMember.Size.Height / 12) Then
+            If Me.lvMember.TopItem IsNot Nothing AndAlso Me.lvMember.TopItem.Index > Me.lvMember.Items.Count - CInt(Me.lvMember.Size.Height / 12) Then
                 update_listview(False)
             End If
         End If

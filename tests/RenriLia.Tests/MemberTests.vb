@@ -817,6 +817,35 @@ Public Class MemberTests
         Assert.Equal(strTag & " 영업부", info.lvMember.Items.Cast(Of ListViewItem)().Single().SubItems(info.chJobPart.Index).Text)
         host.Dispose()
     End Sub
+    ' A wheel over 회원 정보's list while 새로고침 reloads it (emptied, its rows still to come)
+    ' raises no error, and the list then shows the member again.
+    <Fact>
+    Public Sub MemberInfoListTakesAWheelWhileItReloads()
+        Session.SignIn()
+        Dim strTag As String = "MW" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using New Dialogs()
+            fnAdd(strTag, "01055516017")
+        End Using
+        Dim host As New Form With {.Width = 1300, .Height = 800}
+        Dim info As New ucMemberInfo(strTag) With {.Dock = DockStyle.Fill}
+        host.Controls.Add(info)
+        host.Show()
+        Dim sw As Stopwatch = Stopwatch.StartNew()
+        Do
+            Dialogs.Pump(200)
+        Loop While (info.BackgroundWorkerList.IsBusy OrElse info.lvMember.Items.Count = 0) AndAlso sw.ElapsedMilliseconds < 10000
+        Dialogs.Click(info.btnRefresh)
+        ' Meanwhile the loader waits for the window to run the query and empty the list; the wheel comes next.
+        Threading.Thread.Sleep(1500)
+        Dim wheel As IAsyncResult = info.BeginInvoke(Sub() GetType(Control).GetMethod("OnMouseWheel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(info.lvMember, {New MouseEventArgs(MouseButtons.None, 0, 10, 10, -120)}))
+        sw.Restart()
+        Do
+            Dialogs.Pump(200)
+        Loop While (info.BackgroundWorkerList.IsBusy OrElse Not wheel.IsCompleted) AndAlso sw.ElapsedMilliseconds < 10000
+        info.EndInvoke(wheel)
+        Assert.Single(info.lvMember.Items)
+        host.Dispose()
+    End Sub
     ' 회원 조회's 회원 상태 narrows the list: 만기 회원 lists only the member saved as 만기.
     <Fact>
     Public Sub ExpiredStatusListsOnlyTheExpiredMember()
