@@ -60,42 +60,49 @@ Partial Public Class frmConfigAttend
                     strVoiceNoResult = dr("VoiceNoResult").ToString
 
                     ' A numeric value is a combo key. Any other non-empty value is a custom file,
-                    ' marked by key -1. An empty value leaves the combo as it was. For example,
-                    ' "5" selects key 5.
+                    ' marked by key -1 and shown in its text box. An empty value leaves the combo as
+                    ' it was. For example, "5" selects key 5.
                     If strVoiceIn.Length > 0 And IsNumeric(strVoiceIn) Then
                         cboVoiceIn.fnSetKey("") = strVoiceIn
                     ElseIf strVoiceIn.Length > 0 Then
                         cboVoiceIn.fnSetKey("") = -1
+                        txtVoiceIn.Text = strVoiceIn
                     End If
                     If strVoiceOut.Length > 0 And IsNumeric(strVoiceOut) Then
                         cboVoiceOut.fnSetKey("") = strVoiceOut
                     ElseIf strVoiceOut.Length > 0 Then
                         cboVoiceOut.fnSetKey("") = -1
+                        txtVoiceOut.Text = strVoiceOut
                     End If
                     If strVoiceOver.Length > 0 And IsNumeric(strVoiceOver) Then
                         cboVoiceOver.fnSetKey("") = strVoiceOver
                     ElseIf strVoiceOver.Length > 0 Then
                         cboVoiceOver.fnSetKey("") = -1
+                        txtVoiceOver.Text = strVoiceOver
                     End If
                     If strVoiceDelay.Length > 0 And IsNumeric(strVoiceDelay) Then
                         cboVoiceDelay.fnSetKey("") = strVoiceDelay
                     ElseIf strVoiceDelay.Length > 0 Then
                         cboVoiceDelay.fnSetKey("") = -1
+                        txtVoiceDelay.Text = strVoiceDelay
                     End If
                     If strVoiceReIn.Length > 0 And IsNumeric(strVoiceReIn) Then
                         cboVoiceReIn.fnSetKey("") = strVoiceReIn
                     ElseIf strVoiceReIn.Length > 0 Then
                         cboVoiceReIn.fnSetKey("") = -1
+                        txtVoiceReIn.Text = strVoiceReIn
                     End If
                     If strVoiceNoInput.Length > 0 And IsNumeric(strVoiceNoInput) Then
                         cboVoiceNoInput.fnSetKey("") = strVoiceNoInput
                     ElseIf strVoiceNoInput.Length > 0 Then
                         cboVoiceNoInput.fnSetKey("") = -1
+                        txtVoiceNoInput.Text = strVoiceNoInput
                     End If
                     If strVoiceNoResult.Length > 0 And IsNumeric(strVoiceNoResult) Then
                         cboVoiceNoResult.fnSetKey("") = strVoiceNoResult
                     ElseIf strVoiceNoResult.Length > 0 Then
                         cboVoiceNoResult.fnSetKey("") = -1
+                        txtVoiceNoResult.Text = strVoiceNoResult
                     End If
 
                     chkVoiceSelectMemberTF.Checked = CBool(dr("VoiceSelectMemberTF"))

@@ -557,6 +557,27 @@ Public Class SettingsTests
         End Using
         Assert.Equal("퇴장", VARS_ATTEND.VARS_ATTEND_OUT_NAME)
     End Sub
+    ' A voice file of the user's own, saved in 출입 설정, is shown again on reopening.
+    <Fact>
+    Public Sub AttendSettingsShowTheOwnVoiceFileAgain()
+        Session.SignIn()
+        Using New Dialogs()
+            For Each blnSave As Boolean In {True, False}
+                Dim frm As New frmConfigAttend()
+                frm.Show()
+                Dialogs.Pump(500)
+                If blnSave Then
+                    frm.cboVoiceIn.fnSetKey("") = -1
+                    frm.txtVoiceIn.Text = "/tmp/welcome.wav"
+                    Dialogs.Click(frm.btnOk)
+                    Dialogs.Pump(300)
+                Else
+                    Assert.Equal("/tmp/welcome.wav", frm.txtVoiceIn.Text)
+                End If
+                frm.Dispose()
+            Next
+        End Using
+    End Sub
     ' A second 연령 of a name already taken is refused with the window's own message, and
     ' the name is stored once.
     <Fact>
