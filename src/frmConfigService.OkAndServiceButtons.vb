@@ -93,9 +93,8 @@ Partial Public Class frmConfigService
             My.Settings.CONFIG_KSCAT_ID = cboKsCatId.fnGetSelectedCode
             My.Settings.CONFIG_KSCAT_PRINT_TF = IIf(Convert.ToString(cboKsCatId.fnGetSelectedRcCode.fnCode("PrintTF")).Length = 0, False, CBool(cboKsCatId.fnGetSelectedRcCode.fnCode("PrintTF")))
             My.Settings.CONFIG_KSCAT_IP = txtKsCatIp.Text()
-            ' CInt throws on empty or non-numeric port text. The Catch below reports it, and
-            ' My.Settings.Save is never reached.
-            My.Settings.CONFIG_KSCAT_PORT = CInt(txtKsCatPort.Text)
+            ' Read as the SMTP port below is, so an empty port is stored as 0.
+            My.Settings.CONFIG_KSCAT_PORT = txtKsCatPort.GetMoneyValue
 
             My.Settings.Save()
         Catch ex As Exception

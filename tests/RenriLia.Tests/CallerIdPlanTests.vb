@@ -595,6 +595,32 @@ Public Class CallerIdPlanTests
         End Try
     End Sub
 
+    ' The service settings saved with the reviewed terminal's port left empty (the terminal not
+    ' in use) are stored: the call alert changed is read back from the saved settings.
+    <Fact>
+    Public Sub ServiceSettingsWithAnEmptyTerminalPortAreSaved()
+        Session.SignIn()
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_KSCAT_INSERT", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY))
+        DBCONN.fnGetExecProcScalar(0, "CS_USER_KSCAT_UPDATE", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                   New SqlParameter("@KsCatStatus", "K"))
+        Dim frm As frmConfigService = fnServiceSettings("P")
+        Try
+            Dim blnAlert As Boolean = Not frm.chkCallAlertTF.Checked
+            frm.chkCallAlertTF.Checked = blnAlert
+            frm.txtKsCatPort.Text = ""
+            Using New Dialogs()
+                Dialogs.Click(frm.btnOk)
+                Dialogs.Pump(300)
+            End Using
+            Global.RenriLia.My.MySettings.Default.Reload()
+            Assert.Equal(blnAlert, Global.RenriLia.My.MySettings.Default.CONFIG_CALL_ALERT_TF)
+        Finally
+            DBCONN.fnGetExecProcScalar(0, "CS_USER_KSCAT_UPDATE", New SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                       New SqlParameter("@KsCatStatus", ""))
+            frm.Dispose()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub SenderNumberDocumentsFromMessageSettings()
         Session.SignIn()
