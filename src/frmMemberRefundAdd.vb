@@ -460,8 +460,7 @@ Public Class frmMemberRefundAdd
                 Else
                     ' In full-refund mode the deduction is taken from points first, when the
                     ' points exceed it. Otherwise points are refunded in full and the whole
-                    ' deduction comes off PayPrice. There is no clamp in this branch, and the
-                    ' field accepts a minus sign.
+                    ' deduction comes off PayPrice, down to 0 as in the pro-rata branch.
                     If intPricePoint > txtRefundSale.GetMoneyValue Then
                         ' 포인트
                         ' 포인트 적립금을 우선 사용했다고 가정
@@ -469,7 +468,7 @@ Public Class frmMemberRefundAdd
                         txtRefundPrice.SetMoneyValue = intPricePay
                     Else
                         txtRefundPoint.SetMoneyValue = intPricePoint
-                        txtRefundPrice.SetMoneyValue = intPricePay - txtRefundSale.GetMoneyValue
+                        txtRefundPrice.SetMoneyValue = Math.Max(0, intPricePay - txtRefundSale.GetMoneyValue)
                     End If
                 End If
             Catch ex As Exception

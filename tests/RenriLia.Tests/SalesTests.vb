@@ -822,6 +822,30 @@ Public Class SalesTests
         Assert.Equal(-1, CInt(dtCard.Rows(0)("AttendType")))
     End Sub
 
+    ' A sale mostly unpaid (30,000 paid, 270,000 unpaid), refunded whole with 20% off
+    ' (60,000): the refund is 0원, never a negative one.
+    <Fact>
+    Public Sub FullRefundDeductionPastThePaidAmountRefundsNothing()
+        Session.SignIn()
+        Dim intMemberKey As Integer
+        Using New Dialogs()
+            intMemberKey = AddMember("공제회원-" & strTag)
+        End Using
+        Dim intPaymentKey As Integer = CInt(DBCONN.fnGetExecProcScalar(0, "CS_MEMBER_PAYMENT_INSERT", New SqlClient.SqlParameter("@UserKey", VARS.VARS_LOGIN_USER_KEY),
+                                            New SqlClient.SqlParameter("@PaymentKey", 0), New SqlClient.SqlParameter("@MemberKey", intMemberKey),
+                                            New SqlClient.SqlParameter("@ProductName", "미납상품-" & strTag), New SqlClient.SqlParameter("@ProductType", 0),
+                                            New SqlClient.SqlParameter("@PayCount", 1), New SqlClient.SqlParameter("@PayPrice", 30000), New SqlClient.SqlParameter("@UnPayPrice", 270000),
+                                            New SqlClient.SqlParameter("@PayMethod", "현금"), New SqlClient.SqlParameter("@SellDate", Now), New SqlClient.SqlParameter("@PayDate", Now)))
+        Using New Dialogs()
+            Dim refund As New frmMemberRefundAdd(intMemberKey, intPaymentKey)
+            refund.Show()
+            Dialogs.Pump(300)
+            Dialogs.Click(refund.btnSale20per)
+            Assert.Equal({"60,000", "0"}, {refund.txtRefundSale.Text, refund.txtRefundPrice.Text})
+            refund.Dispose()
+        End Using
+    End Sub
+
     ' 청구 현황's 일괄 수정 of two bills with 수납자 ticked pays both (they leave the list)
     ' and keeps their 납부 일자, which was not ticked.
     <Fact>
