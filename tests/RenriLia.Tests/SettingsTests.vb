@@ -562,20 +562,19 @@ Public Class SettingsTests
     Public Sub AttendSettingsShowTheOwnVoiceFileAgain()
         Session.SignIn()
         Using New Dialogs()
-            For Each blnSave As Boolean In {True, False}
-                Dim frm As New frmConfigAttend()
-                frm.Show()
-                Dialogs.Pump(500)
-                If blnSave Then
-                    frm.cboVoiceIn.fnSetKey("") = -1
-                    frm.txtVoiceIn.Text = "/tmp/welcome.wav"
-                    Dialogs.Click(frm.btnOk)
-                    Dialogs.Pump(300)
-                Else
-                    Assert.Equal("/tmp/welcome.wav", frm.txtVoiceIn.Text)
-                End If
-                frm.Dispose()
-            Next
+            Dim frm As New frmConfigAttend()
+            frm.Show()
+            Dialogs.Pump(500)
+            frm.cboVoiceIn.fnSetKey("") = -1
+            frm.txtVoiceIn.Text = "/tmp/welcome.wav"
+            Dialogs.Click(frm.btnOk)
+            Dialogs.Pump(300)
+            frm.Dispose()
+            Dim reopened As New frmConfigAttend()
+            reopened.Show()
+            Dialogs.Pump(500)
+            Assert.Equal("/tmp/welcome.wav", reopened.txtVoiceIn.Text)
+            reopened.Dispose()
         End Using
     End Sub
     ' A second 연령 of a name already taken is refused with the window's own message, and
